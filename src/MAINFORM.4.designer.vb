@@ -1,0 +1,50 @@
+Partial Class MAINFORM
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RPG_SALES_INVOICE As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RPG_BILLS_INSPECT As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RPG_SALES_INFO As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBN_BACKUP As DevExpress.XtraSpreadsheet.UI.PageLayoutRibbonPage
+    Friend WithEvents RPG_BACKUP As DevExpress.XtraSpreadsheet.UI.ArrangeRibbonPageGroup
+    Private WithEvents RBN_SKIN As DevExpress.XtraBars.Ribbon.RibbonPage
+    Private WithEvents RPG_SKIINS As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Private WithEvents RBN_HELP As DevExpress.XtraBars.Ribbon.RibbonPage
+    Private WithEvents RPG_HELP As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Private WithEvents ribbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents Username As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents CompanyName As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Usertype As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents SERVERNAME As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Systemname As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Databasename As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BTNPrinters As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
+    Friend WithEvents MainPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TabbedView1 As DevExpress.XtraBars.Docking2010.Views.Tabbed.TabbedView
+    Friend WithEvents Menu_GeneralOption As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_Graphics_Bill As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_Company As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_SMS_Settings As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_PrintSettings As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Menu_Text_Bill As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_Voucher_Settings As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_Users As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Menu_NewCompany As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_TRIAL_BALANCE As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_PROFIT_LOSS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_BALANCE_SHEET As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RPG_FINAL_ACCOUNTS As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents AC_OPENING_BALANCE As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SI_TAX_REPORT As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RPG_TAX_REPORT As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents SI_PRODUCT_TYPE_SALES As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SI_PRODUCT_CATEGORY_SALES As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SI_PRODUCT_SALES_SUMMARY As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MENU_Design_Graphics_BILL As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MENU_Design_Text_BILL As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_CUSTOMER_DETAILS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_SUPPLIER_DETAILS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AC_GENERAL_ACCOUNTS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RPG_ACCOUNTS_DETAILS As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents AC_JOURNAL_BOOK As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class SCHOOL_MAINFORM
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

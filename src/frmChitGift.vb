@@ -1,0 +1,177 @@
+Imports DevExpress.XtraEditors
+Partial Public Class frmChitGift
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LChitGroup As LabelControl
+    Friend WithEvents LParticular As TextEdit
+    Friend WithEvents LStock As LabelControl
+    Friend WithEvents TBarcode As TextEdit
+    Public WithEvents GV As MyDataGridView
+    Friend WithEvents LGiftno As LabelControl
+    Friend WithEvents LGiftValue As LabelControl
+    Friend WithEvents LQty As TextEdit
+    Friend WithEvents LGift As LabelControl
+    Friend WithEvents LExcess As LabelControl
+    Friend WithEvents CGiftValue As TextEdit
+    Friend WithEvents LTerm As LabelControl
+    Friend WithEvents IssuedValue As LabelControl
+    Friend WithEvents VDate As DataGridViewTextBoxColumn
+    Friend WithEvents Particular As DataGridViewTextBoxColumn
+    Friend WithEvents Qty As DataGridViewTextBoxColumn
+    Friend WithEvents Rate As DataGridViewTextBoxColumn
+    Friend WithEvents Amount As DataGridViewTextBoxColumn
+    Friend WithEvents LValue As TextEdit
+
+    Sub LoadProduct()
+        Try
+            Dim dt As New DataTable
+            Dim ActualStock, Stock1 As Integer
+            ' Quantity in stock is the received quantity minus the issued quantity for the batch
+            ' matching the barcode.
+            ActualStock = General_Class.SingleInteger("Select Sum(IsNull(RQty,0) -IsNull(IQty,0))  from Torlarel_Stock Where BatchNo =(Select Id from Master_BatchList Where BatchNo ='" & TBarcode.Text.Replace("'", "''") & "')", False)
+            Stock1 = General_Class.SingleInteger("Select Sum(IsNull(RWt,0) -IsNull(IWt,0))  from Torlarel_Stock Where BatchNo =(Select Id from Master_BatchList Where BatchNo ='" & TBarcode.Text.Replace("'", "''") & "')", False)
+            LStock.Text = Val(ActualStock)
+            ' Item details are filled only when at least one piece is in stock.
+            If ActualStock >= 1 Then
+                dt = General_Class.Get_Datatable("select ID,BatchNO,Product,(Select Name from Master_Product Where ID=M.Product) as Productname,Salesrate  from Master_batchlist M Where batchno='" & TBarcode.Text.Replace("'", "''") & "'")
+                If dt.Rows.Count <> 0 Then
+                    LParticular.Tag = dt.Rows(0).Item("Product")
+                    ' The barcode text is replaced by the stored BatchNo.
+                    TBarcode.Text = dt.Rows(0).Item("BatchNO")
+                    TBarcode.Tag = dt.Rows(0).Item("ID")
+                    LParticular.Text = (dt.Rows(0).Item("Productname"))
+                    ' A looked-up item starts at quantity 1, valued at its sales rate.
+                    LQty.Text = 1
+                    LValue.Text = Val(dt.Rows(0).Item("Salesrate"))
+                End If
+            Else
+                General_Class.Cus_Msg_Box_Result("No Stock", "No Stock", False, "", "OK")
+            End If
+
+
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Sub ChitLoad(ID As Integer)
+        Try
+            IssuedValue.Text = 0
+            Dim dt As New DataTable
+            LGift.Text = 0
+            ' Only Cash_Body rows whose VNo starts with "Cg-" for this member count as gifts.
+            ' Amount is net of any credit.
+            dt = General_Class.Get_Datatable("Select Convert(Nvarchar(20),Date,3) as Date, IsNull(Comment1,'') +'.'+IsNull((Select BatchNo from Master_Batchlist where ID=M.BatchNo),'') as BatchNo,Rate,Amount-IsNull(Credit,0) as Amount,IsNull(Quantity,0) as Qty from Cash_Body m Where VNo Like 'Cg-%' And IsNull(ChitMemberID,0)='" & ID & "'")
+            For i = 0 To dt.Rows.Count - 1
+                GV.Rows.Add()
+                GV.Rows(i).Cells(Particular.Name).Value = dt.Rows(i).Item("Batchno")
+                GV.Rows(i).Cells(Rate.Name).Value = dt.Rows(i).Item("Rate")
+                GV.Rows(i).Cells(Amount.Name).Value = dt.Rows(i).Item("Amount")
+                GV.Rows(i).Cells(Qty.Name).Value = dt.Rows(i).Item("Qty")
+                GV.Rows(i).Cells(VDate.Name).Value = dt.Rows(i).Item("Date")
+                IssuedValue.Text = Val(IssuedValue.Text) + Val(dt.Rows(i).Item("Amount"))
+                LGift.Text = Val(LGift.Text) + Val(dt.Rows(i).Item("Qty"))
+            Next
+            ' LGift holds the quantity already issued plus one, so it is the number of the gift
+            ' now being given.
+            LGift.Text = Val(LGift.Text) + 1
+            LGiftValue.Text = General_Class.SingleDecimal("Select  IsNull(Giftvalue,0) as Giftvalue from ChitGroup M Where ID='" & Val(LChitGroup.Tag) & "'")
+            LGiftno.Text = General_Class.SingleDecimal("Select  IsNull(GiftCount,0) as Gift from ChitGroup M Where ID='" & Val(LChitGroup.Tag) & "'")
+            LTerm.Text = General_Class.SingleString("Select  IsNull(GiftTerm,'0') as Gift from ChitGroup M Where ID='" & Val(LChitGroup.Tag) & "'")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    Private Sub LQty_TextChanged(sender As Object, e As EventArgs)
+        Try
+            If LTerm.Text.ToString.Contains("+") = True Then
+                ' GQty counts this issue plus the gifts already taken. For example, one earlier
+                ' gift (LGift 2) and LQty 1 gives GQty 2.
+                Dim GQty As Integer = Val(LQty.Text) + Val(LGift.Text) - 1
+                If GQty = 0 Then
+                    CGiftValue.Text = 0
+                ElseIf GQty = 1 Then
+                    ' For a first gift, LGift is 1, so this takes the first part of the term.
+                    CGiftValue.Text = LTerm.Text.ToString.Split("+")(Val(LGift.Text) - 1)
+                ElseIf GQty = 2 Then
+                    ' For the second gift the value is the first two term parts minus what has
+                    ' already been issued. With term 500+700 and 500 issued, this gives 700.
+                    Dim FinalValue As Decimal = Val(LTerm.Text.ToString.Split("+")(0)) + Val(LTerm.Text.ToString.Split("+")(1)) - Val(IssuedValue.Text)
+                    CGiftValue.Text = Val(FinalValue)
+                ElseIf GQty >= 3 Then
+                    ' From the third gift on, only the first three term parts are summed before
+                    ' the issued amount is subtracted.
+                    Dim FinalValue As Decimal = Val(LTerm.Text.ToString.Split("+")(0)) + Val(LTerm.Text.ToString.Split("+")(1)) + Val(LTerm.Text.ToString.Split("+")(2)) - Val(IssuedValue.Text)
+                    CGiftValue.Text = Val(FinalValue)
+                End If
+            Else
+                ' A term without "+" is used as one flat gift value.
+                CGiftValue.Text = Val(LTerm.Text)
+            End If
+            ' The gift value has just changed, so the excess is worked out again.
+            LValue_TextChanged(sender, e)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub LValue_TextChanged(sender As Object, e As EventArgs)
+        ' Excess is the item value above the gift value. It never goes below zero.
+        If Val(LValue.Text) - Val(CGiftValue.Text) > 0 Then
+            LExcess.Text = Val(LValue.Text) - Val(CGiftValue.Text)
+        Else
+            LExcess.Text = 0
+        End If
+
+    End Sub
+
+    Private Sub LParticular_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then
+            ' Enter on LValue sends focus to LParticular before tabbing on.
+            If sender.Name = LValue.Name Then LParticular.Focus()
+            SendKeys.Send("{TAB}")
+        End If
+    End Sub
+
+
+    Private Sub LGiftValue_Click(sender As Object, e As EventArgs)
+        Dim GiftAmount As String = ""
+        GiftAmount = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, LTerm.Text, "OK")
+        Dim Value As Decimal = 0
+        Dim Count As Decimal = 0
+        If GiftAmount.ToString.Contains("+") = True Then
+            Value = 0
+            ' Value is the sum of the "+" parts and Count is how many parts there are. For
+            ' example, 500+700+800 gives 2000 and 3.
+            Count = GiftAmount.ToString.Split("+").Count
+            Try
+                For vl As Integer = 0 To Count - 1
+                    Value = Value + Val(GiftAmount.ToString.Split("+")(vl))
+                Next
+            Catch ex As Exception
+            End Try
+            LGiftValue.Text = Value
+            LGiftno.Text = Count
+        Else
+            LGiftValue.Text = Val(GiftAmount)
+            Count = 1
+            LGiftno.Text = Count
+        End If
+        LTerm.Text = GiftAmount
+        Dim resultss As String = General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(LGiftValue.Text) & ControlChars.NewLine & "Gift Term:" & GiftAmount & ControlChars.NewLine & "Gift Count:" & Count, False, "", "YESNO")
+        If resultss = "YES" Then
+            If General_Class.Cmd_Execute("Update  ChitGroup SEt Giftvalue='" & Val(LGiftValue.Text) & "',GiftCount='" & Val(Count) & "',GiftTerm='" & GiftAmount.Replace("'", "''") & "' Where ID='" & Val(LChitGroup.Tag) & "'") = True Then
+
+                If LTerm.Text.ToString.Contains("+") = True Then
+                    CGiftValue.Text = LTerm.Text.ToString.Split("+")(Val(LGift.Text) - 1)
+                Else
+                    CGiftValue.Text = Val(LTerm.Text)
+                End If
+            End If
+
+        End If
+    End Sub
+
+
+End Class

@@ -1,0 +1,244 @@
+Imports DevExpress.XtraEditors
+
+Partial Public Class frmChitMembers
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Public WithEvents LStatus As DevExpress.XtraEditors.LabelControl
+    Public WithEvents GV As MyDataGridView
+
+    Private Sub LChitNo_Click(sender As Object, e As EventArgs)
+        Dim ChitNo As String = General_Class.Cus_Msg_Box("ChitNo?", "Enter ChitNo?", True, LChitNo.Text, "INPUTOKCANCEL")
+        If General_Class.SingleInteger("Select Count(*) from Chitmembers M Where ChitNo ='" & ChitNo.Replace("'", "''") & "'", False) <> 0 Then
+            Dim OtherGroup As String = General_Class.SingleString("Select (Select Name from Chitgroup Where M.ChitGroup =id) from Chitmembers M Where ChitNo  ='" & ChitNo.Replace("'", "''") & "'")
+            General_Class.Cus_Msg_Box("ChitNo Exist!", OtherGroup & " ChitNo Already Exist", False, "", "OK")
+            Exit Sub
+        End If
+
+        If Prefix Is Nothing Then
+            Prefix = ""
+        End If
+        Dim negativeSub As String = ChitNo
+        If Prefix <> "" Then
+            negativeSub = negativeSub.Replace(Prefix, "")
+        End If
+        Dim Val1 As String = negativeSub
+        Dim result As String = Prefix & Val1
+        LChitNo.Text = result
+        If ChitMemberID <> 0 Then
+            General_Class.Cmd_Execute("UPDATE CHITMEMBERS SET CHITNO='" & LChitNo.Text.Replace("'", "''") & "' WHERE ID='" & ChitMemberID & "'")
+        End If
+
+    End Sub
+
+    Private Sub LChitGroup_Click(sender As Object, e As EventArgs)
+        Dim CF As New frmSEARCH
+        CF.Query = "Select ID,Name,Amount from ChitGroup Where Name Like '%#values#%'"
+        If CF.ShowDialog = Windows.Forms.DialogResult.OK Then
+            LChitGroup.Text = CF.Quota
+            ChitGroupId = CF.QuotaID
+        End If
+    End Sub
+
+    Private Sub BTN_Changeaccount_Click(sender As Object, e As EventArgs)
+        Using PF As New PASSWORDFORM
+            If PF.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If 0 <> General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & PF.TextBox1.Text.Replace("'", "''") & "'", False) Then
+                    Dim Af As New frmSEARCHDIALOG
+                    Af.Tag = "ACCOUNT"
+                    Af.AccessibleDescription = " and AccountType in (3)"
+                    If Af.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        Dim ID As Decimal = Val(Af.SEARCHTXT.Tag)
+
+                        General_Class.Cmd_Execute("Update Cash_body set Contra='" & ID & "' Where ChitMemberID =" & ChitMemberID & " and Debit <>0")
+                        General_Class.Cmd_Execute("Update Cash_body set Account='" & ID & "' Where ChitMemberID =" & ChitMemberID & " and Credit <>0")
+                        General_Class.Cmd_Execute("Update Cash_Header Set Contra=(Select Max(Account) from Cash_body Where  ChitMemberID =" & ChitMemberID & "   ) Where VNo=(Select Max(VNo) from Cash_body Where  ChitMemberID =" & ChitMemberID & "   )")
+
+                        General_Class.Cmd_Execute("Update  Chitmembers Set AccountID='" & ID & "' Where ID= " & ChitMemberID & "")
+                        General_Class.Cmd_Execute("Update  Chitreceipt Set AccountID='" & ID & "' Where ChitMemberID= " & ChitMemberID & "")
+                        Me.DialogResult = Windows.Forms.DialogResult.OK
+                    End If
+                End If
+            End If
+        End Using
+    End Sub
+
+    Private Sub BTNChangeGroup_Click(sender As Object, e As EventArgs)
+        Using PF As New PASSWORDFORM
+            If PF.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If 0 <> General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN') And Password='" & PF.TextBox1.Text.Replace("'", "''") & "'", False) Then
+                    Dim CF As New frmSEARCH
+                    CF.Query = "Select ID,Name,Amount from ChitGroup Where Name Like '%#values#%'"
+                    Dim ChitGroup As Integer = 0
+                    If CF.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        ChitGroup = Val(CF.QuotaID)
+                        If General_Class.Cmd_Execute("Update  Chitmembers SEt ChitGroup='" & ChitGroup & "' Where ID='" & ChitMemberID & "'") Then
+                            General_Class.Cmd_Execute("Update  ChitReceipt SEt name= (Select Name  from Chitgroup Where '" & ChitGroup & "' =ID)+'/'+convert(nvarchar(20),chitsno)+'/'+convert(nvarchar(20),sno), ChitGroup='" & ChitGroup & "',ChitValue =(Select Amount  from Chitgroup Where '" & ChitGroup & "' =ID) ,Due =(Select Due  from Chitgroup Where '" & ChitGroup & "' =ID) Where ChitMemberID='" & ChitMemberID & "'")
+
+                            General_Class.Cmd_Execute("Update  Cash_Body SEt ChitGroup='" & ChitGroup & "' Where ChitMemberID='" & ChitMemberID & "'")
+
+                            Dim CM As New DataTable
+                            CM = General_Class.Get_Datatable("Select Count(*) as CC,(Select Months  from Chitgroup Where M.ChitGroup=ID) as GC  from ChitReceipt M Where ChitMemberID ='" & ChitMemberID & "' Group By ChitGroup")
+                            If Not CM.Rows.Count = 0 Then
+                                Dim CG As Integer = CM.Rows(0).Item(1)
+                                Dim CMe As Integer = CM.Rows(0).Item(0)
+                                If Not CG = CMe Then
+                                    Dim CHI As Integer = ChitMemberID
+                                    Dim TM As Integer = General_Class.SingleInteger("Select Months from Chitgroup Where id='" & Val(ChitGroup) & "'", False)
+                                    Dim value As Integer = General_Class.SingleInteger("Select amount from Chitgroup Where id='" & Val(ChitGroup) & "'", False)
+                                    Dim GName As String = General_Class.SingleString("Select Name from Chitgroup Where id='" & Val(ChitGroup) & "'")
+                                    Dim SNO As Integer = CMe + 1
+
+                                    For i = SNO To CG
+                                        General_Class.Cmd_Execute("Insert Into ChitReceipt( SNo,Name,ChitSNo,ChitmemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) select " & i & " as SNo,'" & GName.Replace("'", "''") & "/" & Sno & "/" & i & "' as Name," & Sno & " as  ChitSNo," & CHI & " as ChitmemberID,ID as Chitgroup,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Amount END as ChitValue,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Due END Due,0 as NetPay,(Select DATEADD(MONTH ," & i - 1 & ",Date) FROM Chitmembers Where ID=" & CHI & ") as Paymentdate,'" & AccountID & "' from chitgroup c Where ID='" & Val(ChitGroup) & "'")
+                                    Next
+                                End If
+                                General_Class.Cmd_Execute("Update ChitReceipt Set  Name=(Select Name from Chitgroup Where ChitReceipt.ChitGroup =ID) +'/'+Convert(nvarchar(10),ChitSNo) +'/'+Convert(nvarchar(10),SNo)  ,ChitValue=(Select Amount  from Chitgroup Where ChitReceipt.ChitGroup =ID) ,Due=(Select Due   from Chitgroup Where ChitReceipt.ChitGroup =ID) Where ChitmemberID='" & ChitMemberID & "'")
+
+                                Me.DialogResult = Windows.Forms.DialogResult.OK
+                            End If
+                        End If
+
+                    End If
+                End If
+            End If
+        End Using
+    End Sub
+
+    Private Sub BTNDelete_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Sub ChitLoad(ByVal ID As Integer)
+        Try
+            IssuedValue.Text = 0
+            Dim A As New DataTable
+            A = General_Class.Get_Datatable("Select IsNull(Comment1,'') +'.'+IsNull((Select BatchNo from Master_Batchlist where ID=M.BatchNo),'') as BatchNo,Rate,Amount,IsNull(Quantity,0) as Qty from Cash_Body m Where VNo Like 'Cg-%' And IsNull(ChitMemberID,0)='" & ID & "'")
+            For i = 0 To A.Rows.Count - 1
+                GV.Rows.Add()
+                GV.Rows.Item(i).Cells.Item(Particular.Name).Value = A.Rows(i).Item("Batchno")
+                GV.Rows.Item(i).Cells.Item(Rate.Name).Value = A.Rows(i).Item("Rate")
+                GV.Rows.Item(i).Cells.Item(Amount.Name).Value = A.Rows(i).Item("Amount")
+                GV.Rows.Item(i).Cells.Item(Qty.Name).Value = A.Rows(i).Item("Qty")
+                IssuedValue.Text = Val(IssuedValue.Text) + Val(A.Rows(i).Item("Amount"))
+                LGift.Text = Val(LGift.Text) + Val(A.Rows(i).Item("Qty"))
+            Next
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub BTN_STATUS_Click(sender As Object, e As EventArgs)
+        If Mode = "EDIT" Then
+            Dim data As String = ""
+            If LStatus.Text.ToUpper = "ACTIVE" Then
+                data = "APPLICATION"
+            ElseIf LStatus.Text.ToUpper = "APPLICATION" Then
+                data = "ACTIVE"
+            End If
+            Using PF As New PASSWORDFORM
+                If PF.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    If 0 <> General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & PF.TextBox1.Text.Replace("'", "''") & "'", False) Then
+                        Dim CF As New frmSEARCH
+                        CF.Query = "Select 0 AS ID,'" & data & "' AS DATA "
+                        If CF.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            LStatus.Text = CF.Quota
+
+                            General_Class.Cmd_Execute("Update  Chitmembers SEt STATUS='" & LStatus.Text.Replace("'", "''") & "' Where ID='" & ChitMemberID & "'")
+                            Me.DialogResult = Windows.Forms.DialogResult.OK
+                        End If
+                    End If
+                End If
+            End Using
+        End If
+
+    End Sub
+
+    Private Sub LGiftValue_Click(sender As Object, e As EventArgs)
+        Dim GiftValue As Decimal = 0
+        GiftValue = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, "", "OK")
+
+        If ChitMemberID = 0 Then
+            LGiftValue.Text = GiftValue
+        Else
+            If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(LGiftValue.Text) & " To " & GiftValue, False, "", "YESNO") = "YES" Then
+                LGiftValue.Text = GiftValue
+                If General_Class.Cmd_Execute("Update  Chitmembers SEt Giftvalue='" & Val(LGiftValue.Text) & "' Where ID='" & ChitMemberID & "'") Then
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub LGiftno_Click(sender As Object, e As EventArgs)
+        Dim giftno As Decimal = 0
+        giftno = General_Class.Cus_Msg_Box("Enter Gift Qty:", "Enter Gift", True, "", "OK")
+
+        If ChitMemberID = 0 Then
+            LGiftno.Text = giftno
+        Else
+            If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(LGiftno.Text) & " To " & giftno, False, "", "YESNO") = "YES" Then
+                LGiftno.Text = giftno
+                If General_Class.Cmd_Execute("Update  Chitmembers SEt Gift='" & Val(LGiftno.Text) & "' Where ID='" & ChitMemberID & "'") Then
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub LGift_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub TOpeningBalance_Click(sender As Object, e As EventArgs)
+        Dim receipt As String = 0
+        receipt = General_Class.Cus_Msg_Box("Enter Opening Recceipt:", "Enter Amount", True, "", "OK")
+        If ChitMemberID <> 0 Then
+            If receipt.Contains("+") Then
+                'Opening recceipt bind together
+                If 0 = General_Class.SingleInteger("select Count(*) from Chit_AccountLedger Where chitno='" & LChitNo.Text.Replace("'", "''") & "' and (vno<>'' And vno<>'ob')", False) Then
+                    If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & TOpeningBalance.Text & " To " & receipt, False, "", "YESNO") = "YES" Then
+                        Dim ampSplit() As String = receipt.ToString.Split(",")
+                        For k = 0 To ampSplit.Count - 1
+                            Dim Receiptno As Decimal = Val(ampSplit(k).Split("+")(0))
+                            Dim Receiptdate As String = ampSplit(k).Split("+")(1)
+                            If General_Class.Cmd_Execute("Update Chitreceipt Set OpeningReceipt='" & Receiptno & "',ReceiptVNo ='OB',PaidDate='" & Receiptdate.Replace("'", "''") & "' Where ChitMemberID ='" & ChitMemberID & "' and SNo=" & k + 1 & " ") Then
+                            End If
+                        Next
+                    End If
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                End If
+            Else
+                'Single Opening Recceipt 
+                If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(TOpeningBalance.Text) & " To " & receipt, False, "", "YESNO") = "YES" Then
+                    TOpeningBalance.Text = receipt
+                    If General_Class.Cmd_Execute("Update Chitreceipt Set OpeningReceipt='" & Val(TOpeningBalance.Text) & "',ReceiptVNo ='OB',PaidDate='" & LDate.Tag & "' Where ChitMemberID ='" & ChitMemberID & "' and SNo=1 ") Then
+                        Me.DialogResult = Windows.Forms.DialogResult.OK
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub LDueAmount_Click(sender As Object, e As EventArgs)
+
+        If LChitCategory.Text = "FLEXI CASH" Then
+            LMonths.Text = Val(General_Class.Cus_Msg_Box("Enter Months:", "Enter Months", True, Val(LMonths.Text), "OK"))
+            Dim Schemevalue As Decimal = 0
+            Schemevalue = Val(General_Class.Cus_Msg_Box("Enter ChitValue:", "Enter ChitValue", True, Val(LDueAmount.Text), "OK"))
+
+            LDueAmount.Text = Schemevalue
+            LSchemeValue.Text = Schemevalue
+            If ChitMemberID <> 0 Then
+                If Not Val(LDueAmount.Text) = 0 Then
+                    If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(LDueAmount.Text) & " To " & Schemevalue, False, "", "YESNO") = "YES" Then
+                        LDueAmount.Text = Schemevalue
+                        If General_Class.Cmd_Execute("Update Chitreceipt Set ChitValue='" & Val(LSchemeValue.Text) & "',Months='" & Val(LMonths.Text) & "',Due='" & Val(LDueAmount.Text) & "' Where ChitMemberID ='" & ChitMemberID & "' ") Then
+                            Me.DialogResult = Windows.Forms.DialogResult.OK
+                        End If
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+End Class

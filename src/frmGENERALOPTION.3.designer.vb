@@ -1,0 +1,4 @@
+Partial Class frmGENERALOPTION
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmGeneralaccounts
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PBank As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TBankName As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LStock As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TQty As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TProduct As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl9 As System.Windows.Forms.Panel
+    Friend WithEvents TMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ltag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ttag As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TPurity As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents pstockbalance As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LPcs As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LWeight As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PRemarks As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TRemarks As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PAmount As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TAmount As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PRate As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PNetweight As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TNetweight As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ProductIssue As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TCopper As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TMeltloss As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PTax As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TTaxamount As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TTax As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LContaBalance As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LAccountbalance As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TRoundoff As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmProduct
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents BW1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CMS_Server As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS_LOADSERVER As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Panel6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents IDTxt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNNEW As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNSave As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNEDIT As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNDELETE As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BTNCANCEL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupNameTxt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NameTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarcodeTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Stocklocationtxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents PurityTxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TypeTxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CategoryTxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Pricetypetxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents HSNCodetxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DescriptionTxt As SelnoNix.Tamiltxt
+    Friend WithEvents TaxTxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PrefixTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents UnitTxt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Shortnametxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem31 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Wholesalechk As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents VATypeCMB As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ActiveCHK As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalNetGrs As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents VATableTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CheckEdit3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents WastagesTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MakingChargetxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+End Class
