@@ -342,14 +342,14 @@ Partial Public Class EVSANO_Voucher
             If _PZoom <= 0 Then
                 _PZoom = 1
             End If
-            PRINTTEXT.Font = New System.Drawing.Font(PRINTTEXT.Font.Name.ToString, _PZoom, FontStyle.Regular)
+            PRINTTEXT.Font = New System.Drawing.Font(PRINTTEXT.Font.Name.ToString, CSng(_PZoom), FontStyle.Regular)
             Call UPDatePage(_PBillID)
         ElseIf Field = "Zoomout" Then
             _PZoom = _PZoom - 0.5
             If _PZoom <= 0 Then
                 _PZoom = 1
             End If
-            PRINTTEXT.Font = New System.Drawing.Font(PRINTTEXT.Font.Name.ToString, _PZoom, FontStyle.Regular)
+            PRINTTEXT.Font = New System.Drawing.Font(PRINTTEXT.Font.Name.ToString, CSng(_PZoom), FontStyle.Regular)
             Call UPDatePage(_PBillID)
         ElseIf Field = "LMoveup" Then
             Dim Tid As String

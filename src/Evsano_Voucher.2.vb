@@ -16,7 +16,7 @@ Partial Public Class EVSANO_Voucher
     Dim P_BodyHeight As Single
     Dim P_BodyCount As Single
     Dim P_Pages As Single
-    Private Sub PREVIEW_Click(sender As Object, e As EventArgs)
+    Private Sub PREVIEW_Click(sender As Object, e As EventArgs) Handles PRINTING.Click, Preview.Click, PreviewOnTab.Click
         PRINT(TVNo.Text, CInt(_PBillID), sender.Name, "DEFAULT")
     End Sub
     ''' <summary>

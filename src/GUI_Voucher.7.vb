@@ -731,7 +731,7 @@ NextColumn:
                     Dim LastCount As Integer = 0
                     ' Example: with 10 rows per page, row index 9 gives (9 + 1) mod 10 = 0, so
                     ' page one ends after ten rows; row index 12 gives 13 mod 10 = 3.
-                    Math.DivRem(LoopStart + 1, _PPaperRows, LastCount)
+                    Math.DivRem(LoopStart + 1, CInt(_PPaperRows), LastCount)
                     ' Last body row. The page counter still advances so the check at the end can
                     ' stop. If the page is only partly filled, AllMTop is pushed down by the empty
                     ' slots so the footer lands where a full page of rows would end. Example: 23

@@ -153,13 +153,13 @@ Partial Module General_Class
 
 
             Dim jsonBytes As Byte() = Encoding.UTF8.GetBytes(TokenJSON)
-            Dim JSONUri = New Uri("http://203.0.113.10:5050/api/v1/auth/login")
+            Dim JSONUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/auth/login")
             Dim SS As String = SendRequest(JSONUri, jsonBytes, "application/json", "POST")
             Dim Quote As String = Chr(34)
             TokenID = SS.Split(Quote)(3)
 
             jsonBytes = Encoding.UTF8.GetBytes(JSON)
-            JSONUri = New Uri("http://203.0.113.10:5050/api/v1/einvoice/irn")
+            JSONUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/einvoice/irn")
             SS = SendRequest(JSONUri, jsonBytes, "application/json", "POST", TokenID)
 
 

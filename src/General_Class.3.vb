@@ -64,7 +64,7 @@ Partial Module General_Class
         End Try
         Return False
     End Function
-    Function Cus_Msg_Box(ByVal Title As String, ByVal Message As String, ByVal Input As Boolean, Optional ByVal DefaultValue As String = "", Optional ByVal Dia_Result As String = "OK") As String
+    Function Cus_Msg_Box(ByVal Title As String, ByVal Message As String, Optional ByVal Input As Boolean = False, Optional ByVal DefaultValue As String = "", Optional ByVal Dia_Result As String = "OK") As String
         Dim IQ As Message_Box = New Message_Box
         IQ.TxtBOX.Text = DefaultValue
         If Input = True Then

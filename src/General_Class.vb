@@ -200,13 +200,13 @@ Partial Module General_Class
             GstNO = SingleString("Select Register from Master_Company Where ID=(Select max(Company)  from GSTR1B where vno='" + V_No.Replace("'", "''") + "')")
             TokenJSON = TokenJSON.Replace("SellerGST", GstNO)
             byteArray = System.Text.Encoding.UTF8.GetBytes(TokenJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/auth/login")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/auth/login")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", "")
             Dim MID As String = """"
             TokenID = ResJSON.Split(MID)(3)
             'Token End
             byteArray = System.Text.Encoding.UTF8.GetBytes(InputJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/einvoice/irn/cancel")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/einvoice/irn/cancel")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", TokenID)
             ResJSON = ResJSON
             Return ResJSON
@@ -230,13 +230,13 @@ Partial Module General_Class
             GstNO = SingleString("Select Register from Master_Company Where ID=(Select Max(Company)  from GSTR1B where vno='" + V_No.Replace("'", "''") + "')")
             TokenJSON = TokenJSON.Replace("SellerGST", GstNO)
             byteArray = System.Text.Encoding.UTF8.GetBytes(TokenJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/auth/login")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/auth/login")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", "")
             Dim MID As String = """"
             TokenID = ResJSON.Split(MID)(3)
             'Token End
             byteArray = System.Text.Encoding.UTF8.GetBytes(InputJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/einvoice/eway")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/einvoice/eway")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", TokenID)
             ResJSON = ResJSON
             Return ResJSON
@@ -263,13 +263,13 @@ Partial Module General_Class
             GstNO = SingleString("Select Register from Master_Company Where ID=(Select Max(Company)  from GSTR1B where vno='" + V_No.Replace("'", "''") + "')")
             TokenJSON = TokenJSON.Replace("SellerGST", GstNO)
             byteArray = System.Text.Encoding.UTF8.GetBytes(TokenJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/auth/login")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/auth/login")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", "")
             Dim MID As String = """"
             TokenID = ResJSON.Split(MID)(3)
             'Token End
             byteArray = System.Text.Encoding.UTF8.GetBytes(InputJSON)
-            TokenUri = New Uri("http://203.0.113.10:5050/api/v1/einvoice/get-irn/doc")
+            TokenUri = New Uri(My.Settings.EInvoiceURL & "/api/v1/einvoice/get-irn/doc")
             ResJSON = SendRequest(TokenUri, byteArray, "application/json", "POST", TokenID)
             ResJSON = ResJSON
             Return ResJSON

@@ -85,7 +85,7 @@ Partial Public Class MAINFORM
         frm.Show()
     End Sub
     Sub SalesGroup(ByVal SalesInfo As String, ByVal ID As Integer, Optional ByVal access As String = "", Optional ByVal VNO As String = "", Optional ByVal StrName As String = "")
-        Dim frm As New Master_Sales_Jwellary
+        Dim frm As New MASTER_SALES_JWELLS
         frm.Salestype.Tag = General_Class.SingleInteger("SELECT ID FROM MASTER_ACCOUNT WHERE ACCOUNTTYPE=" & ID, False)
         frm.Salestype.Text = SalesInfo & "_" & frm.Salestype.Tag
         frm.TABLE = SalesInfo

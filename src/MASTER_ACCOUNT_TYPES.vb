@@ -21,6 +21,10 @@ Public Class MASTER_ACCOUNT_TYPES
         ' becomes an empty string.
         Return CStr(Value & "").Replace("'", "''")
     End Function
+    ''' <summary>The option value as text; a missing option (Nothing) or DBNull gives "".</summary>
+    Private Function C_String(ByVal Value As Object) As String
+        Return CStr(Value & "")
+    End Function
     Private Sub MASTER_ACCOUNT_TYPES_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If TITLELabel.Text = "PRINT" Then
             BTNSetdefault.Visible = True

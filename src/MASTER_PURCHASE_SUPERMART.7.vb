@@ -9,25 +9,25 @@ Partial Public Class Master_Purchase_SUPERMART
         ' after it from being rounded.
         Try
             ' Decimal.Round rounds a midpoint to the even digit, so 2.345 becomes 2.34, not 2.35.
-            PGrid.Rows(RN).Cells("NetAmount").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("NetAmount").Value), 2)
-            PGrid.Rows(RN).Cells("TAXAmount").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("TAXAmount").Value), 2)
-            PGrid.Rows(RN).Cells("DiscountAmount").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("DiscountAmount").Value), 2)
-            PGrid.Rows(RN).Cells("DiscountRate").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("DiscountRate").Value), 2)
-            PGrid.Rows(RN).Cells("Inclrate").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("Inclrate").Value), 2)
-            PGrid.Rows(RN).Cells("splInclrate").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("splInclrate").Value), 2)
-            PGrid.Rows(RN).Cells("GROSS").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("GROSS").Value), 2)
-            PGrid.Rows(RN).Cells("deductionamount1").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("deductionamount1").Value), 2)
-            PGrid.Rows(RN).Cells("deductionrate1").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("deductionrate1").Value), 2)
-            PGrid.Rows(RN).Cells(Cessamount.Name).Value = Decimal.Round(Val(PGrid.Rows(RN).Cells(Cessamount.Name).Value), 2)
-            PGrid.Rows(RN).Cells(CessRate.Name).Value = Decimal.Round(Val(PGrid.Rows(RN).Cells(CessRate.Name).Value), 2)
+            PGrid.Rows(RN).Cells("NetAmount").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("NetAmount").Value)), 2)
+            PGrid.Rows(RN).Cells("TAXAmount").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("TAXAmount").Value)), 2)
+            PGrid.Rows(RN).Cells("DiscountAmount").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("DiscountAmount").Value)), 2)
+            PGrid.Rows(RN).Cells("DiscountRate").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("DiscountRate").Value)), 2)
+            PGrid.Rows(RN).Cells("Inclrate").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("Inclrate").Value)), 2)
+            PGrid.Rows(RN).Cells("splInclrate").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("splInclrate").Value)), 2)
+            PGrid.Rows(RN).Cells("GROSS").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("GROSS").Value)), 2)
+            PGrid.Rows(RN).Cells("deductionamount1").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("deductionamount1").Value)), 2)
+            PGrid.Rows(RN).Cells("deductionrate1").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("deductionrate1").Value)), 2)
+            PGrid.Rows(RN).Cells(Cessamount.Name).Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells(Cessamount.Name).Value)), 2)
+            PGrid.Rows(RN).Cells(CessRate.Name).Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells(CessRate.Name).Value)), 2)
             ' The purchase rate keeps 4 decimals and money columns keep 2; quantities are only
             ' converted to numbers, never rounded.
-            PGrid.Rows(RN).Cells("PurchaseRate").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("PurchaseRate").Value), 4)
+            PGrid.Rows(RN).Cells("PurchaseRate").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("PurchaseRate").Value)), 4)
             PGrid.Rows(RN).Cells("Quantity").Value = Val(PGrid.Rows(RN).Cells("Quantity").Value)
             PGrid.Rows(RN).Cells("FreeProductQty").Value = Val(PGrid.Rows(RN).Cells("FreeProductQty").Value)
-            PGrid.Rows(RN).Cells("TAXAmount").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("TAXAmount").Value), 2)
-            PGrid.Rows(RN).Cells("othercostamount1").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("othercostamount1").Value), 2)
-            PGrid.Rows(RN).Cells("othercostamount2").Value = Decimal.Round(Val(PGrid.Rows(RN).Cells("othercostamount2").Value), 2)
+            PGrid.Rows(RN).Cells("TAXAmount").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("TAXAmount").Value)), 2)
+            PGrid.Rows(RN).Cells("othercostamount1").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("othercostamount1").Value)), 2)
+            PGrid.Rows(RN).Cells("othercostamount2").Value = Decimal.Round(CDec(Val(PGrid.Rows(RN).Cells("othercostamount2").Value)), 2)
         Catch ex As Exception
 
         End Try

@@ -22,7 +22,7 @@ Partial Public Class MASTER_REPORT2
         Dim GridExportLink1 As New PrintableComponentLink(New PrintingSystem())
         GridExportLink1.PaperKind = System.Drawing.Printing.PaperKind.A4
         GridExportLink1.Component = GridView1.GridControl
-        Dim pageSize As New Drawing.SizeF(827, 1100)
+        Dim pageSize As New System.Drawing.SizeF(827, 1100)
         Dim pfh As PageHeaderFooter = CType(GridExportLink1.PageHeaderFooter, PageHeaderFooter)
         ' Clearing first leaves the header holding exactly the three entries added below.
         pfh.Header.Content.Clear()

@@ -118,4 +118,28 @@ Partial Public Class MASTER_REPORT2
         Catch ex As Exception
         End Try
     End Sub
+    ''' <summary>Load Report runs the report with the options typed in the panel.</summary>
+    Private Sub OK_BUTTON_Click(sender As Object, e As EventArgs) Handles OK_BUTTON.Click
+        Report_Click(sender, e)
+    End Sub
+    ''' <summary>
+    ''' The button beside a filter box (or F5 in it) lists the values of the search query that
+    ''' LoadDialog put in the box's AccessibleDescription; Enter moves on to the next box.
+    ''' </summary>
+    Private Sub BTN_textname_Click(sender As Object, e As EventArgs) Handles BTN_textname1.Click, BTN_textname2.Click, BTN_textname3.Click, BTN_textname4.Click, BTN_textname5.Click, BTN_textname6.Click, BTN_textname7.Click, BTN_textname8.Click, BTN_textname9.Click
+        TextName_Search(Me.Controls.Find(sender.Name.Replace("BTN_", "T"), True)(0))
+    End Sub
+    Private Sub Ttextname_KeyDown(sender As Object, e As KeyEventArgs) Handles Ttextname1.KeyDown, Ttextname2.KeyDown, Ttextname3.KeyDown, Ttextname4.KeyDown, Ttextname5.KeyDown, Ttextname6.KeyDown, Ttextname7.KeyDown, Ttextname8.KeyDown, Ttextname9.KeyDown
+        If e.KeyCode = Keys.F5 Then TextName_Search(sender)
+        If e.KeyCode = Keys.Enter Then SelectNextControl(sender, True, True, True, True)
+    End Sub
+    Private Sub TextName_Search(ByVal Box As Object)
+        If Box.AccessibleDescription Is Nothing OrElse Box.AccessibleDescription = "" Then Exit Sub
+        Using Search As New frmSEARCHDIALOG
+            Search.Tag = "MANUAL"
+            Search.ManualQuery = Box.AccessibleDescription
+            Search.SearchValue = Box.Text
+            If Search.ShowDialog = Windows.Forms.DialogResult.OK Then Box.Text = Search.SEARCHTXT.Text
+        End Using
+    End Sub
 End Class

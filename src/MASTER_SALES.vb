@@ -268,7 +268,7 @@ Partial Public Class MASTER_SALES
         If e.KeyCode = Keys.H And CONTROL Then BTNSearch_Click(sender, e)
         If e.KeyCode = Keys.D And CONTROL Then DELETEStripButton1_Click(sender, e)
 
-        If e.KeyCode = Keys.T And CONTROL Then SaveTemplate_Click(sender, e)
+        If e.KeyCode = Keys.T And CONTROL Then UpdateTemplateToolStripMenuItem_Click(sender, e)
 
         If e.KeyCode = Keys.F6 Then TAccount.Focus()
         If e.KeyCode = Keys.F7 Then TVehicle.Focus()

@@ -95,7 +95,7 @@ Partial Public Class MASTER_SALES_JWELLS
     ''' Printing runs only when PStr is "PRINT". Print, SMS and reset each sit in their own Try, so
     ''' a failure in one does not stop the next.
     ''' </summary>
-    Private Sub BTNSave_Click(sender As Object, e As System.EventArgs, Optional PStr As String = "")
+    Private Sub BTNSave_Click(sender As Object, e As System.EventArgs, Optional PStr As String = "") Handles BTNSave.Click
 
         If SaveHeader() = True Then
 

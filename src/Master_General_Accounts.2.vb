@@ -103,7 +103,7 @@ Partial Public Class Master_General_Accounts
         TAccount.Focus()
     End Sub
 
-    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal Print As Boolean = False)
+    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal Print As Boolean = False) Handles BTNSave.Click
         Dim WID As String, RET As Boolean = False
         Dim Aty As Integer
         Dim bank As String = "NULL"

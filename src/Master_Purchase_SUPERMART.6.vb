@@ -1,7 +1,6 @@
 Imports System
 Imports System.Data
 Imports System.Math
-Imports System.String
 Imports SelnoNix.General_Class
 Imports Microsoft.SqlServer.Management.Smo
 Imports Microsoft.SqlServer.Management.Common

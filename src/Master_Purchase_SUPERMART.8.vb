@@ -188,7 +188,7 @@ Partial Public Class Master_Purchase_SUPERMART
         Exit Sub
     End Sub
 
-    Private Sub Master_Sales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional Refresh As Boolean = False)
+    Private Sub Master_Sales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional Refresh As Boolean = False) Handles Me.Load
 
         'SECURITY CHECK
         Try
@@ -260,7 +260,7 @@ Partial Public Class Master_Purchase_SUPERMART
             CGrid.DefaultCellStyle.Font = gridfont
         End If
     End Sub
-    Private Sub NewSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal End_Of_Sales As Boolean = True, Optional ByVal ManualVNo As Boolean = False)
+    Private Sub NewSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal End_Of_Sales As Boolean = True, Optional ByVal ManualVNo As Boolean = False) Handles BTNNew.Click
 
         Dim WarnEvent As Integer = 0
         Select Case sender.Name

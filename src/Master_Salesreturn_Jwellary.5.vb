@@ -14,9 +14,9 @@ Partial Public Class Master_Salesreturn_Jwellary
             Dim SalesRate As Decimal = Val(PGrid.Rows(RN).Cells("SalesRate").Value)
             Dim Qty As Decimal = Val(PGrid.Rows(RN).Cells("Quantity").Value)
 
-            ' Any price list other than "WEIGHT" takes the quantity path, which prices by the
+            ' Any price list other than "Weight Wise Rate" takes the quantity path, which prices by the
             ' Quantity cell and clears the weight columns.
-            If PGrid.Rows(RN).Cells(PRICELIST.Name).Value = "WEIGHT" Then
+            If PGrid.Rows(RN).Cells(PRICELIST.Name).Value = "Weight Wise Rate" Then
                 Dim Weight As Decimal = Val(PGrid.Rows(RN).Cells(Me.Weight.Name).Value)
                 Dim LessStoneWeight As Decimal = Val(PGrid.Rows(RN).Cells(Me.LessStoneWeight.Name).Value)
                 Dim NetWeightValue As Decimal = Weight - LessStoneWeight

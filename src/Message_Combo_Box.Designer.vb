@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Message_Combo_Box
+Partial Class Message_Box
     Inherits DevExpress.XtraEditors.XtraDialogForm
 
     'Form overrides dispose to clean up the component list.

@@ -1,4 +1,4 @@
-Public Class Message_Combo_Box
+Public Class Message_Box
 
     Private Sub Message_Box_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim msgString As String = "OK"

@@ -14,7 +14,7 @@ Partial Public Class NoEnterEditingControl
     Public Sub PrepareEditingControlForEdit(ByVal selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
         ' ไม่มีอะไีอะไร
     End Sub
-    Public ReadOnly Property EditingPanelCursor() As Cursor
+    Public ReadOnly Property EditingPanelCursor() As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
         Get
             Return MyBase.Cursor
         End Get

@@ -24,7 +24,7 @@ Partial Public Class Pumpreading_2
     Friend WithEvents ClosingQuantity As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Variation As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub TDate_Click(sender As Object, e As EventArgs)
+    Private Sub TDate_Click(sender As Object, e As EventArgs) Handles tdate.ItemClick
         ' Admins can always change the date. Other users are blocked only when this option equals
         ' 1.
         If MAINFORM.Usertype.Caption <> "ADMIN" Then
@@ -52,13 +52,13 @@ Partial Public Class Pumpreading_2
         End Using
     End Sub
 
-    Private Sub Pumpreading_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Pumpreading_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If My.Computer.Keyboard.CtrlKeyDown And e.KeyCode = Keys.S Then
             Save(0)
         End If
     End Sub
 
-    Private Sub Pumpreading_Load(sender As Object, e As EventArgs)
+    Private Sub Pumpreading_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.PR_Panel.Visible = True
         Me.REP_Panel.Visible = False
         Me.PR_Panel.Dock = DockStyle.Fill
@@ -86,7 +86,7 @@ Partial Public Class Pumpreading_2
     End Sub
 
 
-    Private Sub BackstageViewTabItem2_ItemPressed(sender As Object, e As DevExpress.XtraBars.Ribbon.BackstageViewItemEventArgs)
+    Private Sub BackstageViewTabItem2_ItemPressed(sender As Object, e As DevExpress.XtraBars.Ribbon.BackstageViewItemEventArgs) Handles BackstageViewControl1.ItemPressed
         If e.Item.Caption = Sales_Comparision_Table.Caption Then
             SalesComparision()
         ElseIf e.Item.Caption = Daily_Report.Caption Then
@@ -140,7 +140,7 @@ Partial Public Class Pumpreading_2
         Me.DIESEL.Caption = "DIESEL:" & DIESEL
     End Sub
 
-    Private Sub TDgv_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub TDgv_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles TDgv.CellEndEdit
         StockValue(e.RowIndex)
     End Sub
 End Class

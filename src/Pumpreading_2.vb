@@ -233,7 +233,7 @@ Partial Public Class Pumpreading_2
         LoadTankValues()
     End Sub
 
-    Private Sub dgv_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgv_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv.CellEndEdit
         Findtotal()
     End Sub
 

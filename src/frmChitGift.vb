@@ -173,5 +173,39 @@ Partial Public Class frmChitGift
         End If
     End Sub
 
-
+    ''' <summary>
+    ''' Sets the issue date and the gift-issue format option, and when the form is opened for a chit
+    ''' member (ChitId) fills the member, group and customer details and the gifts already issued.
+    ''' </summary>
+    Private Sub frmChitGift_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            CHIT_GIFT_ISSUE_FORMAT = MAINFORM.GENERAL_OPTIONS_1("CHIT_GIFT_ISSUE_FORMAT") & ""
+        Catch ex As Exception
+            CHIT_GIFT_ISSUE_FORMAT = ""
+        End Try
+        LDate.Text = Format(Now.Date, "dd/MM/yyyy")
+        LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+        If ChitId = 0 Then Exit Sub
+        Try
+            Dim dt As DataTable = General_Class.Get_Datatable("Select ChitNo,ChitGroup,AccountID from Chitmembers Where ID='" & ChitId & "'")
+            If dt Is Nothing OrElse dt.Rows.Count = 0 Then Exit Sub
+            LChitID.Text = dt.Rows(0)("ChitNo") & ""
+            LChitID.Tag = ChitId
+            LChitGroup.Tag = Val(dt.Rows(0)("ChitGroup") & "")
+            LAccount.Tag = Val(dt.Rows(0)("AccountID") & "")
+            LChitGroup.Text = General_Class.SingleString("Select Name from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LChitCategory.Text = General_Class.SingleString("Select Scheme from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LSchemeValue.Text = General_Class.SingleDecimal("Select Amount from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LDueAmount.Text = General_Class.SingleDecimal("Select Due from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LDues.Text = General_Class.SingleInteger("Select Count(*) from ChitReceipt Where ChitMemberID='" & ChitId & "'", False)
+            LPaidDues.Text = General_Class.SingleInteger("Select Count(*) from ChitReceipt Where ChitMemberID='" & ChitId & "' And Balance<=0", False)
+            LBalanceDues.Text = Val(LDues.Text) - Val(LPaidDues.Text)
+            LPaid.Text = General_Class.SingleDecimal("Select IsNull(Sum(IsNull(Paid,0)+IsNull(Openingreceipt,0)),0) from ChitReceipt Where ChitMemberID='" & ChitId & "'")
+            LAccount.Text = General_Class.SingleString("Select Name from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+            LPhone.Text = General_Class.SingleString("Select IsNull(Phone1,'') from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+            LAddress.Text = General_Class.SingleString("Select IsNull(Address1,'')+' '+IsNull(City,'') from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+        Catch ex As Exception
+        End Try
+        ChitLoad(ChitId)
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class frmChitMembers
     Public WithEvents LStatus As DevExpress.XtraEditors.LabelControl
     Public WithEvents GV As MyDataGridView
 
-    Private Sub LChitNo_Click(sender As Object, e As EventArgs)
+    Private Sub LChitNo_Click(sender As Object, e As EventArgs) Handles LChitNo.Click
         Dim ChitNo As String = General_Class.Cus_Msg_Box("ChitNo?", "Enter ChitNo?", True, LChitNo.Text, "INPUTOKCANCEL")
         If General_Class.SingleInteger("Select Count(*) from Chitmembers M Where ChitNo ='" & ChitNo.Replace("'", "''") & "'", False) <> 0 Then
             Dim OtherGroup As String = General_Class.SingleString("Select (Select Name from Chitgroup Where M.ChitGroup =id) from Chitmembers M Where ChitNo  ='" & ChitNo.Replace("'", "''") & "'")
@@ -30,7 +30,7 @@ Partial Public Class frmChitMembers
 
     End Sub
 
-    Private Sub LChitGroup_Click(sender As Object, e As EventArgs)
+    Private Sub LChitGroup_Click(sender As Object, e As EventArgs) Handles LChitGroup.Click
         Dim CF As New frmSEARCH
         CF.Query = "Select ID,Name,Amount from ChitGroup Where Name Like '%#values#%'"
         If CF.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -39,7 +39,7 @@ Partial Public Class frmChitMembers
         End If
     End Sub
 
-    Private Sub BTN_Changeaccount_Click(sender As Object, e As EventArgs)
+    Private Sub BTN_Changeaccount_Click(sender As Object, e As EventArgs) Handles BTN_Changeaccount.Click
         Using PF As New PASSWORDFORM
             If PF.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If 0 <> General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & PF.TextBox1.Text.Replace("'", "''") & "'", False) Then
@@ -62,7 +62,7 @@ Partial Public Class frmChitMembers
         End Using
     End Sub
 
-    Private Sub BTNChangeGroup_Click(sender As Object, e As EventArgs)
+    Private Sub BTNChangeGroup_Click(sender As Object, e As EventArgs) Handles BTNChangeGroup.Click
         Using PF As New PASSWORDFORM
             If PF.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If 0 <> General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN') And Password='" & PF.TextBox1.Text.Replace("'", "''") & "'", False) Then
@@ -104,7 +104,7 @@ Partial Public Class frmChitMembers
         End Using
     End Sub
 
-    Private Sub BTNDelete_Click(sender As Object, e As EventArgs)
+    Private Sub BTNDelete_Click(sender As Object, e As EventArgs) Handles BTNDelete.Click
     End Sub
 
     Sub ChitLoad(ByVal ID As Integer)
@@ -127,7 +127,7 @@ Partial Public Class frmChitMembers
 
     End Sub
 
-    Private Sub BTN_STATUS_Click(sender As Object, e As EventArgs)
+    Private Sub BTN_STATUS_Click(sender As Object, e As EventArgs) Handles BTN_STATUS.Click
         If Mode = "EDIT" Then
             Dim data As String = ""
             If LStatus.Text.ToUpper = "ACTIVE" Then
@@ -153,7 +153,7 @@ Partial Public Class frmChitMembers
 
     End Sub
 
-    Private Sub LGiftValue_Click(sender As Object, e As EventArgs)
+    Private Sub LGiftValue_Click(sender As Object, e As EventArgs) Handles LGiftValue.Click
         Dim GiftValue As Decimal = 0
         GiftValue = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, "", "OK")
 
@@ -169,7 +169,7 @@ Partial Public Class frmChitMembers
         End If
     End Sub
 
-    Private Sub LGiftno_Click(sender As Object, e As EventArgs)
+    Private Sub LGiftno_Click(sender As Object, e As EventArgs) Handles LGiftno.Click
         Dim giftno As Decimal = 0
         giftno = General_Class.Cus_Msg_Box("Enter Gift Qty:", "Enter Gift", True, "", "OK")
 
@@ -185,11 +185,11 @@ Partial Public Class frmChitMembers
         End If
     End Sub
 
-    Private Sub LGift_Click(sender As Object, e As EventArgs)
+    Private Sub LGift_Click(sender As Object, e As EventArgs) Handles LGift.Click
 
     End Sub
 
-    Private Sub TOpeningBalance_Click(sender As Object, e As EventArgs)
+    Private Sub TOpeningBalance_Click(sender As Object, e As EventArgs) Handles TOpeningBalance.Click
         Dim receipt As String = 0
         receipt = General_Class.Cus_Msg_Box("Enter Opening Recceipt:", "Enter Amount", True, "", "OK")
         If ChitMemberID <> 0 Then
@@ -219,7 +219,7 @@ Partial Public Class frmChitMembers
         End If
     End Sub
 
-    Private Sub LDueAmount_Click(sender As Object, e As EventArgs)
+    Private Sub LDueAmount_Click(sender As Object, e As EventArgs) Handles LDueAmount.Click
 
         If LChitCategory.Text = "FLEXI CASH" Then
             LMonths.Text = Val(General_Class.Cus_Msg_Box("Enter Months:", "Enter Months", True, Val(LMonths.Text), "OK"))
@@ -241,4 +241,94 @@ Partial Public Class frmChitMembers
         End If
     End Sub
 
+    ''' <summary>
+    ''' Reads the chit-number prefix and range, then fills the card: a new member (ChitMemberID 0) gets
+    ''' today's date, the group's maturity date and the next chit number; a saved member gets its own
+    ''' details, gifts and receipts.
+    ''' </summary>
+    Private Sub frmChitMembers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Prefix = MAINFORM.GENERAL_OPTIONS_1("Chit_Member_ID_Prefix") & ""
+            Start = Val(MAINFORM.GENERAL_OPTIONS_2("Chit_Member_ID_Prefix") & "")
+            EndTo = Val(MAINFORM.GENERAL_OPTIONS_3("Chit_Member_ID_Prefix") & "")
+        Catch ex As Exception
+        End Try
+        Dim MemberDate As Date = Now.Date
+        If ChitMemberID <> 0 Then
+            Mode = "EDIT"
+            Dim dt As DataTable = General_Class.Get_Datatable("Select ChitGroup,AccountID,ChitNo,Date,SNo,Status,IsNull(Gift,0) as Gift,IsNull(Giftvalue,0) as Giftvalue from Chitmembers Where ID='" & ChitMemberID & "'")
+            If dt IsNot Nothing AndAlso dt.Rows.Count <> 0 Then
+                ChitGroupId = Val(dt.Rows(0)("ChitGroup") & "")
+                AccountID = Val(dt.Rows(0)("AccountID") & "")
+                Sno = Val(dt.Rows(0)("SNo") & "")
+                LChitNo.Text = dt.Rows(0)("ChitNo") & ""
+                LStatus.Text = dt.Rows(0)("Status") & ""
+                LGiftno.Text = Val(dt.Rows(0)("Gift") & "")
+                LGiftValue.Text = Val(dt.Rows(0)("Giftvalue") & "")
+                If Not IsDBNull(dt.Rows(0)("Date")) Then MemberDate = CDate(dt.Rows(0)("Date"))
+            End If
+        Else
+            Mode = "NEW"
+            LStatus.Text = "ACTIVE"
+            ' The next number in the prefix's series, or the configured start for the first member.
+            Dim LastNo As Integer = General_Class.SingleInteger("Select Max(Convert(Integer,Replace(ChitNo,'" & Prefix.Replace("'", "''") & "',''))) from Chitmembers Where ChitNo Like '" & Prefix.Replace("'", "''") & "%' And IsNumeric(Replace(ChitNo,'" & Prefix.Replace("'", "''") & "',''))=1", False)
+            If LastNo < Start Then LastNo = Start - 1
+            LChitNo.Text = Prefix & (LastNo + 1)
+        End If
+        LDate.Text = Format(MemberDate, "dd/MM/yyyy")
+        LDate.Tag = Format(MemberDate, "yyyy-MM-dd")
+        Try
+            Dim G As DataTable = General_Class.Get_Datatable("Select Name,IsNull(Scheme,'') as Scheme,IsNull(Months,0) as Months,IsNull(Amount,0) as Amount,IsNull(Due,0) as Due,IsNull(Giftvalue,0) as Giftvalue,IsNull(GiftCount,0) as GiftCount from ChitGroup Where ID='" & ChitGroupId & "'")
+            If G IsNot Nothing AndAlso G.Rows.Count <> 0 Then
+                LChitGroup.Text = G.Rows(0)("Name") & ""
+                LChitGroup.Tag = ChitGroupId
+                LChitCategory.Text = G.Rows(0)("Scheme") & ""
+                LMonths.Text = Val(G.Rows(0)("Months") & "")
+                LSchemeValue.Text = Val(G.Rows(0)("Amount") & "")
+                LDueAmount.Text = Val(G.Rows(0)("Due") & "")
+                If Mode = "NEW" Then
+                    LGiftValue.Text = Val(G.Rows(0)("Giftvalue") & "")
+                    LGiftno.Text = Val(G.Rows(0)("GiftCount") & "")
+                End If
+            End If
+            Dim Maturity As Date = MemberDate.AddMonths(Val(LMonths.Text))
+            LMaturityDate.Text = Format(Maturity, "dd/MM/yyyy")
+            LMaturityDate.Tag = Format(Maturity, "yyyy-MM-dd")
+            LAccount.Tag = AccountID
+            LAccount.Text = General_Class.SingleString("Select Name from Master_Account Where ID='" & AccountID & "'")
+            LPhone.Text = General_Class.SingleString("Select IsNull(Phone1,'') from Master_Account Where ID='" & AccountID & "'")
+            LAddress.Text = General_Class.SingleString("Select IsNull(Address1,'')+' '+IsNull(City,'') from Master_Account Where ID='" & AccountID & "'")
+        Catch ex As Exception
+        End Try
+        If Mode = "EDIT" Then
+            ChitLoad(ChitMemberID)
+            Try
+                ' Receipts of this membership: due date, voucher, due and what was paid on it.
+                PGv.Rows.Clear()
+                PPaid.Text = 0
+                Dim R As DataTable = General_Class.Get_Datatable("Select Paymentdate,IsNull(ReceiptVNo,'') as VNo,IsNull(Due,0) as Due,IsNull(Paid,0)+IsNull(Openingreceipt,0) as Paid,IsNull(Openingreceipt,0) as OB from ChitReceipt Where ChitMemberID='" & ChitMemberID & "' Order By SNo")
+                For i As Integer = 0 To R.Rows.Count - 1
+                    PGv.Rows.Add()
+                    If Not IsDBNull(R.Rows(i)("Paymentdate")) Then PGv.Rows(i).Cells(PDate.Name).Value = Format(CDate(R.Rows(i)("Paymentdate")), "dd/MM/yyyy")
+                    PGv.Rows(i).Cells(PVNo.Name).Value = R.Rows(i)("VNo")
+                    PGv.Rows(i).Cells(PDue.Name).Value = R.Rows(i)("Due")
+                    PGv.Rows(i).Cells(PAmount.Name).Value = R.Rows(i)("Paid")
+                    PPaid.Text = Val(PPaid.Text) + Val(R.Rows(i)("Paid") & "")
+                    TOpeningBalance.Text = Val(TOpeningBalance.Text) + Val(R.Rows(i)("OB") & "")
+                Next
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A new member card is accepted as it stands; the caller (frmGROUPMEMBER) writes the member and
+    ''' its receipts from the card. A saved card changes through its own labels.
+    ''' </summary>
+    Private Sub BTNSave_Click(sender As Object, e As EventArgs) Handles BTNSave.Click
+        If Mode = "NEW" Then
+            If LChitNo.Text.Trim = "" Then Exit Sub
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        End If
+    End Sub
 End Class

@@ -136,4 +136,54 @@ Partial Public Class frmChitPaymentform
     Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Rate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Amount As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    ''' <summary>
+    ''' Sets the payment date, and when the form is opened for a chit member (ChitId) fills the member,
+    ''' group and customer details, the dues paid and pending, what has been credited, and the gifts
+    ''' already issued. A member with no pending dues is shown as fully matured.
+    ''' </summary>
+    Private Sub frmChitPaymentform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LDate.Text = Format(Now.Date, "dd/MM/yyyy")
+        LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+        LMatured.Visible = False
+        If ChitId = 0 Then Exit Sub
+        Try
+            Dim dt As DataTable = General_Class.Get_Datatable("Select ChitNo,ChitGroup,AccountID from Chitmembers Where ID='" & ChitId & "'")
+            If dt Is Nothing OrElse dt.Rows.Count = 0 Then Exit Sub
+            LChitID.Text = dt.Rows(0)("ChitNo") & ""
+            LChitID.Tag = ChitId
+            LChitGroup.Tag = Val(dt.Rows(0)("ChitGroup") & "")
+            LAccount.Tag = Val(dt.Rows(0)("AccountID") & "")
+            LChitGroup.Text = General_Class.SingleString("Select Name from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LChitCategory.Text = General_Class.SingleString("Select Scheme from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LSchemeValue.Text = General_Class.SingleDecimal("Select Amount from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LDueAmount.Text = General_Class.SingleDecimal("Select Due from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LGiftValue.Text = General_Class.SingleDecimal("Select IsNull(Giftvalue,0) from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LGiftno.Text = General_Class.SingleDecimal("Select IsNull(GiftCount,0) from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LTerm.Text = General_Class.SingleString("Select IsNull(GiftTerm,'0') from ChitGroup Where ID='" & Val(LChitGroup.Tag) & "'")
+            LDues.Text = General_Class.SingleInteger("Select Count(*) from ChitReceipt Where ChitMemberID='" & ChitId & "'", False)
+            LPaidDues.Text = General_Class.SingleInteger("Select Count(*) from ChitReceipt Where ChitMemberID='" & ChitId & "' And Balance<=0", False)
+            LBalanceDues.Text = Val(LDues.Text) - Val(LPaidDues.Text)
+            LPaid.Text = General_Class.SingleDecimal("Select IsNull(Sum(IsNull(Paid,0)+IsNull(Openingreceipt,0)),0) from ChitReceipt Where ChitMemberID='" & ChitId & "'")
+            LCreditedAmount.Text = LPaid.Text
+            LMatured.Visible = (Val(LDues.Text) <> 0 And Val(LBalanceDues.Text) = 0)
+            LAccount.Text = General_Class.SingleString("Select Name from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+            LPhone.Text = General_Class.SingleString("Select IsNull(Phone1,'') from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+            LAddress.Text = General_Class.SingleString("Select IsNull(Address1,'')+' '+IsNull(City,'') from Master_Account Where ID='" & Val(LAccount.Tag) & "'")
+            ' Gifts already issued to this member (gift vouchers start with "Cg-").
+            IssuedValue.Text = 0
+            GV.Rows.Clear()
+            Dim G As DataTable = General_Class.Get_Datatable("Select Date, IsNull(Comment1,'') +'.'+IsNull((Select BatchNo from Master_Batchlist where ID=M.BatchNo),'') as BatchNo,Rate,Amount-IsNull(Credit,0) as Amount,IsNull(Quantity,0) as Qty from Cash_Body m Where VNo Like 'Cg-%' And IsNull(ChitMemberID,0)='" & ChitId & "'")
+            For i As Integer = 0 To G.Rows.Count - 1
+                GV.Rows.Add()
+                If Not IsDBNull(G.Rows(i)("Date")) Then GV.Rows(i).Cells(VDate.Name).Value = Format(CDate(G.Rows(i)("Date")), "dd/MM/yyyy")
+                GV.Rows(i).Cells(Particular.Name).Value = G.Rows(i)("BatchNo")
+                GV.Rows(i).Cells(Qty.Name).Value = G.Rows(i)("Qty")
+                GV.Rows(i).Cells(Rate.Name).Value = G.Rows(i)("Rate")
+                GV.Rows(i).Cells(Amount.Name).Value = G.Rows(i)("Amount")
+                IssuedValue.Text = Val(IssuedValue.Text) + Val(G.Rows(i)("Amount") & "")
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

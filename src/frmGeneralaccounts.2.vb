@@ -23,6 +23,11 @@ Partial Public Class frmGeneralaccounts
 
 
     Dim FIXED_PURITY_SALES As Int32
+    Public BankName, Term, UPIService, CardType As String
+    Public AccountType As Integer = 0
+    Private OldAmount As Decimal = 0.0
+    Dim LEDGER_ACCOUNT_SHOW_ALL_PRODUCT As Integer = 0
+    Dim Bal As Decimal = 0.0
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim LoginSuccess = False

@@ -101,4 +101,55 @@ Partial Public Class frmLOTENTRY
     Friend WithEvents TWeightrate As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl32 As DevExpress.XtraEditors.LabelControl
 
+    ''' <summary>
+    ''' Today's date, the first entry type, the product names and purities for the chosen metal, and
+    ''' the next lot number.
+    ''' </summary>
+    Private Sub frmLOTENTRY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TDate.EditValue = Now.Date
+        If EntryType.SelectedIndex < 0 And EntryType.Properties.Items.Count <> 0 Then EntryType.SelectedIndex = 0
+        If Itemtype.SelectedIndex < 0 And Itemtype.Properties.Items.Count <> 0 Then Itemtype.SelectedIndex = 0
+        If DdUnit.SelectedIndex < 0 And DdUnit.Properties.Items.Count <> 0 Then DdUnit.SelectedIndex = 0
+        If StUnit.SelectedIndex < 0 And StUnit.Properties.Items.Count <> 0 Then StUnit.SelectedIndex = 0
+        Try
+            Itemname.Properties.Items.Clear()
+            Dim dt As DataTable = General_Class.Get_Datatable("Select Name from Master_Product Where Type='" & Itemtype.Text.Replace("'", "''") & "' Order By Name")
+            For i As Integer = 0 To dt.Rows.Count - 1
+                Itemname.Properties.Items.Add(dt.Rows(i)(0))
+            Next
+            Purity.Properties.Items.Clear()
+            dt = General_Class.Get_Datatable("Select Name From Master_Group Where Category ='Purity' and Type='" & Itemtype.Text.Replace("'", "''") & "' Order by Value Desc")
+            For i As Integer = 0 To dt.Rows.Count - 1
+                Purity.Properties.Items.Add(dt.Rows(i)(0))
+            Next
+            If ID = 0 Then LotNo.Text = General_Class.SingleInteger("Select Count(*) from Master_LotEntry", False) + 1
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub frmLOTENTRY_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        EntryType.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves on to the next field in tab order.
+    ''' </summary>
+    Private Sub DdPcs_KeyDown(sender As Object, e As KeyEventArgs) Handles DdPcs.KeyDown, DdUnit.KeyDown, DdWT.KeyDown, StUnit.KeyDown, Netweight.KeyDown, WastagesRate.KeyDown, MakingCharge.KeyDown, OtherCharges.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Me.SelectNextControl(CType(sender, Control), True, True, True, True)
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Net weight is the gross weight less the stones and diamonds; carats are turned into grams at
+    ''' five carats to the gram.
+    ''' </summary>
+    Private Sub DdWT_TextChanged(sender As Object, e As EventArgs) Handles DdWT.TextChanged
+        Dim Diamond As Decimal = Val(DdWT.Text)
+        Dim Stone As Decimal = Val(StWt.Text)
+        If DdUnit.Text.ToUpper = "CARAT" Then Diamond = Diamond / 5
+        If StUnit.Text.ToUpper = "CARAT" Then Stone = Stone / 5
+        Netweight.Text = Math.Round(Val(GrsWeight.Text) - Stone - Diamond, 3)
+    End Sub
 End Class

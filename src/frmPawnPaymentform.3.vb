@@ -78,7 +78,7 @@ Partial Public Class frmPawnPaymentform
         Loadvno()
     End Sub
 #Region "   Footer "
-    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional PRINT As Boolean = False)
+    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional PRINT As Boolean = False) Handles BTNSave.Click
         Dim Flag As Boolean = False
         Dim DATE_Renamed = LDate.AccessibleName
         ' If a Cash_Header row already carries this loan's PBID, the payout was saved before, so

@@ -25,8 +25,8 @@ Partial Class frmStockAnalysis_V
         Me.BTNPreview = New System.Windows.Forms.Button
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl
         Me.PivotGridControl1 = New DevExpress.XtraPivotGrid.PivotGridControl
-        Me.TorlarelStockDataSet1 = New SelnoNix.TorlarelStockDataSet
-        Me.Torlarel_StocksummaryTableAdapter1 = New SelnoNix.TorlarelStockDataSetTableAdapters.Torlarel_StocksummaryTableAdapter
+        Me.TorlarelStockDataSet1 = New SelnoNix.Torlarel_Stock_DataSet
+        Me.Torlarel_StocksummaryTableAdapter1 = New SelnoNix.Torlarel_Stock_DataSetTableAdapters.Torlarel_StocksummaryTableAdapter
         Me.fieldGroupname1 = New DevExpress.XtraPivotGrid.PivotGridField
         Me.fieldPurity1 = New DevExpress.XtraPivotGrid.PivotGridField
         Me.fieldLocation1 = New DevExpress.XtraPivotGrid.PivotGridField
@@ -265,8 +265,8 @@ Partial Class frmStockAnalysis_V
     Friend WithEvents BTNPreview As System.Windows.Forms.Button
     Friend WithEvents Reportname As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BTNRefresh As System.Windows.Forms.Button
-    Friend WithEvents TorlarelStockDataSet1 As SelnoNix.TorlarelStockDataSet
-    Friend WithEvents Torlarel_StocksummaryTableAdapter1 As SelnoNix.TorlarelStockDataSetTableAdapters.Torlarel_StocksummaryTableAdapter
+    Friend WithEvents TorlarelStockDataSet1 As SelnoNix.Torlarel_Stock_DataSet
+    Friend WithEvents Torlarel_StocksummaryTableAdapter1 As SelnoNix.Torlarel_Stock_DataSetTableAdapters.Torlarel_StocksummaryTableAdapter
     Friend WithEvents fieldGroupname1 As DevExpress.XtraPivotGrid.PivotGridField
     Friend WithEvents fieldPurity1 As DevExpress.XtraPivotGrid.PivotGridField
     Friend WithEvents fieldLocation1 As DevExpress.XtraPivotGrid.PivotGridField

@@ -222,4 +222,42 @@ Partial Public Class frmTENDER
         ' changes and triggers Cal.
         ModeofPay()
     End Sub
+
+    ''' <summary>
+    ''' Enter moves to the next field the chosen mode shows, in the order the panels stand (mode, bank,
+    ''' UPI service and amount, cheque date, number and amount, card type and amount, credit, cash,
+    ''' voucher); after the last one focus goes to OK.
+    ''' </summary>
+    Private Sub TMode_KeyDown(sender As Object, e As KeyEventArgs) Handles TMode.KeyDown, TBankName.KeyDown, TUPIService.KeyDown, TUPI.KeyDown, TChequedate.KeyDown, TChequeno.KeyDown, TCheque.KeyDown, TCardType.KeyDown, TCard.KeyDown, TCredit.KeyDown, TCash.KeyDown, TVoucher.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim Order() As Control = {TMode, TBankName, TUPIService, TUPI, TChequedate, TChequeno, TCheque, TCardType, TCard, TCredit, TCash, TVoucher}
+        Dim Start As Integer = Array.IndexOf(Order, sender)
+        For i As Integer = Start + 1 To Order.Length - 1
+            If Order(i).Visible And Order(i).Enabled Then
+                Order(i).Focus()
+                Exit Sub
+            End If
+        Next
+        Ok_btn.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' A click on the amount due tenders what is still due in the chosen mode's amount field (cash for
+    ''' Multipay).
+    ''' </summary>
+    Private Sub Titletxt_Click(sender As Object, e As EventArgs) Handles Titletxt.Click
+        Dim Target As DevExpress.XtraEditors.TextEdit = Nothing
+        Select Case TMode.Text
+            Case "Cash", "Multipay" : Target = TCash
+            Case "UPI" : Target = TUPI
+            Case "Card" : Target = TCard
+            Case "Cheque" : Target = TCheque
+            Case "Credit" : Target = TCredit
+            Case "Voucher", "Return Voucher" : Target = TVoucher
+        End Select
+        If Target Is Nothing Then Exit Sub
+        Cal()
+        If Bal > 0 Then Target.Text = Math.Round(Val(Target.Text) + Bal, 2)
+        Target.Focus()
+    End Sub
 End Class

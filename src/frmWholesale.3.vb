@@ -1,7 +1,7 @@
 Partial Public Class frmWholesale
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal PRINT As Boolean = False)
+    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal PRINT As Boolean = False) Handles BTNSave.Click
         If Val(LAccount.Tag) = 0 Then
             LStatus.Text = "Invalid Account" : Exit Sub
         End If
@@ -63,7 +63,7 @@ Partial Public Class frmWholesale
         If VALID Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub BTNPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTNPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPrint.Click
         BTNSave_Click(sender, e, True)
     End Sub
 

@@ -289,6 +289,18 @@ Namespace My
                 Me("StopBit") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:5050")>  _
+        Public Property EInvoiceURL() As String
+            Get
+                Return CType(Me("EInvoiceURL"),String)
+            End Get
+            Set
+                Me("EInvoiceURL") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,130 @@
+''' <summary>
+''' The text bill designer's screen events, as GUI_Voucher has them for the graphics bill: the
+''' tree opens the page, line and field of the bill into the property grid, an edit in the grid
+''' is written back to EVSANO_Page/Line/Field_Settings, and every right-click item runs through
+''' CMIClickItems.
+''' </summary>
+Partial Public Class EVSANO_Voucher
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub EVSANO_Voucher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadTree1()
+        Mode = ""
+        ImageList.Images.Add(My.Resources.CIcon)
+        ImageList.Images.Add(My.Resources.TIcon)
+        ImageList.Images.Add(My.Resources.tax)
+        ImageList.Images.Add(My.Resources.KICon)
+        TreeView.ImageList = ImageList
+    End Sub
+
+    Sub LoadTree1()
+        CMIPasteline.Enabled = False
+        Dim BillNode As New TreeNode()
+        BillNode.Name = "INVOICE"
+        BillNode.Text = "INVOICE"
+        BillNode.ContextMenuStrip = CMIBill
+        BillNode.ImageIndex = 0
+        TreeView.Nodes.Add(BillNode)
+        MoneyList.Clear()
+        MoneyList.Add("1", "One")
+        MoneyList.Add("2", "Two")
+        MoneyList.Add("3", "Three")
+        MoneyList.Add("4", "Four")
+        MoneyList.Add("5", "Five")
+        MoneyList.Add("6", "Six")
+        MoneyList.Add("7", "Seven")
+        MoneyList.Add("8", "Eight")
+        MoneyList.Add("9", "Nine")
+        MoneyList.Add("0", "Zero")
+        MoneyList.Add(".", ".")
+    End Sub
+
+    ''' <summary>
+    ''' One handler serves every right-click menu item. The item's own name without "CMI" tells
+    ''' CMIClickItems which command to run.
+    ''' </summary>
+    Private Sub CMSRight_Click(sender As Object, e As System.EventArgs) Handles CMIDeletefield.Click, _
+            CMIDuplicatefield.Click, CMIFMoveup.Click, CMIFMovedown.Click, CMINewline.Click, CMIPasteline.Click, _
+            CMINewbill.Click, CMIOpenbill.Click, CMIDuplicateBill.Click, CMIRefresh.Click, CMIDeletebill.Click, CMIZoomin.Click, CMIZoomout.Click, CMIExit.Click, _
+            CMINewfield.Click, CMIDuplicateline.Click, CMIDeleteline.Click, CMICopyline.Click, CMILMoveup.Click, CMILMovedown.Click, CMIUnSetExceptthis.Click, _
+            CMIExportto.Click, CMIImportfrom.Click, CMIReplace.Click
+        Dim tmp As String
+        tmp = sender.Name.ToString.Replace("CMI", "")
+        CMIClickItems(tmp, sender, e)
+    End Sub
+
+    Private Sub PropertyGrid1_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs) Handles PropertyGrid1.PropertyValueChanged
+        Cur_Field = PropertyGrid1.SelectedGridItem.Label.ToString.ToUpper()
+        Try
+            If Cur_Field.StartsWith("F") Then
+                UPDateField(_FFieldID)
+            ElseIf Cur_Field.StartsWith("L") Then
+                UPDateLine(_LLineID)
+            ElseIf Cur_Field.StartsWith("P") Then
+                UPDatePage(_PBillID)
+            End If
+        Catch ex As Exception
+            Cur_Field = ""
+        End Try
+    End Sub
+
+    Private Sub TreeView_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView.AfterSelect
+        If TreeView.SelectedNode.Text = "INVOICE" Then
+            If _PBillName <> "" And _PBillFor <> "" Then
+                LoadPage(_PBillID)
+                Dim PageG As New EVSANO_Page_Property
+                PropertyGrid1.SelectedObject = PageG
+            End If
+        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("header") Or _
+        TreeView.SelectedNode.Text.ToLower.Contains("body") Or _
+        TreeView.SelectedNode.Text.ToLower.Contains("footer") Then
+            _LLineHead = TreeView.SelectedNode.Text
+            _HTotalLines = General_Class.SingleInteger("SELECT Count(*) FROM EVSANO_Line_Settings WHERE Bill_ID='" & _PBillID & "' And LineHead='" & TreeView.SelectedNode.Text & "'", False)
+            _HTotalHeight = General_Class.SingleInteger("SELECT SUM(HEIGHT) FROM EVSANO_Line_Settings WHERE Bill_ID='" & _PBillID & "' And LineHead='" & TreeView.SelectedNode.Text & "'", False)
+            Dim HeadG As New EvsaNo_Head_Property
+            PropertyGrid1.SelectedObject = HeadG
+            If Mode = "Open" Then
+                If TreeView.SelectedNode.Nodes.Count = 0 Then
+                    LoadLineTree(TreeView.SelectedNode.Text)
+                End If
+            End If
+        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("line") Then
+            _LTFWidth = General_Class.SingleInteger("Select Sum(Width) From EVSANO_Field_Settings Where Line_ID='" & _LLineID & "' ", False)
+            If _PBillID <> "" Then
+                LoadLine(TreeView.SelectedNode.Tag)
+                Dim LineG As New EVSANO_Line_Propery
+                PropertyGrid1.SelectedObject = LineG
+                LoadFieldTree(TreeView.SelectedNode.Tag, _PBillID, _LLineHead, _LLineName)
+            End If
+        ElseIf TreeView.SelectedNode.Text.ToLower.Contains("field") Then
+            If _LLineHead = "BODY" Then
+                _FBaseTable = _PBaseTable
+            End If
+            If _PBillID <> "" And _LLineID <> "" Then
+                LoadField(TreeView.SelectedNode.Tag)
+                Dim FieldG As New EVSANO_Field_Propery
+                PropertyGrid1.SelectedObject = FieldG
+            End If
+        End If
+        BTNToolTip.Text = TreeView.SelectedNode.ToolTipText
+    End Sub
+
+    Sub UPDateLine(ByVal ID As Integer)
+        If Cur_Field.Contains("LINENAME") Then
+            If General_Class.SingleInteger("Select COUNT(*) From EVSANO_Line_Settings Where Bill_ID='" & _PBillID & "' And LineHead='" & _LLineHead & "' And LineName ='" & _LLineName & "'", False) >= 1 Then
+                Exit Sub
+            End If
+        End If
+        TreeView.SelectedNode.Text = _LLineName
+        General_Class.Cmd_Execute("Update  EVSANO_Line_Settings Set Bill_ID='" & _PBillID & "',LineHead='" & _LLineHead & "',LineName='" & _LLineName & "',Visible='" & _LVisible & "',Border='" & _LBorder & "',BorderStyle='" & _LBorderStyle & "',MergeLine='" & _LMergeLine & "',Width='" & _LSize.Width & "',Height='" & _LSize.Height & "',OnPage='" & _LOnPage & "' Where ID='" & ID & "' ")
+    End Sub
+
+    Sub UPDateField(ByVal ID As Integer)
+        If Cur_Field.Contains("FIELDNAME") Then
+            If General_Class.SingleInteger("Select COUNT(*) From EVSANO_Field_Settings Where  Bill_ID='" & _PBillID & "' And Line_ID='" & _LLineID & "' And Fieldname ='" & _FFieldName & "'", False) >= 1 Then
+                Exit Sub
+            End If
+        End If
+        General_Class.Cmd_Execute("Update  EVSANO_Field_Settings Set Bill_ID='" & _PBillID & "',Line_ID='" & _LLineID & "',FieldName='" & _FFieldName & "',FieldType='" & _FFieldType & "',Visible='" & _FVisible & "',Border='" & _FBorder & "',BorderStyle='" & _FBorderStyle & "',Height='" & _FSize.Height & "',Width='" & _FSize.Width & "',Horizantal='" & _FHorizantal & "',DataType='" & _FDataType & "',DecimalPlace='" & _FDecimalPlace & "',Numbertoword='" & _FNumberToWord & "',DateFormat='" & _FDateFormat & "',Prefix=N'" & _FPrefix & "',Suffix=N'" & _FSuffix & "',Find1=N'" & _FFindI & "',Replace1=N'" & _FReplaceI & "',Find2=N'" & _FFindII & "',Replace2=N'" & _FReplaceII & "',RemoveChar='" & _FRemoveChar & "',Formula='" & _FFormula & "',FormulaType='" & _FFormulaType & "',FormulaExpression=N'" & _FFormulaExpression.Replace("'", "''") & "',Sort='" & _FSort & "',Functions='" & _FFunctions & "',PageTotal='" & _FPageTotal & "',OnPage='" & _FOnPage & "',BaseTable='" & _FBaseTable & "',BaseField='" & _FBaseField & "',Table1='" & _FTable1 & "',Field1='" & _FField1 & "',Show1='" & _FShow1 & "',Table2='" & _FTable2 & "',Field2='" & _FField2 & "',Show2='" & _FShow2 & "',Table3='" & _FTable3 & "',Field3='" & _FField3 & "',Show3='" & _FShow3 & "',Table4='" & _FTable4 & "',Field4='" & _FField4 & "',Show4='" & _FShow4 & "',Condition='" & _FCondition & "' Where ID='" & ID & "' ")
+    End Sub
+End Class

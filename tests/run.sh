@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Builds everything (the program, the stand-ins in stubs/, the tests) and runs all tests under Xvfb with Mono.
+set -eo pipefail
+cd "$(dirname "$0")/.."
+dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -v q -nologo
+dotnet build tests/SelnoNix.Tests.vbproj -c Release -v q -nologo
+# The runner is copied beside the tests, so that the program's start folder (Application.StartupPath) is the one
+# that holds the template database and the files the program writes.
+BIN=tests/bin/Release/net48
+cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$BIN"/
+export MONO_IOMAP=all
+OUT=$(mktemp)
+set +e
+xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none "$@" 2>&1 | tee "$OUT"
+RC=${PIPESTATUS[0]}
+set -e
+# The closing line in the plain form: "N passed, N failed".
+TOTAL=$(grep -oE "Total: [0-9]+" "$OUT" | tail -1 | grep -oE "[0-9]+")
+FAILED=$(grep -oE "Failed: [0-9]+" "$OUT" | tail -1 | grep -oE "[0-9]+")
+SKIPPED=$(grep -oE "Skipped: [0-9]+" "$OUT" | tail -1 | grep -oE "[0-9]+")
+echo "$(( ${TOTAL:-0} - ${FAILED:-0} - ${SKIPPED:-0} )) passed, ${FAILED:-0} failed, ${SKIPPED:-0} skipped"
+rm -f "$OUT"
+exit $RC
