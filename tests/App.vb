@@ -36,7 +36,7 @@ Public Module Session
     ''' <summary>Saves a connection profile for a company database, as the Connection screen stores it.</summary>
     Public Sub SaveProfile(profile As String, database As String)
         Dim path = System.IO.Path.Combine(Application.StartupPath, "Sqlcompany.telvirix")
-        IO.File.WriteAllText(path, String.Join(",", {profile, "127.0.0.1", database, "SQL", Db.User, Db.Password, "SelnoNix", "30"}) & "~")
+        IO.File.WriteAllText(path, String.Join(",", {profile, "127.0.0.1", database, "SQL", SqlStandIn.User, SqlStandIn.Password, "SelnoNix", "30"}) & "~")
     End Sub
 
     ''' <summary>Clicks Login, fills the Logon dialog and continues the trial. Returns the main window.</summary>
@@ -44,7 +44,7 @@ Public Module Session
         Dim main = App.Main()
         If main.Menu_Logout.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then App.Click(main.Menu_Logout)
         SaveProfile(database, database)
-        Dim company = CStr(Db.Scalar(database, "Select Name From Master_Company Where ID=1"))
+        Dim company = CStr(SqlStandIn.Scalar(database, "Select Name From Master_Company Where ID=1"))
         Dialogs.Answer("Will You Continue Trial Version?", "Yes")
         Dialogs.OnDialog(Of SelnoNix.Logon)(
             Sub(logon)

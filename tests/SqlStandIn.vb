@@ -2,12 +2,14 @@ Imports System.Data.SqlClient
 Imports System.IO
 
 ''' <summary>The SQL Server stand-in the tests run against, and companies made from the program's template.</summary>
-Public Module Db
+Public Module SqlStandIn
 
     Public Const User As String = "sa"
     Public Const Password As String = "selnonix"
     Private server As Process
     Public Port As Integer
+    ''' <summary>What the stand-in wrote to its error stream (failed script batches, ...).</summary>
+    Public ReadOnly Log As New List(Of String)
 
     Public ReadOnly Property Root As String
         Get
@@ -24,8 +26,12 @@ Public Module Db
         Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port 1433 --data ""{1}"" --user {2} --password {3}", dll, data, User, Password))
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
         server = Process.Start(info)
+        AddHandler server.ErrorDataReceived, Sub(s, e) Log.Add(e.Data)
+        server.BeginErrorReadLine()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Stop_()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Stop_()
         Dim line = server.StandardOutput.ReadLine()
         If line Is Nothing OrElse Not line.StartsWith("listening on 127.0.0.1:") Then Throw New Exception("SQL Server stand-in did not start: " & line)
         Port = Integer.Parse(line.Substring(line.LastIndexOf(":"c) + 1))
