@@ -101,7 +101,7 @@ Partial Public Class EVSANO_Voucher
         _PMargin.Right = Val(dt.Rows(ind)("MRight").ToString)
         _PMargin.Bottom = Val(dt.Rows(ind)("MBottom").ToString)
         _PMargin.Top = Val(dt.Rows(ind)("MTop").ToString)
-        _PSetDefault = Val(dt.Rows(ind)("SetDefault").ToString) <> 0
+        _PSetDefault = Not IsDBNull(dt.Rows(ind)("SetDefault")) AndAlso CBool(dt.Rows(ind)("SetDefault"))
         _PPaperType = dt.Rows(ind)("PaperType").ToString
         _PPaperRows = dt.Rows(ind)("PaperRows").ToString
         _PPaperSize.Height = Val(dt.Rows(ind)("Height").ToString)

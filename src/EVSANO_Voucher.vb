@@ -131,8 +131,8 @@ Partial Public Class EVSANO_Voucher
             PropertyGrid1.SelectedObject = Nothing
             MsgBox("Refresh Successfully", MsgBoxStyle.OkOnly)
         ElseIf Field = "UnSetExceptthis" Then
-            General_Class.Cmd_Execute("UPDATE GUI_Page_Settings SET SetDefault =1 WHERE ID='" & _PBillID & "'")
-            General_Class.Cmd_Execute("UPDATE GUI_Page_Settings SET SetDefault =0 WHERE ID<>'" & _PBillID & "'")
+            General_Class.Cmd_Execute("UPDATE EVSANO_Page_Settings SET SetDefault =1 WHERE ID='" & _PBillID & "'")
+            General_Class.Cmd_Execute("UPDATE EVSANO_Page_Settings SET SetDefault =0 WHERE ID<>'" & _PBillID & "'")
         ElseIf Field = "Refresh" Then
             Dim LineHead As New ArrayList
             LineHead.Add("HEADER")

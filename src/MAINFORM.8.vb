@@ -55,7 +55,7 @@ Partial Public Class MAINFORM
     End Sub
 
     Private Sub Menu_SMS_Settings_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Menu_SMS_Settings.ItemClick
-        Dim frm As New frmSMSSETTINGS
+        Dim frm As New SMSSETTINGS
         frm.ShowDialog()
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class MAINFORM
     Private Sub PR_PHYSICAL_STOCK_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PR_PHYSICAL_STOCK.ItemClick
         MainPanel.Visible = False
         RibbonMinMize()
-        Physicalstock("PHYSICALSTOCK", 305, "", "", e.Item.Caption)
+        Physicalstock("PHYSICALSTOCK", 304, "", "", e.Item.Caption)
     End Sub
 
     Private Sub PR_STOCK_TALLY_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PR_STOCK_TALLY.ItemClick
@@ -175,13 +175,28 @@ Partial Public Class MAINFORM
     Private Sub PI_PURCHASE_ESTIMATE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PI_PURCHASE_ESTIMATE.ItemClick
         MainPanel.Visible = False
         RibbonMinMize()
-        PurchaseOrderGroup("PURCHASEORDER", 201, "", "", e.Item.Caption.Replace(vbCrLf, ""))
+        PurchaseOrderGroup("PURCHASEORDER", 204, "", "", e.Item.Caption.Replace(vbCrLf, ""))
     End Sub
 
-    Private Sub SI_SALES_INVOICE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_INVOICE.ItemClick, SI_SALES_ESTIMATE.ItemClick, SI_SALES_APPROVALS.ItemClick
+    Private Sub SI_SALES_INVOICE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_INVOICE.ItemClick
         MainPanel.Visible = False
         RibbonMinMize()
         SalesGroup("SALES", 101, "", "", e.Item.Caption.Replace(vbCrLf, " "))
+    End Sub
+
+    ' An estimate is a bill in Sales_Header against the ESTIMATE IN SALES voucher account (AccountType 103),
+    ' numbered in its own ES- series.
+    Private Sub SI_SALES_ESTIMATE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_ESTIMATE.ItemClick
+        MainPanel.Visible = False
+        RibbonMinMize()
+        SalesGroup("SALES", 103, "", "", e.Item.Caption.Replace(vbCrLf, " "))
+    End Sub
+
+    ' Goods out on approval are kept in SALESORDER_Header/_Body against the SALESORDER voucher account (104).
+    Private Sub SI_SALES_APPROVALS_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALES_APPROVALS.ItemClick
+        MainPanel.Visible = False
+        RibbonMinMize()
+        SalesGroup("SALESORDER", 104, "", "", e.Item.Caption.Replace(vbCrLf, " "))
     End Sub
 
     Private Sub SI_SALESRETURN_INVOICE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_SALESRETURN_INVOICE.ItemClick, SI_SALES_APPROVAL_RETURN.ItemClick
@@ -237,7 +252,7 @@ Partial Public Class MAINFORM
     End Sub
 
     Private Sub CH_CHITRECEIPT_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CH_CHITRECEIPT.ItemClick
-        OpenChild(New frmChitreceptform)
+        OpenChild(New frmChitreceptform2)
     End Sub
 
     Private Sub CH_CHITPAYMENT_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CH_CHITPAYMENT.ItemClick
@@ -261,7 +276,12 @@ Partial Public Class MAINFORM
     End Sub
 
     Private Sub BACK_BACKUP_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BACK_BACKUP.ItemClick
+        ' The form's Text picks the mode; the current connection is the one backed up, as AUTOBACK sets it.
         Dim frm As New BACKUP_DB
+        frm.Text = "BACKUP"
+        frm.ProcessMode = "Save"
+        frm.SERVER_NAME.Text = SERVERNAME.Caption
+        frm.COMPANY_NAME.Text = Databasename.Caption
         frm.ShowDialog()
     End Sub
 #End Region

@@ -98,9 +98,9 @@ Partial Public Class MAINFORM
         RqSet(AC_BANK_BOOK, RqBook("5"), DATES & vbCr & RqLine("textname1", "Bank Account", RqAccSearch("5")), "3,4,5~" & P, "Bank Book From #fromdate# To #todate#")
         Dim JRN As String = " From Cash_Body C Where IsNull((Select AccountType From Master_Account Where ID=C.Account),0) Not In (1,5) And IsNull((Select AccountType From Master_Account Where ID=C.Contra),0) Not In (1,5) And " & RqAccF(1, "C.Account")
         RqSet(AC_JOURNAL_BOOK, "Select Date,VNo,Particulars,Debit,Credit,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Debit,Convert(Decimal(15,2),0) as Credit," &
-            "Convert(Decimal(15,2),IsNull((Select Sum(IsNull(C.Debit,0)-IsNull(C.Credit,0))" & JRN & " And C.Date<'#fromdate#'),0)) as Balance" &
-            " Union All Select 1,C.Date,Convert(Varchar(10),C.Date,103),C.VNo," & RqAN("C.Account") & "+' / '+IsNull(" & RqAN("C.Contra") & ",'')+' '+IsNull(C.Comment1,''),Convert(Decimal(15,2),IsNull(C.Debit,0)),Convert(Decimal(15,2),IsNull(C.Credit,0)),Convert(Decimal(15,2),IsNull(C.Debit,0)-IsNull(C.Credit,0))" & JRN & " And C.Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 2,Null,'','','TOTAL',0,0,0) T Order By BreakID,SDate,VNo", DATES & vbCr & RqLine("textname1", "Account", ANYACC), "3,4,5~" & P, "Journal Book From #fromdate# To #todate#")
+            "Convert(nvarchar(30),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(C.Debit,0)-IsNull(C.Credit,0))" & JRN & " And C.Date<'#fromdate#'),0))) as Balance" &
+            " Union All Select 1,C.Date,Convert(Varchar(10),C.Date,103),C.VNo," & RqAN("C.Account") & "+' / '+IsNull(" & RqAN("C.Contra") & ",'')+' '+IsNull(C.Comment1,''),Convert(Decimal(15,2),IsNull(C.Debit,0)),Convert(Decimal(15,2),IsNull(C.Credit,0)),Convert(nvarchar(30),Convert(Decimal(15,2),IsNull(C.Debit,0)-IsNull(C.Credit,0)))" & JRN & " And C.Date Between '#fromdate#' And '#todate#'" &
+            " Union All Select 2,Null,'','','TOTAL',0,0,'0') T Order By BreakID,SDate,VNo", DATES & vbCr & RqLine("textname1", "Account", ANYACC), "3,4,5~" & P, "Journal Book From #fromdate# To #todate#")
         RqSet(AC_DAYBOOK_SUMMARY, "Select Convert(Varchar(10),D.Date,103) as Date,IsNull(D.VNo,'') as VNo,D.Account as Particulars,Convert(Decimal(15,2),D.Debit) as Debit,Convert(Decimal(15,2),D.Credit) as Credit From P_Daybook D Where D.Date Between '#fromdate#' And '#todate#' Order By D.Date,D.ID",
             DATES, "3,4~3,4" & P, "Day Book From #fromdate# To #todate#")
         RqSet(PB_DAYBOOK, "Select Convert(Varchar(10),C.Date,103) as Date,C.VNo,C.Type," & RqAN("C.Account") & " as Account,(Select LoanNo From Pawnbroker Where ID=C.PBID) as LoanNo,Convert(Decimal(15,2),IsNull(C.Debit,0)) as Debit,Convert(Decimal(15,2),IsNull(C.Credit,0)) as Credit From Cash_Body C Where (C.Type='PAWN PAYMENT' Or C.Type='Pawnreceipt') And C.Date Between '#fromdate#' And '#todate#' And " & RqAccF(1, "C.Account") & " Order By C.Date,C.VNo",
@@ -373,9 +373,9 @@ Partial Public Class MAINFORM
     Private Function RqBook(ByVal AccountType As String) As String
         Dim W As String = " From SubsidaryBook S Where S.Account In (Select ID From Master_Account Where AccountType=" & AccountType & ") And " & RqAccF(1, "S.Account")
         Return "Select Date,VNo,Particulars,Receipt,Payment,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Receipt,Convert(Decimal(15,2),0) as Payment," &
-            "Convert(Decimal(15,2),IsNull((Select Sum(IsNull(S.Receipt,0)-IsNull(S.Payment,0))" & W & " And S.Date<'#fromdate#'),0)) as Balance" &
-            " Union All Select 1,S.Date,Convert(Varchar(10),S.Date,103),S.VNo,IsNull(S.Name,'')+' : '+IsNull(S.Particular,''),Convert(Decimal(15,2),IsNull(S.Receipt,0)),Convert(Decimal(15,2),IsNull(S.Payment,0)),Convert(Decimal(15,2),IsNull(S.Receipt,0)-IsNull(S.Payment,0))" & W & " And S.Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 2,Null,'','','TOTAL',0,0,0) T Order By BreakID,SDate,VNo"
+            "Convert(nvarchar(30),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(S.Receipt,0)-IsNull(S.Payment,0))" & W & " And S.Date<'#fromdate#'),0))) as Balance" &
+            " Union All Select 1,S.Date,Convert(Varchar(10),S.Date,103),S.VNo,IsNull(S.Name,'')+' : '+IsNull(S.Particular,''),Convert(Decimal(15,2),IsNull(S.Receipt,0)),Convert(Decimal(15,2),IsNull(S.Payment,0)),Convert(nvarchar(30),Convert(Decimal(15,2),IsNull(S.Receipt,0)-IsNull(S.Payment,0)))" & W & " And S.Date Between '#fromdate#' And '#todate#'" &
+            " Union All Select 2,Null,'','','TOTAL',0,0,'0') T Order By BreakID,SDate,VNo"
     End Function
 
     ''' <summary>
@@ -387,13 +387,13 @@ Partial Public Class MAINFORM
         Dim W As String = " From S_B_Accountledger L Where " & Acc
         Dim Open As String = "IsNull((Select Sum(" & Dr & "-" & Cr & ")" & W & " And Date<'#fromdate#'),0)"
         If Metal = "" Then
-            Return "Select Date,VNo,Particulars,Debit,Credit,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Debit,Convert(Decimal(15,2),0) as Credit,Convert(Decimal(15,2)," & Open & ") as Balance" &
-                " Union All Select 1,Date,Convert(Varchar(10),Date,103),VNo,IsNull((Select Name From Master_Account Where Convert(nvarchar(50),ID)=Convert(nvarchar(50),L.Contra)),Convert(nvarchar(100),Contra)),Convert(Decimal(15,2)," & Dr & "),Convert(Decimal(15,2)," & Cr & "),Convert(Decimal(15,2)," & Dr & "-" & Cr & ")" & W & " And Date Between '#fromdate#' And '#todate#' And (" & Dr & "<>0 Or " & Cr & "<>0)" &
-                " Union All Select 2,Null,'','','TOTAL',0,0,0) T Order By BreakID,SDate,VNo"
+            Return "Select Date,VNo,Particulars,Debit,Credit,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Debit,Convert(Decimal(15,2),0) as Credit,Convert(nvarchar(30),Convert(Decimal(15,2)," & Open & ")) as Balance" &
+                " Union All Select 1,Date,Convert(Varchar(10),Date,103),VNo,IsNull((Select Name From Master_Account Where Convert(nvarchar(50),ID)=Convert(nvarchar(50),L.Contra)),Convert(nvarchar(100),Contra)),Convert(Decimal(15,2)," & Dr & "),Convert(Decimal(15,2)," & Cr & "),Convert(nvarchar(30),Convert(Decimal(15,2)," & Dr & "-" & Cr & "))" & W & " And Date Between '#fromdate#' And '#todate#' And (" & Dr & "<>0 Or " & Cr & "<>0)" &
+                " Union All Select 2,Null,'','','TOTAL',0,0,'0') T Order By BreakID,SDate,VNo"
         End If
-        Return "Select Date,VNo,Particulars,Product,Rate,Weight,NetWeight,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,'' as Product,Convert(Decimal(15,2),0) as Rate,Convert(Decimal(15,3),0) as Weight,Convert(Decimal(15,3),0) as NetWeight,Convert(Decimal(15,3)," & Open & ") as Balance" &
-            " Union All Select 1,Date,Convert(Varchar(10),Date,103),VNo,IsNull((Select Name From Master_Account Where Convert(nvarchar(50),ID)=Convert(nvarchar(50),L.Contra)),Convert(nvarchar(100),Contra)),IsNull((Select Name From Master_Product Where ID=Product),''),Convert(Decimal(15,2),IsNull(Rate,0)),Convert(Decimal(15,3),IsNull(Weight,0)),Convert(Decimal(15,3),IsNull(NetWeight,0)),Convert(Decimal(15,3)," & Dr & "-" & Cr & ")" & W & " And Date Between '#fromdate#' And '#todate#' And (" & Dr & "<>0 Or " & Cr & "<>0)" &
-            " Union All Select 2,Null,'','','TOTAL','',0,0,0,0) T Order By BreakID,SDate,VNo"
+        Return "Select Date,VNo,Particulars,Product,Rate,Weight,NetWeight,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,'' as Product,Convert(Decimal(15,2),0) as Rate,Convert(Decimal(15,3),0) as Weight,Convert(Decimal(15,3),0) as NetWeight,Convert(nvarchar(30),Convert(Decimal(15,3)," & Open & ")) as Balance" &
+            " Union All Select 1,Date,Convert(Varchar(10),Date,103),VNo,IsNull((Select Name From Master_Account Where Convert(nvarchar(50),ID)=Convert(nvarchar(50),L.Contra)),Convert(nvarchar(100),Contra)),IsNull((Select Name From Master_Product Where ID=Product),''),Convert(Decimal(15,2),IsNull(Rate,0)),Convert(Decimal(15,3),IsNull(Weight,0)),Convert(Decimal(15,3),IsNull(NetWeight,0)),Convert(nvarchar(30),Convert(Decimal(15,3)," & Dr & "-" & Cr & "))" & W & " And Date Between '#fromdate#' And '#todate#' And (" & Dr & "<>0 Or " & Cr & "<>0)" &
+            " Union All Select 2,Null,'','','TOTAL','',0,0,0,'0') T Order By BreakID,SDate,VNo"
     End Function
 
     ''' <summary>Per-account opening, debit, credit and closing for the period, from the given Dr/Cr.</summary>

@@ -68,7 +68,7 @@ CREATE TABLE [dbo].[Cash_Body] (
     [TaxType] nvarchar(50) NULL,
     [Touch] decimal(18,3) NULL,
     [Type] nvarchar(100) NULL,
-    [UPI] decimal(18,3) NULL,
+    [UPI] nvarchar(100) NULL,
     [Username] bigint NULL,
     [VNo] nvarchar(50) NULL,
     [Weight] decimal(18,3) NULL
@@ -97,7 +97,7 @@ CREATE TABLE [dbo].[Cash_Header] (
     [Remarks] nvarchar(100) NULL,
     [Remarks5] nvarchar(50) NULL,
     [Type] nvarchar(100) NULL,
-    [UPI] decimal(18,3) NULL,
+    [UPI] nvarchar(100) NULL,
     [Username] bigint NULL,
     [VNo] nvarchar(50) NULL
 )
@@ -137,7 +137,7 @@ CREATE TABLE [dbo].[Chitmembers] (
     [OpeningPaymentDate] date NULL,
     [PaymentVno] nvarchar(100) NULL,
     [SNo] bigint NULL,
-    [Status] int NULL,
+    [Status] nvarchar(50) NULL,
     [Months] decimal(15,2) NULL
 )
 GO
@@ -183,7 +183,7 @@ CREATE TABLE [dbo].[Chitreceipt] (
     [PaidDate] date NULL,
     [Payment] nvarchar(100) NULL,
     [Paymentdate] date NULL,
-    [ReceiptVNo] decimal(18,3) NULL,
+    [ReceiptVNo] nvarchar(50) NULL,
     [SNo] bigint NULL,
     [Balance] AS [Due]-isnull([Paid],0)-isnull([Openingreceipt],0)
 )
@@ -283,7 +283,7 @@ CREATE TABLE [dbo].[EVSANO_Page_Settings] (
     [PaperType] nvarchar(100) NULL,
     [PrinterName] nvarchar(100) NULL,
     [PrintType] nvarchar(100) NULL,
-    [SetDefault] int NULL,
+    [SetDefault] bit NULL,
     [Status] int NULL,
     [Tables] nvarchar(100) NULL,
     [Width] bigint NULL,
@@ -416,7 +416,7 @@ CREATE TABLE [dbo].[GUI_Page_Settings] (
     [PaperType] nvarchar(100) NULL,
     [PrinterName] nvarchar(100) NULL,
     [PrintType] nvarchar(100) NULL,
-    [SetDefault] int NULL,
+    [SetDefault] bit NULL,
     [Shape] nvarchar(100) NULL,
     [ShapeX] nvarchar(100) NULL,
     [ShapeX1] nvarchar(100) NULL,
@@ -457,8 +457,8 @@ CREATE TABLE [dbo].[Master_Account] (
     [Credit_OLD] decimal(18,3) NULL,
     [Creditlimit] decimal(18,3) NULL,
     [DateofBirth] date NULL,
-    [DateofJoin] decimal(18,3) NULL,
-    [Dateofreleave] decimal(18,3) NULL,
+    [DateofJoin] date NULL,
+    [Dateofreleave] date NULL,
     [Debit_OLD] decimal(18,3) NULL,
     [Defaultprefix] nvarchar(100) NULL,
     [Description] nvarchar(100) NULL,
@@ -471,10 +471,10 @@ CREATE TABLE [dbo].[Master_Account] (
     [FullName] nvarchar(100) NULL,
     [Image] image NULL,
     [ISGroup] bigint NULL,
-    [Jobtime1] decimal(18,3) NULL,
-    [Jobtime2] decimal(18,3) NULL,
-    [Jobtime3] decimal(18,3) NULL,
-    [Jobtime4] decimal(18,3) NULL,
+    [Jobtime1] datetime NULL,
+    [Jobtime2] datetime NULL,
+    [Jobtime3] datetime NULL,
+    [Jobtime4] datetime NULL,
     [MainGroup] nvarchar(100) NULL,
     [Margin] nvarchar(100) NULL,
     [Marriagedate] date NULL,
@@ -485,7 +485,7 @@ CREATE TABLE [dbo].[Master_Account] (
     [Phone1] nvarchar(100) NULL,
     [Phone2] nvarchar(100) NULL,
     [Pin] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [PurchaseTouch] decimal(15,2) NULL,
     [RegisterNo] nvarchar(100) NULL,
     [Root] nvarchar(100) NULL,
@@ -658,6 +658,7 @@ GO
 
 CREATE TABLE [dbo].[Master_LotEntry] (
     [ID] bigint IDENTITY(1,1) NOT NULL,
+    [Date] date NULL,
     [BillNo] nvarchar(50) NULL,
     [Designer] nvarchar(100) NULL,
     [GrsWeight] decimal(18,3) NULL,
@@ -705,14 +706,14 @@ GO
 
 CREATE TABLE [dbo].[Master_Product] (
     [ID] bigint IDENTITY(1,1) NOT NULL,
-    [Assorted] decimal(18,3) NULL,
+    [Assorted] nvarchar(100) NULL,
     [AVGCost] decimal(15,2) NULL,
     [Barcode] nvarchar(100) NULL,
     [Batch] bigint NULL,
     [BatchID] bigint NULL,
     [BDate] date NULL,
     [BenefitName] nvarchar(100) NULL,
-    [CalNetGrs] decimal(18,3) NULL,
+    [CalNetGrs] nvarchar(100) NULL,
     [Category] nvarchar(100) NULL,
     [Company] bigint NULL,
     [Damaged] nvarchar(100) NULL,
@@ -737,7 +738,7 @@ CREATE TABLE [dbo].[Master_Product] (
     [Physicalstock] decimal(18,3) NULL,
     [Points] decimal(18,3) NULL,
     [Prefix] nvarchar(100) NULL,
-    [Pricetype] decimal(18,3) NULL,
+    [Pricetype] nvarchar(100) NULL,
     [ProductionIssued] nvarchar(100) NULL,
     [ProductionReceipt] decimal(18,3) NULL,
     [Purchase] decimal(18,3) NULL,
@@ -750,13 +751,13 @@ CREATE TABLE [dbo].[Master_Product] (
     [Salesreturn] nvarchar(100) NULL,
     [Shortages] nvarchar(100) NULL,
     [Shortname] nvarchar(100) NULL,
-    [Size] bigint NULL,
+    [Size] nvarchar(100) NULL,
     [SPLInclRate] decimal(18,3) NULL,
     [Status] int NULL,
     [Subitems] decimal(18,3) NULL,
     [Supplier] nvarchar(100) NULL,
     [Tax] bigint NULL,
-    [TaxInclusive] decimal(18,3) NULL,
+    [TaxInclusive] nvarchar(100) NULL,
     [Type] nvarchar(100) NULL,
     [Unit] bigint NULL,
     [VaTable] nvarchar(100) NULL,
@@ -764,7 +765,7 @@ CREATE TABLE [dbo].[Master_Product] (
     [Wastage] decimal(18,3) NULL,
     [Weightscale] decimal(18,3) NULL,
     [Wholesale] int NULL,
-    [Zeropcs] decimal(18,3) NULL,
+    [Zeropcs] nvarchar(100) NULL,
     [PName] nvarchar(100) NULL
 )
 GO
@@ -855,6 +856,7 @@ GO
 
 CREATE TABLE [dbo].[Pawnbroker] (
     [ID] bigint IDENTITY(1,1) NOT NULL,
+    [Date] date NULL,
     [Account] bigint NULL,
     [AdvanceInterest] decimal(15,2) NULL,
     [AdvanceInterestRate] decimal(15,2) NULL,
@@ -894,9 +896,9 @@ CREATE TABLE [dbo].[Pawnbroker] (
     [ReturnDate] date NULL,
     [Salesman] bigint NULL,
     [Silver] datetime NULL,
-    [Status] int NULL,
+    [Status] nvarchar(50) NULL,
     [Weight] decimal(18,3) NULL,
-    [PrincipalAmount] AS IsNull(AmountPaid,0)+IsNull(Amount,0)
+    [PrincipalAmount] AS IsNull(Amount,0)-IsNull(AmountPaid,0)
 )
 GO
 
@@ -1023,10 +1025,10 @@ GO
 CREATE TABLE [dbo].[Settings_Smsdetails] (
     [Action] nvarchar(100) NULL,
     [Form] nvarchar(100) NULL,
-    [Message] nvarchar(100) NULL,
+    [Message] nvarchar(max) NULL,
     [Name] nvarchar(100) NULL,
-    [Receiver] nvarchar(100) NULL,
-    [Sender] nvarchar(100) NULL,
+    [Receiver] nvarchar(max) NULL,
+    [Sender] nvarchar(max) NULL,
     [Status] int NULL,
     [Subform] nvarchar(100) NULL
 )
@@ -1034,15 +1036,15 @@ GO
 
 CREATE TABLE [dbo].[Settings_Smssettings] (
     [Action] nvarchar(100) NULL,
-    [Condition] nvarchar(100) NULL,
+    [Condition] nvarchar(max) NULL,
     [Form] nvarchar(100) NULL,
-    [Message] nvarchar(100) NULL,
+    [Message] nvarchar(max) NULL,
     [Name] nvarchar(100) NULL,
-    [Receiver] nvarchar(100) NULL,
-    [Sender] nvarchar(100) NULL,
+    [Receiver] nvarchar(max) NULL,
+    [Sender] nvarchar(max) NULL,
     [Status] int NULL,
     [Subform] nvarchar(100) NULL,
-    [url] nvarchar(100) NULL
+    [url] nvarchar(max) NULL
 )
 GO
 
@@ -1066,7 +1068,7 @@ CREATE TABLE [dbo].[Staffattendance_Body] (
     [MInTime] datetime NULL,
     [Morning] decimal(18,3) NULL,
     [MoutTime] datetime NULL,
-    [Narrations] bigint NULL,
+    [Narrations] nvarchar(250) NULL,
     [Permission] nvarchar(100) NULL
 )
 GO
@@ -1078,7 +1080,7 @@ CREATE TABLE [dbo].[Staffholidays_Master] (
     [LAstDate] date NULL,
     [MonthDays] decimal(18,3) NULL,
     [Name] nvarchar(100) NULL,
-    [Status] int NULL
+    [Status] nvarchar(50) NULL
 )
 GO
 
@@ -1174,7 +1176,7 @@ CREATE TABLE [dbo].[SALES_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -1261,7 +1263,7 @@ CREATE TABLE [dbo].[SALES_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -1327,7 +1329,7 @@ CREATE TABLE [dbo].[SALESRETURN_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -1405,7 +1407,7 @@ CREATE TABLE [dbo].[SALESRETURN_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -1473,7 +1475,7 @@ CREATE TABLE [dbo].[SALESORDER_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -1563,7 +1565,7 @@ CREATE TABLE [dbo].[SALESORDER_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -1628,7 +1630,7 @@ CREATE TABLE [dbo].[HOLD_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -1705,7 +1707,7 @@ CREATE TABLE [dbo].[HOLD_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [Product] bigint NULL,
     [ProductType] bigint NULL,
@@ -1757,13 +1759,13 @@ CREATE TABLE [dbo].[PURCHASE_Header] (
     [Message] nvarchar(100) NULL,
     [NetAmount] decimal(18,3) NULL,
     [OVNoID] bigint NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
     [Quantity] decimal(18,3) NULL,
     [RefDate] date NULL,
     [RefVNO] nvarchar(100) NULL,
-    [Remarks5] decimal(18,3) NULL,
+    [Remarks5] nvarchar(100) NULL,
     [Remarks6] bigint NULL,
     [RoundedPaise] decimal(18,3) NULL,
     [Salesman] bigint NULL,
@@ -1871,16 +1873,16 @@ CREATE TABLE [dbo].[PURCHASE_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
-    [Pricetype] decimal(18,3) NULL,
-    [Remarks1] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
+    [Pricetype] nvarchar(100) NULL,
+    [Remarks1] nvarchar(100) NULL,
     [Remarks2] decimal(18,3) NULL,
     [Salesman] bigint NULL,
     [SalesRate] decimal(18,3) NULL,
     [SNo] bigint NULL,
     [SPInclrate] decimal(18,3) NULL,
     [StAmount] decimal(18,3) NULL,
-    [Systemname] decimal(18,3) NULL,
+    [Systemname] nvarchar(100) NULL,
     [Taxable] decimal(18,3) NULL,
     [TAXAmount] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
@@ -1929,7 +1931,7 @@ CREATE TABLE [dbo].[PURCHASEORDER_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2005,21 +2007,21 @@ CREATE TABLE [dbo].[PURCHASEORDER_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
-    [Pricetype] decimal(18,3) NULL,
-    [ProductType] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
+    [Pricetype] nvarchar(100) NULL,
+    [ProductType] nvarchar(100) NULL,
     [PurchaseRate] decimal(18,3) NULL,
     [PureWeight] decimal(18,3) NULL,
     [Purity] bigint NULL,
     [PurityLessWeight] decimal(18,3) NULL,
-    [Remarks1] bigint NULL,
+    [Remarks1] nvarchar(100) NULL,
     [Remarks2] decimal(18,3) NULL,
     [Salesman] bigint NULL,
     [SalesRate] decimal(18,3) NULL,
     [SNo] bigint NULL,
     [SPInclrate] decimal(18,3) NULL,
     [StAmount] decimal(18,3) NULL,
-    [Systemname] decimal(18,3) NULL,
+    [Systemname] nvarchar(100) NULL,
     [Tax] bigint NULL,
     [Taxable] decimal(18,3) NULL,
     [TAXAmount] decimal(18,3) NULL,
@@ -2072,7 +2074,7 @@ CREATE TABLE [dbo].[PURCHASERETURN_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2149,7 +2151,7 @@ CREATE TABLE [dbo].[PURCHASERETURN_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2217,7 +2219,7 @@ CREATE TABLE [dbo].[PHYSICALSTOCK_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2293,7 +2295,7 @@ CREATE TABLE [dbo].[PHYSICALSTOCK_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2362,7 +2364,7 @@ CREATE TABLE [dbo].[DAMAGED_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2438,7 +2440,7 @@ CREATE TABLE [dbo].[DAMAGED_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2507,7 +2509,7 @@ CREATE TABLE [dbo].[PRODUCTION_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2583,7 +2585,7 @@ CREATE TABLE [dbo].[PRODUCTION_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2651,7 +2653,7 @@ CREATE TABLE [dbo].[RAWMATERIAL_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2728,7 +2730,7 @@ CREATE TABLE [dbo].[RAWMATERIAL_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2796,7 +2798,7 @@ CREATE TABLE [dbo].[INTERNALCONSUMPTION_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -2873,7 +2875,7 @@ CREATE TABLE [dbo].[INTERNALCONSUMPTION_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -2941,7 +2943,7 @@ CREATE TABLE [dbo].[EXCESS_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -3018,7 +3020,7 @@ CREATE TABLE [dbo].[EXCESS_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -3086,7 +3088,7 @@ CREATE TABLE [dbo].[SHORTAGES_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -3163,7 +3165,7 @@ CREATE TABLE [dbo].[SHORTAGES_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -3231,7 +3233,7 @@ CREATE TABLE [dbo].[OPENINGSTOCK_Header] (
     [Netvalue] decimal(18,3) NULL,
     [Patient] nvarchar(100) NULL,
     [PointDiscount] decimal(18,3) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [ProductType] nvarchar(100) NULL,
     [PureGold] decimal(18,3) NULL,
     [PureSilver] decimal(18,3) NULL,
@@ -3309,7 +3311,7 @@ CREATE TABLE [dbo].[OPENINGSTOCK_Body] (
     [Othercostrate1] decimal(18,3) NULL,
     [Othercostrate2] decimal(18,3) NULL,
     [Package] nvarchar(100) NULL,
-    [Pricelist] bigint NULL,
+    [Pricelist] nvarchar(100) NULL,
     [Pricetype] decimal(18,3) NULL,
     [ProductType] bigint NULL,
     [PurchaseRate] decimal(18,3) NULL,
@@ -4036,6 +4038,13 @@ INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUE
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'Bronze', N'0', N'0', N'0', N'0')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'GOLDAVG', N'0', N'0', N'0', N'0')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'SILVERAVG', N'0', N'0', N'0', N'0')
+-- The other rates and the pawn interest/rate rows the rate screen (frmGOLD_Update) reads and updates.
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'SilverVessels', N'0', N'0', N'0', N'0')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'GoldCoin', N'0', N'0', N'0', N'0')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'HMRate', N'0', N'0', N'0', N'0')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'HMTax', N'0', N'0', N'0', N'0')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'PAWN_INTEREST', N'0', N'0', N'0', N'0')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'PAWN_RATE', N'0', N'0', N'0', N'0')
 GO
 -- Chart of accounts. IDs 1-16 are the voucher types (AccountType 101-600; a voucher screen's type is
 -- <Root>_<ID>, e.g. SALES_1, SALESPERFORMA_3, SALESORDER_4, PURCHASE_6, PURCHASEORDER_9 as the code names them);
@@ -4048,15 +4057,15 @@ INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, Accou
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'HOLD', N'HOLD', N'HOLD', N'HOLD', N'HOLD', 0, 105, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PURCHASE', N'PURCHASE', N'PURCHASE', N'PURCHASE', N'PURCHASE', 0, 201, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PURCHASERETURN', N'PURCHASERETURN', N'PURCHASERETURN', N'PURCHASERETURN', N'PURCHASERETURN', 0, 202, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', 0, 301, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', 0, 203, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', N'PHYSICALSTOCK', 0, 304, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', N'PURCHASEORDER', 0, 204, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'DAMAGED', N'DAMAGED', N'DAMAGED', N'DAMAGED', N'DAMAGED', 0, 305, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', 0, 302, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', N'OPENINGSTOCK', 0, 301, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'EXCESS', N'EXCESS', N'EXCESS', N'EXCESS', N'EXCESS', 0, 303, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', 0, 304, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', 0, 306, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', 0, 307, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', 0, 308, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', N'SHORTAGES', 0, 302, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', N'PRODUCTION', 0, 308, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', 0, 310, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', 0, 307, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'VOUCHER', N'VOUCHER', N'VOUCHER', N'VOUCHER', N'VOUCHER', 0, 0, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'CASH', N'CASH', N'CASH', N'CASH', N'CASH', 0, 1, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'Creditcard', N'BANK', N'BANK', N'BANK', N'BANK', 0, 5, N'', 1, 0, 0, 0)
@@ -4065,6 +4074,7 @@ INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, Accou
 GO
 -- Voucher number prefixes per voucher type (InvoiceID: <prefix><company prefix><user prefix><suffix>-<n>).
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_1', N'SI', N'', N'', 0)
+INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_3', N'ES', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALESRETURN', N'SALESRETURN_2', N'SR', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALESPERFORMA', N'SALESPERFORMA_3', N'ES', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALESORDER', N'SALESORDER_4', N'SO', N'', N'', 0)

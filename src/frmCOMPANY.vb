@@ -111,20 +111,26 @@ Public Class frmCOMPANY
             If ShortNameTxt.Text = "" Then MsgBox("Please need databasename") : Exit Sub
             If NameTxt.Text = "" Then MsgBox("Please need name") : Exit Sub
 
+            ' The restore signs in as the connection in use does (its SQL login, else the first
+            ' saved profile's), and falls back to Windows security when neither has one.
+            Dim Login As New SqlClient.SqlConnectionStringBuilder(My.Settings.ConnectionString)
+            Dim P() As String = New Logon().First_Profile()
+            If Login.UserID = "" AndAlso P IsNot Nothing AndAlso P(3).Trim.ToUpper.StartsWith("SQL") Then Login.UserID = P(4) : Login.Password = P(5)
+            Dim Security As String = If(Login.UserID <> "", "User ID=" & Login.UserID & ";Password=" & Login.Password, "Integrated Security=True")
             Servername = GET_Servername()
             If Servername <> "" Then
                 Dim Folderdig As New FolderBrowserDialog
                 If Folderdig.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' The restore runs while connected to master, not to the database being
                     ' created.
-                    My.Settings.ConnectionString = "Data Source=" & Servername & ";Initial Catalog=master;Integrated Security=True"
+                    My.Settings.ConnectionString = "Data Source=" & Servername & ";Initial Catalog=master;" & Security
                     ' The template backup is read from the program folder, and its data and log
                     ' files are moved into the chosen folder. The name is bracket-escaped where it
                     ' is an identifier and quote-escaped where it is a file path.
                     If General_Class.Cmd_Execute("RESTORE DATABASE [" & DatabaseName.Replace("]", "]]") & "] FROM  DISK = N'" & SqlText(Application.StartupPath) & "\agsdefaultbunk' WITH  FILE = 1,  MOVE N'agserp' TO N'" & SqlText(Folderdig.SelectedPath) & "\" & SqlText(DatabaseName) & ".MDF',  MOVE N'agserp_log' TO N'" & SqlText(Folderdig.SelectedPath) & "\" & SqlText(DatabaseName) & ".LDF',  NOUNLOAD,  STATS = 10") Then
                         ' Switch to the new database and close the cached connection, so the save
                         ' below writes there.
-                        My.Settings.ConnectionString = "Data Source=" & Servername & ";Initial Catalog=" & DatabaseName & " ;Integrated Security=True"
+                        My.Settings.ConnectionString = "Data Source=" & Servername & ";Initial Catalog=" & DatabaseName & ";" & Security
                         General_Class.ConClosed()
                         ' Setting ID 1 makes Save_Company take the Update path against row 1 of
                         ' the restored database.

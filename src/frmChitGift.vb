@@ -84,7 +84,7 @@ Partial Public Class frmChitGift
     End Sub
 
 
-    Private Sub LQty_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LQty_TextChanged(sender As Object, e As EventArgs) Handles LQty.TextChanged
         Try
             If LTerm.Text.ToString.Contains("+") = True Then
                 ' GQty counts this issue plus the gifts already taken. For example, one earlier
@@ -116,7 +116,7 @@ Partial Public Class frmChitGift
 
         End Try
     End Sub
-    Private Sub LValue_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LValue_TextChanged(sender As Object, e As EventArgs) Handles LValue.TextChanged
         ' Excess is the item value above the gift value. It never goes below zero.
         If Val(LValue.Text) - Val(CGiftValue.Text) > 0 Then
             LExcess.Text = Val(LValue.Text) - Val(CGiftValue.Text)
@@ -126,7 +126,7 @@ Partial Public Class frmChitGift
 
     End Sub
 
-    Private Sub LParticular_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub LParticular_KeyDown(sender As Object, e As KeyEventArgs) Handles LParticular.KeyDown, LQty.KeyDown, LValue.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter on LValue sends focus to LParticular before tabbing on.
             If sender.Name = LValue.Name Then LParticular.Focus()
@@ -135,7 +135,7 @@ Partial Public Class frmChitGift
     End Sub
 
 
-    Private Sub LGiftValue_Click(sender As Object, e As EventArgs)
+    Private Sub LGiftValue_Click(sender As Object, e As EventArgs) Handles LGiftValue.Click
         Dim GiftAmount As String = ""
         GiftAmount = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, LTerm.Text, "OK")
         Dim Value As Decimal = 0

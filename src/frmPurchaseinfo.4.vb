@@ -79,6 +79,8 @@ Partial Public Class frmPurchaseinfo
         datevalue = Format(Date.Today, "yyyy-MM-dd")
         ' Clearing ID sends a converted estimate through the new-entry branch below, so it gets a
         ' fresh invoice number instead of loading a stored record.
+        ' A converted estimate / order brings its lines from PURCHASEORDER before it becomes a new purchase.
+        If (est2purchase Or order2purchase) And ID <> 0 Then Loaddata()
         If est2purchase Then
             Me.Text = "OLDPURCHASE"
             TABLE = "PURCHASE"

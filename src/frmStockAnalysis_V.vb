@@ -7,7 +7,6 @@ Public Class frmStockAnalysis_V
     Dim ConFormat As String = ""
     Public Sub New()
         InitializeComponent()
-        Me.Torlarel_StocksummaryTableAdapter1.Fill(Me.TorlarelStockDataSet1.Torlarel_Stocksummary)
 
     End Sub
 

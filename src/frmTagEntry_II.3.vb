@@ -105,7 +105,7 @@ Partial Public Class frmTagEntry_II
 
     End Sub
 
-    Private Sub Productname_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Productname_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Productname.SelectedIndexChanged
 
         ' Product selection has an effect only when SUB_ITEM_BASIS_TAG_PREFIX is 1.
         If SUB_ITEM_BASIS_TAG_PREFIX = 1 Then

@@ -45,10 +45,20 @@ Public Class frmUsers
 
     End Sub
     Private Sub BTN_NEWUSER_Click(sender As Object, e As EventArgs) Handles BTN_NEWUSER.Click
-
+        ' A new user gets ID 0, as a new user type does.
+        Using frm As New frmUserinfo
+            frm.IDTxt.Text = 0
+            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then LoadUser()
+        End Using
     End Sub
     Private Sub DGV_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles U_DGV.CellClick
-
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
+        If U_DGV.Columns(e.ColumnIndex).Name = "UPASSWORD" Then
+            Using frm As New frmUserinfo
+                frm.IDTxt.Text = Val(U_DGV.Rows(e.RowIndex).Tag)
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then LoadUser()
+            End Using
+        End If
     End Sub
     Private Sub UR_DGV_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles UR_DGV.CellClick
         ' Header clicks give an index of -1.

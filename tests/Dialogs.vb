@@ -58,6 +58,8 @@ Public Module Dialogs
     End Function
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        ' A dialog that was hidden (a default instance shown again later) is answered anew.
+        answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse answered.Contains(f) Then Continue For
             If f.GetType().Name.Contains("MessageBox") Then

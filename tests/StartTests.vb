@@ -4,7 +4,10 @@ Public Class StartTests
 
     <Fact>
     Public Sub Program_starts_logged_out()
-        Dim main = App.Main()
+        ' A main window of its own: the shared one may have been signed in by another test.
+        Dim main As New SelnoNix.MAINFORM()
+        main.Show()
+        App.Pump()
         Assert.True(main.Visible)
         Assert.Equal(BarItemVisibility.Always, main.Menu_Login.Visibility)
         Assert.Equal(BarItemVisibility.Always, main.Menu_Connection.Visibility)
@@ -12,6 +15,7 @@ Public Class StartTests
         Assert.Equal(BarItemVisibility.Never, main.Menu_Logout.Visibility)
         Assert.False(main.RBN_ACCOUNT.Visible)
         Assert.False(main.RBN_SALES.Visible)
+        main.Close()
     End Sub
 
     <Fact>

@@ -9,6 +9,8 @@ dotnet build tests/SelnoNix.Tests.vbproj -c Release -v q -nologo
 BIN=tests/bin/Release/net48
 cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$BIN"/
 export MONO_IOMAP=all
+# A stand-in left by an interrupted run would hold the port the tests' stand-in needs.
+pkill -f "SqlServer.dll --port 1433 --data /tmp/selnonix-tests-" || true
 OUT=$(mktemp)
 set +e
 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none "$@" 2>&1 | tee "$OUT"

@@ -1,0 +1,335 @@
+Imports System.Reflection
+Imports SelnoNix
+
+''' <summary>Pawn loans, chit schemes and payroll (issue 8), run from the ribbon as a user runs them.</summary>
+Public Class PawnChitPayrollTests
+
+    Private Shared db As String
+
+    Private Shared Function Start() As MAINFORM
+        If db Is Nothing Then
+            Try
+                db = SqlStandIn.NewCompany("PAWNCHIT8")
+            Catch ex As Exception When ex.Message.Contains("did not start")
+                ' Another stand-in already answers on the port: use it.
+                db = SqlStandIn.NewCompany("PAWNCHIT8")
+            End Try
+        End If
+        Dim main = App.Main()
+        If main.Menu_Logout.Visibility <> DevExpress.XtraBars.BarItemVisibility.Always OrElse SelnoNix.My.MySettings.Default.ConnectionString.IndexOf(db, StringComparison.OrdinalIgnoreCase) < 0 Then
+            main = Session.Login(db, "ADMIN", "admin")
+        End If
+        Dialogs.Clear()
+        Dialogs.Answer(ChrW(1), "OK")
+        Return main
+    End Function
+
+    Private Shared Function Exec(sql As String) As Object
+        Return SqlStandIn.Scalar(db, sql)
+    End Function
+
+    ''' <summary>The job's window the menu item opened.</summary>
+    Private Shared Function Child(Of T As Form)(main As MAINFORM) As T
+        Return main.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>Clicks a control the form keeps private, as the user's mouse does.</summary>
+    Private Shared Sub ClickOn(f As Control, name As String)
+        Dim c = f.Controls.Find(name, True).First()
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        App.Pump()
+    End Sub
+
+    Private Shared Sub Close(f As Form)
+        f.Close()
+        App.Pump()
+    End Sub
+
+    Private Shared Function NewAccount(name As String, type As Integer, Optional extra As String = "", Optional values As String = "") As Integer
+        Exec("Insert Into Master_Account(Name,Parent,Root,Child,PartyType,IsGroup,AccountType,Shortname,Company,Phone1,Address1,Address2,City" & extra & ") Values(N'" & name & "','CUSTOMER','CUSTOMER',N'" & name & "','CUSTOMER',0," & type & ",'',1,'9000000000','STREET','','MADURAI'" & values & ")")
+        Return CInt(Exec("Select Max(ID) from Master_Account Where Name=N'" & name & "'"))
+    End Function
+
+    Private Shared Function NewLoan(loanNo As String, account As Integer, status As String, loanDate As Date, amount As Decimal, rate As Decimal, interestType As String) As Integer
+        Exec("Insert Into Pawnbroker(LoanNo,Account,Date,ReturnDate,PrincipalDate,Mode,Status,Amount,Interest,InterestType,Weight,LessWeight,NetWeight,Rate,MaxValue,AdvanceInterest,AdvanceInterestRate,BookingRate,Booking) Values('" &
+             loanNo & "'," & account & ",'" & Format(loanDate, "yyyy-MM-dd") & "','" & Format(loanDate.AddMonths(12), "yyyy-MM-dd") & "','" & Format(loanDate.AddMonths(1), "yyyy-MM-dd") & "','GOLD','" & status & "'," & amount & "," & rate & ",'" & interestType & "',0,0,0,0,0,0,0,0,0)")
+        Return CInt(Exec("Select ID from Pawnbroker Where LoanNo='" & loanNo & "'"))
+    End Function
+
+    <Fact>
+    Public Sub Chit_scheme_is_created_from_the_scheme_list()
+        Dim main = Start()
+        App.Click(main.CH_CHITSCHEME)
+        Dim list = Child(Of frmGROUPMASTER)(main)
+        Dialogs.Answer("Confirm To Create Group?", "Yes")
+        Dialogs.OnDialog(Of frmGROUP)(Sub(g)
+                                          g.TName.Text = "GOLD 12"
+                                          g.TAmount.Text = "12000"
+                                          g.TMonth.Text = "12"
+                                          ClickOn(g, "BTNSave")
+                                      End Sub)
+        ClickOn(list, "BTN_New")
+        Assert.Equal(1000D, CDec(Exec("Select Due from ChitGroup Where Name='GOLD12'")))
+        Assert.Equal(12D, CDec(Exec("Select Months from ChitGroup Where Name='GOLD12'")))
+        Assert.Contains(list.DGV.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(list.Groupname.Name).Value) = "GOLD12")
+        Close(list)
+    End Sub
+
+    <Fact>
+    Public Sub Chit_member_is_enrolled_with_one_receipt_row_a_month()
+        Dim main = Start()
+        Exec("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,Prefix) Values('SILVER6',6,6000,1,'2026-01-05','PM:06:00','(11+1) Gold',1000,'MONTHLY','')")
+        Dim acc = NewAccount("CHIT MEMBER ONE", 3)
+        Dialogs.OnDialog(Of frmSEARCH)(Sub(s)
+                                           s.SEARCHTXT.Text = "SILVER6"
+                                           App.Pump()
+                                           ClickOn(s, "BTN_OK")
+                                       End Sub)
+        App.Click(main.CH_CHITMEMBER)
+        Dim members = Child(Of frmGROUPMEMBER)(main)
+        Assert.Equal("SILVER6", members.BTN_Groupname.Text)
+        Dialogs.OnDialog(Of frmSEARCH)(Sub(s)
+                                           s.SEARCHTXT.Text = "CHIT MEMBER ONE"
+                                           App.Pump()
+                                           ClickOn(s, "BTN_OK")
+                                       End Sub)
+        Dialogs.OnDialog(Of frmChitMembers)(Sub(c) ClickOn(c, "BTNSave"))
+        ClickOn(members, "BTN_Add")
+        Dim memberId = Exec("Select ID from Chitmembers Where AccountID=" & acc)
+        Assert.NotNull(memberId)
+        Assert.Equal(6, CInt(Exec("Select Count(*) from ChitReceipt Where ChitMemberID=" & CInt(memberId))))
+        Assert.Equal(1, members.DGV.Rows.Count)
+        Close(members)
+    End Sub
+
+    <Fact>
+    Public Sub Holidays_of_the_month_are_stored()
+        Dim main = Start()
+        App.Click(main.PL_HOLIDAYS)
+        Dim f = Child(Of frmHoliday)(main)
+        Dialogs.OnDialog(Of Form)(Sub(ib)
+                                      ib.Controls.OfType(Of TextBox)().First().Text = "4"
+                                      ib.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+                                  End Sub, Function(x) x.Text = "Holidays" AndAlso x.Controls.OfType(Of TextBox)().Any())
+        ClickOn(f, "LHolidays")
+        Dialogs.Answer("Stored Successfully", "OK")
+        ClickOn(f, "Label4")
+        Dim name = Format(f.DateTimePicker1.Value, "MMM-yyyy") & "-Salary"
+        Assert.Equal(4D, CDec(Exec("Select Holidays from Staffholidays_Master Where Name='" & name & "'")))
+        Assert.Equal(CDec(Date.DaysInMonth(f.DateTimePicker1.Value.Year, f.DateTimePicker1.Value.Month) - 4), CDec(Exec("Select Duties from Staffholidays_Master Where Name='" & name & "'")))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Staff_increment_is_saved()
+        Dim main = Start()
+        Dim staff = NewAccount("STAFF INC", 6)
+        App.Click(main.Barbutton)
+        Dim f = Child(Of frmIncrement)(main)
+        Dialogs.OnDialog(Of INCREMENTform)(Sub(i)
+                                               i.AccountTxt.Text = "STAFF INC"
+                                               i.AccountTxt.Tag = staff
+                                               i.Amounttxt.Text = "750"
+                                               i.Reasontxt.Text = "YEARLY"
+                                               i.BTN_Save.PerformClick()
+                                           End Sub)
+        ClickOn(f, "LADD")
+        Assert.Equal(750D, CDec(Exec("Select Amount from Staffincrement_body Where Account=" & staff)))
+        Assert.True(f.PGrid.Rows.Count >= 2)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Staff_attendance_is_saved_for_the_day()
+        Dim main = Start()
+        Dim staff = NewAccount("STAFF ATT", 6, ",DateofJoin,Jobtime1,Jobtime2,Jobtime3,Jobtime4,Bata", ",'2025-01-01','1989-04-16 09:00','1989-04-16 13:00','1989-04-16 14:00','1989-04-16 18:00',50")
+        App.Click(main.PL_EMPLOYEEATTENDANCE)
+        Dim f = Child(Of frmStaff_attendance)(main)
+        ClickOn(f, "BTNSearch")
+        ClickOn(f, "LSetpresent")
+        Dialogs.Answer("Stored Successfully", "OK")
+        ClickOn(f, "BTNSave")
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored Successfully"))
+        Assert.Equal(1D, CDec(Exec("Select Morning from Staffattendance_Body Where Account=" & staff & " And Date='" & Format(Now, "yyyy-MM-dd") & "'")))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Pawn_loan_is_paid_out_with_its_items()
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN CUSTOMER", 3)
+        Dim id = NewLoan("PB-P1", acc, "OPEN", Now.Date, 0, 2, "HALF MONTH(UPTO 15)")
+        App.Click(main.PB_PAWNPAYMENT)
+        Dim f = Child(Of frmPawnPaymentform)(main)
+        f.ID = id
+        f.Loadvno()
+        Dialogs.OnDialog(Of frmPawnParticular)(Sub(p)
+                                                   p.TParticular.Text = "CHAIN"
+                                                   p.TWeight.Text = "10"
+                                                   p.TQty.Text = "1"
+                                                   ClickOn(p, "BTNSave")
+                                               End Sub)
+        f.LAddItems.Visible = True
+        ClickOn(f, "LAddItems")
+        f.AInterestRate.Text = "2"
+        f.LRate.Text = "4000"
+        Assert.Equal(40000D, CDec(f.LAmount.Text))
+        Assert.Equal(39200D, CDec(f.TotalAmount.Text))
+        ClickOn(f, "BTNSave")
+        Assert.Equal("ACTIVE", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
+        Assert.Equal(39200D, CDec(Exec("Select Credit from Cash_Header Where PBID=" & id & " And Type='PAWN PAYMENT'")))
+        Assert.Equal(800D, CDec(Exec("Select Interestpaid from Cash_Body Where PBID=" & id)))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Chit_instalment_is_received_in_cash()
+        Dim main = Start()
+        Dim acc = NewAccount("CHIT PAYER", 3)
+        Exec("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,Prefix) Values('RECV3',3,3000,1,'2026-01-05','PM:06:00','(11+1) Gold',1000,'MONTHLY','')")
+        Dim grp = CInt(Exec("Select ID from ChitGroup Where Name='RECV3'"))
+        Exec("Insert Into Chitmembers(ChitGroup,ChitNo,AccountID,SNo,Date,Status) Values(" & grp & ",'R3-1'," & acc & ",1,'2026-01-05','ACTIVE')")
+        Dim member = CInt(Exec("Select ID from Chitmembers Where ChitNo='R3-1'"))
+        For i = 1 To 3
+            Exec("Insert Into ChitReceipt(SNo,Name,ChitSNo,ChitMemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) Values(" & i & ",'RECV3/1/" & i & "',1," & member & "," & grp & ",3000,1000,0,'" & Format(Now.Date.AddMonths(i - 3), "yyyy-MM-dd") & "'," & acc & ")")
+        Next
+        Exec("Update General_Settings Set Value1='5000' Where Description='GOLD'")
+        App.Click(main.CH_CHITRECEIPT)
+        Dim f = Child(Of frmChitreceptform2)(main)
+        f.LAccount.Tag = acc
+        f.LChitNo.Tag = member
+        f.LChitNo.Text = "R3-1"
+        f.LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+        f.GetData()
+        Assert.Equal(3, f.DGV.Rows.Count)
+        f.DGV.Rows(0).Cells(f.Amount.Name).Value = 1000
+        f.Summary()
+        Dialogs.OnDialog(Of frmTENDER)(Sub(t)
+                                           t.TMode.Text = "Cash"
+                                           t.TCash.Text = "1000"
+                                           ClickOn(t, "Ok_btn")
+                                       End Sub)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.F9)})
+        App.Pump()
+        ClickOn(f, "BTNSave")
+        Dim first = CInt(Exec("Select Min(ID) from ChitReceipt Where ChitMemberID=" & member))
+        Assert.Equal(1000D, CDec(Exec("Select Paid from ChitReceipt Where ID=" & first)))
+        Assert.Equal(0D, CDec(Exec("Select Balance from ChitReceipt Where ID=" & first)))
+        Assert.Equal(0.2D, CDec(Exec("Select GoldGain from ChitReceipt Where ID=" & first)))
+        Assert.Equal(1000D, CDec(Exec("Select Debit from Cash_Header Where Type='Chitreceipt' And Contra=" & acc)))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Loan_master_lists_active_loans_and_their_customers()
+        Dim main = Start()
+        Dim acc = NewAccount("LOAN HOLDER", 3)
+        NewLoan("PB-M1", acc, "ACTIVE", #2026-02-01#, 5000, 2, "FULL MONTH")
+        App.Click(main.PB_LOANMASTER)
+        Dim f = Child(Of Master_PawnMEMBER)(main)
+        f.Activeloan.PerformClick()
+        App.Pump()
+        Dim row = f.DGV.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(f.A_SNo.Name).Value) = "PB-M1")
+        Assert.Equal("LOAN HOLDER", CStr(row.Cells(f.A_Name.Name).Value))
+        Assert.Equal("STREET,,MADURAI", CStr(row.Cells(f.A_Address.Name).Value))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Chit_gift_terms_are_set_for_the_members_group()
+        Dim main = Start()
+        Dim acc = NewAccount("GIFT MEMBER", 3)
+        Exec("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,Prefix) Values('GIFT11',11,11000,1,'2026-01-05','PM:06:00','(11+1) Gold',1000,'MONTHLY','')")
+        Dim grp = CInt(Exec("Select ID from ChitGroup Where Name='GIFT11'"))
+        Exec("Insert Into Chitmembers(ChitGroup,ChitNo,AccountID,SNo,Date,Status) Values(" & grp & ",'G-1'," & acc & ",1,'2026-01-05','ACTIVE')")
+        Dim member = CInt(Exec("Select ID from Chitmembers Where ChitNo='G-1'"))
+        App.Click(main.CH_CHITGIFT)
+        Close(Child(Of frmChitGift)(main))
+        Dim f As New frmChitGift With {.ChitId = member}
+        main.OpenChild(f)
+        App.Pump()
+        Assert.Equal("GIFT11", f.LChitGroup.Text)
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             m.TxtBOX.Text = "300+200"
+                                             m.DialogResult = DialogResult.OK
+                                         End Sub, Function(m) CStr(m.Tag) = "OK")
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.Yes, Function(m) CStr(m.Tag) = "YESNO")
+        ClickOn(f, "LGiftValue")
+        Assert.Equal(500, CInt(Exec("Select GiftValue from ChitGroup Where ID=" & grp)))
+        Assert.Equal(2, CInt(Exec("Select GiftCount from ChitGroup Where ID=" & grp)))
+        Assert.Equal("300+200", CStr(Exec("Select GiftTerm from ChitGroup Where ID=" & grp)))
+        Close(f)
+    End Sub
+
+    ''' <summary>The petrol bunk windows no menu reaches open and close without a failed statement.</summary>
+    <Theory>
+    <InlineData(GetType(Pumpreading))>
+    <InlineData(GetType(Pumpreading_2))>
+    <InlineData(GetType(MASTER_Tank))>
+    <InlineData(GetType(Tank_Measurement))>
+    <InlineData(GetType(Master_Nosil))>
+    <InlineData(GetType(Punk_Sales_DashBoard))>
+    Public Sub Petrol_bunk_window_opens(form As Type)
+        Dim main = Start()
+        Dim errors = IO.Path.Combine(Application.StartupPath, "errorfile.txt")
+        Dim before = If(IO.File.Exists(errors), IO.File.ReadAllText(errors).Length, 0)
+        Dim f = DirectCast(Activator.CreateInstance(form), Form)
+        main.OpenChild(f)
+        App.Pump()
+        Close(f)
+        Dim after = If(IO.File.Exists(errors), IO.File.ReadAllText(errors), "")
+        Assert.Equal("", after.Substring(Math.Min(before, after.Length)))
+    End Sub
+
+    ''' <summary>The receipt window as a loan's caller fills it: the loan, its customer and the day of receipt.</summary>
+    Private Shared Function OpenReceipt(main As MAINFORM, id As Integer, account As Integer, day As Date) As frmPawn_Receptform
+        App.Click(main.PB_PAWNRECEIPT)
+        Dim f = Child(Of frmPawn_Receptform)(main)
+        f.PawnNo = id
+        f.LAccount.Tag = account
+        f.LDate.Tag = Format(day, "yyyy-MM-dd")
+        f.LDate.Text = Format(day, "dd/MM/yyyy")
+        f.GetData(account)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Pawn_loan_is_received_back_with_interest_and_closed()
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN RECEIVER", 3)
+        Dim id = NewLoan("PB-R1", acc, "ACTIVE", #2026-01-10#, 10000, 2, "HALF MONTH(UPTO 15)")
+        ' Principal date 10 Feb; received 10 May: three months at 2% on 10000.
+        Dim f = OpenReceipt(main, id, acc, #2026-05-10#)
+        Assert.Equal(600D, CDec(f.InterestAmount.Text))
+        f.Totalreceipt.Text = "10600"
+        App.Pump()
+        Assert.Equal(600D, CDec(f.InterestReceipt.Text))
+        Assert.Equal(10000D, CDec(f.LoanReceipt.Text))
+        f.Controls.Find("LTender", True)(0).Text = f.Controls.Find("LInvoicevalue", True)(0).Text
+        f.Summary()
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.Yes, Function(m) m.Visible)
+        ClickOn(f, "BTNSave")
+        Assert.Equal("CLOSED", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
+        Assert.Equal(10000D, CDec(Exec("Select AmountPaid from Pawnbroker Where ID=" & id)))
+        Assert.Equal(10600D, CDec(Exec("Select Credit from Cash_Body Where PBID=" & id)))
+        Close(f)
+    End Sub
+
+    ''' <summary>Months of interest by the loan's interest type, from the principal date (day 10) to the day of receipt.</summary>
+    <Theory>
+    <InlineData("HALF MONTH(UPTO 15)", "2026-04-10", 2.0, 400.0)>
+    <InlineData("HALF MONTH(UPTO 15)", "2026-04-15", 2.5, 500.0)>
+    <InlineData("HALF MONTH(UPTO 15)", "2026-04-28", 3.0, 600.0)>
+    <InlineData("FULL MONTH", "2026-04-11", 3.0, 600.0)>
+    <InlineData("DAILY", "2026-04-26", 2.5, 500.0)>
+    Public Sub Pawn_interest_counts_months_by_interest_type(interestType As String, day As String, months As Double, interest As Double)
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN RULE " & interestType & day, 3)
+        Dim id = NewLoan("PB-T" & Guid.NewGuid().ToString("N").Substring(0, 8), acc, "ACTIVE", #2026-01-10#, 10000, 2, interestType)
+        Dim f = OpenReceipt(main, id, acc, Date.Parse(day))
+        Assert.Equal(CDec(months), CDec(Val(f.Months.Text)))
+        Assert.Equal(CDec(interest), CDec(Val(f.InterestAmount.Text)))
+        Close(f)
+    End Sub
+
+End Class

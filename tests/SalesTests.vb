@@ -1,0 +1,126 @@
+Imports System.Reflection
+
+''' <summary>Sales jobs (J-74..J-84): sales invoice with old gold and cash receipt, estimate, approval, return, bills inspect, orders, daily reports.</summary>
+Public Class SalesTests
+
+    Private Shared db As String
+    Private Shared main As SelnoNix.MAINFORM
+
+    Private Shared Function Company() As SelnoNix.MAINFORM
+        If db Is Nothing Then
+            db = NewCompany("SALES_J7B")
+            ' A tagged gold ring, as a purchase leaves it: product and batch (tag) rows.
+            Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'RING', N'GOLD', N'Gold', N'Weight Wise Rate', 0, 1, 0)")
+            Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
+            Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG1', (Select ID From Master_Product Where Name='RING'), 1, 50000, 50000, 45000, 8.5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 8.5, 0)")
+            Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG2', (Select ID From Master_Product Where Name='RING'), 1, 30000, 30000, 27000, 5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 5, 0)")
+        End If
+        main = Session.Login(db, "ADMIN", "admin")
+        Return main
+    End Function
+
+    ''' <summary>SqlStandIn.NewCompany; when a stand-in left over by an earlier run already holds the port, the company is restored on it the same way.</summary>
+    Private Shared Function NewCompany(name As String) As String
+        Try
+            Return SqlStandIn.NewCompany(name)
+        Catch ex As Exception When ex.Message.StartsWith("SQL Server stand-in did not start")
+            Dim template = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SelnoNix.MAINFORM).Assembly.Location), "agsdefaultbunk")
+            SqlStandIn.Scalar("master", "RESTORE DATABASE [" & name & "] FROM DISK = N'" & template & "'")
+            Return name
+        End Try
+    End Function
+
+    Private Shared Sub Exec(sql As String)
+        SqlStandIn.Scalar(db, sql)
+    End Sub
+
+    Private Shared Function Q(sql As String) As Object
+        Return SqlStandIn.Scalar(db, sql)
+    End Function
+
+    ''' <summary>Raises a key on a control as the keyboard does (its KeyDown handlers run).</summary>
+    Private Shared Sub Key(c As Control, k As Keys)
+        Dim m = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+        m.Invoke(c, {New KeyEventArgs(k)})
+        App.Pump()
+    End Sub
+
+    ''' <summary>A form's control by its field name (the designer keeps some Private).</summary>
+    Private Shared Function C(f As Object, name As String) As Control
+        Const all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
+        Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
+    End Function
+
+    Private Shared Function Child(Of T As Form)() As T
+        Return main.MdiChildren.OfType(Of T)().LastOrDefault()
+    End Function
+
+    Private Shared Sub CloseAll()
+        For Each f In main.MdiChildren.ToList()
+            Try
+                Dim s = TryCast(f, SelnoNix.MASTER_SALES_JWELLS)
+                If s IsNot Nothing Then s.PGrid.Rows.Clear()
+                f.Close()
+            Catch
+            End Try
+        Next
+        App.Pump()
+    End Sub
+
+    Private Shared Sub Raise(c As Object, method As String, args As EventArgs)
+        Dim t = c.GetType()
+        Dim m As MethodInfo = Nothing
+        While m Is Nothing AndAlso t IsNot Nothing
+            m = t.GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly)
+            t = t.BaseType
+        End While
+        m.Invoke(c, {args})
+        App.Pump()
+    End Sub
+
+    ''' <summary>Scans a tag into the bill as the barcode reader does (text, then Enter), confirming the item dialog.</summary>
+    Private Shared Sub Scan(frm As SelnoNix.MASTER_SALES_JWELLS, tag As String)
+        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+        frm.TBatchNo.Text = tag
+        Key(frm.TBatchNo, Keys.Enter)
+        For i = 1 To 20
+            App.Pump()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Sales_invoice_bills_a_tag_with_old_gold_and_cash_receipt()
+        Company()
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            App.Click(main.SI_SALES_INVOICE)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Assert.NotNull(frm)
+            Assert.Equal("SI-1", C(frm, "TInvoice").Text)
+            Scan(frm, "TAG1")
+            Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' 8.5 g at the day's gold rate 6000 = 51000, GST 3% = 1530.
+            Assert.Equal("52530", C(frm, "LInvoicevalue").Text)
+            ' Old gold taken in: 2 g at 90% purity at 5000 = 9000 off the bill.
+            Dim o = CType(C(frm, "O_DGV"), DataGridView)
+            Dim ro = o.Rows.Add()
+            o.Rows(ro).Cells("OProduct").Value = "OLD GOLD"
+            o.Rows(ro).Cells("OProduct").Tag = Q("Select ID From Master_Product Where Name='OLD GOLD'")
+            o.Rows(ro).Cells("OType").Value = "Gold"
+            o.Rows(ro).Cells("OWeight").Value = "2"
+            o.Rows(ro).Cells("OPurity").Value = "90"
+            o.Rows(ro).Cells("ORate").Value = "5000"
+            Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OWeight").Index, ro))
+            Assert.Equal("9000", C(frm, "LOldGold").Text)
+            Assert.Equal("43530", C(frm, "LInvoicevalue").Text)
+            ' Cash receipt 44000, 470 back.
+            C(frm, "TCashreceipt").Text = "44000"
+            Assert.Equal("470", C(frm, "LRefund").Text)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,119 @@
+Imports DevExpress.XtraBars
+Imports SelnoNix
+
+''' <summary>Product, stock and tag jobs (issue 6) run from the ribbon as a user runs them.</summary>
+Public Class StockTests
+
+    Private Shared ReadOnly company As New Lazy(Of String)(Function() SqlStandIn.NewCompany("STOCK6"))
+
+    Private Shared Function Login() As MAINFORM
+        Dialogs.Clear()
+        Return Session.Login(company.Value, "ADMIN", "admin")
+    End Function
+
+    ''' <summary>A click on a button or a clickable label, as the mouse gives it.</summary>
+    Private Shared Sub Press(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        App.Pump()
+    End Sub
+
+    Private Shared Sub CloseChildren(main As MAINFORM)
+        For Each f In main.MdiChildren.ToList()
+            f.Close()
+        Next
+        App.Pump()
+    End Sub
+
+    ''' <summary>Section, counter and unit the product jobs need, made through their own masters.</summary>
+    Private Shared Sub MakeMasters(main As MAINFORM)
+        If CInt(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Location Where Name='COUNTER 1'")) > 0 Then Return
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = main.MdiChildren.OfType(Of frmLocation)().Single()
+        Dialogs.OnDialog(Of MASTER_SECTION)(
+            Sub(f)
+                f.Typetxt.Text = "GOLD"
+                f.NameTxt.Text = "SHOWROOM"
+                Press(f.BTNSave)
+                f.Close()
+            End Sub)
+        Press(loc.BTNSECTION)
+        Dialogs.OnDialog(Of MASTER_LOCATION)(
+            Sub(f)
+                f.Sectiontxt.Text = "SHOWROOM"
+                f.NameTxt.Text = "COUNTER 1"
+                f.Shortnametxt.Text = "C1"
+                Press(f.BTNSave)
+                f.Close()
+            End Sub)
+        Press(loc.BTNCOUNTER)
+        Dialogs.OnDialog(Of MASTER_LOCATION)(
+            Sub(f)
+                f.Sectiontxt.Text = "SHOWROOM"
+                f.NameTxt.Text = "COUNTER 2"
+                f.Shortnametxt.Text = "C2"
+                Press(f.BTNSave)
+                f.Close()
+            End Sub)
+        Press(loc.BTNCOUNTER)
+        CloseChildren(main)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dialogs.OnDialog(Of MASTER_Unit)(
+            Sub(f)
+                f.NameTxt.Text = "GMS"
+                f.RateTxt.Text = "1"
+                Press(f.BTNSave)
+                f.Close()
+            End Sub)
+        Press(pm.SimpleButton1)
+        CloseChildren(main)
+    End Sub
+
+    <Fact>
+    Public Sub Location_update_makes_section_and_counter()
+        Dim main = Login()
+        MakeMasters(main)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Location L Join Master_Section S On S.ID=L.Section Where L.Name='COUNTER 1' And S.Name='SHOWROOM' And S.Type='GOLD'")))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Unit Where Name='GMS' And Qty=1")))
+    End Sub
+
+    <Fact>
+    Public Sub Stock_analysis_refreshes_and_previews_the_pivot()
+        Dim main = Login()
+        App.Click(main.PR_STOCK_ANALYSIS)
+        Dim sa = main.MdiChildren.OfType(Of frmStockAnalysis_V)().Single()
+        Press(sa.BTNRefresh)
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Press(sa.BTNPreview)
+        Dim preview = Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+        Dim rows = sa.TorlarelStockDataSet1.Tables("Torlarel_Stocksummary").Rows.Count
+        For Each f In preview
+            f.Close()
+        Next
+        CloseChildren(main)
+        Assert.Single(preview)
+        Assert.Equal(CInt(SqlStandIn.Scalar(company.Value, "Select Count(*) From Torlarel_Stocksummary")), rows)
+    End Sub
+
+    ''' <summary>The lot form takes stones and diamonds, given in carats (5 to the gram), off the gross weight.</summary>
+    <Theory>
+    <InlineData("10", "0.5", "5", "8.9")>
+    <InlineData("12.345", "2.5", "0", "11.845")>
+    <InlineData("8", "0", "2.5", "7.5")>
+    Public Sub Lot_entry_net_weight_takes_carats_off_the_gross(gross As String, stone As String, diamond As String, net As String)
+        Dim main = Login()
+        App.Click(main.PR_LOT_ENTRY)
+        Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
+        Dim unit = lot.DdUnit.Text & "/" & lot.StUnit.Text
+        Dim lotNo = lot.LotNo.Text
+        lot.GrsWeight.Text = gross
+        lot.StWt.Text = stone
+        lot.DdWT.Text = diamond
+        Dim result = lot.Netweight.Text
+        CloseChildren(main)
+        Assert.Equal("CARAT/CARAT", unit)
+        Assert.Equal("1", lotNo)
+        Assert.Equal(CDec(net), CDec(result))
+    End Sub
+
+End Class

@@ -1,0 +1,197 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>Issue 10: SMS settings, backup, bill layouts and voucher print settings, GST returns.</summary>
+Public Class TaxBackupPrintTests
+
+    ''' <summary>Raises a control's Click as a mouse click does (labels used as buttons have no PerformClick).</summary>
+    Private Shared Sub ClickOn(c As Control)
+        Dim m = GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        m.Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Login(name As String) As SelnoNix.MAINFORM
+        Dialogs.Clear()
+        Dim db As String
+        Try
+            db = SqlStandIn.NewCompany(name)
+        Catch ex As Exception When ex.Message.StartsWith("SQL Server stand-in did not start")
+            ' A stand-in of the run before may still hold the port for a moment.
+            Threading.Thread.Sleep(3000)
+            db = SqlStandIn.NewCompany(name)
+        End Try
+        Return Session.Login(db, "ADMIN", "admin")
+    End Function
+
+    Private Shared Sub CloseChildren(main As SelnoNix.MAINFORM)
+        For Each f In main.MdiChildren.ToList()
+            f.Close()
+        Next
+        App.Pump()
+    End Sub
+
+    Private Shared Sub WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        While Not cond() AndAlso DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub Sms_template_is_stored_from_the_settings_menu()
+        Dim main = Login("J10SMS")
+        Dim salesType = "SALES_" & CStr(SqlStandIn.Scalar("J10SMS", "Select ID From Master_Account Where Root='SALES'"))
+        Dialogs.OnDialog(Of SelnoNix.SMSSETTINGS)(
+            Sub(f)
+              Try
+                f.TName.Text = "SALESMSG"
+                f.TForm.Text = "SALES"
+                f.TSubform.Text = salesType
+                f.TAction.Text = "INSERT"
+                f.txtmessage.Text = "Thanks for buying at Raj's"
+                f.TSender.Text = "Select 'SHOP'"
+                f.TReceiver.Text = "Select '9999'"
+                f.txtURL.Text = "http://sms/#receiver#/#message#"
+                ClickOn(f.BTNSave)
+              Finally
+                f.Close()
+              End Try
+            End Sub)
+        App.Click(main.Menu_SMS_Settings)
+        Assert.Equal("Thanks for buying at Rajআs", CStr(SqlStandIn.Scalar("J10SMS", "Select Message From Settings_Smssettings Where Name='SALESMSG'")))
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored successfully"))
+        Assert.Equal(salesType, CStr(SqlStandIn.Scalar("J10SMS", "Select Subform From Settings_Smssettings Where Name='SALESMSG'")))
+    End Sub
+
+    ''' <summary>Send_sms queues one message per matching template, unless the template's condition gives 0.</summary>
+    <Theory>
+    <InlineData("", 1)>
+    <InlineData("Select Count(*) From Settings_Smssettings Where Name='#field#'", 0)>
+    Public Sub Saved_voucher_queues_its_sms_unless_the_condition_is_zero(condition As String, queued As Integer)
+        Dim db = "J10SMSQ" & queued
+        Dim main = Login(db)
+        SelnoNix.General_Class.Cmd_Execute("Update General_Settings Set Value1='1' Where Description='SMS'")
+        main.LOADSETTINGS()
+        SelnoNix.General_Class.Cmd_Execute("Insert Into Settings_Smssettings(Name,Form,Subform,Action,Message,Sender,Receiver,Status,url,Condition) Values('BILL','SALES','SALES_1','INSERT','Bill #field# saved','Select ''SHOP''','Select ''98400''','1','http://gw/?to=#receiver#&from=#sender#&text=#message#',N'" & condition.Replace("'", "''") & "')")
+        Assert.Equal(1, SelnoNix.General_Class.Send_sms("SALES_1", "INSERT", "S-7"))
+        Assert.Equal(queued, CInt(SqlStandIn.Scalar(db, "Select Count(*) From Settings_Smsdetails")))
+        If queued = 1 Then
+            Assert.Equal("http://gw/?to=98400&from=SHOP&text=Bill S-7 saved", CStr(SqlStandIn.Scalar(db, "Select Message From Settings_Smsdetails")))
+            Assert.Equal(1, CInt(SqlStandIn.Scalar(db, "Select Count(*) From Edited_History Where VNo='S-7'")))
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub Tax_report_opens_the_gst_return_screens_in_its_panel()
+        Dim main = Login("J10TAX")
+        App.Click(main.SI_TAX_REPORT)
+        Try
+            Dim tax = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
+            tax.BTNReturn.PerformClick()
+            tax.Product_BTN.PerformClick()
+            tax.Area_BTN.PerformClick()
+            App.Pump()
+            Dim shown = tax.CPanel.Controls.Cast(Of Control)().Select(Function(c) c.GetType().Name).ToList()
+            Assert.Equal({"GST_Return", "Purchase_GSTR2", "Taxsales_GSTR3"}, shown)
+            Dim gst = tax.CPanel.Controls.OfType(Of SelnoNix.GST_Return)().Single()
+            Assert.Equal(Format(Date.Today, "MMMM-yyyy"), gst.Month_BTN.Text)
+            ' Return again shows the screen it opened before, not a second one.
+            tax.BTNReturn.PerformClick()
+            Assert.Single(tax.CPanel.Controls.OfType(Of SelnoNix.GST_Return)())
+            Assert.True(gst.Visible)
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Backup_is_saved_through_the_backup_procedure()
+        Dim main = Login("J10BACK")
+        Dim folder = Path.Combine(Path.GetTempPath(), "j10-backup-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(Application.StartupPath, "Backup.bak"), folder & Environment.NewLine)
+        Try
+            Dialogs.OnDialog(Of SelnoNix.BACKUP_DB)(
+                Sub(f)
+                    ' The form closes itself when the backup succeeds; a failed one is closed after a while.
+                    Dim guard As New Timer With {.Interval = 20000}
+                    AddHandler guard.Tick, Sub()
+                                               guard.Stop()
+                                               If f.Visible Then f.Close()
+                                           End Sub
+                    guard.Start()
+                    ClickOn(f.BTN_SAVE)
+                End Sub)
+            App.Click(main.BACK_BACKUP)
+            Dim files = Directory.GetFiles(folder, "*", SearchOption.AllDirectories)
+            Assert.Single(files)
+            Assert.Contains("J10BACK-", files(0))
+            Assert.EndsWith(".TELVIRIX", files(0))
+            ' The saved file restores into a new company with the same data.
+            Using con As New Data.SqlClient.SqlConnection(SqlStandIn.ConnectionString("master"))
+                con.Open()
+                Using cmd As New Data.SqlClient.SqlCommand("RESTORE DATABASE [J10BACK2] FROM DISK = N'" & files(0) & "'", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            Assert.Equal("ADMIN", CStr(SqlStandIn.Scalar("J10BACK2", "Select Top 1 Upper(Name) From Master_User Where Upper(Name)='ADMIN'")))
+        Finally
+            File.Delete(Path.Combine(Application.StartupPath, "Backup.bak"))
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Graphics_bill_is_designed_set_default_and_given_print_settings()
+        Dim main = Login("J10BILL")
+        App.Click(main.MENU_Design_Graphics_BILL)
+        Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
+        Try
+            Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
+                Sub(f)
+                    f.NewBillName.Text = "J10INVOICE"
+                    f.BillFor.Text = "SALES_" & CStr(SqlStandIn.Scalar("J10BILL", "Select ID From Master_Account Where AccountType=101"))
+                    f.OK_Button.PerformClick()
+                End Sub)
+            designer.CMINewbill.PerformClick()
+            App.Pump()
+            Assert.Equal(1, CInt(SqlStandIn.Scalar("J10BILL", "Select Count(*) From GUI_Page_Settings Where BillName='J10INVOICE'")))
+            designer.CMIUnSetExceptthis.PerformClick()
+            Assert.Equal(1, CInt(SqlStandIn.Scalar("J10BILL", "Select Convert(int,SetDefault) From GUI_Page_Settings Where BillName='J10INVOICE'")))
+        Finally
+            CloseChildren(main)
+        End Try
+
+        ' Voucher Settings: the layout of the sales bill gets two copies.
+        Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar("J10BILL", "Select ID From Master_Account Where AccountType=101"))
+        Dialogs.OnDialog(Of SelnoNix.frmVoucher_Settings)(
+            Sub(f)
+                Try
+                    f.Billtype.Text = "GUI"
+                    f.BILLFOR.SelectedItem = billFor
+                    f.DGrid.Rows(0).Cells("BCOPY").Value = "2"
+                    ClickOn(f.btnSAVE)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_Voucher_Settings)
+        Assert.Equal(2, CInt(SqlStandIn.Scalar("J10BILL", "Select Copy From GUI_Page_Settings Where BillName='J10INVOICE'")))
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Update Succeed"))
+
+        ' Graphics_Bill lists the layout under its voucher type as the default.
+        Dim listed As String = Nothing
+        Dialogs.OnDialog(Of SelnoNix.frmSET_GUI_BILL)(
+            Sub(f)
+              Try
+                listed = String.Join(";", f.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().SelectMany(Function(g) g.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().Select(Function(x) g.Text & "/" & x.Text)))
+              Finally
+                f.Close()
+              End Try
+            End Sub)
+        App.Click(main.Menu_Graphics_Bill)
+        Assert.Equal(billFor.ToUpper() & "/J10INVOICE(Default)", listed)
+    End Sub
+
+End Class
