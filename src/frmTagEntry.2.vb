@@ -54,8 +54,8 @@ Partial Public Class frmTagEntry
         Dim LocationId As String = "NULL"
         Dim LotUnit As String = "NULL"
         If StUnit.Text <> "" Then LotUnit = Gen.SingleInteger("Select Id from Master_Unit Where Name='" & StUnit.Text.Replace("'", "''") & "'", False)
-        If PVNo.Text <> "" Then pid = PVNo.Tag
-        If OVNo.Text <> "" Then OvId = OVNo.Tag
+        If PVNo.Tag & "" <> "" Then pid = PVNo.Tag
+        If OVNo.Tag & "" <> "" Then OvId = OVNo.Tag
         If Size.Text <> "" Then SizeId = Gen.SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "'", False)
         ' This Tag variable holds the tax account Id written to PTAX, not a tag number.
         If Tax.Text <> "" Then Tag = Gen.SingleInteger("Select Id from Master_Account Where Name='" & Tax.Text.Replace("'", "''") & "'", False)

@@ -176,4 +176,43 @@ Public Class AccountsTests
         Assert.DoesNotContain(Dialogs.Messages, Function(m) m.Contains("Exception") OrElse m.Contains("rror"))
     End Sub
 
+    <Fact>
+    Public Sub Cash_receipt_from_a_customer_is_saved_and_deleted()
+        Q("Insert Into Master_Account(Name,Fullname,AccountType,IsGroup) Values('MURUGAN STORES','MURUGAN STORES',3,0)")
+        Dim cust = Convert.ToInt64(Q("Select ID From Master_Account Where Name='MURUGAN STORES'"))
+        App.Click(main.AC_ACCOUNTSENTRY)
+        Dim f = Child(Of SelnoNix.MASTER_Accountentry)()
+        Dim g As DataGridView = f.PGrid
+        ' The account is picked from the search list beside the grid, as the user clicks it.
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        App.Pump()
+        Dim cg As DataGridView = f.CGRID
+        Dim r = cg.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells("Name").Value) = "MURUGAN STORES").Index
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cg, {New DataGridViewCellEventArgs(1, r)})
+        App.Pump()
+        TypeCell(g, 0, 2, "1500")
+        Press(f.BTNSave)
+        Dim vno = CStr(Q("Select Max(VNo) From Cash_Body Where Account='" & cust & "'"))
+        Assert.False(String.IsNullOrEmpty(vno), f.LStatus.Text & String.Join("|", Dialogs.Messages))
+        Assert.Equal(1500.0, Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
+        Assert.Equal(1500.0, Convert.ToDouble(Q("Select Sum(Credit) From Cash_Body Where VNo='" & vno & "'")))
+        ' Delete: find the voucher, give the admin password, confirm.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = vno
+                s.DialogResult = DialogResult.OK
+            End Sub)
+        Press(f.BTNSearch)
+        Dialogs.OnDialog(Of SelnoNix.PASSWORDFORM)(
+            Sub(p)
+                p.TextBox1.Text = "admin"
+                p.OK_Button.PerformClick()
+            End Sub)
+        Dialogs.Answer("Confirm To Delete", "Yes")
+        Dialogs.Answer("Deleted Successfully", "OK")
+        Press(f.BTNDELETE)
+        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Header Where VNo='" & vno & "'")))
+        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
 End Class

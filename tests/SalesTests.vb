@@ -118,6 +118,17 @@ Public Class SalesTests
             ' Cash receipt 44000, 470 back.
             C(frm, "TCashreceipt").Text = "44000"
             Assert.Equal("470", C(frm, "LRefund").Text)
+            ' Saved as the user does (the Save button); the form clears for the next bill.
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.Equal(0, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(52530D, CDec(Q("Select NetAmount From Sales_Header Where VNo='SI-1'")))
+            Assert.Equal(43530D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='SI-1'")))
+            Assert.Equal(44000D, CDec(Q("Select CashReceipt From Sales_Header Where VNo='SI-1'")))
+            Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='SI-1' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG1')")))
+            ' The save writes no stock into Master_BatchList: the tag's Quantity stays as the purchase left it.
+            Assert.Equal(1D, CDec(Q("Select Quantity From Master_BatchList Where BatchNo='TAG1'")))
+            Assert.Equal(9000D, CDec(Q("Select NetAmount From Purchase_Header Where RefVNo='SI-1' And Type='OLDPURCHASE(SALES)'")))
         Finally
             CloseAll()
         End Try
