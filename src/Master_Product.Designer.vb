@@ -399,7 +399,7 @@ Partial Class Master_Product
         Me.DGV.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.DGV.ColumnHeadersHeight = 33
         Me.DGV.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DGV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewButtonColumn1, Me.DataGridViewButtonColumn2})
+        Me.DGV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Barcode, Me.Product, Me.HSNCode, Me.Tax, Me.Prefix, Me.Type, Me.Category, Me.Stock, Me.TotalStock, Me.Nosil, Me.Batch})
         Me.DGV.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DGV.GridColor = System.Drawing.Color.SteelBlue
         Me.DGV.Location = New System.Drawing.Point(0, 0)

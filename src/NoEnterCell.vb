@@ -4,9 +4,11 @@ Public Class NoEnterCell
     Inherits DataGridViewTextBoxCell
 
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As System.Windows.Forms.DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's DataGridViewTextBoxCell swaps in (and disposes ours for) its own text box; there the grid has set up ours from EditType already.
+        If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
 
         Dim ctl As NoEnterEditingControl = CType(DataGridView.EditingControl, NoEnterEditingControl)
+        ctl.EditingControlDataGridView = DataGridView
         Try
             ctl.Text = Me.Value.ToString
         Catch ex As Exception

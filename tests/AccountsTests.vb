@@ -124,6 +124,22 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Public Sub Typing_an_account_in_the_entry_grid_lists_matching_accounts()
+        App.Click(main.AC_ACCOUNTSENTRY)
+        Dim f = Child(Of SelnoNix.MASTER_Accountentry)()
+        Dim g As DataGridView = f.PGrid
+        g.CurrentCell = g.Rows(0).Cells(f.ACCOUNT.Index)
+        g.BeginEdit(True)
+        App.Pump()
+        Assert.IsType(Of SelnoNix.NoEnterEditingControl)(g.EditingControl)
+        g.EditingControl.Text = "SALES"
+        App.Pump()
+        Assert.NotEmpty(f.CGRID.Rows)
+        g.EndEdit()
+        App.Pump()
+    End Sub
+
+    <Fact>
     Public Sub Voucher_prefix_is_stored_for_a_sub_form()
         Dialogs.OnDialog(Of SelnoNix.VOUCHERPREFIX)(
             Sub(f)

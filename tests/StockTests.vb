@@ -95,6 +95,32 @@ Public Class StockTests
         Assert.Equal(CInt(SqlStandIn.Scalar(company.Value, "Select Count(*) From Torlarel_Stocksummary")), rows)
     End Sub
 
+    <Fact>
+    Public Sub Tag_entry_saves_the_tag_in_the_batch_list()
+        Dim main = Login()
+        Dim db = company.Value
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
+            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
+            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix) Values('TAGRING','GOLD',0,'GOLD',1,'TR')")
+        End If
+        App.Click(main.PR_TAG_ENTRY)
+        Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
+        tag.Productname.Text = "TAGRING"
+        tag.Purity.Text = "T22K"
+        tag.TagNo.Text = "TR901"
+        tag.Pieces.Text = "1"
+        tag.GrsWeight.Text = "4.5"
+        Dim shown As String = Nothing
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             shown = m.Label1.Text
+                                             m.OK.PerformClick()
+                                         End Sub)
+        Press(tag.BTNSave)
+        CloseChildren(main)
+        Assert.Equal("Stored Successfully", shown)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='T22K' And B.BWeight=4.5 And B.OpeningStock=1")))
+    End Sub
+
     ''' <summary>The lot form takes stones and diamonds, given in carats (5 to the gram), off the gross weight.</summary>
     <Theory>
     <InlineData("10", "0.5", "5", "8.9")>
@@ -114,6 +140,44 @@ Public Class StockTests
         Assert.Equal("CARAT/CARAT", unit)
         Assert.Equal("1", lotNo)
         Assert.Equal(CDec(net), CDec(result))
+    End Sub
+
+    ''' <summary>Product master: a group, then a sized product in it with its unit, made through frmProduct; the grid reloads.</summary>
+    <Fact>
+    Public Sub Product_master_new_product_with_size_and_unit()
+        Dim main = Login()
+        MakeMasters(main)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dim fill = Sub(f As frmProduct, name As String)
+                       f.NameTxt.Text = name
+                       f.UnitTxt.Text = "GMS"
+                       f.TaxTxt.Text = "GST 3%"
+                       f.Stocklocationtxt.Text = "COUNTER 1"
+                   End Sub
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.TypeTxt.Text = "Gold"
+                fill(f, "X3 RINGS")
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.MPGroup)
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = "X3 RINGS"
+                App.Pump()
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
+            End Sub)
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                fill(f, "X3 RING SMALL")
+                f.Sizestockchk.Text = "YES"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.BTN_Newproduct)
+        CloseChildren(main)
+        Assert.DoesNotContain(Dialogs.Messages, Function(m) m.Contains("cannot be found"))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Where P.Name='X3 RING SMALL' And P.Parent='X3 RINGS' And P.Size='YES' And U.Name='GMS' And P.Type='Gold'")))
     End Sub
 
 End Class

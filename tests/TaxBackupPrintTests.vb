@@ -193,5 +193,58 @@ Public Class TaxBackupPrintTests
         App.Click(main.Menu_Graphics_Bill)
         Assert.Equal(billFor.ToUpper() & "/J10INVOICE(Default)", listed)
     End Sub
+    ''' <summary>E-invoice: the E_Invoice view feeds General_Class.EInvoice, the IRP stand-in gives an IRN, and EinvoiceIRNCancel cancels it.</summary>
+    <Fact>
+    Public Sub Sale_gets_an_irn_from_the_einvoice_api_and_the_irn_is_cancelled()
+        Dim db = "J10EINV"
+        Login(db)
+        Dim company = CLng(SqlStandIn.Scalar(db, "Select Min(ID) From Master_Company"))
+        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO TRADERS',Address1='1 Main Road',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & company)
+        SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,Address1,City,Pin,Phone1,RegisterNo) Values('GANESH AGENCIES',3,'Customers','2 Bazaar St','Madurai','625001','9000000009','33BBBBB1111B1Z6')")
+        Dim cust = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='GANESH AGENCIES'"))
+        SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,HSNCode) Values('RICE 25KG','1006')")
+        Dim prod = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Product Where Name='RICE 25KG'"))
+        SqlStandIn.Scalar(db, "Insert Into Sales_Header(VNo,Date,Account,Company,Taxable,NetAmount,RoundedPaise) Values('EI1','2026-06-15'," & cust & "," & company & ",1000,1050,0)")
+        SqlStandIn.Scalar(db, "Insert Into Sales_Body(VNo,SNo,Product,Quantity,SalesRate,Gross,Taxable,TAXAmount,NetAmount,Company) Values('EI1',1," & prod & ",2,500,1000,1000,50,1050," & company & ")")
+
+        Dim psi As New ProcessStartInfo("dotnet", """" & Path.Combine(SqlStandIn.Root, "stubs", "EInvoice", "bin", "Release", "net10.0", "EInvoice.dll") & """ --port " & FreePort()) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .CreateNoWindow = True}
+        Dim api = Process.Start(psi)
+        Dim oldUrl = SelnoNix.My.MySettings.Default.EInvoiceURL
+        Try
+            Dim first = api.StandardOutput.ReadLine()
+            Assert.StartsWith("listening on ", first)
+            SelnoNix.My.MySettings.Default.EInvoiceURL = first.Substring("listening on ".Length).TrimEnd("/"c)
+
+            Dim answer = SelnoNix.General_Class.EInvoice("EI1")
+            Assert.Contains("""Success"":""Y""", answer)
+            ' The program reads the IRN at quote-split position 13 (E_InvoiceToolBox.Generate).
+            Dim irn = answer.Split(Chr(34))(13)
+            ' The IRP derives the IRN from seller GSTIN, financial year, type and number: the view's columns reach it.
+            Using sha = Security.Cryptography.SHA256.Create()
+                Dim expected = String.Concat(sha.ComputeHash(Text.Encoding.UTF8.GetBytes("33AAAAA0000A1Z5" & "2026-27" & "INV" & "EI1")).Select(Function(b) b.ToString("x2")))
+                Assert.Equal(expected, irn)
+            End Using
+            ' The same invoice again is a duplicate for the IRP.
+            Assert.Contains("Duplicate IRN", SelnoNix.General_Class.EInvoice("EI1"))
+
+            Dim cancel = SelnoNix.General_Class.EinvoiceIRNCancel("EI1", irn)
+            Assert.Contains("""Success"":""Y""", cancel)
+            Assert.Equal(irn, cancel.Split(Chr(34))(7))
+            Assert.Contains("Invoice is not active", SelnoNix.General_Class.EinvoiceIRNCancel("EI1", irn))
+        Finally
+            SelnoNix.My.MySettings.Default.EInvoiceURL = oldUrl
+            If Not api.HasExited Then api.Kill()
+            api.WaitForExit(5000)
+        End Try
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return port
+    End Function
 
 End Class
