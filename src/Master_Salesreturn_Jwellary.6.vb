@@ -83,19 +83,19 @@ Partial Public Class Master_Salesreturn_Jwellary
                 ' Batch items are matched to the original sale line by batch ID. Base products
                 ' (BatchID 0) are matched by product ID within the same SVNoID.
                 If Val(Val(DT.Rows(0).Item("BatchID"))) <> 0 Then
-                    PGrid.Rows(j).Cells(Me.Weight.Name).Value = General_Class.SingleDecimal("Select Weight from Sales_Body Where ID='" & CStr(SVNoID) & "' AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
-                    PGrid.Rows(j).Cells(Me.WastagesRate.Name).Value = General_Class.SingleDecimal("Select WastagesRate from Sales_Body Where ID='" & CStr(SVNoID) & "'  AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
-                    PGrid.Rows(j).Cells(Me.MakingCharge.Name).Value = General_Class.SingleDecimal("Select MakingCharge from Sales_Body Where ID='" & CStr(SVNoID) & "' AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
-                    PGrid.Rows(j).Cells(Me.LessStoneWeight.Name).Value = General_Class.SingleDecimal("Select LessStoneWeight from Sales_Body Where ID='" & CStr(SVNoID) & "' AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
-                    PGrid.Rows(j).Cells(Me.TAX.Name).Tag = General_Class.SingleDecimal("Select Tax from Sales_Body Where ID='" & CStr(SVNoID) & "' AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
-                    PGrid.Rows(j).Cells(Me.SalesRate.Name).Value = General_Class.SingleDecimal("Select Salesrate from Sales_Body Where ID='" & CStr(SVNoID) & "' AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.Weight.Name).Value = General_Class.SingleDecimal("Select Weight from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.WastagesRate.Name).Value = General_Class.SingleDecimal("Select WastagesRate from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "')  AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.MakingCharge.Name).Value = General_Class.SingleDecimal("Select MakingCharge from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.LessStoneWeight.Name).Value = General_Class.SingleDecimal("Select LessStoneWeight from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.TAX.Name).Tag = General_Class.SingleDecimal("Select Tax from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
+                    PGrid.Rows(j).Cells(Me.SalesRate.Name).Value = General_Class.SingleDecimal("Select Salesrate from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND BATCHNO=" & Val(DT.Rows(0).Item("BatchID")))
                 Else
-                    PGrid.Rows(j).Cells(Me.Weight.Name).Value = General_Class.SingleDecimal("Select Weight from Sales_Body Where ID='" & CStr(SVNoID) & "' AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
-                    PGrid.Rows(j).Cells(Me.WastagesRate.Name).Value = General_Class.SingleDecimal("Select WastagesRate from Sales_Body Where ID='" & CStr(SVNoID) & "'  AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
-                    PGrid.Rows(j).Cells(Me.MakingCharge.Name).Value = General_Class.SingleDecimal("Select MakingCharge from Sales_Body Where ID='" & CStr(SVNoID) & "' AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
-                    PGrid.Rows(j).Cells(Me.LessStoneWeight.Name).Value = General_Class.SingleDecimal("Select LessStoneWeight from Sales_Body Where ID='" & CStr(SVNoID) & "' AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
-                    PGrid.Rows(j).Cells(Me.TAX.Name).Tag = General_Class.SingleDecimal("Select Tax from Sales_Body Where ID='" & CStr(SVNoID) & "' AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
-                    PGrid.Rows(j).Cells(Me.SalesRate.Name).Value = General_Class.SingleDecimal("Select Salesrate from Sales_Body Where ID='" & CStr(SVNoID) & "' AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.Weight.Name).Value = General_Class.SingleDecimal("Select Weight from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.WastagesRate.Name).Value = General_Class.SingleDecimal("Select WastagesRate from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "')  AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.MakingCharge.Name).Value = General_Class.SingleDecimal("Select MakingCharge from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.LessStoneWeight.Name).Value = General_Class.SingleDecimal("Select LessStoneWeight from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.TAX.Name).Tag = General_Class.SingleDecimal("Select Tax from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
+                    PGrid.Rows(j).Cells(Me.SalesRate.Name).Value = General_Class.SingleDecimal("Select Salesrate from Sales_Body Where VNo=(Select VNo From Sales_Header Where ID='" & CStr(SVNoID) & "') AND PRODUCT=" & Val(DT.Rows(0).Item("Product")))
                 End If
             Catch ex As Exception
             End Try

@@ -3616,8 +3616,15 @@ INNER JOIN Master_Company C ON C.ID = H.Company
 LEFT JOIN Master_Product P ON P.ID = B.Product
 GO
 CREATE VIEW [dbo].[GSTR1B] AS
-SELECT CONVERT(bigint, NULL) AS [Account], CONVERT(nvarchar(100), NULL) AS [BF], CONVERT(decimal(18,3), NULL) AS [Cess], CONVERT(bigint, NULL) AS [Company], CONVERT(nvarchar(100), NULL) AS [Description], CONVERT(nvarchar(100), NULL) AS [HSN], CONVERT(decimal(18,3), NULL) AS [IGst], CONVERT(decimal(18,3), NULL) AS [Invoicevalue], CONVERT(decimal(18,3), NULL) AS [NetAmount], CONVERT(decimal(18,3), NULL) AS [Quantity], CONVERT(date, NULL) AS [RefDate], CONVERT(decimal(18,3), NULL) AS [SGST], CONVERT(nvarchar(100), NULL) AS [Sn], CONVERT(bigint, NULL) AS [Tax], CONVERT(decimal(18,3), NULL) AS [Taxable], CONVERT(decimal(18,3), NULL) AS [TAXAmount], CONVERT(decimal(18,3), NULL) AS [TaxRate], CONVERT(nvarchar(50), NULL) AS [TowardsVNo], CONVERT(nvarchar(100), NULL) AS [TransType], CONVERT(nvarchar(100), NULL) AS [Unitname], CONVERT(nvarchar(100), NULL) AS [V_SNo], CONVERT(nvarchar(50), NULL) AS [VNo], CONVERT(date, NULL) AS [Date]
-WHERE 1 = 0
+SELECT H.Account, IsNull(P.BenefitName, N'') AS BF, IsNull(B.Cessamount, 0) AS Cess, H.Company, IsNull(P.Name, B.Description) AS Description, IsNull(P.HSNCode, N'') AS HSN,
+ CONVERT(decimal(18,3), 0) AS IGst, IsNull(H.NetAmount, 0) AS Invoicevalue, IsNull(B.NetAmount, 0) AS NetAmount, IsNull(B.Quantity, 0) AS Quantity, H.RefDate, IsNull(B.TAXAmount, 0) / 2 AS SGST,
+ B.SNo AS Sn, B.Tax, IsNull(B.Taxable, 0) AS Taxable, IsNull(B.TAXAmount, 0) AS TAXAmount, IsNull(T.TaxRate, 0) AS TaxRate, H.TowardsVNo, N'Sales' AS TransType, IsNull(U.Name, N'') AS Unitname,
+ H.ID AS V_SNo, H.VNo, H.[Date]
+FROM Sales_Header H
+INNER JOIN Sales_Body B ON B.VNo = H.VNo
+LEFT JOIN Master_Product P ON P.ID = B.Product
+LEFT JOIN Master_Account T ON T.ID = B.Tax
+LEFT JOIN Master_Unit U ON U.ID = B.Unit
 GO
 CREATE VIEW [dbo].[GSTR2B] AS
 SELECT CONVERT(bigint, NULL) AS [Account], CONVERT(nvarchar(100), NULL) AS [Description], CONVERT(nvarchar(100), NULL) AS [Details], CONVERT(nvarchar(100), NULL) AS [HSN], CONVERT(decimal(18,3), NULL) AS [IGst], CONVERT(decimal(18,3), NULL) AS [Invoicevalue], CONVERT(decimal(18,3), NULL) AS [Quantity], CONVERT(nvarchar(100), NULL) AS [R], CONVERT(decimal(18,3), NULL) AS [SGST], CONVERT(bigint, NULL) AS [SNo], CONVERT(bigint, NULL) AS [Tax], CONVERT(decimal(18,3), NULL) AS [Taxable], CONVERT(decimal(18,3), NULL) AS [TAXAmount], CONVERT(decimal(18,3), NULL) AS [TaxRate], CONVERT(nvarchar(100), NULL) AS [TransType], CONVERT(nvarchar(100), NULL) AS [Unitname], CONVERT(nvarchar(100), NULL) AS [V_SNo], CONVERT(nvarchar(50), NULL) AS [VNo], CONVERT(date, NULL) AS [Date], CONVERT(bigint, NULL) AS [Company]

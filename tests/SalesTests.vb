@@ -134,4 +134,75 @@ Public Class SalesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Sales_estimate_bills_a_tag_in_the_estimate_series()
+        Company()
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            App.Click(main.SI_SALES_ESTIMATE)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Assert.NotNull(frm)
+            ' The estimate voucher (SALES_3) numbers its bills 'ES'.
+            Assert.Equal("ES-1", C(frm, "TInvoice").Text)
+            Scan(frm, "TAG2")
+            ' 5 g at 6000 = 30000, GST 3% = 900.
+            Assert.Equal("30900", C(frm, "LInvoicevalue").Text)
+            C(frm, "TCashreceipt").Text = "30900"
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.Equal(30900D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='ES-1'")))
+            Assert.Equal(CLng(Q("Select ID From Master_Account Where AccountType=103")), CLng(Q("Select Contra From Sales_Header Where VNo='ES-1'")))
+            Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='ES-1' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG2')")))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Sales_return_takes_the_sold_tag_back()
+        Company()
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            App.Click(main.SI_SALESRETURN_INVOICE)
+            Dim frm = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
+            Assert.NotNull(frm)
+            ' A saved sale of TAG1 (8.5 g at 6000, GST 3%) as the sales form writes it, picked as the bill returned against.
+            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
+            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
+            Exec("INSERT INTO Sales_Header (VNo, Account, Contra, Date, InvoiceValue, Company) VALUES (N'OLD-1', (Select Min(ID) From Master_Account Where AccountType=1 And IsGroup=0), (Select ID From Master_Account Where AccountType=101), '2026-04-02', 52530, 1)")
+            Exec("INSERT INTO Sales_Body (VNo, Product, BatchNo, SalesRate, Quantity, Weight, LessStoneWeight, NetWeight, WastagesRate, MakingCharge, Tax, NetAmount, Company) VALUES (N'OLD-1', (Select ID From Master_Product Where Name='RING'), (Select ID From Master_BatchList Where BatchNo='TAG1'), 6000, 1, 8.5, 0, 8.5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 52530, 1)")
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = "OLD-1"
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            Raise(C(frm, "GATYPE"), "OnClick", EventArgs.Empty)
+            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+            Dim t = C(frm, "TBatchNo")
+            t.Text = "TAG1"
+            Key(t, Keys.Enter)
+            For i = 1 To 20
+                App.Pump()
+            Next
+            Dim g = CType(C(frm, "PGrid"), DataGridView)
+            Assert.Equal(1, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' 8.5 g at 6000 = 51000, GST 3% = 1530, refunded in cash.
+            Assert.Equal(52530D, CDec(C(frm, "LInvoicevalue").Text))
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.Equal(1, CInt(Q("Select Count(*) From SALESRETURN_Header")))
+            Assert.Equal(52530D, CDec(Q("Select InvoiceValue From SALESRETURN_Header")))
+            Assert.Equal(52530D, CDec(Q("Select CashReceipt From SALESRETURN_Header")))
+            Assert.Equal(1, CInt(Q("Select Count(*) From SALESRETURN_Body B Join SALESRETURN_Header H On H.VNo=B.VNo Where B.BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG1')")))
+            Assert.Equal(8.5D, CDec(Q("Select Weight From SALESRETURN_Body")))
+        Finally
+            For Each r In main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)()
+                CType(C(r, "PGrid"), DataGridView).Rows.Clear()
+            Next
+            CloseAll()
+            Exec("DELETE FROM Sales_Body WHERE VNo='OLD-1'")
+            Exec("DELETE FROM Sales_Header WHERE VNo='OLD-1'")
+            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
+        End Try
+    End Sub
+
 End Class

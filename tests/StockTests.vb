@@ -180,4 +180,62 @@ Public Class StockTests
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Where P.Name='X3 RING SMALL' And P.Parent='X3 RINGS' And P.Size='YES' And U.Name='GMS' And P.Type='Gold'")))
     End Sub
 
+    ''' <summary>A one-piece tag saved through tag entry, as Tag_entry_saves_the_tag_in_the_batch_list does.</summary>
+    Private Shared Sub SaveTag(main As MAINFORM, db As String, tagNo As String, weight As String)
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
+            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
+            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix) Values('TAGRING','GOLD',0,'GOLD',1,'TR')")
+        End If
+        App.Click(main.PR_TAG_ENTRY)
+        Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
+        tag.Productname.Text = "TAGRING"
+        tag.Purity.Text = "T22K"
+        tag.TagNo.Text = tagNo
+        tag.Pieces.Text = "1"
+        tag.GrsWeight.Text = weight
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+        Press(tag.BTNSave)
+        CloseChildren(main)
+    End Sub
+
+    ''' <summary>A tag saved through tag entry, then scanned into another counter by Location Update; the batch list keeps the new counter.</summary>
+    <Fact>
+    Public Sub Location_update_scan_moves_the_tag_to_the_picked_counter()
+        Dim main = Login()
+        Dim db = company.Value
+        MakeMasters(main)
+        SaveTag(main, db, "TR951", "3.25")
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = main.MdiChildren.OfType(Of frmLocation)().Single()
+        loc.SSection.SelectedIndex = loc.SSection.Properties.Items.IndexOf("SHOWROOM")
+        App.Pump()
+        loc.SLocation.SelectedIndex = loc.SLocation.Properties.Items.IndexOf("COUNTER 2")
+        App.Pump()
+        loc.TCode.Text = "TR951"
+        Press(loc.BTN_Add)
+        Dim rows = loc.Manual.Rows.Count
+        CloseChildren(main)
+        Assert.Equal(1, rows)
+        Assert.Equal("COUNTER 2", CStr(SqlStandIn.Scalar(db, "Select L.Name From Master_BatchList B Join Master_Location L On L.ID=B.Location Where B.BatchNo='TR951'")))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Location_Transfer T Join Master_Location L On L.ID=T.LocationTo Where L.Name='COUNTER 2' And T.Qty=1 And T.Weight=3.25")))
+    End Sub
+
+    ''' <summary>Stock Adjust: a scanned tag is listed and marked in the batch list with today's date, its pieces and weight.</summary>
+    <Fact>
+    Public Sub Stock_adjust_scan_marks_the_tag_for_today()
+        Dim main = Login()
+        Dim db = company.Value
+        SaveTag(main, db, "TR952", "2.5")
+        App.Click(main.PR_STOCKADJUST)
+        Dim sa = main.MdiChildren.OfType(Of frmStockAdjust)().Single()
+        sa.TCode.Text = "TR952"
+        Press(sa.BTN_Add)
+        Dim rows = sa.Manual.Rows.Count
+        Dim total = sa.A_Weight.Text
+        CloseChildren(main)
+        Assert.Equal(1, rows)
+        Assert.Equal(2.5D, CDec(total))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='TR952' And LStock=1 And LWeight=2.5 And LDate='" & Format(Now.Date, "yyyy-MM-dd") & "'")))
+    End Sub
+
 End Class

@@ -106,6 +106,44 @@ Public Class TaxBackupPrintTests
     End Sub
 
     <Fact>
+    Public Sub Gstr1_lists_the_sales_of_the_chosen_month()
+        Dim db = "J10GSTR1"
+        Dim main = Login(db)
+        Dim company = CLng(SqlStandIn.Scalar(db, "Select Min(ID) From Master_Company"))
+        SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,RegisterNo) Values('MURUGAN STORES',3,'Customers','33CCCCC2222C1Z7')")
+        SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,TaxRate) Values('GST 5%',4,'Duties & Taxes',5)")
+        Dim cust = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='MURUGAN STORES'"))
+        Dim tax = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='GST 5%'"))
+        SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,HSNCode,Tax) Values('DAL 1KG','0713'," & tax & ")")
+        Dim prod = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Product Where Name='DAL 1KG'"))
+        ' The screen opens on the current month; its month button needs MAINFORM.ValidDate, which is empty on the trial path.
+        Dim m = New Date(Date.Today.Year, Date.Today.Month, 1)
+        For Each s In {({"GS1", Format(m, "yyyy-MM-dd"), "200"}), ({"GS2", Format(m.AddDays(1), "yyyy-MM-dd"), "400"}), ({"GS3", Format(m.AddDays(-1), "yyyy-MM-dd"), "600"})}
+            SqlStandIn.Scalar(db, "Insert Into Sales_Header(VNo,Date,Account,Company,Taxable,NetAmount,Invoicevalue) Values('" & s(0) & "','" & s(1) & "'," & cust & "," & company & "," & s(2) & "," & s(2) & "*1.05," & s(2) & "*1.05)")
+            SqlStandIn.Scalar(db, "Insert Into Sales_Body(VNo,SNo,Product,Quantity,SalesRate,Gross,Tax,Taxable,TAXAmount,NetAmount,Company) Values('" & s(0) & "',1," & prod & ",2," & s(2) & "/2," & s(2) & "," & tax & "," & s(2) & "," & s(2) & "*0.05," & s(2) & "*1.05," & company & ")")
+        Next
+        App.Click(main.SI_TAX_REPORT)
+        Try
+            Dim taxForm = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
+            ' TaxGenerate's "Sales Tax (GSTR1B)" button has no handler; the screen is put in its panel as its other buttons do.
+            Dim g As New SelnoNix.Sales_GSTR1 With {.Name = "Sales_GSTR1", .TopLevel = False}
+            taxForm.CPanel.Controls.Add(g)
+            g.Show()
+            App.Pump()
+            Assert.Equal(Format(Date.Today, "MMMM-yyyy"), g.Month_BTN.Text)
+            g.BTN_GSTR1B.PerformClick()
+            WaitFor(Function() Not g.BW1.IsBusy AndAlso g.DGV.Rows.Count > 1 AndAlso CStr(g.DGV.Rows(0).Cells(3).Value) <> "")
+            Dim invoices = g.DGV.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
+            Assert.Equal({"GS1", "GS2"}, invoices)
+            Assert.Equal("33CCCCC2222C1Z7", CStr(g.DGV.Rows(0).Cells(1).Value))
+            Assert.Equal(420D, CDec(g.DGV.Rows(1).Cells(5).Value))
+            Assert.Equal(400D, CDec(g.DGV.Rows(1).Cells(12).Value))
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Backup_is_saved_through_the_backup_procedure()
         Dim main = Login("J10BACK")
         Dim folder = Path.Combine(Path.GetTempPath(), "j10-backup-" & Guid.NewGuid().ToString("N"))
