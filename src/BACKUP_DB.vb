@@ -180,7 +180,7 @@ Public Class BACKUP_DB
         If SFD2.ShowDialog() = DialogResult.OK Then
             FILELOCATION2.Text = SFD2.FileName
             Dim FILETEMP() As String
-            FILETEMP = SFD2.FileName.Split("\")
+            FILETEMP = SFD2.FileName.Split("\"c, "/"c)
             TO_FILENAME = FILETEMP(FILETEMP.Length() - 1).Split(".")(0)
         End If
     End Sub

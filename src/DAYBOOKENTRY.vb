@@ -34,6 +34,10 @@ Public Class DAYBOOKENTRY
         End If
     End Sub
     Private Sub DAYBOOKENTRY_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the form's BindingContext is made at its first use, the lookup list's first DataSource in
+        ' Search, and making it ends the edit of Pgrid's account cell before the list is filled; made here, it
+        ' is there before the first edit.
+        Dim bc As BindingContext = Me.BindingContext
     End Sub
     Private Sub MASTER_DAYBOOK_ENTRY_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 

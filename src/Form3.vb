@@ -6,7 +6,6 @@ Imports System.Windows.Forms
 Public Class Form3
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LookUpEdit1.Focus()
-        My.Settings.ConnectionString = "Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=LedgerDb2021_1;Integrated Security=True;"
 
         LookUpEdit1.Properties.DataSource = General_Class.Get_Datatable("Select ID, Name as Account from Master_Account Where AccountType In (27,1,5,22,23,24)")
         LookUpEdit1.Properties.DisplayMember = "Account"

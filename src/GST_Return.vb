@@ -147,8 +147,46 @@ Public Class GST_Return
         ExportToExcel()
 
     End Sub
+    ''' <summary>
+    ''' Writes every loaded section of AL as one worksheet of an Excel (XML spreadsheet) workbook
+    ''' at Path; the columns listed in the matching NDt entry are written as numbers.
+    ''' </summary>
     Public Sub ExportToExcel()
-
+        St_String = "Excel Writing"
+        L_Entry = 0
+        For Each T As DataTable In AL
+            L_Entry += T.Rows.Count
+        Next
+        Dim Xml As New System.Text.StringBuilder
+        Xml.AppendLine("<?xml version=""1.0""?>")
+        Xml.AppendLine("<?mso-application progid=""Excel.Sheet""?>")
+        Xml.AppendLine("<Workbook xmlns=""urn:schemas-microsoft-com:office:spreadsheet"" xmlns:ss=""urn:schemas-microsoft-com:office:spreadsheet"">")
+        For TI As Integer = 0 To AL.Count - 1
+            Dim T As DataTable = AL(TI)
+            Dim NumCols As String = NDt(TI)
+            Xml.AppendLine("<Worksheet ss:Name=""" & Security.SecurityElement.Escape(T.TableName) & """><Table>")
+            Xml.Append("<Row>")
+            For Each C As DataColumn In T.Columns
+                Xml.Append("<Cell><Data ss:Type=""String"">" & Security.SecurityElement.Escape(C.ColumnName) & "</Data></Cell>")
+            Next
+            Xml.AppendLine("</Row>")
+            For Each R As DataRow In T.Rows
+                Xml.Append("<Row>")
+                For CI As Integer = 0 To T.Columns.Count - 1
+                    Dim V As String = If(IsDBNull(R(CI)), "", Convert.ToString(R(CI), Globalization.CultureInfo.InvariantCulture))
+                    If NumCols.Contains("," & CI & ",") And IsNumeric(V) Then
+                        Xml.Append("<Cell><Data ss:Type=""Number"">" & V & "</Data></Cell>")
+                    Else
+                        Xml.Append("<Cell><Data ss:Type=""String"">" & Security.SecurityElement.Escape(V) & "</Data></Cell>")
+                    End If
+                Next
+                Xml.AppendLine("</Row>")
+                U_Entry += 1
+            Next
+            Xml.AppendLine("</Table></Worksheet>")
+        Next
+        Xml.AppendLine("</Workbook>")
+        IO.File.WriteAllText(Path, Xml.ToString(), System.Text.Encoding.UTF8)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

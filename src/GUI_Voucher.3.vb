@@ -236,6 +236,7 @@ Partial Public Class GUI_Voucher
         _PTableList = ""
         _PBaseTable = ""
         _PBaseField = ""
+        _PCondition = ""
     End Sub
     Public Sub ClearLine()
         _LLineID = 0

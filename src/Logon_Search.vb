@@ -146,11 +146,18 @@ Public Class Logon_Search
         Try
             Al.Clear()
             If Value = "Servername" Then
+                Try
                 Using tbl As DataTable = SqlDataSourceEnumerator.Instance.GetDataSources
                     For j As Integer = 0 To tbl.Rows.Count - 1
                         Al.Add(tbl.Rows(j).Item(0) & "\" & tbl.Rows(j).Item(1))
                     Next
                 End Using
+                Catch ex As NotImplementedException
+                    ' No network listing on this platform (Mono): the servers of the saved connection profiles.
+                    For Each Rec As String In IO.File.ReadAllText(PATH).Split("~")
+                        If Rec.Split(",").Length > 1 AndAlso Not Al.Contains(Rec.Split(",")(1)) Then Al.Add(Rec.Split(",")(1))
+                    Next
+                End Try
             ElseIf Value = "Database" Then
 
                 If server_name = "" Then Exit Sub

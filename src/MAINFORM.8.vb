@@ -235,6 +235,13 @@ Partial Public Class MAINFORM
         OpenChild(New Master_PawnMEMBER)
     End Sub
 
+    ' Loan Expired and Loan Closed open the loan master on its expired or closed loans.
+    Private Sub PB_LOANEXPIRED_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PB_LOANEXPIRED.ItemClick, PB_LOANCLOSED.ItemClick
+        Dim f As New Master_PawnMEMBER
+        OpenChild(f)
+        If e.Item Is PB_LOANEXPIRED Then f.Expiredloan.PerformClick() Else f.Closedloan.PerformClick()
+    End Sub
+
     Private Sub PB_PAWNPAYMENT_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PB_PAWNPAYMENT.ItemClick
         OpenChild(New frmPawnPaymentform)
     End Sub

@@ -80,6 +80,7 @@ Partial Public Class MASTER_SALES_JWELLS
                 Return False
             End If
             Action = "insert"
+            If TABLE = "SALES" Then General_Class.Cmd_Execute("UPDATE SALES_Header SET InvoiceType=(Select Name From Master_Account Where ID=" & Val(Salestype.Tag) & ") Where VNo='" & TInvoice.Text & "'")
         Else
             SaveStatus = General_Class.Cmd_Execute("UPDATE " & TABLE & "_Header SET VoucherAccount=" & Voucher & ",Account=" & TAccount.Tag & ",Contra=1,Doctor=NULL,Patient=NULL,Pricelist='" & TPricelist.Text & "',BankAccount=" & CreditCard & ", BankReceipt='" & Val(LCard.Text) & "',Voucher='" & Val(LVoucher.Text) & "',Date='" & ACCDATE & "',BillTime='" & BILLTIME & "',Quantity='" & Val(LQty.Text) & "',FreeProductQty='" & Val(LFreeQtyText) & "',TotalItems='" & Val(PGrid.RowCount) & "',Tax='" & Val(LTax.Text) & "',Discount='" & Val(LDiscountText) & "',Discount1='" & Val(LDiscount_II.Text) & "',PointDiscount='" & Val(0) & "',NetAmount='" & Val(LNetamount.Text) & "',InvoiceValue='" & InvoiceValue & "',RoundedPaise='" & Roundoffpaise & "',Salesman=NULL,Systemname='" & MAINFORM.SERVERNAME.Caption.Split("\")(0) & "',Status=0,TowardsVNo='',Gross='" & Val(Grossamount) & "',Netcharges='" & Val(LOldGold.Text) & "',ChitCash='" & Val(ChitLBL.Text) & "',CashAccount=" & CashAccount & ",Remarks1='',CashReceipt='" & Cashreceipt & "',CashRefund='" & Val(LRefund.Text) & "' Where VNo='" & TInvoice.Text & "'")
             If SaveStatus Then

@@ -134,7 +134,7 @@ Partial Public Class Master_Ledgeraccount
     ''' </summary>
     Public Sub Clear()
         Try
-            If Now.Date > CDate(MAINFORM.ValidDate) Then
+            If IsDate(MAINFORM.ValidDate) AndAlso Now.Date > CDate(MAINFORM.ValidDate) Then
                 LDate.Text = Format(CDate(MAINFORM.ValidDate), "dd/MM/yyyy")
                 LDate.Tag = Format(CDate(MAINFORM.ValidDate), "yyyy-MM-dd")
             Else

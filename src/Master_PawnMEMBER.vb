@@ -10,7 +10,8 @@ Public Class Master_PawnMEMBER
         Try
             DGV.Rows.Clear()
             Dim LoadTable As New DataTable
-            LoadTable = Get_Datatable(Qry)
+            ' Opened with no view chosen yet, the grid stays empty without sending an empty query.
+            If Qry <> "" Then LoadTable = Get_Datatable(Qry)
             For I = 0 To LoadTable.Rows.Count - 1
                 DGV.Rows.Add()
                 DGV.Rows(I).Cells(Me.View.Name).Value = "View"

@@ -30,7 +30,12 @@ Partial Public Class Master_Physicalstock_Jwellary
 
             Dim rowIndex As Integer = BATCHEXIST(BatchID, 0, "ExistQty")
             If rowIndex = 10001 Then
-                rowIndex = PGrid.Rows.Add()
+                ' A tag typed into an empty grid line fills that line; otherwise a line is added.
+                If Indexfrom = "Grid" AndAlso PGrid.CurrentRow IsNot Nothing AndAlso Not PGrid.CurrentRow.IsNewRow AndAlso Val(PGrid.CurrentRow.Cells("Product").Tag & "") = 0 Then
+                    rowIndex = PGrid.CurrentRow.Index
+                Else
+                    rowIndex = PGrid.Rows.Add()
+                End If
                 Grid_Row_Clear(rowIndex)
             End If
             If Qty <> 0 Then PGrid.Rows(rowIndex).Cells("Quantity").Value = Qty
@@ -66,8 +71,8 @@ Partial Public Class Master_Physicalstock_Jwellary
                 .Cells("BStyle").Value = DT.Rows(0).Item("BStyle")
                 .Cells("BColor").Value = DT.Rows(0).Item("BColor")
                 .Cells("BPattern").Value = DT.Rows(0).Item("BPattern")
-                .Cells("Unit").Tag = DT.Rows(0).Item("Unit")
-                .Cells("Unit").Value = SingleString("Select Name From Master_Unit Where ID='" & Val(DT.Rows(0).Item("Unit")) & "'")
+                .Cells("Unit").Tag = Val(DT.Rows(0).Item("Unit") & "")
+                .Cells("Unit").Value = SingleString("Select Name From Master_Unit Where ID='" & Val(DT.Rows(0).Item("Unit") & "") & "'")
 
                 ' The batch's purchase tax comes first, then the product's tax, then the zero-rate
                 ' tax account.
@@ -104,11 +109,12 @@ Partial Public Class Master_Physicalstock_Jwellary
     ''' Lays out the grid from the saved GridAdjustment rows of this voucher type.
     ''' </summary>
     Sub Template()
-        For i = 0 To PGrid.ColumnCount - 1
-            PGrid.Columns(i).Visible = False
-        Next
         Dim D1 As New DataTable
         D1 = Get_Datatable("Select Field,Width,ISNull(Visiblity,'True') As Visiblity,LabelName,Display_At From GridAdjustment Where GridName='" & Replace("JL_" & Salestype.Text, "'", "''") & "' Order By Display_At")
+        ' With no saved layout the grid keeps its designed columns rather than showing none.
+        For i = 0 To PGrid.ColumnCount - 1
+            If D1.Rows.Count <> 0 Then PGrid.Columns(i).Visible = False
+        Next
         For i = 0 To D1.Rows.Count - 1
             Try
                 PGrid.Columns.Item(D1.Rows(i).Item(0)).Width = Val(D1.Rows(i).Item(1))

@@ -536,7 +536,7 @@ Partial Public Class Master_Salesreturn_Jwellary
         End If
         Dim CashAccount As Integer = SingleInteger("Select Min(ID) From Master_Account Where AccountType=1 and isgroup=0", False)
         ' With no tender split the whole return is refunded in cash.
-        If CashReceipt + Card + Cheque + Credit + Voucher + UPI = 0 Then CashReceipt = Val(LInvoicevalue.Text)
+        If CashReceipt + Card + Cheque + Credit + Voucher + UPI = 0 Then CashReceipt = Val(LInvoicevalue.Text) : LRefund.Text = "0"
         Dim InvoiceValue As Decimal = Math.Round(CDec(Val(LInvoicevalue.Text)), 0)
         Dim Roundoffpaise As Decimal = Math.Round((Val(LInvoicevalue.Text) - Val(LInvoiceamount.Text)), 2)
         Dim BankID As String = "NULL"

@@ -139,6 +139,27 @@ Public Class TaxGenerate
 
     End Sub
 
+    Private Sub Customers_BTN_Click(sender As Object, e As EventArgs) Handles Customers_BTN.Click
+        ' "Sales Tax (GSTR1B)" shows the GSTR-1 sales screen in the panel, as the other buttons do.
+        Dim NewW As New Sales_GSTR1
+        NewW.Name = "Sales_GSTR1"
+        NewW.Invoicevalue = Invoicevalue
+        NewW.GST_Condition = GST_Condition
+        NewW.TopLevel = False
+        Dim Found As Boolean = False
+        For Each C As Control In CPanel.Controls
+            C.Hide()
+            If C.Name = "Sales_GSTR1" Then
+                C.Show()
+                Found = True
+            End If
+        Next
+        If Not Found Then
+            CPanel.Controls.Add(NewW)
+            NewW.Show()
+        End If
+    End Sub
+
     Private Sub TaxGenerate_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
         RoundShape(CPanel, 48)
     End Sub

@@ -62,7 +62,7 @@ CREATE TABLE [dbo].[Cash_Body] (
     [Quantity] decimal(18,3) NULL,
     [Rate] decimal(18,3) NULL,
     [Remarks5] nvarchar(50) NULL,
-    [Stock] decimal(18,3) NULL,
+    [Stock] nvarchar(50) NULL,
     [Tax] bigint NULL,
     [TAXAmount] decimal(15,2) NULL,
     [TaxType] nvarchar(50) NULL,
@@ -497,7 +497,7 @@ CREATE TABLE [dbo].[Master_Account] (
     [Subgroup] nvarchar(100) NULL,
     [Tank] decimal(18,3) NULL,
     [TaxRate] decimal(18,3) NULL,
-    [TaxType] decimal(18,3) NULL
+    [TaxType] nvarchar(50) NULL
 )
 GO
 
@@ -1200,7 +1200,17 @@ CREATE TABLE [dbo].[SALES_Header] (
     [CardType] nvarchar(100) NULL,
     [ChequeDate] date NULL,
     [ChequeNo] nvarchar(100) NULL,
-    [UPIService] nvarchar(100) NULL
+    [UPIService] nvarchar(100) NULL,
+    [IRNCode] nvarchar(100) NULL,
+    [AckNo] nvarchar(50) NULL,
+    [AckDate] nvarchar(50) NULL,
+    [SignedInvoice] nvarchar(max) NULL,
+    [SignedQR] nvarchar(max) NULL,
+    [Ewaybillno] nvarchar(50) NULL,
+    [EWayBDate] nvarchar(50) NULL,
+    [EWayBillValid] nvarchar(50) NULL,
+    [EInvCancel] nvarchar(10) NULL,
+    [EInvCancelDate] nvarchar(50) NULL
 )
 GO
 
@@ -3590,7 +3600,7 @@ SELECT CONVERT(bigint, NULL) AS [Account], CONVERT(decimal(18,3), NULL) AS [Bill
 WHERE 1 = 0
 GO
 CREATE VIEW [dbo].[Dash_Bunk_Sales] AS
-SELECT CONVERT(decimal(18,3), NULL) AS [Credit], CONVERT(decimal(18,3), NULL) AS [CreditRec], CONVERT(nvarchar(100), NULL) AS [Exp], CONVERT(nvarchar(100), NULL) AS [HSD], CONVERT(nvarchar(100), NULL) AS [HSDiff], CONVERT(nvarchar(100), NULL) AS [HSDSt], CONVERT(nvarchar(100), NULL) AS [MSDiff], CONVERT(nvarchar(100), NULL) AS [MSDSt], CONVERT(decimal(18,3), NULL) AS [NetAmount], CONVERT(nvarchar(100), NULL) AS [Payment], CONVERT(decimal(18,3), NULL) AS [Sales], CONVERT(date, NULL) AS [VDate], CONVERT(date, NULL) AS [Date], CONVERT(bigint, NULL) AS [Company]
+SELECT CONVERT(decimal(18,3), NULL) AS [Credit], CONVERT(decimal(18,3), NULL) AS [CreditRec], CONVERT(nvarchar(100), NULL) AS [Exp], CONVERT(nvarchar(100), NULL) AS [HSD], CONVERT(nvarchar(100), NULL) AS [HSDiff], CONVERT(nvarchar(100), NULL) AS [HSDSt], CONVERT(nvarchar(100), NULL) AS [MS], CONVERT(nvarchar(100), NULL) AS [MSDiff], CONVERT(nvarchar(100), NULL) AS [MSDSt], CONVERT(decimal(18,3), NULL) AS [NetAmount], CONVERT(nvarchar(100), NULL) AS [Payment], CONVERT(decimal(18,3), NULL) AS [Sales], CONVERT(date, NULL) AS [VDate], CONVERT(date, NULL) AS [Date], CONVERT(bigint, NULL) AS [Company]
 WHERE 1 = 0
 GO
 CREATE VIEW [dbo].[Dash_Bunk_Sales_Detailed] AS
@@ -3608,7 +3618,7 @@ SELECT H.VNo, N'GST' AS TaxSch, N'B2B' AS SupTyp, N'N' AS IgstOnIntra, N'N' AS R
  IsNull(B.Gross, 0) AS PTotAmt, IsNull(B.DiscountAmount, 0) AS PDiscount, IsNull(B.Taxable, 0) AS PPreTaxVal, IsNull(B.Taxable, 0) AS PAssAmt, IsNull((SELECT T.TaxRate FROM Master_Account T WHERE T.ID = B.Tax), 0) AS PGstRt,
  CONVERT(decimal(18,3), 0) AS PIgstAmt, IsNull(B.TAXAmount, 0) / 2 AS PCgstAmt, IsNull(B.TAXAmount, 0) / 2 AS PSgstAmt, IsNull(B.CessRate, 0) AS PCesRt, IsNull(B.Cessamount, 0) AS PCesAmt, CONVERT(decimal(18,3), 0) AS PCesNonAdvlAmt,
  CONVERT(decimal(18,3), 0) AS PStateCesRt, CONVERT(decimal(18,3), 0) AS PStateCesAmt, CONVERT(decimal(18,3), 0) AS PStateCesNonAdvlAmt, CONVERT(decimal(18,3), 0) AS POthChrg, IsNull(B.NetAmount, 0) AS PTotItemVal,
- IsNull(A.Distance, 0) AS Distance, N'' AS TransMode, N'' AS TransDocNo, N'' AS Transporter, N'' AS VehNo, N'' AS VehType, N'' AS Shipping
+ IsNull(A.Distance, 0) AS Distance, N'' AS TransMode, N'' AS TransIn, N'' AS TransDocNo, N'' AS Transporter, N'' AS VehNo, N'' AS VehType, N'' AS Shipping
 FROM Sales_Header H
 INNER JOIN Sales_Body B ON B.VNo = H.VNo
 INNER JOIN Master_Account A ON A.ID = H.Account
@@ -3617,18 +3627,54 @@ LEFT JOIN Master_Product P ON P.ID = B.Product
 GO
 CREATE VIEW [dbo].[GSTR1B] AS
 SELECT H.Account, IsNull(P.BenefitName, N'') AS BF, IsNull(B.Cessamount, 0) AS Cess, H.Company, IsNull(P.Name, B.Description) AS Description, IsNull(P.HSNCode, N'') AS HSN,
- CONVERT(decimal(18,3), 0) AS IGst, IsNull(H.NetAmount, 0) AS Invoicevalue, IsNull(B.NetAmount, 0) AS NetAmount, IsNull(B.Quantity, 0) AS Quantity, H.RefDate, IsNull(B.TAXAmount, 0) / 2 AS SGST,
- B.SNo AS Sn, B.Tax, IsNull(B.Taxable, 0) AS Taxable, IsNull(B.TAXAmount, 0) AS TAXAmount, IsNull(T.TaxRate, 0) AS TaxRate, H.TowardsVNo, N'Sales' AS TransType, IsNull(U.Name, N'') AS Unitname,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END AS IGst, IsNull(H.NetAmount, 0) AS Invoicevalue, IsNull(B.NetAmount, 0) AS NetAmount, IsNull(B.Quantity, 0) AS Quantity, H.RefDate,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END AS SGST,
+ 1 AS SN, B.Tax, IsNull(B.Taxable, 0) AS Taxable, IsNull(B.TAXAmount, 0) AS TAXAmount, IsNull(T.TaxRate, 0) AS TaxRate, H.TowardsVNo, N'Sales' AS TransType, IsNull(U.Name, N'') AS Unitname,
  H.ID AS V_SNo, H.VNo, H.[Date]
 FROM Sales_Header H
 INNER JOIN Sales_Body B ON B.VNo = H.VNo
+LEFT JOIN Master_Account A ON A.ID = H.Account
+LEFT JOIN Master_Product P ON P.ID = B.Product
+LEFT JOIN Master_Account T ON T.ID = B.Tax
+LEFT JOIN Master_Unit U ON U.ID = B.Unit
+WHERE IsNull(H.Invoicetype, N'') <> N'ESTIMATE IN SALES'
+UNION ALL
+SELECT H.Account, IsNull(P.BenefitName, N''), IsNull(B.Cessamount, 0), H.Company, IsNull(P.Name, B.Description), IsNull(P.HSNCode, N''),
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END, IsNull(H.NetAmount, 0), IsNull(B.NetAmount, 0), IsNull(B.Quantity, 0), H.RefDate,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END,
+ -1, B.Tax, IsNull(B.Taxable, 0), IsNull(B.TAXAmount, 0), IsNull(T.TaxRate, 0), H.TowardsVNo, N'Salesreturn', IsNull(U.Name, N''),
+ H.ID, H.VNo, H.[Date]
+FROM SalesReturn_Header H
+INNER JOIN SalesReturn_Body B ON B.VNo = H.VNo
+LEFT JOIN Master_Account A ON A.ID = H.Account
 LEFT JOIN Master_Product P ON P.ID = B.Product
 LEFT JOIN Master_Account T ON T.ID = B.Tax
 LEFT JOIN Master_Unit U ON U.ID = B.Unit
 GO
 CREATE VIEW [dbo].[GSTR2B] AS
-SELECT CONVERT(bigint, NULL) AS [Account], CONVERT(nvarchar(100), NULL) AS [Description], CONVERT(nvarchar(100), NULL) AS [Details], CONVERT(nvarchar(100), NULL) AS [HSN], CONVERT(decimal(18,3), NULL) AS [IGst], CONVERT(decimal(18,3), NULL) AS [Invoicevalue], CONVERT(decimal(18,3), NULL) AS [Quantity], CONVERT(nvarchar(100), NULL) AS [R], CONVERT(decimal(18,3), NULL) AS [SGST], CONVERT(bigint, NULL) AS [SNo], CONVERT(bigint, NULL) AS [Tax], CONVERT(decimal(18,3), NULL) AS [Taxable], CONVERT(decimal(18,3), NULL) AS [TAXAmount], CONVERT(decimal(18,3), NULL) AS [TaxRate], CONVERT(nvarchar(100), NULL) AS [TransType], CONVERT(nvarchar(100), NULL) AS [Unitname], CONVERT(nvarchar(100), NULL) AS [V_SNo], CONVERT(nvarchar(50), NULL) AS [VNo], CONVERT(date, NULL) AS [Date], CONVERT(bigint, NULL) AS [Company]
-WHERE 1 = 0
+SELECT H.Account, IsNull(P.Name, B.Description) AS Description, N'' AS Details, IsNull(P.HSNCode, N'') AS HSN,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END AS IGst, IsNull(H.NetAmount, 0) AS Invoicevalue, IsNull(B.Quantity, 0) AS Quantity, N'' AS R,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END AS SGST,
+ B.SNo, B.Tax, IsNull(B.Taxable, 0) AS Taxable, IsNull(B.TAXAmount, 0) AS TAXAmount, IsNull(T.TaxRate, 0) AS TaxRate, N'Purchase' AS TransType, IsNull(U.Name, N'') AS Unitname,
+ H.ID AS V_SNo, H.VNo, H.[Date], H.Company
+FROM Purchase_Header H
+INNER JOIN Purchase_Body B ON B.VNo = H.VNo
+LEFT JOIN Master_Account A ON A.ID = H.Account
+LEFT JOIN Master_Product P ON P.ID = B.Product
+LEFT JOIN Master_Account T ON T.ID = B.Tax
+LEFT JOIN Master_Unit U ON U.ID = B.Unit
+UNION ALL
+SELECT H.Account, IsNull(P.Name, B.Description), N'', IsNull(P.HSNCode, N''),
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END, IsNull(H.NetAmount, 0), IsNull(B.Quantity, 0), N'',
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END,
+ B.SNo, B.Tax, IsNull(B.Taxable, 0), IsNull(B.TAXAmount, 0), IsNull(T.TaxRate, 0), N'Purchasereturn', IsNull(U.Name, N''),
+ H.ID, H.VNo, H.[Date], H.Company
+FROM PurchaseReturn_Header H
+INNER JOIN PurchaseReturn_Body B ON B.VNo = H.VNo
+LEFT JOIN Master_Account A ON A.ID = H.Account
+LEFT JOIN Master_Product P ON P.ID = B.Product
+LEFT JOIN Master_Account T ON T.ID = B.Tax
+LEFT JOIN Master_Unit U ON U.ID = B.Unit
 GO
 CREATE VIEW [dbo].[Orderreport] AS
 SELECT CONVERT(bigint, NULL) AS [ID], CONVERT(nvarchar(50), NULL) AS [VNo], CONVERT(date, NULL) AS [Date], CONVERT(bigint, NULL) AS [Company]
@@ -4088,10 +4134,30 @@ INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, Accou
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', N'RAWMATERIAL', 0, 310, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION', 0, 307, N'', 1, 0, 0, 0)
 INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'VOUCHER', N'VOUCHER', N'VOUCHER', N'VOUCHER', N'VOUCHER', 0, 0, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'CASH', N'CASH', N'CASH', N'CASH', N'CASH', 0, 1, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'Creditcard', N'BANK', N'BANK', N'BANK', N'BANK', 0, 5, N'', 1, 0, 0, 0)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'GST 3%', N'TAX', N'TAX', N'TAX', N'TAX', 0, 50, N'', 1, 0, 0, 3)
-INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'NIL TAX', N'TAX', N'TAX', N'TAX', N'TAX', 0, 50, N'', 1, 0, 0, 0)
+-- The cash account is ID 37: cash sales, purchases, pawn and chit vouchers and the tender dialog name it by that ID.
+SET IDENTITY_INSERT Master_Account ON
+INSERT INTO Master_Account (ID, Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (37, N'CASH', N'CASH', N'CASH', N'CASH', N'CASH', 0, 1, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (ID, Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (19, N'Creditcard', N'BANK', N'BANK', N'BANK', N'BANK', 0, 5, N'', 1, 0, 0, 0)
+INSERT INTO Master_Account (ID, Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (20, N'GST 3%', N'TAX', N'TAX', N'TAX', N'TAX', 0, 50, N'', 1, 0, 0, 3)
+INSERT INTO Master_Account (ID, Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (21, N'NIL TAX', N'TAX', N'TAX', N'TAX', N'TAX', 0, 50, N'', 1, 0, 0, 0)
+SET IDENTITY_INSERT Master_Account OFF
+GO
+-- Account groups: Value is the account type and Category the root (CUSTOMER 3, SUPPLIER 4, EMPLOYEE 6, CASH 1,
+-- BANK 5, INCOME 9, EXPENSES 10, ASSET 17, LIABILITIES 12, CAPITAL ACCOUNT 19), the pair the account windows list by.
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'CUSTOMER', N'SUNDRY DEBTORS', N'', 3)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'SUPPLIER', N'SUNDRY CREDITORS', N'', 4)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'EMPLOYEE', N'EMPLOYEES', N'', 6)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'CASH', N'CASH-IN-HAND', N'', 1)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'BANK', N'BANK ACCOUNTS', N'', 5)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'INCOME', N'DIRECT INCOMES', N'', 9)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'INCOME', N'INDIRECT INCOMES', N'', 9)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'EXPENSES', N'DIRECT EXPENSES', N'', 10)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'EXPENSES', N'INDIRECT EXPENSES', N'', 10)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'ASSET', N'FIXED ASSETS', N'', 17)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'ASSET', N'CURRENT ASSETS', N'', 17)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'LIABILITIES', N'CURRENT LIABILITIES', N'', 12)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'LIABILITIES', N'LOANS (LIABILITY)', N'', 12)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'CAPITAL ACCOUNT', N'CAPITAL ACCOUNT', N'', 19)
 GO
 -- Voucher number prefixes per voucher type (InvoiceID: <prefix><company prefix><user prefix><suffix>-<n>).
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_1', N'SI', N'', N'', 0)

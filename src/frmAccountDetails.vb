@@ -98,7 +98,7 @@ Public Class frmAccountDetails
         End Try
     End Sub
 
-    Private Sub BTN_Print_Click(sender As Object, e As EventArgs)
+    Private Sub BTN_Print_Click(sender As Object, e As EventArgs) Handles BTN_Print.Click
         Print_Setup()
     End Sub
     Public Sub Print_Setup()

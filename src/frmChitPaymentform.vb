@@ -146,6 +146,11 @@ Partial Public Class frmChitPaymentform
         LDate.Text = Format(Now.Date, "dd/MM/yyyy")
         LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
         LMatured.Visible = False
+        ' Opened from the menu with no member given: the user picks an active chit member.
+        If ChitId = 0 Then
+            Dim S As New frmSEARCHDIALOG With {.Tag = "CHITMEMBERS"}
+            If S.ShowDialog() = DialogResult.OK Then ChitId = Val(S.SEARCHTXT.Tag)
+        End If
         If ChitId = 0 Then Exit Sub
         Try
             Dim dt As DataTable = General_Class.Get_Datatable("Select ChitNo,ChitGroup,AccountID from Chitmembers Where ID='" & ChitId & "'")

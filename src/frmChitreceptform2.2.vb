@@ -206,6 +206,20 @@ Partial Public Class frmChitreceptform2
             Chit_Receipt_Single_For_A_Month = 1
             TopL = 1
         End If
+        ' Opened from the menu with no member given: the user picks an active chit member by chit
+        ' number, name or phone, and the instalments are received on today's date.
+        If ID = 0 AndAlso ChitNo = 0 Then
+            Dim S As New frmSEARCHDIALOG With {.Tag = "CHITMEMBERS"}
+            If S.ShowDialog() = DialogResult.OK AndAlso Val(S.SEARCHTXT.Tag) <> 0 Then
+                ChitNo = Val(S.SEARCHTXT.Tag)
+                LChitNo.Tag = ChitNo
+                LChitNo.Text = SingleString("Select ChitNo from Chitmembers Where ID=" & ChitNo)
+                LAccount.Tag = SingleInteger("Select AccountID from Chitmembers Where ID=" & ChitNo, False)
+                LAccount.Text = SingleString("Select Name from Master_Account Where ID=" & Val(LAccount.Tag))
+                LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+                LDate.Text = Format(Now.Date, "dd/MM/yyyy")
+            End If
+        End If
         Loadvno()
         LoadData()
         LoadPaid()

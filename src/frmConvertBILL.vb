@@ -58,7 +58,7 @@ Public Class frmConvertBILL
             If MsgBox("Confirm To Change From " & EDGV.CurrentRow.Cells(EVNo.Name).Value & " To Orignial Bill No " & NewVno & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Header and body are both matched on the header ID and must carry the same VNo.
                 Cmd_Execute("Update Sales_Header Set VNo='" & NewVno & "',InvoiceType='SALES' Where ID='" & TTag1 & "'")
-                Cmd_Execute("Update Sales_Body Set VNo='" & NewVno & "' Where ID='" & TTag1 & "'")
+                Cmd_Execute("Update Sales_Body Set VNo='" & NewVno & "' Where VNo='" & EDGV.CurrentRow.Cells(EVNo.Name).Value & "'")
             End If
             ' Both grids reload whether or not the user confirmed, so both totals are recomputed
             ' from the table.
@@ -74,7 +74,7 @@ Public Class frmConvertBILL
         Dim TTag1 As Integer = Val(ODGV.CurrentRow.Tag)
         If MsgBox("Confirm To Change From " & ODGV.CurrentRow.Cells(OVNo.Name).Value & " To Estimate Bill No " & NewVno & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Cmd_Execute("Update Sales_Header Set VNo='" & NewVno & "',InvoiceType='ESTIMATE IN SALES' Where ID='" & TTag1 & "'")
-            Cmd_Execute("Update Sales_Body Set VNo='" & NewVno & "' Where ID='" & TTag1 & "'")
+            Cmd_Execute("Update Sales_Body Set VNo='" & NewVno & "' Where VNo='" & ODGV.CurrentRow.Cells(OVNo.Name).Value & "'")
         End If
         LoadEData()
         LoadOData()

@@ -24,7 +24,7 @@ Public Class frmMonthCalender
     End Sub
     Private Sub DATESEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Dates later than MAINFORM.ValidDate cannot be picked.
-        MCalender.MaxDate = MAINFORM.ValidDate
+        If MAINFORM.ValidDate <> "" Then MCalender.MaxDate = MAINFORM.ValidDate
         MCalender.Font = New System.Drawing.Font("Times New Roman", 11!, System.Drawing.FontStyle.Regular)
         Return
 

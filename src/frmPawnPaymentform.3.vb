@@ -75,6 +75,22 @@ Partial Public Class frmPawnPaymentform
     End Sub
 
     Private Sub frmOrderform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Opened from the menu with no loan given: the user picks the customer, then the loan number,
+        ' date, mode and interest type (frmPawnMember); the loan is stored OPEN until it is paid out.
+        If ID = 0 Then
+            Dim S As New frmSEARCHDIALOG With {.Tag = "ACCOUNT", .AccessibleDescription = " and AccountType in (3)"}
+            If S.ShowDialog() = DialogResult.OK AndAlso Val(S.SEARCHTXT.Tag) <> 0 Then
+                Dim M As New frmPawnMember With {.ID = Val(S.SEARCHTXT.Tag)}
+                M.LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+                M.LDate.Text = Format(Now.Date, "dd/MM/yyyy")
+                If M.ShowDialog() = DialogResult.OK Then
+                    Dim D As Date = CDate(M.LDate.Tag)
+                    If Cmd_Execute("Insert Into Pawnbroker(LoanNo,Account,Date,PrincipalDate,ReturnDate,Mode,InterestType,Status,Interest,Rate) Values('" & Replace(M.LoanNo.Text, "'", "''") & "'," & M.ID & ",'" & Format(D, "yyyy-MM-dd") & "','" & Format(D.AddMonths(1), "yyyy-MM-dd") & "','" & Format(D.AddMonths(Val(SingleDecimal("Select Value1 From General_Settings WHERE DESCRIPTION='PAWN_RETURN_MONTH'"))), "yyyy-MM-dd") & "','" & Replace(M.MODECHK.Text, "'", "''") & "','" & Replace(M.TInteresttype.Text, "'", "''") & "','OPEN','" & Val(SingleDecimal("Select Value1 From General_Settings WHERE DESCRIPTION='PAWN_INTEREST'")) & "','" & Val(SingleDecimal("Select Value1 From General_Settings WHERE DESCRIPTION='PAWN_RATE'")) & "')") Then
+                        ID = SingleInteger("Select Max(ID) from Pawnbroker Where LoanNo='" & Replace(M.LoanNo.Text, "'", "''") & "'", False)
+                    End If
+                End If
+            End If
+        End If
         Loadvno()
     End Sub
 #Region "   Footer "

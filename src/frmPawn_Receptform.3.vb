@@ -166,7 +166,18 @@ Partial Public Class frmPawn_Receptform
     End Sub
 
     Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        ' Opened from the menu with no loan given: the user picks an active loan by loan number,
+        ' name or phone, and it is received on today's date.
+        If PawnNo = 0 Then
+            Dim S As New frmSEARCHDIALOG With {.Tag = "ACCOUNT_PAWN"}
+            If S.ShowDialog() = DialogResult.OK AndAlso Val(S.SEARCHTXT.Tag) <> 0 Then
+                PawnNo = Val(S.SEARCHTXT.Tag)
+                LAccount.Tag = General_Class.SingleInteger("Select Account from Pawnbroker Where ID=" & PawnNo, False)
+                LAccount.Text = General_Class.SingleString("Select Name from Master_Account Where ID=" & Val(LAccount.Tag))
+                LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+                LDate.Text = Format(Now.Date, "dd/MM/yyyy")
+            End If
+        End If
         Loadvno()
         LoadData()
     End Sub

@@ -71,6 +71,28 @@ Public Class AccountsTests
         Return SqlStandIn.Scalar(db, sql)
     End Function
 
+    Private Shared Sub Raise(c As Object, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        App.Pump()
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        Raise(c, "OnKeyDown", New KeyEventArgs(k))
+    End Sub
+
+    ''' <summary>Types text in the search dialog and takes the first row with Enter.</summary>
+    Private Shared Sub Pick(search As SelnoNix.frmSEARCHDIALOG, text As String)
+        search.SEARCHTXT.Text = text
+        App.Pump()
+        Key(search.SEARCHTXT, Keys.Enter)
+    End Sub
+
+    ''' <summary>An account of the given type, as the customer window stores one; returns its ID.</summary>
+    Private Function Account(name As String, type As Integer) As Long
+        Q("Insert Into Master_Account(Name,Fullname,Parent,Root,Child,PartyType,AccountType,IsGroup,Company) Values(N'" & name & "',N'" & name & "','SUNDRY DEBTORS','CUSTOMER',N'" & name & "','CUSTOMER'," & type & ",0,1)")
+        Return Convert.ToInt64(Q("Select ID From Master_Account Where Name=N'" & name & "'"))
+    End Function
+
     <Fact>
     Public Sub Customer_is_saved_and_found_again_in_the_list()
         App.Click(main.AC_CUSTOMER)
@@ -108,6 +130,7 @@ Public Class AccountsTests
         Press(list.BTN_Newaccount)
         Assert.Equal(5L, Convert.ToInt64(Q("Select AccountType From Master_Account Where Name='SBI CURRENT'")))
         Assert.Equal("BANK", CStr(Q("Select Root From Master_Account Where Name='SBI CURRENT'")))
+        Assert.Equal("BANK ACCOUNTS", CStr(Q("Select Parent From Master_Account Where Name='SBI CURRENT'")))
     End Sub
 
     <Fact>
@@ -116,11 +139,14 @@ Public Class AccountsTests
         Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
         Press(f.BTNEdit)
         Dim g As DataGridView = f.Pgrid
-        TypeCell(g, g.NewRowIndex, 0, "CASH")
+        ' The account is taken from the lookup list of the typed start of its name.
+        TypeCell(g, g.NewRowIndex, 0, "CAS")
         TypeCell(g, 0, 1, "750")
         TypeCell(g, 0, 3, "TEA AND SNACKS")
         Press(f.BTNSave)
-        Assert.Equal(750.0, Convert.ToDouble(Q("Select Sum(Debit) From Daybook_Entry Where Date='" & Format(Date.Today, "yyyy-MM-dd") & "'")))
+        Dim day = Format(Date.Today, "yyyy-MM-dd")
+        Assert.Equal(750.0, Convert.ToDouble(Q("Select Sum(Debit) From Daybook_Entry Where Date='" & day & "'")))
+        Assert.Equal("CASH", CStr(Q("Select Name From Master_Account Where ID=(Select Max(Debitaccount) From Daybook_Entry Where Date='" & day & "')")))
     End Sub
 
     <Fact>
@@ -194,8 +220,7 @@ Public Class AccountsTests
 
     <Fact>
     Public Sub Cash_receipt_from_a_customer_is_saved_and_deleted()
-        Q("Insert Into Master_Account(Name,Fullname,AccountType,IsGroup) Values('MURUGAN STORES','MURUGAN STORES',3,0)")
-        Dim cust = Convert.ToInt64(Q("Select ID From Master_Account Where Name='MURUGAN STORES'"))
+        Dim cust = Account("MURUGAN STORES", 3)
         App.Click(main.AC_ACCOUNTSENTRY)
         Dim f = Child(Of SelnoNix.MASTER_Accountentry)()
         Dim g As DataGridView = f.PGrid
@@ -229,6 +254,217 @@ Public Class AccountsTests
         Press(f.BTNDELETE)
         Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Header Where VNo='" & vno & "'")))
         Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Theory>
+    <InlineData("Receipt", 2500.0, 0.0)>
+    <InlineData("Payment", 0.0, 2500.0)>
+    Public Sub Ledger_account_cash_receipt_and_payment_are_saved_on_their_sides(button As String, debit As Double, credit As Double)
+        Dim party = "LAKSHMI JEWELS " & button.ToUpper()
+        Dim acc = Account(party, 3)
+        App.Click(main.AC_Ornament_Stock_Accounts)
+        Dim f = Child(Of SelnoNix.Master_Ledgeraccount)()
+        ' F5 picks the party from the search list.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, party))
+        Key(f, Keys.F5)
+        Assert.Equal(acc, CLng(Val(Ctl(Of Control)(f, "LAccount").Tag)))
+        Dim vno = ""
+        Dialogs.OnDialog(Of SelnoNix.frmLedgeraccount)(
+            Sub(d)
+                d.TMode.Text = "Cash"
+                d.TAmount.Text = "2500"
+                vno = Ctl(Of Control)(d, "LVNo").Text
+                d.Ok_btn.PerformClick()
+                If d.Visible Then d.Close()
+            End Sub)
+        Raise(Ctl(Of Control)(f, button), "OnClick", EventArgs.Empty)
+        Assert.StartsWith("AV-", vno)
+        Assert.Equal(Format(Date.Today, "yyyy-MM-dd"), Format(Convert.ToDateTime(Q("Select Date From Cash_Header Where VNo='" & vno & "'")), "yyyy-MM-dd"))
+        Assert.Equal(debit & "|" & credit, Convert.ToDouble(Q("Select Debit From Cash_Header Where VNo='" & vno & "' And Contra='" & acc & "'")) & "|" & Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
+        ' The party's line takes the other side.
+        Assert.Equal(credit & "|" & debit, Convert.ToDouble(Q("Select Debit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")) & "|" & Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub Whole_sales_settlement_is_saved_with_its_lines()
+        Dim acc = Account("SRI BALAJI GOLD", 3)
+        App.Click(main.AC_WHOLE_SALES)
+        Dim f = Child(Of SelnoNix.frmWholesale)()
+        ' No control of the window names the party: its caller sets the account and date labels.
+        Ctl(Of Control)(f, "LAccount").Tag = acc
+        Ctl(Of Control)(f, "LDate").Tag = Format(Date.Today, "yyyy-MM-dd")
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = "CHAIN"
+                s.DialogResult = DialogResult.OK
+            End Sub)
+        ' Mono raises the new row's CellEndEdit before it stores the typed value, so the window reads the mode
+        ' only when it is typed again in the stored row.
+        TypeCell(g, g.NewRowIndex, 0, "r")
+        TypeCell(g, 0, 0, "r")
+        TypeCell(g, 0, g.Columns("Weight").Index, "10")
+        TypeCell(g, 0, g.Columns("Touch").Index, "91.6")
+        TypeCell(g, 0, g.Columns("Rate").Index, "5000")
+        Assert.Equal("Pure Rec|CHAIN|9.16|45800", String.Join("|", g.Rows(0).Cells(0).Value, g.Rows(0).Cells("Product").Value, g.Rows(0).Cells("Pure").Value, g.Rows(0).Cells("Amount").Value))
+        Raise(Ctl(Of Control)(f, "BTNSave"), "OnClick", EventArgs.Empty)
+        Dim vno = CStr(Q("Select Max(VNo) From Cash_Header Where Type='WHOLE SALES' And Contra='" & acc & "'"))
+        Assert.Equal("WS-1", vno)
+        Assert.Equal(45800.0, Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")))
+        Assert.Equal(9.16, Convert.ToDouble(Q("Select NetWeight From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub New_user_of_a_new_type_sees_only_the_granted_items_at_his_next_login()
+        Dim udb = SqlStandIn.NewCompany("ACC_USERS")
+        Dim fault = ""
+        Try
+            Session.Login(udb, "ADMIN", "admin")
+            Dialogs.Clear()
+            Dialogs.Answer("User Updated", "OK")
+            Dialogs.Answer("Stored successfully", "OK")
+            ' Users: a new user, then his user type.
+            Dialogs.OnDialog(Of SelnoNix.frmUsers)(
+                Sub(users)
+                    Try
+                        Dialogs.OnDialog(Of SelnoNix.frmUserinfo)(
+                            Sub(u)
+                                Try
+                                    u.NameTxt.Text = "MEENA"
+                                    u.UserTypeTxt.Text = "ACCOUNTANT"
+                                    u.NewPasswordTxt.Text = "meena1"
+                                    u.ConfirmPasswordTxt.Text = "meena1"
+                                    Raise(u.OK_Button, "OnClick", EventArgs.Empty)
+                                Finally
+                                    If u.Visible Then u.Close()
+                                End Try
+                            End Sub)
+                        users.BTN_NEWUSER.PerformClick()
+                        Dialogs.OnDialog(Of SelnoNix.MASTER_USERRIGHTS)(
+                            Sub(t)
+                                Try
+                                    t.NameTxt.Text = "ACCOUNTANT"
+                                    t.DescriptionTxt.Text = "Books"
+                                    t.OK_Button.PerformClick()
+                                Finally
+                                    If t.Visible Then t.Close()
+                                End Try
+                            End Sub)
+                        users.TabControl1.SelectedTab = users.USERTYPETAB
+                        users.BTN_USERTYPE.PerformClick()
+                    Finally
+                        users.Close()
+                    End Try
+                End Sub)
+            App.Click(main.Menu_Users)
+            Assert.Equal("ACCOUNTANT|meena1", CStr(SqlStandIn.Scalar(udb, "Select UserType+'|'+Password From Master_User Where Name='MEENA'")))
+            ' User Settings: the type gets the Account page, its entry group and the Accounts Entry item.
+            Dialogs.OnDialog(Of SelnoNix.USERRIGHTS)(
+                Sub(r)
+                    Try
+                        r.TXTUSERTYPE.SelectedIndex = r.TXTUSERTYPE.Items.IndexOf("ACCOUNTANT")
+                        For Each k In {"02", "02_2", "02_2_01"}
+                            r.TreeView1.Nodes.Find(k, True).First().Checked = True
+                        Next
+                        r.BTN_OK.PerformClick()
+                    Catch ex As Exception
+                        fault = ex.Message
+                    Finally
+                        If r.Visible Then r.Close()
+                    End Try
+                End Sub)
+            App.Click(main.Menu_Usersettings)
+            Assert.Equal("", fault)
+            Session.Login(udb, "MEENA", "meena1")
+            Assert.Equal("MEENA", main.Username.Caption)
+            Assert.True(main.RBN_ACCOUNT.Visible)
+            Assert.False(main.RBN_SALES.Visible)
+            Assert.False(main.RPG_ACCOUNT.Visible)
+            Assert.Equal(BarItemVisibility.Always, main.AC_ACCOUNTSENTRY.Visibility)
+            Assert.Equal(BarItemVisibility.Never, main.AC_WHOLE_SALES.Visibility)
+        Finally
+            Session.Login(db, "ADMIN", "admin")
+            Dialogs.Clear()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub General_option_is_stored_and_taken_at_once()
+        Dialogs.Answer("Stored Successfully", "OK")
+        Dialogs.OnDialog(Of SelnoNix.frmGENERALOPTION)(
+            Sub(f)
+                Try
+                    Ctl(Of Control)(f, "TXT_TOPSEARCH").Text = "75"
+                    Raise(Ctl(Of Control)(f, "BTN_TOPSEARCH"), "OnClick", EventArgs.Empty)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_GeneralOption)
+        Assert.Equal("75", CStr(Q("Select Value1 From General_Settings Where Description='TOPSEARCH'")))
+        Assert.Equal(1L, Convert.ToInt64(Q("Select Count(*) From General_Settings Where Description='TOPSEARCH'")))
+        Assert.Equal("75", CStr(main.GENERAL_OPTIONS_1("TOPSEARCH")))
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored Successfully"))
+    End Sub
+
+    <Fact>
+    Public Sub Daily_entry_row_without_an_amount_is_not_saved()
+        App.Click(main.AC_DAYBOOK_ENTRY)
+        Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
+        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, 5)
+        App.Pump()
+        Press(Ctl(Of Control)(f, "BTNEdit"))
+        Dim g As DataGridView = f.Pgrid
+        TypeCell(g, g.NewRowIndex, 0, "CAS")
+        TypeCell(g, 0, 3, "NO AMOUNT")
+        Press(Ctl(Of Control)(f, "BTNSave"))
+        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Daybook_Entry Where Date='2026-01-05'")))
+        Assert.Equal("Invalid Debit", g.Rows(0).Cells(1).ErrorText)
+    End Sub
+
+    <Theory>
+    <InlineData("91.6", "6000", "60000", 10.0, 10.917)>
+    <InlineData("", "5000", "45000", 9.0, 9.0)>
+    Public Sub Whole_sales_amount_is_turned_into_pure_and_gross_weight(touch As String, rate As String, amount As String, pure As Double, weight As Double)
+        App.Click(main.AC_WHOLE_SALES)
+        Dim f = Child(Of SelnoNix.frmWholesale)()
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        ' Mono commits the first cell of the new row after its CellEndEdit, so a weight starts the row and the
+        ' values read by the window are typed in the committed row.
+        TypeCell(g, g.NewRowIndex, g.Columns("Weight").Index, "1")
+        TypeCell(g, 0, g.Columns("Rate").Index, rate)
+        TypeCell(g, 0, g.Columns("Touch").Index, touch)
+        TypeCell(g, 0, g.Columns("Amount").Index, amount)
+        Assert.Equal(pure, Val(g.Rows(0).Cells("Pure").Value), 3)
+        Assert.Equal(weight, Val(g.Rows(0).Cells("Weight").Value), 3)
+        Assert.Equal(Val(amount), Val(g.Rows(0).Cells("Amount").Value))
+    End Sub
+
+    <Fact>
+    Public Sub Daily_entry_account_is_picked_from_the_lookup_list_with_the_keys()
+        App.Click(main.AC_DAYBOOK_ENTRY)
+        Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
+        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, 6)
+        App.Pump()
+        Press(Ctl(Of Control)(f, "BTNEdit"))
+        Dim g As DataGridView = f.Pgrid
+        Dim s = Ctl(Of DataGridView)(f, "dgvsearch")
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        g.BeginEdit(True)
+        App.Pump()
+        g.EditingControl.Text = "C"
+        App.Pump()
+        ' The list holds CASH and Creditcard while the cell is still being typed in.
+        Assert.True(g.IsCurrentCellInEditMode)
+        Assert.Equal(2, s.Rows.Count)
+        ' Down moves into the list, the second account is chosen and Enter takes it.
+        Key(g.EditingControl, Keys.Down)
+        App.Pump()
+        s.CurrentCell = s.Rows(s.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(1).Value) = "Creditcard").Index).Cells(1)
+        Key(s, Keys.Enter)
+        TypeCell(g, 0, 1, "300")
+        Press(Ctl(Of Control)(f, "BTNSave"))
+        Assert.Equal("Creditcard|300", CStr(Q("Select (Select Name From Master_Account Where ID=D.Debitaccount)+'|'+Convert(Varchar(20),Convert(Int,D.Debit)) From Daybook_Entry D Where Date='2026-01-06'")))
     End Sub
 
 End Class

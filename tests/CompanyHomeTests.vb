@@ -51,10 +51,28 @@ Public Class CompanyHomeTests
         Dim template = SqlStandIn.NewCompany("CH_BASE")
         Dim main = App.Main()
         If main.Menu_Logout.Visibility = BarItemVisibility.Always Then App.Click(main.Menu_Logout)
-        ' Logged out at start: no connection string in use, only the saved profile with its SQL login.
-        Session.SaveProfile(template, template)
+        ' Logged out at start, no connection string in use: the user first saves a connection profile for the server.
+        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Sqlcompany.telvirix"))
         SelnoNix.My.MySettings.Default.ConnectionString = ""
         Dialogs.Clear()
+        Dialogs.Answer("Stored Successfully", "OK")
+        OnForm(Of SelnoNix.Connection)(
+            Sub(c)
+                c.Connectiontxt.Text = "Shop"
+                c.Servernametxt.Text = "127.0.0.1"
+                c.Databasetxt.Text = "master"
+                c.Authendicationtxt.Text = "SQL"
+                c.IDtxt.Text = SqlStandIn.User
+                c.Passwordtxt.Text = SqlStandIn.Password
+                c.Companytxt.Text = "SelnoNix"
+                c.Timeouttxt.Text = "30"
+                c.btnShow.PerformClick()
+                c.Cancel_Button.PerformClick()
+            End Sub)
+        App.Click(main.Menu_Connection)
+        Assert.Equal("", String.Join(vbLf, Faults))
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored Successfully"))
+        Dim listed As New List(Of String)
         Dim folder = IO.Path.GetTempPath()
         OnForm(Of SelnoNix.frmCOMPANY)(
             Sub(f)
@@ -62,12 +80,14 @@ Public Class CompanyHomeTests
                 f.ShortNameTxt.Text = "SLJ New"
                 f.CityTxt.Text = "Madurai"
                 f.Mobile1Txt.Text = "9876543210"
-                ' The server is picked from the list of servers; the folder for the data files from the folder dialog.
+                ' The folder for the data files from the folder dialog.
+                ' The server is picked from the list of servers (here those of the saved profiles).
                 OnForm(Of SelnoNix.Logon_Search)(
                     Sub(s)
-                        If s.dgv.Rows.Count = 0 Then s.dgv.Rows.Add()
-                        s.dgv.Rows(0).Cells(0).Value = "127.0.0.1"
-                        s.dgv.CurrentCell = s.dgv.Rows(0).Cells(0)
+                        For Each r As DataGridViewRow In s.dgv.Rows
+                            listed.Add(CStr(r.Cells(0).Value))
+                        Next
+                        s.dgv.CurrentCell = s.dgv.Rows(listed.IndexOf("127.0.0.1")).Cells(0)
                         s.btnOk.PerformClick()
                     End Sub, Function(s) Not s.Timer1.Enabled)
                 OnForm(Of Form)(
@@ -87,6 +107,14 @@ Public Class CompanyHomeTests
         Assert.Equal("SLJNew", SqlStandIn.Scalar(db, "Select Shortname From Master_Company Where ID=1"))
         ' A template table came with it: the ADMIN user.
         Assert.Equal("admin", SqlStandIn.Scalar(db, "Select Password From Master_User Where Name='ADMIN'"))
+        Assert.Equal({"127.0.0.1"}, listed.ToArray())
+        ' The new company takes a login as ADMIN on the trial path, shows its pages and logs out.
+        LoginTo(db)
+        Assert.Equal("ADMIN", main.Username.Caption)
+        Assert.True(main.RBN_SALES.Visible)
+        Assert.True(main.RBN_ACCOUNT.Visible)
+        App.Click(main.Menu_Logout)
+        Assert.Equal(BarItemVisibility.Never, main.Menu_Logout.Visibility)
     End Sub
 
     <Theory>
@@ -220,7 +248,7 @@ Public Class CompanyHomeTests
         SqlStandIn.Scalar(db, "Insert Into Sales_Header(VNo,Date,Account,NetAmount,Credit) Values('S1','" & Format(Date.Today, "yyyy-MM-dd") & "'," & kumar & ",300,300)")
         Dim main = LoginTo(db)
         Dim rows As New List(Of String)
-        Dim ledger As New List(Of String)
+        Dim ledger As New List(Of String), lastMonth As New List(Of String), printed As New List(Of String)
         OnForm(Of SelnoNix.TELVIRIX_Balance_Dashboard)(
             Sub(d)
                 For Each r As DataGridViewRow In d.DGV.Rows
@@ -233,6 +261,17 @@ Public Class CompanyHomeTests
                         For Each r As DataRow In t.Rows
                             ledger.Add(r("Description") & "|" & Val(r("Debit") & "") & "|" & Val(r("Balance") & ""))
                         Next
+                        ' Last month only: the opening balance line alone; then printed to the preview.
+                        l.tfromdate.Value = Today.AddDays(1 - Today.Day).AddMonths(-1)
+                        l.ttodate.Value = Today.AddDays(-Today.Day)
+                        ClickControl(l.Button1)
+                        For Each r As DataRow In DirectCast(l.GRID.DataSource, DataTable).Rows
+                            lastMonth.Add(r("Description") & "|" & Val(r("Balance") & ""))
+                        Next
+                        ClickControl(l.BTN_Print)
+                        Dim p = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Text = "Print Preview")
+                        printed.AddRange(DirectCast(CallByName(p, "Lines", CallType.Get), String()))
+                        p.Close()
                         l.Close()
                     End Sub)
                 ClickCell(d.DGV, kr, d.View.Name)
@@ -247,6 +286,13 @@ Public Class CompanyHomeTests
         Assert.StartsWith("OPENING BALANCE", ledger(0))
         Assert.Equal(500.0, Val(ledger(0).Split("|"c)(2)))
         Assert.Equal(300.0, Val(ledger(1).Split("|"c)(1)))
+        Assert.Equal({"OPENING BALANCE : RS.|500"}, lastMonth.ToArray())
+        Assert.Contains(printed, Function(x) x.Contains("OPENING BALANCE") AndAlso x.Contains("500"))
+    End Sub
+
+    ''' <summary>Raises a control's Click as the mouse does (labels used as buttons).</summary>
+    Private Shared Sub ClickControl(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
     <Fact>

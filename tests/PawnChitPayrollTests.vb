@@ -5,6 +5,8 @@ Imports SelnoNix
 Public Class PawnChitPayrollTests
 
     Private Shared db As String
+    ' Loan numbers of the rule tests: the loan-number counter reads their digits.
+    Private Shared serial As Integer = 100
 
     Private Shared Function Start() As MAINFORM
         If db Is Nothing Then
@@ -38,6 +40,13 @@ Public Class PawnChitPayrollTests
         Dim c = f.Controls.Find(name, True).First()
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
         App.Pump()
+    End Sub
+
+    ''' <summary>Types text in the search list and takes the first row with Enter, as the user does.</summary>
+    Private Shared Sub Pick(s As frmSEARCHDIALOG, text As String)
+        s.SEARCHTXT.Text = text
+        App.Pump()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(s.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
     Private Shared Sub Close(f As Form)
@@ -158,11 +167,19 @@ Public Class PawnChitPayrollTests
     Public Sub Pawn_loan_is_paid_out_with_its_items()
         Dim main = Start()
         Dim acc = NewAccount("PAWN CUSTOMER", 3)
-        Dim id = NewLoan("PB-P1", acc, "OPEN", Now.Date, 0, 2, "HALF MONTH(UPTO 15)")
+        ' The menu asks for the customer, then the loan's number, date, mode and interest type.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "PAWN CUSTOMER"))
+        Dialogs.OnDialog(Of frmPawnMember)(Sub(m)
+                                               m.TInteresttype.Text = "FULL MONTH"
+                                               ClickOn(m, "BTNSave")
+                                           End Sub)
         App.Click(main.PB_PAWNPAYMENT)
         Dim f = Child(Of frmPawnPaymentform)(main)
-        f.ID = id
-        f.Loadvno()
+        Dim id = CInt(Exec("Select ID from Pawnbroker Where Account=" & acc))
+        Assert.Equal(id, f.ID)
+        Assert.Equal("OPEN", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
+        Assert.Equal("FULL MONTH", CStr(Exec("Select InterestType from Pawnbroker Where ID=" & id)))
+        Assert.Equal("PAWN CUSTOMER", f.LAccount.Text)
         Dialogs.OnDialog(Of frmPawnParticular)(Sub(p)
                                                    p.TParticular.Text = "CHAIN"
                                                    p.TWeight.Text = "10"
@@ -179,6 +196,8 @@ Public Class PawnChitPayrollTests
         Assert.Equal("ACTIVE", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
         Assert.Equal(39200D, CDec(Exec("Select Credit from Cash_Header Where PBID=" & id & " And Type='PAWN PAYMENT'")))
         Assert.Equal(800D, CDec(Exec("Select Interestpaid from Cash_Body Where PBID=" & id)))
+        ' The loan is paid out of the cash account.
+        Assert.Equal("CASH", CStr(Exec("Select Name from Master_Account Where ID=(Select Account from Cash_Header Where PBID=" & id & ")")))
         Close(f)
     End Sub
 
@@ -194,13 +213,12 @@ Public Class PawnChitPayrollTests
             Exec("Insert Into ChitReceipt(SNo,Name,ChitSNo,ChitMemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) Values(" & i & ",'RECV3/1/" & i & "',1," & member & "," & grp & ",3000,1000,0,'" & Format(Now.Date.AddMonths(i - 3), "yyyy-MM-dd") & "'," & acc & ")")
         Next
         Exec("Update General_Settings Set Value1='5000' Where Description='GOLD'")
+        ' The menu asks for the member by chit number, name or phone.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "R3-1"))
         App.Click(main.CH_CHITRECEIPT)
         Dim f = Child(Of frmChitreceptform2)(main)
-        f.LAccount.Tag = acc
-        f.LChitNo.Tag = member
-        f.LChitNo.Text = "R3-1"
-        f.LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
-        f.GetData()
+        Assert.Equal(member, CInt(f.LChitNo.Tag))
+        Assert.Equal(acc, CInt(f.LAccount.Tag))
         Assert.Equal(3, f.DGV.Rows.Count)
         f.DGV.Rows(0).Cells(f.Amount.Name).Value = 1000
         f.Summary()
@@ -217,6 +235,7 @@ Public Class PawnChitPayrollTests
         Assert.Equal(0D, CDec(Exec("Select Balance from ChitReceipt Where ID=" & first)))
         Assert.Equal(0.2D, CDec(Exec("Select GoldGain from ChitReceipt Where ID=" & first)))
         Assert.Equal(1000D, CDec(Exec("Select Debit from Cash_Header Where Type='Chitreceipt' And Contra=" & acc)))
+        Assert.Equal("CASH", CStr(Exec("Select Name from Master_Account Where ID=(Select Account from Cash_Header Where Type='Chitreceipt' And Contra=" & acc & ")")))
         Close(f)
     End Sub
 
@@ -243,11 +262,10 @@ Public Class PawnChitPayrollTests
         Dim grp = CInt(Exec("Select ID from ChitGroup Where Name='GIFT11'"))
         Exec("Insert Into Chitmembers(ChitGroup,ChitNo,AccountID,SNo,Date,Status) Values(" & grp & ",'G-1'," & acc & ",1,'2026-01-05','ACTIVE')")
         Dim member = CInt(Exec("Select ID from Chitmembers Where ChitNo='G-1'"))
+        ' The menu asks for the member by chit number, name or phone.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "G-1"))
         App.Click(main.CH_CHITGIFT)
-        Close(Child(Of frmChitGift)(main))
-        Dim f As New frmChitGift With {.ChitId = member}
-        main.OpenChild(f)
-        App.Pump()
+        Dim f = Child(Of frmChitGift)(main)
         Assert.Equal("GIFT11", f.LChitGroup.Text)
         Dialogs.OnDialog(Of Message_Box)(Sub(m)
                                              m.TxtBOX.Text = "300+200"
@@ -282,13 +300,17 @@ Public Class PawnChitPayrollTests
     End Sub
 
     ''' <summary>The receipt window as a loan's caller fills it: the loan, its customer and the day of receipt.</summary>
-    Private Shared Function OpenReceipt(main As MAINFORM, id As Integer, account As Integer, day As Date) As frmPawn_Receptform
+    Private Shared Function OpenReceipt(main As MAINFORM, loanNo As String, account As Integer, day As Date) As frmPawn_Receptform
+        ' The menu asks for the loan by number, name or phone; it is received today.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, loanNo))
         App.Click(main.PB_PAWNRECEIPT)
         Dim f = Child(Of frmPawn_Receptform)(main)
-        f.PawnNo = id
-        f.LAccount.Tag = account
+        Assert.Equal(account, CInt(f.LAccount.Tag))
+        Assert.Equal(loanNo, f.LoanNo.Text)
+        ' Received on another day: the day the receipt is dated, as the caller sets it.
         f.LDate.Tag = Format(day, "yyyy-MM-dd")
         f.LDate.Text = Format(day, "dd/MM/yyyy")
+        f.DGV.Rows.Clear()
         f.GetData(account)
         Return f
     End Function
@@ -299,7 +321,7 @@ Public Class PawnChitPayrollTests
         Dim acc = NewAccount("PAWN RECEIVER", 3)
         Dim id = NewLoan("PB-R1", acc, "ACTIVE", #2026-01-10#, 10000, 2, "HALF MONTH(UPTO 15)")
         ' Principal date 10 Feb; received 10 May: three months at 2% on 10000.
-        Dim f = OpenReceipt(main, id, acc, #2026-05-10#)
+        Dim f = OpenReceipt(main, "PB-R1", acc, #2026-05-10#)
         Assert.Equal(600D, CDec(f.InterestAmount.Text))
         f.Totalreceipt.Text = "10600"
         App.Pump()
@@ -325,10 +347,135 @@ Public Class PawnChitPayrollTests
     Public Sub Pawn_interest_counts_months_by_interest_type(interestType As String, day As String, months As Double, interest As Double)
         Dim main = Start()
         Dim acc = NewAccount("PAWN RULE " & interestType & day, 3)
-        Dim id = NewLoan("PB-T" & Guid.NewGuid().ToString("N").Substring(0, 8), acc, "ACTIVE", #2026-01-10#, 10000, 2, interestType)
-        Dim f = OpenReceipt(main, id, acc, Date.Parse(day))
+        Dim loanNo = "PB-T" & Threading.Interlocked.Increment(serial)
+        NewLoan(loanNo, acc, "ACTIVE", #2026-01-10#, 10000, 2, interestType)
+        Dim f = OpenReceipt(main, loanNo, acc, Date.Parse(day))
         Assert.Equal(CDec(months), CDec(Val(f.Months.Text)))
         Assert.Equal(CDec(interest), CDec(Val(f.InterestAmount.Text)))
+        Close(f)
+    End Sub
+
+    ''' <summary>Clicks a report item, takes the default options (today) with OK and returns the rows it lists.</summary>
+    Private Shared Function Report(main As MAINFORM, item As DevExpress.XtraBars.BarItem) As DataTable
+        App.Click(item)
+        Dim rep = main.MdiChildren.OfType(Of MASTER_REPORT2)().Last()
+        rep.OK_BUTTON.PerformClick()
+        App.Pump()
+        Dim rows = DirectCast(rep.DGV.DataSource, DataTable)
+        Close(rep)
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub Loan_summary_lists_the_days_loans_with_their_customer()
+        Dim main = Start()
+        Dim acc = NewAccount("SUMMARY HOLDER", 3)
+        NewLoan("PB-S1", acc, "ACTIVE", Now.Date, 7500, 1.5D, "FULL MONTH")
+        Dim r = Report(main, main.PB_LOANSUMMARY).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("LoanNo")) = "PB-S1")
+        Assert.Equal("SUMMARY HOLDER", CStr(r("Customer")))
+        Assert.Equal(7500D, CDec(r("Amount")))
+        Assert.Equal("ACTIVE", CStr(r("Status")))
+    End Sub
+
+    <Fact>
+    Public Sub Chit_receipts_and_members_reports_list_the_members_instalment()
+        Dim main = Start()
+        Dim acc = NewAccount("REPORT MEMBER", 3)
+        Exec("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,Prefix) Values('REP5',5,5000,1,'" & Format(Now.Date, "yyyy-MM-dd") & "','PM:06:00','(11+1) Gold',1000,'MONTHLY','')")
+        Dim grp = CInt(Exec("Select ID from ChitGroup Where Name='REP5'"))
+        Exec("Insert Into Chitmembers(ChitGroup,ChitNo,AccountID,SNo,Date,Status) Values(" & grp & ",'RP-1'," & acc & ",1,'" & Format(Now.Date, "yyyy-MM-dd") & "','ACTIVE')")
+        Dim member = CInt(Exec("Select ID from Chitmembers Where ChitNo='RP-1'"))
+        Exec("Insert Into ChitReceipt(SNo,Name,ChitSNo,ChitMemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID,Paid) Values(1,'REP5/1/1',1," & member & "," & grp & ",5000,1000,0,'" & Format(Now.Date, "yyyy-MM-dd") & "'," & acc & ",1000)")
+        Dim rid = CInt(Exec("Select ID from ChitReceipt Where ChitMemberID=" & member))
+        Exec("Insert Into Cash_Body(VNo,Type,Date,Contra,Account,ChitReceiptID,ChitGroupID,ChitMemberID,Credit,Debit,GoldGain) Values('CRV-900','Cash','" & Format(Now.Date, "yyyy-MM-dd") & "',37," & acc & "," & rid & "," & grp & "," & member & ",1000,0,'0.2')")
+        Dim receipts = Report(main, main.CH_CHITRECEIPTS).Rows.Cast(Of DataRow)().Where(Function(x) x.Table.Columns.Cast(Of DataColumn)().Any(Function(c) CStr(x(c) & "") = "CRV-900")).ToList()
+        Assert.Single(receipts)
+        Assert.Equal(1000D, CDec(receipts(0)("Amount")))
+        Dim members = Report(main, main.CH_CHITMEMBERS).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("ChitNo")) = "RP-1")
+        Assert.Equal("REPORT MEMBER", CStr(members("Member")))
+        Assert.Equal("REP5", CStr(members("ChitGroup")))
+    End Sub
+
+    <Fact>
+    Public Sub Loan_expired_and_loan_closed_list_their_loans()
+        Dim main = Start()
+        Dim acc = NewAccount("EXPIRY HOLDER", 3)
+        ' Lent a year ago: its return date is today.
+        NewLoan("PB-E1", acc, "ACTIVE", Now.Date.AddMonths(-12), 4000, 2, "FULL MONTH")
+        NewLoan("PB-C1", acc, "CLOSED", Now.Date.AddMonths(-3), 3000, 2, "FULL MONTH")
+        App.Click(main.PB_LOANEXPIRED)
+        Dim f = Child(Of Master_PawnMEMBER)(main)
+        Dim loans = f.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(f.A_SNo.Name).Value)).ToList()
+        Assert.Contains("PB-E1", loans)
+        Assert.DoesNotContain("PB-C1", loans)
+        Close(f)
+        App.Click(main.PB_LOANCLOSED)
+        f = Child(Of Master_PawnMEMBER)(main)
+        loans = f.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(f.A_SNo.Name).Value)).ToList()
+        Assert.Contains("PB-C1", loans)
+        Assert.DoesNotContain("PB-E1", loans)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Attendance_and_salary_reports_list_the_days_attendance()
+        Dim main = Start()
+        Dim staff = NewAccount("STAFF REPORT", 6, ",BasicSalary,Bata", ",9000,50")
+        Exec("Insert Into Staffattendance_Body(Account,Date,Morning,Evening,Permission) Values(" & staff & ",'" & Format(Now.Date, "yyyy-MM-dd") & "',1,0.5,'LATE')")
+        Dim r = Report(main, main.PL_DAILYATTENDANCE).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("Employee")) = "STAFF REPORT")
+        Assert.Equal(1D, CDec(r("Morning")))
+        Assert.Equal(0.5D, CDec(r("Evening")))
+        Assert.Equal("LATE", CStr(r("Permission")))
+        ' Three quarters of a day: 9000 / 30 x 0.75 + 50 x 0.75.
+        Dim pay = Report(main, main.PL_SALARYSTATEMENT).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("Employee")) = "STAFF REPORT")
+        Assert.Equal(0.8D, Math.Round(CDec(pay("Days")), 1))
+        Assert.Equal(262.5D, CDec(pay("Salary")))
+    End Sub
+
+    ''' <summary>A receipt that pays more interest or principal than is due, or a discount above what is paid, is refused and writes nothing.</summary>
+    <Theory>
+    <InlineData("500", "0", "0", "Excess interest not allowed")>
+    <InlineData("400", "10001", "0", "Excess loan not allowed")>
+    <InlineData("0", "0", "50", "Invalid discount")>
+    Public Sub Pawn_receipt_refuses_amounts_beyond_the_dues(interest As String, principal As String, discount As String, message As String)
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN EXCESS " & message, 3)
+        Dim loanNo = "PB-X" & Threading.Interlocked.Increment(serial)
+        Dim id = NewLoan(loanNo, acc, "ACTIVE", #2026-01-10#, 10000, 2, "HALF MONTH(UPTO 15)")
+        ' Two months' interest is due on 10 April: 400.
+        Dim f = OpenReceipt(main, loanNo, acc, #2026-04-10#)
+        f.InterestReceipt.Text = interest
+        f.LoanReceipt.Text = principal
+        f.Discount.Text = discount
+        f.Summary()
+        Assert.Contains(message, f.LError.Text)
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.OK, Function(m) m.Visible)
+        ClickOn(f, "BTNSave")
+        Assert.Equal(0, CInt(Exec("Select Count(*) from Cash_Body Where PBID=" & id)))
+        Assert.Equal("ACTIVE", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Chit_payment_shows_the_members_paid_and_pending_dues()
+        Dim main = Start()
+        Dim acc = NewAccount("PAYOUT MEMBER", 3)
+        Exec("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,Prefix) Values('PAY2',2,2000,1,'2026-01-05','PM:06:00','(11+1) Gold',1000,'MONTHLY','')")
+        Dim grp = CInt(Exec("Select ID from ChitGroup Where Name='PAY2'"))
+        Exec("Insert Into Chitmembers(ChitGroup,ChitNo,AccountID,SNo,Date,Status) Values(" & grp & ",'PY-1'," & acc & ",1,'2026-01-05','ACTIVE')")
+        Dim member = CInt(Exec("Select ID from Chitmembers Where ChitNo='PY-1'"))
+        Exec("Insert Into ChitReceipt(SNo,Name,ChitSNo,ChitMemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID,Paid) Values(1,'PAY2/1/1',1," & member & "," & grp & ",2000,1000,0,'2026-01-05'," & acc & ",1000)")
+        Exec("Insert Into ChitReceipt(SNo,Name,ChitSNo,ChitMemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID,Paid) Values(2,'PAY2/1/2',1," & member & "," & grp & ",2000,1000,0,'2026-02-05'," & acc & ",0)")
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "PY-1"))
+        App.Click(main.CH_CHITPAYMENT)
+        Dim f = Child(Of frmChitPaymentform)(main)
+        Assert.Equal("PAYOUT MEMBER", f.LAccount.Text)
+        Assert.Equal("PAY2", f.LChitGroup.Text)
+        Assert.Equal(2D, CDec(Val(f.LDues.Text)))
+        Assert.Equal(1D, CDec(Val(f.LPaidDues.Text)))
+        Assert.Equal(1D, CDec(Val(f.LBalanceDues.Text)))
+        Assert.Equal(1000D, CDec(Val(f.LPaid.Text)))
+        Assert.False(f.LMatured.Visible)
         Close(f)
     End Sub
 

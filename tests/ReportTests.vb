@@ -150,7 +150,25 @@ Public Class ReportTests
         App.Click(main.AC_ACCOUNTLEDGER_CASH)
         Dim rep = main.MdiChildren.OfType(Of SelnoNix.MASTER_REPORT2)().Last()
         Try
-            rep.Ttextname1.Text = "RAMU"
+            ' The account is picked from the list the button beside the box opens.
+            Dim listed As New List(Of String)
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+                Sub(s)
+                    s.SEARCHTXT.Text = "RA"
+                    App.Pump()
+                    For Each r As DataGridViewRow In s.DGV.Rows
+                        listed.Add(CStr(r.Cells(1).Value))
+                    Next
+                    Dim ramu = s.DGV.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = "RAMU")
+                    If ramu IsNot Nothing Then
+                        s.DGV.CurrentCell = ramu.Cells(1)
+                        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.DGV, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                    End If
+                    ClickControl(s.BTN_OK)
+                End Sub)
+            ClickControl(rep.BTN_textname1)
+            Assert.Contains("RAMU", listed)
+            Assert.Equal("RAMU", rep.Ttextname1.Text)
             rep.OK_BUTTON.PerformClick()
             App.Pump()
             Dim moves = Rows(rep).Rows.Cast(Of DataRow)().Where(Function(r) r("VNo").ToString() <> "").ToList()
@@ -166,6 +184,11 @@ Public Class ReportTests
             Dim preview = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Text = "Print Preview")
             Assert.NotNull(preview)
             Assert.True(CInt(CallByName(preview, "PageCount", CallType.Get)) >= 1)
+            ' The preview prints the grid's rows: the sale, the receipt and the total line.
+            Dim printed = DirectCast(CallByName(preview, "Lines", CallType.Get), String())
+            Assert.Contains(printed, Function(l) l.Contains("S1") AndAlso l.Contains("4180"))
+            Assert.Contains(printed, Function(l) l.Contains("R1") AndAlso l.Contains("1000"))
+            Assert.Contains(printed, Function(l) l.Contains("TOTAL") AndAlso l.Contains("3180.Dr"))
             preview.Close()
         Finally
             rep.Close()
@@ -179,6 +202,103 @@ Public Class ReportTests
             Assert.Equal(6180D, CDec(Row(rep, "Particulars", "SALES")("Credit")))
             Assert.Equal(4180D, CDec(Row(rep, "Particulars", "TORLAREL CREDIT")("Debit")))
             Assert.Equal(10000D, CDec(Row(rep, "Particulars", "GOLDSMITH PURCHASE CREDIT")("Credit")))
+        Finally
+            rep.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Raises a control's Click as the mouse does (labels used as buttons).</summary>
+    Private Shared Sub ClickControl(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Preview() As Form
+        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Text = "Print Preview")
+    End Function
+
+    <Fact>
+    Public Sub Drill_down_opens_the_customers_account_details_and_prints_them()
+        Dim rep = Run(Start(), "SI_SALES_BILL_SUMMARY")
+        Dim details As New List(Of String)
+        Dim printed As String() = {}
+        Dim fault = ""
+        Try
+            ' The customer cell of bill S1 focused, then Goto > Edit History in the grid's menu.
+            rep.GridView1.FocusedRowHandle = Rows(rep).Rows.IndexOf(Row(rep, "VNo", "S1"))
+            rep.GridView1.FocusedColumn = rep.GridView1.Columns("Customer")
+            Dialogs.OnDialog(Of SelnoNix.frmAccountDetails)(
+                Sub(d)
+                    Try
+                        For Each r As DataRow In DirectCast(d.GRID.DataSource, DataTable).Rows
+                            details.Add(r(0) & "|" & Val(r(6) & "") & "|" & Val(r(13) & ""))
+                        Next
+                        ClickControl(d.BTN_Print)
+                        Dim p = Preview()
+                        If p IsNot Nothing Then printed = DirectCast(CallByName(p, "Lines", CallType.Get), String()) : p.Close()
+                    Catch ex As Exception
+                        fault = ex.ToString()
+                    Finally
+                        d.Close()
+                    End Try
+                End Sub)
+            rep.EditHistory.PerformClick()
+            Assert.Equal("", fault)
+            ' The credit line: the customer's sales and the ledger balance (6180 sale - 2000 cash - 1000 receipt).
+            Assert.Equal({"Credit|6180|3180"}, details.ToArray())
+            Assert.Contains(printed, Function(l) l.StartsWith("Credit") AndAlso l.Contains("3180"))
+        Finally
+            rep.Close()
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData("PI_PURCHASE_BILL_SUMMARY", "VNo", "P1", "NetAmount", "10000")>
+    <InlineData("SI_PRODUCT_SALES_SUMMARY", "Product", "RING", "Tax", "180")>
+    <InlineData("SI_SALES_PROFIT_INFO", "VNo", "S1", "Profit", "2000")>
+    <InlineData("AC_PROFIT_LOSS", "Particulars", "PURCHASE", "Expense", "10000")>
+    <InlineData("AC_BALANCE_SHEET", "Group", "CUSTOMER", "Assets", "3180")>
+    <InlineData("AC_BALANCE_SHEET", "Group", "SUPPLIER", "Liabilities", "10000")>
+    <InlineData("AC_GROUP_LEDGER", "Account", "GOLDSMITH", "Balance", "-10000")>
+    <InlineData("PR_STOCK_LEDGER", "VNo", "S1", "Weight", "6")>
+    Public Sub Report_figures_come_from_the_entries(item As String, keyColumn As String, key As String, column As String, expected As String)
+        Dim rep = Run(Start(), item)
+        Try
+            Assert.Equal(CDec(expected), CDec(Row(rep, keyColumn, key)(column)))
+        Finally
+            rep.Close()
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData("1.Today", 1)>
+    <InlineData("2.This Week", 1)>
+    <InlineData("3.This Month", 1)>
+    <InlineData("4.Last Day", 0)>
+    <InlineData("5.Last Week", 0)>
+    <InlineData("6.Last Month", 0)>
+    <InlineData("7.Financial Year", 1)>
+    Public Sub Quick_date_ranges_set_the_dates_the_report_lists(quick As String, bills As Integer)
+        Dim main = Start()
+        App.Click(main.SI_SALES_BILL_SUMMARY)
+        Dim rep = main.MdiChildren.OfType(Of SelnoNix.MASTER_REPORT2)().Last()
+        Try
+            Dim t = Date.Today, dow = CInt(t.DayOfWeek), month1 = t.AddDays(1 - t.Day)
+            Dim expected As Date() = Nothing
+            Select Case quick(0)
+                Case "1"c : expected = {t, t}
+                Case "2"c : expected = {t.AddDays(-dow), t.AddDays(6 - dow)}
+                Case "3"c : expected = {month1, month1.AddMonths(1).AddDays(-1)}
+                Case "4"c : expected = {t.AddDays(-1), t.AddDays(-1)}
+                Case "5"c : expected = {t.AddDays(-dow - 7), t.AddDays(-dow - 1)}
+                Case "6"c : expected = {month1.AddMonths(-1), month1.AddDays(-1)}
+                Case "7"c : expected = {CDate(SqlStandIn.Scalar(company, "Select StartDate From Master_Company Where ID=1")), CDate(SqlStandIn.Scalar(company, "Select EndDate From Master_Company Where ID=1"))}
+            End Select
+            rep.TQuick.SelectedItem = quick
+            Assert.Equal(expected(0), rep.Tfromdate.Value.Date)
+            Assert.Equal(expected(1), rep.Ttodate.Value.Date)
+            rep.OK_BUTTON.PerformClick()
+            App.Pump()
+            Assert.Equal(bills, Rows(rep).Rows.Count)
         Finally
             rep.Close()
         End Try

@@ -6,15 +6,22 @@ Public Class SalesTests
     Private Shared db As String
     Private Shared main As SelnoNix.MAINFORM
 
-    Private Shared Function Company() As SelnoNix.MAINFORM
-        If db Is Nothing Then
-            db = NewCompany("SALES_J7B")
+    Private Shared ReadOnly made As New HashSet(Of String)
+
+    ''' <summary>Logs in to the named company, restored and given the fixture rows on first use (bill numbers and returns of one test stay out of another's company).</summary>
+    Private Shared Function Company(Optional name As String = "SALES_J7B") As SelnoNix.MAINFORM
+        If made.Add(name) Then
+            db = NewCompany(name)
             ' A tagged gold ring, as a purchase leaves it: product and batch (tag) rows.
             Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'RING', N'GOLD', N'Gold', N'Weight Wise Rate', 0, 1, 0)")
             Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
             Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG1', (Select ID From Master_Product Where Name='RING'), 1, 50000, 50000, 45000, 8.5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 8.5, 0)")
             Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG2', (Select ID From Master_Product Where Name='RING'), 1, 30000, 30000, 27000, 5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 5, 0)")
+            For Each t In {"TAG3", "TAG4", "TAG5"}
+                Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'" & t & "', (Select ID From Master_Product Where Name='RING'), 1, 60000, 60000, 54000, 10, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 10, 0)")
+            Next
         End If
+        db = name
         main = Session.Login(db, "ADMIN", "admin")
         Return main
     End Function
@@ -152,6 +159,8 @@ Public Class SalesTests
             Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
             Assert.Equal(30900D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='ES-1'")))
             Assert.Equal(CLng(Q("Select ID From Master_Account Where AccountType=103")), CLng(Q("Select Contra From Sales_Header Where VNo='ES-1'")))
+            ' Written as an estimate bill, the kind Bills Inspect lists on its estimate side.
+            Assert.Equal("ESTIMATE IN SALES", Q("Select InvoiceType From Sales_Header Where VNo='ES-1'"))
             Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='ES-1' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG2')")))
         Finally
             CloseAll()
@@ -201,6 +210,251 @@ Public Class SalesTests
             CloseAll()
             Exec("DELETE FROM Sales_Body WHERE VNo='OLD-1'")
             Exec("DELETE FROM Sales_Header WHERE VNo='OLD-1'")
+            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
+        End Try
+    End Sub
+
+    ''' <summary>Bills a tag from the menu item's sales form with the whole bill paid in cash; returns the bill number.</summary>
+    Private Shared Function Sell(item As DevExpress.XtraBars.BarItem, tag As String) As String
+        App.Click(item)
+        Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+        Assert.NotNull(frm)
+        Scan(frm, tag)
+        Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        C(frm, "TCashreceipt").Text = C(frm, "LInvoicevalue").Text
+        Dim vno = C(frm, "TInvoice").Text
+        Dialogs.Answer("failed", "OK")
+        Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+        Assert.Equal(0, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Return vno
+    End Function
+
+    <Fact>
+    Public Sub Bills_inspect_moves_a_sale_to_the_estimate_series()
+        Company("SALES_J7C")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            Dim vno = Sell(main.SI_SALES_INVOICE, "TAG3")
+            Dim id = CLng(Q("Select ID From Sales_Header Where VNo='" & vno & "'"))
+            ' The bill is written as an original (SALES) bill, so Bills Inspect lists it.
+            Assert.Equal("SALES", Q("Select InvoiceType From Sales_Header Where ID=" & id))
+            CloseAll()
+            App.Click(main.SI_BILLS_INSPECT)
+            Dim frm = Child(Of SelnoNix.frmConvertBILL)()
+            Dim o = CType(C(frm, "ODGV"), DataGridView)
+            Dim row = o.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("OVNo").Value) = vno)
+            o.CurrentCell = row.Cells("OVNo")
+            Dialogs.Answer("Confirm To Change", "Yes")
+            Raise(frm.BTN_Move_To_Estimate, "OnClick", EventArgs.Empty)
+            ' Renumbered in the estimate series, header and lines together.
+            Dim newVno = CStr(Q("Select VNo From Sales_Header Where ID=" & id))
+            Assert.NotEqual(vno, newVno)
+            Assert.Equal("ESTIMATE IN SALES", Q("Select InvoiceType From Sales_Header Where ID=" & id))
+            Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='" & newVno & "' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG3')")))
+            Assert.Equal(0, CInt(Q("Select Count(*) From Sales_Body Where VNo='" & vno & "'")))
+            Dim e = CType(C(frm, "EDGV"), DataGridView)
+            Assert.Contains(e.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("EVNo").Value) = newVno)
+            Assert.DoesNotContain(o.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("OVNo").Value) = vno)
+            ' And back to the original series under a new SI number.
+            e.CurrentCell = e.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("EVNo").Value) = newVno).Cells("EVNo")
+            Dialogs.Answer("Confirm To Change", "Yes")
+            Raise(frm.BTN_MoveTo_Original, "OnClick", EventArgs.Empty)
+            Dim backVno = CStr(Q("Select VNo From Sales_Header Where ID=" & id))
+            Assert.StartsWith("SI-", backVno)
+            Assert.Equal("SALES", Q("Select InvoiceType From Sales_Header Where ID=" & id))
+            Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='" & backVno & "'")))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Cash_bill_is_refused_when_the_cash_received_is_short()
+        Company()
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            App.Click(main.SI_SALES_INVOICE)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Dim vno = C(frm, "TInvoice").Text
+            Scan(frm, "TAG2")
+            ' 30900 due, 30000 received: the cash bill stays open and nothing is written.
+            C(frm, "TCashreceipt").Text = "30000"
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.StartsWith("Cashbill Not Allow Less Than", C(frm, "LStatus").Text)
+            Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(0, CInt(Q("Select Count(*) From Sales_Header Where VNo='" & vno & "'")))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Sales_approval_sends_a_tag_out_on_approval()
+        Company()
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            Dim vno = Sell(main.SI_SALES_APPROVALS, "TAG4")
+            ' 10 g at 6000 = 60000, GST 3% = 1800, kept in the approval (SALESORDER) tables.
+            Assert.Equal(61800D, CDec(Q("Select InvoiceValue From SALESORDER_Header Where VNo='" & vno & "'")))
+            Assert.Equal(CLng(Q("Select ID From Master_Account Where AccountType=104")), CLng(Q("Select Contra From SALESORDER_Header Where VNo='" & vno & "'")))
+            Assert.Equal(1, CInt(Q("Select Count(*) From SALESORDER_Body Where VNo='" & vno & "' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG4')")))
+            Assert.Equal(0, CInt(Q("Select Count(*) From Sales_Header Where VNo='" & vno & "'")))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Customer_order_is_booked_with_its_line()
+        Company()
+        Try
+            App.Click(main.SI_CUSTOMER_ORDER)
+            Dim frm = Child(Of SelnoNix.frmOrderform)()
+            Assert.NotNull(frm)
+            Dim vno = C(frm, "LVNo").Text
+            Assert.StartsWith("O-", vno)
+            Dim g = CType(C(frm, "PGrid"), DataGridView)
+            Dim r = g.Rows.Add()
+            Dim ring = Q("Select ID From Master_Product Where Name='RING'")
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = "RING"
+                                                               d.SEARCHTXT.Tag = ring
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            g.Rows(r).Cells("Productname").Value = "RING"
+            Raise(g, "OnCellEndEdit", New DataGridViewCellEventArgs(g.Columns("Productname").Index, r))
+            Assert.Equal(CLng(ring), CLng(g.Rows(r).Cells("Productname").Tag))
+            g.Rows(r).Cells("Weight").Value = "10"
+            g.Rows(r).Cells("WastageRate").Value = "8"
+            g.Rows(r).Cells("Rate").Value = "5000"
+            g.Rows(r).Cells("MakingCharges").Value = "500"
+            g.Rows(r).Cells("Tax").Value = "3"
+            Raise(g, "OnCellEndEdit", New DataGridViewCellEventArgs(g.Columns("Weight").Index, r))
+            ' (10 g + 8% wastage) x 5000 + 500 = 54500, GST 3% = 1635.
+            Assert.Equal("56135", C(frm, "LAmount").Text)
+            ' An advance of 20000 in cash through the tender (F9) leaves 36135 to pay.
+            Dialogs.OnDialog(Of SelnoNix.frmTENDER)(Sub(t)
+                                                         t.TMode.Text = "Cash"
+                                                         t.TCash.Text = "20000"
+                                                         Raise(C(t, "Ok_btn"), "OnClick", EventArgs.Empty)
+                                                     End Sub)
+            Key(frm, Keys.F9)
+            Assert.Equal("36135", C(frm, "LBalance").Text)
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Dim id = CLng(Q("Select ID From Sales_Order_Header Where VNo='" & vno & "'"))
+            Assert.Equal(56135D, CDec(Q("Select NetAmount From Sales_Order_Header Where ID=" & id)))
+            Assert.Equal(36135D, CDec(Q("Select Balance From Sales_Order_Header Where ID=" & id)))
+            Assert.Equal(20000D, CDec(Q("Select CashReceipt From Sales_Order_Header Where ID=" & id)))
+            Assert.Equal(10D, CDec(Q("Select Weight From Sales_Order_Body Where ID=" & id)))
+            Assert.Equal(54500D, CDec(Q("Select Taxable From Sales_Order_Body Where ID=" & id)))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ''' <summary>A pump's meter reading and a cash and a credit bill of today, in a company of their own.</summary>
+    Private Shared Function DailyCompany() As String
+        Static daily As String
+        If daily Is Nothing Then
+            daily = NewCompany("SALES_DAILY7")
+            Dim today = Format(Date.Today, "yyyy-MM-dd")
+            SqlStandIn.Scalar(daily, "INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PUMP 1', N'PUMP', N'PUMP', N'PUMP', N'PUMP', 0, 0, N'', 1, 0, 0, 0)")
+            SqlStandIn.Scalar(daily, "INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'RAVI TRANSPORT', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
+            SqlStandIn.Scalar(daily, "INSERT INTO Pumpreading_Body (Pumpname, Opening, Closing, Testing, Balance, SalesRate, Date) VALUES ((Select ID From Master_Account Where Name='PUMP 1'), 1000, 1105, 5, 100, 100, '" & today & "')")
+            SqlStandIn.Scalar(daily, "INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, Company) VALUES (N'SI-1', 37, 1, '" & today & "', 5000, 5000, 1)")
+            SqlStandIn.Scalar(daily, "INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, Company) VALUES (N'SI-2', (Select ID From Master_Account Where Name='RAVI TRANSPORT'), 1, '" & today & "', 3000, 3000, 1)")
+            SqlStandIn.Scalar(daily, "INSERT INTO Tank_Master (Name, Capacity, OILType) VALUES (N'TANK 1', N'20000', N'PETROL')")
+            SqlStandIn.Scalar(daily, "INSERT INTO Tank_Reading (TankName, Date, Openingstock, Receipt, Sales, ClosingStock, ClosingQTY, Variation) VALUES ((Select ID From Tank_Master Where Name='TANK 1'), '" & today & "', 5000, 1000, 100, 5900, 5890, -10)")
+        End If
+        main = Session.Login(daily, "ADMIN", "admin")
+        Return daily
+    End Function
+
+    ''' <summary>The report grid's cell of the line with the given particulars.</summary>
+    Private Shared Function Line(g As DataGridView, particulars As String, column As String) As String
+        Return CStr(g.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Particulars").Value) = particulars).Cells(column).Value)
+    End Function
+
+    <Fact>
+    Public Sub Daily_report_shows_the_days_meter_sales_bills_and_cash()
+        DailyCompany()
+        Try
+            App.Click(main.SI_DAILY_REPORT)
+            Dim frm = Child(Of SelnoNix.Daily_Generate)()
+            Raise(frm.BTN_Showdata, "OnClick", EventArgs.Empty)
+            Dim rep = frm.CPanel.Controls.OfType(Of SelnoNix.Daily_Analysis)().Single()
+            Dim g = CType(C(rep, "DGV"), DataGridView)
+            ' 100 l sold at 100 = 10000 by meter; 3000 billed on credit, so 7000 came in cash.
+            Assert.Equal("10000.00", Line(g, "TOTAL METER SALES", "Amount"))
+            Assert.Equal("3000.00", Line(g, "TOTAL CREDIT SALES", "Amount"))
+            Assert.Equal("5000.00", Line(g, "CASH BILLS", "Amount"))
+            Assert.Equal("7000.00", Line(g, "NET CASH", "Amount"))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Daily_tally_report_sets_meter_against_bills()
+        DailyCompany()
+        Try
+            App.Click(main.SI_DAILY_TALLY_REPORT)
+            Dim frm = Child(Of SelnoNix.Daily_Tally_Generate)()
+            Raise(frm.BTN_Showdata, "OnClick", EventArgs.Empty)
+            Dim rep = frm.CPanel.Controls.OfType(Of SelnoNix.Daily_Tally_Analysis)().Single()
+            Dim g = CType(C(rep, "DGV"), DataGridView)
+            Assert.Equal("-10.000", Line(g, "TANK 1", "Variation"))
+            Assert.Equal("8000.00", Line(g, "SALES BY BILL", "Variation"))
+            Assert.Equal("5000.00", Line(g, "CASH BILLS", "Variation"))
+            Assert.Equal("2000.00", Line(g, "DIFFERENCE (METER - BILL)", "Variation"))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Sale_and_return_move_the_tag_stock_and_the_cash_book()
+        Company("SALES_J7C")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Dim stock = Function() CDec(Q("Select Sum(RQty)-Sum(IQty) From Torlarel_Stock Where TagNo='TAG5'"))
+        Try
+            Assert.Equal(1D, stock())
+            Dim vno = Sell(main.SI_SALES_INVOICE, "TAG5")
+            Assert.Equal(0D, stock())
+            ' 10 g at 6000 + GST 3% = 61800 paid in cash: the cash book takes it in.
+            Assert.Equal(61800D, CDec(Q("Select Sum(IsNull(Receipt,0))-Sum(IsNull(Payment,0)) From SubsidaryBook Where VNo='" & vno & "'")))
+            CloseAll()
+
+            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
+            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
+            App.Click(main.SI_SALESRETURN_INVOICE)
+            Dim frm = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = vno
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            Raise(C(frm, "GATYPE"), "OnClick", EventArgs.Empty)
+            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+            Dim t = C(frm, "TBatchNo")
+            t.Text = "TAG5"
+            Key(t, Keys.Enter)
+            For i = 1 To 20
+                App.Pump()
+            Next
+            Assert.Equal(61800D, CDec(C(frm, "LInvoicevalue").Text))
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Dim rvno = CStr(Q("Select Max(VNo) From SALESRETURN_Body Where BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG5')"))
+            Assert.NotNull(rvno)
+            ' The tag is back in stock and the cash paid back: the customer is square.
+            Assert.Equal(1D, stock())
+            Assert.Equal(-61800D, CDec(Q("Select Sum(IsNull(Receipt,0))-Sum(IsNull(Payment,0)) From SubsidaryBook Where VNo='" & rvno & "'")))
+        Finally
+            For Each r In main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)()
+                CType(C(r, "PGrid"), DataGridView).Rows.Clear()
+            Next
+            CloseAll()
             Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
         End Try
     End Sub

@@ -101,7 +101,7 @@ Public Class StockTests
         Dim db = company.Value
         If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
             SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
-            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix) Values('TAGRING','GOLD',0,'GOLD',1,'TR')")
+            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix,Wholesale) Values('TAGRING','GOLD',0,'GOLD',1,'TR',0)")
         End If
         App.Click(main.PR_TAG_ENTRY)
         Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
@@ -138,7 +138,7 @@ Public Class StockTests
         Dim result = lot.Netweight.Text
         CloseChildren(main)
         Assert.Equal("CARAT/CARAT", unit)
-        Assert.Equal("1", lotNo)
+        Assert.Equal((CInt(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_LotEntry")) + 1).ToString, lotNo)
         Assert.Equal(CDec(net), CDec(result))
     End Sub
 
@@ -184,7 +184,7 @@ Public Class StockTests
     Private Shared Sub SaveTag(main As MAINFORM, db As String, tagNo As String, weight As String)
         If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
             SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
-            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix) Values('TAGRING','GOLD',0,'GOLD',1,'TR')")
+            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix,Wholesale) Values('TAGRING','GOLD',0,'GOLD',1,'TR',0)")
         End If
         App.Click(main.PR_TAG_ENTRY)
         Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
@@ -213,9 +213,10 @@ Public Class StockTests
         App.Pump()
         loc.TCode.Text = "TR951"
         Press(loc.BTN_Add)
-        Dim rows = loc.Manual.Rows.Count
+        Dim tags = loc.Manual.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(loc.MTagno.Name).Value & "")).ToList()
         CloseChildren(main)
-        Assert.Equal(1, rows)
+        Assert.Contains("TR951", tags)
+        Assert.Equal(CInt(SqlStandIn.Scalar(db, "Select Count(*) From Torlarel_Stocksummary Where Location='COUNTER 2'")), tags.Count)
         Assert.Equal("COUNTER 2", CStr(SqlStandIn.Scalar(db, "Select L.Name From Master_BatchList B Join Master_Location L On L.ID=B.Location Where B.BatchNo='TR951'")))
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Location_Transfer T Join Master_Location L On L.ID=T.LocationTo Where L.Name='COUNTER 2' And T.Qty=1 And T.Weight=3.25")))
     End Sub
@@ -236,6 +237,290 @@ Public Class StockTests
         Assert.Equal(1, rows)
         Assert.Equal(2.5D, CDec(total))
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='TR952' And LStock=1 And LWeight=2.5 And LDate='" & Format(Now.Date, "yyyy-MM-dd") & "'")))
+    End Sub
+
+    ''' <summary>Lot entry: the lot is saved and tag entry opens on it; the tag takes the lot's product and purity and is tied to the lot.</summary>
+    <Fact>
+    Public Sub Lot_entry_saves_the_lot_and_tags_it()
+        Dim main = Login()
+        Dim db = company.Value
+        SaveTag(main, db, "TR900", "1")
+        App.Click(main.PR_LOT_ENTRY)
+        Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
+        lot.Itemtype.Text = "GOLD"
+        lot.Itemname.Text = "TAGRING"
+        lot.PPurity.Text = "T22K"
+        lot.Pcs.Text = "2"
+        lot.GrsWeight.Text = "9"
+        lot.TagNo.Text = "1"
+        lot.BillNo.Text = "LB1"
+        Dim product As String = Nothing, purity As String = Nothing
+        Dialogs.OnDialog(Of frmTagEntry_II)(
+            Sub(t)
+                product = t.Productname.Text
+                purity = t.Purity.Text
+                t.TagNo.Text = "TR961"
+                t.Pieces.Text = "1"
+                t.GrsWeight.Text = "4.5"
+                Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+                Press(t.BTNSave)
+            End Sub)
+        Press(lot.BTNSave)
+        CloseChildren(main)
+        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where BillNo='LB1' And Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
+        Assert.Equal("TAGRING", product)
+        Assert.Equal("T22K", purity)
+        Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))
+    End Sub
+
+    ''' <summary>Stock tally: the counter's tags load as actual stock; a scanned tag is verified, an unknown one is refused, and pending is what is left.</summary>
+    <Fact>
+    Public Sub Stock_tally_verifies_scanned_tags_against_the_counter()
+        Dim main = Login()
+        Dim db = company.Value
+        MakeMasters(main)
+        SaveTag(main, db, "TR971", "2")
+        SaveTag(main, db, "TR972", "3")
+        SqlStandIn.Scalar(db, "Update Master_BatchList Set Location=(Select ID From Master_Location Where Name='COUNTER 1') Where BatchNo In ('TR971','TR972')")
+        App.Click(main.PR_STOCK_TALLY)
+        Dim st = main.MdiChildren.OfType(Of frmSTOCKTally)().Single()
+        st.SSection.SelectedIndex = st.SSection.Properties.Items.IndexOf("SHOWROOM")
+        App.Pump()
+        st.SLocation.SelectedIndex = st.SLocation.Properties.Items.IndexOf("COUNTER 1")
+        App.Pump()
+        Press(st.BTNLoad)
+        Dim actual = st.Actual.Rows.Count
+        st.TCode.Text = "TR971"
+        Press(st.BTN_Add)
+        Dim refused As String = Nothing
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             refused = m.Label1.Text
+                                             m.OK.PerformClick()
+                                         End Sub)
+        st.TCode.Text = "NOSUCH"
+        Press(st.BTN_Add)
+        Dim verified = st.Manual.Rows.Count
+        Dim vWeight = st.V_Weight.Text, pWeight = st.P_Weight.Text
+        CloseChildren(main)
+        Assert.Equal(CInt(SqlStandIn.Scalar(db, "Select Count(*) From Torlarel_Stocksummary Where Location='COUNTER 1' And Stock<>0 And Pcs<>0")), actual)
+        Assert.True(actual >= 2)
+        Assert.Equal(1, verified)
+        Assert.Equal(2D, CDec(vWeight))
+        Assert.Equal(CDec(SqlStandIn.Scalar(db, "Select Sum(Stock) From Torlarel_Stocksummary Where Location='COUNTER 1' And Stock<>0 And Pcs<>0")) - 2D, CDec(pWeight))
+        Assert.Equal("NOSUCH is not in this stock", refused)
+    End Sub
+
+    ''' <summary>Opening stock: a product's pieces and weight typed in the grid are saved on the product, and the net value is weight times rate.</summary>
+    <Fact>
+    Public Sub Opening_stock_cell_edit_saves_the_product_opening()
+        Dim main = Login()
+        Dim db = company.Value
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product Where Name='OPCOIN'")) = 0 Then
+            SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,Category,ISGroup,Type,Company,Wholesale) Values('OPCOIN','GOLD','COINS',0,'GOLD',1,1)")
+        End If
+        App.Click(main.PR_OPENING_STOCK)
+        Dim os = main.MdiChildren.OfType(Of Product_Openingstock)().Single()
+        Dim row = os.DGV.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(os.Product.Name).Value) = "OPCOIN")
+        os.DGV.CurrentCell = row.Cells(os.OpeningWeight.Name)
+        row.Cells(os.Openingstock.Name).Value = "3"
+        row.Cells(os.OpeningWeight.Name).Value = "12.5"
+        row.Cells(os.PurchaseRate.Name).Value = "400"
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(os.DGV, {New DataGridViewCellEventArgs(os.DGV.Columns(os.OpeningWeight.Name).Index, row.Index)})
+        Dim net = row.Cells(os.NetValue.Name).Value
+        CloseChildren(main)
+        Assert.Equal(5000D, CDec(net))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product Where Name='OPCOIN' And OpeningStock=3 And OpeningWeight=12.5")))
+    End Sub
+
+    ''' <summary>Physical stock: a tag typed in the grid's barcode cell fills its line from the batch list; Save stores the voucher header and its line, and a new voucher starts.</summary>
+    <Fact>
+    Public Sub Physical_stock_scanned_tag_is_saved_in_the_voucher()
+        Dim main = Login()
+        Dim db = company.Value
+        SaveTag(main, db, "TR981", "6.25")
+        App.Click(main.PR_PHYSICAL_STOCK)
+        Dim ps = main.MdiChildren.OfType(Of Master_Physicalstock_Jwellary)().Single()
+        Dim invoice = CType(GetType(Master_Physicalstock_Jwellary).GetField("_TInvoice", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(ps), Control)
+        Dim vno = invoice.Text
+        Dim n = ps.PGrid.Rows.Add()
+        ps.PGrid.CurrentCell = ps.PGrid.Rows(n).Cells("Barcode")
+        ps.PGrid.CurrentCell.Value = "TR981"
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ps.PGrid, {New DataGridViewCellEventArgs(ps.PGrid.Columns("Barcode").Index, n)})
+        App.Pump()
+        ps.PGrid.Rows(n).Cells("Quantity").Value = "1"
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ps.PGrid, {New DataGridViewCellEventArgs(ps.PGrid.Columns("Quantity").Index, n)})
+        App.Pump()
+        Dim lines = ps.PGrid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Product").Value & "/" & r.Cells("BatchNO").Value & "/" & r.Cells("Weight").Value).ToList()
+        Dim shown As String = Nothing
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             shown = m.Label1.Text
+                                             m.OK.PerformClick()
+                                         End Sub)
+        Press(ps.BTNSave)
+        Dim nextVno = invoice.Text
+        CloseChildren(main)
+        Assert.Equal({"TAGRING/TR981/6.25"}, lines)
+        Assert.Equal("Stored Successfully", shown)
+        Assert.NotEqual(vno, nextVno)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From PHYSICALSTOCK_Header H Join PHYSICALSTOCK_Body B On B.VNo=H.VNo Join Master_BatchList T On T.ID=B.BatchNo Where H.VNo='" & vno & "' And T.BatchNo='TR981' And B.Weight=6.25 And B.Quantity=1 And H.TotalItems=1")))
+    End Sub
+
+    ''' <summary>The whole issue-6 flow from the menus: a sized product with its unit, a lot of 10 g tagged as two tags (a tag over the lot's balance refused),
+    ''' the tags in stock analysis at their counter, one moved to another counter, one adjusted, and the first counter tallied.</summary>
+    <Fact>
+    Public Sub Flow_product_lot_tags_analysis_location_adjust_tally()
+        Dim main = Login()
+        Dim db = company.Value
+        MakeMasters(main)
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='F22K'")) = 0 Then
+            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','F22K','Gold',91.6)")
+        End If
+        ' Sizes 12 and 14 from the product master's size list; then a group and a sized product with unit GMS kept at COUNTER 1.
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dialogs.Answer("Stored Successfully", "OK")
+        Dialogs.OnDialog(Of MASTER_Size)(
+            Sub(f)
+                For Each sz In {"12", "14"}
+                    f.NameTxt.Text = sz
+                    f.ValueTxt.Text = sz
+                    Press(f.BTNSave)
+                Next
+                f.Close()
+            End Sub)
+        Press(pm.BTN_Size)
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.TypeTxt.Text = "Gold"
+                f.NameTxt.Text = "FL BANGLES"
+                f.UnitTxt.Text = "GMS"
+                f.Stocklocationtxt.Text = "COUNTER 1"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.MPGroup)
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(
+            Sub(sd)
+                sd.SEARCHTXT.Text = "FL BANGLES"
+                App.Pump()
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sd.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
+            End Sub)
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.NameTxt.Text = "FL BANGLE"
+                f.UnitTxt.Text = "GMS"
+                f.Stocklocationtxt.Text = "COUNTER 1"
+                f.Sizestockchk.Text = "YES"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.BTN_Newproduct)
+        CloseChildren(main)
+        ' Lot of 10 g in two tags; the second first asks 7 g, over the 6 g left, and is refused.
+        App.Click(main.PR_LOT_ENTRY)
+        Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
+        lot.Itemname.Text = "FL BANGLE"
+        lot.PPurity.Text = "F22K"
+        lot.Pcs.Text = "2"
+        lot.GrsWeight.Text = "10"
+        lot.TagNo.Text = "2"
+        Dim refused As String = Nothing
+        Dim tagIt = Sub(t As frmTagEntry_II, tagNo As String, size As String, weight As String)
+                        t.TagNo.Text = tagNo
+                        t.Size.Text = size
+                        t.Location.Text = "COUNTER 1"
+                        t.Pieces.Text = "1"
+                        t.GrsWeight.Text = weight
+                        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+                        Press(t.BTNSave)
+                    End Sub
+        Dialogs.OnDialog(Of frmTagEntry_II)(Sub(t) tagIt(t, "FLB1", "12", "4"))
+        Dialogs.OnDialog(Of frmTagEntry_II)(
+            Sub(t)
+                t.TagNo.Text = "FLB2"
+                t.Size.Text = "14"
+                t.Location.Text = "COUNTER 1"
+                t.Pieces.Text = "1"
+                t.GrsWeight.Text = "7"
+                Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                                     refused = m.Label1.Text
+                                                     m.OK.PerformClick()
+                                                 End Sub)
+                Press(t.BTNSave)
+                tagIt(t, "FLB2", "14", "6")
+            End Sub)
+        Press(lot.BTNSave)
+        CloseChildren(main)
+        Assert.Contains("balance weight =6", refused)
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Size Where Name In ('12','14') And Type='Gold'")))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Where P.Name='FL BANGLE' And P.Parent='FL BANGLES' And P.Size='YES' And U.Name='GMS'")))
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname='FL BANGLE')")))
+        ' Stock analysis lists both tags at COUNTER 1 with their sizes.
+        App.Click(main.PR_STOCK_ANALYSIS)
+        Dim sa = main.MdiChildren.OfType(Of frmStockAnalysis_V)().Single()
+        Press(sa.BTNRefresh)
+        Dim analysed = sa.TorlarelStockDataSet1.Tables("Torlarel_Stocksummary").Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("Name") & "") = "FL BANGLE").Select(Function(r) r("TagName") & "@" & r("Location") & "#" & CDec(r("Size")).ToString("0") & "=" & CDec(r("Weight")).ToString("0.###")).OrderBy(Function(x) x).ToList()
+        CloseChildren(main)
+        Assert.Equal({"FLB1@COUNTER 1#12=4", "FLB2@COUNTER 1#14=6"}, analysed)
+        ' Location update moves FLB2 to COUNTER 2.
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = main.MdiChildren.OfType(Of frmLocation)().Single()
+        loc.SSection.SelectedIndex = loc.SSection.Properties.Items.IndexOf("SHOWROOM")
+        App.Pump()
+        loc.SLocation.SelectedIndex = loc.SLocation.Properties.Items.IndexOf("COUNTER 2")
+        App.Pump()
+        loc.TCode.Text = "FLB2"
+        Press(loc.BTN_Add)
+        CloseChildren(main)
+        ' Stock adjust marks FLB1.
+        App.Click(main.PR_STOCKADJUST)
+        Dim adj = main.MdiChildren.OfType(Of frmStockAdjust)().Single()
+        adj.TCode.Text = "FLB1"
+        Press(adj.BTN_Add)
+        CloseChildren(main)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='FLB1' And LStock=1 And LWeight=4")))
+        ' Tally of COUNTER 1: FLB1 is there and verified, FLB2 has gone to COUNTER 2.
+        App.Click(main.PR_STOCK_TALLY)
+        Dim st = main.MdiChildren.OfType(Of frmSTOCKTally)().Single()
+        st.SSection.SelectedIndex = st.SSection.Properties.Items.IndexOf("SHOWROOM")
+        App.Pump()
+        st.SLocation.SelectedIndex = st.SLocation.Properties.Items.IndexOf("COUNTER 1")
+        App.Pump()
+        Press(st.BTNLoad)
+        Dim tags = st.Actual.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(st.Tagno.Name).Value & "")).ToList()
+        st.TCode.Text = "FLB1"
+        Press(st.BTN_Add)
+        Dim verified = st.Manual.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(st.MTagno.Name).Value & "")).ToList()
+        CloseChildren(main)
+        Assert.Contains("FLB1", tags)
+        Assert.DoesNotContain("FLB2", tags)
+        Assert.Equal({"FLB1"}, verified)
+    End Sub
+
+    ''' <summary>Stock tally reads a scanned code holding "$" as the tag part, as the other scan screens do, and a tag scanned twice is verified once.</summary>
+    <Theory>
+    <InlineData("tr991")>
+    <InlineData("$TR991$1.25")>
+    <InlineData("TR991$X")>
+    Public Sub Stock_tally_scan_takes_the_tag_part_of_the_code(code As String)
+        Dim main = Login()
+        Dim db = company.Value
+        MakeMasters(main)
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='TR991'")) = 0 Then SaveTag(main, db, "TR991", "1.25")
+        SqlStandIn.Scalar(db, "Update Master_BatchList Set Location=(Select ID From Master_Location Where Name='COUNTER 2') Where BatchNo='TR991'")
+        App.Click(main.PR_STOCK_TALLY)
+        Dim st = main.MdiChildren.OfType(Of frmSTOCKTally)().Single()
+        st.SSection.SelectedIndex = st.SSection.Properties.Items.IndexOf("SHOWROOM")
+        App.Pump()
+        st.SLocation.SelectedIndex = st.SLocation.Properties.Items.IndexOf("COUNTER 2")
+        App.Pump()
+        Press(st.BTNLoad)
+        For i = 1 To 2
+            st.TCode.Text = code
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(st.TCode, {New KeyEventArgs(Keys.Enter)})
+            App.Pump()
+        Next
+        Dim verified = st.Manual.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(st.MTagno.Name).Value & "")).ToList()
+        CloseChildren(main)
+        Assert.Equal({"TR991"}, verified)
     End Sub
 
 End Class

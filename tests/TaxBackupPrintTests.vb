@@ -105,32 +105,101 @@ Public Class TaxBackupPrintTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub Gstr1_lists_the_sales_of_the_chosen_month()
-        Dim db = "J10GSTR1"
-        Dim main = Login(db)
+    ''' <summary>A customer, a 5% tax account and a product in a fresh company; returns (company, customer, tax, product).</summary>
+    Private Shared Function SeedMasters(db As String, Optional interState As Boolean = False) As Long()
         Dim company = CLng(SqlStandIn.Scalar(db, "Select Min(ID) From Master_Company"))
-        SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,RegisterNo) Values('MURUGAN STORES',3,'Customers','33CCCCC2222C1Z7')")
+        SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,RegisterNo,TaxType) Values('MURUGAN STORES',3,'Customers','33CCCCC2222C1Z7','" & If(interState, "INTER STATE TAX", "STATE TAX") & "')")
         SqlStandIn.Scalar(db, "Insert Into Master_Account(Name,AccountType,Parent,TaxRate) Values('GST 5%',4,'Duties & Taxes',5)")
         Dim cust = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='MURUGAN STORES'"))
         Dim tax = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='GST 5%'"))
         SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,HSNCode,Tax) Values('DAL 1KG','0713'," & tax & ")")
         Dim prod = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Product Where Name='DAL 1KG'"))
-        ' The screen opens on the current month; its month button needs MAINFORM.ValidDate, which is empty on the trial path.
-        Dim m = New Date(Date.Today.Year, Date.Today.Month, 1)
-        For Each s In {({"GS1", Format(m, "yyyy-MM-dd"), "200"}), ({"GS2", Format(m.AddDays(1), "yyyy-MM-dd"), "400"}), ({"GS3", Format(m.AddDays(-1), "yyyy-MM-dd"), "600"})}
-            SqlStandIn.Scalar(db, "Insert Into Sales_Header(VNo,Date,Account,Company,Taxable,NetAmount,Invoicevalue) Values('" & s(0) & "','" & s(1) & "'," & cust & "," & company & "," & s(2) & "," & s(2) & "*1.05," & s(2) & "*1.05)")
-            SqlStandIn.Scalar(db, "Insert Into Sales_Body(VNo,SNo,Product,Quantity,SalesRate,Gross,Tax,Taxable,TAXAmount,NetAmount,Company) Values('" & s(0) & "',1," & prod & ",2," & s(2) & "/2," & s(2) & "," & tax & "," & s(2) & "," & s(2) & "*0.05," & s(2) & "*1.05," & company & ")")
+        Return {company, cust, tax, prod}
+    End Function
+
+    ''' <summary>A one-line 5% bill of two units in the given header/body table pair.</summary>
+    Private Shared Sub SeedBill(db As String, table As String, vno As String, d As Date, m As Long(), taxable As Integer, Optional extraCols As String = "", Optional extraVals As String = "")
+        SqlStandIn.Scalar(db, "Insert Into " & table & "_Header(VNo,Date,Account,Company,Taxable,NetAmount,Invoicevalue" & extraCols & ") Values('" & vno & "','" & Format(d, "yyyy-MM-dd") & "'," & m(1) & "," & m(0) & "," & taxable & "," & taxable & "*1.05," & taxable & "*1.05" & extraVals & ")")
+        SqlStandIn.Scalar(db, "Insert Into " & table & "_Body(VNo,SNo,Product,Quantity,SalesRate,Gross,Tax,Taxable,TAXAmount,NetAmount,Company) Values('" & vno & "',1," & m(3) & ",2," & taxable & "/2," & taxable & "," & m(2) & "," & taxable & "," & taxable & "*0.05," & taxable & "*1.05," & m(0) & ")")
+    End Sub
+
+    ''' <summary>Picks the month's day in the program's month calendar dialog and confirms it.</summary>
+    Private Shared Sub PickMonth(d As Date)
+        Dialogs.OnDialog(Of SelnoNix.frmMonthCalender)(
+            Sub(f)
+                f.MCalender.SetDate(d)
+                f.btnOk.PerformClick()
+            End Sub)
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>Answers the next file dialog (Mono's own form) by typing the full file name and pressing Save/Open.</summary>
+    Private Shared Sub AnswerFileDialog(fileName As String)
+        Dim isFileDialog As Func(Of Form, Boolean) =
+            Function(f) f.GetType().Namespace = "System.Windows.Forms" AndAlso
+                AllControls(f).OfType(Of Button)().Any(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
+        Dialogs.OnDialog(Of Form)(
+            Sub(f)
+                Dim all = AllControls(f).ToList()
+                Dim box = all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                box.Text = fileName
+                all.OfType(Of Button)().First(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+            End Sub, isFileDialog)
+    End Sub
+
+    ''' <summary>The rows (cell texts) of one worksheet of an XML spreadsheet.</summary>
+    Private Shared Function Sheet(xls As String, name As String) As List(Of String())
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(xls)
+        Dim ns As New Xml.XmlNamespaceManager(doc.NameTable)
+        ns.AddNamespace("ss", "urn:schemas-microsoft-com:office:spreadsheet")
+        Dim rows As New List(Of String())
+        For Each r As Xml.XmlNode In doc.SelectNodes("//ss:Worksheet[@ss:Name='" & name & "']/ss:Table/ss:Row", ns)
+            rows.Add(r.SelectNodes("ss:Cell/ss:Data", ns).Cast(Of Xml.XmlNode)().Select(Function(x) x.InnerText).ToArray())
         Next
+        Return rows
+    End Function
+
+    ''' <summary>Tax Report → GST Return for the picked month → Export: the chosen file is written with every section.</summary>
+    Private Shared Function ExportGstReturn(main As SelnoNix.MAINFORM, month As Date) As String
+        Dim xls = Path.Combine(Path.GetTempPath(), "j10-gstr-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim taxForm = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
+        taxForm.BTNReturn.PerformClick()
+        Dim gst = taxForm.CPanel.Controls.OfType(Of SelnoNix.GST_Return)().Single()
+        PickMonth(month)
+        gst.Month_BTN.PerformClick()
+        Assert.Equal(Format(month, "MMMM-yyyy"), gst.Month_BTN.Text)
+        AnswerFileDialog(xls)
+        gst.BTNExport.PerformClick()
+        WaitFor(Function() File.Exists(xls) AndAlso Not gst.BW1.IsBusy)
+        App.Pump()
+        Assert.True(File.Exists(xls), "the GST return file was not written")
+        Return xls
+    End Function
+
+    <Fact>
+    Public Sub Gstr1_lists_the_sales_of_the_chosen_month_and_exports_its_file()
+        Dim db = "J10GSTR1"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        Dim june = New Date(2026, 6, 1)
+        SeedBill(db, "Sales", "GS1", june, m, 200)
+        SeedBill(db, "Sales", "GS2", june.AddDays(1), m, 400)
+        SeedBill(db, "Sales", "GS3", june.AddDays(-1), m, 600)
         App.Click(main.SI_TAX_REPORT)
+        Dim xls As String = Nothing
         Try
             Dim taxForm = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
-            ' TaxGenerate's "Sales Tax (GSTR1B)" button has no handler; the screen is put in its panel as its other buttons do.
-            Dim g As New SelnoNix.Sales_GSTR1 With {.Name = "Sales_GSTR1", .TopLevel = False}
-            taxForm.CPanel.Controls.Add(g)
-            g.Show()
+            taxForm.Customers_BTN.PerformClick()
             App.Pump()
+            Dim g = taxForm.CPanel.Controls.OfType(Of SelnoNix.Sales_GSTR1)().Single()
             Assert.Equal(Format(Date.Today, "MMMM-yyyy"), g.Month_BTN.Text)
+            PickMonth(june.AddDays(14))
+            g.Month_BTN.PerformClick()
+            Assert.Equal("June-2026", g.Month_BTN.Text)
             g.BTN_GSTR1B.PerformClick()
             WaitFor(Function() Not g.BW1.IsBusy AndAlso g.DGV.Rows.Count > 1 AndAlso CStr(g.DGV.Rows(0).Cells(3).Value) <> "")
             Dim invoices = g.DGV.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
@@ -138,14 +207,181 @@ Public Class TaxBackupPrintTests
             Assert.Equal("33CCCCC2222C1Z7", CStr(g.DGV.Rows(0).Cells(1).Value))
             Assert.Equal(420D, CDec(g.DGV.Rows(1).Cells(5).Value))
             Assert.Equal(400D, CDec(g.DGV.Rows(1).Cells(12).Value))
+
+            xls = ExportGstReturn(main, june)
+            Dim b2b = Sheet(xls, "B2B")
+            Assert.Equal({"GS1", "GS2"}, b2b.Skip(1).Select(Function(r) r(2)))
+            Assert.Equal("Invoice No", b2b(0)(2))
+            Assert.Equal("420.00", b2b(2)(4))
+            Dim hsn = Sheet(xls, "HSN")
+            Assert.Equal(2, hsn.Count)
+            Assert.Equal({"0713", "DAL 1KG"}, hsn(1).Take(2))
+            Assert.Equal(4D, CDec(hsn(1)(3)))
+            Assert.Equal(600D, CDec(hsn(1)(5)))
+        Finally
+            CloseChildren(main)
+            If xls IsNot Nothing Then File.Delete(xls)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The return's sections: a sales return of the month is a credit note and lowers the HSN totals, an estimate
+    ''' is no GST sale, an inter-state customer's tax is IGST, and purchases reach GSTR-3B.
+    ''' </summary>
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub Gst_return_counts_returns_as_notes_leaves_estimates_out_and_splits_the_tax(interState As Boolean)
+        Dim db = "J10GSTRR" & If(interState, "I", "S")
+        Dim main = Login(db)
+        Dim m = SeedMasters(db, interState)
+        Dim july = New Date(2026, 7, 1)
+        SeedBill(db, "Sales", "GR1", july.AddDays(2), m, 1000)
+        SeedBill(db, "Sales", "GE1", july.AddDays(3), m, 300, ",Invoicetype", ",'ESTIMATE IN SALES'")
+        SeedBill(db, "SalesReturn", "SR1", july.AddDays(5), m, 200, ",TowardsVNo,RefDate", ",'GR1','2026-07-03'")
+        SeedBill(db, "Purchase", "PU1", july.AddDays(1), m, 800)
+        App.Click(main.SI_TAX_REPORT)
+        Dim xls As String = Nothing
+        Try
+            xls = ExportGstReturn(main, july)
+            Assert.Equal({"GR1"}, Sheet(xls, "B2B").Skip(1).Select(Function(r) r(2)))
+            Dim cdnr = Sheet(xls, "CDNR").Skip(1).ToList()
+            Assert.Equal("GR1", Assert.Single(cdnr)(2))
+            Assert.Equal("SR1", cdnr(0)(4))
+            ' HSN: the return's two units and 200 taxable are taken off the sale's.
+            Dim hsn = Sheet(xls, "HSN")
+            Assert.Equal(0D, CDec(hsn(1)(3)))
+            Assert.Equal(800D, CDec(hsn(1)(5)))
+            Dim gstr3b = Sheet(xls, "GSTR3B").Skip(1).ToDictionary(Function(r) r(0))
+            ' Columns: GSTR3B, Exempted, Taxable, IGst, StateTax, CentralTax.
+            Assert.Equal(1000D, CDec(gstr3b("GSTR 3.1 Sales")(2)))
+            Assert.Equal(If(interState, 50D, 0D), CDec(gstr3b("GSTR 3.1 Sales")(3)))
+            Assert.Equal(If(interState, 0D, 25D), CDec(gstr3b("GSTR 3.1 Sales")(4)))
+            Assert.Equal(200D, CDec(gstr3b("GSTR 3.1 CreditNote")(2)))
+            Assert.Equal(800D, CDec(gstr3b("GSTR 3.2 Return")(2)))
+        Finally
+            CloseChildren(main)
+            If xls IsNot Nothing Then File.Delete(xls)
+        End Try
+    End Sub
+
+    ''' <summary>Tax Report: the purchase GSTR-2 lists the month's purchase bills and the GSTR-3B sets the month's sales tax against the purchases'.</summary>
+    <Fact>
+    Public Sub Gstr2_lists_the_months_purchases_and_gstr3b_sums_sales_and_purchase_tax()
+        Dim db = "J10GSTR23"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        Dim aug = New Date(2026, 8, 1)
+        SeedBill(db, "Sales", "S1", aug.AddDays(4), m, 1000)
+        SeedBill(db, "Purchase", "P1", aug.AddDays(2), m, 800)
+        SeedBill(db, "Purchase", "P0", aug.AddDays(-2), m, 300)
+        App.Click(main.SI_TAX_REPORT)
+        Try
+            Dim taxForm = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
+            taxForm.Product_BTN.PerformClick()
+            Dim p = taxForm.CPanel.Controls.OfType(Of SelnoNix.Purchase_GSTR2)().Single()
+            PickMonth(aug)
+            p.Month_BTN.PerformClick()
+            p.BTN_GSTR2B.PerformClick()
+            WaitFor(Function() Not p.BW1.IsBusy AndAlso p.DGV.Rows.Count > 1 AndAlso CStr(p.DGV.Rows(0).Cells(3).Value) <> "")
+            Dim bills = p.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
+            Assert.Equal({"P1"}, bills)
+            Assert.Equal(800D, CDec(p.DGV.Rows(0).Cells(12).Value))
+
+            taxForm.Area_BTN.PerformClick()
+            Dim g3 = taxForm.CPanel.Controls.OfType(Of SelnoNix.Taxsales_GSTR3)().Single()
+            PickMonth(aug)
+            g3.Month_BTN.PerformClick()
+            g3.BTN_GSTR3B.PerformClick()
+            WaitFor(Function() Not g3.BW1.IsBusy AndAlso g3.DGV.Rows.Count > 1 AndAlso CStr(g3.DGV.Rows(0).Cells(1).Value) <> "")
+            ' Columns: SNo, Details, Exempted, Taxable, IGST, CGST, SGST, GSTIN, GSTOUT.
+            Dim rows = g3.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Enumerable.Range(1, 8).Select(Function(i) CStr(r.Cells(i).Value)).ToArray()).Where(Function(r) r(0) <> "").ToList()
+            Assert.Equal({"Sales", "5.00% ", "Total", "Purchase", "5.00% ", "Total"}, rows.Select(Function(r) r(0)))
+            Assert.Equal({1000D, 25D, 25D, 50D}, {CDec(rows(1)(2)), CDec(rows(1)(4)), CDec(rows(1)(5)), CDec(rows(1)(6))})
+            Assert.Equal({800D, 40D}, {CDec(rows(4)(2)), CDec(rows(4)(7))})
         Finally
             CloseChildren(main)
         End Try
     End Sub
 
+    ''' <summary>Tax E-Invoice menu: a bill range is listed from the E_Invoice view and exported as the IRP's JSON file.</summary>
     <Fact>
-    Public Sub Backup_is_saved_through_the_backup_procedure()
+    Public Sub Einvoice_json_of_a_bill_range_is_exported_from_the_tax_menu()
+        Dim db = "J10EJSON"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO TRADERS',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        For Each v In {"SI-1", "SI-2", "SI-3"}
+            SeedBill(db, "Sales", v, New Date(2026, 8, 10), m, 500)
+        Next
+        App.Click(main.SI_TAX_E_INVOICE)
+        Dim json = Path.Combine(Path.GetTempPath(), "j10-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Try
+            Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
+            ' The voucher range is asked for in an input box.
+            Dialogs.OnDialog(Of Form)(
+                Sub(box)
+                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-2"
+                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            Assert.Equal("SI-1 TO SI-2", f.Month_BTN.Text)
+            Assert.Equal(2, f.DGV.RowCount)
+            AnswerFileDialog(json)
+            f.BTNExport.PerformClick()
+            Assert.Equal("Error:", f.Button1.Text)
+            Dim text = File.ReadAllText(json)
+            Assert.Equal(2, (text.Length - text.Replace("""Version""", "").Length) \ """Version""".Length)
+            Assert.Contains("""No"": ""SI-1""", text)
+            Assert.Contains("""No"": ""SI-2""", text)
+            Assert.DoesNotContain("SI-3", text)
+            Assert.Contains("""SellerDtls"": {""Gstin"": ""33AAAAA0000A1Z5""", text)
+            Assert.Contains("""BuyerDtls"": {""Gstin"": ""33CCCCC2222C1Z7""", text)
+            Assert.Contains("""Qty"": 2,", text)
+        Finally
+            CloseChildren(main)
+            If File.Exists(json) Then File.Delete(json)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' E-way bill JSON (GST_Return_JSON_EWay; no menu hosts it in this version): a bill range from the E_Invoice view
+    ''' is written with the customer's distance.
+    ''' </summary>
+    <Fact>
+    Public Sub Eway_bill_json_of_a_bill_range_carries_the_customers_distance()
+        Dim db = "J10EWAY"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        SqlStandIn.Scalar(db, "Update Master_Account Set Distance=120 Where ID=" & m(1))
+        SeedBill(db, "Sales", "SI-7", New Date(2026, 9, 3), m, 500)
+        Dim json = Path.Combine(Path.GetTempPath(), "j10-eway-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim f As New SelnoNix.GST_Return_JSON_EWay With {.MdiParent = main}
+        Try
+            f.Show()
+            Dialogs.OnDialog(Of Form)(
+                Sub(box)
+                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-7 TO SI-7"
+                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            Assert.Equal(1, f.DGV.RowCount)
+            AnswerFileDialog(json)
+            f.BTNExport.PerformClick()
+            Dim text = File.ReadAllText(json)
+            Assert.Contains("""docNo"":""SI-7""", text.Replace(" ", ""))
+            Assert.Contains("""transDistance"":120", text.Replace(" ", ""))
+        Finally
+            CloseChildren(main)
+            If File.Exists(json) Then File.Delete(json)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Backup_is_saved_through_the_backup_procedure_and_restored_into_a_company()
         Dim main = Login("J10BACK")
+        SqlStandIn.Scalar("J10BACK", "Insert Into Master_Account(Name,AccountType,Parent) Values('J10 MARKER',3,'Customers')")
         Dim folder = Path.Combine(Path.GetTempPath(), "j10-backup-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(Application.StartupPath, "Backup.bak"), folder & Environment.NewLine)
@@ -166,14 +402,25 @@ Public Class TaxBackupPrintTests
             Assert.Single(files)
             Assert.Contains("J10BACK-", files(0))
             Assert.EndsWith(".TELVIRIX", files(0))
-            ' The saved file restores into a new company with the same data.
-            Using con As New Data.SqlClient.SqlConnection(SqlStandIn.ConnectionString("master"))
-                con.Open()
-                Using cmd As New Data.SqlClient.SqlCommand("RESTORE DATABASE [J10BACK2] FROM DISK = N'" & files(0) & "'", con)
-                    cmd.ExecuteNonQuery()
-                End Using
-            End Using
-            Assert.Equal("ADMIN", CStr(SqlStandIn.Scalar("J10BACK2", "Select Top 1 Upper(Name) From Master_User Where Upper(Name)='ADMIN'")))
+            ' The saved file restores into a new company through the same screen in RESTORE mode: the user picks the
+            ' backup file and the new database's file.
+            Dim restore As New SelnoNix.BACKUP_DB With {.Text = "RESTORE"}
+            Dialogs.OnDialog(Of SelnoNix.BACKUP_DB)(
+                Sub(f)
+                    Dim guard As New Timer With {.Interval = 20000}
+                    AddHandler guard.Tick, Sub()
+                                               guard.Stop()
+                                               If f.Visible Then f.Close()
+                                           End Sub
+                    guard.Start()
+                    AnswerFileDialog(files(0))
+                    ClickOn(f.FILELOCATION1)
+                    AnswerFileDialog(Path.Combine(folder, "J10BACK2"))
+                    ClickOn(f.FILELOCATION2)
+                    ClickOn(f.BTN_SAVE)
+                End Sub)
+            Assert.Equal(DialogResult.OK, restore.ShowDialog())
+            Assert.Equal("J10 MARKER", CStr(SqlStandIn.Scalar("J10BACK2", "Select Name From Master_Account Where Name='J10 MARKER'")))
         Finally
             File.Delete(Path.Combine(Application.StartupPath, "Backup.bak"))
             Directory.Delete(folder, True)
@@ -233,7 +480,7 @@ Public Class TaxBackupPrintTests
     End Sub
     ''' <summary>E-invoice: the E_Invoice view feeds General_Class.EInvoice, the IRP stand-in gives an IRN, and EinvoiceIRNCancel cancels it.</summary>
     <Fact>
-    Public Sub Sale_gets_an_irn_from_the_einvoice_api_and_the_irn_is_cancelled()
+    Public Sub Sale_gets_an_irn_stored_from_the_einvoice_tool_box_and_the_irn_is_cancelled()
         Dim db = "J10EINV"
         Login(db)
         Dim company = CLng(SqlStandIn.Scalar(db, "Select Min(ID) From Master_Company"))
@@ -254,21 +501,22 @@ Public Class TaxBackupPrintTests
             Assert.StartsWith("listening on ", first)
             SelnoNix.My.MySettings.Default.EInvoiceURL = first.Substring("listening on ".Length).TrimEnd("/"c)
 
-            Dim answer = SelnoNix.General_Class.EInvoice("EI1")
-            Assert.Contains("""Success"":""Y""", answer)
-            ' The program reads the IRN at quote-split position 13 (E_InvoiceToolBox.Generate).
-            Dim irn = answer.Split(Chr(34))(13)
+            ' The e-invoice tool box generates the IRN for the bill and stores it, with the acknowledgement, on the bill.
+            Assert.Equal(DialogResult.OK, RunEInvoiceToolBox("E-Invoice", "EI1"))
+            Dim irn = CStr(SqlStandIn.Scalar(db, "Select IRNCode From Sales_Header Where VNo='EI1'"))
             ' The IRP derives the IRN from seller GSTIN, financial year, type and number: the view's columns reach it.
             Using sha = Security.Cryptography.SHA256.Create()
                 Dim expected = String.Concat(sha.ComputeHash(Text.Encoding.UTF8.GetBytes("33AAAAA0000A1Z5" & "2026-27" & "INV" & "EI1")).Select(Function(b) b.ToString("x2")))
                 Assert.Equal(expected, irn)
             End Using
+            Assert.NotEqual("", CStr(SqlStandIn.Scalar(db, "Select IsNull(AckNo,'') From Sales_Header Where VNo='EI1'")))
             ' The same invoice again is a duplicate for the IRP.
             Assert.Contains("Duplicate IRN", SelnoNix.General_Class.EInvoice("EI1"))
 
-            Dim cancel = SelnoNix.General_Class.EinvoiceIRNCancel("EI1", irn)
-            Assert.Contains("""Success"":""Y""", cancel)
-            Assert.Equal(irn, cancel.Split(Chr(34))(7))
+            ' Cancelling reads the stored IRN and marks the bill cancelled.
+            Assert.Equal(DialogResult.OK, RunEInvoiceToolBox("CancelIRN", "EI1"))
+            Assert.Equal("Yes", CStr(SqlStandIn.Scalar(db, "Select EInvCancel From Sales_Header Where VNo='EI1'")))
+            Assert.NotEqual("", CStr(SqlStandIn.Scalar(db, "Select IsNull(EInvCancelDate,'') From Sales_Header Where VNo='EI1'")))
             Assert.Contains("Invoice is not active", SelnoNix.General_Class.EinvoiceIRNCancel("EI1", irn))
         Finally
             SelnoNix.My.MySettings.Default.EInvoiceURL = oldUrl
@@ -276,6 +524,17 @@ Public Class TaxBackupPrintTests
             api.WaitForExit(5000)
         End Try
     End Sub
+
+    ''' <summary>Shows the e-invoice tool box for a sales bill (it calls the API while it loads) and presses its button.</summary>
+    Private Shared Function RunEInvoiceToolBox(status As String, vno As String) As DialogResult
+        Dim box As New SelnoNix.E_InvoiceToolBox With {.Status = status, .TableName = "Sales_Header"}
+        box.LVNO.Text = vno
+        Dialogs.OnDialog(Of SelnoNix.E_InvoiceToolBox)(
+            Sub(f)
+                If f.OK_Button.Visible Then f.OK_Button.PerformClick() Else f.Cancel_Button.PerformClick()
+            End Sub)
+        Return box.ShowDialog()
+    End Function
 
     Private Shared Function FreePort() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)

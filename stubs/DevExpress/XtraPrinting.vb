@@ -104,6 +104,16 @@ Namespace DevExpress.XtraPrinting
         Public Landscape As Boolean
         Public MarginSize As Integer = 50
 
+        ''' <summary>The lines of the table the pages print (headers, rows, total line), tab-separated.</summary>
+        Public Function Lines() As String()
+            Dim l As New List(Of String) From {String.Join(vbTab, _table.Headers.ToArray())}
+            For Each r As String() In _table.Rows
+                l.Add(String.Join(vbTab, r))
+            Next
+            If _table.Footer IsNot Nothing Then l.Add(String.Join(vbTab, _table.Footer))
+            Return l.ToArray()
+        End Function
+
         ''' <summary>Draws every page into a bitmap at 100 dpi (no printer needed).</summary>
         Public Function RenderPages() As List(Of Bitmap)
             Dim w As Integer = If(Landscape, PaperHeight, PaperWidth)
@@ -304,6 +314,13 @@ Namespace DevExpress.XtraPrinting
         Public ReadOnly Property PageCount As Integer
             Get
                 Return Controls("Pages").Controls.Count
+            End Get
+        End Property
+
+        ''' <summary>The table's lines the pages show: column headers, then each row, then the total line (tab-separated).</summary>
+        Public ReadOnly Property Lines As String()
+            Get
+                Return _document.Lines()
             End Get
         End Property
 

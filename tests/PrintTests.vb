@@ -1,0 +1,419 @@
+Imports System.ComponentModel
+Imports System.Reflection
+Imports DevExpress.XtraBars
+
+''' <summary>Bill layouts and the printing of saved vouchers to the print preview (issues 10, 7, 5).</summary>
+Public Class PrintTests
+    Implements IDisposable
+
+    Private Shared db As String
+    Private ReadOnly main As SelnoNix.MAINFORM
+
+    Public Sub New()
+        If db Is Nothing Then
+            ' A stand-in left running by an earlier run answers on the port although ours did not start.
+            Try
+                db = SqlStandIn.NewCompany("PRINT_PRT")
+            Catch ex As Exception When ex.Message.Contains("did not start")
+                db = SqlStandIn.NewCompany("PRINT_PRT")
+            End Try
+        End If
+        main = App.Main()
+        If main.Menu_Logout.Visibility <> BarItemVisibility.Always OrElse
+           Not SelnoNix.My.MySettings.Default.ConnectionString.Contains(db) Then
+            Session.Login(db, "ADMIN", "admin")
+        End If
+        Dialogs.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In main.MdiChildren.ToList()
+            Try
+                Dim s = TryCast(f, SelnoNix.MASTER_SALES_JWELLS)
+                If s IsNot Nothing Then s.PGrid.Rows.Clear()
+                f.Close()
+            Catch
+            End Try
+        Next
+        App.Pump()
+        Dialogs.Clear()
+    End Sub
+
+    Private Function Q(sql As String) As Object
+        Return SqlStandIn.Scalar(db, sql)
+    End Function
+
+    ''' <summary>Clicks a control as the mouse does (labels used as buttons have no PerformClick).</summary>
+    Private Shared Sub ClickOn(c As Object)
+        If TypeOf c Is ToolStripItem Then
+            DirectCast(c, ToolStripItem).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        End If
+        App.Pump()
+    End Sub
+
+    ''' <summary>Edits one row of a property grid as the user does: the row is selected, its value set, the change raised.</summary>
+    Private Shared Sub EditProperty(grid As PropertyGrid, label As String, value As Object)
+        App.Pump()
+        Dim root = grid.SelectedGridItem
+        While root.Parent IsNot Nothing
+            root = root.Parent
+        End While
+        Dim item = Find(root, label)
+        Assert.True(item IsNot Nothing, "no property " & label)
+        Dim old = item.Value
+        item.PropertyDescriptor.SetValue(grid.SelectedObject, value)
+        grid.SelectedGridItem = item
+        GetType(PropertyGrid).GetMethod("OnPropertyValueChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New PropertyValueChangedEventArgs(item, old)})
+        App.Pump()
+    End Sub
+
+    Private Shared Function Find(item As GridItem, label As String) As GridItem
+        If item.Label = label Then Return item
+        For Each c As GridItem In item.GridItems
+            Dim r = Find(c, label)
+            If r IsNot Nothing Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The page images a bill preview shows (PRINT_PREVIEWDIALOG's panel).</summary>
+    Private Shared Function PreviewImages(p As SelnoNix.PRINT_PREVIEWDIALOG) As List(Of Drawing.Image)
+        Dim view = p.PREVIEWPANEL.Controls.Cast(Of Control)().Single()
+        Return view.Controls.OfType(Of PictureBox)().Select(Function(b) b.Image).ToList()
+    End Function
+
+    ''' <summary>How many pixels of a page image are inked (not paper white).</summary>
+    Private Shared Function InkedPixels(page As Drawing.Image) As Integer
+        Dim n = 0
+        Using bmp As New Drawing.Bitmap(page)
+            For x = 0 To bmp.Width - 1
+                For y = 0 To bmp.Height - 1
+                    Dim c = bmp.GetPixel(x, y)
+                    If c.R < 200 OrElse c.G < 200 OrElse c.B < 200 Then n += 1
+                Next
+            Next
+        End Using
+        Return n
+    End Function
+
+    ''' <summary>A form's control by its name, private or not.</summary>
+    Private Shared Function Ctl(f As Object, name As String) As Control
+        Const all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
+        Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
+    End Function
+
+    ''' <summary>Types a value into a grid cell as the user does: edit, type, leave.</summary>
+    Private Shared Sub TypeCell(g As DataGridView, row As Integer, col As Integer, text As String)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        App.Pump()
+        g.EditingControl.Text = text
+        App.Pump()
+        g.EndEdit()
+        App.Pump()
+    End Sub
+
+    ''' <summary>Answers the next input box (Interaction.InputBox) with a text.</summary>
+    Private Shared Sub AnswerInput(text As String)
+        Dialogs.OnDialog(Of Form)(
+            Sub(f)
+                Dim box = AllControls(f).OfType(Of TextBox)().First()
+                box.Text = text
+                Dim ok = AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK")
+                ok.PerformClick()
+            End Sub,
+            Function(f) f.GetType().Assembly IsNot GetType(SelnoNix.MAINFORM).Assembly AndAlso
+                        Not f.GetType().Name.Contains("MessageBox") AndAlso AllControls(f).OfType(Of TextBox)().Any())
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>Answers the next bill preview: notes the voucher, layout and page images shown, then closes it.</summary>
+    Private Shared Sub OnPreview(seen As List(Of String), Optional pages As List(Of Drawing.Image) = Nothing)
+        Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
+            Sub(p)
+                Try
+                    seen.Add(p.BTN_VNO.Text & "|" & p.LPRODUCT.Text)
+                    If pages IsNot Nothing Then pages.AddRange(PreviewImages(p))
+                Finally
+                    ClickOn(p.BTN_Close)
+                End Try
+            End Sub)
+    End Sub
+
+    ''' <summary>The default graphics layout of the sales invoice, designed when there is none.</summary>
+    Private Function DefaultSalesBill() As String
+        If CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1")) = 0 Then
+            DesignBill("PRTSALES", SalesFor(), "Sales_Header")
+            For Each f In main.MdiChildren.ToList()
+                f.Close()
+            Next
+            App.Pump()
+        End If
+        Return CStr(Q("Select Max(BillName) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1"))
+    End Function
+
+    Private Function SalesFor() As String
+        Return "SALES_" & CStr(Q("Select ID From Master_Account Where AccountType=101"))
+    End Function
+
+    ''' <summary>A saved sales invoice, as the sales form leaves its header.</summary>
+    Private Sub SavedSale(vno As String, amount As Integer)
+        If CInt(Q("Select Count(*) From Sales_Header Where VNo='" & vno & "'")) > 0 Then Return
+        Q("Insert Into Sales_Header(VNo,Date,Account,Contra,Company,Taxable,NetAmount,InvoiceValue) Values('" & vno & "','2026-06-15',(Select ID From Master_Account Where Name='CASH'),(Select ID From Master_Account Where AccountType=101),1," & amount & "," & amount & "," & amount & ")")
+    End Sub
+
+    ''' <summary>Designs a bill with one header line whose field prints the voucher number; returns its ID.</summary>
+    Private Function DesignBill(name As String, billFor As String, baseTable As String, Optional condition As String = "") As Integer
+        App.Click(main.MENU_Design_Graphics_BILL)
+        Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
+        Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
+            Sub(f)
+                f.NewBillName.Text = name
+                f.BillFor.Text = billFor
+                f.OK_Button.PerformClick()
+            End Sub)
+        designer.CMINewbill.PerformClick()
+        App.Pump()
+        Dim id = CInt(Q("Select ID From GUI_Page_Settings Where BillName='" & name & "'"))
+        EditProperty(designer.PropertyGrid1, "P20_BaseTable", baseTable)
+        EditProperty(designer.PropertyGrid1, "P21_BaseField", "VNo")
+        If condition <> "" Then EditProperty(designer.PropertyGrid1, "P23_Condition", condition)
+        ' A line in the header, and a field in it.
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("HEADER")
+        App.Pump()
+        designer.CMINewline.PerformClick()
+        App.Pump()
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("HEADER").Nodes(0)
+        App.Pump()
+        designer.CMINewfield.PerformClick()
+        App.Pump()
+        EditProperty(designer.PropertyGrid1, "F43_Table", baseTable)
+        EditProperty(designer.PropertyGrid1, "F44_Field", "VNo")
+        EditProperty(designer.PropertyGrid1, "F25_Prefix", "Bill No: ")
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Bill_layout_is_designed_and_previews_a_saved_sale()
+        SavedSale("SI-7", 5150)
+        Dim id = DesignBill("PRTINVOICE", SalesFor(), "Sales_Header")
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where ID=" & id & " And BaseTable='Sales_Header' And BaseField='VNo'")))
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Line_Settings Where Bill_ID=" & id & " And LineHead='HEADER'")))
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Field_Settings Where Bill_ID=" & id & " And BaseTable='Sales_Header' And BaseField='VNo' And Prefix='Bill No: '")))
+
+        ' Print from the designer: no printer here, so the bill goes to the print preview.
+        Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
+        designer.TVNo.Text = "SI-7"
+        Dim seen As String = Nothing
+        Dim pages As List(Of Drawing.Image) = Nothing
+        Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
+            Sub(p)
+                Try
+                    seen = p.BTN_VNO.Text & "|" & p.LPRODUCT.Text
+                    pages = PreviewImages(p)
+                Finally
+                    ClickOn(p.BTN_Close)
+                End Try
+            End Sub)
+        ClickOn(designer.PRINTING)
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("No Printers Available"))
+        Assert.Equal("VNo:SI-7|PRTINVOICE", seen)
+        Assert.Equal(1, pages.Count)
+        Assert.True(InkedPixels(pages(0)) > 50)
+        ' Preview: the same page in the designer's own panel.
+        ClickOn(designer.Preview)
+        Assert.Equal(1, designer.PREVIEWPANEL.Controls.Cast(Of Control)().Single().Controls.OfType(Of PictureBox)().Count())
+        For Each f In main.MdiChildren.ToList()
+            f.Close()
+        Next
+        App.Pump()
+
+        ' Graphics_Bill: the sales bills' defaults are unset, then this layout is previewed for the bill and set as the default.
+        Dim tabPages As Integer = -1
+        Dim nav = Function(f As SelnoNix.frmSET_GUI_BILL) f.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
+                      First(Function(x) x.Text = SalesFor().ToUpper()).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
+                      First(Function(x) x.Text.StartsWith("PRTINVOICE"))
+        Dialogs.Answer("Confirm to UNSet All", "Yes")
+        Dialogs.Answer("Confirm to DEFAULT BILL", "Yes")
+        Dialogs.OnDialog(Of SelnoNix.frmSET_GUI_BILL)(
+            Sub(f)
+                Try
+                    AnswerInput("SI-7")
+                    f.AC.PerformElementClick(nav(f))
+                    App.Pump()
+                    ClickOn(f.UnSET_All_Bill)
+                    AnswerInput("SI-7")
+                    f.AC.PerformElementClick(nav(f))
+                    App.Pump()
+                    Dim prev = f.PanelControl1.Controls.OfType(Of SelnoNix.frmPreviewdialog)().Single()
+                    tabPages = prev.Controls("PreviewPages").Controls.OfType(Of PictureBox)().Count()
+                    ClickOn(prev.BTN_DEFAULT_BILL)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_Graphics_Bill)
+        Assert.Equal(1, tabPages)
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1")))
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where BillName='PRTINVOICE' And SetDefault=1")))
+    End Sub
+
+    <Fact>
+    Public Sub Sales_invoice_is_reprinted_to_the_preview()
+        SavedSale("SI-8", 7210)
+        Dim bill = DefaultSalesBill()
+        Dim defaults = CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1"))
+        App.Click(main.SI_SALES_INVOICE)
+        Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Last()
+        ' The saved bill is found with Search, then reprinted.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+            Sub(d)
+                d.SEARCHTXT.Text = "SI-8"
+                d.DialogResult = DialogResult.OK
+            End Sub)
+        ClickOn(Ctl(frm, "BTNSearch"))
+        Assert.True(Ctl(frm, "BTNReprint").Visible)
+        Dim seen As New List(Of String)
+        For i = 1 To defaults
+            OnPreview(seen)
+        Next
+        ClickOn(Ctl(frm, "BTNReprint"))
+        Assert.Contains("VNo:SI-8|" & bill, seen)
+        Assert.Equal(defaults, seen.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Accounts_entry_receipt_is_saved_printed_and_reprinted_to_the_preview()
+        Q("Insert Into Master_Account(Name,Fullname,AccountType,IsGroup) Values('SELVI TRADERS','SELVI TRADERS',3,0)")
+        App.Click(main.AC_ACCOUNTSENTRY)
+        Dim f = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Last()
+        Dim billFor = f.TSType.Text
+        Dim bill = "PRTRECEIPT"
+        If CInt(Q("Select Count(*) From GUI_Page_Settings Where BillName='" & bill & "'")) = 0 Then
+            DesignBill(bill, billFor, "Cash_Header")
+            App.Click(main.AC_ACCOUNTSENTRY)
+            f = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Last()
+        End If
+        Dim g As DataGridView = f.PGrid
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        App.Pump()
+        Dim cg As DataGridView = f.CGRID
+        Dim r = cg.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells("Name").Value) = "SELVI TRADERS").Index
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cg, {New DataGridViewCellEventArgs(1, r)})
+        App.Pump()
+        TypeCell(g, 0, 2, "2500")
+        Dim vno = f.TVNo.Text
+        ' Save and print: the receipt is stored, then its bill shown in the preview.
+        Dim seen As New List(Of String)
+        Dim pages As New List(Of Drawing.Image)
+        OnPreview(seen, pages)
+        ClickOn(Ctl(f, "BTNPrint"))
+        Assert.Equal(2500.0, Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
+        Assert.Equal({"VNo:" & vno & "|" & bill}, seen)
+        Assert.True(InkedPixels(pages(0)) > 50)
+        ' Reprint: the voucher is found again and its bill previewed once more.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = vno
+                s.DialogResult = DialogResult.OK
+            End Sub)
+        ClickOn(f.BTNSearch)
+        OnPreview(seen)
+        ClickOn(f.BTNReprint)
+        Assert.Equal(2, seen.Count)
+        Assert.Equal(seen(0), seen(1))
+    End Sub
+
+    ''' <summary>Set_PrintInfo: the layout's condition decides whether a voucher's bill comes out; a print gives each copy, a reprint one.</summary>
+    <Theory>
+    <InlineData("SI-8", False, 2)>
+    <InlineData("SI-8", True, 1)>
+    <InlineData("SI-7", False, 0)>
+    Public Sub Layout_condition_and_copies_decide_the_previews(vno As String, reprint As Boolean, expected As Integer)
+        SavedSale("SI-7", 5150)
+        SavedSale("SI-8", 7210)
+        If CInt(Q("Select Count(*) From GUI_Page_Settings Where BillName='PRTCOND'")) = 0 Then
+            ' Only bills above 6000 are printed with this layout, in two copies.
+            DesignBill("PRTCOND", "PRTCOND", "Sales_Header", "Select Count(*) From Sales_Header Where VNo='#field#' And InvoiceValue>6000")
+            For Each f In main.MdiChildren.ToList()
+                f.Close()
+            Next
+            App.Pump()
+            Q("Update GUI_Page_Settings Set Copy=2 Where BillName='PRTCOND'")
+        End If
+        Dim seen As New List(Of String)
+        For i = 1 To 3
+            OnPreview(seen)
+        Next
+        SelnoNix.General_Class.Set_PrintInfo("PRTCOND", vno, reprint, "")
+        App.Pump()
+        Dialogs.Clear()
+        Assert.Equal(expected, seen.Count)
+        Assert.All(seen, Sub(x) Assert.Equal("VNo:" & vno & "|PRTCOND", x))
+    End Sub
+
+    <Fact>
+    Public Sub Text_bill_is_designed_and_its_print_goes_to_the_preview()
+        SavedSale("SI-7", 5150)
+        App.Click(main.MENU_Design_Text_BILL)
+        Dim designer = SelnoNix.My.MyProject.Forms.EVSANO_Voucher
+        Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
+            Sub(f)
+                f.NewBillName.Text = "PRTTEXT"
+                f.BillFor.Text = "PRTTEXT_1"
+                f.OK_Button.PerformClick()
+            End Sub)
+        designer.CMINewbill.PerformClick()
+        App.Pump()
+        EditProperty(designer.PropertyGrid1, "P20_BaseTable", "Sales_Header")
+        EditProperty(designer.PropertyGrid1, "P21_BaseField", "VNo")
+        Assert.Equal(1, CInt(Q("Select Count(*) From EVSANO_Page_Settings Where BillName='PRTTEXT' And BaseTable='Sales_Header' And BaseField='VNo'")))
+        ' Print from the designer: no printer here, so the text bill goes to the preview dialog.
+        designer.TVNo.Text = "SI-7"
+        Dim seen As String = Nothing
+        Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
+            Sub(p)
+                Try
+                    Dim text = p.PREVIEWPANEL.Controls.OfType(Of RichTextBox)().Single()
+                    seen = CStr(p.Tag) & "|" & (CStr(p.PREVIEWPANEL.Tag) = text.Text)
+                Finally
+                    ClickOn(p.BTN_Close)
+                End Try
+            End Sub)
+        ClickOn(designer.PRINTING)
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("No Printers Available"))
+        Assert.Equal("evsano|True", seen)
+
+        ' Text_Bill: the layout's text for the bill, sent to its printer; none is installed, so its pages are previewed.
+        Dim billText As String = Nothing
+        Dim pages As New List(Of Drawing.Image)
+        Dim previews As New List(Of String)
+        Dialogs.OnDialog(Of SelnoNix.frmSET_EVSANO_BILL)(
+            Sub(f)
+                Try
+                    Dim el = f.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
+                        First(Function(x) x.Text = "PRTTEXT_1").Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().First()
+                    AnswerInput("SI-7")
+                    f.AC.PerformElementClick(el)
+                    App.Pump()
+                    billText = f.PRINTTEXT.Text
+                    OnPreview(previews, pages)
+                    ClickOn(f.LabelControl1)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_Text_Bill)
+        Assert.NotNull(billText)
+        Assert.Single(previews)
+        Assert.Single(pages)
+    End Sub
+
+End Class
