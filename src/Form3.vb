@@ -24,8 +24,8 @@ Public Class Form3
         Account.ColumnEdit = AGrid
 
         Dim RT As DataTable
-        ' One starting row whose column names match the grid fields Account, Debit and Credit.
-        RT = General_Class.Get_Datatable("Select '' as Account,0 as Debit,0 as Credit ")
+        ' The stored opening balances, then one starting row; the column names match the grid fields Account, Debit and Credit.
+        RT = General_Class.Get_Datatable("Select ID as Account,IsNull(Debit_OLD,0) as Debit,IsNull(Credit_OLD,0) as Credit from Master_Account Where AccountType In (1,3,4,5,9,10) And (IsNull(Debit_OLD,0)<>0 Or IsNull(Credit_OLD,0)<>0) Union All Select NULL as Account,0 as Debit,0 as Credit ")
         GridControl1.DataSource = RT
         AGrid.AutoComplete = True
         AGrid.ShowDropDown = DevExpress.XtraEditors.Controls.ShowDropDown.Never

@@ -385,6 +385,8 @@ Partial Public Class MASTER_SALES_JWELLS
         ' Template runs first so the grid is built before a new bill is started.
         BTNNew_Click(sender, e)
         Accountinfor("")
+        ' Opened for a bill (Goto > Sales): load it the way Search does.
+        If Me.AccessibleName = "VIEW" Then MODE = "VIEW" : TInvoice.Text = Me.AccessibleDescription : Goto_Edit(sender, e) : BTNReprint.Visible = True : BTNDELETE.Visible = True : Me.AccessibleName = ""
     End Sub
 
     Private Sub MASTER_SALES_JWELLS_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize

@@ -126,7 +126,7 @@ Partial Public Class MASTER_SALES_JWELLS
     Private Sub Creditaccount_Click(sender As System.Object, e As System.EventArgs) Handles TAccount.Click
 
         Using Q As New frmSEARCHDIALOG
-            Q.Tag = "ACCOUNTSALES" : Q.Text = "CREDIT CUSTOMER" : Q.AccessibleDescription = " AND accounttype IN (3,4)"
+            Q.Tag = "ACCOUNT" : Q.Text = "CREDIT CUSTOMER" : Q.AccessibleDescription = " AND accounttype IN (3,4)"
             If Q.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                 ' An unknown name opens the account editor to create the customer instead of

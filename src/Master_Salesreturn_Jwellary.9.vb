@@ -425,6 +425,7 @@ Partial Public Class Master_Salesreturn_Jwellary
         Try
             Frm.Stopload = True
             Frm.AllowBalance = True
+            Frm.Account = Val(TAccount.Tag)
             Frm.Bank = Bank
             Frm.Term = Term
             Frm.BankName = BankName

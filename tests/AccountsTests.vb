@@ -290,9 +290,11 @@ Public Class AccountsTests
         Dim acc = Account("SRI BALAJI GOLD", 3)
         App.Click(main.AC_WHOLE_SALES)
         Dim f = Child(Of SelnoNix.frmWholesale)()
-        ' No control of the window names the party: its caller sets the account and date labels.
-        Ctl(Of Control)(f, "LAccount").Tag = acc
-        Ctl(Of Control)(f, "LDate").Tag = Format(Date.Today, "yyyy-MM-dd")
+        ' F5 picks the party from the search list; the date is today's.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "SRI BALAJI GOLD"))
+        Key(f, Keys.F5)
+        Assert.Equal(acc, CLng(Val(Ctl(Of Control)(f, "LAccount").Tag)))
+        Assert.Equal("SRI BALAJI GOLD", Ctl(Of Control)(f, "LAccount").Text)
         Dim g = Ctl(Of DataGridView)(f, "DGV")
         Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
             Sub(s)
@@ -310,8 +312,74 @@ Public Class AccountsTests
         Raise(Ctl(Of Control)(f, "BTNSave"), "OnClick", EventArgs.Empty)
         Dim vno = CStr(Q("Select Max(VNo) From Cash_Header Where Type='WHOLE SALES' And Contra='" & acc & "'"))
         Assert.Equal("WS-1", vno)
+        Assert.Equal(Format(Date.Today, "yyyy-MM-dd"), Format(Convert.ToDateTime(Q("Select Date From Cash_Header Where VNo='" & vno & "'")), "yyyy-MM-dd"))
         Assert.Equal(45800.0, Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")))
         Assert.Equal(9.16, Convert.ToDouble(Q("Select NetWeight From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub Whole_sales_without_a_party_is_not_saved()
+        App.Click(main.AC_WHOLE_SALES)
+        Dim f = Child(Of SelnoNix.frmWholesale)()
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        TypeCell(g, g.NewRowIndex, g.Columns("Weight").Index, "5")
+        TypeCell(g, 0, g.Columns("Touch").Index, "91.6")
+        TypeCell(g, 0, g.Columns("Rate").Index, "5000")
+        Dim before = Convert.ToInt64(Q("Select Count(*) From Cash_Header Where Type='WHOLE SALES'"))
+        Raise(Ctl(Of Control)(f, "BTNSave"), "OnClick", EventArgs.Empty)
+        Assert.Equal("Invalid Account", Ctl(Of Control)(f, "LStatus").Text)
+        Assert.Equal(before, Convert.ToInt64(Q("Select Count(*) From Cash_Header Where Type='WHOLE SALES'")))
+    End Sub
+
+    ''' <summary>The opening balance window with its grid: the view, and the grid the user types in.</summary>
+    Private Function OpeningBalance() As Tuple(Of SelnoNix.Form3, DevExpress.XtraGrid.Views.Grid.GridView, DataGridView)
+        App.Click(main.AC_OPENING_BALANCE)
+        Dim f = Child(Of SelnoNix.Form3)()
+        Dim g = Ctl(Of Control)(f, "GridControl1").Controls.OfType(Of DataGridView)().First()
+        Return Tuple.Create(f, Ctl(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "GridView1"), g)
+    End Function
+
+    ''' <summary>Runs a report item with its default options and returns its rows.</summary>
+    Private Function Report(item As BarItem) As DataTable
+        App.Click(item)
+        Dim rep = Child(Of SelnoNix.MASTER_REPORT2)()
+        rep.OK_BUTTON.PerformClick()
+        App.Pump()
+        Dim t = DirectCast(rep.DGV.DataSource, DataTable)
+        rep.Close()
+        App.Pump()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub Opening_balance_is_stored_and_shows_in_the_trial_balance()
+        Dim acc = Account("KANNAN TRADERS", 3)
+        Dim w = OpeningBalance()
+        ' The row's account lookup puts the chosen account's ID in the cell; the amount is typed.
+        w.Item2.SetRowCellValue(w.Item2.RowCount - 1, Ctl(Of DevExpress.XtraGrid.Columns.GridColumn)(w.Item1, "Account"), acc)
+        TypeCell(w.Item3, w.Item2.RowCount - 1, w.Item3.Columns("Debit").Index, "5000")
+        Press(Ctl(Of Control)(w.Item1, "BTNSave"))
+        Assert.Equal("5000|0", Convert.ToDouble(Q("Select Debit_OLD From Master_Account Where ID=" & acc)) & "|" & Convert.ToDouble(Q("Select Credit_OLD From Master_Account Where ID=" & acc)))
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Saved Successfully"))
+        w.Item1.Close()
+        Dim tb = Report(main.AC_TRIAL_BALANCE)
+        Assert.Equal(5000D, CDec(tb.Rows.Cast(Of DataRow)().Single(Function(r) r("Account").ToString() = "KANNAN TRADERS")("Debit")))
+    End Sub
+
+    <Fact>
+    Public Sub Opening_balance_shown_again_is_replaced_on_its_side_when_saved()
+        Dim acc = Account("VELAN AGENCIES", 4)
+        Q("Update Master_Account Set Debit_OLD=1200,Credit_OLD=0 Where ID=" & acc)
+        Dim w = OpeningBalance()
+        ' The window lists the stored balance with a blank row after it.
+        Dim r = Enumerable.Range(0, w.Item2.RowCount).Single(Function(i) Val(w.Item2.GetRowCellValue(i, "Account") & "") = acc)
+        Assert.Equal(1200.0, Val(w.Item2.GetRowCellValue(r, "Debit") & ""))
+        TypeCell(w.Item3, r, w.Item3.Columns("Debit").Index, "0")
+        TypeCell(w.Item3, r, w.Item3.Columns("Credit").Index, "800")
+        Press(Ctl(Of Control)(w.Item1, "BTNSave"))
+        Assert.Equal("0|800", Convert.ToDouble(Q("Select Debit_OLD From Master_Account Where ID=" & acc)) & "|" & Convert.ToDouble(Q("Select Credit_OLD From Master_Account Where ID=" & acc)))
+        ' The ledger's opening line takes the credit side.
+        Assert.Equal(-800.0, Convert.ToDouble(Q("Select Sum(Amount) From S_B_Accountledger Where Type='OPENING' And AccountID=" & acc)))
     End Sub
 
     <Fact>

@@ -147,15 +147,8 @@ Public Class PrintTests
             End Sub)
     End Sub
 
-    ''' <summary>The default graphics layout of the sales invoice, designed when there is none.</summary>
+    ''' <summary>The default graphics layout of the sales invoice (the template's, or the one a test set).</summary>
     Private Function DefaultSalesBill() As String
-        If CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1")) = 0 Then
-            DesignBill("PRTSALES", SalesFor(), "Sales_Header")
-            For Each f In main.MdiChildren.ToList()
-                f.Close()
-            Next
-            App.Pump()
-        End If
         Return CStr(Q("Select Max(BillName) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1"))
     End Function
 
@@ -294,13 +287,9 @@ Public Class PrintTests
         Q("Insert Into Master_Account(Name,Fullname,AccountType,IsGroup) Values('SELVI TRADERS','SELVI TRADERS',3,0)")
         App.Click(main.AC_ACCOUNTSENTRY)
         Dim f = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Last()
-        Dim billFor = f.TSType.Text
-        Dim bill = "PRTRECEIPT"
-        If CInt(Q("Select Count(*) From GUI_Page_Settings Where BillName='" & bill & "'")) = 0 Then
-            DesignBill(bill, billFor, "Cash_Header")
-            App.Click(main.AC_ACCOUNTSENTRY)
-            f = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Last()
-        End If
+        ' The template's default layout for the screen's voucher type prints it.
+        Dim bill = CStr(Q("Select BillName From GUI_Page_Settings Where SetDefault=1 And BillFor='" & f.TSType.Text & "'"))
+        Assert.Equal("RECEIPT", bill)
         Dim g As DataGridView = f.PGrid
         g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
         App.Pump()
@@ -414,6 +403,31 @@ Public Class PrintTests
         Assert.NotNull(billText)
         Assert.Single(previews)
         Assert.Single(pages)
+    End Sub
+
+    ''' <summary>The template's estimate layout prints the bill's body: each saved line adds a printed row below the header.</summary>
+    <Fact>
+    Public Sub Default_layout_prints_one_row_per_bill_line()
+        If CInt(Q("Select Count(*) From Master_Product Where Name='RING 22K'")) = 0 Then Q("Insert Into Master_Product(Name) Values('RING 22K')")
+        Dim inked As New List(Of Integer)
+        For Each bill In {"ES-P0", "ES-P2"}
+            If CInt(Q("Select Count(*) From Sales_Header Where VNo='" & bill & "'")) = 0 Then
+                Q("Insert Into Sales_Header(VNo,Date,Account,Contra,Company,Taxable,NetAmount,InvoiceValue) Values('" & bill & "','2026-06-16',37,(Select ID From Master_Account Where AccountType=103),1,9000,9000,9000)")
+                If bill = "ES-P2" Then
+                    For i = 1 To 2
+                        Q("Insert Into Sales_Body(VNo,Product,Weight,NetAmount,Company) Values('ES-P2',(Select ID From Master_Product Where Name='RING 22K')," & (4 + i) & "," & (4000 + i) & ",1)")
+                    Next
+                End If
+            End If
+            Dim seen As New List(Of String)
+            Dim pages As New List(Of Drawing.Image)
+            OnPreview(seen, pages)
+            SelnoNix.General_Class.Set_PrintInfo("SALES_" & CStr(Q("Select ID From Master_Account Where AccountType=103")), bill, False, "")
+            App.Pump()
+            Assert.Equal({"VNo:" & bill & "|ESTIMATE"}, seen)
+            inked.Add(InkedPixels(pages.Single()))
+        Next
+        Assert.True(inked(1) > inked(0) + 100, String.Join(",", inked))
     End Sub
 
 End Class

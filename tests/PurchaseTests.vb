@@ -91,6 +91,13 @@ Public Class PurchaseTests
                 AddLine(info)
                 seen("rows") = info.PGrid.Rows.Count
                 seen("vno") = Find(Of Control)(info, "TInvoice").Text
+                ' Printed with the template's default purchase layout: no printer here, so to the preview.
+                Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
+                    Sub(p)
+                        seen("preview") = p.BTN_VNO.Text & "|" & p.LPRODUCT.Text
+                        ClickOn(p.BTN_Close)
+                        If p.Visible Then p.Close()
+                    End Sub)
                 ClickOn(info.BTNPrint)
                 If info.Visible Then info.Close()
             End Sub)
@@ -98,6 +105,7 @@ Public Class PurchaseTests
 
         Assert.Equal(1, seen("rows"))
         Assert.Equal("PI-1", seen("vno"))
+        Assert.Equal("VNo:PI-1|PURCHASE INVOICE", seen("preview"))
         Dim id = CInt(SqlStandIn.Scalar(db, "Select ID From Purchase_Header Where VNo='PI-1'"))
         Assert.Equal("RAJ BULLION", SqlStandIn.Scalar(db, "Select Name From Master_Account Where ID=(Select Account From Purchase_Header Where ID=" & id & ")"))
         Assert.Equal("RB/77", SqlStandIn.Scalar(db, "Select RefVNo From Purchase_Header Where ID=" & id))

@@ -459,4 +459,125 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>The customer's balance as the account ledger view gives it (what frmAccountDetails and the ledger reports sum).</summary>
+    Private Shared Function Balance(customer As String) As Decimal
+        Return CDec(Q("Select IsNull(Sum(Debit)-Sum(Credit),0) From S_B_Accountledger Where AccountID=(Select ID From Master_Account Where Name='" & customer & "')"))
+    End Function
+
+    Private Shared Sub Customer(name As String)
+        If CInt(Q("Select Count(*) From Master_Account Where Name='" & name & "'")) = 0 Then
+            Exec("INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'" & name & "', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub Credit_sale_raises_the_customers_balance_and_the_return_lowers_it()
+        Company("SALES_J7D")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Customer("KUMAR")
+        Try
+            App.Click(main.SI_SALES_INVOICE)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Dim vno = C(frm, "TInvoice").Text
+            ' The credit customer picked with the account button (F7).
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = "KUMAR"
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            Raise(C(frm, "TAccount"), "OnClick", EventArgs.Empty)
+            Assert.Equal("KUMAR", C(frm, "TAccount").Text)
+            Scan(frm, "TAG3")
+            ' 10 g at 6000 + GST 3% = 61800, 10000 paid in cash, 51800 left on the account.
+            Dim cash = C(frm, "TCashreceipt")
+            Raise(cash, "OnGotFocus", EventArgs.Empty)
+            cash.Text = "10000"
+            Assert.Equal("51800", C(frm, "LBalance").Text)
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.Equal(61800D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='" & vno & "'")))
+            Assert.Equal(51800D, Balance("KUMAR"))
+            CloseAll()
+
+            ' The ring comes back; the return is put to the customer's account (tender F9, Credit).
+            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
+            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
+            App.Click(main.SI_SALESRETURN_INVOICE)
+            Dim ret = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = vno
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            Raise(C(ret, "GATYPE"), "OnClick", EventArgs.Empty)
+            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+            Dim t = C(ret, "TBatchNo")
+            t.Text = "TAG3"
+            Key(t, Keys.Enter)
+            For i = 1 To 20
+                App.Pump()
+            Next
+            Assert.Equal(61800D, CDec(C(ret, "LInvoicevalue").Text))
+            Dialogs.OnDialog(Of SelnoNix.frmTENDER)(Sub(d)
+                                                         d.TMode.Text = "Credit"
+                                                         d.TCredit.Text = "61800"
+                                                         Raise(C(d, "Ok_btn"), "OnClick", EventArgs.Empty)
+                                                     End Sub)
+            Raise(C(ret, "BTN_Tender_F9"), "OnClick", EventArgs.Empty)
+            Dialogs.Answer("failed", "OK")
+            Raise(C(ret, "BTNSave"), "OnClick", EventArgs.Empty)
+            Assert.Equal(61800D, CDec(Q("Select Credit From SALESRETURN_Header Where Account=(Select ID From Master_Account Where Name='KUMAR')")))
+            ' Only the 10000 paid at the bill is left, owed back to the customer.
+            Assert.Equal(-10000D, Balance("KUMAR"))
+        Finally
+            For Each r In main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)()
+                CType(C(r, "PGrid"), DataGridView).Rows.Clear()
+            Next
+            CloseAll()
+            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
+        End Try
+    End Sub
+
+    ''' <summary>What a bill leaves on the customer's account: invoice value less cash (net of the refund), card and voucher taken at the bill.</summary>
+    <Theory>
+    <InlineData(61800, 10000, 0, 0, 0, 51800)>
+    <InlineData(61800, 70000, 8200, 0, 0, 0)>
+    <InlineData(61800, 0, 0, 20000, 1800, 40000)>
+    <InlineData(61800, 61800, 0, 0, 0, 0)>
+    Public Sub Sale_leaves_the_unpaid_part_on_the_customers_ledger(invoice As Decimal, cash As Decimal, refund As Decimal, card As Decimal, voucher As Decimal, due As Decimal)
+        Company("SALES_J7E")
+        Customer("LEDGER CUST")
+        Try
+            Exec("INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, CashReceipt, CashRefund, BankReceipt, Voucher, Company) VALUES (N'LT-1', (Select ID From Master_Account Where Name='LEDGER CUST'), (Select ID From Master_Account Where AccountType=101), '2026-04-02', " & invoice & ", " & invoice & ", " & cash & ", " & refund & ", " & card & ", " & voucher & ", 1)")
+            Assert.Equal(due, Balance("LEDGER CUST"))
+        Finally
+            Exec("DELETE FROM Sales_Header WHERE VNo='LT-1'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Goto_sales_from_the_sales_summary_opens_the_bill()
+        Company("SALES_J7D")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            Dim vno = Sell(main.SI_SALES_INVOICE, "TAG4")
+            CloseAll()
+            App.Click(main.SI_SALES_BILL_SUMMARY)
+            Dim rep = Child(Of SelnoNix.MASTER_REPORT2)()
+            rep.OK_BUTTON.PerformClick()
+            App.Pump()
+            Dim rows = DirectCast(rep.DGV.DataSource, DataTable)
+            rep.GridView1.FocusedRowHandle = rows.Rows.IndexOf(rows.Rows.Cast(Of DataRow)().Single(Function(r) r("VNo").ToString() = vno))
+            rep.GridView1.FocusedColumn = rep.GridView1.Columns("VNo")
+            rep.Sales.PerformClick()
+            App.Pump()
+            ' Goto > Sales opens the sales form on that bill, not on a new one.
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Assert.NotNull(frm)
+            Assert.Equal(vno, C(frm, "TInvoice").Text)
+            Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(61800D, CDec(C(frm, "LInvoicevalue").Text))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
 End Class

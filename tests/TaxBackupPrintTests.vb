@@ -455,7 +455,7 @@ Public Class TaxBackupPrintTests
                 Try
                     f.Billtype.Text = "GUI"
                     f.BILLFOR.SelectedItem = billFor
-                    f.DGrid.Rows(0).Cells("BCOPY").Value = "2"
+                    f.DGrid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("BNAME").Value) = "J10INVOICE").Cells("BCOPY").Value = "2"
                     ClickOn(f.btnSAVE)
                 Finally
                     f.Close()
@@ -476,7 +476,9 @@ Public Class TaxBackupPrintTests
               End Try
             End Sub)
         App.Click(main.Menu_Graphics_Bill)
-        Assert.Equal(billFor.ToUpper() & "/J10INVOICE(Default)", listed)
+        ' The template's own sales layout stays listed beside it, no longer the default.
+        Assert.Contains(billFor.ToUpper() & "/J10INVOICE(Default)", listed.Split(";"c))
+        Assert.Contains(billFor.ToUpper() & "/SALES INVOICE", listed.Split(";"c))
     End Sub
     ''' <summary>E-invoice: the E_Invoice view feeds General_Class.EInvoice, the IRP stand-in gives an IRN, and EinvoiceIRNCancel cancels it.</summary>
     <Fact>
