@@ -30,7 +30,7 @@ Partial Public Class MASTER_SALES_JWELLS
 
             PGrid.Rows(rowIndex).Cells("Product").Tag = DT.Rows(0).Item("Product")
             PGrid.CurrentCell = PGrid.Rows(rowIndex).Cells("Product")
-            Dim Existquantity As Decimal = Val(DT.Rows(0).Item("Quantity"))
+            Dim Existquantity As Decimal = Val(DT.Rows(0).Item("Quantity") & "")
             ' This compares the cell with Existquantity and stores the True/False result. It does
             ' not assign the cell, so BALANCEQTY keeps whatever value the row already had.
             Dim ExistQtyNew As String = PGrid.Rows(rowIndex).Cells("BALANCEQTY").Value = Existquantity

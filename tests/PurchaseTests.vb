@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Purchase invoices and purchase estimates / orders (issue 7, purchase part), run from the ribbon.</summary>
+''' <summary>Purchase invoices and purchase estimates / orders (issue 7, purchase part), run from the ribbon; and issue 7's whole flow: purchase, lot, tags, sale with old gold and cash, reprint, return.</summary>
 Public Class PurchaseTests
 
     ''' <summary>A user's click or key on a control, raised through the control's own On... method.</summary>
@@ -175,6 +175,264 @@ Public Class PurchaseTests
         Assert.Equal(1, CInt(SqlStandIn.Scalar(db, "Select Count(*) From PurchaseOrder_Body Where IDV=" & oid)))
         Assert.Equal(1, list.GV.Rows.Count)
         CloseChildren(main)
+    End Sub
+
+    ' ---- Issue 7's flow: purchase, lot, tags, sale with old gold and cash, reprint, return ----
+
+    ''' <summary>A form's control by its field name (the designers keep some Private).</summary>
+    Private Shared Function Ctl(f As Object, name As String) As Control
+        Const all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
+        Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
+    End Function
+
+    ''' <summary>Scans a tag into a sales or return bill as the barcode reader does, confirming the item dialog.</summary>
+    Private Shared Sub ScanTag(frm As Form, tag As String)
+        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+        Dim t = Ctl(frm, "TBatchNo")
+        t.Text = tag
+        Key(t, Keys.Enter)
+        For i = 1 To 20
+            App.Pump()
+        Next
+    End Sub
+
+    ''' <summary>Answers the next account / bill search dialog with the given text.</summary>
+    Private Shared Sub SearchFor(text As String)
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                           d.SEARCHTXT.Text = text
+                                                           d.DialogResult = DialogResult.OK
+                                                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Purchased_stock_is_lotted_tagged_sold_reprinted_and_returned()
+        Dim db = Company("PURCH_FLOW7")
+        Dim main = App.Main()
+        Dim q = Function(sql As String) SqlStandIn.Scalar(db, sql)
+        ' Masters the flow needs: the product sold by weight at the day's rate, a purity, a credit customer, old gold.
+        q("UPDATE Master_Product SET Parent=N'GOLD', Pricetype=N'Weight Wise Rate', Company=1, ISGroup=0 WHERE Name='GOLD RING'")
+        q("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
+        q("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='GOLD RING'")
+        q("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
+        q("INSERT INTO Master_Group (Category, Name, Type, Value) VALUES ('PURITY', 'F22K', 'GOLD', 91.6)")
+        q("INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'KUMAR', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
+        q("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Dim stock = Function(tag As String) CDec(q("Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where TagNo='" & tag & "'"))
+        Dim balance = Function() CDec(q("Select IsNull(Sum(Debit)-Sum(Credit),0) From S_B_Accountledger Where AccountID=(Select ID From Master_Account Where Name='KUMAR')"))
+        Dim seen As New Dictionary(Of String, Object)
+        Try
+            ' 1. The purchase bill: 2 pcs, 10 g of GOLD RING from RAJ BULLION.
+            App.Click(main.PI_PURCHASEINVOICE)
+            Dim list = main.MdiChildren.OfType(Of SelnoNix.Main_Purchase)().Single()
+            Dialogs.OnDialog(Of SelnoNix.Purchaseform)(
+                Sub(h)
+                    Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "RAJ"))
+                    Key(h.Supplier, Keys.F5)
+                    h.TBillNo.Text = "RB/90"
+                    h.OK_Button.PerformClick()
+                    If h.Visible Then h.Close()
+                End Sub)
+            Dialogs.OnDialog(Of SelnoNix.frmPurchaseinfo)(
+                Sub(info)
+                    AddLine(info)
+                    seen("pvno") = Find(Of Control)(info, "TInvoice").Text
+                    ClickOn(info.BTNSave)
+                    If info.Visible Then info.Close()
+                End Sub)
+            ClickOn(Find(Of Control)(list, "BTNNEw"))
+            Dim pvno = CStr(seen("pvno"))
+            Assert.Equal(2D, CDec(q("Select Quantity From Purchase_Body Where VNo='" & pvno & "'")))
+            CloseChildren(main)
+
+            ' 2. The purchased pieces as a lot (its bill number is the purchase's), tagged one by one from it.
+            App.Click(main.PR_LOT_ENTRY)
+            Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
+            lot.EntryType.Text = "PURCHASE"
+            lot.Itemtype.Text = "GOLD"
+            lot.Itemname.Text = "GOLD RING"
+            lot.PPurity.Text = "F22K"
+            lot.Designer.Text = "RAJ BULLION"
+            lot.BillNo.Text = pvno
+            lot.Pcs.Text = "2"
+            lot.GrsWeight.Text = "10"
+            lot.TagNo.Text = "2"
+            For Each t In {"FR701", "FR702"}
+                Dim tagNo = t
+                Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(
+                    Sub(f)
+                        seen("left" & tagNo) = Val(f.GrsWeight.Tag)
+                        f.TagNo.Text = tagNo
+                        f.Pieces.Text = "1"
+                        f.GrsWeight.Text = "5"
+                        f.Tax.Text = "GST 3%"
+                        Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
+                        ClickOn(f.BTNSave)
+                        If f.Visible Then f.Close()
+                    End Sub)
+            Next
+            ClickOn(lot.BTNSave)
+            CloseChildren(main)
+            ' Each tag takes what is left of the lot's weight as its limit, and the lot's bill and supplier.
+            Assert.Equal(10.0, seen("leftFR701"))
+            Assert.Equal(5.0, seen("leftFR702"))
+            Dim lotId = CLng(q("Select ID From Master_LotEntry Where BillNo='" & pvno & "'"))
+            Assert.Equal(2, CInt(q("Select Count(*) From Master_BatchList Where LotNo='" & lotId & "' And VNo='" & pvno & "' And Supplier=(Select ID From Master_Account Where Name='RAJ BULLION') And Product=(Select ID From Master_Product Where Name='GOLD RING') And BWeight=5")))
+            Assert.Equal(1D, stock("FR701"))
+
+            ' 3. FR701 sold to KUMAR: 5 g at 6000 = 30000 + GST 3% = 30900; 2 g old gold at 90% x 5000 = 9000 off; 10000 cash.
+            App.Click(main.SI_SALES_INVOICE)
+            Dim sale = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Last()
+            Dim svno = Ctl(sale, "TInvoice").Text
+            SearchFor("KUMAR")
+            ClickOn(Ctl(sale, "TAccount"))
+            ScanTag(sale, "FR701")
+            Assert.Equal("30900", Ctl(sale, "LInvoicevalue").Text)
+            Dim o = CType(Ctl(sale, "O_DGV"), DataGridView)
+            Dim ro = o.Rows.Add()
+            o.Rows(ro).Cells("OProduct").Value = "OLD GOLD"
+            o.Rows(ro).Cells("OProduct").Tag = q("Select ID From Master_Product Where Name='OLD GOLD'")
+            o.Rows(ro).Cells("OType").Value = "Gold"
+            o.Rows(ro).Cells("OWeight").Value = "2"
+            o.Rows(ro).Cells("OPurity").Value = "90"
+            o.Rows(ro).Cells("ORate").Value = "5000"
+            Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OWeight").Index, ro))
+            Assert.Equal("21900", Ctl(sale, "LInvoicevalue").Text)
+            Dim cash = Ctl(sale, "TCashreceipt")
+            Raise(cash, "OnGotFocus", EventArgs.Empty)
+            cash.Text = "10000"
+            Assert.Equal("11900", Ctl(sale, "LBalance").Text)
+            Dialogs.Answer("failed", "OK")
+            ClickOn(Ctl(sale, "BTNSave"))
+            Assert.Equal(21900D, CDec(q("Select InvoiceValue From Sales_Header Where VNo='" & svno & "'")))
+            Assert.Equal(9000D, CDec(q("Select NetAmount From Purchase_Header Where RefVNo='" & svno & "' And Type='OLDPURCHASE(SALES)'")))
+            Assert.Equal(0D, stock("FR701"))
+            Assert.Equal(1D, stock("FR702"))
+            Assert.Equal(11900D, balance())
+
+            ' 4. The bill found again with Search and reprinted: no printer, so to the bill preview.
+            Dim defaults = CInt(q("Select Count(*) From GUI_Page_Settings Where BillFor='SALES_' + Convert(Varchar(10),(Select ID From Master_Account Where AccountType=101)) And SetDefault=1"))
+            Assert.True(defaults > 0)
+            SearchFor(svno)
+            ClickOn(Ctl(sale, "BTNSearch"))
+            Dim previews As New List(Of String)
+            For i = 1 To defaults
+                Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
+                    Sub(p)
+                        previews.Add(p.BTN_VNO.Text)
+                        ClickOn(p.BTN_Close)
+                        If p.Visible Then p.Close()
+                    End Sub)
+            Next
+            ClickOn(Ctl(sale, "BTNReprint"))
+            Assert.Equal(defaults, previews.Count)
+            Assert.Contains("VNo:" & svno, previews)
+            sale.PGrid.Rows.Clear()
+            CloseChildren(main)
+
+            ' 5. FR701 returned against the bill, put to KUMAR's account (tender F9, Credit).
+            App.Click(main.SI_SALESRETURN_INVOICE)
+            Dim ret = main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)().Last()
+            SearchFor(svno)
+            ClickOn(Ctl(ret, "GATYPE"))
+            ScanTag(ret, "FR701")
+            Assert.Equal(30900D, CDec(Ctl(ret, "LInvoicevalue").Text))
+            Dialogs.OnDialog(Of SelnoNix.frmTENDER)(Sub(d)
+                                                         d.TMode.Text = "Credit"
+                                                         d.TCredit.Text = "30900"
+                                                         ClickOn(Ctl(d, "Ok_btn"))
+                                                     End Sub)
+            ClickOn(Ctl(ret, "BTN_Tender_F9"))
+            Dialogs.Answer("failed", "OK")
+            ClickOn(Ctl(ret, "BTNSave"))
+            Assert.Equal(1, CInt(q("Select Count(*) From SALESRETURN_Body Where BatchNo=(Select ID From Master_BatchList Where BatchNo='FR701')")))
+            ' The tag is back in stock; the return's 30900 is set against the 11900 owed: 19000 owed to KUMAR.
+            Assert.Equal(1D, stock("FR701"))
+            Assert.Equal(-19000D, balance())
+        Finally
+            For Each r In main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)()
+                CType(Ctl(r, "PGrid"), DataGridView).Rows.Clear()
+            Next
+            For Each s In main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)()
+                s.PGrid.Rows.Clear()
+            Next
+            CloseChildren(main)
+        End Try
+    End Sub
+
+
+    ''' <summary>Tags cut from a lot may not weigh more than what is left of the lot: a heavier tag is refused and not stored.</summary>
+    <Theory>
+    <InlineData(1, "6", "4", 2)>
+    <InlineData(2, "6", "4.5", 1)>
+    <InlineData(3, "10.5", "1", 0)>
+    Public Sub Tag_heavier_than_the_lot_balance_is_refused(run As Integer, first As String, second As String, stored As Integer)
+        Dim db = Company("PURCH_LOT7_" & run)
+        Dim main = App.Main()
+        SqlStandIn.Scalar(db, "INSERT INTO Master_Group (Category, Name, Type, Value) VALUES ('PURITY', 'F22K', 'GOLD', 91.6)")
+        Dim refused As New List(Of String)
+        Try
+            App.Click(main.PR_LOT_ENTRY)
+            Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
+            lot.Itemtype.Text = "GOLD"
+            lot.Itemname.Text = "GOLD RING"
+            lot.PPurity.Text = "F22K"
+            lot.BillNo.Text = "PI-1"
+            lot.Pcs.Text = "2"
+            lot.GrsWeight.Text = "10"
+            lot.TagNo.Text = "2"
+            ' One tag dialog per tag; the second is answered only when the first was stored.
+            Dim tagOne As Action(Of SelnoNix.frmTagEntry_II, String, String) = Nothing
+            tagOne = Sub(f, tagNo, weight)
+                         f.TagNo.Text = tagNo
+                         f.Pieces.Text = "1"
+                         f.GrsWeight.Text = weight
+                         Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m)
+                                                                        refused.Add(Ctl(m, "Label1").Text)
+                                                                        m.OK.PerformClick()
+                                                                    End Sub)
+                         ClickOn(f.BTNSave)
+                         If f.DialogResult = DialogResult.OK AndAlso tagNo.EndsWith("A") Then
+                             Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(g) tagOne(g, "LT" & run & "B", second))
+                         End If
+                         If f.Visible Then f.Close()
+                     End Sub
+            Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(f) tagOne(f, "LT" & run & "A", first))
+            ClickOn(lot.BTNSave)
+            App.Pump()
+            Dim lotId = CLng(SqlStandIn.Scalar(db, "Select Max(ID) From Master_LotEntry"))
+            Assert.Equal(stored, CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where LotNo='" & lotId & "'")))
+            Assert.Equal(If(stored = 2, 0, 1), refused.Where(Function(t) t.Contains("exceeded")).Count())
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' A cashier (not ADMIN) opens the sales invoice. The sales form reads the option SET_DISABLE_SEARCH_ONLY_CASHIER,
+    ''' which no settings file of a new company holds: the missing key is taken as off, search stays on and no error shows.
+    ''' </summary>
+    <Fact>
+    Public Sub Cashier_opens_the_sales_invoice_with_search_when_the_option_is_unset()
+        Dim db = Company("PURCH_CASHIER7")
+        SqlStandIn.Scalar(db, "INSERT INTO Master_UserRights (Name, Description, Status) VALUES (N'CASHIER', N'Cashier', 1)")
+        SqlStandIn.Scalar(db, "INSERT INTO User_Rights (USERTYPE, REPORTID, REPORT_ID, Company) SELECT (Select ID From Master_UserRights Where Name='CASHIER'), REPORTID, REPORT_ID, Company FROM User_Rights WHERE USERTYPE=1")
+        SqlStandIn.Scalar(db, "INSERT INTO Master_User (Name, Password, UserType, Userprefix, Account, MenuOption) VALUES (N'RANI', N'rani', N'CASHIER', N'', 0, N'')")
+        Dim main = Session.Login(db, "RANI", "rani")
+        Try
+            Assert.Equal("CASHIER", main.Usertype.Caption)
+            Assert.Null(main.GENERAL_OPTIONS_1("SET_DISABLE_SEARCH_ONLY_CASHIER"))
+            Dialogs.Messages.Clear()
+            App.Click(main.SI_SALES_INVOICE)
+            Dim sale = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
+            Assert.True(Ctl(sale, "BTNSearch").Enabled)
+            Assert.Empty(Dialogs.Messages)
+        Finally
+            CloseChildren(main)
+            Session.Login(db, "ADMIN", "admin")
+        End Try
     End Sub
 
 End Class

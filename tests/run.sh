@@ -14,7 +14,7 @@ export MONO_IOMAP=all
 pkill -f "SqlServer.dll --port 1433 --data /tmp/selnonix-tests-" || true
 OUT=$(mktemp)
 set +e
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none "$@" 2>&1 | tee "$OUT"
+xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none -appdomains denied "$@" 2>&1 | tee "$OUT"
 RC=${PIPESTATUS[0]}
 set -e
 # The closing line in the plain form: "N passed, N failed".
