@@ -10,12 +10,22 @@ dotnet build tests/SelnoNix.Tests.vbproj -c Release -v q -nologo
 BIN=tests/bin/Release/net48
 cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$BIN"/
 export MONO_IOMAP=all
-# A stand-in left by an interrupted run would hold the port the tests' stand-in needs.
-pkill -f "SqlServer.dll --port 1433 --data /tmp/selnonix-tests-" || true
 OUT=$(mktemp)
 set +e
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none -appdomains denied "$@" 2>&1 | tee "$OUT"
-RC=${PIPESTATUS[0]}
+# Mono's libgdiplus now and then corrupts its heap and aborts the whole process (a native crash, after which Mono
+# hangs): when the runner ends without its summary, the tests are run once more.
+for TRY in 1 2; do
+  # A stand-in left by an interrupted run would hold the port the tests' stand-in needs.
+  pkill -f "SqlServer.dll --port 1433 --data /tmp/selnonix-tests-"
+  : > "$OUT"
+  ( while sleep 5; do grep -q "Native Crash Reporting" "$OUT" && { sleep 5; pkill -9 -f "^mono $BIN/xunit.console.exe"; break; }; done ) &
+  WATCH=$!
+  timeout -k 10 900 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/xunit.console.exe" "$BIN/SelnoNix.Tests.dll" -noshadow -parallel none -appdomains denied "$@" 2>&1 | tee "$OUT"
+  RC=${PIPESTATUS[0]}
+  kill $WATCH 2>/dev/null
+  grep -q "TEST EXECUTION SUMMARY" "$OUT" && break
+  echo "The test runner stopped without a summary (exit $RC); running the tests again."
+done
 set -e
 # The closing line in the plain form: "N passed, N failed".
 TOTAL=$(grep -oE "Total: [0-9]+" "$OUT" | tail -1 | grep -oE "[0-9]+")
