@@ -4187,6 +4187,19 @@ INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'ASSET', N'CURRE
 INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'LIABILITIES', N'CURRENT LIABILITIES', N'', 12)
 INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'LIABILITIES', N'LOANS (LIABILITY)', N'', 12)
 INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'CAPITAL ACCOUNT', N'CAPITAL ACCOUNT', N'', 19)
+-- Purities (Category 'Purity'): Type is the product's metal type, Value its touch; names are unique, as the lot
+-- entry finds a purity by name alone.
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'24K', N'Gold', 99.9)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'22K', N'Gold', 91.6)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'18K', N'Gold', 75)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'S999', N'Silver', 99.9)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'S925', N'Silver', 92.5)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Purity', N'PT950', N'Platinum', 95)
+-- Product categories (Category 'Product'): Type is the metal type, Value the HSN code Product Master takes from it.
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'GOLD ORNAMENTS', N'Gold', 7113)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'SILVER ORNAMENTS', N'Silver', 7113)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'PLATINUM ORNAMENTS', N'Platinum', 7113)
+INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'DIAMOND ORNAMENTS', N'Diamond', 7113)
 GO
 -- Voucher number prefixes per voucher type (InvoiceID: <prefix><company prefix><user prefix><suffix>-<n>).
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_1', N'SI', N'', N'', 0)
