@@ -36,6 +36,8 @@ Public Class BACKUP_DB
                 Exit Sub
             End If
         End If
+        FILELOCATION_1 = FILELOCATION1.Text
+        COMPANY_NAME_STR = COMPANY_NAME.Text
         GroupControl1.ForeColor = Color.Green
         GroupControl1.Text = Text & " Is Processing Now..."
         ' Only shows a message; processing continues either way.

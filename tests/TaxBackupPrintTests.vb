@@ -150,6 +150,23 @@ Public Class TaxBackupPrintTests
             End Sub, isFileDialog)
     End Sub
 
+    ''' <summary>Answers the next folder dialog (Mono's own form): opens My Computer and each folder down to the given one, then OK.</summary>
+    Private Shared Sub AnswerFolderDialog(folder As String)
+        Dialogs.OnDialog(Of Form)(
+            Sub(d)
+                Dim tree = AllControls(d).OfType(Of TreeView)().Single()
+                Dim realPath = Function(n As TreeNode) CStr(n.GetType().GetProperty("RealPath").GetValue(n))
+                Dim node = tree.Nodes(0)
+                Do Until realPath(node) = folder
+                    node.Expand()
+                    node = node.Nodes.Cast(Of TreeNode)().FirstOrDefault(Function(n) (folder & "/").StartsWith(realPath(n).TrimEnd("/"c) & "/"))
+                    If node Is Nothing Then node = tree.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "My Computer")
+                Loop
+                tree.SelectedNode = node
+                AllControls(d).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+            End Sub, Function(d) d.GetType().Namespace = "System.Windows.Forms" AndAlso AllControls(d).OfType(Of TreeView)().Any())
+    End Sub
+
     ''' <summary>The rows (cell texts) of one worksheet of an XML spreadsheet.</summary>
     Private Shared Function Sheet(xls As String, name As String) As List(Of String())
         Dim doc As New Xml.XmlDocument()
@@ -384,7 +401,8 @@ Public Class TaxBackupPrintTests
         SqlStandIn.Scalar("J10BACK", "Insert Into Master_Account(Name,AccountType,Parent) Values('J10 MARKER',3,'Customers')")
         Dim folder = Path.Combine(Path.GetTempPath(), "j10-backup-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(Application.StartupPath, "Backup.bak"), folder & Environment.NewLine)
+        ' The first opening: no folder was chosen before, so the user picks one in the form's folder dialog.
+        File.Delete(Path.Combine(Application.StartupPath, "Backup.bak"))
         Try
             Dialogs.OnDialog(Of SelnoNix.BACKUP_DB)(
                 Sub(f)
@@ -395,6 +413,8 @@ Public Class TaxBackupPrintTests
                                                If f.Visible Then f.Close()
                                            End Sub
                     guard.Start()
+                    AnswerFolderDialog(folder)
+                    ClickOn(f.BTN_Defaultfile)
                     ClickOn(f.BTN_SAVE)
                 End Sub)
             App.Click(main.BACK_BACKUP)
