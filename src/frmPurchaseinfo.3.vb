@@ -37,6 +37,7 @@ Partial Public Class frmPurchaseinfo
                 BillPcs.Text = Val(dt.Rows(I)("BillPcs"))
                 Purchasetype.Text = dt.Rows(I)("CommodityCode")
                 RefDate.Text = Format(dt.Rows(I)("RefdATE"), "dd/MM/yyyy")
+                RefDate.Tag = Format(dt.Rows(I)("RefdATE"), "yyyy-MM-dd")
                 HSalesman = dt.Rows(I)("Salesmanname")
                 HSalesmanTag = dt.Rows(I)("Salesman")
                 HVerified = dt.Rows(I)("VerifiedName")

@@ -80,6 +80,7 @@ Public Class PurchaseTests
                 Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "RAJ"))
                 Key(h.Supplier, Keys.F5)
                 h.TBillNo.Text = "RB/77"
+                h.TDate.Value = New Date(2026, 1, 5)
                 h.TAmount.Text = "92000"
                 h.TPCS.Text = "2"
                 h.TWEIGHT.Text = "10"
@@ -116,17 +117,20 @@ Public Class PurchaseTests
         Assert.Equal(45124.3D, CDec(SqlStandIn.Scalar(db, "Select NetValue From Purchase_Header Where ID=" & id)))
         Assert.Equal(45124D, CDec(SqlStandIn.Scalar(db, "Select InvoiceValue From Purchase_Header Where ID=" & id)))
 
-        ' The day's list shows it; EDIT opens it again with its line.
+        ' The day's list shows it; EDIT opens it again with its line, and saved again it keeps the supplier's bill date.
         Assert.Equal(1, list.GV.Rows.Count)
         Assert.Equal("PI-1", list.GV.Rows(0).Cells("VNo").Value)
         Dialogs.OnDialog(Of SelnoNix.frmPurchaseinfo)(
             Sub(info)
                 seen("again") = info.PGrid.Rows.Count & "|" & Find(Of Control)(info, "TInvoice").Text & "|" & info.TAccount.Text
-                info.Close()
+                ClickOn(info.BTNSave)
+                If info.Visible Then info.Close()
             End Sub)
         list.GV.CurrentCell = list.GV.Rows(0).Cells("Editbutton")
         Raise(list.GV, "OnCellClick", New DataGridViewCellEventArgs(list.GV.Columns("Editbutton").Index, 0))
         Assert.Equal("1|PI-1|RAJ BULLION", seen("again"))
+        Assert.Equal(New Date(2026, 1, 5), CDate(SqlStandIn.Scalar(db, "Select RefDate From Purchase_Header Where ID=" & id)))
+        Assert.Equal(45124D, CDec(SqlStandIn.Scalar(db, "Select InvoiceValue From Purchase_Header Where ID=" & id)))
         CloseChildren(main)
     End Sub
 
