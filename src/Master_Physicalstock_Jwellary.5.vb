@@ -218,6 +218,9 @@ Partial Public Class Master_Physicalstock_Jwellary
             PGrid.CurrentRow.Cells("BENEFIT").Tag = CGrid.CurrentRow.Cells("ID").Value
             PGrid.CurrentRow.Cells("BENEFIT").Value = CGrid.CurrentRow.Cells("Name").Value
         ElseIf Col_NAME = "Barcode" Then
+            ' Under Mono the edit of the new line ends before the line is added, and its cells read empty until
+            ' then, so a code typed there is searched once the line is in.
+            If PGrid.Rows(e.RowIndex).IsNewRow Then BeginInvoke(New MethodInvoker(Sub() PGrid_CellEndEdit(sender, e))) : Exit Sub
             If BARCODESEARCH(PGrid.CurrentRow.Cells("Barcode").Value, "Grid") = True Then
                 SendKeys.Send("{Left}")
             Else

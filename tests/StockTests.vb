@@ -332,25 +332,81 @@ Public Class StockTests
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product Where Name='OPCOIN' And OpeningStock=3 And OpeningWeight=12.5")))
     End Sub
 
-    ''' <summary>Physical stock: a tag typed in the grid's barcode cell fills its line from the batch list; Save stores the voucher header and its line, and a new voucher starts.</summary>
+    ''' <summary>Physical stock: two tags of a lot, each typed into the code cell of the entry's new line and taken with Enter, fill their
+    ''' lines with their weights; with the pieces counted, Save stores both in the voucher and a new voucher starts.</summary>
     <Fact>
-    Public Sub Physical_stock_scanned_tag_is_saved_in_the_voucher()
+    Public Sub Physical_stock_scanned_tags_are_saved_in_the_voucher()
         Dim main = Login()
         Dim db = company.Value
-        SaveTag(main, db, "TR981", "6.25")
+        MakeMasters(main)
+        ' The product, its lot of 22K and two tags, through Product Master, Lot Entry and Tag Entry.
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.TypeTxt.Text = "Gold"
+                f.NameTxt.Text = "PS CHAINS"
+                f.UnitTxt.Text = "GMS"
+                f.Stocklocationtxt.Text = "COUNTER 1"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.MPGroup)
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(
+            Sub(sd)
+                sd.SEARCHTXT.Text = "PS CHAINS"
+                App.Pump()
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sd.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
+            End Sub)
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.NameTxt.Text = "PS CHAIN"
+                f.UnitTxt.Text = "GMS"
+                f.Stocklocationtxt.Text = "COUNTER 1"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.BTN_Newproduct)
+        CloseChildren(main)
+        App.Click(main.PR_LOT_ENTRY)
+        Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
+        lot.Itemname.Text = "PS CHAIN"
+        lot.PPurity.Text = "22K"
+        lot.Pcs.Text = "2"
+        lot.GrsWeight.Text = "10"
+        lot.TagNo.Text = "2"
+        For Each t In {"PS1=4.25", "PS2=5.75"}
+            Dim tag = t.Split("="c)
+            Dialogs.OnDialog(Of frmTagEntry_II)(
+                Sub(f)
+                    f.TagNo.Text = tag(0)
+                    f.Pieces.Text = "1"
+                    f.GrsWeight.Text = tag(1)
+                    Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+                    Press(f.BTNSave)
+                End Sub)
+        Next
+        Press(lot.BTNSave)
+        CloseChildren(main)
+        ' Each tag typed into the code cell of the new line and Enter, then its piece typed in the line's quantity and Enter.
         App.Click(main.PR_PHYSICAL_STOCK)
         Dim ps = main.MdiChildren.OfType(Of Master_Physicalstock_Jwellary)().Single()
         Dim invoice = CType(GetType(Master_Physicalstock_Jwellary).GetField("_TInvoice", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(ps), Control)
         Dim vno = invoice.Text
-        Dim n = ps.PGrid.Rows.Add()
-        ps.PGrid.CurrentCell = ps.PGrid.Rows(n).Cells("Barcode")
-        ps.PGrid.CurrentCell.Value = "TR981"
-        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ps.PGrid, {New DataGridViewCellEventArgs(ps.PGrid.Columns("Barcode").Index, n)})
-        App.Pump()
-        ps.PGrid.Rows(n).Cells("Quantity").Value = "1"
-        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ps.PGrid, {New DataGridViewCellEventArgs(ps.PGrid.Columns("Quantity").Index, n)})
-        App.Pump()
-        Dim lines = ps.PGrid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Product").Value & "/" & r.Cells("BatchNO").Value & "/" & r.Cells("Weight").Value).ToList()
+        Dim g = ps.PGrid
+        Dim typeIn = Sub(cell As DataGridViewCell, text As String)
+                         g.CurrentCell = cell
+                         g.BeginEdit(True)
+                         App.Pump()
+                         g.EditingControl.Text = text
+                         App.Pump()
+                         GetType(MyDataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {Keys.Return})
+                         App.Pump()
+                     End Sub
+        g.Focus()
+        For Each code In {"PS1", "PS2"}
+            typeIn(g.Rows(g.NewRowIndex).Cells("Barcode"), code)
+            typeIn(g.CurrentCell, "1")
+        Next
+        Dim lines = g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Product").Value & "/" & r.Cells("BatchNO").Value & "/" & r.Cells("Weight").Value & "/" & r.Cells("Quantity").Value).ToList()
         Dim shown As String = Nothing
         Dialogs.OnDialog(Of Message_Box)(Sub(m)
                                              shown = m.Label1.Text
@@ -359,10 +415,10 @@ Public Class StockTests
         Press(ps.BTNSave)
         Dim nextVno = invoice.Text
         CloseChildren(main)
-        Assert.Equal({"TAGRING/TR981/6.25"}, lines)
+        Assert.Equal({"PS CHAIN/PS1/4.25/1", "PS CHAIN/PS2/5.75/1"}, lines)
         Assert.Equal("Stored Successfully", shown)
         Assert.NotEqual(vno, nextVno)
-        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From PHYSICALSTOCK_Header H Join PHYSICALSTOCK_Body B On B.VNo=H.VNo Join Master_BatchList T On T.ID=B.BatchNo Where H.VNo='" & vno & "' And T.BatchNo='TR981' And B.Weight=6.25 And B.Quantity=1 And H.TotalItems=1")))
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From PHYSICALSTOCK_Header H Join PHYSICALSTOCK_Body B On B.VNo=H.VNo Join Master_BatchList T On T.ID=B.BatchNo Where H.VNo='" & vno & "' And H.TotalItems=2 And B.Quantity=1 And ((T.BatchNo='PS1' And B.Weight=4.25) Or (T.BatchNo='PS2' And B.Weight=5.75))")))
     End Sub
 
     ''' <summary>The whole issue-6 flow from the menus: a sized product with its unit, a lot of 10 g tagged as two tags (a tag over the lot's balance refused),
