@@ -25,12 +25,13 @@ Partial Public Class frmChitGift
     Sub LoadProduct()
         Try
             Dim dt As New DataTable
-            Dim ActualStock, Stock1 As Integer
+            Dim ActualStock As Integer, Stock1 As Decimal
             ' Quantity in stock is the received quantity minus the issued quantity for the batch
             ' matching the barcode.
             ActualStock = General_Class.SingleInteger("Select Sum(IsNull(RQty,0) -IsNull(IQty,0))  from Torlarel_Stock Where BatchNo =(Select Id from Master_BatchList Where BatchNo ='" & TBarcode.Text.Replace("'", "''") & "')", False)
-            Stock1 = General_Class.SingleInteger("Select Sum(IsNull(RWt,0) -IsNull(IWt,0))  from Torlarel_Stock Where BatchNo =(Select Id from Master_BatchList Where BatchNo ='" & TBarcode.Text.Replace("'", "''") & "')", False)
+            Stock1 = General_Class.SingleDecimal("Select Sum(IsNull(RWt,0) -IsNull(IWt,0))  from Torlarel_Stock Where BatchNo =(Select Id from Master_BatchList Where BatchNo ='" & TBarcode.Text.Replace("'", "''") & "')")
             LStock.Text = Val(ActualStock)
+            LWeight.Text = Stock1
             ' Item details are filled only when at least one piece is in stock.
             If ActualStock >= 1 Then
                 dt = General_Class.Get_Datatable("select ID,BatchNO,Product,(Select Name from Master_Product Where ID=M.Product) as Productname,Salesrate  from Master_batchlist M Where batchno='" & TBarcode.Text.Replace("'", "''") & "'")
@@ -134,6 +135,33 @@ Partial Public Class frmChitGift
         End If
     End Sub
 
+
+    Private Sub TBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles TBarcode.KeyDown
+        If e.KeyCode = Keys.Enter Then LoadProduct()
+    End Sub
+
+    ''' <summary>
+    ''' Issues the looked-up tag to the member as a Cg- voucher. Its body line holds the member, the tag
+    ''' (BatchNo, product, pieces and their share of the tag's weight), the rate and value of the item
+    ''' (Amount) and the excess the member pays over the gift value (Credit), so ChitLoad counts
+    ''' Amount-Credit as gift value given; the header takes the excess into cash (account 37), as the chit
+    ''' receipt takes its amount. The member's gifts are then listed again.
+    ''' </summary>
+    Private Sub BTNSave_Click(sender As Object, e As EventArgs) Handles BTNSave.Click
+        If Val(LChitID.Tag) = 0 Or Val(TBarcode.Tag) = 0 Or Val(LQty.Text) = 0 Then Exit Sub
+        LVNo.Text = "Cg-" & General_Class.SingleInteger("Select IsNull(ID,0)+1 from (Select Max(CONVERT(Decimal(15,0),Replace(VNo,'Cg-',''))) as ID from Cash_Body Where VNo Like 'Cg-%')T", False)
+        Dim P As New Hashtable From {{"@Date", LDate.Tag}, {"@VNo", LVNo.Text}, {"@Mode", LVoucher.Text}, {"@Member", CLng(Val(LAccount.Tag))}, {"@Cash", 37},
+            {"@Group", CLng(Val(LChitGroup.Tag))}, {"@ChitMember", CLng(Val(LChitID.Tag))}, {"@Product", CLng(Val(LParticular.Tag))}, {"@Batch", CLng(Val(TBarcode.Tag))},
+            {"@Qty", CDec(Val(LQty.Text))}, {"@Weight", CDec(Math.Round(Val(LWeight.Text) * Val(LQty.Text) / Math.Max(Val(LStock.Text), 1), 3))},
+            {"@Rate", CDec(Val(LValue.Text) / Val(LQty.Text))}, {"@Amount", CDec(Val(LValue.Text))}, {"@Excess", CDec(Val(LExcess.Text))},
+            {"@Particular", LParticular.Text}, {"@User", CLng(Val(MAINFORM.Username.Tag))}}
+        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Debit,Remarks,Username,Company) VALUES (@Date,'Chitgift',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Excess,'',@User,1)", P)
+        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Body(VNo,Type,Date,AccountType,Contra,ChitGroupID,ChitMemberID,Account,Product,BatchNo,Quantity,Weight,Rate,Amount,Credit,Debit,Comment1,Username,Company) VALUES (@VNo,@Mode,@Date,(Select AccountType from Master_Account Where ID=@Member),@Cash,@Group,@ChitMember,@Member,@Product,@Batch,@Qty,@Weight,@Rate,@Amount,@Excess,0,@Particular,@User,1)", P)
+        TBarcode.Text = ""
+        TBarcode.Tag = 0
+        GV.Rows.Clear()
+        ChitLoad(ChitId)
+    End Sub
 
     Private Sub LGiftValue_Click(sender As Object, e As EventArgs) Handles LGiftValue.Click
         Dim GiftAmount As String = ""

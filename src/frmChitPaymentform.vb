@@ -191,4 +191,34 @@ Partial Public Class frmChitPaymentform
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Pays the member out once: a CPV voucher whose header takes the credit amount out of cash (account
+    ''' 37) and whose body line debits the member with it, the bonus adjustment kept as Charges; the voucher
+    ''' is kept on the member as PaymentVNo and the membership closed. With PRINT the voucher's line is sent
+    ''' to the CHITPAYMENT bill, as the chit receipt prints its lines.
+    ''' </summary>
+    Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal PRINT As Boolean = False) Handles BTNSave.Click
+        If Val(LChitID.Tag) = 0 Or Val(LAccount.Tag) = 0 Or Val(LCreditedAmount.Text) = 0 Then Exit Sub
+        If General_Class.SingleString("Select IsNull(PaymentVNo,'') from Chitmembers Where ID='" & Val(LChitID.Tag) & "'") <> "" Then Exit Sub
+        LVNo.Text = "CPV-" & General_Class.SingleInteger("Select IsNull(ID,0)+1 from (Select Max(CONVERT(Decimal(15,0),Replace(VNo,'CPV-',''))) as ID from Cash_Header Where VNo Like 'CPV-%')T", False)
+        Dim P As New Hashtable From {{"@Date", LDate.Tag}, {"@VNo", LVNo.Text}, {"@Mode", LVoucher.Text}, {"@Member", CLng(Val(LAccount.Tag))}, {"@Cash", 37},
+            {"@Group", CLng(Val(LChitGroup.Tag))}, {"@ChitMember", CLng(Val(LChitID.Tag))}, {"@Amount", CDec(Val(LCreditedAmount.Text))},
+            {"@Charges", CDec(Val(LCharges.Text))}, {"@Gold", Val(LCreditGold.Text).ToString}, {"@User", CLng(Val(MAINFORM.Username.Tag))}}
+        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Credit,Remarks,Username,Company) VALUES (@Date,'Chitpayment',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Amount,'',@User,1)", P)
+        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Body(VNo,Type,Date,AccountType,Contra,ChitGroupID,ChitMemberID,Debit,Credit,Charges,Account,Username,GoldGain,Company) VALUES (@VNo,@Mode,@Date,(Select AccountType from Master_Account Where ID=@Member),@Cash,@Group,@ChitMember,@Amount,0,@Charges,@Member,@User,@Gold,1)", P)
+        Dim BodyID As Integer = General_Class.SingleInteger("Select ID from Cash_Body Where VNo='" & LVNo.Text & "'", False)
+        If BodyID = 0 Then
+            ' The line was not written: the header goes too, as the chit receipt does.
+            General_Class.Cmd_ExecuteParameter("delete from Cash_header where vno=@VNo", P)
+            Exit Sub
+        End If
+        General_Class.Cmd_ExecuteParameter("Update Chitmembers Set PaymentVNo=@VNo,Status='CLOSED' Where ID=@ChitMember", P)
+        If PRINT = True Then General_Class.Set_PrintInfo("CHITPAYMENT", BodyID, False, "")
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    Private Sub BTNPrint_Click(sender As Object, e As EventArgs) Handles BTNPrint.Click
+        BTNSave_Click(sender, e, True)
+    End Sub
 End Class

@@ -356,9 +356,10 @@ Public Class PawnChitPayrollTests
     End Sub
 
     ''' <summary>Clicks a report item, takes the default options (today) with OK and returns the rows it lists.</summary>
-    Private Shared Function Report(main As MAINFORM, item As DevExpress.XtraBars.BarItem) As DataTable
+    Private Shared Function Report(main As MAINFORM, item As DevExpress.XtraBars.BarItem, Optional todate As Date = Nothing) As DataTable
         App.Click(item)
         Dim rep = main.MdiChildren.OfType(Of MASTER_REPORT2)().Last()
+        If todate <> Nothing Then rep.Ttodate.Value = todate
         rep.OK_BUTTON.PerformClick()
         App.Pump()
         Dim rows = DirectCast(rep.DGV.DataSource, DataTable)
@@ -477,6 +478,176 @@ Public Class PawnChitPayrollTests
         Assert.Equal(1000D, CDec(Val(f.LPaid.Text)))
         Assert.False(f.LMatured.Visible)
         Close(f)
+    End Sub
+
+    ''' <summary>Picks the first row the search text gives in a frmSEARCH list.</summary>
+    Private Shared Sub Choose(s As frmSEARCH, text As String)
+        s.SEARCHTXT.Text = text
+        App.Pump()
+        ClickOn(s, "BTN_OK")
+    End Sub
+
+    ''' <summary>A customer, a chit scheme and the customer enrolled in it, made through their windows; returns the member's ID.</summary>
+    Private Shared Function Enrol(main As MAINFORM, customer As String, scheme As String, amount As String, months As String) As Integer
+        App.Click(main.AC_CUSTOMER)
+        Dialogs.OnDialog(Of frmAddCustomer)(Sub(c)
+                                                c.Fullnametxt.Text = customer
+                                                c.OK_Button.PerformClick()
+                                            End Sub)
+        ClickOn(Child(Of frmMastercustomer)(main), "BTN_Newaccount")
+        Close(Child(Of frmMastercustomer)(main))
+        App.Click(main.CH_CHITSCHEME)
+        Dialogs.Answer("Confirm To Create Group?", "Yes")
+        Dialogs.OnDialog(Of frmGROUP)(Sub(g)
+                                          g.TName.Text = scheme
+                                          g.TAmount.Text = amount
+                                          g.TMonth.Text = months
+                                          ClickOn(g, "BTNSave")
+                                      End Sub)
+        ClickOn(Child(Of frmGROUPMASTER)(main), "BTN_New")
+        Close(Child(Of frmGROUPMASTER)(main))
+        Dialogs.OnDialog(Of frmSEARCH)(Sub(s) Choose(s, scheme))
+        App.Click(main.CH_CHITMEMBER)
+        Dialogs.OnDialog(Of frmSEARCH)(Sub(s) Choose(s, customer))
+        Dialogs.OnDialog(Of frmChitMembers)(Sub(c) ClickOn(c, "BTNSave"))
+        ClickOn(Child(Of frmGROUPMEMBER)(main), "BTN_Add")
+        Close(Child(Of frmGROUPMEMBER)(main))
+        Return CInt(Exec("Select ID from Chitmembers Where AccountID=(Select ID from Master_Account Where Fullname='" & customer & "')"))
+    End Function
+
+    <Fact>
+    Public Sub Chit_payout_of_a_matured_member_is_reported_and_leaves_the_payable_list()
+        Dim main = Start()
+        Dim member = Enrol(main, "PAYOUT TAKER", "PAYOUT1", "5000", "1")
+        ' The day's gold rate, by which the receipt turns the instalment into grams.
+        Dialogs.OnDialog(Of frmGOLD_Update)(Sub(g)
+                                                g.LGOLD.Text = "5000"
+                                                g.Button1.PerformClick()
+                                            End Sub)
+        main.MainPanel.Controls.OfType(Of frmHome)().Last().Ornament.PerformItemClick()
+        ' The one instalment, received in cash.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "PAYOUT TAKER"))
+        App.Click(main.CH_CHITRECEIPT)
+        Dim r = Child(Of frmChitreceptform2)(main)
+        r.DGV.Rows(0).Cells(r.Amount.Name).Value = 5000
+        r.Summary()
+        Dialogs.OnDialog(Of frmTENDER)(Sub(t)
+                                           t.TMode.Text = "Cash"
+                                           t.TCash.Text = "5000"
+                                           ClickOn(t, "Ok_btn")
+                                       End Sub)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(r, {New KeyEventArgs(Keys.F9)})
+        App.Pump()
+        ClickOn(r, "BTNSave")
+        Close(r)
+        ' Matured in a month: payable as on then, until paid out.
+        Dim payable = Function() Report(main, main.CH_CHITPAYABLE, Now.Date.AddMonths(2)).Rows.Cast(Of DataRow)().Count(Function(x) CStr(x("Member")).StartsWith("PAYOUT TAKER"))
+        Assert.Equal(1, payable())
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "PAYOUT TAKER"))
+        App.Click(main.CH_CHITPAYMENT)
+        Dim f = Child(Of frmChitPaymentform)(main)
+        Assert.True(f.LMatured.Visible)
+        Assert.Equal(5000D, CDec(Val(f.LCreditedAmount.Text)))
+        ' Save and print: with no printer the bill is previewed.
+        Dim bill As String = Nothing
+        Dialogs.OnDialog(Of PRINT_PREVIEWDIALOG)(Sub(p)
+                                                     bill = p.LPRODUCT.Text
+                                                     ClickOn(p, "BTN_Close")
+                                                 End Sub)
+        ClickOn(f, "BTNPrint")
+        Close(f)
+        If main.PrinterArrayList.Count = 0 Then Assert.Equal("CHIT PAYMENT", bill)
+        Dim paid = Report(main, main.CH_CHITPAYMENTS).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("Member")).StartsWith("PAYOUT TAKER"))
+        Assert.Equal(5000D, CDec(paid("Amount")))
+        Assert.Equal("PAYOUT1", CStr(paid("ChitGroup")))
+        Assert.Equal(0, payable())
+        Assert.Equal(-5000D, CDec(Exec("Select Sum(Debit)-Sum(Credit) From S_B_Accountledger Where AccountID=37 And VNo Like 'CPV-%'")))
+    End Sub
+
+    ''' <summary>A one-piece tag of a new product, made through the location, unit, product and tag windows.</summary>
+    Private Shared Sub MakeTag(main As MAINFORM, product As String, tagNo As String, weight As String, rate As String)
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = Child(Of frmLocation)(main)
+        Dialogs.OnDialog(Of MASTER_SECTION)(Sub(f)
+                                                f.Typetxt.Text = "GOLD"
+                                                f.NameTxt.Text = "GIFT SHELF"
+                                                ClickOn(f, "BTNSave")
+                                                f.Close()
+                                            End Sub)
+        loc.BTNSECTION.PerformClick()
+        Dialogs.OnDialog(Of MASTER_LOCATION)(Sub(f)
+                                                 f.Sectiontxt.Text = "GIFT SHELF"
+                                                 f.NameTxt.Text = "GIFT COUNTER"
+                                                 f.Shortnametxt.Text = "GC"
+                                                 ClickOn(f, "BTNSave")
+                                                 f.Close()
+                                             End Sub)
+        loc.BTNCOUNTER.PerformClick()
+        Close(loc)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = Child(Of Master_Product)(main)
+        Dialogs.OnDialog(Of MASTER_Unit)(Sub(f)
+                                             f.NameTxt.Text = "GMS"
+                                             f.RateTxt.Text = "1"
+                                             ClickOn(f, "BTNSave")
+                                             f.Close()
+                                         End Sub)
+        pm.SimpleButton1.PerformClick()
+        Dialogs.OnDialog(Of frmProduct)(Sub(f)
+                                            f.TypeTxt.Text = "Gold"
+                                            f.NameTxt.Text = product
+                                            f.UnitTxt.Text = "GMS"
+                                            f.TaxTxt.Text = "GST 3%"
+                                            f.Stocklocationtxt.Text = "GIFT COUNTER"
+                                            ClickOn(f, "BTNSave")
+                                        End Sub)
+        pm.MPGroup.PerformClick()
+        Close(pm)
+        App.Click(main.PR_TAG_ENTRY)
+        Dim tag = Child(Of frmTagEntry_II)(main)
+        tag.Productname.Text = product
+        tag.Purity.Text = "22K"
+        tag.TagNo.Text = tagNo
+        tag.Pieces.Text = "1"
+        tag.GrsWeight.Text = weight
+        tag.SalesRate.Text = rate
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+        ClickOn(tag, "BTNSave")
+        Close(tag)
+    End Sub
+
+    <Fact>
+    Public Sub Chit_gift_issued_by_tag_is_listed_when_the_members_gift_window_opens_again()
+        Dim main = Start()
+        Enrol(main, "GIFT TAKER", "GIFTPLAN", "12000", "12")
+        MakeTag(main, "GIFT COIN", "GC1", "2.5", "1500")
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "GIFT TAKER"))
+        App.Click(main.CH_CHITGIFT)
+        Dim f = Child(Of frmChitGift)(main)
+        ' The group's gift is worth 1000; the member pays the rest of the coin's 1500.
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             m.TxtBOX.Text = "1000"
+                                             m.DialogResult = DialogResult.OK
+                                         End Sub, Function(m) CStr(m.Tag) = "OK")
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.Yes, Function(m) CStr(m.Tag) = "YESNO")
+        ClickOn(f, "LGiftValue")
+        f.TBarcode.Text = "GC1"
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.TBarcode, {New KeyEventArgs(Keys.Enter)})
+        App.Pump()
+        Assert.Equal("GIFT COIN", f.LParticular.Text)
+        Assert.Equal(500D, CDec(Val(f.LExcess.Text)))
+        ClickOn(f, "BTNSave")
+        Close(f)
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "GIFT TAKER"))
+        App.Click(main.CH_CHITGIFT)
+        f = Child(Of frmChitGift)(main)
+        Dim gift = f.GV.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.Equal("GIFT COIN.GC1", CStr(gift.Cells(f.Particular.Name).Value))
+        Assert.Equal(1000D, CDec(gift.Cells(f.Amount.Name).Value))
+        Assert.Equal(1000D, CDec(Val(f.IssuedValue.Text)))
+        Close(f)
+        ' The coin has left stock.
+        Assert.Equal(0D, CDec(Exec("Select Sum(RQty)-Sum(IQty) From Torlarel_Stock Where TagNo='GC1'")))
     End Sub
 
 End Class
