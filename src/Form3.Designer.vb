@@ -551,8 +551,8 @@ Partial Class Form3
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(723, 501)
         Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.TopPanel)
         Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.TopPanel)
         Me.Controls.Add(Me.LookUpEdit1)
         Me.Name = "Form3"
         Me.Text = "Form3"

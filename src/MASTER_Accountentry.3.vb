@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The voucher itself: TAccount is the cash or bank account the entry is made from, and each PGrid
 ''' line posts a debit or credit to another account. Saved as one Cash_Header row and one Cash_Body
-''' row per line, under the VNo shown in TVNo.
+''' row per line, under the VNo shown in TVNo; the header posts TAccount on the side opposite its
+''' lines (a receipt credited to a party debits the cash).
 ''' </summary>
 Partial Public Class MASTER_Accountentry
     Inherits DevExpress.XtraEditors.XtraForm
@@ -186,7 +187,7 @@ Partial Public Class MASTER_Accountentry
             If Val(PGrid.Rows(I).Cells(Debit.Name).Value) = 0 And Val(PGrid.Rows(I).Cells(Credit.Name).Value) = 0 Then LStatus.Text = "Line " & (I + 1) & ": Invalid Amount" : Exit Sub
         Next
         Totals()
-        Dim VType As String = Replace(BTN_Type.Text, "'", "''")
+        Dim VType As String = Replace(TSType.Text, "'", "''")
         Dim AccType As Integer = SingleInteger("Select AccountType From Master_Account Where ID='" & Val(TAccount.Tag) & "'", False)
         Dim FirstAccount As Integer = 0
         For I As Integer = 0 To PGrid.Rows.Count - 1
@@ -199,9 +200,9 @@ Partial Public Class MASTER_Accountentry
                 TVNo.Text = InvoiceID(TSType.Text, "CASH_HEADER", "", "", 0, "", "")
                 VNo = Replace(TVNo.Text, "'", "''")
             End If
-            RET = Cmd_Execute("INSERT INTO Cash_Header(Date,Type,VNo,Account,Contra,AccountType,Debit,Credit,Username,Company,Remarks)VALUES ('" & TDate.Tag & "','" & VType & "','" & VNo & "','" & Val(TAccount.Tag) & "','" & FirstAccount & "','" & AccType & "','" & Val(LDebit.Text) & "','" & Val(LCredit.Text) & "','" & Val(MAINFORM.Username.Tag) & "','" & Val(MAINFORM.CompanyName.Tag) & "','')")
+            RET = Cmd_Execute("INSERT INTO Cash_Header(Date,Type,VNo,Account,Contra,AccountType,Debit,Credit,Username,Company,Remarks)VALUES ('" & TDate.Tag & "','" & VType & "','" & VNo & "','" & Val(TAccount.Tag) & "','" & FirstAccount & "','" & AccType & "','" & Val(LCredit.Text) & "','" & Val(LDebit.Text) & "','" & Val(MAINFORM.Username.Tag) & "','" & Val(MAINFORM.CompanyName.Tag) & "','')")
         Else
-            RET = Cmd_Execute("UPDATE Cash_Header SET Date='" & TDate.Tag & "',Type='" & VType & "',Account='" & Val(TAccount.Tag) & "',Contra='" & FirstAccount & "',AccountType='" & AccType & "',Debit='" & Val(LDebit.Text) & "',Credit='" & Val(LCredit.Text) & "',Username='" & Val(MAINFORM.Username.Tag) & "' Where VNo='" & VNo & "'")
+            RET = Cmd_Execute("UPDATE Cash_Header SET Date='" & TDate.Tag & "',Type='" & VType & "',Account='" & Val(TAccount.Tag) & "',Contra='" & FirstAccount & "',AccountType='" & AccType & "',Debit='" & Val(LCredit.Text) & "',Credit='" & Val(LDebit.Text) & "',Username='" & Val(MAINFORM.Username.Tag) & "' Where VNo='" & VNo & "'")
             If RET Then RET = Cmd_Execute("Delete From Cash_Body Where VNo='" & VNo & "'")
         End If
         If RET Then
@@ -290,6 +291,8 @@ Partial Public Class MASTER_Accountentry
 
 #Region "Account search"
     Dim Stop_TAccount As Boolean = False
+    ''' <summary>The line whose account CGRID lists matches for.</summary>
+    Dim LineRow As Integer = -1
 
     Private Sub TAccount_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAccount.Enter
         HeaderKeyDown = True
@@ -343,11 +346,16 @@ Partial Public Class MASTER_Accountentry
                 bankdiaaccount(1)
                 PGrid.Focus()
             ElseIf PGrid.CurrentRow IsNot Nothing Then
-                If PGrid.CurrentRow.IsNewRow Then PGrid.Rows.Add() : PGrid.CurrentCell = PGrid.Rows(PGrid.Rows.Count - 2).Cells(ACCOUNT.Name)
-                PGrid.CurrentRow.Cells(ACCOUNT.Name).Value = Name
-                PGrid.CurrentRow.Cells(ACCOUNT.Name).Tag = ID
+                ' Mono moves the current cell to the new row when the grid is left for CGRID.
+                Dim R As DataGridViewRow = PGrid.CurrentRow
+                If LineRow >= 0 And LineRow < PGrid.Rows.Count Then R = PGrid.Rows(LineRow)
+                PGrid.EndEdit()
+                If R.IsNewRow Then PGrid.Rows.Add() : R = PGrid.Rows(PGrid.Rows.Count - 2)
+                R.Cells(ACCOUNT.Name).Value = Name
+                R.Cells(ACCOUNT.Name).Tag = ID
+                R.Cells(ACCOUNT.Name).ErrorText = ""
                 PGrid.Focus()
-                PGrid.CurrentCell = PGrid.CurrentRow.Cells(Debit.Name)
+                PGrid.CurrentCell = R.Cells(Debit.Name)
             End If
         Catch ex As Exception
         End Try
@@ -382,7 +390,9 @@ Partial Public Class MASTER_Accountentry
         Grid_Search_By = "Body"
         MAINFORM.Current_Grid_Form = "CASH"
         MAINFORM.CashFNO = Me.Tag
-        If PGrid.Columns(e.ColumnIndex).Name = ACCOUNT.Name Then
+        ' Leaving the grid for CGRID keeps the matches listed for the line being typed.
+        If PGrid.Columns(e.ColumnIndex).Name = ACCOUNT.Name And ActiveControl IsNot CGRID Then
+            LineRow = e.RowIndex
             Try
                 Dim Text As String = Replace(PGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value & "", "'", "''")
                 CGRID.DataSource = Get_Datatable("Select Top(30) ID,Name From Master_Account Where ISGroup='False' And ID<>'" & Val(TAccount.Tag) & "' And AccountType<>50 And Name Like '" & Text & "%' Order By Name")
@@ -401,7 +411,10 @@ Partial Public Class MASTER_Accountentry
             Dim ColName As String = PGrid.Columns(e.ColumnIndex).Name
             Dim Cell As DataGridViewCell = PGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
             If ColName = ACCOUNT.Name Then
-                Dim ID As Integer = SingleInteger("Select ID From Master_Account Where ISGroup='False' And Name='" & Replace(Cell.Value & "", "'", "''") & "'", False)
+                ' Mono ends the edit of a new row before it stores the typed text, so a blank cell
+                ' takes the first account listed for the text.
+                Dim ID As Integer = 0
+                If Cell.Value & "" <> "" Then ID = SingleInteger("Select ID From Master_Account Where ISGroup='False' And Name='" & Replace(Cell.Value & "", "'", "''") & "'", False)
                 If ID = 0 And CGRID.Rows.Count <> 0 And CGRID.Tag = "Body" Then
                     ID = Val(CGRID.Rows(0).Cells("ID").Value)
                     Cell.Value = CGRID.Rows(0).Cells("Name").Value

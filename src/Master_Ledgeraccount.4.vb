@@ -49,11 +49,11 @@ Partial Public Class Master_Ledgeraccount
                     FORM.ttag.Text = dt_grid.Rows(0).Item("Batchname")
                     FORM.LStock.Text = dt_grid.Rows(0).Item("Stock")
                     FORM.TPurity.Tag = Val(dt_grid.Rows(0).Item("Purity"))
-                    ' If Purityname is NULL the assignment throws, so OTouch and Touch are left
-                    ' unset along with it.
+                    ' If Purityname is NULL the assignment throws, so the touch is left unset
+                    ' along with it.
                     Try
                         FORM.TPurity.Text = dt_grid.Rows(0).Item("Purityname")
-                        FORM.GTouch.Tag = Val(dt_grid.Rows(0).Item("OTouch"))
+                        FORM.GTouch.Tag = 100
                         FORM.GTouch.Text = Val(dt_grid.Rows(0).Item("Touch"))
                     Catch ex As Exception
 

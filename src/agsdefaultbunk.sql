@@ -4219,6 +4219,7 @@ INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, Da
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'PRODUCTION', N'PRODUCTION_14', N'PD', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'RAWMATERIAL', N'RAWMATERIAL_15', N'RM', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION_16', N'IC', N'', N'', 0)
+INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'ACCOUNTSENTRY', N'Cash', N'CV', N'', N'', 0)
 GO
 -- Default bill layouts: one graphics layout per printed voucher type (BillFor as Set_PrintInfo names it),
 -- stored as the bill designer (GUI_Voucher) stores them: the page (SetDefault 1), a HEADER line with the bill

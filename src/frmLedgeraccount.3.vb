@@ -166,8 +166,8 @@ Partial Public Class frmLedgeraccount
                     If P_Name = "" Then P_Name = TProduct.Text
                     TPurity.Tag = General_Class.SingleInteger("Select ID from Master_group Where Value='" & FIXED_PURITY_VALUE & "' and Type='" & P_Name & "' ", False)
                     TPurity.Text = General_Class.SingleString("Select Name from Master_group Where Value='" & FIXED_PURITY_VALUE & "'")
-                    GTouch.Tag = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & TPurity.Tag & "'")
-                    If Val(GTouch.Text) = 0 Then GTouch.Text = Val(GTouch.Tag)
+                    GTouch.Tag = 100
+                    If Val(GTouch.Text) = 0 Then GTouch.Text = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & TPurity.Tag & "'")
                 End If
             End If
         Catch ex As Exception
@@ -192,7 +192,7 @@ Partial Public Class frmLedgeraccount
         TPurity.Text = dt.Rows(0)("Purityname") & ""
         TPurity.Tag = Val(dt.Rows(0)("Purity") & "")
         GTouch.Text = Val(dt.Rows(0)("Touch") & "")
-        GTouch.Tag = Val(dt.Rows(0)("OTouch") & "")
+        GTouch.Tag = 100
         TGrossweight.Text = Math.Round(Val(dt.Rows(0)("Weight") & ""), 3)
         LWeight.Text = TGrossweight.Text
         TQty.Text = dt.Rows(0)("Quantity")
@@ -248,8 +248,8 @@ Partial Public Class frmLedgeraccount
         If TPurity.Text = "" And TPurity.Properties.Items.Count <> 0 Then
             TPurity.SelectedIndex = 0
             TPurity.Tag = General_Class.SingleString("Select ID from Master_group Where Name='" & Replace(TPurity.Text, "'", "''") & "'")
-            GTouch.Tag = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & Val(TPurity.Tag) & "'  ")
-            If Val(GTouch.Text) = 0 Then GTouch.Text = GTouch.Tag
+            GTouch.Tag = 100
+            If Val(GTouch.Text) = 0 Then GTouch.Text = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & Val(TPurity.Tag) & "'  ")
         End If
     End Sub
 
@@ -287,7 +287,7 @@ Partial Public Class frmLedgeraccount
         TPurity.Text = dt.Rows(0)("Purityname") & ""
         TPurity.Tag = Val(dt.Rows(0)("Purity") & "")
         GTouch.Text = Val(dt.Rows(0)("Touch") & "")
-        GTouch.Tag = Val(dt.Rows(0)("OTouch") & "")
+        GTouch.Tag = 100
         TGrossweight.Text = Math.Round(Val(dt.Rows(0)("weight") & ""), 3)
         LWeight.Text = TGrossweight.Text
         TQty.Text = Math.Round(Val(dt.Rows(0)("Quantity") & ""), 0)
@@ -309,8 +309,8 @@ Partial Public Class frmLedgeraccount
 
     Private Sub TPurity_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TPurity.SelectedIndexChanged
         TPurity.Tag = General_Class.SingleInteger("Select ID from master_Group where Name='" & Replace(TPurity.Text, "'", "''") & "'", False)
-        GTouch.Tag = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & Val(TPurity.Tag) & "'")
-        GTouch.Text = GTouch.Tag
+        GTouch.Tag = 100
+        GTouch.Text = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & Val(TPurity.Tag) & "'")
         Cal()
     End Sub
 
@@ -338,7 +338,7 @@ Partial Public Class frmLedgeraccount
         End If
         Fixed_Purity()
         LoadPurity()
-        GTouch.Tag = General_Class.SingleString("Select Value from master_Group where ID='" & Val(TPurity.Tag) & "'")
+        GTouch.Tag = 100
     End Sub
 
     ''' <summary>

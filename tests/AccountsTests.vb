@@ -87,6 +87,30 @@ Public Class AccountsTests
         Key(search.SEARCHTXT, Keys.Enter)
     End Sub
 
+    ''' <summary>Types the start of an account's name in a new line and takes it with Tab, or with Down into the
+    ''' list and Enter on the listed account named choice; then types the amount in the given column.</summary>
+    Private Shared Sub EntryLine(f As SelnoNix.MASTER_Accountentry, text As String, choice As String, col As Integer, amount As String)
+        Dim g As DataGridView = f.PGrid
+        Dim row = g.NewRowIndex
+        g.CurrentCell = g.Rows(row).Cells(f.ACCOUNT.Index)
+        g.BeginEdit(True)
+        App.Pump()
+        g.EditingControl.Text = text
+        App.Pump()
+        If choice = "" Then
+            ' Tab is a dialog key: the editing box hands it to the grid.
+            GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g.EditingControl, {Keys.Tab})
+            App.Pump()
+        Else
+            ' The grid asks the editing box whether it wants Down; the box moves into the list.
+            DirectCast(g.EditingControl, IDataGridViewEditingControl).EditingControlWantsInputKey(Keys.Down, False)
+            App.Pump()
+            f.CGRID.CurrentCell = f.CGRID.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells("Name").Value) = choice).Cells("Name")
+            Key(f.CGRID, Keys.Enter)
+        End If
+        TypeCell(g, row, col, amount)
+    End Sub
+
     ''' <summary>An account of the given type, as the customer window stores one; returns its ID.</summary>
     Private Function Account(name As String, type As Integer) As Long
         Q("Insert Into Master_Account(Name,Fullname,Parent,Root,Child,PartyType,AccountType,IsGroup,Company) Values(N'" & name & "',N'" & name & "','SUNDRY DEBTORS','CUSTOMER',N'" & name & "','CUSTOMER'," & type & ",0,1)")
@@ -235,7 +259,7 @@ Public Class AccountsTests
         Press(f.BTNSave)
         Dim vno = CStr(Q("Select Max(VNo) From Cash_Body Where Account='" & cust & "'"))
         Assert.False(String.IsNullOrEmpty(vno), f.LStatus.Text & String.Join("|", Dialogs.Messages))
-        Assert.Equal(1500.0, Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
+        Assert.Equal(1500.0, Convert.ToDouble(Q("Select Debit From Cash_Header Where VNo='" & vno & "'")))
         Assert.Equal(1500.0, Convert.ToDouble(Q("Select Sum(Credit) From Cash_Body Where VNo='" & vno & "'")))
         ' Delete: find the voucher, give the admin password, confirm.
         Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
@@ -254,6 +278,46 @@ Public Class AccountsTests
         Press(f.BTNDELETE)
         Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Header Where VNo='" & vno & "'")))
         Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_and_payment_typed_with_the_keys_reach_the_books_on_their_sides()
+        Dim sakthi = Account("SAKTHI STORES", 3)
+        Dim selvam = Account("SELVAM AGENCIES", 4)
+        App.Click(main.AC_ACCOUNTSENTRY)
+        Dim f = Child(Of SelnoNix.MASTER_Accountentry)()
+        ' A receipt credits the parties, a payment debits them; each first line is taken with Tab, each second
+        ' from the list.
+        EntryLine(f, "SAK", "", f.Credit.Index, "1500")
+        EntryLine(f, "S", "SELVAM AGENCIES", f.Credit.Index, "500")
+        Dim receipt = f.TVNo.Text
+        Press(f.BTNSave)
+        EntryLine(f, "SAK", "", f.Debit.Index, "300")
+        EntryLine(f, "S", "SELVAM AGENCIES", f.Debit.Index, "200")
+        Dim payment = f.TVNo.Text
+        Press(f.BTNSave)
+        Assert.StartsWith("CV-", receipt)
+        Dim lines = Function(v As String) String.Join("|", Enumerable.Range(0, 3).Select(Function(i) Q("Select Convert(varchar(20),Account)+':'+Convert(varchar(20),Convert(int,Debit))+':'+Convert(varchar(20),Convert(int,Credit)) From Cash_Body Where VNo='" & v & "' Order By ID Offset " & i & " Rows Fetch Next 1 Rows Only")))
+        Assert.Equal(sakthi & ":0:1500|" & selvam & ":0:500|", lines(receipt))
+        Assert.Equal(sakthi & ":300:0|" & selvam & ":200:0|", lines(payment))
+        ' The cash takes the side opposite its lines.
+        Dim head = Function(v As String) CStr(Q("Select Type+':'+Convert(varchar(20),Convert(int,Debit))+':'+Convert(varchar(20),Convert(int,Credit)) From Cash_Header Where VNo='" & v & "'"))
+        Assert.Equal("Cash:2000:0|Cash:0:500", head(receipt) & "|" & head(payment))
+        ' The cash book takes the receipt in and the payment out, the day book the party's lines, the ledger both.
+        Dim cash = Report(main.AC_CASH_BOOK).Rows.Cast(Of DataRow)()
+        Assert.Equal("2000.00:0.00|0.00:500.00", String.Join("|", {receipt, payment}.Select(Function(v) cash.Where(Function(r) r("VNo").ToString() = v).Select(Function(r) r("Receipt") & ":" & r("Payment")).Single())))
+        Dim day = Report(main.AC_DAYBOOK_SUMMARY).Rows.Cast(Of DataRow)().Single(Function(r) r("Particulars").ToString().Contains("SAKTHI STORES"))
+        Assert.Equal("300.00:1500.00", day("Debit") & ":" & day("Credit"))
+        Dim ledger = Report(main.AC_ACCOUNTLEDGER_CASH, "SAKTHI STORES").Rows.Cast(Of DataRow)()
+        Assert.Equal("0.00:1500.00|300.00:0.00", String.Join("|", {receipt, payment}.Select(Function(v) ledger.Where(Function(r) r("VNo").ToString() = v).Select(Function(r) r("Debit") & ":" & r("Credit")).Single())))
+        ' The payment found again shows its lines on their side.
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = payment
+                s.DialogResult = DialogResult.OK
+            End Sub)
+        Press(f.BTNSearch)
+        Assert.Equal("300:|200:", String.Join("|", f.PGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(f.Debit.Index).Value & ":" & r.Cells(f.Credit.Index).Value)))
     End Sub
 
     <Theory>
@@ -283,6 +347,29 @@ Public Class AccountsTests
         Assert.Equal(debit & "|" & credit, Convert.ToDouble(Q("Select Debit From Cash_Header Where VNo='" & vno & "' And Contra='" & acc & "'")) & "|" & Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
         ' The party's line takes the other side.
         Assert.Equal(credit & "|" & debit, Convert.ToDouble(Q("Select Debit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")) & "|" & Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub Ledger_account_metal_receipt_stores_the_pure_weight_of_its_touch()
+        Dim acc = Account("GANESH GOLDSMITH", 3)
+        App.Click(main.AC_Ornament_Stock_Accounts)
+        Dim f = Child(Of SelnoNix.Master_Ledgeraccount)()
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "GANESH GOLDSMITH"))
+        Key(f, Keys.F5)
+        Dim vno = ""
+        Dialogs.OnDialog(Of SelnoNix.frmLedgeraccount)(
+            Sub(d)
+                d.TPurity.SelectedItem = "22K"
+                d.TGrossweight.Text = "10"
+                d.TMeltloss.Text = "0.2"
+                d.TCopper.Text = "0.3"
+                vno = Ctl(Of Control)(d, "LVNo").Text
+                d.Ok_btn.PerformClick()
+                If d.Visible Then d.Close()
+            End Sub)
+        Raise(Ctl(Of Control)(f, "PureRec"), "OnClick", EventArgs.Empty)
+        ' (10 gross - 0.2 melt - 0.3 copper) x 91.6 touch / 100.
+        Assert.Equal("91.6|8.702", Convert.ToDouble(Q("Select Touch From Cash_Body Where VNo='" & vno & "' And Account=" & acc)) & "|" & Convert.ToDouble(Q("Select NetWeight From Cash_Body Where VNo='" & vno & "'")))
     End Sub
 
     <Fact>
@@ -339,10 +426,11 @@ Public Class AccountsTests
         Return Tuple.Create(f, Ctl(Of DevExpress.XtraGrid.Views.Grid.GridView)(f, "GridView1"), g)
     End Function
 
-    ''' <summary>Runs a report item with its default options and returns its rows.</summary>
-    Private Function Report(item As BarItem) As DataTable
+    ''' <summary>Runs a report item with its default options (and an account, if given) and returns its rows.</summary>
+    Private Function Report(item As BarItem, Optional account As String = "") As DataTable
         App.Click(item)
         Dim rep = Child(Of SelnoNix.MASTER_REPORT2)()
+        rep.Ttextname1.Text = account
         rep.OK_BUTTON.PerformClick()
         App.Pump()
         Dim t = DirectCast(rep.DGV.DataSource, DataTable)
@@ -352,15 +440,22 @@ Public Class AccountsTests
     End Function
 
     <Fact>
-    Public Sub Opening_balance_is_stored_and_shows_in_the_trial_balance()
+    Public Sub Opening_balance_is_stored_reloaded_and_shows_in_the_trial_balance()
         Dim acc = Account("KANNAN TRADERS", 3)
         Dim w = OpeningBalance()
-        ' The row's account lookup puts the chosen account's ID in the cell; the amount is typed.
-        w.Item2.SetRowCellValue(w.Item2.RowCount - 1, Ctl(Of DevExpress.XtraGrid.Columns.GridColumn)(w.Item1, "Account"), acc)
+        ' The grid lies below the window's top panel.
+        Assert.True(Ctl(Of Control)(w.Item1, "GridControl1").Top >= Ctl(Of Control)(w.Item1, "TopPanel").Bottom)
+        ' The account is typed by the start of its name in the starting row, the amount beside it.
+        TypeCell(w.Item3, w.Item2.RowCount - 1, w.Item3.Columns("Account").Index, "KANNAN")
         TypeCell(w.Item3, w.Item2.RowCount - 1, w.Item3.Columns("Debit").Index, "5000")
         Press(Ctl(Of Control)(w.Item1, "BTNSave"))
         Assert.Equal("5000|0", Convert.ToDouble(Q("Select Debit_OLD From Master_Account Where ID=" & acc)) & "|" & Convert.ToDouble(Q("Select Credit_OLD From Master_Account Where ID=" & acc)))
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Saved Successfully"))
+        w.Item1.Close()
+        ' Opened again, the window lists the account by its name with its balance.
+        w = OpeningBalance()
+        Dim row = w.Item3.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells("Account").FormattedValue) = "KANNAN TRADERS")
+        Assert.Equal(5000.0, Val(row.Cells("Debit").Value & ""))
         w.Item1.Close()
         Dim tb = Report(main.AC_TRIAL_BALANCE)
         Assert.Equal(5000D, CDec(tb.Rows.Cast(Of DataRow)().Single(Function(r) r("Account").ToString() = "KANNAN TRADERS")("Debit")))

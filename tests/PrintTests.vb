@@ -304,7 +304,7 @@ Public Class PrintTests
         Dim pages As New List(Of Drawing.Image)
         OnPreview(seen, pages)
         ClickOn(Ctl(f, "BTNPrint"))
-        Assert.Equal(2500.0, Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
+        Assert.Equal(2500.0, Convert.ToDouble(Q("Select Debit From Cash_Header Where VNo='" & vno & "'")))
         Assert.Equal({"VNo:" & vno & "|" & bill}, seen)
         Assert.True(InkedPixels(pages(0)) > 50)
         ' Reprint: the voucher is found again and its bill previewed once more.

@@ -1000,6 +1000,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 g.Columns.Clear()
                 For Each c As GridColumn In _columns
                     Dim dc As New DataGridViewTextBoxColumn()
+                    If TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then dc.CellTemplate = New LookUpCell()
                     dc.Name = If(c.Name <> "", c.Name, c.Key)
                     dc.HeaderText = c.GetCaption()
                     If IsBound(c) Then dc.DataPropertyName = _table.Columns(c.FieldName).ColumnName
@@ -1267,6 +1268,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Function FormatValue(column As GridColumn, value As Object) As String
             If value Is Nothing OrElse value Is DBNull.Value Then Return ""
+            If TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then Return column.ColumnEdit.GetDisplayText(value)
             If column.DisplayFormat.FormatString <> "" Then
                 Dim fs As String = column.DisplayFormat.FormatString
                 Try
@@ -1404,7 +1406,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim row As DataRow = _dv(e.RowIndex).Row
             Dim found As Boolean
             StoredValue(row, c.Key, found)
-            If found OrElse Not IsBound(c) OrElse c.DisplayFormat.FormatString <> "" Then
+            If found OrElse Not IsBound(c) OrElse c.DisplayFormat.FormatString <> "" OrElse TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
                 Try
                     e.Value = FormatValue(c, GetValue(row, c))
                     e.FormattingApplied = True
@@ -1563,6 +1565,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 #End Region
 
+    End Class
+
+    ''' <summary>
+    ''' A cell of a look-up column: typed text takes the value of the first row of the editor's DataSource whose
+    ''' DisplayMember is that text or starts with it, as the look-up editor's auto-complete does.
+    ''' </summary>
+    Friend Class LookUpCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Dim c = TryCast(If(OwningColumn Is Nothing, Nothing, OwningColumn.Tag), DevExpress.XtraGrid.Columns.GridColumn)
+            Dim lookup = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase))
+            Dim text As String = TryCast(formattedValue, String)
+            Dim t = If(lookup Is Nothing, Nothing, TryCast(lookup.DataSource, DataTable))
+            If t IsNot Nothing AndAlso Not String.IsNullOrEmpty(text) AndAlso t.Columns.Contains(lookup.DisplayMember) AndAlso t.Columns.Contains(lookup.ValueMember) Then
+                Dim rows = t.Rows.Cast(Of DataRow)()
+                Dim hit = rows.FirstOrDefault(Function(r) String.Equals(Convert.ToString(r(lookup.DisplayMember)), text, StringComparison.OrdinalIgnoreCase))
+                If hit Is Nothing Then hit = rows.FirstOrDefault(Function(r) Convert.ToString(r(lookup.DisplayMember)).StartsWith(text, StringComparison.OrdinalIgnoreCase))
+                If hit IsNot Nothing Then Return hit(lookup.ValueMember)
+            End If
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
     End Class
 
 End Namespace
