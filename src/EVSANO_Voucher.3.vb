@@ -361,11 +361,6 @@ NEXTPAGE:
                 ReportInfo = ReportInfo & _PageList(P)
             Next
         Else
-            ' With no printer, a text bill that would go to the printer goes to the preview dialog instead.
-            If My.Forms.MAINFORM.PrinterArrayList.Count = 0 AndAlso PRINTTYPE.ToLower <> "preview" AndAlso PRINTTYPE.ToLower <> "previewondialog" Then
-                MsgBox("No Printers Available")
-                PRINTTYPE = "PreviewOnDialog"
-            End If
             If PRINTTYPE.ToLower = "preview" Then
                 ' Previews show only page 1.
                 PRINTTEXT.Text = CStr(_PageList(1))

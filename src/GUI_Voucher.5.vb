@@ -107,8 +107,6 @@ Partial Public Class GUI_Voucher
         Dim key As Integer = 0
         If MAINFORM.PrinterArrayList.Count = 0 Then
             MsgBox("No Printers Available")
-            ' With no printer, a bill to be printed goes to the print preview instead.
-            If PRINTTYPE.ToLower = "print" Then PRINTTYPE = "PreviewOnDialog"
         ElseIf MAINFORM.PrinterArrayList.Contains(PrinterName) = False Then
             MsgBox(PrinterName & " Not Connected Properly" & vbCrLf & "Or Accessed By Other Resource")
         Else
@@ -124,8 +122,10 @@ Partial Public Class GUI_Voucher
 
 
         PrintDocument1.DefaultPageSettings.PaperSize = pSize
-        ' Set as a whole: reading Margins throws InvalidPrinterException on Mono when no printer is installed.
-        PrintDocument1.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(_PMargin.Left, _PMargin.Right, _PMargin.Top, _PMargin.Bottom)
+        PrintDocument1.DefaultPageSettings.Margins.Bottom = _PMargin.Bottom
+        PrintDocument1.DefaultPageSettings.Margins.Top = _PMargin.Top
+        PrintDocument1.DefaultPageSettings.Margins.Right = _PMargin.Right
+        PrintDocument1.DefaultPageSettings.Margins.Left = _PMargin.Left
         If _PPaperName = "Portrait" Then
             PrintDocument1.DefaultPageSettings.Landscape = False
         ElseIf _PPaperName = "Landscape" Then
@@ -136,7 +136,6 @@ Partial Public Class GUI_Voucher
             Dim PPD As New PrintPreviewDialog
             PPD.Document = PrintDocument1
             PPD.Text = _PBillName
-            If MAINFORM.PrinterArrayList.Count = 0 Then PPD.Tag = PreviewPages(New Size(pSize.Width, pSize.Height))
             MAINFORM.PreviewTABOBject = PPD
         ElseIf PRINTTYPE.ToLower = "previewondialog" Then
             Dim PP_Dialog As New PRINT_PREVIEWDIALOG
@@ -149,11 +148,7 @@ Partial Public Class GUI_Voucher
             PP_Dialog.BTN_BILLID.Text = BillID
             PP_Dialog.BTN_VNO.Text = VNo
             PP_Dialog.LPRODUCT.Text = _PBillName
-            If MAINFORM.PrinterArrayList.Count = 0 Then
-                PP_Dialog.PREVIEWPANEL.Controls.Add(PreviewPages(New Size(pSize.Width, pSize.Height)))
-            Else
-                PP_Dialog.PREVIEWPANEL.Controls.Add(P_PPControl)
-            End If
+            PP_Dialog.PREVIEWPANEL.Controls.Add(P_PPControl)
             If PP_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             End If
         ElseIf PRINTTYPE.ToLower = "previewonmastertab" Then
@@ -174,6 +169,8 @@ Partial Public Class GUI_Voucher
             PP_Dialog.PREVIEWPANEL.Controls.Add(P_PPControl)
 
         ElseIf PRINTTYPE.ToLower = "print" Then
+            ' Printed through the program's printer controller (Mono: the preview control leaves its own on the document).
+            PrintDocument1.PrintController = New PrinterPageController
             PrintDocument1.Print()
         Else
             P_PPControl = New PrintPreviewControl
@@ -185,38 +182,9 @@ Partial Public Class GUI_Voucher
             P_PPControl.ContextMenuStrip = CMSZoom
             PREVIEWPANEL.Controls.Clear()
             P_PPControl.Dock = DockStyle.Fill
-            If MAINFORM.PrinterArrayList.Count = 0 Then
-                Dim Pages As Control = PreviewPages(New Size(pSize.Width, pSize.Height))
-                Pages.Dock = DockStyle.Fill
-                PREVIEWPANEL.Controls.Add(Pages)
-            Else
-                PREVIEWPANEL.Controls.Add(P_PPControl)
-            End If
+            PREVIEWPANEL.Controls.Add(P_PPControl)
         End If
     End Sub
-    ''' <summary>
-    ''' The bill's pages drawn by its own PrintPage handler onto page images (1 pixel = 1/100 inch), for
-    ''' the preview when no printer is installed: Mono renders a PrintDocument (Print, PrintPreviewControl)
-    ''' only for an installed printer.
-    ''' </summary>
-    Function PreviewPages(ByVal PageSize As Size) As Control
-        Dim View As New FlowLayoutPanel With {.AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
-        If _PPaperName = "Landscape" Then PageSize = New Size(PageSize.Height, PageSize.Width)
-        PageSize = New Size(Math.Max(PageSize.Width, 1), Math.Max(PageSize.Height, 1))
-        Dim MarginBounds As New Rectangle(_PMargin.Left, _PMargin.Top, PageSize.Width - _PMargin.Left - _PMargin.Right, PageSize.Height - _PMargin.Top - _PMargin.Bottom)
-        Dim MorePages As Boolean = True
-        While MorePages AndAlso View.Controls.Count < 500
-            Dim Page As New Bitmap(PageSize.Width, PageSize.Height)
-            Using G As Graphics = Graphics.FromImage(Page)
-                G.Clear(Color.White)
-                Dim E As New System.Drawing.Printing.PrintPageEventArgs(G, MarginBounds, New Rectangle(Point.Empty, PageSize), PrintDocument1.DefaultPageSettings)
-                PrintDocument1_PrintPage(PrintDocument1, E)
-                MorePages = E.HasMorePages AndAlso Not E.Cancel
-            End Using
-            View.Controls.Add(New PictureBox With {.Image = Page, .SizeMode = PictureBoxSizeMode.AutoSize, .Name = "Page" & (View.Controls.Count + 1)})
-        End While
-        Return View
-    End Function
     Function REMOVESPACE(ByVal STR As String) As String
         Return STR.Replace(" ", "")
     End Function

@@ -58,6 +58,8 @@ Public Class PRINT_PREVIEWDIALOG
                 PPC.Document.PrinterSettings.PrinterName = printdialog1.PrinterSettings.PrinterName
             End Using
             Try
+                ' Printed through the program's printer controller (Mono: the preview control leaves its own on the document).
+                PPC.Document.PrintController = New PrinterPageController
                 PPC.Document.Print()
             Catch ex As Exception
                 MsgBox(PPC.Document.PrinterSettings.PrinterName & " Printer Not Working...")

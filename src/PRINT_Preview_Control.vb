@@ -28,7 +28,7 @@ Public Class PRINT_Preview_Control
         Try
             DirPrint = True
             ReportTitle = Report_Title
-            If ReportTitle = "" Then ReportTitle = BFirst.Text
+            If ReportTitle = "" Then ReportTitle = Button2.Text
             GridWidth = 0
 
             PN = 0
@@ -98,8 +98,9 @@ Public Class PRINT_Preview_Control
                         ' A column's width is its share of the visible FillWeight over H - 30. In
                         ' portrait, weight 10 of 100 gives 72. Hidden columns are stored as 0 so
                         ' lookups by name never miss. A repeated column Name makes Add throw, and
-                        ' the whole print ends in the message box.
-                        H_W.Add(DGV.Columns(i).Name, Math.Round((DGV.Columns(i).FillWeight / Fwight) * (H - 30), 0))
+                        ' the whole print ends in the message box. The width is stored as an Integer: a
+                        ' Double, passed late-bound, fits neither FillRectangle overload.
+                        H_W.Add(DGV.Columns(i).Name, CInt(Math.Round((DGV.Columns(i).FillWeight / Fwight) * (H - 30), 0)))
                     End If
                 Next
                 ' For example, 100 rows at 48 per page gives 3 pages. This count is the total
@@ -161,6 +162,8 @@ Public Class PRINT_Preview_Control
                     End Try
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                 ElseIf VLU = "" Then
+                    ' Printed through the program's printer controller (Mono: the preview control leaves its own on the document).
+                    PrintDocument1.PrintController = New PrinterPageController
                     PrintDocument1.Print()
                 End If
             Else

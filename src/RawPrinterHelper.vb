@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 ''' <summary>
 ''' Sends ready-made text (a bill laid out in characters by the EVSANO designer) to a printer. The text is
 ''' printed as it stands, line by line in a fixed-pitch font, page after page; a form feed starts a new page.
-''' When no printer of that name is installed, the pages are shown in the print preview (PRINT_PREVIEWDIALOG) instead.
+''' A printer of that name that is not installed prints nothing (False), as the spooler refuses it.
 ''' </summary>
 Public Class RawPrinterHelper
     Private Text As String = ""
@@ -18,39 +18,12 @@ Public Class RawPrinterHelper
             AddHandler Doc.BeginPrint, AddressOf Helper.Doc_BeginPrint
             AddHandler Doc.PrintPage, AddressOf Helper.Doc_PrintPage
             ' Only an installed printer is named: Mono fails on a PrinterName it does not know.
-            If szPrinterName <> "" AndAlso PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(szPrinterName) Then
-                Doc.PrinterSettings.PrinterName = szPrinterName
-                Doc.Print()
-            Else
-                ' The pages are drawn onto page images here: Mono renders a PrintDocument (and so a
-                ' PrintPreviewDialog) only for an installed printer.
-                Using Preview As New PRINT_PREVIEWDIALOG
-                    Preview.Text = If(szPrinterName, "") & " - Print Preview"
-                    Preview.LPRODUCT.Text = If(szPrinterName, "")
-                    Preview.PREVIEWPANEL.Controls.Add(Helper.PageImages(Doc))
-                    Preview.ShowDialog()
-                End Using
-            End If
+            If szPrinterName = "" OrElse Not PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(szPrinterName) Then Return False
+            Doc.PrinterSettings.PrinterName = szPrinterName
+            Doc.PrintController = New PrinterPageController
+            Doc.Print()
         End Using
         Return True
-    End Function
-
-    ''' <summary>The text's pages on A4 page images (1 pixel = 1/100 inch, 1 inch margins), one picture each.</summary>
-    Private Function PageImages(ByVal Doc As PrintDocument) As Control
-        Dim View As New FlowLayoutPanel With {.AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
-        Doc_BeginPrint(Doc, New PrintEventArgs)
-        Dim MorePages As Boolean = True
-        While MorePages AndAlso View.Controls.Count < 500
-            Dim Page As New Bitmap(827, 1169)
-            Using G As Graphics = Graphics.FromImage(Page)
-                G.Clear(Color.White)
-                Dim E As New PrintPageEventArgs(G, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Doc.DefaultPageSettings)
-                Doc_PrintPage(Doc, E)
-                MorePages = E.HasMorePages
-            End Using
-            View.Controls.Add(New PictureBox With {.Image = Page, .SizeMode = PictureBoxSizeMode.AutoSize, .Name = "Page" & (View.Controls.Count + 1)})
-        End While
-        Return View
     End Function
 
     ''' <summary>Splits the text into lines; a form feed becomes a Nothing entry that ends the page.</summary>

@@ -7,28 +7,12 @@ Public Class frmPreviewdialog
     Private Copy As Integer = 0
     Private PrintType As String = ""
 
-    ''' <summary>
-    ''' Shows a bill's preview: its document in PrintPreviewControl1, or, with no printer installed, the
-    ''' page images GUI_Voucher.PRINT left in the preview's Tag (Mono renders a document only for a printer).
-    ''' </summary>
-    Public Sub ShowDocument(ByVal Preview As PrintPreviewDialog)
-        PrintPreviewControl1.Document = Preview.Document
-        Dim Old As Control = Controls("PreviewPages")
-        If Old IsNot Nothing Then Controls.Remove(Old) : Old.Dispose()
-        Dim Pages As Control = TryCast(Preview.Tag, Control)
-        PrintPreviewControl1.Visible = (Pages Is Nothing)
-        If Pages IsNot Nothing Then
-            Pages.Name = "PreviewPages"
-            Pages.Dock = DockStyle.Fill
-            Controls.Add(Pages)
-            Pages.BringToFront()
-        End If
-    End Sub
-
     Private Sub BTN_Print_Click(sender As System.Object, e As System.EventArgs) Handles BTN_Print.Click
         Dim printdialog1 As New PrintDialog
         If printdialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document.PrinterSettings.PrinterName = printdialog1.PrinterSettings.PrinterName
+            ' Printed through the program's printer controller (Mono: the preview control leaves its own on the document).
+            PrintPreviewControl1.Document.PrintController = New PrinterPageController
             PrintPreviewControl1.Document.Print()
         End If
 
@@ -138,7 +122,7 @@ Public Class frmPreviewdialog
                 ' "(Default)" is removed from the layout name first; the preview then shows the
                 ' main form's preview tab document.
                 General_Class.Set_Print_GUIReportInfo(MPName.Text.Replace("(Default)", ""), V_No, True)
-                ShowDocument(My.Forms.MAINFORM.PreviewTABOBject)
+                PrintPreviewControl1.Document = My.Forms.MAINFORM.PreviewTABOBject.Document
             End If
         End If
     End Sub

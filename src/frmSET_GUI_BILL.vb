@@ -71,7 +71,7 @@ Public Class frmSET_GUI_BILL
             Dim frm As New frmPreviewdialog
             frm.MPName.Text = e.Element.Text
             frm.LVNo.Text = LVNO
-            frm.ShowDocument(MAINFORM.PreviewTABOBject)
+            frm.PrintPreviewControl1.Document = MAINFORM.PreviewTABOBject.Document
             frm.BillID = MAINFORM.Preview_TAB_BILLLID
             ' A form must have TopLevel off before it can be added to a panel's Controls.
             frm.TopLevel = False

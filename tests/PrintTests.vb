@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports DevExpress.XtraBars
 
-''' <summary>Bill layouts and the printing of saved vouchers to the print preview (issues 10, 7, 5).</summary>
+''' <summary>Bill layouts, the printing of saved vouchers to the PDF queue and their previews, the text print preview (issues 10, 7, 5, 22).</summary>
 Public Class PrintTests
     Implements IDisposable
 
@@ -78,18 +78,21 @@ Public Class PrintTests
         Return Nothing
     End Function
 
-    ''' <summary>The page images a bill preview shows (PRINT_PREVIEWDIALOG's panel).</summary>
-    Private Shared Function PreviewImages(p As SelnoNix.PRINT_PREVIEWDIALOG) As List(Of Drawing.Image)
-        Dim view = p.PREVIEWPANEL.Controls.Cast(Of Control)().Single()
-        Return view.Controls.OfType(Of PictureBox)().Select(Function(b) b.Image).ToList()
+    ''' <summary>The pages a print preview control shows, once it has painted them (Mono keeps them in page_infos).</summary>
+    Private Shared Function PreviewPages(c As PrintPreviewControl) As Drawing.Image()
+        c.Refresh()
+        App.Pump()
+        Dim infos = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(c), Drawing.Printing.PreviewPageInfo())
+        Return infos.Select(Function(i) i.Image).ToArray()
     End Function
 
-    ''' <summary>How many pixels of a page image are inked (not paper white).</summary>
-    Private Shared Function InkedPixels(page As Drawing.Image) As Integer
+    ''' <summary>How many pixels of a page image, or of an area of it, are inked (not paper white).</summary>
+    Private Shared Function InkedPixels(page As Drawing.Image, Optional area As Drawing.Rectangle = Nothing) As Integer
         Dim n = 0
+        If area.IsEmpty Then area = New Drawing.Rectangle(0, 0, page.Width, page.Height)
         Using bmp As New Drawing.Bitmap(page)
-            For x = 0 To bmp.Width - 1
-                For y = 0 To bmp.Height - 1
+            For x = area.Left To area.Right - 1
+                For y = area.Top To area.Bottom - 1
                     Dim c = bmp.GetPixel(x, y)
                     If c.R < 200 OrElse c.G < 200 OrElse c.B < 200 Then n += 1
                 Next
@@ -134,26 +137,25 @@ Public Class PrintTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
-    ''' <summary>Answers the next bill preview: notes the voucher, layout and page images shown, then closes it.</summary>
-    Private Shared Sub OnPreview(seen As List(Of String), Optional pages As List(Of Drawing.Image) = Nothing)
+    ''' <summary>Answers the next bill preview: notes the voucher and layout shown, then closes it.</summary>
+    Private Shared Sub OnPreview(seen As List(Of String))
         Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
             Sub(p)
                 Try
                     seen.Add(p.BTN_VNO.Text & "|" & p.LPRODUCT.Text)
-                    If pages IsNot Nothing Then pages.AddRange(PreviewImages(p))
                 Finally
                     ClickOn(p.BTN_Close)
                 End Try
             End Sub)
     End Sub
 
-    ''' <summary>The default graphics layout of the sales invoice (the template's, or the one a test set).</summary>
-    Private Function DefaultSalesBill() As String
-        Return CStr(Q("Select Max(BillName) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1"))
-    End Function
-
     Private Function SalesFor() As String
         Return "SALES_" & CStr(Q("Select ID From Master_Account Where AccountType=101"))
+    End Function
+
+    ''' <summary>The sales return's layouts, which the designer test changes (the sales invoice keeps the template's).</summary>
+    Private Function ReturnFor() As String
+        Return "SALESRETURN_" & CStr(Q("Select ID From Master_Account Where AccountType=102"))
     End Function
 
     ''' <summary>A saved sales invoice, as the sales form leaves its header.</summary>
@@ -194,44 +196,34 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub Bill_layout_is_designed_and_previews_a_saved_sale()
+    Public Sub Bill_layout_is_designed_previewed_and_printed_for_a_saved_sale()
         SavedSale("SI-7", 5150)
-        Dim id = DesignBill("PRTINVOICE", SalesFor(), "Sales_Header")
+        Dim id = DesignBill("PRTINVOICE", ReturnFor(), "Sales_Header")
         Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where ID=" & id & " And BaseTable='Sales_Header' And BaseField='VNo'")))
         Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Line_Settings Where Bill_ID=" & id & " And LineHead='HEADER'")))
         Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Field_Settings Where Bill_ID=" & id & " And BaseTable='Sales_Header' And BaseField='VNo' And Prefix='Bill No: '")))
 
-        ' Print from the designer: no printer here, so the bill goes to the print preview.
+        ' Preview in the designer's own panel, then Print: the layout names no printer, so after the program's
+        ' warning the bill goes to the default printer, the PDF queue.
         Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
         designer.TVNo.Text = "SI-7"
-        Dim seen As String = Nothing
-        Dim pages As List(Of Drawing.Image) = Nothing
-        Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
-            Sub(p)
-                Try
-                    seen = p.BTN_VNO.Text & "|" & p.LPRODUCT.Text
-                    pages = PreviewImages(p)
-                Finally
-                    ClickOn(p.BTN_Close)
-                End Try
-            End Sub)
-        ClickOn(designer.PRINTING)
-        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("No Printers Available"))
-        Assert.Equal("VNo:SI-7|PRTINVOICE", seen)
-        Assert.Equal(1, pages.Count)
-        Assert.True(InkedPixels(pages(0)) > 50)
-        ' Preview: the same page in the designer's own panel.
         ClickOn(designer.Preview)
-        Assert.Equal(1, designer.PREVIEWPANEL.Controls.Cast(Of Control)().Single().Controls.OfType(Of PictureBox)().Count())
+        Dim pages = PreviewPages(designer.PREVIEWPANEL.Controls.OfType(Of PrintPreviewControl)().Single())
+        Assert.Equal(1, pages.Length)
+        Assert.True(InkedPixels(pages(0)) > 50)
+        Dim t0 = Date.Now
+        ClickOn(designer.PRINTING)
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Not Connected Properly"))
+        Assert.Single(Printer.Printed(t0, "Bill No: SI-7"))
         For Each f In main.MdiChildren.ToList()
             f.Close()
         Next
         App.Pump()
 
-        ' Graphics_Bill: the sales bills' defaults are unset, then this layout is previewed for the bill and set as the default.
+        ' Graphics_Bill: the sales returns' defaults are unset, then this layout is previewed for the bill and set as the default.
         Dim tabPages As Integer = -1
         Dim nav = Function(f As SelnoNix.frmSET_GUI_BILL) f.AC.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
-                      First(Function(x) x.Text = SalesFor().ToUpper()).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
+                      First(Function(x) x.Text = ReturnFor().ToUpper()).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
                       First(Function(x) x.Text.StartsWith("PRTINVOICE"))
         Dialogs.Answer("Confirm to UNSet All", "Yes")
         Dialogs.Answer("Confirm to DEFAULT BILL", "Yes")
@@ -246,7 +238,7 @@ Public Class PrintTests
                     f.AC.PerformElementClick(nav(f))
                     App.Pump()
                     Dim prev = f.PanelControl1.Controls.OfType(Of SelnoNix.frmPreviewdialog)().Single()
-                    tabPages = prev.Controls("PreviewPages").Controls.OfType(Of PictureBox)().Count()
+                    tabPages = PreviewPages(prev.PrintPreviewControl1).Length
                     ClickOn(prev.BTN_DEFAULT_BILL)
                 Finally
                     f.Close()
@@ -254,15 +246,20 @@ Public Class PrintTests
             End Sub)
         App.Click(main.Menu_Graphics_Bill)
         Assert.Equal(1, tabPages)
-        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1")))
+        Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & ReturnFor() & "' And SetDefault=1")))
         Assert.Equal(1, CInt(Q("Select Count(*) From GUI_Page_Settings Where BillName='PRTINVOICE' And SetDefault=1")))
     End Sub
 
+    ''' <summary>The sales form reprints a saved bill with the template's default layout: its number, then a row per line.</summary>
     <Fact>
-    Public Sub Sales_invoice_is_reprinted_to_the_preview()
+    Public Sub Sales_invoice_is_reprinted_to_the_PDF_queue_with_a_row_per_line()
         SavedSale("SI-8", 7210)
-        Dim bill = DefaultSalesBill()
-        Dim defaults = CInt(Q("Select Count(*) From GUI_Page_Settings Where BillFor='" & SalesFor() & "' And SetDefault=1"))
+        If CInt(Q("Select Count(*) From Master_Product Where Name='RING 22K'")) = 0 Then Q("Insert Into Master_Product(Name) Values('RING 22K')")
+        If CInt(Q("Select Count(*) From Sales_Body Where VNo='SI-8'")) = 0 Then
+            For i = 1 To 2
+                Q("Insert Into Sales_Body(VNo,Product,Weight,NetAmount,Company) Values('SI-8',(Select ID From Master_Product Where Name='RING 22K')," & (4 + i) & "," & (3600 + i) & ",1)")
+            Next
+        End If
         App.Click(main.SI_SALES_INVOICE)
         Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Last()
         ' The saved bill is found with Search, then reprinted.
@@ -272,18 +269,16 @@ Public Class PrintTests
                 d.DialogResult = DialogResult.OK
             End Sub)
         ClickOn(Ctl(frm, "BTNSearch"))
-        Assert.True(Ctl(frm, "BTNReprint").Visible)
-        Dim seen As New List(Of String)
-        For i = 1 To defaults
-            OnPreview(seen)
-        Next
+        Dim t0 = Date.Now
         ClickOn(Ctl(frm, "BTNReprint"))
-        Assert.Contains("VNo:SI-8|" & bill, seen)
-        Assert.Equal(defaults, seen.Count)
+        Dim rows = Printer.Printed(t0, "Bill No: SI-8").Single().Split(CChar(vbLf)).Where(Function(l) l.Contains("RING 22K")).ToList()
+        Assert.Equal(2, rows.Count)
+        Assert.Matches("RING 22K +5\.0+ +3601", rows(0))
+        Assert.Matches("RING 22K +6\.0+ +3602", rows(1))
     End Sub
 
     <Fact>
-    Public Sub Accounts_entry_receipt_is_saved_printed_and_reprinted_to_the_preview()
+    Public Sub Accounts_entry_receipt_is_saved_printed_and_reprinted()
         Q("Insert Into Master_Account(Name,Fullname,AccountType,IsGroup) Values('SELVI TRADERS','SELVI TRADERS',3,0)")
         App.Click(main.AC_ACCOUNTSENTRY)
         Dim f = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Last()
@@ -299,28 +294,25 @@ Public Class PrintTests
         App.Pump()
         TypeCell(g, 0, 2, "2500")
         Dim vno = f.TVNo.Text
-        ' Save and print: the receipt is stored, then its bill shown in the preview.
-        Dim seen As New List(Of String)
-        Dim pages As New List(Of Drawing.Image)
-        OnPreview(seen, pages)
+        ' Save and print: the receipt is stored, then its bill printed to the PDF queue.
+        Dim t0 = Date.Now
         ClickOn(Ctl(f, "BTNPrint"))
         Assert.Equal(2500.0, Convert.ToDouble(Q("Select Credit From Cash_Header Where VNo='" & vno & "'")))
-        Assert.Equal({"VNo:" & vno & "|" & bill}, seen)
-        Assert.True(InkedPixels(pages(0)) > 50)
-        ' Reprint: the voucher is found again and its bill previewed once more.
+        Dim printed = Printer.Printed(t0, "Bill No: " & vno).Single()
+        Assert.Matches("SELVI TRADERS +.*2500", printed)
+        ' Reprint: the voucher is found again and its bill printed once more.
         Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
             Sub(s)
                 s.SEARCHTXT.Text = vno
                 s.DialogResult = DialogResult.OK
             End Sub)
         ClickOn(f.BTNSearch)
-        OnPreview(seen)
+        t0 = Date.Now
         ClickOn(f.BTNReprint)
-        Assert.Equal(2, seen.Count)
-        Assert.Equal(seen(0), seen(1))
+        Assert.Equal({printed}, Printer.Printed(t0, "Bill No: " & vno))
     End Sub
 
-    ''' <summary>Set_PrintInfo: the layout's condition decides whether a voucher's bill comes out; a print gives each copy, a reprint one.</summary>
+    ''' <summary>Set_PrintInfo: the layout's condition decides whether a voucher's bill comes out; a print gives each copy, a reprint one (to the preview, the layout's print type).</summary>
     <Theory>
     <InlineData("SI-8", False, 2)>
     <InlineData("SI-8", True, 1)>
@@ -335,7 +327,7 @@ Public Class PrintTests
                 f.Close()
             Next
             App.Pump()
-            Q("Update GUI_Page_Settings Set Copy=2 Where BillName='PRTCOND'")
+            Q("Update GUI_Page_Settings Set Copy=2,PrintType='PreviewOnDialog' Where BillName='PRTCOND'")
         End If
         Dim seen As New List(Of String)
         For i = 1 To 3
@@ -349,8 +341,20 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Text_bill_is_designed_and_its_print_goes_to_the_preview()
+    Public Sub Text_bill_is_designed_and_printed_to_the_printer_picked_for_it()
         SavedSale("SI-7", 5150)
+        ' Printers: the PDF queue is listed and picked as printer 1.
+        Dim listed As String() = Nothing
+        Dialogs.OnDialog(Of SelnoNix.PRINTERFORM)(
+            Sub(f)
+                listed = f.PRINTER1.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToArray()
+                f.PRINTER1.Text = "PDF"
+                f.BTNSAVE.PerformClick()
+                If f.Visible Then f.Close()
+            End Sub)
+        App.Click(main.BTNPrinters)
+        Assert.Contains("PDF", listed)
+        ' A text layout for printer 1 with a header line whose field prints the voucher number.
         App.Click(main.MENU_Design_Text_BILL)
         Dim designer = SelnoNix.My.MyProject.Forms.EVSANO_Voucher
         Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
@@ -361,29 +365,30 @@ Public Class PrintTests
             End Sub)
         designer.CMINewbill.PerformClick()
         App.Pump()
+        EditProperty(designer.PropertyGrid1, "P18_Printername", "Printer1")
         EditProperty(designer.PropertyGrid1, "P20_BaseTable", "Sales_Header")
         EditProperty(designer.PropertyGrid1, "P21_BaseField", "VNo")
-        Assert.Equal(1, CInt(Q("Select Count(*) From EVSANO_Page_Settings Where BillName='PRTTEXT' And BaseTable='Sales_Header' And BaseField='VNo'")))
-        ' Print from the designer: no printer here, so the text bill goes to the preview dialog.
+        Assert.Equal(1, CInt(Q("Select Count(*) From EVSANO_Page_Settings Where BillName='PRTTEXT' And PrinterName='Printer1' And BaseTable='Sales_Header' And BaseField='VNo'")))
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("HEADER")
+        App.Pump()
+        designer.CMINewline.PerformClick()
+        App.Pump()
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("HEADER").Nodes(0)
+        App.Pump()
+        designer.CMINewfield.PerformClick()
+        App.Pump()
+        EditProperty(designer.PropertyGrid1, "F43_Table", "Sales_Header")
+        EditProperty(designer.PropertyGrid1, "F44_Field", "VNo")
+        EditProperty(designer.PropertyGrid1, "F25_Prefix", "Bill No: ")
+        EditProperty(designer.PropertyGrid1, "F17_Size", New Drawing.Size(20, 20))
+        ' Print from the designer: the bill's text goes to printer 1, the PDF queue.
         designer.TVNo.Text = "SI-7"
-        Dim seen As String = Nothing
-        Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
-            Sub(p)
-                Try
-                    Dim text = p.PREVIEWPANEL.Controls.OfType(Of RichTextBox)().Single()
-                    seen = CStr(p.Tag) & "|" & (CStr(p.PREVIEWPANEL.Tag) = text.Text)
-                Finally
-                    ClickOn(p.BTN_Close)
-                End Try
-            End Sub)
+        Dim t0 = Date.Now
         ClickOn(designer.PRINTING)
-        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("No Printers Available"))
-        Assert.Equal("evsano|True", seen)
+        Assert.Single(Printer.Printed(t0, "Bill No: SI-7"))
 
-        ' Text_Bill: the layout's text for the bill, sent to its printer; none is installed, so its pages are previewed.
+        ' Text_Bill: the layout's text for the bill.
         Dim billText As String = Nothing
-        Dim pages As New List(Of Drawing.Image)
-        Dim previews As New List(Of String)
         Dialogs.OnDialog(Of SelnoNix.frmSET_EVSANO_BILL)(
             Sub(f)
                 Try
@@ -393,41 +398,43 @@ Public Class PrintTests
                     f.AC.PerformElementClick(el)
                     App.Pump()
                     billText = f.PRINTTEXT.Text
-                    OnPreview(previews, pages)
-                    ClickOn(f.LabelControl1)
                 Finally
                     f.Close()
                 End Try
             End Sub)
         App.Click(main.Menu_Text_Bill)
-        Assert.NotNull(billText)
-        Assert.Single(previews)
-        Assert.Single(pages)
+        Assert.Contains("Bill No: SI-7", billText)
     End Sub
 
-    ''' <summary>The template's estimate layout prints the bill's body: each saved line adds a printed row below the header.</summary>
     <Fact>
-    Public Sub Default_layout_prints_one_row_per_bill_line()
-        If CInt(Q("Select Count(*) From Master_Product Where Name='RING 22K'")) = 0 Then Q("Insert Into Master_Product(Name) Values('RING 22K')")
-        Dim inked As New List(Of Integer)
-        For Each bill In {"ES-P0", "ES-P2"}
-            If CInt(Q("Select Count(*) From Sales_Header Where VNo='" & bill & "'")) = 0 Then
-                Q("Insert Into Sales_Header(VNo,Date,Account,Contra,Company,Taxable,NetAmount,InvoiceValue) Values('" & bill & "','2026-06-16',37,(Select ID From Master_Account Where AccountType=103),1,9000,9000,9000)")
-                If bill = "ES-P2" Then
-                    For i = 1 To 2
-                        Q("Insert Into Sales_Body(VNo,Product,Weight,NetAmount,Company) Values('ES-P2',(Select ID From Master_Product Where Name='RING 22K')," & (4 + i) & "," & (4000 + i) & ",1)")
-                    Next
-                End If
-            End If
-            Dim seen As New List(Of String)
-            Dim pages As New List(Of Drawing.Image)
-            OnPreview(seen, pages)
-            SelnoNix.General_Class.Set_PrintInfo("SALES_" & CStr(Q("Select ID From Master_Account Where AccountType=103")), bill, False, "")
-            App.Pump()
-            Assert.Equal({"VNo:" & bill & "|ESTIMATE"}, seen)
-            inked.Add(InkedPixels(pages.Single()))
-        Next
-        Assert.True(inked(1) > inked(0) + 100, String.Join(",", inked))
+    Public Sub Daily_report_preview_shows_the_days_rows_and_prints_them()
+        SavedSale("SI-7", 5150)
+        SavedSale("SI-8", 7210)
+        App.Click(main.SI_DAILY_REPORT)
+        Dim frm = main.MdiChildren.OfType(Of SelnoNix.Daily_Generate)().Last()
+        Dialogs.OnDialog(Of SelnoNix.frmMonthCalender)(
+            Sub(f)
+                f.MCalender.SetDate(#6/15/2026#)
+                f.btnOk.PerformClick()
+            End Sub)
+        ClickOn(frm.tdate)
+        Dim grid = CType(Ctl(frm.CPanel.Controls.OfType(Of SelnoNix.Daily_Analysis)().Single(), "DGV"), DataGridView)
+        Assert.Equal("12360.00", CStr(grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "CASH BILLS").Cells("Amount").Value))
+        ' Preview: the print dialog lists the PDF queue; the page shows the grid's rows, each with its text, and none below.
+        Dim listed = Printer.AnswerPrintDialog()
+        ClickOn(frm.BTN_Print)
+        Assert.Contains("PDF", listed)
+        Dim pr = frm.CPanel.Controls.OfType(Of SelnoNix.PRINT_Preview_Control)().Single()
+        Dim page = PreviewPages(pr.Panel2.Controls.OfType(Of PrintPreviewControl)().Single()).Single()
+        Dim u = page.Width / 827
+        Dim rowInk = Function(i As Integer) InkedPixels(page, New Drawing.Rectangle(CInt(65 * u), CInt((112 + 20 * i) * u), CInt(100 * u), CInt(16 * u)))
+        Assert.All(Enumerable.Range(0, grid.Rows.Count), Sub(i) Assert.True(rowInk(i) > 0, "row " & i))
+        Assert.Equal(0, rowInk(grid.Rows.Count))
+        ' Print: the same page goes to the PDF queue.
+        Dim t0 = Date.Now
+        Printer.AnswerPrintDialog()
+        ClickOn(pr.LPrint)
+        Assert.Matches("CASH BILLS +12360\.00", Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single())
     End Sub
 
 End Class

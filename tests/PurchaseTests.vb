@@ -91,21 +91,16 @@ Public Class PurchaseTests
                 AddLine(info)
                 seen("rows") = info.PGrid.Rows.Count
                 seen("vno") = Find(Of Control)(info, "TInvoice").Text
-                ' Printed with the template's default purchase layout: no printer here, so to the preview.
-                Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
-                    Sub(p)
-                        seen("preview") = p.BTN_VNO.Text & "|" & p.LPRODUCT.Text
-                        ClickOn(p.BTN_Close)
-                        If p.Visible Then p.Close()
-                    End Sub)
+                ' Printed with the template's default purchase layout, to the PDF queue.
                 ClickOn(info.BTNPrint)
                 If info.Visible Then info.Close()
             End Sub)
+        Dim t0 = Date.Now
         ClickOn(Find(Of Control)(list, "BTNNEw"))
 
         Assert.Equal(1, seen("rows"))
         Assert.Equal("PI-1", seen("vno"))
-        Assert.Equal("VNo:PI-1|PURCHASE INVOICE", seen("preview"))
+        Assert.Matches("GOLD RING", Printer.Printed(t0, "Bill No: PI-1").Single())
         Dim id = CInt(SqlStandIn.Scalar(db, "Select ID From Purchase_Header Where VNo='PI-1'"))
         Assert.Equal("RAJ BULLION", SqlStandIn.Scalar(db, "Select Name From Master_Account Where ID=(Select Account From Purchase_Header Where ID=" & id & ")"))
         Assert.Equal("RB/77", SqlStandIn.Scalar(db, "Select RefVNo From Purchase_Header Where ID=" & id))
@@ -311,23 +306,12 @@ Public Class PurchaseTests
             Assert.Equal(1D, stock("FR702"))
             Assert.Equal(11900D, balance())
 
-            ' 4. The bill found again with Search and reprinted: no printer, so to the bill preview.
-            Dim defaults = CInt(q("Select Count(*) From GUI_Page_Settings Where BillFor='SALES_' + Convert(Varchar(10),(Select ID From Master_Account Where AccountType=101)) And SetDefault=1"))
-            Assert.True(defaults > 0)
+            ' 4. The bill found again with Search and reprinted with the template's sales layout, to the PDF queue.
             SearchFor(svno)
             ClickOn(Ctl(sale, "BTNSearch"))
-            Dim previews As New List(Of String)
-            For i = 1 To defaults
-                Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(
-                    Sub(p)
-                        previews.Add(p.BTN_VNO.Text)
-                        ClickOn(p.BTN_Close)
-                        If p.Visible Then p.Close()
-                    End Sub)
-            Next
+            Dim t0 = Date.Now
             ClickOn(Ctl(sale, "BTNReprint"))
-            Assert.Equal(defaults, previews.Count)
-            Assert.Contains("VNo:" & svno, previews)
+            Assert.Matches("GOLD RING +5\.0+ ", Printer.Printed(t0, "Bill No: " & svno).Single())
             sale.PGrid.Rows.Clear()
             CloseChildren(main)
 

@@ -5,6 +5,8 @@ cd "$(dirname "$0")/.."
 dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -v q -nologo
 dotnet build stubs/EInvoice/EInvoice.vbproj -c Release -v q -nologo
 dotnet build tests/SelnoNix.Tests.vbproj -c Release -v q -nologo
+# The print tests print to the PDF queue and read what it writes.
+bash .ci/printer.sh
 # The runner is copied beside the tests, so that the program's start folder (Application.StartupPath) is the one
 # that holds the template database and the files the program writes.
 BIN=tests/bin/Release/net48
