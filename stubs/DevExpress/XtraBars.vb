@@ -2,7 +2,8 @@
 ' PopupMenu, RibbonForm, RibbonControl, RibbonStatusBar, ApplicationMenu, the Backstage view, the gallery
 ' types, DocumentManager over MDI children (Docking2010), TabPane and AccordionControl (Navigation) and
 ' SkinHelper (Helpers). Only the members SelnoNix uses. The ribbon is a real control that shows its pages as
-' tabs and each group's items as buttons that raise ItemClick; designer-only properties just hold values.
+' tabs and each group's items as buttons that raise ItemClick, as a BarManager's dock controls show its bars;
+' designer-only properties just hold values.
 
 Namespace DevExpress.XtraBars
 
@@ -275,7 +276,7 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
     End Class
 
-    ''' <summary>A gallery shown as an item; here a button whose menu lists the gallery's items.</summary>
+    ''' <summary>A gallery shown as an item: its items as buttons in place, and a menu that lists them all.</summary>
     Public Class RibbonGalleryBarItem
         Inherits BarItem
 
@@ -537,6 +538,8 @@ Namespace DevExpress.XtraBars
                                          clicked(link, cb)
                                      End Sub
                 c = cb
+            ElseIf TypeOf item Is RibbonGalleryBarItem Then
+                c = New Panel()
             Else
                 Dim b As New Button() With {.FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleCenter, .UseVisualStyleBackColor = False}
                 b.FlatAppearance.BorderColor = Color.LightSteelBlue
@@ -558,6 +561,7 @@ Namespace DevExpress.XtraBars
             If c.Text <> text Then c.Text = text
             c.Enabled = item.Enabled
             If TypeOf c Is CheckBox Then DirectCast(c, CheckBox).Checked = DirectCast(item, BarCheckItem).Checked
+            If TypeOf item Is RibbonGalleryBarItem Then FillGallery(c, DirectCast(item, RibbonGalleryBarItem))
             If item.ItemAppearance.Normal.Options.UseFont AndAlso item.ItemAppearance.Normal.Font IsNot Nothing AndAlso TypeOf item Is BarStaticItem Then
                 c.Font = item.ItemAppearance.Normal.Font
             End If
@@ -570,12 +574,68 @@ Namespace DevExpress.XtraBars
             Return bi IsNot Nothing AndAlso bi.DropDownControl IsNot Nothing AndAlso (bi.ActAsDropDown OrElse bi.ButtonStyle = BarButtonStyle.DropDown)
         End Function
 
-        ''' <summary>Width a control needs for its item's caption.</summary>
+        ''' <summary>
+        ''' A gallery shown in place: its items as buttons in rows of the gallery's columns (three rows fit a ribbon
+        ''' group) and a drop-down button that lists them all. A click on an item raises GalleryItemClick.
+        ''' </summary>
+        Private Shared Sub FillGallery(panel As Control, item As RibbonGalleryBarItem)
+            Dim entries As New List(Of DevExpress.XtraBars.Ribbon.GalleryItem)
+            For Each g As DevExpress.XtraBars.Ribbon.GalleryItemGroup In item.Gallery.Groups
+                For Each gi As DevExpress.XtraBars.Ribbon.GalleryItem In g.Items
+                    If g.Visible AndAlso gi.Visible Then entries.Add(gi)
+                Next
+            Next
+            If panel.Controls.Count = entries.Count + 1 Then Return
+            For Each old As Control In ChildList(panel)
+                panel.Controls.Remove(old)
+                old.Dispose()
+            Next
+            Dim cols As Integer = If(item.Gallery.ColumnCount > 0, item.Gallery.ColumnCount, 4)
+            Dim w As Integer = 60
+            For Each gi In entries
+                w = Math.Max(w, TextRenderer.MeasureText(gi.Caption, panel.Font).Width + 10)
+            Next
+            For i As Integer = 0 To entries.Count - 1
+                Dim entry As DevExpress.XtraBars.Ribbon.GalleryItem = entries(i)
+                Dim b As New Button() With {.Text = entry.Caption, .Name = "gallery_" & entry.Caption, .FlatStyle = FlatStyle.Flat,
+                    .UseVisualStyleBackColor = False, .Visible = i \ cols < 3}
+                b.FlatAppearance.BorderColor = Color.LightSteelBlue
+                b.SetBounds((i Mod cols) * (w + 2), (i \ cols) * (RowHeight + 2), w, RowHeight)
+                AddHandler b.Click, Sub(s, e) item.RaiseGalleryItemClick(entry)
+                panel.Controls.Add(b)
+            Next
+            Dim more As New Button() With {.Text = ChrW(&H25BE), .Name = "gallery_more", .FlatStyle = FlatStyle.Flat, .UseVisualStyleBackColor = False}
+            more.SetBounds(cols * (w + 2), 0, 18, 3 * RowHeight + 4)
+            AddHandler more.Click, Sub(s, e) ShowGalleryMenu(item, more)
+            panel.Controls.Add(more)
+            panel.Width = more.Right
+        End Sub
+
+        ''' <summary>Width a control needs for its item's caption (a gallery: for its columns).</summary>
         Friend Shared Function PreferredWidth(link As BarItemLink) As Integer
             Dim c As Control = link.Control
+            If TypeOf link.Item Is RibbonGalleryBarItem Then Return Math.Max(c.Width, 24)
             Dim w As Integer = TextRenderer.MeasureText(If(c.Text, ""), c.Font).Width + 14
             Return Math.Max(w, 24)
         End Function
+
+        ''' <summary>Places a row of shown links at height y: left to right, right-aligned ones from the right edge.</summary>
+        Friend Shared Sub LayoutRow(links As BarItemLinkCollection, y As Integer, width As Integer)
+            Dim left As Integer = 2
+            Dim right As Integer = width - 2
+            For Each link As BarItemLink In links.ToList()
+                If link.Control Is Nothing OrElse Not link.IsShown Then Continue For
+                Dim w As Integer = PreferredWidth(link)
+                If link.Item.Alignment = BarItemLinkAlignment.Right Then
+                    right -= w
+                    link.Control.SetBounds(right, y, w, RowHeight)
+                    right -= 2
+                Else
+                    link.Control.SetBounds(left, y, w, RowHeight)
+                    left += w + 2
+                End If
+            Next
+        End Sub
 
         ''' <summary>What a click on a link's control does: open its drop-down or raise ItemClick.</summary>
         Friend Shared Sub DefaultClick(link As BarItemLink, source As Control)
@@ -733,7 +793,7 @@ Namespace DevExpress.XtraBars
         Public Property AllowRename As Boolean
     End Class
 
-    ''' <summary>A toolbar, main menu or status bar of a BarManager (values held only).</summary>
+    ''' <summary>A toolbar, main menu or status bar of a BarManager, drawn by the dock control of its DockStyle.</summary>
     Public Class Bar
         Inherits Component
 
@@ -773,9 +833,16 @@ Namespace DevExpress.XtraBars
 
     Public Class BarDockControls
         Inherits List(Of BarDockControl)
+
+        Friend Manager As BarManager
+
+        Public Overloads Sub Add(dock As BarDockControl)
+            MyBase.Add(dock)
+            dock.Manager = Manager
+        End Sub
     End Class
 
-    ''' <summary>Holds the bars and items of a form (values held; the bars themselves are not drawn).</summary>
+    ''' <summary>Holds the bars and items of a form; once initialised, its dock controls draw the bars.</summary>
     Public Class BarManager
         Inherits Component
         Implements ISupportInitialize
@@ -784,6 +851,7 @@ Namespace DevExpress.XtraBars
 
         Public Sub New()
             Items = New BarItems(Nothing, Me)
+            DockControls = New BarDockControls() With {.Manager = Me}
         End Sub
 
         Public Sub New(container As IContainer)
@@ -793,7 +861,7 @@ Namespace DevExpress.XtraBars
 
         Public ReadOnly Property Items As BarItems
         Public ReadOnly Property Bars As New Bars()
-        Public ReadOnly Property DockControls As New BarDockControls()
+        Public ReadOnly Property DockControls As BarDockControls
         Public Property Form As Control
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar
@@ -812,17 +880,72 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each dock As BarDockControl In DockControls
+                dock.ShowBars()
+            Next
         End Sub
     End Class
 
-    ''' <summary>Where bars dock on a form; here a control of no size.</summary>
+    ''' <summary>
+    ''' Where bars dock on a form: the manager's visible bars of its side (top or bottom) are drawn in it, one row
+    ''' each in DockRow order, with their links as on the ribbon; it has no height without bars.
+    ''' </summary>
     Public Class BarDockControl
         Inherits Control
+        Implements IBarLinkHost
+
+        Private Const BarHeight As Integer = BarLinkControls.RowHeight + 4
+        Private ReadOnly _bars As New List(Of Bar)
+
+        Public Sub New()
+            MyBase.Font = New Font("Tahoma", 8.25F)
+            MyBase.BackColor = Color.FromArgb(214, 226, 245)
+        End Sub
 
         Public Property Manager As BarManager
 
+        Friend Sub ShowBars()
+            For Each c As Control In BarLinkControls.ChildList(Me)
+                Controls.Remove(c)
+                c.Dispose()
+            Next
+            _bars.Clear()
+            Dim side As BarDockStyle = If(Dock = DockStyle.Top, BarDockStyle.Top, If(Dock = DockStyle.Bottom, BarDockStyle.Bottom, BarDockStyle.None))
+            For Each b As Bar In Manager.Bars
+                If b.Visible AndAlso side <> BarDockStyle.None AndAlso b.DockStyle = side Then _bars.Add(b)
+            Next
+            _bars.Sort(Function(a, b) a.DockRow.CompareTo(b.DockRow))
+            For Each b As Bar In _bars
+                For Each link As BarItemLink In b.ItemLinks.ToList()
+                    link.Host = Me
+                    Controls.Add(BarLinkControls.Create(link, AddressOf BarLinkControls.DefaultClick))
+                Next
+            Next
+            Height = _bars.Count * BarHeight
+            LayoutBars()
+        End Sub
+
+        Private Sub LayoutBars()
+            For i As Integer = 0 To _bars.Count - 1
+                BarLinkControls.LayoutRow(_bars(i).ItemLinks, i * BarHeight + 2, ClientSize.Width)
+            Next
+        End Sub
+
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
-            MyBase.SetBoundsCore(x, y, 0, 0, specified)
+            If Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom Then
+                MyBase.SetBoundsCore(x, y, width, _bars.Count * BarHeight, specified)
+            Else
+                MyBase.SetBoundsCore(x, y, 0, height, specified)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            LayoutBars()
+        End Sub
+
+        Private Sub OnLinkChanged(link As BarItemLink) Implements IBarLinkHost.OnLinkChanged
+            LayoutBars()
         End Sub
     End Class
 
@@ -1622,9 +1745,10 @@ Namespace DevExpress.XtraBars.Ribbon
                 shown += 1
                 Dim w As Integer = DevExpress.XtraBars.BarLinkControls.PreferredWidth(link)
                 Dim style As RibbonItemStyles = link.Item.RibbonStyle
-                Dim large As Boolean = (style And RibbonItemStyles.Large) <> 0 AndAlso
+                Dim large As Boolean = TypeOf link.Item Is DevExpress.XtraBars.RibbonGalleryBarItem OrElse
+                    ((style And RibbonItemStyles.Large) <> 0 AndAlso
                     (style And (RibbonItemStyles.SmallWithText Or RibbonItemStyles.SmallWithoutText)) = 0 AndAlso
-                    Not TypeOf link.Item Is DevExpress.XtraBars.BarStaticItem
+                    Not TypeOf link.Item Is DevExpress.XtraBars.BarStaticItem)
                 If large Then
                     If row > 0 Then
                         x += colW + 2
@@ -1694,20 +1818,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Sub LayoutLinks()
-            Dim left As Integer = 2
-            Dim right As Integer = ClientSize.Width - 2
-            For Each link As DevExpress.XtraBars.BarItemLink In ItemLinks.ToList()
-                If link.Control Is Nothing OrElse Not link.IsShown Then Continue For
-                Dim w As Integer = DevExpress.XtraBars.BarLinkControls.PreferredWidth(link)
-                If link.Item.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right Then
-                    right -= w
-                    link.Control.SetBounds(right, 2, w, 22)
-                    right -= 2
-                Else
-                    link.Control.SetBounds(left, 2, w, 22)
-                    left += w + 2
-                End If
-            Next
+            DevExpress.XtraBars.BarLinkControls.LayoutRow(ItemLinks, 2, ClientSize.Width)
         End Sub
 
         Protected Overrides Sub OnResize(e As EventArgs)
@@ -1797,7 +1908,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Delegate Sub GalleryItemClickEventHandler(sender As Object, e As GalleryItemClickEventArgs)
 
-    ''' <summary>The gallery of a RibbonGalleryBarItem (values held; the item's menu lists Groups' items).</summary>
+    ''' <summary>The gallery of a RibbonGalleryBarItem (values held; the item shows Groups' items).</summary>
     Public Class InRibbonGallery
         Inherits DevExpress.XtraBars.Ribbon.Gallery.BaseGallery
     End Class
@@ -2132,21 +2243,27 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Helpers
 
-    ''' <summary>Fills galleries with skins in DevExpress; skins are not drawn here, so it does nothing.</summary>
+    ''' <summary>Fills a ribbon gallery with the skins the stand-in knows; picking one makes it the default skin.</summary>
     Public NotInheritable Class SkinHelper
         Private Sub New()
         End Sub
 
-        Public Shared Sub InitSkinGallery(item As Object)
-        End Sub
+        ''' <summary>The skins listed: the one the program starts with, the one a form names, and a few more.</summary>
+        Private Shared ReadOnly SkinNames As String() = {"DevExpress Style", "DevExpress Dark Style", "Office 2013",
+            "Office 2010 Blue", "Office 2010 Black", "Office 2010 Silver", "Visual Studio 2013 Blue", "Seven Classic",
+            "Metropolis", "Springtime", "Summer 2008", "Caramel", "Money Twins", "Lilian", "Black", "Blue"}
 
         Public Shared Sub InitSkinGallery(item As Object, useDefaultCustomization As Boolean)
-        End Sub
-
-        Public Shared Sub InitSkinGallery(item As Object, useDefaultCustomization As Boolean, useDefaultEventHandler As Boolean)
-        End Sub
-
-        Public Shared Sub InitSkinPopupMenu(item As Object)
+            Dim galleryItem = TryCast(item, DevExpress.XtraBars.RibbonGalleryBarItem)
+            If galleryItem Is Nothing Then Return
+            Dim group As New DevExpress.XtraBars.Ribbon.GalleryItemGroup() With {.Caption = "Skins"}
+            For Each name As String In SkinNames
+                group.Items.Add(New DevExpress.XtraBars.Ribbon.GalleryItem(Nothing, name, name) With {.Value = name})
+            Next
+            galleryItem.Gallery.Groups.Clear()
+            galleryItem.Gallery.Groups.Add(group)
+            AddHandler galleryItem.GalleryItemClick, Sub(s, e) DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(e.Item.Caption)
+            galleryItem.RefreshLinks()
         End Sub
     End Class
 
@@ -2189,7 +2306,27 @@ Namespace DevExpress.XtraBars.Docking2010
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
+        Private _mdiParent As Form
+
+        ''' <summary>
+        ''' The MDI parent, made an MDI container. Its documents' area keeps the DevExpress default font whatever
+        ''' font the parent has, so the child forms, which take their font from that area, are laid out and scaled
+        ''' (AutoScaleMode.Font) as designed rather than for the parent's font.
+        ''' </summary>
         Public Property MdiParent As Form
+            Get
+                Return _mdiParent
+            End Get
+            Set(value As Form)
+                _mdiParent = value
+                If value Is Nothing Then Return
+                value.IsMdiContainer = True
+                For Each c As Control In value.Controls
+                    If TypeOf c Is MdiClient Then c.Font = New Font("Tahoma", 8.25F)
+                Next
+            End Set
+        End Property
+
         Public Property MenuManager As Object
         Public Property ContainerControl As Control
         Public ReadOnly Property ViewCollection As New ViewCollection()

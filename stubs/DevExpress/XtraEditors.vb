@@ -380,9 +380,16 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The caption strip shows unless hidden or the group has no border (it then looks like a panel).</summary>
+        Private ReadOnly Property CaptionShown As Boolean
+            Get
+                Return _showCaption AndAlso BorderStyle <> DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+            End Get
+        End Property
+
         Private ReadOnly Property CaptionHeight As Integer
             Get
-                If Not _showCaption Then Return 0
+                If Not CaptionShown Then Return 0
                 Return CaptionFont.Height + 8
             End Get
         End Property
@@ -408,7 +415,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             _buttonRects.Clear()
-            If Not _showCaption Then Return
+            If Not CaptionShown Then Return
             Dim h = CaptionHeight
             Dim strip As New Rectangle(0, 0, ClientSize.Width, h)
             Dim back = If(_appearanceCaption.BackColor.IsEmpty, SystemColors.ControlLight, _appearanceCaption.BackColor)
