@@ -65,6 +65,10 @@ Public Class GST_Return_JSON_EInvoice
             st = st + "Where  Vno Like '" & SqlVnoChar & "%' And Convert(Decimal(15,0),Replace(VNo,'" & SqlVnoChar & "','') ) Between " & Vno_From & " And " & Vno_To & " AND BStcd<>''"
             st += " Order By VNo,SLNo"
             DGV.DataSource = General_Class.Get_Datatable(st)
+            ' Mono's grid does not apply the designed DisplayedCells auto-size to newly bound rows and draws no text
+            ' in a row lower than its font (RowTemplate.Height is 17), so the rows and columns are fitted here.
+            DGV.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            DGV.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
             ' For "SI-" from 2 to 22 this gives "SI_2_22", which goes into the default file name.
             GST_Condition = VnoChar.Replace("-", "_") & Vno_From & "_" & Vno_To
         Catch ex As Exception

@@ -232,6 +232,9 @@ Partial Class Purchase_GSTR2
         Me.REPORTSToolStripMenuItem.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.REPORTSToolStripMenuItem.Name = "REPORTSToolStripMenuItem"
         Me.REPORTSToolStripMenuItem.Size = New System.Drawing.Size(93, 22)
+        ' Mono draws this font with a substitute one pixel taller, so sized to its text the item would not fit
+        ' the 22 px inside the 26 px strip and the strip would leave it out; it keeps its designed size.
+        Me.REPORTSToolStripMenuItem.AutoSize = False
         Me.REPORTSToolStripMenuItem.Text = "REPORTS"
         '
         'BTN_GSTR2B

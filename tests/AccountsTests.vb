@@ -309,7 +309,11 @@ Public Class AccountsTests
         TypeCell(g, 0, g.Columns("Touch").Index, "91.6")
         TypeCell(g, 0, g.Columns("Rate").Index, "5000")
         Assert.Equal("Pure Rec|CHAIN|9.16|45800", String.Join("|", g.Rows(0).Cells(0).Value, g.Rows(0).Cells("Product").Value, g.Rows(0).Cells("Pure").Value, g.Rows(0).Cells("Amount").Value))
-        Raise(Ctl(Of Control)(f, "BTNSave"), "OnClick", EventArgs.Empty)
+        ' Save is clicked where the user sees it: whole, inside the main window's document area.
+        Dim save = Ctl(Of Control)(f, "BTNSave")
+        Dim area = main.Controls.OfType(Of MdiClient)().Single()
+        Assert.True(area.RectangleToScreen(area.ClientRectangle).Contains(save.RectangleToScreen(save.ClientRectangle)), save.RectangleToScreen(save.ClientRectangle).ToString())
+        Raise(save, "OnClick", EventArgs.Empty)
         Dim vno = CStr(Q("Select Max(VNo) From Cash_Header Where Type='WHOLE SALES' And Contra='" & acc & "'"))
         Assert.Equal("WS-1", vno)
         Assert.Equal(Format(Date.Today, "yyyy-MM-dd"), Format(Convert.ToDateTime(Q("Select Date From Cash_Header Where VNo='" & vno & "'")), "yyyy-MM-dd"))

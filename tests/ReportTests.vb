@@ -180,7 +180,9 @@ Public Class ReportTests
             Assert.Equal(1000D, CDec(total("Credit")))
             Assert.Equal("3180.Dr", total("Balance").ToString())
             Assert.Contains("RAMU", rep.Reportbutton.Caption)
-            App.Click(rep.BTN_Print)
+            ' Preview is clicked on the report's bar.
+            rep.barDockControlTop.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Preview").PerformClick()
+            App.Pump()
             Dim preview = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Text = "Print Preview")
             Assert.NotNull(preview)
             Assert.True(CInt(CallByName(preview, "PageCount", CallType.Get)) >= 1)

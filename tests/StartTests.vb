@@ -19,6 +19,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Skin_picked_in_the_gallery_is_read_at_the_next_start()
+        Dim main = Session.Login(SqlStandIn.NewCompany("J15SKIN"), "ADMIN", "admin")
+        Dim path = IO.Path.Combine(Application.StartupPath, "skin.telvirix")
+        Try
+            ' The Skins tab shows its gallery, where Springtime is clicked.
+            DirectCast(main.Controls.Find("tab_RBN_SKIN", True).Single(), Button).PerformClick()
+            App.Pump()
+            DirectCast(main.Controls.Find("gallery_Springtime", True).Single(), Button).PerformClick()
+            Assert.Equal("Springtime", IO.File.ReadAllText(path))
+            ' The next start sets the default skin first, then takes the saved one.
+            Dim nextStart As New SelnoNix.MAINFORM()
+            nextStart.Show()
+            App.Pump()
+            nextStart.Close()
+            Assert.Equal("Springtime", DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Connection_profile_is_saved_and_loaded_back()
         Dim main = App.Main()
         Dim path = IO.Path.Combine(Application.StartupPath, "Sqlcompany.telvirix")

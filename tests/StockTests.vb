@@ -142,6 +142,31 @@ Public Class StockTests
         Assert.Equal(CDec(net), CDec(result))
     End Sub
 
+    ''' <summary>Product master's wastage table: its selector strip shows its boxes whole, and a type lists its categories.</summary>
+    <Fact>
+    Public Sub Wastage_table_selector_lists_the_categories_of_a_type()
+        Dim main = Login()
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dim shown As New List(Of Boolean)
+        Dim categories As New List(Of String)
+        Dialogs.OnDialog(Of MASTER_TABLEFORMAT)(
+            Sub(f)
+                Try
+                    Dim strip = f.GroupControl2.RectangleToScreen(f.GroupControl2.ClientRectangle)
+                    shown.AddRange({f.Itemtype, f.Itemcategory, f.Itemname}.Select(Function(c) strip.Contains(c.RectangleToScreen(c.ClientRectangle))))
+                    f.Itemtype.SelectedIndex = 0
+                    categories.AddRange(f.Itemcategory.Properties.Items.Cast(Of Object)().Select(Function(c) CStr(c)))
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        Press(pm.BTN_Table)
+        CloseChildren(main)
+        Assert.Equal({True, True, True}, shown)
+        Assert.Contains("GOLD ORNAMENTS", categories)
+    End Sub
+
     ''' <summary>Product master: a group, then a sized product in it with its unit, made through frmProduct; the grid reloads.</summary>
     <Fact>
     Public Sub Product_master_new_product_with_size_and_unit()

@@ -30,6 +30,13 @@ Public Class TaxBackupPrintTests
         App.Pump()
     End Sub
 
+    ''' <summary>Clicks a report of a GST window's REPORTS menu, which must be on its strip where the user clicks it.</summary>
+    Private Shared Sub FromReports(strip As MenuStrip, report As ToolStripItem)
+        Dim menu = TryCast(strip.GetItemAt(New Drawing.Point(strip.Width \ 2, strip.Height \ 2)), ToolStripMenuItem)
+        Assert.True(menu IsNot Nothing AndAlso menu.DropDownItems.Contains(report), "REPORTS is not shown on its strip")
+        report.PerformClick()
+    End Sub
+
     Private Shared Sub WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim until = DateTime.Now.AddSeconds(seconds)
         While Not cond() AndAlso DateTime.Now < until
@@ -200,7 +207,7 @@ Public Class TaxBackupPrintTests
             PickMonth(june.AddDays(14))
             g.Month_BTN.PerformClick()
             Assert.Equal("June-2026", g.Month_BTN.Text)
-            g.BTN_GSTR1B.PerformClick()
+            FromReports(g.B2B, g.BTN_GSTR1B)
             WaitFor(Function() Not g.BW1.IsBusy AndAlso g.DGV.Rows.Count > 1 AndAlso CStr(g.DGV.Rows(0).Cells(3).Value) <> "")
             Dim invoices = g.DGV.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
             Assert.Equal({"GS1", "GS2"}, invoices)
@@ -282,7 +289,7 @@ Public Class TaxBackupPrintTests
             Dim p = taxForm.CPanel.Controls.OfType(Of SelnoNix.Purchase_GSTR2)().Single()
             PickMonth(aug)
             p.Month_BTN.PerformClick()
-            p.BTN_GSTR2B.PerformClick()
+            FromReports(p.B2B, p.BTN_GSTR2B)
             WaitFor(Function() Not p.BW1.IsBusy AndAlso p.DGV.Rows.Count > 1 AndAlso CStr(p.DGV.Rows(0).Cells(3).Value) <> "")
             Dim bills = p.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
             Assert.Equal({"P1"}, bills)
@@ -292,7 +299,7 @@ Public Class TaxBackupPrintTests
             Dim g3 = taxForm.CPanel.Controls.OfType(Of SelnoNix.Taxsales_GSTR3)().Single()
             PickMonth(aug)
             g3.Month_BTN.PerformClick()
-            g3.BTN_GSTR3B.PerformClick()
+            FromReports(g3.B2B, g3.BTN_GSTR3B)
             WaitFor(Function() Not g3.BW1.IsBusy AndAlso g3.DGV.Rows.Count > 1 AndAlso CStr(g3.DGV.Rows(0).Cells(1).Value) <> "")
             ' Columns: SNo, Details, Exempted, Taxable, IGST, CGST, SGST, GSTIN, GSTOUT.
             Dim rows = g3.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Enumerable.Range(1, 8).Select(Function(i) CStr(r.Cells(i).Value)).ToArray()).Where(Function(r) r(0) <> "").ToList()
@@ -327,6 +334,8 @@ Public Class TaxBackupPrintTests
             f.Month_BTN.PerformClick()
             Assert.Equal("SI-1 TO SI-2", f.Month_BTN.Text)
             Assert.Equal(2, f.DGV.RowCount)
+            ' Each row is tall enough for its text to be drawn.
+            Assert.All(f.DGV.Rows.Cast(Of DataGridViewRow)(), Sub(r) Assert.True(r.Height >= r.GetPreferredHeight(r.Index, DataGridViewAutoSizeRowMode.AllCells, True), r.Height.ToString()))
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
             Assert.Equal("Error:", f.Button1.Text)
