@@ -254,6 +254,9 @@ Public Class Purchase_GSTR2
     Private Sub BW1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW1.RunWorkerCompleted
         Try
             Timer1.Enabled = False
+            ' Mono draws no text in a row lower than its font, and its stand-in for Arial Rounded MT Bold needs more
+            ' than the designed 17 px, so the filled rows are fitted to their text.
+            DGV.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
             ' Gives "<month>_<type>(<filter>)", for example "..._Purchase (VNO)(B2B)".
             SubTitle = (Month_BTN.Text) & "_" & (LType.Text) & "(" & (Button1.Text) & ")"
             LStatus.Text = Math.Ceiling((U_Entry / L_Entry) * 100) & "% Finished"

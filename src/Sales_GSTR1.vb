@@ -354,6 +354,9 @@ Public Class Sales_GSTR1
         Try
 
             Timer1.Enabled = False
+            ' Mono draws no text in a row lower than its font, and its stand-in for Arial Rounded MT Bold needs more
+            ' than the designed 17 px, so the filled rows are fitted to their text.
+            DGV.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
 
             ' Joins the month, the type and the report, in the form Month_Type(Report).
             SubTitle = Month_BTN.Text & "_" & LType.Text & "(" & Button1.Text & ")"

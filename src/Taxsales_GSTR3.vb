@@ -170,6 +170,9 @@ Public Class Taxsales_GSTR3
     Private Sub BW1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW1.RunWorkerCompleted
         Try
             Timer1.Enabled = False
+            ' Mono draws no text in a row lower than its font, and its stand-in for Arial Rounded MT Bold needs more
+            ' than the designed 17 px, so the filled rows are fitted to their text.
+            DGV.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
             SubTitle = Month_BTN.Text & "_" & LType.Text & "(" & Button1.Text & ")"
             LStatus.Text = Math.Ceiling((U_Entry / L_Entry) * 100) & "% Finished"
         Catch ex As Exception

@@ -37,6 +37,11 @@ Public Class TaxBackupPrintTests
         report.PerformClick()
     End Sub
 
+    ''' <summary>Every row of a grid is tall enough for its text to be drawn.</summary>
+    Private Shared Sub TextFits(g As DataGridView)
+        Assert.All(g.Rows.Cast(Of DataGridViewRow)(), Sub(r) Assert.True(r.Height >= r.GetPreferredHeight(r.Index, DataGridViewAutoSizeRowMode.AllCells, True), r.Height.ToString()))
+    End Sub
+
     Private Shared Sub WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim until = DateTime.Now.AddSeconds(seconds)
         While Not cond() AndAlso DateTime.Now < until
@@ -209,6 +214,7 @@ Public Class TaxBackupPrintTests
             Assert.Equal("June-2026", g.Month_BTN.Text)
             FromReports(g.B2B, g.BTN_GSTR1B)
             WaitFor(Function() Not g.BW1.IsBusy AndAlso g.DGV.Rows.Count > 1 AndAlso CStr(g.DGV.Rows(0).Cells(3).Value) <> "")
+            TextFits(g.DGV)
             Dim invoices = g.DGV.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
             Assert.Equal({"GS1", "GS2"}, invoices)
             Assert.Equal("33CCCCC2222C1Z7", CStr(g.DGV.Rows(0).Cells(1).Value))
@@ -291,6 +297,7 @@ Public Class TaxBackupPrintTests
             p.Month_BTN.PerformClick()
             FromReports(p.B2B, p.BTN_GSTR2B)
             WaitFor(Function() Not p.BW1.IsBusy AndAlso p.DGV.Rows.Count > 1 AndAlso CStr(p.DGV.Rows(0).Cells(3).Value) <> "")
+            TextFits(p.DGV)
             Dim bills = p.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
             Assert.Equal({"P1"}, bills)
             Assert.Equal(800D, CDec(p.DGV.Rows(0).Cells(12).Value))
@@ -301,6 +308,7 @@ Public Class TaxBackupPrintTests
             g3.Month_BTN.PerformClick()
             FromReports(g3.B2B, g3.BTN_GSTR3B)
             WaitFor(Function() Not g3.BW1.IsBusy AndAlso g3.DGV.Rows.Count > 1 AndAlso CStr(g3.DGV.Rows(0).Cells(1).Value) <> "")
+            TextFits(g3.DGV)
             ' Columns: SNo, Details, Exempted, Taxable, IGST, CGST, SGST, GSTIN, GSTOUT.
             Dim rows = g3.DGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Enumerable.Range(1, 8).Select(Function(i) CStr(r.Cells(i).Value)).ToArray()).Where(Function(r) r(0) <> "").ToList()
             Assert.Equal({"Sales", "5.00% ", "Total", "Purchase", "5.00% ", "Total"}, rows.Select(Function(r) r(0)))
@@ -334,8 +342,7 @@ Public Class TaxBackupPrintTests
             f.Month_BTN.PerformClick()
             Assert.Equal("SI-1 TO SI-2", f.Month_BTN.Text)
             Assert.Equal(2, f.DGV.RowCount)
-            ' Each row is tall enough for its text to be drawn.
-            Assert.All(f.DGV.Rows.Cast(Of DataGridViewRow)(), Sub(r) Assert.True(r.Height >= r.GetPreferredHeight(r.Index, DataGridViewAutoSizeRowMode.AllCells, True), r.Height.ToString()))
+            TextFits(f.DGV)
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
             Assert.Equal("Error:", f.Button1.Text)

@@ -514,6 +514,8 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Friend Const RowHeight As Integer = 22
+        ''' <summary>The DevExpress default font, shared rather than made for each control.</summary>
+        Friend Shared ReadOnly DefaultFont As New Font("Tahoma", 8.25F)
 
         ''' <summary>A copy of a control's children, safe to loop over while removing them.</summary>
         Friend Shared Function ChildList(parent As Control) As Control()
@@ -898,7 +900,7 @@ Namespace DevExpress.XtraBars
         Private ReadOnly _bars As New List(Of Bar)
 
         Public Sub New()
-            MyBase.Font = New Font("Tahoma", 8.25F)
+            MyBase.Font = BarLinkControls.DefaultFont
             MyBase.BackColor = Color.FromArgb(214, 226, 245)
         End Sub
 
@@ -2322,7 +2324,7 @@ Namespace DevExpress.XtraBars.Docking2010
                 If value Is Nothing Then Return
                 value.IsMdiContainer = True
                 For Each c As Control In value.Controls
-                    If TypeOf c Is MdiClient Then c.Font = New Font("Tahoma", 8.25F)
+                    If TypeOf c Is MdiClient Then c.Font = DevExpress.XtraBars.BarLinkControls.DefaultFont
                 Next
             End Set
         End Property
