@@ -142,29 +142,49 @@ Public Class StockTests
         Assert.Equal(CDec(net), CDec(result))
     End Sub
 
-    ''' <summary>Product master's wastage table: its selector strip shows its boxes whole, and a type lists its categories.</summary>
+    ''' <summary>Product master's wastage table: its selector strip shows its boxes whole, picks an item, and Add New adds its slab.</summary>
     <Fact>
-    Public Sub Wastage_table_selector_lists_the_categories_of_a_type()
+    Public Sub Wastage_table_selector_picks_an_item_and_adds_its_slab()
         Dim main = Login()
+        MakeMasters(main)
         App.Click(main.PR_PRODUCT_MASTER)
         Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dialogs.OnDialog(Of frmProduct)(
+            Sub(f)
+                f.TypeTxt.Text = "Gold"
+                f.CategoryTxt.Text = "GOLD ORNAMENTS"
+                f.NameTxt.Text = "WT CHAINS"
+                f.UnitTxt.Text = "GMS"
+                f.TaxTxt.Text = "GST 3%"
+                f.Stocklocationtxt.Text = "COUNTER 1"
+                Press(f.BTNSave)
+            End Sub)
+        Press(pm.MPGroup)
         Dim shown As New List(Of Boolean)
-        Dim categories As New List(Of String)
+        Dim slabs = -1
         Dialogs.OnDialog(Of MASTER_TABLEFORMAT)(
             Sub(f)
                 Try
                     Dim strip = f.GroupControl2.RectangleToScreen(f.GroupControl2.ClientRectangle)
                     shown.AddRange({f.Itemtype, f.Itemcategory, f.Itemname}.Select(Function(c) strip.Contains(c.RectangleToScreen(c.ClientRectangle))))
                     f.Itemtype.SelectedIndex = 0
-                    categories.AddRange(f.Itemcategory.Properties.Items.Cast(Of Object)().Select(Function(c) CStr(c)))
+                    f.Itemcategory.SelectedItem = "GOLD ORNAMENTS"
+                    f.Itemname.SelectedItem = "WT CHAINS"
+                    ' Add New is the button at the start of the table's header, clicked where no other control covers it.
+                    f.GC.Refresh()
+                    Dim at As New Drawing.Point(20, 10)
+                    shown.Add(f.GC.GetChildAtPoint(at) Is Nothing)
+                    GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GC, {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+                    slabs = f.GV.Rows.Count
                 Finally
                     f.Close()
                 End Try
             End Sub)
         Press(pm.BTN_Table)
         CloseChildren(main)
-        Assert.Equal({True, True, True}, shown)
-        Assert.Contains("GOLD ORNAMENTS", categories)
+        Assert.Equal({True, True, True, True}, shown)
+        Assert.Equal(1, slabs)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_WMTable W Join Master_Product P On P.ID=W.Product Where P.Name='WT CHAINS' And W.WeightTo=1")))
     End Sub
 
     ''' <summary>Product master: a group, then a sized product in it with its unit, made through frmProduct; the grid reloads.</summary>

@@ -423,15 +423,15 @@ Namespace DevExpress.XtraEditors
             Using b As New SolidBrush(back)
                 e.Graphics.FillRectangle(b, strip)
             End Using
-            ' Header buttons, right to left.
-            Dim x = ClientSize.Width - 4
-            For i = _headerButtons.Count - 1 To 0 Step -1
+            ' Header buttons, left to right before the caption text, where DevExpress puts them by default.
+            Dim x = 4
+            For i = 0 To _headerButtons.Count - 1
                 Dim btn = _headerButtons(i)
                 Dim caption = If(btn.Properties.Caption, "")
                 If Not btn.Properties.Visible Then Continue For
                 Dim w = TextRenderer.MeasureText(caption, Font).Width + 12
-                Dim r As New Rectangle(x - w, 2, w, h - 4)
-                x -= w + 4
+                Dim r As New Rectangle(x, 2, w, h - 4)
+                x += w + 4
                 ControlPaint.DrawButton(e.Graphics, r, If(btn.Properties.Enabled, ButtonState.Normal, ButtonState.Inactive))
                 TextRenderer.DrawText(e.Graphics, caption, Font, r, SystemColors.ControlText,
                                       TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
@@ -442,7 +442,7 @@ Namespace DevExpress.XtraEditors
                 Case DevExpress.Utils.HorzAlignment.Center : flags = flags Or TextFormatFlags.HorizontalCenter
                 Case DevExpress.Utils.HorzAlignment.Far : flags = flags Or TextFormatFlags.Right
             End Select
-            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(6, 0, Math.Max(0, x - 6), h), fore, flags)
+            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(x + 2, 0, Math.Max(0, ClientSize.Width - x - 2), h), fore, flags)
         End Sub
 
         Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
