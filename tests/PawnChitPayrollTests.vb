@@ -548,15 +548,11 @@ Public Class PawnChitPayrollTests
         Dim f = Child(Of frmChitPaymentform)(main)
         Assert.True(f.LMatured.Visible)
         Assert.Equal(5000D, CDec(Val(f.LCreditedAmount.Text)))
-        ' Save and print: with no printer the bill is previewed.
-        Dim bill As String = Nothing
-        Dialogs.OnDialog(Of PRINT_PREVIEWDIALOG)(Sub(p)
-                                                     bill = p.LPRODUCT.Text
-                                                     ClickOn(p, "BTN_Close")
-                                                 End Sub)
+        ' Save and print: the payout is stored and its bill printed to the PDF queue.
+        Dim t0 = Date.Now
         ClickOn(f, "BTNPrint")
         Close(f)
-        If main.PrinterArrayList.Count = 0 Then Assert.Equal("CHIT PAYMENT", bill)
+        Assert.Matches("PAYOUT TAKER(.|\n)*5000", Printer.Printed(t0, "CPV-1").Single())
         Dim paid = Report(main, main.CH_CHITPAYMENTS).Rows.Cast(Of DataRow)().Single(Function(x) CStr(x("Member")).StartsWith("PAYOUT TAKER"))
         Assert.Equal(5000D, CDec(paid("Amount")))
         Assert.Equal("PAYOUT1", CStr(paid("ChitGroup")))
