@@ -363,7 +363,7 @@ Partial Class frmProduct
         Me.LabelControl10.TabIndex = 44
         Me.LabelControl10.Text = "Tax"
         'Pricetypetxt
-        Me.Pricetypetxt.EditValue = "WEIGHT"
+        Me.Pricetypetxt.EditValue = "Weight Wise Rate"
         Me.Pricetypetxt.Location = New System.Drawing.Point(360, 139)
         Me.Pricetypetxt.Name = "Pricetypetxt"
         Me.Pricetypetxt.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -375,7 +375,7 @@ Partial Class frmProduct
         Me.Pricetypetxt.Properties.AppearanceFocused.Options.UseFont = True
         Me.Pricetypetxt.Properties.AppearanceFocused.Options.UseForeColor = True
         Me.Pricetypetxt.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.Pricetypetxt.Properties.Items.AddRange(New Object() {"WEIGHT", "PIECE", "BOTH", "FIXED"})
+        Me.Pricetypetxt.Properties.Items.AddRange(New Object() {"Weight Wise Rate", "Piece Wise Rate", "BOTH", "FIXED"})
         Me.Pricetypetxt.Size = New System.Drawing.Size(179, 24)
         Me.Pricetypetxt.TabIndex = 13
         'HSNCodetxt

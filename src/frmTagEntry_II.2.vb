@@ -82,11 +82,11 @@ Partial Public Class frmTagEntry_II
         If Val(Purity.Tag) = 0 Then Cus_Msg_Box("Purity", "Purity Missing") : Pieces.Focus() : Exit Sub
 
         ' Gross weight is required unless the item is priced per piece.
-        If Pricetype.Text.ToUpper() <> "PIECE" Then
+        If Pricetype.Text.ToUpper() <> "PIECE WISE RATE" Then
             If Val(GrsWeight.Text) = 0 Then Cus_Msg_Box("Weight", "Weight Missing") : GrsWeight.Focus() : Exit Sub
         End If
 
-        If Pricetype.Text.ToUpper() <> "PIECE" Then
+        If Pricetype.Text.ToUpper() <> "PIECE WISE RATE" Then
             ' GrsWeight.Tag holds the balance weight still available. When it is zero, no limit is
             ' checked. For example, a balance of 10.5 with 12 entered is rejected.
             If Val(GrsWeight.Tag) <> 0 Then

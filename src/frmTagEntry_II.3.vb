@@ -46,9 +46,9 @@ Partial Public Class frmTagEntry_II
                 MaxWastagesRate.Text = SingleDecimal("Select Wastages from Master_WMTable Where Product=(Select Id from Master_Product Where Name='" & SqlText(Productname.Text) & "') And '" & Val(GrsWeight.Text) & "' Between Weightfrom and Weightto")
                 MaxMc.Text = SingleDecimal("Select MakingCharges from Master_WMTable Where Product=(Select Id from Master_Product Where Name='" & SqlText(Productname.Text) & "') And '" & Val(GrsWeight.Text) & "' Between Weightfrom and Weightto")
             End If
-            If Pricetype.Text.ToUpper = "WEIGHT" Then
+            If Pricetype.Text.ToUpper = "WEIGHT WISE RATE" Then
                 Salesvalue.Text = Val(NetWeight.Text) * Val(SalesRate.Text)
-            ElseIf Pricetype.Text.ToUpper = "PIECE" Then
+            ElseIf Pricetype.Text.ToUpper = "PIECE WISE RATE" Then
                 ' With a nonzero GrsWeight.Tag the rate itself is derived. For example, Tag 300 ×
                 ' gross 4 gives a rate of 1200, and 2 pieces give 2400. Setting SalesRate here
                 ' also raises SalesRate_TextChanged, which gives the same pieces × rate.
@@ -166,9 +166,9 @@ Partial Public Class frmTagEntry_II
     ''' directly.
     ''' </summary>
     Private Sub SalesRate_TextChanged(sender As System.Object, e As System.EventArgs) Handles SalesRate.TextChanged
-        If Pricetype.Text.ToUpper = "WEIGHT" Then
+        If Pricetype.Text.ToUpper = "WEIGHT WISE RATE" Then
             Salesvalue.Text = Val(NetWeight.Text) * Val(SalesRate.Text)
-        ElseIf Pricetype.Text.ToUpper = "PIECE" Then
+        ElseIf Pricetype.Text.ToUpper = "PIECE WISE RATE" Then
             Salesvalue.Text = Val(Pieces.Text) * Val(SalesRate.Text)
         ElseIf Pricetype.Text.ToUpper = "BOTH" Then
             Salesvalue.Text = Val(Pieces.Text) * Val(NetWeight.Text) * Val(SalesRate.Text)
