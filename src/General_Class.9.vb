@@ -271,12 +271,12 @@ Partial Module General_Class
         Return ""
     End Function
     ''' <summary>
-    ''' False, with a message, when the NEGATIVESTOCK setting is "NOT ALLOW" and the row ID of TableName
-    ''' (a batch) has no quantity left; True otherwise.
+    ''' False, with a message, when the NEGATIVESTOCK setting is "NOT ALLOW" and the batch ID has no
+    ''' pieces left in the stock the program keeps (Torlarel_Stock, as the stock reports sum it); True otherwise.
     ''' </summary>
     Function NEGATIVESTOCK(ByVal TableName As String, ByVal ID As Object) As Boolean
         If CStr(MAINFORM.GENERAL_OPTIONS_1("NEGATIVESTOCK") & "") <> "NOT ALLOW" Then Return True
-        If SingleDecimal("Select IsNull(Quantity,0) From " & TableName & " Where ID='" & Val(ID & "") & "'") <= 0 Then
+        If SingleDecimal("Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where BatchNo='" & Val(ID & "") & "'") <= 0 Then
             MsgBox("Negative Stock Not Allowed")
             Return False
         End If
