@@ -62,9 +62,13 @@ Public Class Daily_Analysis
                 AddTotal("TOTAL METER SALES", MeterTotal)
             End If
 
-            ' Bills: credit bills per account, cash bills (account 37, the cash account) together.
+            ' Bills of the sales series, the estimate series (InvoiceType ESTIMATE IN SALES) apart: credit is
+            ' what a bill left unpaid (as the account ledger takes it), per account; cash what the bills took
+            ' in net of the refund; old gold what they took in old items (Netcharges).
+            Dim Series As String = "IsNull(InvoiceType,'')<>'ESTIMATE IN SALES'"
+            Dim Due As String = "IsNull(Credit,IsNull(InvoiceValue,IsNull(NetAmount,0))-IsNull(CashReceipt,0)+IsNull(CashRefund,0)-IsNull(BankReceipt,0)-IsNull(Card,0)-IsNull(UPI,0)-IsNull(Cheque,0)-IsNull(Voucher,0))"
             Dim CreditTotal As Decimal = 0
-            dt = General_Class.Get_Datatable("Select (Select Name from Master_Account Where ID=S.Account) as Account,Count(*) as Bills,Sum(NetAmount) as Amount from Sales_Header S Where Date='" & D & "' And Account<>37 Group By Account Order By Account")
+            dt = General_Class.Get_Datatable("Select (Select Name from Master_Account Where ID=S.Account) as Account,Count(*) as Bills,Sum(" & Due & ") as Amount from Sales_Header S Where Date='" & D & "' And " & Series & " And " & Due & ">0 Group By Account Order By Account")
             If Not dt Is Nothing AndAlso dt.Rows.Count <> 0 Then
                 AddHead("CREDIT SALES")
                 For i As Integer = 0 To dt.Rows.Count - 1
@@ -73,10 +77,14 @@ Public Class Daily_Analysis
                 Next
                 AddTotal("TOTAL CREDIT SALES", CreditTotal)
             End If
-            Dim CashBills As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(NetAmount),0) from Sales_Header Where Date='" & D & "' And Account=37")
-            If CashBills <> 0 Then
+            Dim Cash As String = "IsNull(CashReceipt,0)-IsNull(CashRefund,0)"
+            dt = General_Class.Get_Datatable("Select IsNull(Sum(Case When " & Series & " Then " & Cash & " Else 0 End),0) as CashBills,IsNull(Sum(Case When " & Series & " Then IsNull(Netcharges,0) Else 0 End),0) as OldGold,IsNull(Sum(Case When " & Series & " Then 0 Else " & Cash & " End),0) as Estimates from Sales_Header Where Date='" & D & "'")
+            Dim CashBills As Decimal = Dec(dt.Rows(0)("CashBills")), OldGold As Decimal = Dec(dt.Rows(0)("OldGold")), Estimates As Decimal = Dec(dt.Rows(0)("Estimates"))
+            If CashBills <> 0 Or OldGold <> 0 Or Estimates <> 0 Then
                 AddHead("CASH SALES")
                 AddTotal("CASH BILLS", CashBills)
+                AddTotal("OLD GOLD", OldGold)
+                AddTotal("ESTIMATE BILLS", Estimates)
             End If
 
             ' Cash vouchers of the day.
@@ -102,8 +110,8 @@ Public Class Daily_Analysis
             End If
 
             ' Cash in hand: with pump readings the cash sales are the meter sales less the credit
-            ' bills; without them, the cash bills.
-            Dim CashSales As Decimal = IIf(MeterTotal <> 0, MeterTotal - CreditTotal, CashBills)
+            ' bills; without them, the cash the bills and the estimates took in.
+            Dim CashSales As Decimal = IIf(MeterTotal <> 0, MeterTotal - CreditTotal, CashBills + Estimates)
             AddHead("SUMMARY")
             AddTotal("CASH SALES", CashSales)
             AddTotal("ADD RECEIPTS", ReceiptTotal)

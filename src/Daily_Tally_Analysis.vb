@@ -54,13 +54,21 @@ Public Class Daily_Tally_Analysis
             ' Meter against bills: the meter value is quantity sold times the rate of each pump.
             Dim MeterTotal As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(Convert(Decimal(15,2),IsNull(Balance,0)*IsNull(Salesrate,0))),0) from Pumpreading_Body Where Date='" & D & "'")
             Dim MeterQty As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(Balance),0) from Pumpreading_Body Where Date='" & D & "'")
-            Dim BillTotal As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(NetAmount),0) from Sales_Header Where Date='" & D & "'")
-            Dim CreditTotal As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(NetAmount),0) from Sales_Header Where Date='" & D & "' And Account<>37")
+            ' Bills of the sales series, the estimate series (InvoiceType ESTIMATE IN SALES) apart: their
+            ' value after old gold and discount (InvoiceValue), what they left unpaid (as the account
+            ' ledger takes it), the cash they took in net of the refund and the old gold (Netcharges).
+            Dim Bill As String = "IsNull(InvoiceValue,IsNull(NetAmount,0))"
+            Dim Due As String = "IsNull(Credit," & Bill & "-IsNull(CashReceipt,0)+IsNull(CashRefund,0)-IsNull(BankReceipt,0)-IsNull(Card,0)-IsNull(UPI,0)-IsNull(Cheque,0)-IsNull(Voucher,0))"
+            Dim Series As String = "IsNull(InvoiceType,'')<>'ESTIMATE IN SALES'"
+            dt = General_Class.Get_Datatable("Select IsNull(Sum(Case When " & Series & " Then " & Bill & " Else 0 End),0) as BillTotal,IsNull(Sum(Case When " & Series & " And " & Due & ">0 Then " & Due & " Else 0 End),0) as CreditTotal,IsNull(Sum(Case When " & Series & " Then IsNull(CashReceipt,0)-IsNull(CashRefund,0) Else 0 End),0) as CashBills,IsNull(Sum(Case When " & Series & " Then IsNull(Netcharges,0) Else 0 End),0) as OldGold,IsNull(Sum(Case When " & Series & " Then 0 Else " & Bill & " End),0) as Estimates from Sales_Header Where Date='" & D & "'")
+            Dim BillTotal As Decimal = Dec(dt.Rows(0)("BillTotal"))
             AddHead("SALES TALLY")
             AddLine("SALES BY METER", Sales:=Format(MeterQty, "0.000"), Variation:=Format(MeterTotal, "0.00"))
             AddLine("SALES BY BILL", Variation:=Format(BillTotal, "0.00"))
-            AddLine("CREDIT BILLS", Variation:=Format(CreditTotal, "0.00"))
-            AddLine("CASH BILLS", Variation:=Format(BillTotal - CreditTotal, "0.00"))
+            AddLine("CREDIT BILLS", Variation:=Format(Dec(dt.Rows(0)("CreditTotal")), "0.00"))
+            AddLine("CASH BILLS", Variation:=Format(Dec(dt.Rows(0)("CashBills")), "0.00"))
+            AddLine("OLD GOLD", Variation:=Format(Dec(dt.Rows(0)("OldGold")), "0.00"))
+            AddLine("ESTIMATE BILLS", Variation:=Format(Dec(dt.Rows(0)("Estimates")), "0.00"))
             Dim R As Integer = AddLine("DIFFERENCE (METER - BILL)", Variation:=Format(MeterTotal - BillTotal, "0.00"))
             DGV.Rows(R).DefaultCellStyle.Font = New Font(DGV.Font, FontStyle.Bold)
         Catch ex As Exception
