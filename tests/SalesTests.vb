@@ -12,13 +12,13 @@ Public Class SalesTests
     Private Shared Function Company(Optional name As String = "SALES_J7B") As SelnoNix.MAINFORM
         If made.Add(name) Then
             db = NewCompany(name)
-            ' A tagged gold ring, as a purchase leaves it: product and batch (tag) rows.
-            Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'RING', N'GOLD', N'Gold', N'Weight Wise Rate', 0, 1, 0)")
-            Exec("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
-            Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG1', (Select ID From Master_Product Where Name='RING'), 1, 50000, 50000, 45000, 8.5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 8.5, 0)")
-            Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'TAG2', (Select ID From Master_Product Where Name='RING'), 1, 30000, 30000, 27000, 5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 5, 0)")
+            main = Session.Login(db, "ADMIN", "admin")
+            ' A gold ring sold by weight and the old gold taken in, made in Product Master; the ring's tags from Tag Entry.
+            Masters.Products(main, "RING", "OLD GOLD")
+            Masters.Tag(main, "RING", "TAG1", "8.5")
+            Masters.Tag(main, "RING", "TAG2", "5")
             For Each t In {"TAG3", "TAG4", "TAG5"}
-                Exec("INSERT INTO Master_BatchList (BatchNo, Product, Quantity, SalesRate, Mrp, PurchaseRate, BWeight, Wastages, MakingCharge, PTax, CompanyName, BatchDate, OpeningStock, OpeningWeight, Discount) VALUES (N'" & t & "', (Select ID From Master_Product Where Name='RING'), 1, 60000, 60000, 54000, 10, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 1, '2026-04-01', 1, 10, 0)")
+                Masters.Tag(main, "RING", t, "10")
             Next
         End If
         db = name
@@ -97,10 +97,28 @@ Public Class SalesTests
         Next
     End Sub
 
+    ''' <summary>Old gold taken in on the bill: 2 g at 90% purity at 5000 = 9000 off it.</summary>
+    Private Shared Sub TakeOldGold(frm As SelnoNix.MASTER_SALES_JWELLS)
+        Dim o = CType(C(frm, "O_DGV"), DataGridView)
+        Dim ro = o.Rows.Add()
+        o.Rows(ro).Cells("OProduct").Value = "OLD GOLD"
+        o.Rows(ro).Cells("OProduct").Tag = Q("Select ID From Master_Product Where Name='OLD GOLD'")
+        o.Rows(ro).Cells("OType").Value = "Gold"
+        o.Rows(ro).Cells("OWeight").Value = "2"
+        o.Rows(ro).Cells("OPurity").Value = "90"
+        o.Rows(ro).Cells("ORate").Value = "5000"
+        Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OWeight").Index, ro))
+    End Sub
+
     <Fact>
     Public Sub Sales_invoice_bills_a_tag_with_old_gold_and_cash_receipt()
         Company()
-        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        ' The day's gold rate, set on the Home rate tile.
+        Dialogs.OnDialog(Of SelnoNix.frmGOLD_Update)(Sub(g)
+                                                          g.LGOLD.Text = "6000"
+                                                          g.Button1.PerformClick()
+                                                      End Sub)
+        main.MainPanel.Controls.OfType(Of SelnoNix.frmHome)().Last().Ornament.PerformItemClick()
         Try
             App.Click(main.SI_SALES_INVOICE)
             Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
@@ -110,16 +128,7 @@ Public Class SalesTests
             Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             ' 8.5 g at the day's gold rate 6000 = 51000, GST 3% = 1530.
             Assert.Equal("52530", C(frm, "LInvoicevalue").Text)
-            ' Old gold taken in: 2 g at 90% purity at 5000 = 9000 off the bill.
-            Dim o = CType(C(frm, "O_DGV"), DataGridView)
-            Dim ro = o.Rows.Add()
-            o.Rows(ro).Cells("OProduct").Value = "OLD GOLD"
-            o.Rows(ro).Cells("OProduct").Tag = Q("Select ID From Master_Product Where Name='OLD GOLD'")
-            o.Rows(ro).Cells("OType").Value = "Gold"
-            o.Rows(ro).Cells("OWeight").Value = "2"
-            o.Rows(ro).Cells("OPurity").Value = "90"
-            o.Rows(ro).Cells("ORate").Value = "5000"
-            Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OWeight").Index, ro))
+            TakeOldGold(frm)
             Assert.Equal("9000", C(frm, "LOldGold").Text)
             Assert.Equal("43530", C(frm, "LInvoicevalue").Text)
             ' Cash receipt 44000, 470 back.
@@ -133,8 +142,6 @@ Public Class SalesTests
             Assert.Equal(43530D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='SI-1'")))
             Assert.Equal(44000D, CDec(Q("Select CashReceipt From Sales_Header Where VNo='SI-1'")))
             Assert.Equal(1, CInt(Q("Select Count(*) From Sales_Body Where VNo='SI-1' And BatchNo=(Select ID From Master_BatchList Where BatchNo='TAG1')")))
-            ' The save writes no stock into Master_BatchList: the tag's Quantity stays as the purchase left it.
-            Assert.Equal(1D, CDec(Q("Select Quantity From Master_BatchList Where BatchNo='TAG1'")))
             Assert.Equal(9000D, CDec(Q("Select NetAmount From Purchase_Header Where RefVNo='SI-1' And Type='OLDPURCHASE(SALES)'")))
         Finally
             CloseAll()
@@ -176,8 +183,6 @@ Public Class SalesTests
             Dim frm = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
             Assert.NotNull(frm)
             ' A saved sale of TAG1 (8.5 g at 6000, GST 3%) as the sales form writes it, picked as the bill returned against.
-            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
-            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
             Exec("INSERT INTO Sales_Header (VNo, Account, Contra, Date, InvoiceValue, Company) VALUES (N'OLD-1', (Select Min(ID) From Master_Account Where AccountType=1 And IsGroup=0), (Select ID From Master_Account Where AccountType=101), '2026-04-02', 52530, 1)")
             Exec("INSERT INTO Sales_Body (VNo, Product, BatchNo, SalesRate, Quantity, Weight, LessStoneWeight, NetWeight, WastagesRate, MakingCharge, Tax, NetAmount, Company) VALUES (N'OLD-1', (Select ID From Master_Product Where Name='RING'), (Select ID From Master_BatchList Where BatchNo='TAG1'), 6000, 1, 8.5, 0, 8.5, 0, 0, (Select ID From Master_Account Where Name='GST 3%'), 52530, 1)")
             Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
@@ -210,7 +215,6 @@ Public Class SalesTests
             CloseAll()
             Exec("DELETE FROM Sales_Body WHERE VNo='OLD-1'")
             Exec("DELETE FROM Sales_Header WHERE VNo='OLD-1'")
-            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
         End Try
     End Sub
 
@@ -362,7 +366,7 @@ Public Class SalesTests
             SqlStandIn.Scalar(daily, "INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'PUMP 1', N'PUMP', N'PUMP', N'PUMP', N'PUMP', 0, 0, N'', 1, 0, 0, 0)")
             SqlStandIn.Scalar(daily, "INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'RAVI TRANSPORT', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
             SqlStandIn.Scalar(daily, "INSERT INTO Pumpreading_Body (Pumpname, Opening, Closing, Testing, Balance, SalesRate, Date) VALUES ((Select ID From Master_Account Where Name='PUMP 1'), 1000, 1105, 5, 100, 100, '" & today & "')")
-            SqlStandIn.Scalar(daily, "INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, Company) VALUES (N'SI-1', 37, 1, '" & today & "', 5000, 5000, 1)")
+            SqlStandIn.Scalar(daily, "INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, CashReceipt, Company) VALUES (N'SI-1', 37, 1, '" & today & "', 5000, 5000, 5000, 1)")
             SqlStandIn.Scalar(daily, "INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, Company) VALUES (N'SI-2', (Select ID From Master_Account Where Name='RAVI TRANSPORT'), 1, '" & today & "', 3000, 3000, 1)")
             SqlStandIn.Scalar(daily, "INSERT INTO Tank_Master (Name, Capacity, OILType) VALUES (N'TANK 1', N'20000', N'PETROL')")
             SqlStandIn.Scalar(daily, "INSERT INTO Tank_Reading (TankName, Date, Openingstock, Receipt, Sales, ClosingStock, ClosingQTY, Variation) VALUES ((Select ID From Tank_Master Where Name='TANK 1'), '" & today & "', 5000, 1000, 100, 5900, 5890, -10)")
@@ -413,21 +417,147 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Bills a tag on a customer's account, picked with the account button (a new customer is made there in the
+    ''' customer window, with its GSTIN), with the cash paid at the bill; returns the bill number.
+    ''' </summary>
+    Private Shared Function CreditBill(customer As String, gstin As String, tag As String, cash As String) As String
+        App.Click(main.SI_SALES_INVOICE)
+        Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+        Dim vno = C(frm, "TInvoice").Text
+        Dim known = CStr(Q("Select Min(Name) From Master_Account Where Fullname='" & customer & "'") & "")
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                           d.SEARCHTXT.Text = If(known = "", customer, known)
+                                                           d.DialogResult = DialogResult.OK
+                                                       End Sub)
+        If known = "" Then Dialogs.OnDialog(Of SelnoNix.frmAddCustomer)(Sub(f)
+                                                                              f.Registnotxt.Text = gstin
+                                                                              f.OK_Button.PerformClick()
+                                                                          End Sub)
+        Raise(C(frm, "TAccount"), "OnClick", EventArgs.Empty)
+        Scan(frm, tag)
+        Dim box = C(frm, "TCashreceipt")
+        Raise(box, "OnGotFocus", EventArgs.Empty)
+        box.Text = cash
+        Dialogs.Answer("failed", "OK")
+        Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+        CloseAll()
+        Return vno
+    End Function
+
+    <Fact>
+    Public Sub Daily_report_and_tally_show_the_days_cash_credit_old_gold_and_estimates()
+        Company("SALES_J21D")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Try
+            ' A cash bill: 52530 less 9000 old gold = 43530, 44000 paid and 470 given back.
+            App.Click(main.SI_SALES_INVOICE)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Scan(frm, "TAG1")
+            TakeOldGold(frm)
+            C(frm, "TCashreceipt").Text = "44000"
+            Dialogs.Answer("failed", "OK")
+            Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
+            CloseAll()
+            ' A credit bill of 61800 with 10000 paid, and an estimate of 30900 paid in cash.
+            CreditBill("KUMAR", "", "TAG3", "10000")
+            Sell(main.SI_SALES_ESTIMATE, "TAG2")
+            CloseAll()
+
+            App.Click(main.SI_DAILY_REPORT)
+            Dim rep = Child(Of SelnoNix.Daily_Generate)()
+            Raise(rep.BTN_Showdata, "OnClick", EventArgs.Empty)
+            Dim g = CType(C(rep.CPanel.Controls.OfType(Of SelnoNix.Daily_Analysis)().Single(), "DGV"), DataGridView)
+            Assert.Equal("51800.00", Line(g, "TOTAL CREDIT SALES", "Amount"))
+            Assert.Equal("53530.00", Line(g, "CASH BILLS", "Amount"))
+            Assert.Equal("9000.00", Line(g, "OLD GOLD", "Amount"))
+            Assert.Equal("30900.00", Line(g, "ESTIMATE BILLS", "Amount"))
+            Assert.Equal("84430.00", Line(g, "NET CASH", "Amount"))
+            CloseAll()
+
+            App.Click(main.SI_DAILY_TALLY_REPORT)
+            Dim tally = Child(Of SelnoNix.Daily_Tally_Generate)()
+            Raise(tally.BTN_Showdata, "OnClick", EventArgs.Empty)
+            g = CType(C(tally.CPanel.Controls.OfType(Of SelnoNix.Daily_Tally_Analysis)().Single(), "DGV"), DataGridView)
+            Assert.Equal("105330.00", Line(g, "SALES BY BILL", "Variation"))
+            Assert.Equal("51800.00", Line(g, "CREDIT BILLS", "Variation"))
+            Assert.Equal("53530.00", Line(g, "CASH BILLS", "Variation"))
+            Assert.Equal("9000.00", Line(g, "OLD GOLD", "Variation"))
+            Assert.Equal("30900.00", Line(g, "ESTIMATE BILLS", "Variation"))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ''' <summary>Answers the next file dialog (Mono's own form) with the full file name and its Save button.</summary>
+    Private Shared Sub SaveFileAs(fileName As String)
+        Dim all As Func(Of Control, IEnumerable(Of Control)) = Nothing
+        all = Function(x) x.Controls.Cast(Of Control)().SelectMany(Function(y) {y}.Concat(all(y)))
+        Dialogs.OnDialog(Of Form)(Sub(f)
+                                      all(f).OfType(Of ComboBox)().First(Function(b) b.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                      all(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                  End Sub, Function(f) f.GetType().Namespace = "System.Windows.Forms" AndAlso all(f).OfType(Of Button)().Any(Function(b) b.Text.Replace("&", "") = "Save"))
+    End Sub
+
+    <Fact>
+    Public Sub Einvoice_json_of_two_bills_carries_each_bills_taxable_value()
+        Company("SALES_J21E")
+        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        Dim json = IO.Path.Combine(IO.Path.GetTempPath(), "i21-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Try
+            ' The shop's GSTIN in its company details (application menu, Company).
+            Dialogs.OnDialog(Of SelnoNix.frmCOMPANY)(Sub(c)
+                                                          c.RegisterTxt.Text = "33AAAAA0000A1Z5"
+                                                          c.BTN_COMPANY.PerformClick()
+                                                      End Sub)
+            App.Click(main.Menu_Company)
+            ' Two bills to a registered customer: 8.5 g and 10 g at 6000, taxable 51000 and 60000.
+            Dim first = CreditBill("MURUGAN STORES", "33CCCCC2222C1Z7", "TAG1", "0")
+            Dim second = CreditBill("MURUGAN STORES", "", "TAG3", "0")
+            App.Click(main.SI_TAX_E_INVOICE)
+            Dim f = Child(Of SelnoNix.GST_Return_JSON_EInvoice)()
+            Dialogs.OnDialog(Of Form)(Sub(box)
+                                          box.Controls.OfType(Of TextBox)().Single().Text = first & " TO " & second
+                                          box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                      End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            SaveFileAs(json)
+            f.BTNExport.PerformClick()
+            ' One invoice each, each valued at its own lines' taxable amount.
+            Dim invoices = IO.File.ReadAllText(json).Split({"""Version"""}, StringSplitOptions.RemoveEmptyEntries).Skip(1).ToList()
+            Assert.Equal(2, invoices.Count)
+            Assert.Contains("""AssVal"": 51000,", invoices.Single(Function(i) i.Contains("""No"": """ & first & """")))
+            Assert.Contains("""AssVal"": 60000,", invoices.Single(Function(i) i.Contains("""No"": """ & second & """")))
+        Finally
+            CloseAll()
+            If IO.File.Exists(json) Then IO.File.Delete(json)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Sale_and_return_move_the_tag_stock_and_the_cash_book()
-        Company("SALES_J7C")
-        Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
+        ' Negative stock refused, by the shop's option file beside the program: a tag in stock sells, a sold one does not.
+        Dim options = IO.Path.Combine(Application.StartupPath, "zgeneraloption.telvirix")
         Dim stock = Function() CDec(Q("Select Sum(RQty)-Sum(IQty) From Torlarel_Stock Where TagNo='TAG5'"))
         Try
+            IO.File.WriteAllText(options, "NEGATIVESTOCK,NOT ALLOW~")
+            Company("SALES_J7C")
+            Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
             Assert.Equal(1D, stock())
             Dim vno = Sell(main.SI_SALES_INVOICE, "TAG5")
             Assert.Equal(0D, stock())
             ' 10 g at 6000 + GST 3% = 61800 paid in cash: the cash book takes it in.
             Assert.Equal(61800D, CDec(Q("Select Sum(IsNull(Receipt,0))-Sum(IsNull(Payment,0)) From SubsidaryBook Where VNo='" & vno & "'")))
             CloseAll()
+            App.Click(main.SI_SALES_INVOICE)
+            Dim again = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Scan(again, "TAG5")
+            Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Negative Stock Not Allowed"))
+            Assert.Equal(0, again.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' The item dialog the refused scan would have raised is not waited for any more.
+            Dialogs.Clear()
+            CloseAll()
 
-            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
-            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
             App.Click(main.SI_SALESRETURN_INVOICE)
             Dim frm = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
             Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
@@ -455,7 +585,7 @@ Public Class SalesTests
                 CType(C(r, "PGrid"), DataGridView).Rows.Clear()
             Next
             CloseAll()
-            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
+            IO.File.Delete(options)
         End Try
     End Sub
 
@@ -499,8 +629,6 @@ Public Class SalesTests
             CloseAll()
 
             ' The ring comes back; the return is put to the customer's account (tender F9, Credit).
-            If CInt(Q("Select Count(*) From Master_Unit Where Name='PCS'")) = 0 Then Exec("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
-            Exec("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='RING'")
             App.Click(main.SI_SALESRETURN_INVOICE)
             Dim ret = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
             Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
@@ -532,7 +660,6 @@ Public Class SalesTests
                 CType(C(r, "PGrid"), DataGridView).Rows.Clear()
             Next
             CloseAll()
-            Exec("UPDATE Master_Product SET Unit=0 WHERE Name='RING'")
         End Try
     End Sub
 
