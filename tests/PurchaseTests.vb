@@ -37,7 +37,7 @@ Public Class PurchaseTests
         Dim db = SqlStandIn.NewCompany(name)
         Session.Login(db, "ADMIN", "admin")
         SqlStandIn.Scalar(db, "INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate, City) VALUES (N'RAJ BULLION', N'SUNDRY CREDITORS', N'LIABLITIES', N'SUNDRY CREDITORS', N'SUPPLIER', 0, 4, N'RB', 1, 0, 0, 0, N'MADURAI')")
-        SqlStandIn.Scalar(db, "INSERT INTO Master_Product (Name, Barcode, Shortname, Category, Type, Tax) VALUES (N'GOLD RING', N'GR1', N'GR', N'GOLD', N'Gold', (Select ID From Master_Account Where Name='GST 3%'))")
+        Masters.Products(App.Main(), "GOLD RING")
         Return db
     End Function
 
@@ -48,11 +48,11 @@ Public Class PurchaseTests
         App.Pump()
     End Sub
 
-    ''' <summary>The line dialog: GOLD RING by its code, 2 pcs, 10 g less 0.5 g, touch 91.6, rate 5000, MC 300.</summary>
+    ''' <summary>The line dialog: GOLD RING by its name, 2 pcs, 10 g less 0.5 g, touch 91.6, rate 5000, MC 300.</summary>
     Private Shared Sub AddLine(info As SelnoNix.frmPurchaseinfo)
         Dialogs.OnDialog(Of SelnoNix.frmPurchaseproduct)(
             Sub(p)
-                p.Itemcode.Text = "GR1"
+                p.Itemcode.Text = "GOLD RING"
                 Key(p.Itemcode, Keys.Enter)
                 p.Pcs.Text = "2"
                 p.Grossweight.Text = "10"
@@ -212,9 +212,6 @@ Public Class PurchaseTests
         Dim main = App.Main()
         Dim q = Function(sql As String) SqlStandIn.Scalar(db, sql)
         ' Masters the flow needs: the product sold by weight at the day's rate, a purity, a credit customer, old gold.
-        q("UPDATE Master_Product SET Parent=N'GOLD', Pricetype=N'Weight Wise Rate', Company=1, ISGroup=0 WHERE Name='GOLD RING'")
-        q("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
-        q("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='GOLD RING'")
         q("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
         q("INSERT INTO Master_Group (Category, Name, Type, Value) VALUES ('PURITY', 'F22K', 'GOLD', 91.6)")
         q("INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'KUMAR', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
