@@ -30,10 +30,9 @@ Partial Public Class MASTER_SALES_JWELLS
 
             PGrid.Rows(rowIndex).Cells("Product").Tag = DT.Rows(0).Item("Product")
             PGrid.CurrentCell = PGrid.Rows(rowIndex).Cells("Product")
-            Dim Existquantity As Decimal = Val(DT.Rows(0).Item("Quantity") & "")
-            ' This compares the cell with Existquantity and stores the True/False result. It does
-            ' not assign the cell, so BALANCEQTY keeps whatever value the row already had.
-            Dim ExistQtyNew As String = PGrid.Rows(rowIndex).Cells("BALANCEQTY").Value = Existquantity
+            ' The tag's pieces left, as the stock the program keeps (Torlarel_Stock) counts them.
+            Dim Existquantity As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where BatchNo='" & Val(DT.Rows(0).Item("BatchID") & "") & "'")
+            PGrid.Rows(rowIndex).Cells("BALANCEQTY").Value = Existquantity
             PGrid.Rows(rowIndex).Cells(WastagesRate.Name).Tag = DT.Rows(0).Item("Producttype")
             PGrid.Rows(rowIndex).Cells("Company").Value = DT.Rows(0).Item("Parent")
             PGrid.Rows(rowIndex).Cells("Product").Value = DT.Rows(0).Item("Name")

@@ -225,6 +225,8 @@ Public Class SalesTests
         Assert.NotNull(frm)
         Scan(frm, tag)
         Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' A tag in stock bills with no error on its line.
+        Assert.Equal("", frm.PGrid.Rows(0).ErrorText)
         C(frm, "TCashreceipt").Text = C(frm, "LInvoicevalue").Text
         Dim vno = C(frm, "TInvoice").Text
         Dialogs.Answer("failed", "OK")
