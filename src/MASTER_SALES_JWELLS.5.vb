@@ -12,7 +12,7 @@ Partial Public Class MASTER_SALES_JWELLS
         Try
             If BatchValue = "" Then Exit Sub
             ' Single quotes are doubled so the scanned value stays inside the SQL string literal.
-            DT = General_Class.Get_Datatable("Select B.ID as BatchID,B.Product,B.Quantity,B.PTax,P.Type as ProductType,P.Pricetype,P.Pricetype as Weightscale,0 as Batch,P.Name,P.Unit,(Select Name from Master_Unit where ID=P.Unit) as Unitname,0 as InclRate,P.Parent,B.Package,B.BatchNO,B.Discount,B.MRP,B.SalesRate,B.SalesRate1,B.SalesRate2,B.SalesRate3,B.STax,B.PurchaseRate,B.Code,B.FreeProduct,(Select Name From Master_Product Where ID=B.FreeProduct) AS FreeProductName,IsNull((Select Name From Master_Size Where ID=B.Size),'') AS BSize,IsNull((Select Name From Master_Style Where ID=B.Style),'') AS BStyle,IsNull((Select Name From Master_Color Where ID=B.Color),'') AS BColor,IsNull((Select Name From Master_Pattern Where ID=B.Pattern),'') AS BPattern,B.FreeProductQty,IsNull(B.BDescription,'') as BDescription,IsNull(B.BWeight,0) as BWeight,B.Wastages,B.MakingCharge From Master_BatchList B Left Join Master_Product P On B.Product=P.ID Where B.ID Like  '" & BatchValue.Replace("'", "''") & "' ")
+            DT = General_Class.Get_Datatable("Select B.ID as BatchID,B.Product,(Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where BatchNo=B.ID) as Quantity,B.PTax,P.Type as ProductType,P.Pricetype,P.Pricetype as Weightscale,0 as Batch,P.Name,P.Unit,(Select Name from Master_Unit where ID=P.Unit) as Unitname,0 as InclRate,P.Parent,B.Package,B.BatchNO,B.Discount,B.MRP,B.SalesRate,B.SalesRate1,B.SalesRate2,B.SalesRate3,B.STax,B.PurchaseRate,B.Code,B.FreeProduct,(Select Name From Master_Product Where ID=B.FreeProduct) AS FreeProductName,IsNull((Select Name From Master_Size Where ID=B.Size),'') AS BSize,IsNull((Select Name From Master_Style Where ID=B.Style),'') AS BStyle,IsNull((Select Name From Master_Color Where ID=B.Color),'') AS BColor,IsNull((Select Name From Master_Pattern Where ID=B.Pattern),'') AS BPattern,B.FreeProductQty,IsNull(B.BDescription,'') as BDescription,IsNull(B.BWeight,0) as BWeight,B.Wastages,B.MakingCharge From Master_BatchList B Left Join Master_Product P On B.Product=P.ID Where B.ID Like  '" & BatchValue.Replace("'", "''") & "' ")
             If DT.Rows.Count = 0 Then Exit Sub
             Dim rowIndex As Integer = 0
             rowIndex = BATCHEXIST(DT.Rows(0).Item("BatchID"), 0, "ExistQty")
@@ -30,8 +30,8 @@ Partial Public Class MASTER_SALES_JWELLS
 
             PGrid.Rows(rowIndex).Cells("Product").Tag = DT.Rows(0).Item("Product")
             PGrid.CurrentCell = PGrid.Rows(rowIndex).Cells("Product")
-            ' The tag's pieces left, as the stock the program keeps (Torlarel_Stock) counts them.
-            Dim Existquantity As Decimal = General_Class.SingleDecimal("Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where BatchNo='" & Val(DT.Rows(0).Item("BatchID") & "") & "'")
+            ' Quantity is the tag's pieces left, as the stock the program keeps (Torlarel_Stock) counts them.
+            Dim Existquantity As Decimal = Val(DT.Rows(0).Item("Quantity") & "")
             PGrid.Rows(rowIndex).Cells("BALANCEQTY").Value = Existquantity
             PGrid.Rows(rowIndex).Cells(WastagesRate.Name).Tag = DT.Rows(0).Item("Producttype")
             PGrid.Rows(rowIndex).Cells("Company").Value = DT.Rows(0).Item("Parent")
