@@ -161,7 +161,7 @@ Public Class PrintTests
     ''' <summary>A saved sales invoice, as the sales form leaves its header.</summary>
     Private Sub SavedSale(vno As String, amount As Integer)
         If CInt(Q("Select Count(*) From Sales_Header Where VNo='" & vno & "'")) > 0 Then Return
-        Q("Insert Into Sales_Header(VNo,Date,Account,Contra,Company,Taxable,NetAmount,InvoiceValue) Values('" & vno & "','2026-06-15',(Select ID From Master_Account Where Name='CASH'),(Select ID From Master_Account Where AccountType=101),1," & amount & "," & amount & "," & amount & ")")
+        Q("Insert Into Sales_Header(VNo,Date,Account,Contra,Company,Taxable,NetAmount,InvoiceValue,CashReceipt) Values('" & vno & "','2026-06-15',(Select ID From Master_Account Where Name='CASH'),(Select ID From Master_Account Where AccountType=101),1," & amount & "," & amount & "," & amount & "," & amount & ")")
     End Sub
 
     ''' <summary>Designs a bill with one header line whose field prints the voucher number; returns its ID.</summary>
