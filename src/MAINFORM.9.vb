@@ -79,7 +79,7 @@ Partial Public Class MAINFORM
             NODATE & vbCr & RqLine("textname1", "Customer", CUST), "3~3.0" & P, "Approval Pending #textname1#")
 
         '------------------------------------------------------------------ Purchase
-        Dim PURHEAD As String = "Select H.VNo,Convert(Varchar(10),H.Date,103) as Date," & RqAN("H.Account") & " as Supplier,IsNull(H.RefVNo,'') as RefNo,IsNull(H.Type,'') as Type,IsNull(H.Term,'') as Term,IsNull(H.TotalItems,0) as Items,Convert(Decimal(15,3),IsNull(H.BillWeight,0)) as Weight," &
+        Dim PURHEAD As String = "Select H.VNo,Convert(Varchar(10),H.Date,103) as Date," & RqAN("H.Account") & " as Supplier,IsNull(H.RefVNo,'') as RefNo,IsNull(H.Type,'') as Type,IsNull(H.Term,'') as Term,(Select Count(*) From Purchase_Body Where VNo=H.VNo) as Items,Convert(Decimal(15,3),IsNull(H.BillWeight,0)) as Weight," &
             "Convert(Decimal(15,2),IsNull(H.Taxable,0)) as Taxable,Convert(Decimal(15,2),IsNull(H.InvoiceValue,0)) as InvoiceValue,Convert(Decimal(15,2),IsNull(H.NetAmount,0)) as NetAmount From Purchase_Header H Where H.Date Between '#fromdate#' And '#todate#' And " & RqAccF(1, "H.Account") & " And #BillToBill# Order By H.Date,H.VNo"
         Dim PUROPT As String = DATES & vbCr & RqLine("textname1", "Supplier", SUPP) & vbCr & RqLine("textname2", "Bill No (e.g. P1 to 20)")
         RqSet(PI_PURCHASE_BILL_SUMMARY, PURHEAD, PUROPT, "6,7,8,9,10~6,7.0,8,9,10" & L, "Purchase Summary From #fromdate# To #todate# #textname1#")
@@ -92,16 +92,17 @@ Partial Public Class MAINFORM
             DATES & vbCr & RqLine("textname1", "Supplier", SUPP) & vbCr & RqLine("textname3", "Product", PROD), "2,3,4,5,6~2.0,3.0,4.0,5,6" & P, "Product Purchase From #fromdate# To #todate#")
 
         '------------------------------------------------------------------ Books
-        ' Cash/bank/journal books: opening row, the movements, then a TOTAL row that
-        ' MASTER_REPORT2.GridAdjust fills; columns 3-5 are Debit, Credit and running balance.
+        ' Cash/bank/journal books: opening row, the movements, then a TOTAL row with the period's
+        ' sums, whose balance MASTER_REPORT2.GridAdjust fills; columns 3-5 are Debit, Credit and running balance.
         RqSet(AC_CASH_BOOK, RqBook("1"), DATES & vbCr & RqLine("textname1", "Cash Account", RqAccSearch("1")), "3,4,5~" & P, "Cash Book From #fromdate# To #todate#")
         RqSet(AC_BANK_BOOK, RqBook("5"), DATES & vbCr & RqLine("textname1", "Bank Account", RqAccSearch("5")), "3,4,5~" & P, "Bank Book From #fromdate# To #todate#")
         Dim JRN As String = " From Cash_Body C Where IsNull((Select AccountType From Master_Account Where ID=C.Account),0) Not In (1,5) And IsNull((Select AccountType From Master_Account Where ID=C.Contra),0) Not In (1,5) And " & RqAccF(1, "C.Account")
         RqSet(AC_JOURNAL_BOOK, "Select Date,VNo,Particulars,Debit,Credit,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Debit,Convert(Decimal(15,2),0) as Credit," &
             "Convert(nvarchar(30),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(C.Debit,0)-IsNull(C.Credit,0))" & JRN & " And C.Date<'#fromdate#'),0))) as Balance" &
             " Union All Select 1,C.Date,Convert(Varchar(10),C.Date,103),C.VNo," & RqAN("C.Account") & "+' / '+IsNull(" & RqAN("C.Contra") & ",'')+' '+IsNull(C.Comment1,''),Convert(Decimal(15,2),IsNull(C.Debit,0)),Convert(Decimal(15,2),IsNull(C.Credit,0)),Convert(nvarchar(30),Convert(Decimal(15,2),IsNull(C.Debit,0)-IsNull(C.Credit,0)))" & JRN & " And C.Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 2,Null,'','','TOTAL',0,0,'0') T Order By BreakID,SDate,VNo", DATES & vbCr & RqLine("textname1", "Account", ANYACC), "3,4,5~" & P, "Journal Book From #fromdate# To #todate#")
-        RqSet(AC_DAYBOOK_SUMMARY, "Select Convert(Varchar(10),D.Date,103) as Date,IsNull(D.VNo,'') as VNo,D.Account as Particulars,Convert(Decimal(15,2),D.Debit) as Debit,Convert(Decimal(15,2),D.Credit) as Credit From P_Daybook D Where D.Date Between '#fromdate#' And '#todate#' Order By D.Date,D.ID",
+            " Union All Select 2,Null,'','','TOTAL',Convert(Decimal(15,2),IsNull((Select Sum(IsNull(C.Debit,0))" & JRN & " And C.Date Between '#fromdate#' And '#todate#'),0)),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(C.Credit,0))" & JRN & " And C.Date Between '#fromdate#' And '#todate#'),0)),'0') T Order By BreakID,SDate,VNo", DATES & vbCr & RqLine("textname1", "Account", ANYACC), "3,4,5~" & P, "Journal Book From #fromdate# To #todate#")
+        ' The day's purchase lines (007 credit per supplier, 011 per purchase type) take the numbers of their bills.
+        RqSet(AC_DAYBOOK_SUMMARY, "Select Convert(Varchar(10),D.Date,103) as Date,Case When D.ID='007' Then IsNull((Select STRING_AGG(VNo,',') From Purchase_Header Where Date=D.Date And Term='CREDIT' And Account In (Select ID From Master_Account Where Name=D.AccountID)),'') When D.ID='011' Then IsNull((Select STRING_AGG(VNo,',') From Purchase_Header Where Date=D.Date And IsNull(Type,'OLDPURCHASE')=D.AccountID),'') Else IsNull(D.VNo,'') End as VNo,D.Account as Particulars,Convert(Decimal(15,2),D.Debit) as Debit,Convert(Decimal(15,2),D.Credit) as Credit From P_Daybook D Where D.Date Between '#fromdate#' And '#todate#' Order By D.Date,D.ID",
             DATES, "3,4~3,4" & P, "Day Book From #fromdate# To #todate#")
         RqSet(PB_DAYBOOK, "Select Convert(Varchar(10),C.Date,103) as Date,C.VNo,C.Type," & RqAN("C.Account") & " as Account,(Select LoanNo From Pawnbroker Where ID=C.PBID) as LoanNo,Convert(Decimal(15,2),IsNull(C.Debit,0)) as Debit,Convert(Decimal(15,2),IsNull(C.Credit,0)) as Credit From Cash_Body C Where (C.Type='PAWN PAYMENT' Or C.Type='Pawnreceipt') And C.Date Between '#fromdate#' And '#todate#' And " & RqAccF(1, "C.Account") & " Order By C.Date,C.VNo",
             DATES & vbCr & RqLine("textname1", "Customer", CUST), "5,6~5,6" & P, "Pawn Day Book From #fromdate# To #todate#")
@@ -160,14 +161,13 @@ Partial Public Class MAINFORM
             " Where Opening<>0 Or Debit<>0 Or Credit<>0 Order By [Group],Account", DATES, "2,3,4,5,6,7~2,3,4,5,6,7" & L, "Trial Balance From #fromdate# To #todate#")
         RqSet(AC_TRANSACTION_SUMMARY, "Select M.Name as Account,IsNull(M.Parent,'') as [Group],Count(*) as Entries,Convert(Decimal(15,2),Sum(IsNull(L.Debit,0))) as Debit,Convert(Decimal(15,2),Sum(IsNull(L.Credit,0))) as Credit From S_B_Accountledger L Inner Join Master_Account M On M.ID=L.AccountID" &
             " Where L.Date Between '#fromdate#' And '#todate#' Group By M.Name,M.Parent Order By M.Parent,M.Name", DATES, "2,3,4~2,3,4" & P, "Transaction Summary From #fromdate# To #todate#")
-        RqSet(AC_PROFIT_LOSS, "Select Particulars,Expense,Income From (Select 1 as SNo,'SALES' as Particulars,Convert(Decimal(15,2),0) as Expense,Convert(Decimal(15,2),IsNull(Sum(NetAmount),0)) as Income From Sales_Header Where Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 2,'SALES RETURN',Convert(Decimal(15,2),IsNull(Sum(NetAmount),0)),0 From SalesReturn_Header Where Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 3,'PURCHASE',Convert(Decimal(15,2),IsNull(Sum(InvoiceValue),0)),0 From Purchase_Header Where Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 4,M.Name,Convert(Decimal(15,2),Case When Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))>0 Then Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0)) Else 0 End),Convert(Decimal(15,2),Case When Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))<0 Then -Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0)) Else 0 End)" &
-            " From S_B_Accountledger L Inner Join Master_Account M On M.ID=L.AccountID Where M.AccountType In (9,10) And L.Date Between '#fromdate#' And '#todate#' Group By M.Name) T Order By SNo,Particulars",
+        Dim PLGROUP As String = "Case When M.AccountType In (9,10) Or M.AccountType>100 Then 'PROFIT AND LOSS' Else IsNull(M.Parent,'') End"
+        ' Profit and loss: the voucher-type accounts (sales, returns, purchase; AccountType over 100) and the other income / expense accounts.
+        RqSet(AC_PROFIT_LOSS, "Select Particulars,Expense,Income From (Select Case When M.AccountType>100 Then 1 Else 4 End as SNo,M.AccountType,M.Name as Particulars,Convert(Decimal(15,2),Case When Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))>0 Then Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0)) Else 0 End) as Expense,Convert(Decimal(15,2),Case When Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))<0 Then -Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0)) Else 0 End) as Income" &
+            " From S_B_Accountledger L Inner Join Master_Account M On M.ID=L.AccountID Where (M.AccountType In (9,10) Or M.AccountType>100) And L.Date Between '#fromdate#' And '#todate#' Group By M.Name,M.AccountType) T Order By SNo,AccountType,Particulars",
             DATES, "1,2~1,2" & P, "Profit and Loss From #fromdate# To #todate#")
-        RqSet(AC_BALANCE_SHEET, "Select [Group],Case When Bal<0 Then -Bal Else 0 End as Liabilities,Case When Bal>0 Then Bal Else 0 End as Assets From (Select IsNull(M.Parent,'') as [Group],Convert(Decimal(15,2),Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))) as Bal From S_B_Accountledger L Inner Join Master_Account M On M.ID=L.AccountID" &
-            " Where L.Date<='#todate#' And IsNull(M.AccountType,0) Not In (9,10) Group By M.Parent) T Where Bal<>0 Order By [Group]", ASON, "1,2~1,2" & P, "Balance Sheet As On #todate#")
+        RqSet(AC_BALANCE_SHEET, "Select [Group],Case When Bal<0 Then -Bal Else 0 End as Liabilities,Case When Bal>0 Then Bal Else 0 End as Assets From (Select " & PLGROUP & " as [Group],Convert(Decimal(15,2),Sum(IsNull(L.Debit,0)-IsNull(L.Credit,0))) as Bal From S_B_Accountledger L Inner Join Master_Account M On M.ID=L.AccountID" &
+            " Where L.Date<='#todate#' Group By " & PLGROUP & ") T Where Bal<>0 Order By [Group]", ASON, "1,2~1,2" & P, "Balance Sheet As On #todate#")
 
         '------------------------------------------------------------------ Account details / entries
         Dim ACCDET As String = "Select M.Name,IsNull(M.FullName,'') as FullName,IsNull(M.Parent,'') as [Group],IsNull(M.Address1,'') as Address,IsNull(M.Street,'') as Street,IsNull(M.City,'') as City,IsNull(M.Phone1,'') as Phone1,IsNull(M.Phone2,'') as Phone2,IsNull(M.RegisterNo,'') as GSTNo," &
@@ -206,7 +206,7 @@ Partial Public Class MAINFORM
         RqSet(PR_TAGSUMMARY, "Select " & RqPN("B.Product") & " as Product,Count(*) as Tags,Convert(Decimal(15,0),Sum(IsNull(B.LStock,0))) as Pcs,Convert(Decimal(15,3),Sum(IsNull(B.BWeight,0))) as Weight,Convert(Decimal(15,3),Sum(IsNull(B.NetWeight,0))) as NetWeight From Master_BatchList B Where B.BatchDate Between '#fromdate#' And '#todate#' And " & RqPrdF(2, "B.Product") &
             " Group By B.Product Order By 1", DATES & vbCr & RqLine("textname2", "Product", PROD), "1,2,3,4~1,2,3.0,4.0" & P, "Tag Summary From #fromdate# To #todate#")
         Dim LOT As String = "From Master_LotEntry E Where E.Date Between '#fromdate#' And '#todate#' And E.LotNo Like '%#textname1#%'"
-        Dim LOTCOLS As String = "E.LotNo,Convert(Varchar(10),E.Date,103) as Date," & RqAN("E.Designer") & " as Designer," & RqPN("E.ProductName") & " as Product,Convert(Decimal(15,0),IsNull(E.Pcs,0)) as Pcs,Convert(Decimal(15,3),IsNull(E.GrsWeight,0)) as Weight," &
+        Dim LOTCOLS As String = "E.LotNo,Convert(Varchar(10),E.Date,103) as Date," & RqAN("E.Designer") & " as Designer,IsNull(E.ProductName,'') as Product,Convert(Decimal(15,0),IsNull(E.Pcs,0)) as Pcs,Convert(Decimal(15,3),IsNull(E.GrsWeight,0)) as Weight," &
             "Convert(Decimal(15,0),IsNull((Select Sum(IsNull(LStock,0)) From Master_BatchList Where LotNo=E.LotNo),0)) as TagPcs,Convert(Decimal(15,3),IsNull((Select Sum(IsNull(BWeight,0)) From Master_BatchList Where LotNo=E.LotNo),0)) as TagWeight,"
         RqSet(PR_LOTDETAILED, "Select " & LOTCOLS & "Convert(Decimal(15,3),IsNull(E.GrsWeight,0)-IsNull((Select Sum(IsNull(BWeight,0)) From Master_BatchList Where LotNo=E.LotNo),0)) as BalanceWeight,IsNull(Convert(nvarchar(20),E.Status),'') as Status " & LOT & " Order By E.Date,E.LotNo",
             DATES & vbCr & RqLine("textname1", "Lot No"), "4,5,6,7,8~4,5.0,6,7.0,8.0" & L, "Lot Detailed From #fromdate# To #todate#")
@@ -227,8 +227,10 @@ Partial Public Class MAINFORM
         RqSet(PR_OPENING_BOOKVALUE, "Select IsNull(P.Parent,'') as [Group],P.Name as Product,Convert(Decimal(15,3),IsNull(P.OpeningStock,0)) as Qty,Convert(Decimal(15,3),IsNull(P.OpeningWeight,0)) as Weight,Convert(Decimal(15,2),IsNull(P.OpeningCost,0)) as Rate," &
             "Convert(Decimal(15,2),Case When IsNull(P.OpeningWeight,0)<>0 Then P.OpeningWeight Else IsNull(P.OpeningStock,0) End*IsNull(P.OpeningCost,0)) as Value From Master_Product P Where IsNull(P.IsGroup,0)=0 And (IsNull(P.OpeningStock,0)<>0 Or IsNull(P.OpeningWeight,0)<>0) And ('#textname1#'='' Or P.Parent='#textname1#') Order By 1,2",
             NODATE & vbCr & RqLine("textname1", "Group", PGROUP), "2,3,4,5~2.0,3.0,5" & P, "Opening Book Value")
-        RqSet(PR_CLOSING_BOOKVALUE, "Select " & RqPGroupOf("T.Product") & " as [Group]," & RqPN("T.Product") & " as Product,Convert(Decimal(15,3),Sum(IsNull(T.RQty,0)-IsNull(T.IQty,0))) as Qty,Convert(Decimal(15,3),Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0))) as Weight,Convert(Decimal(15,2),IsNull((Select AvgCost From Master_Product Where ID=T.Product),0)) as Rate," &
-            "Convert(Decimal(15,2),Case When Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0))<>0 Then Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0)) Else Sum(IsNull(T.RQty,0)-IsNull(T.IQty,0)) End*IsNull((Select AvgCost From Master_Product Where ID=T.Product),0)) as Value From Torlarel_stock T Where ('#textname1#'='' Or (Select Parent From Master_Product Where ID=T.Product)='#textname1#')" &
+        ' Purchase cost per gram of the product's purchase lines (per piece for lines without weight).
+        Dim PCOST As String = "IsNull((Select Sum(IsNull(Taxable,0))/NullIf(Sum(Case When IsNull(Weight,0)<>0 Then Weight Else IsNull(Quantity,0) End),0) From Purchase_Body Where Product=T.Product),0)"
+        RqSet(PR_CLOSING_BOOKVALUE, "Select " & RqPGroupOf("T.Product") & " as [Group]," & RqPN("T.Product") & " as Product,Convert(Decimal(15,3),Sum(IsNull(T.RQty,0)-IsNull(T.IQty,0))) as Qty,Convert(Decimal(15,3),Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0))) as Weight,Convert(Decimal(15,2)," & PCOST & ") as Rate," &
+            "Convert(Decimal(15,2),Case When Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0))<>0 Then Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0)) Else Sum(IsNull(T.RQty,0)-IsNull(T.IQty,0)) End*" & PCOST & ") as Value From Torlarel_stock T Where ('#textname1#'='' Or (Select Parent From Master_Product Where ID=T.Product)='#textname1#')" &
             " Group By T.Product Having Sum(IsNull(T.RWt,0)-IsNull(T.IWt,0))<>0 Or Sum(IsNull(T.RQty,0)-IsNull(T.IQty,0))<>0 Order By 1,2", NODATE & vbCr & RqLine("textname1", "Group", PGROUP), "2,3,4,5~2.0,3.0,5" & P, "Closing Book Value")
 
         ' Dated stock: opening (before the from date), receipts, issues and closing per product.
@@ -375,7 +377,7 @@ Partial Public Class MAINFORM
         Return "Select Date,VNo,Particulars,Receipt,Payment,Balance From (Select 0 as BreakID,Null as SDate,'' as Date,'' as VNo,'OPENING BALANCE' as Particulars,Convert(Decimal(15,2),0) as Receipt,Convert(Decimal(15,2),0) as Payment," &
             "Convert(nvarchar(30),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(S.Receipt,0)-IsNull(S.Payment,0))" & W & " And S.Date<'#fromdate#'),0))) as Balance" &
             " Union All Select 1,S.Date,Convert(Varchar(10),S.Date,103),S.VNo,IsNull(S.Name,'')+' : '+IsNull(S.Particular,''),Convert(Decimal(15,2),IsNull(S.Receipt,0)),Convert(Decimal(15,2),IsNull(S.Payment,0)),Convert(nvarchar(30),Convert(Decimal(15,2),IsNull(S.Receipt,0)-IsNull(S.Payment,0)))" & W & " And S.Date Between '#fromdate#' And '#todate#'" &
-            " Union All Select 2,Null,'','','TOTAL',0,0,'0') T Order By BreakID,SDate,VNo"
+            " Union All Select 2,Null,'','','TOTAL',Convert(Decimal(15,2),IsNull((Select Sum(IsNull(S.Receipt,0))" & W & " And S.Date Between '#fromdate#' And '#todate#'),0)),Convert(Decimal(15,2),IsNull((Select Sum(IsNull(S.Payment,0))" & W & " And S.Date Between '#fromdate#' And '#todate#'),0)),'0') T Order By BreakID,SDate,VNo"
     End Function
 
     ''' <summary>

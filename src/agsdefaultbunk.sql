@@ -3430,6 +3430,8 @@ END
 GO
 -- Stock movements, one row per voucher line: receipts (RWt/RQty) and issues (IWt/IQty) per
 -- product and tag (BatchNo). Torlarel_Stocksummary and the stock screens sum RWt-IWt, RQty-IQty.
+-- A tag cut from a purchase's lot (its VNo the purchase's, the same product) takes its pieces and
+-- weight out of the purchase's untagged stock (TAGGED), so the product counts them once.
 CREATE VIEW [dbo].[Torlarel_Stock] AS
 SELECT 'OPENING' AS TagType, B.ID AS BatchNo, B.Product, B.BatchNo AS TagNo, B.Size, B.Location, B.BatchDate AS Date, '' AS VNo, IsNull(B.OpeningWeight,0) AS RWt, 0 AS IWt, IsNull(B.OpeningStock,0) AS RQty, 0 AS IQty FROM Master_BatchList B WHERE IsNull(B.OpeningStock,0)<>0 OR IsNull(B.OpeningWeight,0)<>0
 UNION ALL
@@ -3454,6 +3456,8 @@ UNION ALL
 SELECT 'INTERNALCONSUMPTION', M.BatchNo, M.Product, (Select BatchNo From Master_BatchList Where ID=M.BatchNo), (Select Size From Master_BatchList Where ID=M.BatchNo), (Select Location From Master_BatchList Where ID=M.BatchNo), (Select Date From INTERNALCONSUMPTION_Header Where VNo=M.VNo), M.VNo, 0, IsNull(M.Weight,0), 0, IsNull(M.Quantity,0) FROM INTERNALCONSUMPTION_Body M
 UNION ALL
 SELECT 'RAWMATERIAL', M.BatchNo, M.Product, (Select BatchNo From Master_BatchList Where ID=M.BatchNo), (Select Size From Master_BatchList Where ID=M.BatchNo), (Select Location From Master_BatchList Where ID=M.BatchNo), (Select Date From RAWMATERIAL_Header Where VNo=M.VNo), M.VNo, 0, IsNull(M.Weight,0), 0, IsNull(M.Quantity,0) FROM RAWMATERIAL_Body M
+UNION ALL
+SELECT 'TAGGED', NULL, B.Product, NULL, NULL, NULL, B.BatchDate, B.VNo, 0, IsNull(B.OpeningWeight,0), 0, IsNull(B.OpeningStock,0) FROM Master_BatchList B WHERE B.VNo IN (Select VNo From PURCHASE_Body Where Product=B.Product) AND (IsNull(B.OpeningStock,0)<>0 OR IsNull(B.OpeningWeight,0)<>0)
 GO
 
 -- Account ledger: every debit and credit an account has, from opening balances, cash and bank
@@ -3461,7 +3465,12 @@ GO
 -- A sale debits the customer with its Credit part where the bill records one, else with what it
 -- left unpaid (invoice value less the cash net of refund, card (BankReceipt/Card), UPI, cheque and
 -- voucher taken at the bill); a return credits its Credit part (else what was not paid back).
--- Later receipts come from Cash_Header/Cash_Body.
+-- Later receipts come from Cash_Header/Cash_Body. The other side of each bill (BreakID 7): a sale
+-- credits its voucher-type account (Contra) with the bill's value less its lines' tax (old items
+-- taken in count in it, as their old purchase books them), each line's tax account with its tax,
+-- and debits the cash, bank and voucher accounts with what was paid there; a return the other way;
+-- a purchase debits its account with the bill less tax and the tax accounts, and a bill not on
+-- credit credits the cash paid.
 CREATE VIEW [dbo].[S_B_Accountledger] AS
 SELECT 'OPENING' AS Type, '' AS VNo, (Select DateAdd(day,-1,StartDate) From Master_Company Where ID=1) AS Date, M.ID AS AccountID, M.ID AS Account, NULL AS Contra, M.Name, IsNull(M.Debit_OLD,0) AS Debit, IsNull(M.Credit_OLD,0) AS Credit, IsNull(M.Debit_OLD,0)-IsNull(M.Credit_OLD,0) AS Amount, NULL AS Product, NULL AS Purity, 0 AS Weight, 0 AS NetWeight, 0 AS Rate, 0 AS DrGold, 0 AS CrGold, 0 AS DrSilver, 0 AS CrSilver, 0 AS MeltGold, 0 AS MeltSilver, 1 AS BreakID, M.Company FROM Master_Account M WHERE IsNull(M.Debit_OLD,0)<>0 OR IsNull(M.Credit_OLD,0)<>0
 UNION ALL
@@ -3474,6 +3483,22 @@ UNION ALL
 SELECT 'SALESRETURN', T.VNo, T.Date, T.Account, T.Account, NULL, (Select Name From Master_Account Where ID=T.Account), Case When T.Due<0 Then -T.Due Else 0 End, Case When T.Due>0 Then T.Due Else 0 End, -T.Due, NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 5, T.Company FROM (SELECT SH.VNo, SH.Date, SH.Account, SH.Company, IsNull(SH.Credit,IsNull(SH.InvoiceValue,IsNull(SH.NetAmount,0))-IsNull(SH.CashReceipt,0)-IsNull(SH.Card,0)-IsNull(SH.UPI,0)-IsNull(SH.Cheque,0)-IsNull(SH.Voucher,0)) AS Due FROM SALESRETURN_Header SH) T WHERE T.Due<>0
 UNION ALL
 SELECT 'PURCHASE', PH.VNo, PH.Date, PH.Account, PH.Account, NULL, (Select Name From Master_Account Where ID=PH.Account), 0, IsNull(PH.InvoiceValue,0), -IsNull(PH.InvoiceValue,0), NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 6, PH.Company FROM PURCHASE_Header PH WHERE PH.Term='CREDIT'
+UNION ALL
+SELECT T.Type, T.VNo, T.Date, T.AccountID, T.AccountID, T.Contra, (Select Name From Master_Account Where ID=T.AccountID), Case When T.Amount>0 Then T.Amount Else 0 End, Case When T.Amount<0 Then -T.Amount Else 0 End, T.Amount, NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 7, T.Company FROM (
+SELECT 'SALES' AS Type, SH.VNo, SH.Date, SH.Contra AS AccountID, SH.Account AS Contra, -(IsNull(SH.InvoiceValue,0)+IsNull(SH.Netcharges,0)-IsNull((Select Sum(TAXAmount) From SALES_Body Where VNo=SH.VNo),0)) AS Amount, SH.Company FROM SALES_Header SH
+UNION ALL SELECT 'SALES', SB.VNo, SH.Date, SB.Tax, SH.Account, -IsNull(SB.TAXAmount,0), SH.Company FROM SALES_Body SB INNER JOIN SALES_Header SH ON SH.VNo=SB.VNo
+UNION ALL SELECT 'SALES', VNo, Date, CashAccount, Account, IsNull(CashReceipt,0)-IsNull(CashRefund,0), Company FROM SALES_Header
+UNION ALL SELECT 'SALES', VNo, Date, BankAccount, Account, IsNull(BankReceipt,0)+IsNull(Card,0)+IsNull(UPI,0)+IsNull(Cheque,0), Company FROM SALES_Header
+UNION ALL SELECT 'SALES', VNo, Date, VoucherAccount, Account, IsNull(Voucher,0), Company FROM SALES_Header
+UNION ALL SELECT 'SALESRETURN', SH.VNo, SH.Date, SH.Contra, SH.Account, IsNull(SH.InvoiceValue,0)-IsNull((Select Sum(TAXAmount) From SALESRETURN_Body Where VNo=SH.VNo),0), SH.Company FROM SALESRETURN_Header SH
+UNION ALL SELECT 'SALESRETURN', SB.VNo, SH.Date, SB.Tax, SH.Account, IsNull(SB.TAXAmount,0), SH.Company FROM SALESRETURN_Body SB INNER JOIN SALESRETURN_Header SH ON SH.VNo=SB.VNo
+UNION ALL SELECT 'SALESRETURN', VNo, Date, CashAccount, Account, -(IsNull(CashReceipt,0)-IsNull(CashRefund,0)), Company FROM SALESRETURN_Header
+UNION ALL SELECT 'SALESRETURN', VNo, Date, BankAccount, Account, -(IsNull(Card,0)+IsNull(UPI,0)+IsNull(Cheque,0)), Company FROM SALESRETURN_Header
+UNION ALL SELECT 'SALESRETURN', VNo, Date, (Select Max(ID) From Master_Account Where Name='Voucher'), Account, -IsNull(Voucher,0), Company FROM SALESRETURN_Header
+UNION ALL SELECT 'PURCHASE', PH.VNo, PH.Date, PH.Contra, PH.Account, IsNull(PH.InvoiceValue,0)-IsNull((Select Sum(TAXAmount) From PURCHASE_Body Where VNo=PH.VNo),0), PH.Company FROM PURCHASE_Header PH
+UNION ALL SELECT 'PURCHASE', PB.VNo, PH.Date, PB.Tax, PH.Account, IsNull(PB.TAXAmount,0), PH.Company FROM PURCHASE_Body PB INNER JOIN PURCHASE_Header PH ON PH.VNo=PB.VNo
+UNION ALL SELECT 'PURCHASE', VNo, Date, CashAccount, Account, -(IsNull(CashReceipt,0)-IsNull(CashRefund,0)), Company FROM PURCHASE_Header WHERE IsNull(Term,'')<>'CREDIT'
+) T WHERE T.Amount<>0
 GO
 
 CREATE VIEW [dbo].[S_AccountLedger] AS

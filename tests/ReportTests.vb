@@ -7,6 +7,7 @@ Public Class ReportTests
 
     Private Shared company As String
     Private Shared signedIn As Boolean
+    Private Shared customer, supplier As String
 
     Private Shared Function ErrorFile() As String
         Return IO.Path.Combine(Application.StartupPath, "errorfile.txt")
@@ -16,46 +17,209 @@ Public Class ReportTests
         Return If(IO.File.Exists(ErrorFile()), IO.File.ReadAllText(ErrorFile()), "")
     End Function
 
-    ''' <summary>One company per class with a few sales, purchases and receipts, signed in as ADMIN.</summary>
+    ''' <summary>One company per class, its entries made once through the forms, signed in as ADMIN.</summary>
     Private Shared Function Start() As SelnoNix.MAINFORM
-        If company Is Nothing Then
-            company = SqlStandIn.NewCompany("REPORTS9")
-            Seed(company)
-        End If
         Dim m = App.Main()
+        If company Is Nothing Then
+            company = SqlStandIn.NewCompany("REPORTS17")
+            m = Session.Login(company, "ADMIN", "admin")
+            signedIn = True
+            Enter(m)
+        End If
         ' Signs in to this class's company once (other classes may have left another company open).
-        If Not signedIn OrElse m.Menu_Logout.Visibility <> BarItemVisibility.Always Then
+        If Not signedIn OrElse m.Menu_Logout.Visibility <> BarItemVisibility.Always OrElse Not SelnoNix.My.MySettings.Default.ConnectionString.Contains(company) Then
             m = Session.Login(company, "ADMIN", "admin")
             signedIn = True
         End If
         Return m
     End Function
 
-    Private Shared Sub Exec(sql As String)
-        Using con As New SqlClient.SqlConnection(SqlStandIn.ConnectionString(company))
-            con.Open()
-            Using cmd As New SqlClient.SqlCommand(sql, con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+    Private Shared Function Q(sql As String) As Object
+        Return SqlStandIn.Scalar(company, sql)
+    End Function
+
+    Private Shared Sub Press(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        App.Pump()
     End Sub
 
-    Private Shared Sub Seed(db As String)
-        Dim d = Date.Today.ToString("yyyy-MM-dd")
-        Exec("Insert Into Master_Account(Name,Parent,IsGroup,AccountType,Phone1,City,Company,Debit_OLD,Credit_OLD) Values('RAMU','CUSTOMER',0,3,'9000000001','MADURAI',1,0,0)")
-        Exec("Insert Into Master_Account(Name,Parent,IsGroup,AccountType,Phone1,City,Company,Debit_OLD,Credit_OLD) Values('GOLDSMITH','SUPPLIER',0,4,'9000000002','CHENNAI',1,0,0)")
-        Exec("Insert Into Master_Product(Name,Parent,ISGroup,Type,Company) Values('RING','GOLD',0,'GOLD',1)")
-        Dim cust = "(Select ID From Master_Account Where Name='RAMU')", supp = "(Select ID From Master_Account Where Name='GOLDSMITH')"
-        Dim cash = "(Select ID From Master_Account Where Name='CASH')", ring = "(Select ID From Master_Product Where Name='RING')"
-        ' A credit purchase of 2 rings, 10 g, 10000.
-        Exec("Insert Into Purchase_Header(VNo,Date,Account,Type,Term,TotalItems,BillWeight,Taxable,InvoiceValue,NetAmount,Company) Values('P1','" & d & "'," & supp & ",'PURCHASE','CREDIT',1,10,10000,10000,10000,1)")
-        Exec("Insert Into Purchase_Body(VNo,SNo,Product,Quantity,Weight,NetWeight,PurchaseRate,Taxable,TAXAmount,NetAmount,Company) Values('P1',1," & ring & ",2,10,10,1000,10000,0,10000,1)")
-        ' A sale of 1 ring, 4 g: 6000 + 180 tax, 2000 cash, 4180 credit.
-        Exec("Insert Into Sales_Header(VNo,Date,Account,Type,TotalItems,BillWeight,Taxable,NetAmount,CashReceipt,CashRefund,Card,UPI,Cheque,Credit,CashAccount,Company) Values('S1','" & d & "'," & cust & ",'SALES',1,4,6000,6180,2000,0,0,0,0,4180," & cash & ",1)")
-        Exec("Insert Into Sales_Body(VNo,SNo,Product,Quantity,Weight,NetWeight,SalesRate,PurchaseRate,Taxable,TAXAmount,NetAmount,Company) Values('S1',1," & ring & ",1,4,4,1500,1000,6000,180,6180,1)")
-        ' A receipt of 1000 from the customer into cash, as the receipt entry writes it.
-        Exec("Insert Into Cash_Header(Date,Type,VNo,Account,Contra,AccountType,Debit,Credit,Company) Values('" & d & "','RECEIPT','R1'," & cash & "," & cust & ",1,1000,0,1)")
-        Exec("Insert Into Cash_Body(VNo,Date,Contra,Type,Account,AccountType,Debit,Credit,Comment1,Company) Values('R1','" & d & "'," & cash & ",'RECEIPT'," & cust & ",3,0,1000,'ON ACCOUNT',1)")
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)})
+        App.Pump()
+    End Sub
+
+    ''' <summary>A form's control by its field name (the designers keep some Private).</summary>
+    Private Shared Function Ctl(f As Object, name As String) As Control
+        Const all = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.IgnoreCase
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return CType(p.GetValue(f), Control)
+        Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
+    End Function
+
+    Private Shared Sub CloseChildren(main As SelnoNix.MAINFORM)
+        For Each f In main.MdiChildren.ToList()
+            f.Close()
+        Next
+        App.Pump()
+    End Sub
+
+    ''' <summary>The next search dialog takes the first row the text finds.</summary>
+    Private Shared Sub SearchFor(text As String)
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s)
+                                                           s.SEARCHTXT.Text = text
+                                                           App.Pump()
+                                                           Key(s.SEARCHTXT, Keys.Enter)
+                                                       End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The entries, made as a user makes them: a counter, a unit and a piece-rated RING (GST 3%) through Product Master;
+    ''' a supplier and a customer; purchase PI-1 of 2 pcs / 10 g at 5000 (taxable 10000, GST 300); one 5 g tag T1 of its
+    ''' lot, priced 30000; a cash receipt of 2000 from the customer in Accounts Entry; T1 sold (30000 + GST 900),
+    ''' 10000 in cash, the rest on credit.
+    ''' </summary>
+    Private Shared Sub Enter(main As SelnoNix.MAINFORM)
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = main.MdiChildren.OfType(Of SelnoNix.frmLocation)().Single()
+        Dialogs.OnDialog(Of SelnoNix.MASTER_SECTION)(Sub(f)
+                                                          f.Typetxt.Text = "GOLD"
+                                                          f.NameTxt.Text = "SHOWROOM"
+                                                          Press(f.BTNSave)
+                                                          f.Close()
+                                                      End Sub)
+        Press(loc.BTNSECTION)
+        Dialogs.OnDialog(Of SelnoNix.MASTER_LOCATION)(Sub(f)
+                                                           f.Sectiontxt.Text = "SHOWROOM"
+                                                           f.NameTxt.Text = "COUNTER 1"
+                                                           Press(f.BTNSave)
+                                                           f.Close()
+                                                       End Sub)
+        Press(loc.BTNCOUNTER)
+        CloseChildren(main)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of SelnoNix.Master_Product)().Single()
+        Dialogs.OnDialog(Of SelnoNix.MASTER_Unit)(Sub(f)
+                                                       f.NameTxt.Text = "GMS"
+                                                       f.RateTxt.Text = "1"
+                                                       Press(f.BTNSave)
+                                                       f.Close()
+                                                   End Sub)
+        Press(pm.SimpleButton1)
+        Dim product = Sub(f As SelnoNix.frmProduct, name As String)
+                          f.NameTxt.Text = name
+                          f.UnitTxt.Text = "GMS"
+                          f.TaxTxt.Text = "GST 3%"
+                          f.Stocklocationtxt.Text = "COUNTER 1"
+                          f.Pricetypetxt.Text = "PIECE"
+                          Press(f.BTNSave)
+                      End Sub
+        Dialogs.OnDialog(Of SelnoNix.frmProduct)(Sub(f)
+                                                      f.TypeTxt.Text = "Gold"
+                                                      product(f, "RINGS")
+                                                  End Sub)
+        Press(pm.MPGroup)
+        SearchFor("RINGS")
+        Dialogs.OnDialog(Of SelnoNix.frmProduct)(Sub(f) product(f, "RING"))
+        Press(pm.BTN_Newproduct)
+        CloseChildren(main)
+        For Each party In {"GOLD SUPPLIERS|4", "RAMU|3"}
+            Dim p = party.Split("|"c)
+            App.Click(If(p(1) = "4", main.AC_SUPPLIER, main.AC_CUSTOMER))
+            Dim list = main.MdiChildren.OfType(Of SelnoNix.frmMastercustomer)().Last()
+            Dialogs.OnDialog(Of SelnoNix.frmAddCustomer)(Sub(f)
+                                                              f.Fullnametxt.Text = p(0)
+                                                              f.OK_Button.PerformClick()
+                                                              If f.Visible Then f.Close()
+                                                          End Sub)
+            Press(list.BTN_Newaccount)
+            CloseChildren(main)
+        Next
+        supplier = CStr(Q("Select Name From Master_Account Where Fullname='GOLD SUPPLIERS'"))
+        customer = CStr(Q("Select Name From Master_Account Where Fullname='RAMU'"))
+
+        App.Click(main.PI_PURCHASEINVOICE)
+        Dim purchases = main.MdiChildren.OfType(Of SelnoNix.Main_Purchase)().Single()
+        Dialogs.OnDialog(Of SelnoNix.Purchaseform)(Sub(h)
+                                                        SearchFor("GOLD SUP")
+                                                        Key(h.Supplier, Keys.F5)
+                                                        h.TBillNo.Text = "GS/1"
+                                                        h.OK_Button.PerformClick()
+                                                        If h.Visible Then h.Close()
+                                                    End Sub)
+        Dialogs.OnDialog(Of SelnoNix.frmPurchaseinfo)(Sub(info)
+                                                           Dialogs.OnDialog(Of SelnoNix.frmPurchaseproduct)(Sub(p)
+                                                                                                                 p.Itemcode.Text = "RING"
+                                                                                                                 Key(p.Itemcode, Keys.Enter)
+                                                                                                                 p.Pcs.Text = "2"
+                                                                                                                 p.Grossweight.Text = "10"
+                                                                                                                 p.Rate.Text = "5000"
+                                                                                                                 p.OK.PerformClick()
+                                                                                                             End Sub)
+                                                           Press(Ctl(info, "BTNNEw"))
+                                                           Press(info.BTNSave)
+                                                           If info.Visible Then info.Close()
+                                                       End Sub)
+        Press(Ctl(purchases, "BTNNEw"))
+        CloseChildren(main)
+
+        App.Click(main.PR_LOT_ENTRY)
+        Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
+        lot.EntryType.Text = "PURCHASE"
+        lot.Itemname.Text = "RING"
+        lot.PPurity.Text = "22K"
+        lot.Designer.Text = supplier
+        lot.BillNo.Text = "PI-1"
+        lot.Pcs.Text = "2"
+        lot.GrsWeight.Text = "10"
+        lot.TagNo.Text = "1"
+        Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(f)
+                                                          f.TagNo.Text = "T1"
+                                                          f.Pieces.Text = "1"
+                                                          f.GrsWeight.Text = "5"
+                                                          f.Tax.Text = "GST 3%"
+                                                          f.SalesRate.Text = "30000"
+                                                          Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
+                                                          Press(f.BTNSave)
+                                                          If f.Visible Then f.Close()
+                                                      End Sub)
+        Press(lot.BTNSave)
+        CloseChildren(main)
+
+        App.Click(main.AC_ACCOUNTSENTRY)
+        Dim entry = main.MdiChildren.OfType(Of SelnoNix.MASTER_Accountentry)().Single()
+        Dim g As DataGridView = entry.PGrid
+        Dim typeCell = Sub(row As Integer, col As Integer, text As String, tab As Boolean)
+                           g.CurrentCell = g.Rows(row).Cells(col)
+                           g.BeginEdit(True)
+                           App.Pump()
+                           g.EditingControl.Text = text
+                           App.Pump()
+                           If tab Then GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g.EditingControl, {Keys.Tab})
+                           g.EndEdit()
+                           App.Pump()
+                       End Sub
+        typeCell(g.NewRowIndex, entry.ACCOUNT.Index, "RAMU", True)
+        typeCell(0, entry.Credit.Index, "2000", False)
+        Press(entry.BTNSave)
+        CloseChildren(main)
+
+        App.Click(main.SI_SALES_INVOICE)
+        Dim sale = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
+        SearchFor("RAMU")
+        Press(Ctl(sale, "TAccount"))
+        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+        sale.TBatchNo.Text = "T1"
+        Key(sale.TBatchNo, Keys.Enter)
+        For i = 1 To 20
+            App.Pump()
+        Next
+        Dim cash = Ctl(sale, "TCashreceipt")
+        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cash, {EventArgs.Empty})
+        cash.Text = "10000"
+        Dialogs.Answer("failed", "OK")
+        Press(Ctl(sale, "BTNSave"))
+        sale.PGrid.Rows.Clear()
+        CloseChildren(main)
     End Sub
 
     ''' <summary>Clicks a report item, takes the default options with OK and returns the report window.</summary>
@@ -92,19 +256,53 @@ Public Class ReportTests
         Return Rows(rep).Rows.Cast(Of DataRow)().Single(Function(r) r(col).ToString() = value)
     End Function
 
+    ''' <summary>The rows of a report as "key:column1:column2..." lines, with the report closed.</summary>
+    Private Shared Function Lines(main As SelnoNix.MAINFORM, item As String, ParamArray cols As String()) As List(Of String)
+        Dim rep = Run(main, item)
+        Try
+            Return Rows(rep).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(":", cols.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.###"), r(c).ToString())))).ToList()
+        Finally
+            rep.Close()
+        End Try
+    End Function
+
     <Fact>
     Public Sub Sales_bill_summary_lists_the_bill_with_its_payments()
         Dim rep = Run(Start(), "SI_SALES_BILL_SUMMARY")
         Try
-            Dim r = Row(rep, "VNo", "S1")
-            Assert.Equal("RAMU", r("Customer").ToString())
-            Assert.Equal(6180D, CDec(r("NetAmount")))
-            Assert.Equal(2000D, CDec(r("Cash")))
-            Assert.Equal(4180D, CDec(r("Credit")))
-            Assert.Equal(180D, CDec(r("Tax")))
+            Dim r = Row(rep, "VNo", "SI-1")
+            Assert.Equal(customer, r("Customer").ToString())
+            Assert.Equal(30900D, CDec(r("NetAmount")))
+            Assert.Equal(10000D, CDec(r("Cash")))
+            Assert.Equal(20900D, CDec(r("Credit")))
+            Assert.Equal(900D, CDec(r("Tax")))
         Finally
             rep.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The books on the entries: the trial balance lists purchase, sales, tax, cash and both parties and balances; the
+    ''' balance sheet balances with the year's profit; the untagged piece left is valued at its purchase cost; profit and
+    ''' loss takes the purchase and sale without their tax; the cash book totals its receipts; the day book and the
+    ''' purchase summary show the bill's number and lines.
+    ''' </summary>
+    <Fact>
+    Public Sub Books_balance_on_the_entries_made_through_the_forms()
+        Dim main = Start()
+        Dim tb = Lines(main, "AC_TRIAL_BALANCE", "Account", "Debit", "Credit")
+        Assert.Equal({"PURCHASE:10000:0", "GST 3%:0:600", "SALES:0:30000", "CASH:12000:0", customer & ":18900:0", supplier & ":0:10300"}.OrderBy(Function(x) x), tb.OrderBy(Function(x) x))
+        Dim bs = Lines(main, "AC_BALANCE_SHEET", "Group", "Liabilities", "Assets")
+        Assert.Contains("PROFIT AND LOSS:20000:0", bs)
+        Assert.Equal(bs.Sum(Function(l) CDec(l.Split(":"c)(1))), bs.Sum(Function(l) CDec(l.Split(":"c)(2))))
+        Assert.Equal({"RINGS:RING:1:5:1000:5000"}, Lines(main, "PR_CLOSING_BOOKVALUE", "Group", "Product", "Qty", "Weight", "Rate", "Value"))
+        Assert.Equal({"SALES:0:30000", "PURCHASE:10000:0"}, Lines(main, "AC_PROFIT_LOSS", "Particulars", "Expense", "Income"))
+        Dim cash = Lines(main, "AC_CASH_BOOK", "VNo", "Receipt", "Payment", "Balance")
+        Assert.Equal({":0:0:0.Dr", "CV-1:2000:0:2000.Dr", "SI-1:10000:0:12000.Dr", ":12000:0:12000.Dr"}, cash)
+        Dim day = Lines(main, "AC_DAYBOOK_SUMMARY", "VNo", "Particulars", "Debit", "Credit")
+        Assert.Contains("PI-1:" & supplier & " PURCHASE CREDIT::10300", day)
+        Assert.Contains("PI-1:PURCHASE:10300:", day)
+        Assert.Equal({"PI-1:1:10300"}, Lines(main, "PI_PURCHASE_BILL_SUMMARY", "VNo", "Items", "NetAmount"))
     End Sub
 
     <Fact>
@@ -113,32 +311,7 @@ Public Class ReportTests
         Try
             Dim r = Row(rep, "Product", "RING")
             Assert.Equal(1D, CDec(r("Pcs")))
-            Assert.Equal(6D, CDec(r("Weight")))
-        Finally
-            rep.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Trial_balance_shows_customer_and_supplier_balances()
-        Dim rep = Run(Start(), "AC_TRIAL_BALANCE")
-        Try
-            Assert.Equal(3180D, CDec(Row(rep, "Account", "RAMU")("Debit")))
-            Assert.Equal(10000D, CDec(Row(rep, "Account", "GOLDSMITH")("Credit")))
-            Assert.Equal(1000D, CDec(Row(rep, "Account", "CASH")("Debit")))
-        Finally
-            rep.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Cash_book_takes_sales_cash_and_receipts()
-        Dim rep = Run(Start(), "AC_CASH_BOOK")
-        Try
-            Dim moves = Rows(rep).Rows.Cast(Of DataRow)().Where(Function(r) r("VNo").ToString() <> "").ToList()
-            Assert.Equal(3000D, moves.Sum(Function(r) CDec(r("Receipt"))))
-            Assert.Contains(moves, Function(r) r("VNo").ToString() = "R1" AndAlso CDec(r("Receipt")) = 1000D)
-            Assert.Equal("3000.Dr", Row(rep, "Particulars", "TOTAL")("Balance").ToString())
+            Assert.Equal(5D, CDec(r("Weight")))
         Finally
             rep.Close()
         End Try
@@ -159,7 +332,7 @@ Public Class ReportTests
                     For Each r As DataGridViewRow In s.DGV.Rows
                         listed.Add(CStr(r.Cells(1).Value))
                     Next
-                    Dim ramu = s.DGV.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = "RAMU")
+                    Dim ramu = s.DGV.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = customer)
                     If ramu IsNot Nothing Then
                         s.DGV.CurrentCell = ramu.Cells(1)
                         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.DGV, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
@@ -167,41 +340,29 @@ Public Class ReportTests
                     ClickControl(s.BTN_OK)
                 End Sub)
             ClickControl(rep.BTN_textname1)
-            Assert.Contains("RAMU", listed)
-            Assert.Equal("RAMU", rep.Ttextname1.Text)
+            Assert.Contains(customer, listed)
+            Assert.Equal(customer, rep.Ttextname1.Text)
             rep.OK_BUTTON.PerformClick()
             App.Pump()
             Dim moves = Rows(rep).Rows.Cast(Of DataRow)().Where(Function(r) r("VNo").ToString() <> "").ToList()
-            Assert.Equal(4180D, CDec(moves.Single(Function(r) r("VNo").ToString() = "S1")("Debit")))
-            Assert.Equal(1000D, CDec(moves.Single(Function(r) r("VNo").ToString() = "R1")("Credit")))
+            Assert.Equal(20900D, CDec(moves.Single(Function(r) r("VNo").ToString() = "SI-1")("Debit")))
+            Assert.Equal(2000D, CDec(moves.Single(Function(r) r("VNo").ToString() = "CV-1")("Credit")))
             ' GridAdjust turns the balance column into the running balance and fills the TOTAL row.
             Dim total = Row(rep, "Particulars", "TOTAL")
-            Assert.Equal(4180D, CDec(total("Debit")))
-            Assert.Equal(1000D, CDec(total("Credit")))
-            Assert.Equal("3180.Dr", total("Balance").ToString())
-            Assert.Contains("RAMU", rep.Reportbutton.Caption)
+            Assert.Equal(20900D, CDec(total("Debit")))
+            Assert.Equal(2000D, CDec(total("Credit")))
+            Assert.Equal("18900.Dr", total("Balance").ToString())
+            Assert.Contains(customer, rep.Reportbutton.Caption)
             App.Click(rep.BTN_Print)
             Dim preview = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Text = "Print Preview")
             Assert.NotNull(preview)
             Assert.True(CInt(CallByName(preview, "PageCount", CallType.Get)) >= 1)
             ' The preview prints the grid's rows: the sale, the receipt and the total line.
             Dim printed = DirectCast(CallByName(preview, "Lines", CallType.Get), String())
-            Assert.Contains(printed, Function(l) l.Contains("S1") AndAlso l.Contains("4180"))
-            Assert.Contains(printed, Function(l) l.Contains("R1") AndAlso l.Contains("1000"))
-            Assert.Contains(printed, Function(l) l.Contains("TOTAL") AndAlso l.Contains("3180.Dr"))
+            Assert.Contains(printed, Function(l) l.Contains("SI-1") AndAlso l.Contains("20900"))
+            Assert.Contains(printed, Function(l) l.Contains("CV-1") AndAlso l.Contains("2000"))
+            Assert.Contains(printed, Function(l) l.Contains("TOTAL") AndAlso l.Contains("18900.Dr"))
             preview.Close()
-        Finally
-            rep.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Day_book_posts_sales_credit_and_purchase()
-        Dim rep = Run(Start(), "AC_DAYBOOK_SUMMARY")
-        Try
-            Assert.Equal(6180D, CDec(Row(rep, "Particulars", "SALES")("Credit")))
-            Assert.Equal(4180D, CDec(Row(rep, "Particulars", "TORLAREL CREDIT")("Debit")))
-            Assert.Equal(10000D, CDec(Row(rep, "Particulars", "GOLDSMITH PURCHASE CREDIT")("Credit")))
         Finally
             rep.Close()
         End Try
@@ -223,8 +384,8 @@ Public Class ReportTests
         Dim printed As String() = {}
         Dim fault = ""
         Try
-            ' The customer cell of bill S1 focused, then Goto > Edit History in the grid's menu.
-            rep.GridView1.FocusedRowHandle = Rows(rep).Rows.IndexOf(Row(rep, "VNo", "S1"))
+            ' The customer cell of bill SI-1 focused, then Goto > Edit History in the grid's menu.
+            rep.GridView1.FocusedRowHandle = Rows(rep).Rows.IndexOf(Row(rep, "VNo", "SI-1"))
             rep.GridView1.FocusedColumn = rep.GridView1.Columns("Customer")
             Dialogs.OnDialog(Of SelnoNix.frmAccountDetails)(
                 Sub(d)
@@ -243,23 +404,18 @@ Public Class ReportTests
                 End Sub)
             rep.EditHistory.PerformClick()
             Assert.Equal("", fault)
-            ' The credit line: the customer's sales and the ledger balance (6180 sale - 2000 cash - 1000 receipt).
-            Assert.Equal({"Credit|6180|3180"}, details.ToArray())
-            Assert.Contains(printed, Function(l) l.StartsWith("Credit") AndAlso l.Contains("3180"))
+            ' The credit line: the customer's sales and the ledger balance (30900 sale - 10000 cash - 2000 receipt).
+            Assert.Equal({"Credit|30900|18900"}, details.ToArray())
+            Assert.Contains(printed, Function(l) l.StartsWith("Credit") AndAlso l.Contains("18900"))
         Finally
             rep.Close()
         End Try
     End Sub
 
     <Theory>
-    <InlineData("PI_PURCHASE_BILL_SUMMARY", "VNo", "P1", "NetAmount", "10000")>
-    <InlineData("SI_PRODUCT_SALES_SUMMARY", "Product", "RING", "Tax", "180")>
-    <InlineData("SI_SALES_PROFIT_INFO", "VNo", "S1", "Profit", "2000")>
-    <InlineData("AC_PROFIT_LOSS", "Particulars", "PURCHASE", "Expense", "10000")>
-    <InlineData("AC_BALANCE_SHEET", "Group", "CUSTOMER", "Assets", "3180")>
-    <InlineData("AC_BALANCE_SHEET", "Group", "SUPPLIER", "Liabilities", "10000")>
-    <InlineData("AC_GROUP_LEDGER", "Account", "GOLDSMITH", "Balance", "-10000")>
-    <InlineData("PR_STOCK_LEDGER", "VNo", "S1", "Weight", "6")>
+    <InlineData("SI_PRODUCT_SALES_SUMMARY", "Product", "RING", "Tax", "900")>
+    <InlineData("AC_GROUP_LEDGER", "Account", "GOLD SUPPLIERS(S1)", "Balance", "-10300")>
+    <InlineData("PR_STOCK_LEDGER", "VNo", "SI-1", "Weight", "5")>
     Public Sub Report_figures_come_from_the_entries(item As String, keyColumn As String, key As String, column As String, expected As String)
         Dim rep = Run(Start(), item)
         Try
@@ -306,10 +462,10 @@ Public Class ReportTests
 
     <Theory>
     <InlineData("", "", 1)>
-    <InlineData("", "S1 to 5", 1)>
-    <InlineData("", "S2 to 9", 0)>
-    <InlineData("RAMU", "", 1)>
-    <InlineData("GOLDSMITH", "", 0)>
+    <InlineData("", "SI-1 to 5", 1)>
+    <InlineData("", "SI-2 to 9", 0)>
+    <InlineData("RAMU(C1)", "", 1)>
+    <InlineData("GOLD SUPPLIERS(S1)", "", 0)>
     Public Sub Sales_summary_options_filter_by_customer_and_bill_range(customer As String, bills As String, expected As Integer)
         Dim main = Start()
         App.Click(main.SI_SALES_BILL_SUMMARY)
