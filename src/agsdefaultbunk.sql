@@ -50,7 +50,7 @@ CREATE TABLE [dbo].[Cash_Body] (
     [Debit] decimal(18,3) NULL,
     [Discount] decimal(18,2) NULL,
     [Excessamount] decimal(18,2) NULL,
-    [GoldGain] nvarchar(100) NULL,
+    [GoldGain] decimal(18,3) NULL,
     [Interestpaid] decimal(18,2) NULL,
     [MeltLoss] decimal(15,3) NULL,
     [NetWeight] decimal(18,3) NULL,
@@ -111,7 +111,7 @@ CREATE TABLE [dbo].[ChitGroup] (
     [Due] decimal(18,3) NULL,
     [GiftCount] int NULL,
     [GiftTerm] nvarchar(100) NULL,
-    [GiftValue] int NULL,
+    [GiftValue] decimal(18,3) NULL,
     [Months] decimal(18,3) NULL,
     [Name] nvarchar(100) NULL,
     [Prefix] nvarchar(20) NULL,
@@ -173,7 +173,7 @@ CREATE TABLE [dbo].[Chitreceipt] (
     [Company] bigint NULL,
     [Discount] decimal(18,3) NULL,
     [Due] decimal(18,3) NULL,
-    [GoldGain] nvarchar(100) NULL,
+    [GoldGain] decimal(18,3) NULL,
     [Months] decimal(15,2) NULL,
     [Name] nvarchar(100) NULL,
     [NetPay] decimal(18,3) NULL,
@@ -292,11 +292,12 @@ CREATE TABLE [dbo].[EVSANO_Page_Settings] (
 GO
 
 CREATE TABLE [dbo].[GridAdjustment] (
-    [Display_At] nvarchar(100) NULL,
-    [Field] bigint NULL,
+    [Display_At] bigint NULL,
+    [Field] nvarchar(100) NULL,
     [GridName] nvarchar(100) NULL,
-    [LabelName] bigint NULL,
-    [Visiblity] bigint NULL,
+    [LabelName] nvarchar(100) NULL,
+    [Readonlyfield] bit NULL,
+    [Visiblity] bit NULL,
     [Width] bigint NULL
 )
 GO
@@ -790,7 +791,7 @@ CREATE TABLE [dbo].[Master_Stonelist] (
     [ID] bigint IDENTITY(1,1) NOT NULL,
     [Amount] decimal(18,3) NULL,
     [BatchNo] bigint NULL,
-    [Description] bigint NULL,
+    [Description] nvarchar(100) NULL,
     [Size] bigint NULL,
     [Time] nvarchar(30) NULL,
     [Type] nvarchar(100) NULL,
@@ -945,7 +946,7 @@ CREATE TABLE [dbo].[Sales_Order_Body] (
     [Product] bigint NULL,
     [Quantity] decimal(18,3) NULL,
     [Rate] decimal(18,3) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [TAXAmount] decimal(18,3) NULL,
     [VNo] nvarchar(50) NULL,
@@ -1189,7 +1190,7 @@ CREATE TABLE [dbo].[SALES_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [TotalItems] decimal(18,3) NULL,
@@ -1353,7 +1354,7 @@ CREATE TABLE [dbo].[SALESRETURN_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [TotalItems] decimal(18,3) NULL,
@@ -1499,7 +1500,7 @@ CREATE TABLE [dbo].[SALESORDER_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -1654,7 +1655,7 @@ CREATE TABLE [dbo].[HOLD_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -1781,7 +1782,7 @@ CREATE TABLE [dbo].[PURCHASE_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
     [TotalItems] decimal(18,3) NULL,
@@ -1955,7 +1956,7 @@ CREATE TABLE [dbo].[PURCHASEORDER_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2098,7 +2099,7 @@ CREATE TABLE [dbo].[PURCHASERETURN_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2243,7 +2244,7 @@ CREATE TABLE [dbo].[PHYSICALSTOCK_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2388,7 +2389,7 @@ CREATE TABLE [dbo].[DAMAGED_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2533,7 +2534,7 @@ CREATE TABLE [dbo].[PRODUCTION_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2677,7 +2678,7 @@ CREATE TABLE [dbo].[RAWMATERIAL_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2822,7 +2823,7 @@ CREATE TABLE [dbo].[INTERNALCONSUMPTION_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -2967,7 +2968,7 @@ CREATE TABLE [dbo].[EXCESS_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -3112,7 +3113,7 @@ CREATE TABLE [dbo].[SHORTAGES_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -3257,7 +3258,7 @@ CREATE TABLE [dbo].[OPENINGSTOCK_Header] (
     [Salesman] bigint NULL,
     [Status] int NULL,
     [Systemname] nvarchar(100) NULL,
-    [Tax] bigint NULL,
+    [Tax] decimal(18,3) NULL,
     [Taxable] decimal(18,3) NULL,
     [Tcs] decimal(18,3) NULL,
     [Term] nvarchar(100) NULL,
@@ -4201,6 +4202,206 @@ INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'SIL
 INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'PLATINUM ORNAMENTS', N'Platinum', 7113)
 INSERT INTO Master_Group (Category, Name, Type, Value) VALUES (N'Product', N'DIAMOND ORNAMENTS', N'Diamond', 7113)
 GO
+-- Grid layouts (GridAdjustment), as Save Template writes them and Grid Adjust edits them: one row per column of the
+-- grid, the columns an entry needs visible (Visiblity 1) in Display_At order, the rest hidden. The sales, return,
+-- physical stock and tag list windows hide every column not listed here. Width is the column's share of the grid
+-- where the grid fills its width (sales, return, physical stock), else its width in pixels.
+-- The sales invoice (MASTER_SALES_JWELLS, GridName 'JL_' + its voucher type SALES_1).
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Product', N'PRODUCT', 160, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BatchNO', N'TAG', 80, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Quantity', N'QTY', 45, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Weight', N'WEIGHT', 70, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'WastagesRate', N'WASTAGE', 70, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Wastages', N'WASTAGE %', 60, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'SalesRate', N'RATE', 80, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'MakingCharge', N'MC', 70, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'DiscountAmount', N'DISC', 60, 1, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Taxable', N'TAXABLE', 90, 1, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'TAX', N'TAX', 70, 1, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'TAXAmount', N'TAX AMT', 80, 1, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'NetAmount', N'AMOUNT', 100, 1, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'CID', N'CID', 100, 0, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'PID', N'PID', 100, 0, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Company', N'COMPANY', 100, 0, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Barcode', N'BARCODE', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Description', N'Description', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Unit', N'UNIT', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'PRICELIST', N'PRICELIST', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'PurchaseRate', N'PurchaseRate', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'ProductType', N'ProductType', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'LOCATION', N'LOCATION', 100, 0, 22)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BALANCEQTY', N'BALANCE', 100, 0, 23)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'CODE', N'CODE', 100, 0, 24)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'MRPRate', N'MRP', 100, 0, 25)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'DiscountRate', N'DISC%', 100, 0, 26)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Weightscale', N'Weightscale', 100, 0, 27)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Gross', N'Gross', 100, 0, 28)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BSize', N'Size', 100, 0, 29)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Salesman', N'Salesman', 100, 0, 30)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BColor', N'Color', 100, 0, 31)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BStyle', N'Style', 100, 0, 32)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'BPattern', N'Pattern', 100, 0, 33)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALES_1', N'Remarks1', N'Remarks1', 100, 0, 34)
+-- Estimates (SALES_3) and approvals (SALESORDER_4) open the same sales window: the same layout.
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) SELECT N'JL_SALES_3', Field, LabelName, Width, Visiblity, Display_At FROM GridAdjustment WHERE GridName=N'JL_SALES_1'
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) SELECT N'JL_SALESORDER_4', Field, LabelName, Width, Visiblity, Display_At FROM GridAdjustment WHERE GridName=N'JL_SALES_1'
+-- The sales return (Master_Salesreturn_Jwellary, and a return bill opened in the sales window).
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Product', N'PRODUCT', 160, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BatchNO', N'TAG', 80, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'HUID', N'HUID', 70, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Quantity', N'QTY', 45, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Weight', N'WEIGHT', 70, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'LessStoneWeight', N'LESS WT', 60, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'NetWeight', N'NET WT', 70, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'WastagesRate', N'WASTAGE', 70, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Wastages', N'WASTAGE %', 60, 1, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'SalesRate', N'RATE', 80, 1, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'MakingCharge', N'MC', 70, 1, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'DiscountAmount', N'DISC', 60, 1, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Taxable', N'TAXABLE', 90, 1, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'TAX', N'TAX', 70, 1, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'TAXAmount', N'TAX AMT', 80, 1, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'NetAmount', N'AMOUNT', 100, 1, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'CID', N'CID', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'PID', N'PID', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Company', N'COMPANY', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Barcode', N'BARCODE', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Description', N'Description', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Unit', N'UNIT', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'PRICELIST', N'PRICELIST', 100, 0, 22)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'PurchaseRate', N'PurchaseRate', 100, 0, 23)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'ProductType', N'ProductType', 100, 0, 24)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'LOCATION', N'LOCATION', 100, 0, 25)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BALANCEQTY', N'BALANCE', 100, 0, 26)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'CODE', N'CODE', 100, 0, 27)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'MRPRate', N'MRP', 100, 0, 28)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'DiscountRate', N'DISC%', 100, 0, 29)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'GrossWeight', N'GrossWeight', 100, 0, 30)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Weightscale', N'Weightscale', 100, 0, 31)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Gross', N'Gross', 100, 0, 32)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BSize', N'Size', 100, 0, 33)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Salesman', N'Salesman', 100, 0, 34)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BColor', N'Color', 100, 0, 35)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BStyle', N'Style', 100, 0, 36)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'BPattern', N'Pattern', 100, 0, 37)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_SALESRETURN_2', N'Remarks1', N'Remarks1', 100, 0, 38)
+-- Physical stock (Master_Physicalstock_Jwellary): a tag is typed in the BARCODE cell.
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Barcode', N'BARCODE', 100, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Product', N'PRODUCT', 160, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BatchNO', N'TAG', 80, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'HUID', N'HUID', 70, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Quantity', N'QTY', 50, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Weight', N'WEIGHT', 80, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Purity', N'TOUCH', 60, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'NetWeight', N'NET WT', 80, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'CID', N'CID', 100, 0, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Package', N'Package', 100, 0, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BDescription', N'BDescription', 100, 0, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Inclrate', N'Inclrate', 100, 0, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Pricetype', N'Pricetype', 100, 0, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'PID', N'PID', 100, 0, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Company', N'COMPANY', 100, 0, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Description', N'Description', 100, 0, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Unit', N'UNIT', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'PRICELIST', N'PRICELIST', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'PurchaseRate', N'PurchaseRate', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'ProductType', N'ProductType', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'LOCATION', N'LOCATION', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BALANCEQTY', N'BALANCE', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'CODE', N'CODE', 100, 0, 22)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'SalesRate', N'RATE', 100, 0, 23)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'MRPRate', N'MRP', 100, 0, 24)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'DiscountRate', N'DISC%', 100, 0, 25)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'DiscountAmount', N'DISC', 100, 0, 26)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'GrossWeight', N'GrossWeight', 100, 0, 27)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'WastagesRate', N'WastagesRate', 100, 0, 28)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Wastages', N'Wastages', 100, 0, 29)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'MakingCharge', N'MakingCharge', 100, 0, 30)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Weightscale', N'Weightscale', 100, 0, 31)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Gross', N'Gross', 100, 0, 32)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'TAX', N'TAX', 100, 0, 33)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'TAXAmount', N'TAXAmount', 100, 0, 34)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Taxable', N'Taxable', 100, 0, 35)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'NetAmount', N'NETAMOUNT', 100, 0, 36)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BSize', N'Size', 100, 0, 37)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Salesman', N'Salesman', 100, 0, 38)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BColor', N'Color', 100, 0, 39)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BStyle', N'Style', 100, 0, 40)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BPattern', N'Pattern', 100, 0, 41)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'BComment1', N'Comment1', 100, 0, 42)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'JL_PHYSICALSTOCK_8', N'Shortname', N'Shortname', 100, 0, 43)
+-- Tag lists (MASTER_BATCH, MASTER_BATCH_new): a product's tags from Product Master, picked into a sale, or into
+-- a purchase or physical stock.
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BatchNo', N'TAG', 80, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'HUID', N'HUID', 70, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BWeight', N'WEIGHT', 70, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'StoneWeight', N'STONE WT', 70, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'Wastages', N'WASTAGE', 70, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'MakingCharges', N'MC', 70, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BQuantity', N'QTY', 50, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BSize', N'SIZE', 50, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'Location', N'LOCATION', 90, 1, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BSupplier', N'SUPPLIER', 100, 1, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BDescription', N'DESCRIPTION', 120, 1, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'Purity', N'Purity', 100, 0, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BPurchaserate', N'Purchaserate', 100, 0, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BSalesrate', N'Salesrate', 100, 0, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BMrp', N'Mrp', 100, 0, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BPTax', N'BPTax', 100, 0, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BDiscount', N'Discount', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BStyle', N'Style', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BPattern', N'Pattern', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'Margin', N'Margin', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'InclPurchase', N'InclPurchase', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'IncludeMargin', N'In_Margin', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PRODUCT', N'BManufacturer', N'Manufacturer', 100, 0, 22)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BatchNo', N'TAG', 80, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'HUID', N'HUID', 70, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BWeight', N'WEIGHT', 70, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'Wastages', N'WASTAGE', 70, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'MakingCharges', N'MC', 70, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BSalesrate', N'RATE', 80, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BQuantity', N'QTY', 50, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BSize', N'SIZE', 50, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'Location', N'LOCATION', 90, 1, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'Purity', N'Purity', 100, 0, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BPurchaserate', N'Purchaserate', 100, 0, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'StoneWeight', N'StoneWeight', 100, 0, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BMrp', N'Mrp', 100, 0, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BPTax', N'BPTax', 100, 0, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BSupplier', N'Supplier', 100, 0, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BDiscount', N'Discount', 100, 0, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BDescription', N'BDescription', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BStyle', N'Style', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BPattern', N'Pattern', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'Margin', N'Margin', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'InclPurchase', N'InclPurchase', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'IncludeMargin', N'In_Margin', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_SALES', N'BManufacturer', N'Manufacturer', 100, 0, 22)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BatchNo', N'TAG', 80, 1, 0)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'HUID', N'HUID', 70, 1, 1)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BPurchaserate', N'PURCHASE RATE', 90, 1, 2)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BWeight', N'WEIGHT', 70, 1, 3)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'StoneWeight', N'STONE WT', 70, 1, 4)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'Wastages', N'WASTAGE', 70, 1, 5)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'MakingCharges', N'MC', 70, 1, 6)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BSalesrate', N'RATE', 80, 1, 7)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BQuantity', N'QTY', 50, 1, 8)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BSize', N'SIZE', 50, 1, 9)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'Location', N'LOCATION', 90, 1, 10)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BSupplier', N'SUPPLIER', 100, 1, 11)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'Purity', N'Purity', 100, 0, 12)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BMrp', N'Mrp', 100, 0, 13)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BPTax', N'BPTax', 100, 0, 14)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BDiscount', N'Discount', 100, 0, 15)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BDescription', N'BDescription', 100, 0, 16)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BStyle', N'Style', 100, 0, 17)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BPattern', N'Pattern', 100, 0, 18)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'Margin', N'Margin', 100, 0, 19)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'InclPurchase', N'InclPurchase', 100, 0, 20)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'IncludeMargin', N'In_Margin', 100, 0, 21)
+INSERT INTO GridAdjustment (GridName, Field, LabelName, Width, Visiblity, Display_At) VALUES (N'MASTERBATCH_PURCHASE', N'BManufacturer', N'Manufacturer', 100, 0, 22)
+GO
 -- Voucher number prefixes per voucher type (InvoiceID: <prefix><company prefix><user prefix><suffix>-<n>).
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_1', N'SI', N'', N'', 0)
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'SALES', N'SALES_3', N'ES', N'', N'', 0)
@@ -4221,18 +4422,19 @@ INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, Da
 INSERT INTO Settings_VoucherPrefix (FormName, SubForm, DefaultPrefix, Suffix, DateSuffix, UserPrefix) VALUES (N'INTERNALCONSUMPTION', N'INTERNALCONSUMPTION_16', N'IC', N'', N'', 0)
 GO
 -- Default bill layouts: one graphics layout per printed voucher type (BillFor as Set_PrintInfo names it),
--- stored as the bill designer (GUI_Voucher) stores them: the page (SetDefault 1), a HEADER line with the bill
+-- stored as the bill designer (GUI_Voucher) stores them: the page (SetDefault 1; Tables, joined by '+', the tables its
+-- fields read, which the designer's field Table list offers), a HEADER line with the bill
 -- number, date and party, and a BODY line with the product (or account), weight and amount of each line.
 -- Fields in a line print left to right, each as wide as its Width.
 SET IDENTITY_INSERT GUI_Page_Settings ON
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (1, N'SALES_1', N'SALES INVOICE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'SALES_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (2, N'SALES_3', N'ESTIMATE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'SALES_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (3, N'SALESRETURN_2', N'SALES RETURN', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'SALESRETURN_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (4, N'SALESORDER_4', N'SALES ORDER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'SALESORDER_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (5, N'PURCHASE_6', N'PURCHASE INVOICE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'PURCHASE_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (6, N'PURCHASEORDER_9', N'PURCHASE ORDER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'PURCHASEORDER_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (7, N'Cash', N'RECEIPT', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'Cash_Header', N'VNo', N'')
-INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (8, N'ACCOUNTSENTRY', N'ACCOUNTS VOUCHER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'', N'Cash_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (1, N'SALES_1', N'SALES INVOICE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'SALES_Header+SALES_Body+Master_Account+Master_Product', N'SALES_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (2, N'SALES_3', N'ESTIMATE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'SALES_Header+SALES_Body+Master_Account+Master_Product', N'SALES_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (3, N'SALESRETURN_2', N'SALES RETURN', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'SALESRETURN_Header+SALESRETURN_Body+Master_Account+Master_Product', N'SALESRETURN_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (4, N'SALESORDER_4', N'SALES ORDER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'SALESORDER_Header+SALESORDER_Body+Master_Account+Master_Product', N'SALESORDER_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (5, N'PURCHASE_6', N'PURCHASE INVOICE', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'PURCHASE_Header+PURCHASE_Body+Master_Account+Master_Product', N'PURCHASE_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (6, N'PURCHASEORDER_9', N'PURCHASE ORDER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'PURCHASEORDER_Header+PURCHASEORDER_Body+Master_Account+Master_Product', N'PURCHASEORDER_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (7, N'Cash', N'RECEIPT', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'Cash_Header+Cash_Body+Master_Account', N'Cash_Header', N'VNo', N'')
+INSERT INTO GUI_Page_Settings (ID, BillFor, BillName, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, Zoom, BorderColor, BorderStyle, BorderWidth, MAll, MLeft, MRight, MBottom, MTop, SetDefault, PaperType, PaperRows, Height, Width, PrinterName, Tables, BaseTable, BaseField, Condition) VALUES (8, N'ACCOUNTSENTRY', N'ACCOUNTS VOUCHER', N'', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'0.5', N'-16777216', N'0.Solid', N'1', N'-1', 25, 25, 25, 25, 1, N'Standard', N'15', 600, 800, N'', N'Cash_Header+Cash_Body+Master_Account', N'Cash_Header', N'VNo', N'')
 SET IDENTITY_INSERT GUI_Page_Settings OFF
 SET IDENTITY_INSERT GUI_Line_Settings ON
 INSERT INTO GUI_Line_Settings (ID, Bill_ID, LineHead, LineName, Visible, Shape, ShapeX, ShapeY, ShapeX1, ShapeY1, BackType, BackColor, Border, BorderColor, BorderStyle, BorderWidth, Width, Height, OnPage, Condition) VALUES (1, 1, N'HEADER', N'Line1', 1, N'None', N'0', N'0', N'0', N'0', N'None', N'-1', N'False', N'-16777216', N'0.Solid', N'1', 750, 20, N'All', N'')

@@ -118,9 +118,11 @@ Partial Public Class frmLOTENTRY
                 Itemname.Properties.Items.Add(dt.Rows(i)(0))
             Next
             Purity.Properties.Items.Clear()
+            PPurity.Properties.Items.Clear()
             dt = General_Class.Get_Datatable("Select Name From Master_Group Where Category ='Purity' and Type='" & Itemtype.Text.Replace("'", "''") & "' Order by Value Desc")
             For i As Integer = 0 To dt.Rows.Count - 1
                 Purity.Properties.Items.Add(dt.Rows(i)(0))
+                PPurity.Properties.Items.Add(dt.Rows(i)(0))
             Next
             If ID = 0 Then LotNo.Text = General_Class.SingleInteger("Select Count(*) from Master_LotEntry", False) + 1
         Catch ex As Exception

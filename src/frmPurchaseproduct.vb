@@ -28,7 +28,7 @@ Partial Public Class frmPurchaseproduct
             If PURCHASETYPE <> "" Then Me.Text = PURCHASETYPE
             FillList(Itemcategory, "Select Distinct Category From Master_Product Where IsNull(Category,'')<>'' Order By Category")
             FillList(Itemtype, "Select Distinct Type From Master_Product Where IsNull(Type,'')<>'' Order By Type")
-            FillList(Purity, "Select Name From Master_Group Order By Name")
+            FillList(Purity, "Select Name From Master_Group Where Category='Purity' Order By Name")
             ' A new line takes the product's GST account; a line being edited keeps its own.
             If SL = 0 And Val(Itemname.Tag) <> 0 Then ProductInfo(Val(Itemname.Tag))
         Catch ex As Exception

@@ -7,7 +7,7 @@ Partial Public Class frmTagEntry_II
     Private Sub LoadLists()
         Dim Lists As String()() = {
             New String() {"Select Name From Master_Product Where IsNull(IsGroup,0)=0 Order By Name", "Productname"},
-            New String() {"Select Name From Master_Group Order By Name", "Purity"},
+            New String() {"Select Name From Master_Group Where Category='Purity' Order By Name", "Purity"},
             New String() {"Select Name From Master_Size Order By Name", "Size"},
             New String() {"Select Name From Master_Location Order By Name", "Location"},
             New String() {"Select Name From Master_Account Where AccountType=50 And IsGroup=0 Order By Name", "Tax"},

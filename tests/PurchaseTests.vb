@@ -48,12 +48,13 @@ Public Class PurchaseTests
         App.Pump()
     End Sub
 
-    ''' <summary>The line dialog: GOLD RING by its code, 2 pcs, 10 g less 0.5 g, touch 91.6, rate 5000, MC 300.</summary>
+    ''' <summary>The line dialog: GOLD RING by its code, purity 22K from its list, 2 pcs, 10 g less 0.5 g, touch 91.6, rate 5000, MC 300.</summary>
     Private Shared Sub AddLine(info As SelnoNix.frmPurchaseinfo)
         Dialogs.OnDialog(Of SelnoNix.frmPurchaseproduct)(
             Sub(p)
                 p.Itemcode.Text = "GR1"
                 Key(p.Itemcode, Keys.Enter)
+                p.Purity.SelectedIndex = p.Purity.Properties.Items.IndexOf("22K")
                 p.Pcs.Text = "2"
                 p.Grossweight.Text = "10"
                 p.Lesswt.Text = "0.5"
@@ -113,6 +114,7 @@ Public Class PurchaseTests
         ' 9.5 g net x 91.6% = 8.702 g pure; 8.702 x 5000 + 300 = 43810 taxable; GST 3% = 1314.30.
         Assert.Equal(8.702D, CDec(SqlStandIn.Scalar(db, "Select PureWeight From Purchase_Body Where IDV=" & id)))
         Assert.Equal(43810D, CDec(SqlStandIn.Scalar(db, "Select Taxable From Purchase_Body Where IDV=" & id)))
+        Assert.Equal(1314.3D, CDec(SqlStandIn.Scalar(db, "Select Tax From Purchase_Header Where ID=" & id)))
         Assert.Equal(45124.3D, CDec(SqlStandIn.Scalar(db, "Select NetValue From Purchase_Header Where ID=" & id)))
         Assert.Equal(45124D, CDec(SqlStandIn.Scalar(db, "Select InvoiceValue From Purchase_Header Where ID=" & id)))
 
@@ -122,11 +124,19 @@ Public Class PurchaseTests
         Dialogs.OnDialog(Of SelnoNix.frmPurchaseinfo)(
             Sub(info)
                 seen("again") = info.PGrid.Rows.Count & "|" & Find(Of Control)(info, "TInvoice").Text & "|" & info.TAccount.Text
+                ' The reopened line opens for edit in the line dialog.
+                Dialogs.OnDialog(Of SelnoNix.frmPurchaseproduct)(
+                    Sub(p)
+                        seen("line") = p.Itemname.Text & "|" & p.Purity.Text & "|" & p.Grossweight.Text
+                        p.Close()
+                    End Sub)
+                Raise(info.PGrid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(info.PGrid.Columns("EditButton").Index, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
                 info.Close()
             End Sub)
         list.GV.CurrentCell = list.GV.Rows(0).Cells("Editbutton")
         Raise(list.GV, "OnCellClick", New DataGridViewCellEventArgs(list.GV.Columns("Editbutton").Index, 0))
         Assert.Equal("1|PI-1|RAJ BULLION", seen("again"))
+        Assert.Equal("GOLD RING|22K|10", seen("line"))
         CloseChildren(main)
     End Sub
 
@@ -211,12 +221,11 @@ Public Class PurchaseTests
         Dim db = Company("PURCH_FLOW7")
         Dim main = App.Main()
         Dim q = Function(sql As String) SqlStandIn.Scalar(db, sql)
-        ' Masters the flow needs: the product sold by weight at the day's rate, a purity, a credit customer, old gold.
+        ' Masters the flow needs: the product sold by weight at the day's rate, a credit customer, old gold.
         q("UPDATE Master_Product SET Parent=N'GOLD', Pricetype=N'Weight Wise Rate', Company=1, ISGroup=0 WHERE Name='GOLD RING'")
         q("INSERT INTO Master_Unit (Name, Description, Qty) VALUES (N'PCS', N'PCS', 1)")
         q("UPDATE Master_Product SET Unit=(Select Min(ID) From Master_Unit Where Name='PCS') WHERE Name='GOLD RING'")
         q("INSERT INTO Master_Product (Name, Parent, Type, Pricetype, Unit, Company, ISGroup) VALUES (N'OLD GOLD', N'OLD', N'Gold', 0, 0, 1, 0)")
-        q("INSERT INTO Master_Group (Category, Name, Type, Value) VALUES ('PURITY', 'F22K', 'GOLD', 91.6)")
         q("INSERT INTO Master_Account (Name, Parent, Root, Child, PartyType, IsGroup, AccountType, Shortname, Company, Debit_OLD, Credit_OLD, TaxRate) VALUES (N'KUMAR', N'SUNDRY DEBTORS', N'ASSETS', N'SUNDRY DEBTORS', N'CUSTOMER', 0, 3, N'', 1, 0, 0, 0)")
         q("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
         Dim stock = Function(tag As String) CDec(q("Select IsNull(Sum(RQty)-Sum(IQty),0) From Torlarel_Stock Where TagNo='" & tag & "'"))
@@ -252,7 +261,7 @@ Public Class PurchaseTests
             lot.EntryType.Text = "PURCHASE"
             lot.Itemtype.Text = "GOLD"
             lot.Itemname.Text = "GOLD RING"
-            lot.PPurity.Text = "F22K"
+            lot.PPurity.Text = "22K"
             lot.Designer.Text = "RAJ BULLION"
             lot.BillNo.Text = pvno
             lot.Pcs.Text = "2"
@@ -289,6 +298,10 @@ Public Class PurchaseTests
             ClickOn(Ctl(sale, "TAccount"))
             ScanTag(sale, "FR701")
             Assert.Equal("30900", Ctl(sale, "LInvoicevalue").Text)
+            ' The line shows the columns of the template's sales layout.
+            Dim shown = sale.PGrid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(sale.PGrid.Rows(0).Cells(c.Index).Value & "")).ToList()
+            Assert.Equal(13, shown.Count)
+            Assert.Subset(shown.ToHashSet(), {"PRODUCT=GOLD RING", "TAG=FR701", "QTY=1", "WEIGHT=5", "RATE=6000", "AMOUNT=30900"}.ToHashSet())
             Dim o = CType(Ctl(sale, "O_DGV"), DataGridView)
             Dim ro = o.Rows.Add()
             o.Rows(ro).Cells("OProduct").Value = "OLD GOLD"
@@ -370,14 +383,13 @@ Public Class PurchaseTests
     Public Sub Tag_heavier_than_the_lot_balance_is_refused(run As Integer, first As String, second As String, stored As Integer)
         Dim db = Company("PURCH_LOT7_" & run)
         Dim main = App.Main()
-        SqlStandIn.Scalar(db, "INSERT INTO Master_Group (Category, Name, Type, Value) VALUES ('PURITY', 'F22K', 'GOLD', 91.6)")
         Dim refused As New List(Of String)
         Try
             App.Click(main.PR_LOT_ENTRY)
             Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
             lot.Itemtype.Text = "GOLD"
             lot.Itemname.Text = "GOLD RING"
-            lot.PPurity.Text = "F22K"
+            lot.PPurity.Text = "22K"
             lot.BillNo.Text = "PI-1"
             lot.Pcs.Text = "2"
             lot.GrsWeight.Text = "10"

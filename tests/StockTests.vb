@@ -99,14 +99,13 @@ Public Class StockTests
     Public Sub Tag_entry_saves_the_tag_in_the_batch_list()
         Dim main = Login()
         Dim db = company.Value
-        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
-            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product Where Name='TAGRING'")) = 0 Then
             SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix,Wholesale) Values('TAGRING','GOLD',0,'GOLD',1,'TR',0)")
         End If
         App.Click(main.PR_TAG_ENTRY)
         Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
         tag.Productname.Text = "TAGRING"
-        tag.Purity.Text = "T22K"
+        tag.Purity.Text = "22K"
         tag.TagNo.Text = "TR901"
         tag.Pieces.Text = "1"
         tag.GrsWeight.Text = "4.5"
@@ -118,7 +117,7 @@ Public Class StockTests
         Press(tag.BTNSave)
         CloseChildren(main)
         Assert.Equal("Stored Successfully", shown)
-        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='T22K' And B.BWeight=4.5 And B.OpeningStock=1")))
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='22K' And B.BWeight=4.5 And B.OpeningStock=1")))
     End Sub
 
     ''' <summary>The lot form takes stones and diamonds, given in carats (5 to the gram), off the gross weight.</summary>
@@ -182,14 +181,13 @@ Public Class StockTests
 
     ''' <summary>A one-piece tag saved through tag entry, as Tag_entry_saves_the_tag_in_the_batch_list does.</summary>
     Private Shared Sub SaveTag(main As MAINFORM, db As String, tagNo As String, weight As String)
-        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='T22K'")) = 0 Then
-            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','T22K','GOLD',91.6)")
+        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product Where Name='TAGRING'")) = 0 Then
             SqlStandIn.Scalar(db, "Insert Into Master_Product(Name,Parent,ISGroup,Type,Company,Prefix,Wholesale) Values('TAGRING','GOLD',0,'GOLD',1,'TR',0)")
         End If
         App.Click(main.PR_TAG_ENTRY)
         Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
         tag.Productname.Text = "TAGRING"
-        tag.Purity.Text = "T22K"
+        tag.Purity.Text = "22K"
         tag.TagNo.Text = tagNo
         tag.Pieces.Text = "1"
         tag.GrsWeight.Text = weight
@@ -249,7 +247,7 @@ Public Class StockTests
         Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
         lot.Itemtype.Text = "GOLD"
         lot.Itemname.Text = "TAGRING"
-        lot.PPurity.Text = "T22K"
+        lot.PPurity.Text = "22K"
         lot.Pcs.Text = "2"
         lot.GrsWeight.Text = "9"
         lot.TagNo.Text = "1"
@@ -267,10 +265,64 @@ Public Class StockTests
             End Sub)
         Press(lot.BTNSave)
         CloseChildren(main)
-        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where BillNo='LB1' And Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
+        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where BillNo='LB1' And Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='22K')"))
         Assert.Equal("TAGRING", product)
-        Assert.Equal("T22K", purity)
+        Assert.Equal("22K", purity)
         Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))
+    End Sub
+
+    ''' <summary>Product Master's tag list shows the columns of the template's layout; Grid Adjust hides one and renames
+    ''' another, and the list opened again lays itself out so.</summary>
+    <Fact>
+    Public Sub Tag_list_shows_its_columns_and_takes_the_grid_adjust_layout()
+        Dim main = Login()
+        Dim db = company.Value
+        SaveTag(main, db, "TR931", "3.5")
+        Dim shown As List(Of String) = Nothing
+        Dim openList = Sub(act As Action(Of MASTER_BATCH_new))
+                           App.Click(main.PR_PRODUCT_MASTER)
+                           Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+                           Dialogs.OnDialog(Of MASTER_BATCH_new)(
+                               Sub(b)
+                                   Try
+                                       Dim row = b.DGV.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("BatchNo").Value) = "TR931")
+                                       shown = b.DGV.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText & "=" & CStr(row.Cells(c.Index).Value & "")).ToList()
+                                       act(b)
+                                   Finally
+                                       b.Close()
+                                   End Try
+                               End Sub)
+                           Dim grid = CType(pm.Controls.Find("DGV", True)(0), DataGridView)
+                           grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Product").Value) = "TAGRING").Cells("Batch")
+                           GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                           App.Pump()
+                           CloseChildren(main)
+                       End Sub
+        Dim saved As String = Nothing
+        openList(Sub(b)
+                     Dialogs.OnDialog(Of Rep_Gridadjust)(
+                         Sub(g)
+                             Try
+                                 For Each r As DataGridViewRow In g.DGV.Rows
+                                     If CStr(r.Cells("Field").Value) = "HUID" Then r.Cells("Visiblity").Value = False
+                                     If CStr(r.Cells("Field").Value) = "BWeight" Then r.Cells("LabelName").Value = "GRS WT"
+                                 Next
+                                 Press(g.BTN_SAVE)
+                                 saved = Dialogs.Messages.LastOrDefault()
+                             Finally
+                                 g.Close()
+                             End Try
+                         End Sub)
+                     Press(b.BTN_GridAdjust)
+                 End Sub)
+        Dim before = shown
+        openList(Sub(b)
+                 End Sub)
+        Assert.Equal({"TAG=TR931", "HUID=", "WEIGHT=3.500"}, before.Take(3).ToArray())
+        Assert.Contains("QTY=1", before)
+        Assert.Contains("Data Stored Succeeded", saved)
+        Assert.Equal({"TAG=TR931", "GRS WT=3.500"}, shown.Take(2).ToArray())
+        Assert.DoesNotContain(shown, Function(h) h.StartsWith("HUID"))
     End Sub
 
     ''' <summary>Stock tally: the counter's tags load as actual stock; a scanned tag is verified, an unknown one is refused, and pending is what is left.</summary>
@@ -372,9 +424,6 @@ Public Class StockTests
         Dim main = Login()
         Dim db = company.Value
         MakeMasters(main)
-        If CInt(SqlStandIn.Scalar(db, "Select Count(*) From Master_Group Where Name='F22K'")) = 0 Then
-            SqlStandIn.Scalar(db, "Insert Into Master_Group(Category,Name,Type,Value) Values('PURITY','F22K','Gold',91.6)")
-        End If
         ' Sizes 12 and 14 from the product master's size list; then a group and a sized product with unit GMS kept at COUNTER 1.
         App.Click(main.PR_PRODUCT_MASTER)
         Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
@@ -398,6 +447,7 @@ Public Class StockTests
                 Press(f.BTNSave)
             End Sub)
         Press(pm.MPGroup)
+        Dim purities As List(Of String) = Nothing
         Dialogs.OnDialog(Of frmSEARCHDIALOG)(
             Sub(sd)
                 sd.SEARCHTXT.Text = "FL BANGLES"
@@ -410,6 +460,8 @@ Public Class StockTests
                 f.UnitTxt.Text = "GMS"
                 f.Stocklocationtxt.Text = "COUNTER 1"
                 f.Sizestockchk.Text = "YES"
+                purities = f.PurityTxt.Properties.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToList()
+                f.PurityTxt.SelectedIndex = purities.IndexOf("22K")
                 Press(f.BTNSave)
             End Sub)
         Press(pm.BTN_Newproduct)
@@ -418,7 +470,7 @@ Public Class StockTests
         App.Click(main.PR_LOT_ENTRY)
         Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
         lot.Itemname.Text = "FL BANGLE"
-        lot.PPurity.Text = "F22K"
+        lot.PPurity.Text = "22K"
         lot.Pcs.Text = "2"
         lot.GrsWeight.Text = "10"
         lot.TagNo.Text = "2"
@@ -451,8 +503,10 @@ Public Class StockTests
         CloseChildren(main)
         Assert.Contains("balance weight =6", refused)
         Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Size Where Name In ('12','14') And Type='Gold'")))
-        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Where P.Name='FL BANGLE' And P.Parent='FL BANGLES' And P.Size='YES' And U.Name='GMS'")))
-        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname='FL BANGLE')")))
+        ' The product's purity is picked from the template's gold purities; the lot and its two tags take it.
+        Assert.Equal({"18K", "22K", "24K"}, purities.OrderBy(Function(x) x).ToArray())
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Join Master_Group G On G.ID=P.Purity Where P.Name='FL BANGLE' And P.Parent='FL BANGLES' And P.Size='YES' And U.Name='GMS' And G.Name='22K'")))
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Join Master_Group G On G.ID=B.Purity Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And G.Name='22K' And B.Touch=91.6 And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname='FL BANGLE')")))
         ' Stock analysis lists both tags at COUNTER 1 with their sizes.
         App.Click(main.PR_STOCK_ANALYSIS)
         Dim sa = main.MdiChildren.OfType(Of frmStockAnalysis_V)().Single()
