@@ -1138,7 +1138,7 @@ CREATE TABLE [dbo].[SALES_Header] (
     [CashReceipt] decimal(18,3) NULL,
     [CashRefund] decimal(18,3) NULL,
     [Cheque] decimal(18,3) NULL,
-    [ChitCash] nvarchar(100) NULL,
+    [ChitCash] decimal(18,3) NULL,
     [Company] bigint NULL,
     [Credit] decimal(18,3) NULL,
     [Customer] nvarchar(100) NULL,
