@@ -470,7 +470,7 @@ Public Class StockTests
         App.Click(main.PR_LOT_ENTRY)
         Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
         lot.Itemname.Text = "FL BANGLE"
-        lot.PPurity.Text = "22K"
+        lot.PPurity.SelectedIndex = lot.PPurity.Properties.Items.IndexOf("22K")
         lot.Pcs.Text = "2"
         lot.GrsWeight.Text = "10"
         lot.TagNo.Text = "2"
@@ -483,6 +483,7 @@ Public Class StockTests
                         t.GrsWeight.Text = weight
                         Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
                         Press(t.BTNSave)
+                        If t.Visible Then t.Close()
                     End Sub
         Dialogs.OnDialog(Of frmTagEntry_II)(Sub(t) tagIt(t, "FLB1", "12", "4"))
         Dialogs.OnDialog(Of frmTagEntry_II)(
