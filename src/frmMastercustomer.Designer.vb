@@ -120,7 +120,7 @@ Partial Class frmMastercustomer
         Me.MPName.Name = "MPName"
         Me.MPName.Size = New System.Drawing.Size(526, 27)
         Me.MPName.TabIndex = 27
-        Me.MPName.Text = "Account"
+        Me.MPName.Text = ""
         '
         'BTN_Refresh
         '

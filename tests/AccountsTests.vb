@@ -131,6 +131,7 @@ Public Class AccountsTests
             End Sub)
         Press(list.BTN_Newaccount)
         Assert.Equal("MADURAI", CStr(Q("Select City From Master_Account Where Fullname='RAVI KUMAR' And AccountType=3")))
+        Assert.Equal("SUNDRY DEBTORS", CStr(Q("Select Parent From Master_Account Where Fullname='RAVI KUMAR'")))
         Assert.Contains(Ctl(Of DataGridView)(list, "DGV").Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value).StartsWith("RAVI KUMAR"))
     End Sub
 
