@@ -28,6 +28,30 @@ Partial Public Class frmLOTENTRY
         Close()
     End Sub
 
+    Private Sub Designer_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles Designer.ButtonClick
+        Using frmsearch = New frmSEARCHDIALOG
+            frmsearch.Tag = "ACCOUNT"
+            frmsearch.AccessibleDescription = " AND accounttype IN (4)"
+            If frmsearch.ShowDialog = Windows.Forms.DialogResult.OK Then Designer.Text = frmsearch.SEARCHTXT.Text
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Bill No is picked from the supplier's purchase lines not yet lotted; the line gives the bill
+    ''' number, the product and the weight.
+    ''' </summary>
+    Private Sub BillNo_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BillNo.ButtonClick
+        Using frmsearch = New frmSEARCHDIALOG
+            frmsearch.Tag = "LOT_PURCHASEBILL"
+            frmsearch.AccessibleName = General_Class.SingleInteger("Select ID From Master_Account Where Name='" & Designer.Text.Replace("'", "''") & "'", False)
+            If frmsearch.ShowDialog = Windows.Forms.DialogResult.OK AndAlso frmsearch.DGV.CurrentRow IsNot Nothing Then
+                BillNo.Text = frmsearch.SEARCHTXT.Text
+                Itemname.Text = frmsearch.DGV.CurrentRow.Cells("Product").Value
+                GrsWeight.Text = frmsearch.DGV.CurrentRow.Cells("Weight").Value
+            End If
+        End Using
+    End Sub
+
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Close()
     End Sub

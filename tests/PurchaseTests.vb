@@ -247,12 +247,13 @@ Public Class PurchaseTests
             Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
             lot.EntryType.Text = "PURCHASE"
             lot.Itemtype.Text = "GOLD"
-            lot.Itemname.Text = "GOLD RING"
             lot.PPurity.Text = "F22K"
-            lot.Designer.Text = "RAJ BULLION"
-            lot.BillNo.Text = pvno
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "RAJ"))
+            lot.Designer.Controls.OfType(Of Button)().Single().PerformClick()
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, pvno))
+            lot.BillNo.Controls.OfType(Of Button)().Single().PerformClick()
+            App.Pump()
             lot.Pcs.Text = "2"
-            lot.GrsWeight.Text = "10"
             lot.TagNo.Text = "2"
             For Each t In {"FR701", "FR702"}
                 Dim tagNo = t
@@ -363,7 +364,6 @@ Public Class PurchaseTests
             lot.Itemtype.Text = "GOLD"
             lot.Itemname.Text = "GOLD RING"
             lot.PPurity.Text = "F22K"
-            lot.BillNo.Text = "PI-1"
             lot.Pcs.Text = "2"
             lot.GrsWeight.Text = "10"
             lot.TagNo.Text = "2"

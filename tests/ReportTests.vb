@@ -165,12 +165,14 @@ Public Class ReportTests
         App.Click(main.PR_LOT_ENTRY)
         Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
         lot.EntryType.Text = "PURCHASE"
-        lot.Itemname.Text = "RING"
         lot.PPurity.Text = "22K"
-        lot.Designer.Text = supplier
-        lot.BillNo.Text = "PI-1"
+        ' The supplier, then its purchase line (bill, product and weight), picked with the boxes' buttons.
+        SearchFor("GOLD SUP")
+        lot.Designer.Controls.OfType(Of Button)().Single().PerformClick()
+        SearchFor("PI-1")
+        lot.BillNo.Controls.OfType(Of Button)().Single().PerformClick()
+        App.Pump()
         lot.Pcs.Text = "2"
-        lot.GrsWeight.Text = "10"
         lot.TagNo.Text = "1"
         Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(f)
                                                           f.TagNo.Text = "T1"

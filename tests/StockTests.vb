@@ -298,7 +298,6 @@ Public Class StockTests
         lot.Pcs.Text = "2"
         lot.GrsWeight.Text = "9"
         lot.TagNo.Text = "1"
-        lot.BillNo.Text = "LB1"
         Dim product As String = Nothing, purity As String = Nothing
         Dialogs.OnDialog(Of frmTagEntry_II)(
             Sub(t)
@@ -312,7 +311,7 @@ Public Class StockTests
             End Sub)
         Press(lot.BTNSave)
         CloseChildren(main)
-        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where BillNo='LB1' And Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
+        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
         Assert.Equal("TAGRING", product)
         Assert.Equal("T22K", purity)
         Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))

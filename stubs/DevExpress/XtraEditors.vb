@@ -745,7 +745,6 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Private Sub OnButtonControlClick(sender As Object, e As EventArgs)
-            If Properties.ReadOnly Then Return
             PerformClick(CType(CType(sender, Button).Tag, DevExpress.XtraEditors.Controls.EditorButton))
         End Sub
 
