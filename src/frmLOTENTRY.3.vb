@@ -1,7 +1,7 @@
 Partial Public Class frmLOTENTRY
 
     ''' <summary>
-    ''' Saves the lot in Master_LotEntry, the table tag entry reads its lots from (product by name,
+    ''' Saves the lot in Master_LotEntry, the table tag entry reads its lots from (product as product ID,
     ''' designer as account ID, purity as group ID), then opens tag entry for the lot once per tag
     ''' asked for in No of Tags, until one is cancelled.
     ''' </summary>
@@ -12,13 +12,14 @@ Partial Public Class frmLOTENTRY
         End If
         Dim DesignerId As Integer = General_Class.SingleInteger("Select ID From Master_Account Where Name='" & Designer.Text.Replace("'", "''") & "'", False)
         Dim PurityId As Integer = General_Class.SingleInteger("Select ID From Master_Group Where Category='Purity' And Name='" & PPurity.Text.Replace("'", "''") & "'", False)
+        Dim ProductId As Integer = General_Class.SingleInteger("Select ID From Master_Product Where Name='" & Itemname.Text.Replace("'", "''") & "'", False)
         Dim Dt As Date = Now.Date
         If TypeOf TDate.EditValue Is Date Then Dt = CDate(TDate.EditValue)
         If ID = 0 Then
-            If Not General_Class.Cmd_Execute("Insert Into Master_LotEntry(Date,BillNo,Designer,GrsWeight,LotNo,OrderNo,Pcs,PPurity,Productname,PTouch,PWastagesRate,VAType,WeightRate) Values('" & Format(Dt, "yyyy-MM-dd") & "','" & BillNo.Text.Replace("'", "''") & "','" & DesignerId & "','" & Val(GrsWeight.Text) & "','" & LotNo.Text.Replace("'", "''") & "','" & OrderNo.Text.Replace("'", "''") & "','" & Val(Pcs.Text) & "','" & PurityId & "','" & Itemname.Text.Replace("'", "''") & "','" & Val(PTouch.Text) & "','" & Val(PWastagesRate.Text) & "','" & VAType.Text.Replace("'", "''") & "','" & Val(TWeightrate.Text) & "')") Then Exit Sub
+            If Not General_Class.Cmd_Execute("Insert Into Master_LotEntry(Date,BillNo,Designer,GrsWeight,LotNo,OrderNo,Pcs,PPurity,Productname,PTouch,PWastagesRate,VAType,WeightRate) Values('" & Format(Dt, "yyyy-MM-dd") & "','" & BillNo.Text.Replace("'", "''") & "','" & DesignerId & "','" & Val(GrsWeight.Text) & "','" & LotNo.Text.Replace("'", "''") & "','" & OrderNo.Text.Replace("'", "''") & "','" & Val(Pcs.Text) & "','" & PurityId & "','" & ProductId & "','" & Val(PTouch.Text) & "','" & Val(PWastagesRate.Text) & "','" & VAType.Text.Replace("'", "''") & "','" & Val(TWeightrate.Text) & "')") Then Exit Sub
             ID = General_Class.SingleInteger("Select Max(ID) From Master_LotEntry", False)
         Else
-            If Not General_Class.Cmd_Execute("Update Master_LotEntry Set Date='" & Format(Dt, "yyyy-MM-dd") & "',BillNo='" & BillNo.Text.Replace("'", "''") & "',Designer='" & DesignerId & "',GrsWeight='" & Val(GrsWeight.Text) & "',OrderNo='" & OrderNo.Text.Replace("'", "''") & "',Pcs='" & Val(Pcs.Text) & "',PPurity='" & PurityId & "',Productname='" & Itemname.Text.Replace("'", "''") & "',PTouch='" & Val(PTouch.Text) & "',PWastagesRate='" & Val(PWastagesRate.Text) & "',VAType='" & VAType.Text.Replace("'", "''") & "',WeightRate='" & Val(TWeightrate.Text) & "' Where ID='" & ID & "'") Then Exit Sub
+            If Not General_Class.Cmd_Execute("Update Master_LotEntry Set Date='" & Format(Dt, "yyyy-MM-dd") & "',BillNo='" & BillNo.Text.Replace("'", "''") & "',Designer='" & DesignerId & "',GrsWeight='" & Val(GrsWeight.Text) & "',OrderNo='" & OrderNo.Text.Replace("'", "''") & "',Pcs='" & Val(Pcs.Text) & "',PPurity='" & PurityId & "',Productname='" & ProductId & "',PTouch='" & Val(PTouch.Text) & "',PWastagesRate='" & Val(PWastagesRate.Text) & "',VAType='" & VAType.Text.Replace("'", "''") & "',WeightRate='" & Val(TWeightrate.Text) & "' Where ID='" & ID & "'") Then Exit Sub
         End If
         For i As Integer = 1 To Math.Max(1, CInt(Val(TagNo.Text)))
             Dim Tag As New frmTagEntry_II

@@ -102,7 +102,7 @@ Partial Public Class frmTagEntry_II
         TImage.Tag = "" : TImage.ImageLocation = Nothing
         GrsWeight.Tag = 0
         If LotNo <> 0 Then
-            Dim DT As DataTable = Get_Datatable("Select IsNull(ProductName,'') as ProductName,IsNull(GrsWeight,0) as GrsWeight,IsNull(PTouch,0) as PTouch,IsNull(PWastagesRate,0) as PWastagesRate,(Select Name From Master_Group Where ID=L.PPurity) as PurityName,IsNull(BillNo,'') as BillNo,IsNull(WeightRate,0) as WeightRate From Master_LotEntry L Where ID='" & LotNo & "'")
+            Dim DT As DataTable = Get_Datatable("Select IsNull((Select Name From Master_Product Where ID=L.ProductName),'') as ProductName,IsNull(GrsWeight,0) as GrsWeight,IsNull(PTouch,0) as PTouch,IsNull(PWastagesRate,0) as PWastagesRate,(Select Name From Master_Group Where ID=L.PPurity) as PurityName,IsNull(BillNo,'') as BillNo,IsNull(WeightRate,0) as WeightRate From Master_LotEntry L Where ID='" & LotNo & "'")
             If DT.Rows.Count <> 0 Then
                 Productname.Text = DT.Rows(0)("ProductName")
                 Titletxt.Text = DT.Rows(0)("ProductName")

@@ -271,6 +271,16 @@ Public Class PurchaseTests
             Next
             ClickOn(lot.BTNSave)
             CloseChildren(main)
+            ' The lotted purchase line is no longer offered to a new lot.
+            App.Click(main.PR_LOT_ENTRY)
+            main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single().Designer.Text = "RAJ BULLION"
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s)
+                                                               seen("offered") = s.DGV.Rows.Count
+                                                               s.Close()
+                                                           End Sub)
+            main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single().BillNo.Controls.OfType(Of Button)().Single().PerformClick()
+            CloseChildren(main)
+            Assert.Equal(0, seen("offered"))
             ' Each tag takes what is left of the lot's weight as its limit, and the lot's bill and supplier.
             Assert.Equal(10.0, seen("leftFR701"))
             Assert.Equal(5.0, seen("leftFR702"))

@@ -311,7 +311,7 @@ Public Class StockTests
             End Sub)
         Press(lot.BTNSave)
         CloseChildren(main)
-        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
+        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where Productname=(Select ID From Master_Product Where Name='TAGRING') And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='T22K')"))
         Assert.Equal("TAGRING", product)
         Assert.Equal("T22K", purity)
         Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))
@@ -552,7 +552,7 @@ Public Class StockTests
         Assert.Contains("balance weight =6", refused)
         Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Size Where Name In ('12','14') And Type='Gold'")))
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Where P.Name='FL BANGLE' And P.Parent='FL BANGLES' And P.Size='YES' And U.Name='GMS'")))
-        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname='FL BANGLE')")))
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname=(Select ID From Master_Product Where Name='FL BANGLE'))")))
         ' Stock analysis lists both tags at COUNTER 1 with their sizes.
         App.Click(main.PR_STOCK_ANALYSIS)
         Dim sa = main.MdiChildren.OfType(Of frmStockAnalysis_V)().Single()
