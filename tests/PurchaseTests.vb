@@ -256,12 +256,13 @@ Public Class PurchaseTests
             Dim lot = main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single()
             lot.EntryType.Text = "PURCHASE"
             lot.Itemtype.Text = "GOLD"
-            lot.Itemname.Text = "GOLD RING"
             lot.PPurity.Text = "22K"
-            lot.Designer.Text = "RAJ BULLION"
-            lot.BillNo.Text = pvno
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "RAJ"))
+            lot.Designer.Controls.OfType(Of Button)().Single().PerformClick()
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, pvno))
+            lot.BillNo.Controls.OfType(Of Button)().Single().PerformClick()
+            App.Pump()
             lot.Pcs.Text = "2"
-            lot.GrsWeight.Text = "10"
             lot.TagNo.Text = "2"
             For Each t In {"FR701", "FR702"}
                 Dim tagNo = t
@@ -279,6 +280,16 @@ Public Class PurchaseTests
             Next
             ClickOn(lot.BTNSave)
             CloseChildren(main)
+            ' The lotted purchase line is no longer offered to a new lot.
+            App.Click(main.PR_LOT_ENTRY)
+            main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single().Designer.Text = "RAJ BULLION"
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s)
+                                                               seen("offered") = s.DGV.Rows.Count
+                                                               s.Close()
+                                                           End Sub)
+            main.MdiChildren.OfType(Of SelnoNix.frmLOTENTRY)().Single().BillNo.Controls.OfType(Of Button)().Single().PerformClick()
+            CloseChildren(main)
+            Assert.Equal(0, seen("offered"))
             ' Each tag takes what is left of the lot's weight as its limit, and the lot's bill and supplier.
             Assert.Equal(10.0, seen("leftFR701"))
             Assert.Equal(5.0, seen("leftFR702"))
@@ -375,7 +386,6 @@ Public Class PurchaseTests
             lot.Itemtype.Text = "GOLD"
             lot.Itemname.Text = "GOLD RING"
             lot.PPurity.Text = "22K"
-            lot.BillNo.Text = "PI-1"
             lot.Pcs.Text = "2"
             lot.GrsWeight.Text = "10"
             lot.TagNo.Text = "2"

@@ -296,7 +296,6 @@ Public Class StockTests
         lot.Pcs.Text = "2"
         lot.GrsWeight.Text = "9"
         lot.TagNo.Text = "1"
-        lot.BillNo.Text = "LB1"
         Dim product As String = Nothing, purity As String = Nothing
         Dialogs.OnDialog(Of frmTagEntry_II)(
             Sub(t)
@@ -310,7 +309,7 @@ Public Class StockTests
             End Sub)
         Press(lot.BTNSave)
         CloseChildren(main)
-        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where BillNo='LB1' And Productname='TAGRING' And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='22K')"))
+        Dim lotId = CLng(SqlStandIn.Scalar(db, "Select ID From Master_LotEntry Where Productname=(Select ID From Master_Product Where Name='TAGRING') And GrsWeight=9 And Pcs=2 And PPurity=(Select ID From Master_Group Where Name='22K')"))
         Assert.Equal("TAGRING", product)
         Assert.Equal("22K", purity)
         Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))
@@ -608,7 +607,7 @@ Public Class StockTests
         ' The product's purity is picked from the template's gold purities; the lot and its two tags take it.
         Assert.Equal({"18K", "22K", "24K"}, purities.OrderBy(Function(x) x).ToArray())
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_Product P Join Master_Unit U On U.ID=P.Unit Join Master_Group G On G.ID=P.Purity Where P.Name='FL BANGLE' And P.Parent='FL BANGLES' And P.Size='YES' And U.Name='GMS' And G.Name='22K'")))
-        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Join Master_Group G On G.ID=B.Purity Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And G.Name='22K' And B.Touch=91.6 And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname='FL BANGLE')")))
+        Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Size S On S.ID=B.Size Join Master_Location L On L.ID=B.Location Join Master_Group G On G.ID=B.Purity Where B.BatchNo In ('FLB1','FLB2') And L.Name='COUNTER 1' And G.Name='22K' And B.Touch=91.6 And B.LotNo=(Select Max(ID) From Master_LotEntry Where Productname=(Select ID From Master_Product Where Name='FL BANGLE'))")))
         ' Stock analysis lists both tags at COUNTER 1 with their sizes.
         App.Click(main.PR_STOCK_ANALYSIS)
         Dim sa = main.MdiChildren.OfType(Of frmStockAnalysis_V)().Single()
