@@ -21,9 +21,10 @@ Partial Public Class Master_Salesreturn_Jwellary
                 Dim LessStoneWeight As Decimal = Val(PGrid.Rows(RN).Cells(Me.LessStoneWeight.Name).Value)
                 Dim NetWeightValue As Decimal = Weight - LessStoneWeight
                 PGrid.Rows(RN).Cells(NetWeight.Name).Value = NetWeightValue
-                ' Wastage is a percentage of the full Weight, before the stone is deducted.
-                ' Example: weight 10, stone 1, rate 8 gives wastage 0.8 and gross weight 9.8.
-                Dim WastageAmount As Decimal = Val(PGrid.Rows(RN).Cells(WastagesRate.Name).Value) * 0.01 * Val(PGrid.Rows(RN).Cells(Me.Weight.Name).Value)
+                ' WastagesRate holds the wastage weight, as on the sales form, and Wastages gets its
+                ' percent of the full Weight. Example: weight 10, stone 1, wastage 0.8 gives 8% and
+                ' gross weight 9.8.
+                Dim WastageAmount As Decimal = Val(PGrid.Rows(RN).Cells(WastagesRate.Name).Value)
                 Dim GrossWeight As Decimal = NetWeightValue + WastageAmount
                 Dim GrossWeightQuantity As Decimal = GrossWeight
                 ' For pricing, the gross weight replaces the quantity. The Quantity cell itself
@@ -41,7 +42,7 @@ Partial Public Class Master_Salesreturn_Jwellary
                 ' is 1500 tax and a net of 51500.
                 TAXTotal = Val(PGrid.Rows(RN).Cells(TAXAmount.Name).Tag) / 100 * NetTotal
                 TotalPrice = NetTotal + TAXTotal
-                PGrid.Rows(RN).Cells(Wastages.Name).Value = Math.Round(WastageAmount, 4)
+                PGrid.Rows(RN).Cells(Wastages.Name).Value = If(Weight <> 0, Math.Round(WastageAmount / Weight * 100, 3), 0)
                 PGrid.Rows(RN).Cells(NetAmount.Name).Value = Math.Round(TotalPrice, 2)
                 PGrid.Rows(RN).Cells(Taxable.Name).Value = Math.Round(NetTotal, 2)
                 PGrid.Rows(RN).Cells(TAXAmount.Name).Value = Math.Round(TAXTotal, 2)
@@ -95,7 +96,7 @@ Partial Public Class Master_Salesreturn_Jwellary
                 Try
                     GrossTotal += Val(PGrid.Rows(RN).Cells(Gross.Name).Value)
                     QTY += Val(PGrid.Rows(RN).Cells(Quantity.Name).Value)
-                    Wastage += Val(PGrid.Rows(RN).Cells(Wastages.Name).Value)
+                    Wastage += Val(PGrid.Rows(RN).Cells(WastagesRate.Name).Value)
                     ' A DBNull weight is written back to the grid as 0 before it is summed.
                     If IsDBNull(PGrid.Rows(RN).Cells(Me.Weight.Name).Value) Then PGrid.Rows(RN).Cells(Me.Weight.Name).Value = 0
                     Weight += Val(PGrid.Rows(RN).Cells(Me.Weight.Name).Value)

@@ -164,9 +164,9 @@ Partial Public Class Master_Salesreturn_Jwellary
             Dim EDIT As New frmJwelldata
             EDIT.Titletxt.Text = PGrid.Rows(i).Cells(Product.Name).Value
             EDIT.tweight.Text = Val(PGrid.Rows(i).Cells(Weight.Name).Value)
-            ' On this form WastagesRate is the wastage percent and Wastages the wastage weight.
-            EDIT.twastage.Text = Val(PGrid.Rows(i).Cells(WastagesRate.Name).Value)
-            EDIT.TwastageRate.Text = Val(PGrid.Rows(i).Cells(Wastages.Name).Value)
+            ' As on the sales form, WastagesRate is the wastage weight and Wastages its percent of the weight.
+            EDIT.twastage.Text = (Val(PGrid.Rows(i).Cells(WastagesRate.Name).Value) / Val(PGrid.Rows(i).Cells(Weight.Name).Value)) * 100
+            EDIT.TwastageRate.Text = Val(PGrid.Rows(i).Cells(WastagesRate.Name).Value)
             EDIT.tmakingcharge.Text = Val(PGrid.Rows(i).Cells(MakingCharge.Name).Value)
             EDIT.tdiscount.Text = Val(PGrid.Rows(i).Cells(DiscountAmount.Name).Value)
             EDIT.trate.Text = Val(PGrid.Rows(i).Cells(SalesRate.Name).Value)
@@ -176,8 +176,8 @@ Partial Public Class Master_Salesreturn_Jwellary
             EDIT.TQty.Text = Val(PGrid.Rows(i).Cells(Quantity.Name).Value)
             If EDIT.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PGrid.Rows(i).Cells(Weight.Name).Value = Val(EDIT.tweight.Text)
-                PGrid.Rows(i).Cells(WastagesRate.Name).Value = Val(EDIT.twastage.Text)
-                PGrid.Rows(i).Cells(Wastages.Name).Value = Val(EDIT.TwastageRate.Text)
+                PGrid.Rows(i).Cells(WastagesRate.Name).Value = Val(EDIT.TwastageRate.Text)
+                PGrid.Rows(i).Cells(Wastages.Name).Value = Val(EDIT.twastage.Text)
                 PGrid.Rows(i).Cells(MakingCharge.Name).Value = Val(EDIT.tmakingcharge.Text)
                 PGrid.Rows(i).Cells(DiscountAmount.Name).Value = Val(EDIT.tdiscount.Text)
                 PGrid.Rows(i).Cells(SalesRate.Name).Value = Val(EDIT.trate.Text)

@@ -267,6 +267,20 @@ Namespace DevExpress.XtraLayout
             Invalidate()
         End Sub
 
+        ''' <summary>The form's auto-scaling scales the table columns and rows given in pixels with the controls placed in them.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            If _root Is Nothing Then Return
+            For Each g In Items.OfType(Of LayoutControlGroup)().Concat({_root})
+                For Each c In g.OptionsTableLayoutGroup.ColumnDefinitions.Where(Function(d) d.SizeType <> SizeType.Percent)
+                    c.Width *= factor.Width
+                Next
+                For Each rd In g.OptionsTableLayoutGroup.RowDefinitions.Where(Function(d) d.SizeType <> SizeType.Percent)
+                    rd.Height *= factor.Height
+                Next
+            Next
+        End Sub
+
         ''' <summary>Sizes of table columns or rows: Absolute/AutoSize in pixels, Percent share what is left.</summary>
         Private Shared Function Sizes(defs As IList(Of KeyValuePair(Of SizeType, Double)), total As Integer) As Integer()
             Dim result(defs.Count - 1) As Integer
