@@ -212,6 +212,15 @@ Partial Public Class MAINFORM
     Private Sub SI_CUSTOMER_ORDER_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SI_CUSTOMER_ORDER.ItemClick
         Dim frm As New frmOrderform
         frm.Text = "Order"
+        ' A new order is for the customer picked here, dated today, as the pawn payment opener does.
+        Using S As New frmSEARCHDIALOG With {.Tag = "ACCOUNT", .AccessibleDescription = " and AccountType in (3)"}
+            If S.ShowDialog() = DialogResult.OK AndAlso Val(S.SEARCHTXT.Tag) <> 0 Then
+                frm.LAccount.Tag = Val(S.SEARCHTXT.Tag)
+                frm.LAccount.Text = S.SEARCHTXT.Text
+            End If
+        End Using
+        frm.LDate.Tag = Format(Now.Date, "yyyy-MM-dd")
+        frm.LDate.Text = Format(Now.Date, "dd/MM/yyyy")
         OpenChild(frm)
     End Sub
 

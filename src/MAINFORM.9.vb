@@ -41,7 +41,7 @@ Partial Public Class MAINFORM
         Dim SALESOPT As String = DATES & vbCr & RqLine("textname1", "Customer", CUST) & vbCr & RqLine("textname2", "Bill No (e.g. S1 to 20)")
         RqSet(SI_SALES_BILL_SUMMARY, SALESHEAD & " Order By H.Date,H.VNo", SALESOPT, "4,5,6,7,8,9,10,11,12,13~4,5.0,6,7,8,9,10,11,12,13" & L, "Sales Summary From #fromdate# To #todate# #textname1#")
         RqSet(SI_ESTIMATE_SUMMARY, SALESHEAD & " And H.Type Like '%ESTIMATE%' Order By H.Date,H.VNo", SALESOPT, "4,5,6,7,8,9,10,11,12,13~4,5.0,6,7,8,9,10,11,12,13" & L, "Estimate Summary From #fromdate# To #todate# #textname1#")
-        RqSet(SI_APPROVAL_SUMMARY, SALESHEAD & " And H.Type Like '%APPROVAL%' Order By H.Date,H.VNo", SALESOPT, "4,5,6,7,8,9,10,11,12,13~4,5.0,6,7,8,9,10,11,12,13" & L, "Approval Summary From #fromdate# To #todate# #textname1#")
+        RqSet(SI_APPROVAL_SUMMARY, SALESHEAD.Replace("Sales_Header", "SalesOrder_Header").Replace("Sales_Body", "SalesOrder_Body") & " And H.InvoiceType='SALES APPROVAL' Order By H.Date,H.VNo", SALESOPT, "4,5,6,7,8,9,10,11,12,13~4,5.0,6,7,8,9,10,11,12,13" & L, "Approval Summary From #fromdate# To #todate# #textname1#")
 
         Dim SALESBODY As String = "Select H.VNo,Convert(Varchar(10),H.Date,103) as Date," & RqAN("H.Account") & " as Customer," & RqPN("B.Product") & " as Product,(Select BatchNo From Master_BatchList Where ID=B.BatchNo) as TagNo," &
             "Convert(Decimal(15,3),IsNull(B.Quantity,0)) as Qty,Convert(Decimal(15,3),IsNull(B.Weight,0)) as Weight,Convert(Decimal(15,3),IsNull(B.NetWeight,0)) as NetWeight,Convert(Decimal(15,3),IsNull(B.Wastages,0)) as Wastages,Convert(Decimal(15,2),IsNull(B.MakingCharge,0)) as MC," &

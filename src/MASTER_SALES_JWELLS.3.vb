@@ -81,6 +81,8 @@ Partial Public Class MASTER_SALES_JWELLS
             End If
             Action = "insert"
             If TABLE = "SALES" Then General_Class.Cmd_Execute("UPDATE SALES_Header SET InvoiceType=(Select Name From Master_Account Where ID=" & Val(Salestype.Tag) & ") Where VNo='" & TInvoice.Text & "'")
+            ' A bill out on approval is marked as the approval readers look for it.
+            If TABLE = "SALESORDER" Then General_Class.Cmd_ExecuteParameter("UPDATE SALESORDER_Header SET InvoiceType='SALES APPROVAL' Where VNo=@VNo", New Hashtable From {{"@VNo", TInvoice.Text}})
         Else
             SaveStatus = General_Class.Cmd_Execute("UPDATE " & TABLE & "_Header SET VoucherAccount=" & Voucher & ",Account=" & TAccount.Tag & ",Contra=1,Doctor=NULL,Patient=NULL,Pricelist='" & TPricelist.Text & "',BankAccount=" & CreditCard & ", BankReceipt='" & Val(LCard.Text) & "',Voucher='" & Val(LVoucher.Text) & "',Date='" & ACCDATE & "',BillTime='" & BILLTIME & "',Quantity='" & Val(LQty.Text) & "',FreeProductQty='" & Val(LFreeQtyText) & "',TotalItems='" & Val(PGrid.RowCount) & "',Tax='" & Val(LTax.Text) & "',Discount='" & Val(LDiscountText) & "',Discount1='" & Val(LDiscount_II.Text) & "',PointDiscount='" & Val(0) & "',NetAmount='" & Val(LNetamount.Text) & "',InvoiceValue='" & InvoiceValue & "',RoundedPaise='" & Roundoffpaise & "',Salesman=NULL,Systemname='" & MAINFORM.SERVERNAME.Caption.Split("\")(0) & "',Status=0,TowardsVNo='',Gross='" & Val(Grossamount) & "',Netcharges='" & Val(LOldGold.Text) & "',ChitCash='" & Val(ChitLBL.Text) & "',CashAccount=" & CashAccount & ",Remarks1='',CashReceipt='" & Cashreceipt & "',CashRefund='" & Val(LRefund.Text) & "' Where VNo='" & TInvoice.Text & "'")
             If SaveStatus Then
