@@ -309,6 +309,8 @@ Public Class SalesTests
     Public Sub Customer_order_is_booked_with_its_line()
         Company()
         Try
+            ' No customer picked in the opener's search.
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d) d.Close())
             App.Click(main.SI_CUSTOMER_ORDER)
             Dim frm = Child(Of SelnoNix.frmOrderform)()
             Assert.NotNull(frm)
@@ -575,6 +577,201 @@ Public Class SalesTests
             Assert.Equal(vno, C(frm, "TInvoice").Text)
             Assert.Equal(1, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             Assert.Equal(61800D, CDec(C(frm, "LInvoicevalue").Text))
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    ' ---- Issue 23: a wastage line returned, a tag out on approval, a new customer order ----
+
+    Private Shared i23Made As Boolean
+
+    Private Shared Sub Press(c As Object)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Answers the next search dialog as a user does: types the text and takes the first row with Enter.</summary>
+    Private Shared Sub Pick(text As String)
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                           d.SEARCHTXT.Text = text
+                                                           App.Pump()
+                                                           Key(d.SEARCHTXT, Keys.Enter)
+                                                       End Sub)
+    End Sub
+
+    ''' <summary>Company SALES_I23 as a user sets it up: a counter (Location Update), the GMS unit and the gold product I23 RING
+    ''' sold by weight in its group (Product Master), the customer KAVYA (Customers) and the day's gold rate 6000 (the sales bill's rate).</summary>
+    Private Shared Sub I23Company()
+        Dialogs.Clear()
+        db = "SALES_I23"
+        If Not i23Made Then NewCompany(db)
+        main = Session.Login(db, "ADMIN", "admin")
+        If i23Made Then Return
+        i23Made = True
+        App.Click(main.PR_LOCATION_UPDATE)
+        Dim loc = Child(Of SelnoNix.frmLocation)()
+        Dialogs.OnDialog(Of SelnoNix.MASTER_SECTION)(Sub(f)
+                                                          f.Typetxt.Text = "GOLD" : f.NameTxt.Text = "SHOWROOM"
+                                                          Press(f.BTNSave) : f.Close()
+                                                      End Sub)
+        Press(loc.BTNSECTION)
+        Dialogs.OnDialog(Of SelnoNix.MASTER_LOCATION)(Sub(f)
+                                                           f.Sectiontxt.Text = "SHOWROOM" : f.NameTxt.Text = "COUNTER 1" : f.Shortnametxt.Text = "C1"
+                                                           Press(f.BTNSave) : f.Close()
+                                                       End Sub)
+        Press(loc.BTNCOUNTER)
+        CloseAll()
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = Child(Of SelnoNix.Master_Product)()
+        Dialogs.OnDialog(Of SelnoNix.MASTER_Unit)(Sub(f)
+                                                       f.NameTxt.Text = "GMS" : f.RateTxt.Text = "1"
+                                                       Press(f.BTNSave) : f.Close()
+                                                   End Sub)
+        Press(pm.SimpleButton1)
+        ' The group I23 RINGS, then the product in it.
+        For Each name In {"I23 RINGS", "I23 RING"}
+            Dim n = name
+            Dialogs.OnDialog(Of SelnoNix.frmProduct)(Sub(f)
+                                                          f.TypeTxt.Text = "Gold" : f.NameTxt.Text = n : f.UnitTxt.Text = "GMS" : f.TaxTxt.Text = "GST 3%"
+                                                          f.Stocklocationtxt.Text = "COUNTER 1" : f.Pricetypetxt.Text = "Weight Wise Rate"
+                                                          Press(f.BTNSave)
+                                                      End Sub)
+            If n = "I23 RING" Then Pick("I23 RINGS")
+            Press(If(n = "I23 RING", pm.BTN_Newproduct, pm.MPGroup))
+        Next
+        CloseAll()
+        App.Click(main.AC_CUSTOMER)
+        Dialogs.OnDialog(Of SelnoNix.frmAddCustomer)(Sub(f)
+                                                          f.Fullnametxt.Text = "KAVYA"
+                                                          f.OK_Button.PerformClick()
+                                                          If f.Visible Then f.Close()
+                                                      End Sub)
+        Press(C(Child(Of SelnoNix.frmMastercustomer)(), "BTN_Newaccount"))
+        CloseAll()
+        App.Click(main.SI_SALES_INVOICE)
+        Dialogs.OnDialog(Of SelnoNix.frmGOLD_Update)(Sub(f)
+                                                          f.LGOLD.Text = "6000"
+                                                          Press(f.Button1)
+                                                      End Sub)
+        Press(C(Child(Of SelnoNix.MASTER_SALES_JWELLS)(), "LGold"))
+        CloseAll()
+    End Sub
+
+    ''' <summary>A one-piece I23 RING tag through Tag Entry: 22K, 6.2 g, 0.62 g wastage, 250 making, GST 3%.</summary>
+    Private Shared Sub I23Tag(tag As String)
+        App.Click(main.PR_TAG_ENTRY)
+        Dim t = Child(Of SelnoNix.frmTagEntry_II)()
+        t.Productname.Text = "I23 RING" : t.Purity.Text = "22K" : t.TagNo.Text = tag : t.Pieces.Text = "1" : t.GrsWeight.Text = "6.2"
+        t.MaxWastagesRate.Text = "0.62" : t.MaxMc.Text = "250" : t.Tax.Text = "GST 3%"
+        Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
+        Press(t.BTNSave)
+        CloseAll()
+    End Sub
+
+    ''' <summary>A report item run with its default options; the rows it shows.</summary>
+    Private Shared Function Report(item As DevExpress.XtraBars.BarItem) As DataTable
+        App.Click(item)
+        Dim rep = Child(Of SelnoNix.MASTER_REPORT2)()
+        rep.OK_BUTTON.PerformClick()
+        App.Pump()
+        Return DirectCast(rep.DGV.DataSource, DataTable)
+    End Function
+
+    <Fact>
+    Public Sub Sold_tag_returned_refunds_what_its_line_was_billed()
+        I23Company()
+        I23Tag("I23R1")
+        Try
+            Dim vno = Sell(main.SI_SALES_INVOICE, "I23R1")
+            ' (6.2 g + 0.62 g wastage) x 6000 + 250 making = 41170, GST 3%: 42405.
+            Assert.Equal(42405D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='" & vno & "'")))
+            CloseAll()
+            App.Click(main.SI_SALESRETURN_INVOICE)
+            Dim ret = Child(Of SelnoNix.Master_Salesreturn_Jwellary)()
+            ' The tag box keeps its room beside the quantity box.
+            Assert.True(C(ret, "TBatchNo").Width > C(ret, "TQuantity").Width)
+            Pick(vno)
+            Press(C(ret, "GATYPE"))
+            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+            Dim t = C(ret, "TBatchNo")
+            t.Text = "I23R1"
+            Key(t, Keys.Enter)
+            For i = 1 To 20
+                App.Pump()
+            Next
+            Dialogs.Answer("failed", "OK")
+            Press(C(ret, "BTNSave"))
+            Assert.Equal(42405D, CDec(Q("Select InvoiceValue From SALESRETURN_Header Where TowardsVNo=(Select ID From Sales_Header Where VNo='" & vno & "')")))
+        Finally
+            For Each r In main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)()
+                CType(C(r, "PGrid"), DataGridView).Rows.Clear()
+            Next
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tag_given_on_approval_is_listed_pending_for_its_customer()
+        I23Company()
+        I23Tag("I23A1")
+        Try
+            App.Click(main.SI_SALES_APPROVALS)
+            Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
+            Dim vno = C(frm, "TInvoice").Text
+            Pick("KAVYA")
+            Press(C(frm, "TAccount"))
+            Scan(frm, "I23A1")
+            ' Nothing paid: the cash box is passed on the way to Save.
+            Raise(C(frm, "TCashreceipt"), "OnGotFocus", EventArgs.Empty)
+            Dialogs.Answer("failed", "OK")
+            Press(C(frm, "BTNSave"))
+            Assert.Equal(0, frm.PGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            CloseAll()
+            ' Approval Pending lists the tag against the customer; Approval Summary lists the bill.
+            Assert.Contains(Report(main.SI_APPROVAL_PENDING).Rows.Cast(Of DataRow),
+                            Function(r) CStr(r("Customer")).StartsWith("KAVYA") AndAlso CStr(r("TagNo")) = "I23A1" AndAlso CDec(r("Weight")) = 6.2D)
+            CloseAll()
+            Assert.Contains(Report(main.SI_APPROVAL_SUMMARY).Rows.Cast(Of DataRow), Function(r) CStr(r("VNo")) = vno)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub New_customer_order_is_saved_for_the_picked_customer_today_and_reprinted()
+        I23Company()
+        Try
+            Pick("KAVYA")
+            App.Click(main.SI_CUSTOMER_ORDER)
+            Dim frm = Child(Of SelnoNix.frmOrderform)()
+            Dim vno = C(frm, "LVNo").Text
+            Dim g = CType(C(frm, "PGrid"), DataGridView)
+            Dim r = g.Rows.Add()
+            Pick("I23 RING")
+            g.Rows(r).Cells("Productname").Value = "I23 RING"
+            Raise(g, "OnCellEndEdit", New DataGridViewCellEventArgs(g.Columns("Productname").Index, r))
+            g.Rows(r).Cells("Weight").Value = "10"
+            g.Rows(r).Cells("Rate").Value = "5000"
+            Raise(g, "OnCellEndEdit", New DataGridViewCellEventArgs(g.Columns("Weight").Index, r))
+            Press(C(frm, "BTNSave"))
+            Assert.Equal("KAVYA", CStr(Q("Select Fullname From Master_Account Where ID=(Select Account From Sales_Order_Header Where VNo='" & vno & "')")))
+            Assert.Equal(Date.Today, CDate(Q("Select Date From Sales_Order_Header Where VNo='" & vno & "'")))
+            ' Reprinted with the template's order layout: no printer, so to the preview, drawn with the order's line.
+            Dim seen As String = Nothing, inked = 0
+            Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(Sub(p)
+                                                                   seen = p.LPRODUCT.Text
+                                                                   Using page As New Drawing.Bitmap(p.PREVIEWPANEL.Controls(0).Controls.OfType(Of PictureBox)().First().Image)
+                                                                       For x = 0 To page.Width - 1
+                                                                           For y = 45 To 65
+                                                                               If page.GetPixel(x, y).R < 200 Then inked += 1
+                                                                           Next
+                                                                       Next
+                                                                   End Using
+                                                                   Press(p.BTN_Close)
+                                                               End Sub)
+            Press(C(frm, "BTNReprint"))
+            Assert.Equal("CUSTOMER ORDER", seen)
+            Assert.True(inked > 50)
         Finally
             CloseAll()
         End Try
