@@ -885,22 +885,10 @@ Public Class SalesTests
             Press(C(frm, "BTNSave"))
             Assert.Equal("KAVYA", CStr(Q("Select Fullname From Master_Account Where ID=(Select Account From Sales_Order_Header Where VNo='" & vno & "')")))
             Assert.Equal(Date.Today, CDate(Q("Select Date From Sales_Order_Header Where VNo='" & vno & "'")))
-            ' Reprinted with the template's order layout: no printer, so to the preview, drawn with the order's line.
-            Dim seen As String = Nothing, inked = 0
-            Dialogs.OnDialog(Of SelnoNix.PRINT_PREVIEWDIALOG)(Sub(p)
-                                                                   seen = p.LPRODUCT.Text
-                                                                   Using page As New Drawing.Bitmap(p.PREVIEWPANEL.Controls(0).Controls.OfType(Of PictureBox)().First().Image)
-                                                                       For x = 0 To page.Width - 1
-                                                                           For y = 45 To 65
-                                                                               If page.GetPixel(x, y).R < 200 Then inked += 1
-                                                                           Next
-                                                                       Next
-                                                                   End Using
-                                                                   Press(p.BTN_Close)
-                                                               End Sub)
+            ' Reprinted with the template's order layout to the PDF queue, with the order's customer and line.
+            Dim t0 = Date.Now
             Press(C(frm, "BTNReprint"))
-            Assert.Equal("CUSTOMER ORDER", seen)
-            Assert.True(inked > 50)
+            Assert.Matches("KAVYA(.|\n)*I23 RING", Printer.Printed(t0, "I23 RING").Single())
         Finally
             CloseAll()
         End Try
