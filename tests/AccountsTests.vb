@@ -186,7 +186,7 @@ Public Class AccountsTests
         g.EditingControl.Text = "SALES"
         App.Pump()
         Assert.NotEmpty(f.CGRID.Rows)
-        g.EndEdit()
+        g.CancelEdit()
         App.Pump()
     End Sub
 
