@@ -319,6 +319,10 @@ Public Class AccountsTests
             End Sub)
         Press(f.BTNSearch)
         Assert.Equal("300:|200:", String.Join("|", f.PGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(f.Debit.Index).Value & ":" & r.Cells(f.Credit.Index).Value)))
+        ' Its reprint shows the lines' amounts.
+        Dim t0 = Date.Now
+        Press(f.BTNReprint)
+        Assert.Matches("SAKTHI STORES +300(.|\n)*SELVAM AGENCIES +200", Printer.Printed(t0, "Bill No: " & payment).Single())
     End Sub
 
     <Theory>
