@@ -987,6 +987,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             _autoColumns = True
         End Sub
 
+        ''' <summary>A look-up column: its cells show and take the editor's display text.</summary>
+        Private Shared Function IsLookUp(c As GridColumn) As Boolean
+            Return TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase
+        End Function
+
         Private Function IsBound(c As GridColumn) As Boolean
             Return _table IsNot Nothing AndAlso c.FieldName <> "" AndAlso _table.Columns.Contains(c.FieldName)
         End Function
@@ -1000,7 +1005,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 g.Columns.Clear()
                 For Each c As GridColumn In _columns
                     Dim dc As New DataGridViewTextBoxColumn()
-                    If TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then dc.CellTemplate = New LookUpCell()
+                    If IsLookUp(c) Then dc.CellTemplate = New LookUpCell()
                     dc.Name = If(c.Name <> "", c.Name, c.Key)
                     dc.HeaderText = c.GetCaption()
                     If IsBound(c) Then dc.DataPropertyName = _table.Columns(c.FieldName).ColumnName
@@ -1268,7 +1273,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Function FormatValue(column As GridColumn, value As Object) As String
             If value Is Nothing OrElse value Is DBNull.Value Then Return ""
-            If TypeOf column.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then Return column.ColumnEdit.GetDisplayText(value)
+            If IsLookUp(column) Then Return column.ColumnEdit.GetDisplayText(value)
             If column.DisplayFormat.FormatString <> "" Then
                 Dim fs As String = column.DisplayFormat.FormatString
                 Try
@@ -1406,7 +1411,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim row As DataRow = _dv(e.RowIndex).Row
             Dim found As Boolean
             StoredValue(row, c.Key, found)
-            If found OrElse Not IsBound(c) OrElse c.DisplayFormat.FormatString <> "" OrElse TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase Then
+            If found OrElse Not IsBound(c) OrElse c.DisplayFormat.FormatString <> "" OrElse IsLookUp(c) Then
                 Try
                     e.Value = FormatValue(c, GetValue(row, c))
                     e.FormattingApplied = True
