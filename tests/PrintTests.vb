@@ -437,4 +437,26 @@ Public Class PrintTests
         Assert.Matches("CASH BILLS +12360\.00", Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single())
     End Sub
 
+    ''' <summary>A report's preview prints what it shows: the title, the bills and the total line.</summary>
+    <Fact>
+    Public Sub Report_preview_prints_its_title_rows_and_totals()
+        SavedSale("SI-7", 5150)
+        SavedSale("SI-8", 7210)
+        App.Click(main.SI_SALES_BILL_SUMMARY)
+        Dim rep = main.MdiChildren.OfType(Of SelnoNix.MASTER_REPORT2)().Last()
+        rep.TQuick.SelectedItem = "7.Financial Year"
+        rep.OK_BUTTON.PerformClick()
+        App.Pump()
+        rep.barDockControlTop.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Preview").PerformClick()
+        App.Pump()
+        Dim preview = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = "Print Preview")
+        Dim t0 = Date.Now
+        ClickOn(preview.Controls.OfType(Of ToolStrip)().Single().Items("Print"))
+        preview.Close()
+        Dim printed = Printer.Printed(t0, "Sales Summary From").Single()
+        Assert.Matches("SI-7 .* 5150\.00 ", printed)
+        Assert.Matches("SI-8 .* 7210\.00 ", printed)
+        Assert.Matches("12360\.00 +0\.00 +12360\.00", printed)
+    End Sub
+
 End Class

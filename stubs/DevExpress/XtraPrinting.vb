@@ -206,6 +206,13 @@ Namespace DevExpress.XtraPrinting
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
             Dim g As Graphics = e.Graphics
+            ' A printer page (the preview's bitmaps have no page settings): under Mono libgdiplus places its text
+            ' without the page unit's scale, so the page is given in points scaled to hundredths of an inch.
+            If e.PageSettings IsNot Nothing AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+                g.PageUnit = GraphicsUnit.Point
+                g.ResetTransform()
+                g.ScaleTransform(72.0F / 100.0F, 72.0F / 100.0F)
+            End If
             Dim m As Rectangle = e.MarginBounds
             Dim body As Font = BodyFont()
             Dim hFont As Font = HeaderFont()
