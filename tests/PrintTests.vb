@@ -437,9 +437,8 @@ Public Class PrintTests
         Assert.Matches("CASH BILLS +12360\.00", Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single())
     End Sub
 
-    ''' <summary>A report's preview prints what it shows: the title, the bills and the total line.</summary>
-    <Fact>
-    Public Sub Report_preview_prints_its_title_rows_and_totals()
+    ''' <summary>Reports > Sales Bill Summary for the financial year, with the saved bills SI-7 and SI-8.</summary>
+    Private Function SalesSummary() As SelnoNix.MASTER_REPORT2
         SavedSale("SI-7", 5150)
         SavedSale("SI-8", 7210)
         App.Click(main.SI_SALES_BILL_SUMMARY)
@@ -447,6 +446,13 @@ Public Class PrintTests
         rep.TQuick.SelectedItem = "7.Financial Year"
         rep.OK_BUTTON.PerformClick()
         App.Pump()
+        Return rep
+    End Function
+
+    ''' <summary>A report's preview prints what it shows: the title, the bills and the total line.</summary>
+    <Fact>
+    Public Sub Report_preview_prints_its_title_rows_and_totals()
+        Dim rep = SalesSummary()
         rep.barDockControlTop.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Preview").PerformClick()
         App.Pump()
         Dim preview = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = "Print Preview")
@@ -457,6 +463,26 @@ Public Class PrintTests
         Assert.Matches("SI-7 .* 5150\.00 ", printed)
         Assert.Matches("SI-8 .* 7210\.00 ", printed)
         Assert.Matches("12360\.00 +0\.00 +12360\.00", printed)
+    End Sub
+
+    ''' <summary>A report's Export writes a PDF and .xls and .xlsx workbooks holding its headers, rows and total line.</summary>
+    <Fact>
+    Public Sub Report_exports_its_rows_to_PDF_and_Excel()
+        Dim rep = SalesSummary()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "prt-export-" & Guid.NewGuid().ToString("N"))
+        For Each item In {rep.BTN_ExpPDF, rep.BTN_ExpExcel, rep.Btn_ExpExcelX}
+            TaxBackupPrintTests.AnswerFileDialog(file)
+            App.Click(item)
+        Next
+        Dim pdf = Printer.PdfText(file & ".pdf")
+        Assert.Matches("SI-7 .* 5150\.00 ", pdf)
+        Assert.Matches("12360\.00 +0\.00 +12360\.00", pdf)
+        For Each ext In {".xls", ".xlsx"}
+            Dim sheet = NPOI.SS.UserModel.WorkbookFactory.Create(file & ext).GetSheetAt(0)
+            Dim net = sheet.GetRow(0).Cells.FindIndex(Function(c) c.StringCellValue = "NetAmount")
+            Assert.Equal({"VNo", "SI-7", "SI-8"}, {0, 1, 2}.Select(Function(r) sheet.GetRow(r).GetCell(0).StringCellValue))
+            Assert.Equal({5150.0, 7210.0, 12360.0}, {1, 2, 3}.Select(Function(r) sheet.GetRow(r).GetCell(net).NumericCellValue))
+        Next
     End Sub
 
 End Class

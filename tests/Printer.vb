@@ -30,7 +30,7 @@ Public Module Printer
         Return found.Values.ToList()
     End Function
 
-    Private Function PdfText(file As String) As String
+    Public Function PdfText(file As String) As String
         Dim info As New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using p = Diagnostics.Process.Start(info)
             Dim t = p.StandardOutput.ReadToEnd()

@@ -149,7 +149,7 @@ Public Class TaxBackupPrintTests
     End Function
 
     ''' <summary>Answers the next file dialog (Mono's own form) by typing the full file name and pressing Save/Open.</summary>
-    Private Shared Sub AnswerFileDialog(fileName As String)
+    Friend Shared Sub AnswerFileDialog(fileName As String)
         Dim isFileDialog As Func(Of Form, Boolean) =
             Function(f) f.GetType().Namespace = "System.Windows.Forms" AndAlso
                 AllControls(f).OfType(Of Button)().Any(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))

@@ -126,17 +126,66 @@ Namespace DevExpress.XtraGrid
             File.WriteAllText(path, sb.ToString(), Encoding.UTF8)
         End Sub
 
-        ''' <summary>Writes the shown rows to the file (tab-separated text in this stand-in).</summary>
+        ''' <summary>The column headers, the shown rows and the summary line, as the exports write them.</summary>
+        Private Shared Function ExportLines(t As DevExpress.XtraPrinting.PrintTable) As List(Of String())
+            Dim l As New List(Of String()) From {t.Headers.ToArray()}
+            l.AddRange(t.Rows)
+            If t.Footer IsNot Nothing Then l.Add(t.Footer)
+            Return l
+        End Function
+
+        ''' <summary>Writes the shown rows as a PDF (PdfPig, Helvetica 8): the grid's column widths fitted to an A4 page, turned when they are wide.</summary>
         Public Sub ExportToPdf(filePath As String)
-            ExportRows(filePath)
+            Dim t As DevExpress.XtraPrinting.PrintTable = GetPrintTable()
+            Dim total As Double = Math.Max(1, t.Widths.Sum())
+            Dim landscape As Boolean = total * 0.75 > 515
+            Dim scale As Double = Math.Min(0.75, If(landscape, 762, 515) / total)
+            Dim doc As New UglyToad.PdfPig.Writer.PdfDocumentBuilder()
+            Dim font = doc.AddStandard14Font(UglyToad.PdfPig.Fonts.Standard14Fonts.Standard14Font.Helvetica)
+            Dim page As UglyToad.PdfPig.Writer.PdfPageBuilder = Nothing
+            Dim y As Double = 0
+            For Each r As String() In ExportLines(t)
+                If y < 40 Then
+                    page = doc.AddPage(UglyToad.PdfPig.Content.PageSize.A4, Not landscape)
+                    y = page.PageSize.Height - 40
+                End If
+                Dim x As Double = 40
+                For i As Integer = 0 To r.Length - 1
+                    Dim w As Double = t.Widths(i) * scale
+                    Dim s As String = If(r(i), "")
+                    Dim at As Double = x + 2
+                    If t.RightAligned(i) AndAlso s <> "" Then at = x + w - 2 - page.MeasureText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(0, 0), font).Last().EndBaseLine.X
+                    page.AddText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(at, y), font)
+                    x += w
+                Next
+                y -= 12
+            Next
+            File.WriteAllBytes(filePath, doc.Build())
+        End Sub
+
+        ''' <summary>Writes the shown rows to a workbook's sheet (NPOI), a cell each; the numbers of right-aligned columns as numbers.</summary>
+        Private Sub ExportBook(book As NPOI.SS.UserModel.IWorkbook, filePath As String)
+            Dim t As DevExpress.XtraPrinting.PrintTable = GetPrintTable()
+            Dim sheet = book.CreateSheet("Sheet1")
+            Dim lines As List(Of String()) = ExportLines(t)
+            For n As Integer = 0 To lines.Count - 1
+                Dim row = sheet.CreateRow(n)
+                For i As Integer = 0 To lines(n).Length - 1
+                    Dim s As String = If(lines(n)(i), "")
+                    If n > 0 AndAlso t.RightAligned(i) AndAlso IsNumeric(s) Then row.CreateCell(i).SetCellValue(CDbl(s)) Else row.CreateCell(i).SetCellValue(s)
+                Next
+            Next
+            Using fs As FileStream = File.Create(filePath)
+                book.Write(fs)
+            End Using
         End Sub
 
         Public Sub ExportToXls(filePath As String)
-            ExportRows(filePath)
+            ExportBook(New NPOI.HSSF.UserModel.HSSFWorkbook(), filePath)
         End Sub
 
         Public Sub ExportToXlsx(filePath As String)
-            ExportRows(filePath)
+            ExportBook(New NPOI.XSSF.UserModel.XSSFWorkbook(), filePath)
         End Sub
 
         Public Sub ExportToText(filePath As String)
