@@ -285,9 +285,9 @@ Public Class ReportTests
 
     ''' <summary>
     ''' The books on the entries: the trial balance lists purchase, sales, tax, cash and both parties and balances; the
-    ''' balance sheet balances with the year's profit; the untagged piece left is valued at its purchase cost; profit and
-    ''' loss takes the purchase and sale without their tax; the cash book totals its receipts; the day book and the
-    ''' purchase summary show the bill's number and lines.
+    ''' balance sheet balances with the year's profit and the stock left; the untagged piece left is valued at its purchase
+    ''' cost; profit and loss takes the purchase and sale without their tax and the stock at that cost; the cash book totals
+    ''' its receipts; the day book and the purchase summary show the bill's number and lines.
     ''' </summary>
     <Fact>
     Public Sub Books_balance_on_the_entries_made_through_the_forms()
@@ -295,10 +295,11 @@ Public Class ReportTests
         Dim tb = Lines(main, "AC_TRIAL_BALANCE", "Account", "Debit", "Credit")
         Assert.Equal({"PURCHASE:10000:0", "GST 3%:0:600", "SALES:0:30000", "CASH:12000:0", customer & ":18900:0", supplier & ":0:10300"}.OrderBy(Function(x) x), tb.OrderBy(Function(x) x))
         Dim bs = Lines(main, "AC_BALANCE_SHEET", "Group", "Liabilities", "Assets")
-        Assert.Contains("PROFIT AND LOSS:20000:0", bs)
+        Assert.Contains("PROFIT AND LOSS:25000:0", bs)
+        Assert.Contains("CLOSING STOCK:0:5000", bs)
         Assert.Equal(bs.Sum(Function(l) CDec(l.Split(":"c)(1))), bs.Sum(Function(l) CDec(l.Split(":"c)(2))))
         Assert.Equal({"RINGS:RING:1:5:1000:5000"}, Lines(main, "PR_CLOSING_BOOKVALUE", "Group", "Product", "Qty", "Weight", "Rate", "Value"))
-        Assert.Equal({"SALES:0:30000", "PURCHASE:10000:0"}, Lines(main, "AC_PROFIT_LOSS", "Particulars", "Expense", "Income"))
+        Assert.Equal({"OPENING STOCK:0:0", "SALES:0:30000", "PURCHASE:10000:0", "CLOSING STOCK:0:5000"}, Lines(main, "AC_PROFIT_LOSS", "Particulars", "Expense", "Income"))
         Dim cash = Lines(main, "AC_CASH_BOOK", "VNo", "Receipt", "Payment", "Balance")
         Assert.Equal({":0:0:0.Dr", "CV-1:2000:0:2000.Dr", "SI-1:10000:0:12000.Dr", ":12000:0:12000.Dr"}, cash)
         Dim day = Lines(main, "AC_DAYBOOK_SUMMARY", "VNo", "Particulars", "Debit", "Credit")
@@ -420,10 +421,29 @@ Public Class ReportTests
     <InlineData("SI_PRODUCT_SALES_SUMMARY", "Product", "RING", "Tax", "900")>
     <InlineData("AC_GROUP_LEDGER", "Account", "GOLD SUPPLIERS(S1)", "Balance", "-10300")>
     <InlineData("PR_STOCK_LEDGER", "VNo", "SI-1", "Weight", "5")>
+    <InlineData("SI_SALES_BILL_SUMMARY", "VNo", "SI-1", "Weight", "5")>
+    <InlineData("SI_SALES_BILL_SUMMARY", "VNo", "SI-1", "Taxable", "30000")>
     Public Sub Report_figures_come_from_the_entries(item As String, keyColumn As String, key As String, column As String, expected As String)
         Dim rep = Run(Start(), item)
         Try
             Assert.Equal(CDec(expected), CDec(Row(rep, keyColumn, key)(column)))
+        Finally
+            rep.Close()
+        End Try
+    End Sub
+
+    ''' <summary>A period after the entries opens and closes with the 5 g left, at its purchase cost.</summary>
+    <Fact>
+    Public Sub Profit_loss_opens_with_the_stock_left_before_the_period()
+        Dim main = Start()
+        App.Click(main.AC_PROFIT_LOSS)
+        Dim rep = main.MdiChildren.OfType(Of SelnoNix.MASTER_REPORT2)().Last()
+        Try
+            rep.Ttodate.Value = Date.Today.AddDays(1)
+            rep.Tfromdate.Value = Date.Today.AddDays(1)
+            rep.OK_BUTTON.PerformClick()
+            App.Pump()
+            Assert.Equal({"OPENING STOCK:5000:0", "CLOSING STOCK:0:5000"}, Rows(rep).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & ":" & CDec(r(1)).ToString("0.###") & ":" & CDec(r(2)).ToString("0.###")))
         Finally
             rep.Close()
         End Try
