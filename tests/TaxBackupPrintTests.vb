@@ -574,6 +574,79 @@ Public Class TaxBackupPrintTests
         Return box.ShowDialog()
     End Function
 
+    ''' <summary>Issue 28: the template's sales layout reprints a bill ending with its total.</summary>
+    <Fact>
+    Public Sub Reprinted_sales_bill_ends_with_its_total()
+        Dim db = "J28TOTAL"
+        Dim main = Login(db)
+        SeedBill(db, "Sales", "SI-1", Date.Today, SeedMasters(db), 200)
+        App.Click(main.SI_SALES_INVOICE)
+        Try
+            Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
+                Sub(d)
+                    d.SEARCHTXT.Text = "SI-1"
+                    d.DialogResult = DialogResult.OK
+                End Sub)
+            ClickOn(frm.BTNSearch)
+            Dim t0 = Date.Now
+            ClickOn(frm.BTNReprint)
+            Dim lines = Printer.Printed(t0, "Bill No: SI-1").Single().Split(CChar(vbLf)).Where(Function(l) l.Trim() <> "").ToList()
+            Assert.Matches("DAL 1KG +210", lines(lines.Count - 2))
+            Assert.Matches("Total: 210\.00$", lines.Last().Trim())
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
+    ''' <summary>Issue 28: a cash sale (the template's CASH account) is exported in the GST return's B2C sheet.</summary>
+    <Fact>
+    Public Sub Cash_sale_is_exported_in_the_b2c_sheet()
+        Dim db = "J28B2C"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        m(1) = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='CASH'"))
+        SeedBill(db, "Sales", "CS1", New Date(2026, 6, 5), m, 300)
+        App.Click(main.SI_TAX_REPORT)
+        Dim xls As String = Nothing
+        Try
+            xls = ExportGstReturn(main, New Date(2026, 6, 1))
+            Assert.Single(Sheet(xls, "B2B"))
+            Assert.Equal({"5.00", "300.00"}, Assert.Single(Sheet(xls, "B2C").Skip(1)).Skip(3).Take(2))
+        Finally
+            CloseChildren(main)
+            If xls IsNot Nothing Then File.Delete(xls)
+        End Try
+    End Sub
+
+    ''' <summary>Issue 28: the e-invoice JSON's TotInvVal is the rounded invoice value, its round-off included.</summary>
+    <Fact>
+    Public Sub Einvoice_total_includes_the_round_off()
+        Dim db = "J28EROUND"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        ' 1009 taxable and 50.45 tax make 1059.45, rounded to 1060.
+        SeedBill(db, "Sales", "SI-1", New Date(2026, 8, 10), m, 1009, ",RoundedPaise", ",0.55")
+        App.Click(main.SI_TAX_E_INVOICE)
+        Dim json = Path.Combine(Path.GetTempPath(), "j28-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Try
+            Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
+            Dialogs.OnDialog(Of Form)(
+                Sub(box)
+                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-1"
+                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            AnswerFileDialog(json)
+            f.BTNExport.PerformClick()
+            Assert.Contains("""RndOffAmt"": 0.55,""TotInvVal"": 1060}", File.ReadAllText(json))
+        Finally
+            CloseChildren(main)
+            If File.Exists(json) Then File.Delete(json)
+        End Try
+    End Sub
+
     Private Shared Function FreePort() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         l.Start()
