@@ -3473,13 +3473,14 @@ GO
 -- taken in count in it, as their old purchase books them), each line's tax account with its tax,
 -- and debits the cash, bank and voucher accounts with what was paid there; a return the other way;
 -- a purchase debits its account with the bill less tax and the tax accounts, and a bill not on
--- credit credits the cash paid.
+-- credit credits the cash paid. A Cash_Body line's pure weight (NetWeight) takes the gold or silver
+-- column of its ProductType (else of its purity's metal), debit for a Pay mode, credit for a Rec mode.
 CREATE VIEW [dbo].[S_B_Accountledger] AS
 SELECT 'OPENING' AS Type, '' AS VNo, (Select DateAdd(day,-1,StartDate) From Master_Company Where ID=1) AS Date, M.ID AS AccountID, M.ID AS Account, NULL AS Contra, M.Name, IsNull(M.Debit_OLD,0) AS Debit, IsNull(M.Credit_OLD,0) AS Credit, IsNull(M.Debit_OLD,0)-IsNull(M.Credit_OLD,0) AS Amount, NULL AS Product, NULL AS Purity, 0 AS Weight, 0 AS NetWeight, 0 AS Rate, 0 AS DrGold, 0 AS CrGold, 0 AS DrSilver, 0 AS CrSilver, 0 AS MeltGold, 0 AS MeltSilver, 1 AS BreakID, M.Company FROM Master_Account M WHERE IsNull(M.Debit_OLD,0)<>0 OR IsNull(M.Credit_OLD,0)<>0
 UNION ALL
 SELECT CH.Type, CH.VNo, CH.Date, CH.Account, CH.Account, CH.Contra, (Select Name From Master_Account Where ID=CH.Account), IsNull(CH.Debit,0), IsNull(CH.Credit,0), IsNull(CH.Debit,0)-IsNull(CH.Credit,0), NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 2, CH.Company FROM Cash_Header CH WHERE IsNull(CH.Account,0)<>0
 UNION ALL
-SELECT CB.Type, CB.VNo, CB.Date, CB.Account, CB.Account, CB.Contra, (Select Name From Master_Account Where ID=CB.Account), IsNull(CB.Debit,0), IsNull(CB.Credit,0), IsNull(CB.Debit,0)-IsNull(CB.Credit,0), CB.Product, CB.Purity, IsNull(CB.Weight,0), IsNull(CB.NetWeight,0), IsNull(CB.Rate,0), 0, 0, 0, 0, 0, 0, 3, CB.Company FROM Cash_Body CB WHERE IsNull(CB.Account,0)<>0
+SELECT CB.Type, CB.VNo, CB.Date, CB.Account, CB.Account, CB.Contra, (Select Name From Master_Account Where ID=CB.Account), IsNull(CB.Debit,0), IsNull(CB.Credit,0), IsNull(CB.Debit,0)-IsNull(CB.Credit,0), CB.Product, CB.Purity, IsNull(CB.Weight,0), IsNull(CB.NetWeight,0), IsNull(CB.Rate,0), Case When CB.Metal='GOLD' And CB.Type Like '%Pay' Then IsNull(CB.NetWeight,0) Else 0 End, Case When CB.Metal='GOLD' And CB.Type Like '%Rec' Then IsNull(CB.NetWeight,0) Else 0 End, Case When CB.Metal='SILVER' And CB.Type Like '%Pay' Then IsNull(CB.NetWeight,0) Else 0 End, Case When CB.Metal='SILVER' And CB.Type Like '%Rec' Then IsNull(CB.NetWeight,0) Else 0 End, 0, 0, 3, CB.Company FROM (SELECT *, Upper(IsNull(NullIf(ProductType,''),(Select Type From Master_Group Where ID=Cash_Body.Purity))) AS Metal FROM Cash_Body) CB WHERE IsNull(CB.Account,0)<>0
 UNION ALL
 SELECT 'SALES', T.VNo, T.Date, T.Account, T.Account, NULL, (Select Name From Master_Account Where ID=T.Account), Case When T.Due>0 Then T.Due Else 0 End, Case When T.Due<0 Then -T.Due Else 0 End, T.Due, NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 4, T.Company FROM (SELECT SH.VNo, SH.Date, SH.Account, SH.Company, IsNull(SH.Credit,IsNull(SH.InvoiceValue,IsNull(SH.NetAmount,0))-IsNull(SH.CashReceipt,0)+IsNull(SH.CashRefund,0)-IsNull(SH.BankReceipt,0)-IsNull(SH.Card,0)-IsNull(SH.UPI,0)-IsNull(SH.Cheque,0)-IsNull(SH.Voucher,0)) AS Due FROM SALES_Header SH) T WHERE T.Due<>0
 UNION ALL

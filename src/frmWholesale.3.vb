@@ -14,9 +14,9 @@ Partial Public Class frmWholesale
         ' number and this stamp.
         Dim CMD As String = "", PRNTCMD As String = (Format(Now, "yyyyMMddhhmmsss"))
         If ID <> 0 Then
-            CMD = "Update Cash_Header set Date='" & Replace(LDate.Tag & "", "'", "''") & "',Type='WHOLE SALES',Account='17',Contra='" & Val(LAccount.Tag) & "',AccountType=(Select AccountType from Master_Account Where ID='" & Val(LAccount.Tag) & "'),Credit='" & Val(TRecValue.Text) & "',Remarks='' where id='" & ID & "'"
+            CMD = "Update Cash_Header set Date='" & Replace(LDate.Tag & "", "'", "''") & "',Type='WHOLE SALES',Account='17',Contra='" & Val(LAccount.Tag) & "',AccountType=(Select AccountType from Master_Account Where ID='" & Val(LAccount.Tag) & "'),Debit='" & Val(TRecValue.Text) & "',Credit='" & Val(TPaidValue.Text) & "',Remarks='' where id='" & ID & "'"
         Else
-            CMD = "INSERT INTO Cash_Header(Date,Type,VNo,Account,Contra,AccountType,Debit,Credit,ChequeDate,ChequeNo,CardType,UPI,Remarks,Username,Company)VALUES ('" & Replace(LDate.Tag & "", "'", "''") & "','WHOLE SALES','" & Replace(LVNo.Text, "'", "''") & "','17','" & Val(LAccount.Tag) & "',(select accounttype from master_account where id=" & Val(LAccount.Tag) & "),'0','" & Val(TRecValue.Text) & "','','" & PRNTCMD & "','Master','Google Pay','','" & Val(MAINFORM.Username.Tag) & "','" & Val(MAINFORM.Username.Tag) & "')"
+            CMD = "INSERT INTO Cash_Header(Date,Type,VNo,Account,Contra,AccountType,Debit,Credit,ChequeDate,ChequeNo,CardType,UPI,Remarks,Username,Company)VALUES ('" & Replace(LDate.Tag & "", "'", "''") & "','WHOLE SALES','" & Replace(LVNo.Text, "'", "''") & "','17','" & Val(LAccount.Tag) & "',(select accounttype from master_account where id=" & Val(LAccount.Tag) & "),'" & Val(TRecValue.Text) & "','" & Val(TPaidValue.Text) & "','','" & PRNTCMD & "','Master','Google Pay','','" & Val(MAINFORM.Username.Tag) & "','" & Val(MAINFORM.Username.Tag) & "')"
         End If
         If Cmd_Execute(CMD) Then
             ' Once ID is set, a later save on this form updates the same header instead of

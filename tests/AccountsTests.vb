@@ -375,10 +375,14 @@ Public Class AccountsTests
         Raise(Ctl(Of Control)(f, "PureRec"), "OnClick", EventArgs.Empty)
         ' (10 gross - 0.2 melt - 0.3 copper) x 91.6 touch / 100.
         Assert.Equal("91.6|8.702", Convert.ToDouble(Q("Select Touch From Cash_Body Where VNo='" & vno & "' And Account=" & acc)) & "|" & Convert.ToDouble(Q("Select NetWeight From Cash_Body Where VNo='" & vno & "'")))
+        ' The party's gold balance and its gold ledger take the pure weight received on the credit side.
+        Assert.Equal("8.702.Cr", Ctl(Of Control)(f, "LGold").Text)
+        Dim r = Report(main.AC_ACCOUNTLEDGER_GOLD, "GANESH GOLDSMITH").Select("VNo='" & vno & "'").Single()
+        Assert.Equal("8.702|8.70.Cr", CDec(r("NetWeight")).ToString("0.###") & "|" & r("Balance").ToString())
     End Sub
 
     <Fact>
-    Public Sub Whole_sales_settlement_is_saved_with_its_lines()
+    Public Sub Whole_sales_settlement_is_saved_with_its_lines_and_keeps_the_trial_balance()
         Dim acc = Account("SRI BALAJI GOLD", 3)
         App.Click(main.AC_WHOLE_SALES)
         Dim f = Child(Of SelnoNix.frmWholesale)()
@@ -405,7 +409,10 @@ Public Class AccountsTests
         Dim save = Ctl(Of Control)(f, "BTNSave")
         Dim area = main.Controls.OfType(Of MdiClient)().Single()
         Assert.True(area.RectangleToScreen(area.ClientRectangle).Contains(save.RectangleToScreen(save.ClientRectangle)), save.RectangleToScreen(save.ClientRectangle).ToString())
+        Dim before = TrialDifference()
         Raise(save, "OnClick", EventArgs.Empty)
+        ' The voucher's two sides are booked on opposite sides, so the trial balance's difference stays as it was.
+        Assert.Equal(before, TrialDifference())
         Dim vno = CStr(Q("Select Max(VNo) From Cash_Header Where Type='WHOLE SALES' And Contra='" & acc & "'"))
         Assert.Equal("WS-1", vno)
         Assert.Equal(Format(Date.Today, "yyyy-MM-dd"), Format(Convert.ToDateTime(Q("Select Date From Cash_Header Where VNo='" & vno & "'")), "yyyy-MM-dd"))
@@ -446,6 +453,11 @@ Public Class AccountsTests
         rep.Close()
         App.Pump()
         Return t
+    End Function
+
+    ''' <summary>The trial balance's debit total less its credit total.</summary>
+    Private Function TrialDifference() As Decimal
+        Return Report(main.AC_TRIAL_BALANCE).Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("Debit")) - CDec(r("Credit")))
     End Function
 
     <Fact>
