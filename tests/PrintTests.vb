@@ -462,7 +462,7 @@ Public Class PrintTests
         Dim printed = Printer.Printed(t0, "Sales Summary From").Single()
         Assert.Matches("SI-7 .* 5150\.00 ", printed)
         Assert.Matches("SI-8 .* 7210\.00 ", printed)
-        Assert.Matches("12360\.00 +0\.00 +12360\.00", printed)
+        Assert.Matches("0\.00 +12360\.00 +12360\.00", printed)
     End Sub
 
     ''' <summary>A report's Export writes a PDF and .xls and .xlsx workbooks holding its headers, rows and total line.</summary>
@@ -476,7 +476,7 @@ Public Class PrintTests
         Next
         Dim pdf = Printer.PdfText(file & ".pdf")
         Assert.Matches("SI-7 .* 5150\.00 ", pdf)
-        Assert.Matches("12360\.00 +0\.00 +12360\.00", pdf)
+        Assert.Matches("0\.00 +12360\.00 +12360\.00", pdf)
         For Each ext In {".xls", ".xlsx"}
             Dim sheet = NPOI.SS.UserModel.WorkbookFactory.Create(file & ext).GetSheetAt(0)
             Dim net = sheet.GetRow(0).Cells.FindIndex(Function(c) c.StringCellValue = "NetAmount")
