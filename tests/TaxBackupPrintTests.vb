@@ -581,8 +581,8 @@ Public Class TaxBackupPrintTests
         Dim main = Login(db)
         SeedBill(db, "Sales", "SI-1", Date.Today, SeedMasters(db), 200)
         App.Click(main.SI_SALES_INVOICE)
+        Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
         Try
-            Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
             Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
                 Sub(d)
                     d.SEARCHTXT.Text = "SI-1"
@@ -595,6 +595,8 @@ Public Class TaxBackupPrintTests
             Assert.Matches("DAL 1KG +210", lines(lines.Count - 2))
             Assert.Matches("Total: 210\.00$", lines.Last().Trim())
         Finally
+            ' The bill window closes only without lines (its FormClosing).
+            frm.PGrid.Rows.Clear()
             CloseChildren(main)
         End Try
     End Sub
