@@ -15,8 +15,8 @@ export MONO_IOMAP=all
 OUT=$(mktemp)
 set +e
 # Mono's libgdiplus now and then corrupts its heap and aborts the whole process (a native crash, after which Mono
-# hangs): when the runner ends without its summary, the tests are run once more.
-for TRY in 1 2; do
+# hangs): when the runner ends without its summary, the tests are run again, up to twice.
+for TRY in 1 2 3; do
   # A stand-in left by an interrupted run would hold the port the tests' stand-in needs.
   pkill -f "SqlServer.dll --port 1433 --data /tmp/selnonix-tests-"
   : > "$OUT"

@@ -152,7 +152,8 @@ Namespace DevExpress.XtraGrid
                 Dim x As Double = 40
                 For i As Integer = 0 To r.Length - 1
                     Dim w As Double = t.Widths(i) * scale
-                    Dim s As String = If(r(i), "")
+                    ' Helvetica writes Latin-1 only (a City typed in the customer window is Tamil): other characters as "?".
+                    Dim s As String = New String(If(r(i), "").Select(Function(ch) If(AscW(ch) < 256, ch, "?"c)).ToArray())
                     Dim at As Double = x + 2
                     If t.RightAligned(i) AndAlso s <> "" Then at = x + w - 2 - page.MeasureText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(0, 0), font).Last().EndBaseLine.X
                     page.AddText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(at, y), font)
