@@ -628,8 +628,8 @@ Public Class TaxBackupPrintTests
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
-        ' 1009 taxable and 50.45 tax make 1059.45, rounded to 1060.
-        SeedBill(db, "Sales", "SI-1", New Date(2026, 8, 10), m, 1009, ",RoundedPaise", ",0.55")
+        ' 1009 taxable and 50.45 tax make 1059.45, rounded to 1060; the lines' discount (Discount) is in their taxable already.
+        SeedBill(db, "Sales", "SI-1", New Date(2026, 8, 10), m, 1009, ",RoundedPaise,Discount", ",0.55,50")
         App.Click(main.SI_TAX_E_INVOICE)
         Dim json = Path.Combine(Path.GetTempPath(), "j28-einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
