@@ -154,8 +154,13 @@ Namespace DevExpress.XtraGrid
                     Dim w As Double = t.Widths(i) * scale
                     ' Helvetica writes Latin-1 only (a City typed in the customer window is Tamil): other characters as "?".
                     Dim s As String = New String(If(r(i), "").Select(Function(ch) If(AscW(ch) < 256, ch, "?"c)).ToArray())
+                    ' A text wider than its column is cut to it, as the grid's cell shows it.
+                    Dim width As Func(Of Double) = Function() If(s = "", 0, page.MeasureText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(0, 0), font).Last().EndBaseLine.X)
+                    Do While s <> "" AndAlso width() > w - 4
+                        s = s.Substring(0, s.Length - 1)
+                    Loop
                     Dim at As Double = x + 2
-                    If t.RightAligned(i) AndAlso s <> "" Then at = x + w - 2 - page.MeasureText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(0, 0), font).Last().EndBaseLine.X
+                    If t.RightAligned(i) AndAlso s <> "" Then at = x + w - 2 - width()
                     page.AddText(s, 8, New UglyToad.PdfPig.Core.PdfPoint(at, y), font)
                     x += w
                 Next
