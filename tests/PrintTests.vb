@@ -271,10 +271,14 @@ Public Class PrintTests
         ClickOn(Ctl(frm, "BTNSearch"))
         Dim t0 = Date.Now
         ClickOn(Ctl(frm, "BTNReprint"))
-        Dim rows = Printer.Printed(t0, "Bill No: SI-8").Single().Split(CChar(vbLf)).Where(Function(l) l.Contains("RING 22K")).ToList()
+        Dim lines = Printer.Printed(t0, "Bill No: SI-8").Single().Split(CChar(vbLf)).Where(Function(l) l.Trim() <> "").ToList()
+        Dim rows = lines.Where(Function(l) l.Contains("RING 22K")).ToList()
         Assert.Equal(2, rows.Count)
         Assert.Matches("RING 22K +5\.0+ +3601", rows(0))
         Assert.Matches("RING 22K +6\.0+ +3602", rows(1))
+        ' The template's layout ends the bill with its total.
+        Assert.Equal(rows(1), lines(lines.Count - 2))
+        Assert.Matches("Total: 7210\.00$", lines.Last().Trim())
     End Sub
 
     <Fact>

@@ -313,6 +313,12 @@ Public Class StockTests
         Assert.Equal("TAGRING", product)
         Assert.Equal("22K", purity)
         Assert.Equal(lotId.ToString, CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR961' And BWeight=4.5")))
+        ' The tag and lot reports count the tag's piece, as Stock Detailed does.
+        Assert.Equal(1D, CDec(Report(main, main.PR_STOCK_TAG_INFO).Single(Function(r) r("TagNo").ToString() = "TR961")("Pcs")))
+        Assert.Equal(1D, CDec(Report(main, main.PR_TAGDETAILED).Single(Function(r) r("TagNo").ToString() = "TR961")("Pcs")))
+        Dim sum = Report(main, main.PR_TAGSUMMARY).Single(Function(r) r("Product").ToString() = "TAGRING")
+        Assert.Equal(CDec(sum("Tags")), CDec(sum("Pcs")))
+        Assert.Equal(1D, CDec(Report(main, main.PR_LOTDETAILED).Single(Function(r) r("LotNo").ToString() = lotId.ToString)("TagPcs")))
     End Sub
 
     ''' <summary>Runs a report item with its default options and returns its rows.</summary>
@@ -325,39 +331,6 @@ Public Class StockTests
         CloseChildren(main)
         Return rows
     End Function
-
-    ''' <summary>A lot tagged through lot entry: the tag reports and the lot's tagged pieces count the tag's piece, as
-    ''' Stock Detailed does.</summary>
-    <Fact>
-    Public Sub Tag_and_lot_reports_count_the_pieces_of_the_tag()
-        Dim main = Login()
-        Dim db = company.Value
-        SaveTag(main, db, "TR900", "1")
-        App.Click(main.PR_LOT_ENTRY)
-        Dim lot = main.MdiChildren.OfType(Of frmLOTENTRY)().Single()
-        lot.Itemtype.Text = "GOLD"
-        lot.Itemname.Text = "TAGRING"
-        lot.PPurity.Text = "22K"
-        lot.Pcs.Text = "1"
-        lot.GrsWeight.Text = "3"
-        lot.TagNo.Text = "1"
-        Dialogs.OnDialog(Of frmTagEntry_II)(
-            Sub(t)
-                t.TagNo.Text = "TR981"
-                t.Pieces.Text = "1"
-                t.GrsWeight.Text = "3"
-                Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
-                Press(t.BTNSave)
-            End Sub)
-        Press(lot.BTNSave)
-        CloseChildren(main)
-        Dim lotNo = CStr(SqlStandIn.Scalar(db, "Select LotNo From Master_BatchList Where BatchNo='TR981'"))
-        Assert.Equal(1D, CDec(Report(main, main.PR_STOCK_TAG_INFO).Single(Function(r) r("TagNo").ToString() = "TR981")("Pcs")))
-        Assert.Equal(1D, CDec(Report(main, main.PR_TAGDETAILED).Single(Function(r) r("TagNo").ToString() = "TR981")("Pcs")))
-        Dim sum = Report(main, main.PR_TAGSUMMARY).Single(Function(r) r("Product").ToString() = "TAGRING")
-        Assert.Equal(CDec(sum("Tags")), CDec(sum("Pcs")))
-        Assert.Equal(1D, CDec(Report(main, main.PR_LOTDETAILED).Single(Function(r) r("LotNo").ToString() = lotNo)("TagPcs")))
-    End Sub
 
     ''' <summary>Product Master's tag list shows the columns of the template's layout; Grid Adjust hides one and renames
     ''' another, and the list opened again lays itself out so.</summary>

@@ -574,33 +574,6 @@ Public Class TaxBackupPrintTests
         Return box.ShowDialog()
     End Function
 
-    ''' <summary>Issue 28: the template's sales layout reprints a bill ending with its total.</summary>
-    <Fact>
-    Public Sub Reprinted_sales_bill_ends_with_its_total()
-        Dim db = "J28TOTAL"
-        Dim main = Login(db)
-        SeedBill(db, "Sales", "SI-1", Date.Today, SeedMasters(db), 200)
-        App.Click(main.SI_SALES_INVOICE)
-        Dim frm = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
-        Try
-            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(
-                Sub(d)
-                    d.SEARCHTXT.Text = "SI-1"
-                    d.DialogResult = DialogResult.OK
-                End Sub)
-            ClickOn(frm.BTNSearch)
-            Dim t0 = Date.Now
-            ClickOn(frm.BTNReprint)
-            Dim lines = Printer.Printed(t0, "Bill No: SI-1").Single().Split(CChar(vbLf)).Where(Function(l) l.Trim() <> "").ToList()
-            Assert.Matches("DAL 1KG +210", lines(lines.Count - 2))
-            Assert.Matches("Total: 210\.00$", lines.Last().Trim())
-        Finally
-            ' The bill window closes only without lines (its FormClosing).
-            frm.PGrid.Rows.Clear()
-            CloseChildren(main)
-        End Try
-    End Sub
-
     ''' <summary>Issue 28: a cash sale (the template's CASH account) is exported in the GST return's B2C sheet.</summary>
     <Fact>
     Public Sub Cash_sale_is_exported_in_the_b2c_sheet()
