@@ -116,13 +116,10 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Private Sub ExportRows(path As String)
-            Dim t As DevExpress.XtraPrinting.PrintTable = GetPrintTable()
             Dim sb As New StringBuilder()
-            sb.AppendLine(String.Join(vbTab, t.Headers.ToArray()))
-            For Each r As String() In t.Rows
+            For Each r As String() In ExportLines(GetPrintTable())
                 sb.AppendLine(String.Join(vbTab, r))
             Next
-            If t.Footer IsNot Nothing Then sb.AppendLine(String.Join(vbTab, t.Footer))
             File.WriteAllText(path, sb.ToString(), Encoding.UTF8)
         End Sub
 
