@@ -4173,7 +4173,7 @@ INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUE
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'GST_BENEFIT_PRO', N'', N'', N'', N'')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'New_Purchase_Prefix', N'', N'', N'', N'')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'SALES_REPORT_DASHBOARD', N'', N'', N'', N'')
-INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'WS_TYPE', N'', N'', N'', N'')
+INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'WS_TYPE', N'GOLD', N'', N'', N'')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'ACCOUNTS_ENTRY_TAX_VISIBILITY', N'', N'', N'', N'')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'CHIT_GIFT_ISSUE_FORMAT', N'', N'', N'', N'')
 INSERT INTO General_Settings (Description, Value1, Value2, Value3, Value4) VALUES (N'Chit_Member_ID_Prefix', N'', N'', N'', N'')

@@ -418,6 +418,9 @@ Public Class AccountsTests
         Assert.Equal(Format(Date.Today, "yyyy-MM-dd"), Format(Convert.ToDateTime(Q("Select Date From Cash_Header Where VNo='" & vno & "'")), "yyyy-MM-dd"))
         Assert.Equal(45800.0, Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")))
         Assert.Equal(9.16, Convert.ToDouble(Q("Select NetWeight From Cash_Body Where VNo='" & vno & "'")))
+        ' The type box is left as a new company has it, and the pure weight received reaches the party's gold ledger.
+        Dim r = Report(main.AC_ACCOUNTLEDGER_GOLD, "SRI BALAJI GOLD").Select("VNo='" & vno & "'").Single()
+        Assert.Equal("9.16|9.16.Cr", CDec(r("NetWeight")).ToString("0.###") & "|" & r("Balance").ToString())
     End Sub
 
     <Fact>
