@@ -603,6 +603,8 @@ Public Class TaxBackupPrintTests
         SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
         ' 1009 taxable and 50.45 tax make 1059.45, rounded to 1060; the lines' discount (Discount) is in their taxable already.
         SeedBill(db, "Sales", "SI-1", New Date(2026, 8, 10), m, 1009, ",RoundedPaise,Discount", ",0.55,50")
+        ' The line as the jewel sales form saves it: 1000 gross + 59 making charge - 50 discount = 1009 taxable.
+        SqlStandIn.Scalar(db, "Update Sales_Body Set Gross=1000,MakingCharge=59,DiscountAmount=50 Where VNo='SI-1'")
         App.Click(main.SI_TAX_E_INVOICE)
         Dim json = Path.Combine(Path.GetTempPath(), "j28-einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
@@ -616,6 +618,8 @@ Public Class TaxBackupPrintTests
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
             Assert.Contains("""RndOffAmt"": 0.55,""TotInvVal"": 1060}", File.ReadAllText(json))
+            ' The item's AssAmt is its TotAmt less its Discount, the making charge in TotAmt, as the IRP checks.
+            Assert.Contains("""TotAmt"": 1059,""Discount"": 50,""PreTaxVal"": 1009,""AssAmt"": 1009,", File.ReadAllText(json))
         Finally
             CloseChildren(main)
             If File.Exists(json) Then File.Delete(json)
