@@ -276,9 +276,10 @@ Public Class PrintTests
         Assert.Equal(2, rows.Count)
         Assert.Matches("RING 22K +5\.0+ +3601", rows(0))
         Assert.Matches("RING 22K +6\.0+ +3602", rows(1))
-        ' The template's layout ends the bill with its total.
-        Assert.Equal(rows(1), lines(lines.Count - 2))
-        Assert.Matches("Total: 7210\.00$", lines.Last().Trim())
+        ' The template's layout ends the bill with its total, then the amount the bill charges.
+        Assert.Equal(rows(1), lines(lines.Count - 3))
+        Assert.Matches("Total: 7210\.00$", lines(lines.Count - 2).Trim())
+        Assert.Matches("Invoice Value: 7210\.00$", lines.Last().Trim())
     End Sub
 
     <Fact>

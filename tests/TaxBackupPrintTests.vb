@@ -217,6 +217,8 @@ Public Class TaxBackupPrintTests
         Dim june = New Date(2026, 6, 1)
         SeedBill(db, "Sales", "GS1", june, m, 200)
         SeedBill(db, "Sales", "GS2", june.AddDays(1), m, 400)
+        ' A cash discount of 10 (F9) leaves GS2 charging 410, its invoice value.
+        SqlStandIn.Scalar(db, "Update Sales_Header Set Discount1=10,Invoicevalue=410 Where VNo='GS2'")
         SeedBill(db, "Sales", "GS3", june.AddDays(-1), m, 600)
         App.Click(main.SI_TAX_REPORT)
         Dim xls As String = Nothing
@@ -235,14 +237,14 @@ Public Class TaxBackupPrintTests
             Dim invoices = g.DGV.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) v <> "").ToList()
             Assert.Equal({"GS1", "GS2"}, invoices)
             Assert.Equal("33CCCCC2222C1Z7", CStr(g.DGV.Rows(0).Cells(1).Value))
-            Assert.Equal(420D, CDec(g.DGV.Rows(1).Cells(5).Value))
+            Assert.Equal(410D, CDec(g.DGV.Rows(1).Cells(5).Value))
             Assert.Equal(400D, CDec(g.DGV.Rows(1).Cells(12).Value))
 
             xls = ExportGstReturn(main, june)
             Dim b2b = Sheet(xls, "B2B")
             Assert.Equal({"GS1", "GS2"}, b2b.Skip(1).Select(Function(r) r(2)))
             Assert.Equal("Invoice No", b2b(0)(2))
-            Assert.Equal("420.00", b2b(2)(4))
+            Assert.Equal("410.00", b2b(2)(4))
             Dim hsn = Sheet(xls, "HSN")
             Assert.Equal(2, hsn.Count)
             Assert.Equal({"0713", "DAL 1KG"}, hsn(1).Take(2))
