@@ -74,9 +74,9 @@ Public Class ReportTests
 
     ''' <summary>
     ''' The entries, made as a user makes them: a counter, a unit and a piece-rated RING (GST 3%) through Product Master;
-    ''' a supplier and a customer; purchase PI-1 of 2 pcs / 10 g at 5000 (taxable 10000, GST 300); one 5 g tag T1 of its
-    ''' lot, priced 30000; a cash receipt of 2000 from the customer in Accounts Entry; T1 sold (30000 + GST 900),
-    ''' 10000 in cash, the rest on credit.
+    ''' a supplier and a customer; purchase PI-1 of 3 pcs / 15 g at 5000 (taxable 15000, GST 450); two 5 g tags of its
+    ''' lot, T1 priced 30000 and T2 20000; a cash receipt of 2000 from the customer in Accounts Entry; T1 sold (30000 +
+    ''' GST 900), 10000 in cash, the rest on credit; T2 billed in the estimate series (ES-1, 20000 + GST 600) in cash.
     ''' </summary>
     Private Shared Sub Enter(main As SelnoNix.MAINFORM)
         App.Click(main.PR_LOCATION_UPDATE)
@@ -150,8 +150,8 @@ Public Class ReportTests
                                                            Dialogs.OnDialog(Of SelnoNix.frmPurchaseproduct)(Sub(p)
                                                                                                                  p.Itemcode.Text = "RING"
                                                                                                                  Key(p.Itemcode, Keys.Enter)
-                                                                                                                 p.Pcs.Text = "2"
-                                                                                                                 p.Grossweight.Text = "10"
+                                                                                                                 p.Pcs.Text = "3"
+                                                                                                                 p.Grossweight.Text = "15"
                                                                                                                  p.Rate.Text = "5000"
                                                                                                                  p.OK.PerformClick()
                                                                                                              End Sub)
@@ -173,17 +173,20 @@ Public Class ReportTests
         lot.BillNo.Controls.OfType(Of Button)().Single().PerformClick()
         App.Pump()
         lot.Pcs.Text = "2"
-        lot.TagNo.Text = "1"
-        Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(f)
-                                                          f.TagNo.Text = "T1"
-                                                          f.Pieces.Text = "1"
-                                                          f.GrsWeight.Text = "5"
-                                                          f.Tax.Text = "GST 3%"
-                                                          f.SalesRate.Text = "30000"
-                                                          Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
-                                                          Press(f.BTNSave)
-                                                          If f.Visible Then f.Close()
-                                                      End Sub)
+        lot.TagNo.Text = "2"
+        For Each t In {"T1=30000", "T2=20000"}
+            Dim tag = t.Split("="c)
+            Dialogs.OnDialog(Of SelnoNix.frmTagEntry_II)(Sub(f)
+                                                              f.TagNo.Text = tag(0)
+                                                              f.Pieces.Text = "1"
+                                                              f.GrsWeight.Text = "5"
+                                                              f.Tax.Text = "GST 3%"
+                                                              f.SalesRate.Text = tag(1)
+                                                              Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
+                                                              Press(f.BTNSave)
+                                                              If f.Visible Then f.Close()
+                                                          End Sub)
+        Next
         Press(lot.BTNSave)
         CloseChildren(main)
 
@@ -221,6 +224,20 @@ Public Class ReportTests
         Dialogs.Answer("failed", "OK")
         Press(Ctl(sale, "BTNSave"))
         sale.PGrid.Rows.Clear()
+        CloseChildren(main)
+
+        App.Click(main.SI_SALES_ESTIMATE)
+        Dim estimate = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
+        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+        estimate.TBatchNo.Text = "T2"
+        Key(estimate.TBatchNo, Keys.Enter)
+        For i = 1 To 20
+            App.Pump()
+        Next
+        Ctl(estimate, "TCashreceipt").Text = Ctl(estimate, "LInvoicevalue").Text
+        Dialogs.Answer("failed", "OK")
+        Press(Ctl(estimate, "BTNSave"))
+        estimate.PGrid.Rows.Clear()
         CloseChildren(main)
     End Sub
 
@@ -284,28 +301,28 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>
-    ''' The books on the entries: the trial balance lists purchase, sales, tax, cash and both parties and balances; the
-    ''' balance sheet balances with the year's profit and the stock left; the untagged piece left is valued at its purchase
-    ''' cost; profit and loss takes the purchase and sale without their tax and the stock at that cost; the cash book totals
-    ''' its receipts; the day book and the purchase summary show the bill's number and lines.
+    ''' The books on the entries: the trial balance lists purchase, sales, estimates, tax, cash and both parties and
+    ''' balances; the balance sheet balances with the year's profit and the stock left; the untagged piece left is valued at
+    ''' its purchase cost; profit and loss takes the purchase, sale and estimate without their tax and the stock at that cost;
+    ''' the cash book totals its receipts; the day book and the purchase summary show the bill's number and lines.
     ''' </summary>
     <Fact>
     Public Sub Books_balance_on_the_entries_made_through_the_forms()
         Dim main = Start()
         Dim tb = Lines(main, "AC_TRIAL_BALANCE", "Account", "Debit", "Credit")
-        Assert.Equal({"PURCHASE:10000:0", "GST 3%:0:600", "SALES:0:30000", "CASH:12000:0", customer & ":18900:0", supplier & ":0:10300"}.OrderBy(Function(x) x), tb.OrderBy(Function(x) x))
+        Assert.Equal({"PURCHASE:15000:0", "GST 3%:0:1050", "SALES:0:30000", "ESTIMATE IN SALES:0:20000", "CASH:32600:0", customer & ":18900:0", supplier & ":0:15450"}.OrderBy(Function(x) x), tb.OrderBy(Function(x) x))
         Dim bs = Lines(main, "AC_BALANCE_SHEET", "Group", "Liabilities", "Assets")
-        Assert.Contains("PROFIT AND LOSS:25000:0", bs)
+        Assert.Contains("PROFIT AND LOSS:40000:0", bs)
         Assert.Contains("CLOSING STOCK:0:5000", bs)
         Assert.Equal(bs.Sum(Function(l) CDec(l.Split(":"c)(1))), bs.Sum(Function(l) CDec(l.Split(":"c)(2))))
         Assert.Equal({"RINGS:RING:1:5:1000:5000"}, Lines(main, "PR_CLOSING_BOOKVALUE", "Group", "Product", "Qty", "Weight", "Rate", "Value"))
-        Assert.Equal({"OPENING STOCK:0:0", "SALES:0:30000", "PURCHASE:10000:0", "CLOSING STOCK:0:5000"}, Lines(main, "AC_PROFIT_LOSS", "Particulars", "Expense", "Income"))
+        Assert.Equal({"OPENING STOCK:0:0", "SALES:0:30000", "ESTIMATE IN SALES:0:20000", "PURCHASE:15000:0", "CLOSING STOCK:0:5000"}, Lines(main, "AC_PROFIT_LOSS", "Particulars", "Expense", "Income"))
         Dim cash = Lines(main, "AC_CASH_BOOK", "VNo", "Receipt", "Payment", "Balance")
-        Assert.Equal({":0:0:0.Dr", "CV-1:2000:0:2000.Dr", "SI-1:10000:0:12000.Dr", ":12000:0:12000.Dr"}, cash)
+        Assert.Equal({":0:0:0.Dr", "CV-1:2000:0:2000.Dr", "ES-1:20600:0:22600.Dr", "SI-1:10000:0:32600.Dr", ":32600:0:32600.Dr"}, cash)
         Dim day = Lines(main, "AC_DAYBOOK_SUMMARY", "VNo", "Particulars", "Debit", "Credit")
-        Assert.Contains("PI-1:" & supplier & " PURCHASE CREDIT::10300", day)
-        Assert.Contains("PI-1:PURCHASE:10300:", day)
-        Assert.Equal({"PI-1:1:10300"}, Lines(main, "PI_PURCHASE_BILL_SUMMARY", "VNo", "Items", "NetAmount"))
+        Assert.Contains("PI-1:" & supplier & " PURCHASE CREDIT::15450", day)
+        Assert.Contains("PI-1:PURCHASE:15450:", day)
+        Assert.Equal({"PI-1:1:15450"}, Lines(main, "PI_PURCHASE_BILL_SUMMARY", "VNo", "Items", "NetAmount"))
     End Sub
 
     <Fact>
@@ -419,10 +436,17 @@ Public Class ReportTests
 
     <Theory>
     <InlineData("SI_PRODUCT_SALES_SUMMARY", "Product", "RING", "Tax", "900")>
-    <InlineData("AC_GROUP_LEDGER", "Account", "GOLD SUPPLIERS(S1)", "Balance", "-10300")>
+    <InlineData("AC_GROUP_LEDGER", "Account", "GOLD SUPPLIERS(S1)", "Balance", "-15450")>
     <InlineData("PR_STOCK_LEDGER", "VNo", "SI-1", "Weight", "5")>
     <InlineData("SI_SALES_BILL_SUMMARY", "VNo", "SI-1", "Weight", "5")>
     <InlineData("SI_SALES_BILL_SUMMARY", "VNo", "SI-1", "Taxable", "30000")>
+    <InlineData("SI_SALES_BILL_DETAILED", "Product", "RING", "Taxable", "30000")>
+    <InlineData("SI_PRODUCT_SALES_DETAILED", "Product", "RING", "Weight", "5")>
+    <InlineData("SI_PRODUCT_SALESS", "Group", "RINGS", "Taxable", "30000")>
+    <InlineData("SI_Sales_Tally_Report", "Bills", "1", "Weight", "5")>
+    <InlineData("SI_ESTIMATE_SUMMARY", "VNo", "ES-1", "Taxable", "20000")>
+    <InlineData("SI_ESTIMATE_DETAILED", "TagNo", "T2", "Weight", "5")>
+    <InlineData("SI_ESTIMATE_PRODUCT_SALES", "Product", "RING", "Tax", "600")>
     Public Sub Report_figures_come_from_the_entries(item As String, keyColumn As String, key As String, column As String, expected As String)
         Dim rep = Run(Start(), item)
         Try
