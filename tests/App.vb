@@ -28,6 +28,18 @@ Public Module App
         Pump()
     End Sub
 
+    ''' <summary>Scans a tag into a sales, estimate or return bill as the barcode reader does (text, then Enter),
+    ''' confirming the item dialog.</summary>
+    Public Sub Scan(bill As Form, tag As String)
+        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
+        Dim box = bill.Controls.Find("TBatchNo", True).Single()
+        box.Text = tag
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        For i = 1 To 20
+            Pump()
+        Next
+    End Sub
+
 End Module
 
 ''' <summary>Signs in through the program's own login, as a user does from the application menu.</summary>

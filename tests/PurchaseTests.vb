@@ -196,17 +196,6 @@ Public Class PurchaseTests
         Return CType(f.GetType().GetField(name, all).GetValue(f), Control)
     End Function
 
-    ''' <summary>Scans a tag into a sales or return bill as the barcode reader does, confirming the item dialog.</summary>
-    Private Shared Sub ScanTag(frm As Form, tag As String)
-        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-        Dim t = Ctl(frm, "TBatchNo")
-        t.Text = tag
-        Key(t, Keys.Enter)
-        For i = 1 To 20
-            App.Pump()
-        Next
-    End Sub
-
     ''' <summary>Answers the next account / bill search dialog with the given text.</summary>
     Private Shared Sub SearchFor(text As String)
         Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
@@ -303,7 +292,7 @@ Public Class PurchaseTests
             Dim svno = Ctl(sale, "TInvoice").Text
             SearchFor("KUMAR")
             ClickOn(Ctl(sale, "TAccount"))
-            ScanTag(sale, "FR701")
+            Scan(sale, "FR701")
             Assert.Equal("30900", Ctl(sale, "LInvoicevalue").Text)
             ' The line shows the columns of the template's sales layout.
             Dim shown = sale.PGrid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(sale.PGrid.Rows(0).Cells(c.Index).Value & "")).ToList()
@@ -345,7 +334,7 @@ Public Class PurchaseTests
             Dim ret = main.MdiChildren.OfType(Of SelnoNix.Master_Salesreturn_Jwellary)().Last()
             SearchFor(svno)
             ClickOn(Ctl(ret, "GATYPE"))
-            ScanTag(ret, "FR701")
+            Scan(ret, "FR701")
             Assert.Equal(30900D, CDec(Ctl(ret, "LInvoicevalue").Text))
             Dialogs.OnDialog(Of SelnoNix.frmTENDER)(Sub(d)
                                                          d.TMode.Text = "Credit"

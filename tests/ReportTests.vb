@@ -212,12 +212,7 @@ Public Class ReportTests
         Dim sale = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
         SearchFor("RAMU")
         Press(Ctl(sale, "TAccount"))
-        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-        sale.TBatchNo.Text = "T1"
-        Key(sale.TBatchNo, Keys.Enter)
-        For i = 1 To 20
-            App.Pump()
-        Next
+        Scan(sale, "T1")
         Dim cash = Ctl(sale, "TCashreceipt")
         GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cash, {EventArgs.Empty})
         cash.Text = "10000"
@@ -228,12 +223,7 @@ Public Class ReportTests
 
         App.Click(main.SI_SALES_ESTIMATE)
         Dim estimate = main.MdiChildren.OfType(Of SelnoNix.MASTER_SALES_JWELLS)().Single()
-        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-        estimate.TBatchNo.Text = "T2"
-        Key(estimate.TBatchNo, Keys.Enter)
-        For i = 1 To 20
-            App.Pump()
-        Next
+        Scan(estimate, "T2")
         Ctl(estimate, "TCashreceipt").Text = Ctl(estimate, "LInvoicevalue").Text
         Dialogs.Answer("failed", "OK")
         Press(Ctl(estimate, "BTNSave"))

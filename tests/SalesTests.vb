@@ -87,16 +87,6 @@ Public Class SalesTests
         App.Pump()
     End Sub
 
-    ''' <summary>Scans a tag into the bill as the barcode reader does (text, then Enter), confirming the item dialog.</summary>
-    Private Shared Sub Scan(frm As SelnoNix.MASTER_SALES_JWELLS, tag As String)
-        Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-        frm.TBatchNo.Text = tag
-        Key(frm.TBatchNo, Keys.Enter)
-        For i = 1 To 20
-            App.Pump()
-        Next
-    End Sub
-
     ''' <summary>Old gold taken in on the bill: 2 g at 90% purity at 5000 = 9000 off it.</summary>
     Private Shared Sub TakeOldGold(frm As SelnoNix.MASTER_SALES_JWELLS)
         Dim o = CType(C(frm, "O_DGV"), DataGridView)
@@ -190,13 +180,7 @@ Public Class SalesTests
                                                                d.DialogResult = DialogResult.OK
                                                            End Sub)
             Raise(C(frm, "GATYPE"), "OnClick", EventArgs.Empty)
-            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-            Dim t = C(frm, "TBatchNo")
-            t.Text = "TAG1"
-            Key(t, Keys.Enter)
-            For i = 1 To 20
-                App.Pump()
-            Next
+            Scan(frm, "TAG1")
             Dim g = CType(C(frm, "PGrid"), DataGridView)
             Assert.Equal(1, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             ' 8.5 g at 6000 = 51000, GST 3% = 1530, refunded in cash.
@@ -569,13 +553,7 @@ Public Class SalesTests
                                                                d.DialogResult = DialogResult.OK
                                                            End Sub)
             Raise(C(frm, "GATYPE"), "OnClick", EventArgs.Empty)
-            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-            Dim t = C(frm, "TBatchNo")
-            t.Text = "TAG5"
-            Key(t, Keys.Enter)
-            For i = 1 To 20
-                App.Pump()
-            Next
+            Scan(frm, "TAG5")
             Assert.Equal(61800D, CDec(C(frm, "LInvoicevalue").Text))
             Dialogs.Answer("failed", "OK")
             Raise(C(frm, "BTNSave"), "OnClick", EventArgs.Empty)
@@ -640,13 +618,7 @@ Public Class SalesTests
                                                                d.DialogResult = DialogResult.OK
                                                            End Sub)
             Raise(C(ret, "GATYPE"), "OnClick", EventArgs.Empty)
-            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-            Dim t = C(ret, "TBatchNo")
-            t.Text = "TAG3"
-            Key(t, Keys.Enter)
-            For i = 1 To 20
-                App.Pump()
-            Next
+            Scan(ret, "TAG3")
             Assert.Equal(61800D, CDec(C(ret, "LInvoicevalue").Text))
             Dialogs.OnDialog(Of SelnoNix.frmTENDER)(Sub(d)
                                                          d.TMode.Text = "Credit"
@@ -821,13 +793,7 @@ Public Class SalesTests
             Assert.True(C(ret, "TBatchNo").Width > C(ret, "TQuantity").Width)
             Pick(vno)
             Press(C(ret, "GATYPE"))
-            Dialogs.OnDialog(Of SelnoNix.frmJwelldata)(Sub(d) d.BTNOk.PerformClick())
-            Dim t = C(ret, "TBatchNo")
-            t.Text = "I23R1"
-            Key(t, Keys.Enter)
-            For i = 1 To 20
-                App.Pump()
-            Next
+            Scan(ret, "I23R1")
             Dialogs.Answer("failed", "OK")
             Press(C(ret, "BTNSave"))
             Assert.Equal(42405D, CDec(Q("Select InvoiceValue From SALESRETURN_Header Where TowardsVNo=(Select ID From Sales_Header Where VNo='" & vno & "')")))
