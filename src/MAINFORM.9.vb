@@ -32,7 +32,8 @@ Partial Public Class MAINFORM
             " Union All Select H.Date,H.VNo,'SALESRETURN',H.Account,B.Product,B.BatchNo,IsNull(B.Quantity,0),IsNull(B.Weight,0),0,0 From SalesReturn_Body B Inner Join SalesReturn_Header H On H.VNo=B.VNo" &
             " Union All Select H.Date,H.VNo,'SALES',H.Account,B.Product,B.BatchNo,0,0,IsNull(B.Quantity,0),IsNull(B.Weight,0) From Sales_Body B Inner Join Sales_Header H On H.VNo=B.VNo" &
             " Union All Select H.Date,H.VNo,'PURCHASERETURN',H.Account,B.Product,B.BatchNo,0,0,IsNull(B.Quantity,0),IsNull(B.Weight,0) From PurchaseReturn_Body B Inner Join PurchaseReturn_Header H On H.VNo=B.VNo) MV"
-        Dim SALESLINE As String = " From Sales_Body B Inner Join Sales_Header H On H.VNo=B.VNo Where H.Date Between '#fromdate#' And '#todate#' And " & RqAccF(1, "H.Account") & " And " & RqPrdF(3, "B.Product")
+        ' A sales line's net weight is its tag's (T), or its weight where it has no tag: the sales window saves none.
+        Dim SALESLINE As String = " From Sales_Body B Inner Join Sales_Header H On H.VNo=B.VNo Left Join Master_BatchList T On T.ID=B.BatchNo Where H.Date Between '#fromdate#' And '#todate#' And " & RqAccF(1, "H.Account") & " And " & RqPrdF(3, "B.Product")
         ' The sales window saves an estimate with InvoiceType ESTIMATE IN SALES: the sales items take the sales series, the estimate items the estimate series.
         Dim SALESONLY As String = " And IsNull(H.InvoiceType,'')<>'ESTIMATE IN SALES'", ESTONLY As String = " And H.InvoiceType='ESTIMATE IN SALES'"
 
@@ -46,7 +47,7 @@ Partial Public Class MAINFORM
         RqSet(SI_APPROVAL_SUMMARY, SALESHEAD.Replace("Sales_Header", "SalesOrder_Header").Replace("Sales_Body", "SalesOrder_Body") & " And H.InvoiceType='SALES APPROVAL' Order By H.Date,H.VNo", SALESOPT, "4,5,6,7,8,9,10,11,12,13~4,5.0,6,7,8,9,10,11,12,13" & L, "Approval Summary From #fromdate# To #todate# #textname1#")
 
         Dim SALESBODY As String = "Select H.VNo,Convert(Varchar(10),H.Date,103) as Date," & RqAN("H.Account") & " as Customer," & RqPN("B.Product") & " as Product,(Select BatchNo From Master_BatchList Where ID=B.BatchNo) as TagNo," &
-            "Convert(Decimal(15,3),IsNull(B.Quantity,0)) as Qty,Convert(Decimal(15,3),IsNull(B.Weight,0)) as Weight,Convert(Decimal(15,3),IsNull(B.NetWeight,0)) as NetWeight,Convert(Decimal(15,3),IsNull(B.Wastages,0)) as Wastages,Convert(Decimal(15,2),IsNull(B.MakingCharge,0)) as MC," &
+            "Convert(Decimal(15,3),IsNull(B.Quantity,0)) as Qty,Convert(Decimal(15,3),IsNull(B.Weight,0)) as Weight,Convert(Decimal(15,3),IsNull(T.NetWeight,IsNull(B.Weight,0))) as NetWeight,Convert(Decimal(15,3),IsNull(B.Wastages,0)) as Wastages,Convert(Decimal(15,2),IsNull(B.MakingCharge,0)) as MC," &
             "Convert(Decimal(15,2),IsNull(B.SalesRate,0)) as Rate,Convert(Decimal(15,2),IsNull(B.Taxable,0)) as Taxable,Convert(Decimal(15,2),IsNull(B.TaxAmount,0)) as Tax,Convert(Decimal(15,2),IsNull(B.NetAmount,0)) as Amount"
         Dim SALESBOPT As String = SALESOPT & vbCr & RqLine("textname3", "Product", PROD)
         RqSet(SI_SALES_BILL_DETAILED, SALESBODY & SALESLINE & SALESONLY & " And H.VNo In (Select VNo From Sales_Header Where #BillToBill#) Order By H.Date,H.VNo,B.SNo", SALESBOPT, "5,6,7,8,9,10,11,12,13~5,6.0,7.0,8.0,9,11,12,13" & L, "Sales Detailed From #fromdate# To #todate# #textname1#")
@@ -371,7 +372,7 @@ Partial Public Class MAINFORM
 
     ''' <summary>Sales lines totalled by the given key columns.</summary>
     Private Function RqSalesGroup(ByVal KeyCols As String, ByVal GroupBy As String, ByVal SalesLine As String, ByVal Extra As String) As String
-        Return "Select " & KeyCols & ",Convert(Decimal(15,3),Sum(IsNull(B.Quantity,0))) as Qty,Convert(Decimal(15,3),Sum(IsNull(B.Weight,0))) as Weight,Convert(Decimal(15,3),Sum(IsNull(B.NetWeight,0))) as NetWeight," &
+        Return "Select " & KeyCols & ",Convert(Decimal(15,3),Sum(IsNull(B.Quantity,0))) as Qty,Convert(Decimal(15,3),Sum(IsNull(B.Weight,0))) as Weight,Convert(Decimal(15,3),Sum(IsNull(T.NetWeight,IsNull(B.Weight,0)))) as NetWeight," &
             "Convert(Decimal(15,2),Sum(IsNull(B.Taxable,0))) as Taxable,Convert(Decimal(15,2),Sum(IsNull(B.TaxAmount,0))) as Tax,Convert(Decimal(15,2),Sum(IsNull(B.NetAmount,0))) as Amount" & SalesLine & Extra & " Group By " & GroupBy & " Order By 1"
     End Function
 

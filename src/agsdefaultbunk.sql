@@ -3668,7 +3668,7 @@ LEFT JOIN Master_Product P ON P.ID = B.Product
 GO
 CREATE VIEW [dbo].[GSTR1B] AS
 SELECT H.Account, IsNull(P.BenefitName, N'') AS BF, IsNull(B.Cessamount, 0) AS Cess, H.Company, IsNull(P.Name, B.Description) AS Description, IsNull(P.HSNCode, N'') AS HSN,
- CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END AS IGst, IsNull(H.Invoicevalue, 0) AS Invoicevalue, IsNull(B.NetAmount, 0) AS NetAmount, IsNull(B.Quantity, 0) AS Quantity, H.RefDate,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END AS IGst, IsNull(H.Invoicevalue, 0) AS Invoicevalue, IsNull(B.NetAmount, 0) AS NetAmount, IsNull(B.Quantity, 0) AS Quantity, CONVERT(nvarchar(20), H.RefDate, 103) AS RefDate,
  CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END AS SGST,
  1 AS SN, B.Tax, IsNull(B.Taxable, 0) AS Taxable, IsNull(B.TAXAmount, 0) AS TAXAmount, IsNull(T.TaxRate, 0) AS TaxRate, H.TowardsVNo, N'Sales' AS TransType, IsNull(U.Name, N'') AS Unitname,
  H.ID AS V_SNo, H.VNo, H.[Date]
@@ -3681,13 +3681,14 @@ LEFT JOIN Master_Unit U ON U.ID = B.Unit
 WHERE IsNull(H.Invoicetype, N'') <> N'ESTIMATE IN SALES'
 UNION ALL
 SELECT H.Account, IsNull(P.BenefitName, N''), IsNull(B.Cessamount, 0), H.Company, IsNull(P.Name, B.Description), IsNull(P.HSNCode, N''),
- CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END, IsNull(H.NetAmount, 0), IsNull(B.NetAmount, 0), IsNull(B.Quantity, 0), H.RefDate,
+ CASE WHEN A.TaxType = N'INTER STATE TAX' THEN IsNull(B.TAXAmount, 0) ELSE 0 END, IsNull(H.NetAmount, 0), IsNull(B.NetAmount, 0), IsNull(B.Quantity, 0), CONVERT(nvarchar(20), S.[Date], 103),
  CASE WHEN A.TaxType = N'INTER STATE TAX' THEN 0 ELSE IsNull(B.TAXAmount, 0) / 2 END,
- -1, B.Tax, IsNull(B.Taxable, 0), IsNull(B.TAXAmount, 0), IsNull(T.TaxRate, 0), H.TowardsVNo, N'Salesreturn', IsNull(U.Name, N''),
+ -1, B.Tax, IsNull(B.Taxable, 0), IsNull(B.TAXAmount, 0), IsNull(T.TaxRate, 0), S.VNo, N'Salesreturn', IsNull(U.Name, N''),
  H.ID, H.VNo, H.[Date]
 FROM SalesReturn_Header H
 INNER JOIN SalesReturn_Body B ON B.VNo = H.VNo
 LEFT JOIN Master_Account A ON A.ID = H.Account
+LEFT JOIN Sales_Header S ON CONVERT(nvarchar(50), S.ID) = H.TowardsVNo
 LEFT JOIN Master_Product P ON P.ID = B.Product
 LEFT JOIN Master_Account T ON T.ID = B.Tax
 LEFT JOIN Master_Unit U ON U.ID = B.Unit

@@ -433,9 +433,10 @@ Public Class ReportTests
     <InlineData("SI_SALES_BILL_DETAILED", "Product", "RING", "Taxable", "30000")>
     <InlineData("SI_PRODUCT_SALES_DETAILED", "Product", "RING", "Weight", "5")>
     <InlineData("SI_PRODUCT_SALESS", "Group", "RINGS", "Taxable", "30000")>
+    <InlineData("SI_PRODUCT_SALESS", "Group", "RINGS", "NetWeight", "5")>
     <InlineData("SI_Sales_Tally_Report", "Bills", "1", "Weight", "5")>
     <InlineData("SI_ESTIMATE_SUMMARY", "VNo", "ES-1", "Taxable", "20000")>
-    <InlineData("SI_ESTIMATE_DETAILED", "TagNo", "T2", "Weight", "5")>
+    <InlineData("SI_ESTIMATE_DETAILED", "TagNo", "T2", "NetWeight", "5")>
     <InlineData("SI_ESTIMATE_PRODUCT_SALES", "Product", "RING", "Tax", "600")>
     Public Sub Report_figures_come_from_the_entries(item As String, keyColumn As String, key As String, column As String, expected As String)
         Dim rep = Run(Start(), item)

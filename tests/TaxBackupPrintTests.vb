@@ -270,7 +270,8 @@ Public Class TaxBackupPrintTests
         Dim july = New Date(2026, 7, 1)
         SeedBill(db, "Sales", "GR1", july.AddDays(2), m, 1000)
         SeedBill(db, "Sales", "GE1", july.AddDays(3), m, 300, ",Invoicetype", ",'ESTIMATE IN SALES'")
-        SeedBill(db, "SalesReturn", "SR1", july.AddDays(5), m, 200, ",TowardsVNo,RefDate", ",'GR1','2026-07-03'")
+        ' The return names its bill as the return window saves it: by the bill's ID, with no date of its own.
+        SeedBill(db, "SalesReturn", "SR1", july.AddDays(5), m, 200, ",TowardsVNo", ",'" & CStr(SqlStandIn.Scalar(db, "Select ID From Sales_Header Where VNo='GR1'")) & "'")
         SeedBill(db, "Purchase", "PU1", july.AddDays(1), m, 800)
         App.Click(main.SI_TAX_REPORT)
         Dim xls As String = Nothing
@@ -279,6 +280,7 @@ Public Class TaxBackupPrintTests
             Assert.Equal({"GR1"}, Sheet(xls, "B2B").Skip(1).Select(Function(r) r(2)))
             Dim cdnr = Sheet(xls, "CDNR").Skip(1).ToList()
             Assert.Equal("GR1", Assert.Single(cdnr)(2))
+            Assert.Equal("03/07/2026", cdnr(0)(3))
             Assert.Equal("SR1", cdnr(0)(4))
             ' HSN: the return's two units and 200 taxable are taken off the sale's.
             Dim hsn = Sheet(xls, "HSN")
