@@ -35,7 +35,7 @@ Public Class ACCOUNTGROUP
         Dim DT As New DataTable
         ' On entry AccessibleName holds the root account type name; on an OK close it holds the
         ' chosen group name instead.
-        DT = General_Class.Get_Datatable("Select Name,ID,IsNull(Subgroup,'') as Subgroup,IsNull(Maingroup,'') as Maingroup,IsNull(Defaultprefix,'') as Defaultprefix From Master_ Where Root=N'" & SqlText(AccessibleName) & "' And IsGroup=1 Order By Name")
+        DT = General_Class.Get_Datatable("Select Name,ID,IsNull(Subgroup,'') as Subgroup,IsNull(Maingroup,'') as Maingroup,IsNull(Defaultprefix,'') as Defaultprefix From Master_Account Where Root=N'" & SqlText(AccessibleName) & "' And IsGroup=1 Order By Name")
         For I As Integer = 0 To DT.Rows.Count - 1
             DGV.Rows.Add()
             DGV.Rows(I).Cells("Groupname").Value = DT.Rows(I)(0)
@@ -93,10 +93,10 @@ Public Class ACCOUNTGROUP
                 ' Read before the update, since after it the row holds the new name and the old
                 ' one is needed to re-parent child accounts.
                 Dim OLDNAME As String = General_Class.SingleString("Select Name From Master_Account Where ID='" & Val(id) & "'")
-                CHKSAVE = General_Class.Cmd_Execute("Update Master_Account Set Name=N'" & SqlText(GrpName) & "',Root=N'" & SqlText(AccountTypeTxt) & "',AccountType=N'" & Val(Tag) & "',Child=N'" & SqlText(GrpName) & "',Parent=N'" & SqlText(AccountTypeTxt) & "',SubGroup=N'" & SqlText(SUBVAL) & "',MainGroup=N'" & SqlText(MAINVAL) & "',Defaultprefix=N'" & SqlText(PREFIX) & "',ISGroup=N'1' Where ID='" & SqlText(id) & "'")
+                CHKSAVE = General_Class.Cmd_Execute("Update Master_Account Set Name=N'" & SqlText(GrpName) & "',Root=N'" & SqlText(AccessibleName.ToUpper()) & "',AccountType=N'" & Val(Tag) & "',Child=N'" & SqlText(GrpName) & "',Parent=N'" & SqlText(AccessibleName.ToUpper()) & "',SubGroup=N'" & SqlText(SUBVAL) & "',MainGroup=N'" & SqlText(MAINVAL) & "',Defaultprefix=N'" & SqlText(PREFIX) & "',ISGroup=N'1' Where ID='" & SqlText(id) & "'")
                 ' Moves every account filed under the old group name to the new name, which keeps
                 ' the counts at 361 in step.
-                CHKSAVE = General_Class.Cmd_Execute("Update Master_Account Set Parent=N'" & SqlText(GrpName) & "' Where Parent=N'" & SqlText(OLDNAME) & "'")
+                If CHKSAVE Then CHKSAVE = General_Class.Cmd_Execute("Update Master_Account Set Parent=N'" & SqlText(GrpName) & "' Where Parent=N'" & SqlText(OLDNAME) & "'")
                 If CHKSAVE Then
                     DGV.Rows(e.RowIndex).Cells("Groupname").Value = GrpName
                     DGV.Rows(e.RowIndex).Cells("Subgroup").Value = SUBVAL
@@ -164,8 +164,8 @@ Public Class ACCOUNTGROUP
             DGV.Rows(I).Cells("MainGroup").Value = val4
             DGV.Rows(I).Cells("Defaultprefix").Value = val5
             ' The new ID is found by name, which relies on the uniqueness check above.
-            DGV.Rows(I).Cells("Groupname").Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name='" & SqlText(val2) & "'", False)
-            DGV.Rows(I).Cells("Items").Value = General_Class.SingleInteger("Select Count(*) From Master_Account Where Parent='" & SqlText(val2) & "'", False)
+            DGV.Rows(I).Cells("Groupname").Tag = General_Class.SingleInteger("Select ID From Master_Account Where Name=N'" & SqlText(val2) & "'", False)
+            DGV.Rows(I).Cells("Items").Value = General_Class.SingleInteger("Select Count(*) From Master_Account Where Parent=N'" & SqlText(val2) & "'", False)
             DGV.Rows(I).Cells("ChangeItem").Value = "Change"
             DGV.Rows(I).Cells("DeleteItem").Value = "Del"
             DGV.Rows(I).Cells("AddItem").Value = "Add"
