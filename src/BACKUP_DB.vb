@@ -127,29 +127,30 @@ Public Class BACKUP_DB
         GroupControl1.Text = "Progress Information"
         Try
 
-            ' If Backup.bak is missing, the exception skips the rest, including the auto-backup
-            ' start and closing with OK.
+            ' If Backup.bak is missing, the exception skips the default location and file name.
             Dim file_Read As New StreamReader(Application.StartupPath & "\Backup.bak")
             BTN_Defaultfile.Text = file_Read.ReadLine()
 
             ' "hh-mm-tt" is 12-hour time with AM/PM, so two runs in the same minute get the same
             ' name.
-            FILELOCATION1.Text = BTN_Defaultfile.Text & "\" & COMPANY_NAME.Text & "-" & Format(Now, "dd-MM-yyyy-hh-mm-tt")
+            If BTN_SAVE.Text <> "RESTORE" Or FILELOCATION1.Text = "" Then
+                FILELOCATION1.Text = BTN_Defaultfile.Text & "\" & COMPANY_NAME.Text & "-" & Format(Now, "dd-MM-yyyy-hh-mm-tt")
+            End If
             FILELOCATION_1 = FILELOCATION1.Text
             COMPANY_NAME_STR = COMPANY_NAME.Text
             FILENAME = COMPANY_NAME.Text & "-" & Format(Now, "dd-MM-yyyy-hh-mm-tt")
             file_Read.Close()
-            If PROCESS = True Then
-                DialogResult = DialogResult.OK
-                Exit Sub
-            End If
-            ' In auto mode, a failed run reaches this point and starts another backup.
-            If AUTOBACK = True Then
-                BTN_SAVE_Click(Nothing, Nothing)
-            End If
         Catch ex As Exception
 
         End Try
+        If PROCESS = True Then
+            DialogResult = DialogResult.OK
+            Exit Sub
+        End If
+        ' In auto mode, a failed run reaches this point and starts another backup.
+        If AUTOBACK = True Then
+            BTN_SAVE_Click(Nothing, Nothing)
+        End If
 
     End Sub
 
