@@ -44,8 +44,8 @@ Public Class ClsBaseTable : Inherits System.ComponentModel.StringConverter
         Dim pList As New ArrayList
         Try
             Dim table() As String
-            ' A list with no "+" yields no choices, even if it holds a single table name.
-            If GUI_Voucher._PTableList.Contains("+") Then
+            ' An empty list yields no choices; a single table name with no "+" yields that name.
+            If Not String.IsNullOrEmpty(GUI_Voucher._PTableList) Then
                 table = GUI_Voucher._PTableList.Split("+"c)
                 For i As Integer = 0 To table.Length - 1
                     pList.Add(table(i))
