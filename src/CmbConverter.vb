@@ -284,7 +284,7 @@ Public Class GuI_Line_Propery
     End Property
 
 
-    <DefaultValue(5), Category("02.Appearance")>
+    <DefaultValue(True), Category("02.Appearance")>
     Public Property L07_Visible() As Boolean
         Get
             Return GUI_Voucher._LVisible
@@ -406,7 +406,7 @@ Public Class GuI_Line_Propery
             GUI_Voucher._LOnPage = Value
         End Set
     End Property
-    <Category("08.Total Field Width"), TypeConverterAttribute(GetType(ClsPrintOnPage))>
+    <Category("08.Total Field Width")>
     Public Property L17_LineWidth() As String
         Get
             Return GUI_Voucher._LTFWidth
@@ -415,7 +415,7 @@ Public Class GuI_Line_Propery
             GUI_Voucher._LTFWidth = Value
         End Set
     End Property
-    <Category("09.Condition"), TypeConverterAttribute(GetType(ClsPrintOnPage))>
+    <Category("09.Condition")>
     Public Property L18_Condition() As String
         Get
             Return GUI_Voucher._LCondition
@@ -705,9 +705,8 @@ Public Class ClsTableList
     Public Overrides Function GetStandardValues(Context As ITypeDescriptorContext) As TypeConverter.StandardValuesCollection
 
         Dim lFieldCaption As String = ""
-        ' Both the GUI and EVSANO lists are emptied before the dialog opens, whichever voucher is
-        ' being edited. Only the matching one is refilled, and only when the dialog returns OK.
-        GUI_Voucher._PTableArrayList.Clear() : EVSANO_Voucher._PTableArrayList.Clear()
+        ' Only the list of the voucher being edited is emptied, and only when the dialog returns
+        ' OK, just before it is refilled.
         ' The target voucher is chosen from the edited object's ToString, which for these property
         ' classes is the type name. Any type whose name contains "EVSANO" in any case writes to
         ' EVSANO_Voucher, and every other type writes to GUI_Voucher. The same test repeats at each
@@ -720,6 +719,11 @@ Public Class ClsTableList
             FIELDLIST.Tag = GUI_Voucher._PTableList
         End If
         If FIELDLIST.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If Context.Instance.ToString.ToUpper.Contains("EVSANO") = True Then
+                EVSANO_Voucher._PTableArrayList.Clear()
+            Else
+                GUI_Voucher._PTableArrayList.Clear()
+            End If
             ' Items are read in list order, so the order in the dialog is the order that gets
             ' stored.
             For i As Integer = 0 To FIELDLIST.LFIELDLIST.Items.Count - 1
