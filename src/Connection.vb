@@ -90,7 +90,7 @@ L1:
                 End Using
                 MsgBox("Stored Successfully")
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -135,7 +135,9 @@ L1:
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+        Finally
+            Load.Dispose()
         End Try
     End Sub
 
