@@ -95,6 +95,8 @@ Public Class DAYBOOKENTRY
                 Else
                     w = CInt(Pgrid.RowHeadersWidth + Val(al(Pgrid.CurrentCell.ColumnIndex - 1)))
                 End If
+                dgvsearch.Top = Pgrid.Top + h
+                dgvsearch.Left = Pgrid.Left + w
                 dgvsearch.Columns("ID").Visible = False
             Catch ex As Exception
 
@@ -253,7 +255,7 @@ Public Class DAYBOOKENTRY
 
                 ' The displayed name must match, ignoring case, the name stored for the ID in Tag.
                 ' A name typed without picking from the list fails this check.
-                If Pgrid.Rows(I).Cells("DEBITACCOUNT").Value.ToString.ToLower <> General_Class.SingleString("Select Name from Master_Account Where ID='" & Val(Pgrid.Rows(I).Cells("Debitaccount").Tag) & "'").ToLower Then
+                If Pgrid.Rows(I).Cells("DEBITACCOUNT").Value.ToString.ToLower <> General_Class.SingleString("Select Name from Master_Account Where ID='" & Val(Pgrid.Rows(I).Cells("Debitaccount").Tag) & "'").ToLower Or Val(Pgrid.Rows(I).Cells("Debitaccount").Tag) = 0 Then
                     Pgrid.Rows(I).Cells("Debitaccount").ErrorText = "Invalid " & Pgrid.Columns("debitaccount").Name
                 End If
 
@@ -266,10 +268,13 @@ Public Class DAYBOOKENTRY
                 End If
 
                 Pgrid.Rows(I).ErrorText = Pgrid.Rows(I).Cells("Debitaccount").ErrorText & Pgrid.Rows(I).Cells(Debit.Name).ErrorText
-                If Not Pgrid.Rows(I).Cells(Debit.Name).ErrorText = "" Then
+                If Not Pgrid.Rows(I).ErrorText = "" Then
                     Return Pgrid.Rows(I).ErrorText
                 End If
             Catch ex As Exception
+                Pgrid.Rows(I).Cells("Debitaccount").ErrorText = "Invalid " & DEBITACCOUNT.Name
+                Pgrid.Rows(I).ErrorText = Pgrid.Rows(I).Cells("Debitaccount").ErrorText
+                Return Pgrid.Rows(I).ErrorText
 
             End Try
         Next
@@ -345,7 +350,7 @@ Public Class DAYBOOKENTRY
     Private Sub DGV_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Pgrid.KeyDown
         Try
             If e.KeyCode = Keys.Enter Then
-                If Not Pgrid.CurrentCell.ColumnIndex = 4 Then
+                If Not Pgrid.CurrentCell.ColumnIndex = 3 Then
                     If Pgrid.CurrentCell.Value = "" Then
                         SendKeys.Send("{Left}")
                         C_E_i_t = 0
@@ -401,13 +406,12 @@ Public Class DAYBOOKENTRY
         Dim bln As Boolean = False
         If MsgBox("Confirm To Delete Records of " & Format(TDate.Value, "yyyy-MM-dd"), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             bln = General_Class.Cmd_Execute("delete from Daybook_Entry where date='" & Format(TDate.Value, "yyyy-MM-dd") & "' and Username='" & Val(Me.Tag) & "'")
-        End If
-
-        If bln = True Then
-            MsgBox("Deleted Successfully")
-            Loaddata()
-        Else
-            MsgBox("Failed Deletion")
+            If bln = True Then
+                MsgBox("Deleted Successfully")
+                Loaddata()
+            Else
+                MsgBox("Failed Deletion")
+            End If
         End If
     End Sub
     Private Sub BTNPrint_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPrint_2.Click
