@@ -39,7 +39,7 @@ Public Class Daily_Generate
                 CPanel.Controls(i).Hide()
                 If CPanel.Controls(i).Name = "Daily_Analysis" Then
                     ' Late-bound as Object, so Datevalue and Loaddate resolve at run time and
-                    ' failures are ignored.
+                    ' failures are reported to the user.
                     Dim MIS_REPO As Object = CPanel.Controls(i)
                     If date_value <> "" Then
                         Try
@@ -47,6 +47,7 @@ Public Class Daily_Generate
                             MIS_REPO.Datevalue = Datevalue
                             MIS_REPO.Loaddate()
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     End If
                     MIS_REPO.Show()
@@ -94,7 +95,9 @@ Public Class Daily_Generate
                 If CPanel.Controls(i).Name = "Print" Then
                     ' Exit For is needed because RemoveAt shifts the later indices. Only one
                     ' "Print" child exists at a time.
+                    Dim oldPrint As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldPrint.Dispose()
                     Exit For
                 End If
             Next
