@@ -39,10 +39,11 @@ Public Class Daily_Tally_Generate
                     If Not date_value = "" Then
                         Try
                             ' Late-bound through Object, so a missing member fails at run time and
-                            ' is silently skipped.
+                            ' is reported.
                             mform.Datevalue = Datevalue
                             mform.Loaddate()
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     End If
                     mform.Show()
@@ -84,7 +85,9 @@ Public Class Daily_Tally_Generate
                 If CPanel.Controls(i).Name = "Print" Then
                     ' Exit For is needed because RemoveAt shifts the later indices; at most one
                     ' old preview is dropped.
+                    Dim oldPreview As Control = CPanel.Controls(i)
                     CPanel.Controls.RemoveAt(i)
+                    oldPreview.Dispose()
                     Exit For
                 End If
             Next
