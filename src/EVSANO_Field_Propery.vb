@@ -119,7 +119,7 @@ Public Class EVSANO_Field_Propery
 #End Region
 
 #Region "05.BORDER INFO"
-    <DefaultValue(5), Category("05.Border Info"), TypeConverter(GetType(Cls_CUS_BorderStyle))> _
+    <DefaultValue("None"), Category("05.Border Info"), TypeConverter(GetType(Cls_CUS_BorderStyle))> _
     Public Property F15_Borderstyle() As String
         Get
             Return EVSANO_Voucher._FBorderStyle
