@@ -200,6 +200,7 @@ NEXTPAGE:
                 ' column is not read here.
                 For F As Integer = 0 To BodyTable.Columns.Count - 2
                     FieldOnPage = CStr(dtFields.Rows(F)("OnPage"))
+                    FieldHeight = CInt(dtFields.Rows(F)("Height"))
                     If P_Pages_List(PageNo).ToString.Contains(FieldOnPage) Or FieldOnPage = "All" Then
                         FieldID = CInt(dtFields.Rows(F)("Field_ID"))
                         FieldName = CStr(dtFields.Rows(F)("FieldName"))
@@ -375,6 +376,8 @@ NEXTPAGE:
                 PreviewDialog.LPRODUCT.Text = BTN_BILLNAME.Text
                 PreviewDialog.EVSANO_PrinterName = PrinterName
                 PreviewDialog.ShowDialog()
+                PreviewDialog.PREVIEWPANEL.Controls.Remove(PRINTTEXT)
+                PreviewDialog.Dispose()
             Else
                 ' The printer checks run once per page, so a missing printer shows its message for
                 ' every page. A failed send is reported, and the remaining pages are still tried.
