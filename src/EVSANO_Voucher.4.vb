@@ -40,8 +40,11 @@ Partial Public Class EVSANO_Voucher
                 MergeLine = " " & MergeLine
             Next
         ElseIf MergeType = "Center" Then
-            ' Center appends half the gap, rounded up, after the text only: a gap of 5 adds 3
-            ' spaces.
+            ' Center puts half the gap, rounded down, before the text and the rest after it: a gap
+            ' of 5 adds 2 spaces before and 3 after.
+            For i = 0 To j \ 2 - 1
+                MergeLine = " " & MergeLine
+            Next
             j = Math.Ceiling(j / 2)
             For i = 0 To j - 1
                 MergeLine = MergeLine & " "
