@@ -106,10 +106,10 @@ Partial Public Class EVSANO_Voucher
                 If F1Cond <> "" Then
                     ' A prefix becomes a string literal concatenated with +. For example, "Rs. "
                     ' gives 'Rs. '+ in front of the column.
-                    F1Cond = "'" & F1Cond & "'+"
+                    F1Cond = "'" & Replace(F1Cond, "'", "''") & "'+"
                 End If
                 If F2Cond <> "" Then
-                    F2Cond = "+'" & F2Cond & "'"
+                    F2Cond = "+'" & Replace(F2Cond, "'", "''") & "'"
                 End If
 
                 ' For example, NOOFDECIMAL 3 gives Decimal (15,3), and a blank value gives Decimal
@@ -122,8 +122,8 @@ Partial Public Class EVSANO_Voucher
                 REPLACE2 = Dt.Rows(p)("Replace2")
                 ' These become the last two REPLACE arguments. For example, Find1 "," with an
                 ' empty Replace1 gives ',',''.
-                RemoveChar = "'" & Find1 & "','" & REPLACE1 & "'"
-                FinalRemoveChar = "'" & Find2 & "','" & REPLACE2 & "'"
+                RemoveChar = "'" & Replace(Find1, "'", "''") & "','" & Replace(REPLACE1, "'", "''") & "'"
+                FinalRemoveChar = "'" & Replace(Find2, "'", "''") & "','" & Replace(REPLACE2, "'", "''") & "'"
 
                 If FieldType = "DATE" Then
                     Try
@@ -370,6 +370,7 @@ Partial Public Class EVSANO_Voucher
                         ' SNO out.
                         AliasCol = FieldAggregate.Item(0).ToString.Replace(" AS ", "%")
                         FieldName = AliasCol.Split("%")(0)
+                        If FieldName.StartsWith("[") Then FieldName = If(GroupByHead.Count > 0, GroupByHead.Item(0).ToString, "(SELECT NULL)")
                         SelField = " CONVERT(BIGINT,ROW_NUMBER() OVER(ORDER BY " & FieldName & ")) AS SNO"
                     Catch ex As Exception
 
@@ -414,10 +415,10 @@ Partial Public Class EVSANO_Voucher
                 ElseIf FieldAggregate.Item(y).ToString.StartsWith("[TEXT" & y & "]") Then
                     convertfield = FieldAggregate.Item(y).ToString.Remove(FieldAggregate.Item(y).ToString.IndexOf("["), FieldAggregate.Item(y).ToString.IndexOf("]") + 1)
                     For s = 0 To GroupByHead.Count - 1
-                        ' CONVERT(NVARCHAR, ...) without a length gives 30 characters in SQL
-                        ' Server. TEXT formulas are not added to GroupByHead, so later formulas
+                        ' Each placeholder is converted to NVARCHAR(MAX), so values are not cut.
+                        ' TEXT formulas are not added to GroupByHead, so later formulas
                         ' cannot refer to them.
-                        convertfield = convertfield.Replace("(" & s & ")", " CONVERT(NVARCHAR," & GroupByHead.Item(s) & ")")
+                        convertfield = convertfield.Replace("(" & s & ")", " CONVERT(NVARCHAR(MAX)," & GroupByHead.Item(s) & ")")
                     Next
                     SelField = SelField & "," & convertfield
                 Else
