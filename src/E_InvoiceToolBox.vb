@@ -86,8 +86,8 @@ Public Class E_InvoiceToolBox
             Try
                 If Status = "E-Invoice" Then
                     Me.IRNCode = str(13)
-                    ' Gene is set as soon as the IRN is saved. The result of the full update
-                    ' further down is never checked.
+                    ' Gene is set as soon as the IRN is saved. It is cleared again if the full
+                    ' update further down fails.
                     If General_Class.Cmd_Execute("Update " & TableName & " Set IRNCode=N'" & SqlText(Me.IRNCode) & "' Where VNo='" & SqlText(vno) & "'") = True Then
                         Gene = True
                     End If
@@ -125,7 +125,9 @@ Public Class E_InvoiceToolBox
                     Me.EwayBillvalid = str(35).Replace(",", "").Replace(":", "")
                 End If
             Catch ex As Exception
-
+                LError.Text = ex.Message
+                Gene = False
+                Exit Sub
             End Try
             ' An unquoted JSON null survives parsing as the text "null", so it is blanked before
             ' it is saved.
@@ -145,7 +147,9 @@ Public Class E_InvoiceToolBox
                 strUpdate = "Update " & TableName & " Set IRNCode=N'" & SqlText(Me.IRNCode) & "' ,AckNo=N'" & SqlText(Me.AckNo) & "' ,Ewaybillno=N'" & SqlText(Me.EWayBill) & "',EWayBDate=N'" & SqlText(Me.Ewaybilldate) & "',EWayBillValid=N'" & SqlText(Me.EwayBillvalid) & "',SignedInvoice=N'" & SqlText(Me.SignedInvoice) & "' ,SignedQR=N'" & SqlText(Me.SignedQRCode) & "' ,AckDate=N'" & SqlText(Me.AckDate) & "' Where VNo='" & SqlText(vno) & "'"
             End If
 
-            General_Class.Cmd_Execute(strUpdate)
+            If General_Class.Cmd_Execute(strUpdate) = False Then
+                Gene = False
+            End If
 
 
         End If
