@@ -58,6 +58,7 @@ Partial Public Class EVSANO_Voucher
         ' Printable width is the page width minus the left and right margins. For example, 800 -
         ' (20 + 30) gives 770.
         PNWidth = General_Class.SingleInteger("Select Width-(MLeft+MRight) from EVSANO_Page_settings Where ID='" & _PBillID & "'", False)
+        P_Pages = 0
         If _PPaperType = "Roll" Then
             P_BodyHeight = General_Class.SingleInteger("Select SUM(Height) from EVSANO_Line_settings Where Bill_ID='" & _PBillID & "' And LineHead ='BODY'", False)
             If BodyTable Is Nothing Then
