@@ -17,7 +17,7 @@ Public Class Form3
         AG = General_Class.Get_Datatable("Select ID,Name as Account from Master_Account Where AccountType In (1,3,4,5,9,10)")
         AGrid.DataSource = AG
 
-        GridView1.OptionsBehavior.AllowAddRows = CType(-1, DevExpress.Utils.DefaultBoolean)
+        GridView1.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.True
         AGrid.ValueMember = "ID"
         AGrid.DisplayMember = "Account"
         AGrid.NullText = ""
