@@ -50,7 +50,8 @@ Partial Public Class GUI_Voucher
         _PTableList = dt.Rows(ind)("Tables")
         _PBaseTable = dt.Rows(ind)("BaseTable")
         _PBaseField = dt.Rows(ind)("BaseField")
-        ' When the column holds no image, _PBackImage keeps whatever it held before.
+        ' Cleared first so a page without an image does not keep the previous page's image.
+        _PBackImage = Nothing
         If IsImage(dt.Rows(ind)("BackImage")) = True Then
             _PBackImage = Get_Image(dt.Rows(ind)("BackImage"))
         End If
@@ -110,6 +111,7 @@ Partial Public Class GUI_Voucher
         _LSize.Width = dt.Rows(ind)("Width")
         _LSize.Height = dt.Rows(ind)("Height")
         _LOnPage = dt.Rows(ind)("OnPage")
+        _LBackImage = Nothing
         If IsImage(dt.Rows(ind)("BackImage")) = True Then
             _LBackImage = Get_Image(dt.Rows(ind)("BackImage"))
         End If
@@ -122,9 +124,8 @@ Partial Public Class GUI_Voucher
             Exit Sub
         End If
         Dim ind As Integer = 0
-        ' This runs before _LLineID is set from this row at 211, so it sums the field widths of
-        ' the line loaded earlier.
-        _LTFWidth = SingleInteger("Select Sum(Width) From GUI_Field_Settings Where Line_ID='" + _LLineID + "' ", False)
+        ' Sums the field widths of the line this field belongs to, taken from this row.
+        _LTFWidth = SingleInteger("Select Sum(Width) From GUI_Field_Settings Where Line_ID='" + dt.Rows(ind)("Line_ID").ToString + "' ", False)
         _FFieldID = dt.Rows(ind)("ID")
         _PBillID = dt.Rows(ind)("Bill_ID")
         _LLineID = dt.Rows(ind)("Line_ID")
