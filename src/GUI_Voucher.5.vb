@@ -59,7 +59,7 @@ Partial Public Class GUI_Voucher
         P_CPages = 1
         TSPage.Items.Clear()
         TSPage.Items.Add(P_CPages)
-
+        P_Pages = 0
         If _PPaperType = "Roll" Then
             P_BodyHeight = SingleInteger("Select SUM(Height) from gui_Line_settings Where Bill_ID='" & _PBillID & "' And LineHead ='BODY'", False)
             HeaderHeight = SingleInteger("Select SUM(Height) from gui_Line_settings Where Bill_ID='" & _PBillID & "' And LineHead <>'BODY'", False)
@@ -107,6 +107,7 @@ Partial Public Class GUI_Voucher
         Dim key As Integer = 0
         If MAINFORM.PrinterArrayList.Count = 0 Then
             MsgBox("No Printers Available")
+            If PRINTTYPE.ToLower = "print" Then Exit Sub
         ElseIf MAINFORM.PrinterArrayList.Contains(PrinterName) = False Then
             MsgBox(PrinterName & " Not Connected Properly" & vbCrLf & "Or Accessed By Other Resource")
         Else
@@ -151,6 +152,7 @@ Partial Public Class GUI_Voucher
             PP_Dialog.PREVIEWPANEL.Controls.Add(P_PPControl)
             If PP_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             End If
+            PP_Dialog.Dispose()
         ElseIf PRINTTYPE.ToLower = "previewonmastertab" Then
             Dim PP_Dialog As New PRINT_PREVIEWDIALOG
             P_PPControl = New PrintPreviewControl
