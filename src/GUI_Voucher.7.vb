@@ -549,7 +549,7 @@ NextLine:
                  "  From GUI_Field_Settings Where Bill_ID='" & Replace(_PBillID, "'", "''") & "' And Line_ID=" & AllLine_ID & " Order By dbo.RemoveChar (FieldName)")
 
             ' With no body rows, the remaining body lines are skipped and the footer follows the
-            ' header directly. P_CPages is not advanced in that case.
+            ' header directly. P_CPages is then advanced at the end of the page instead.
             If BodyTable Is Nothing Then
                 GoTo PrintFooter
             End If
@@ -573,6 +573,7 @@ NextLine:
                     If FieldName.Rows.Count = 0 Then GoTo NextColumn
 
                     FieldPages = FieldName.Rows(i)("OnPage")
+                    FieldWidth = FieldName.Rows(i)("Width")
 
                     If P_Pages_List(CPage).ToString().Contains(FieldPages) Or FieldPages = "All" Or _PPaperType = "Roll" Then
                         FieldID = FieldName.Rows(i)("Field_ID")
@@ -1009,6 +1010,9 @@ NextLine1:
         ' pass decides whether PrintPage is called again, and the new page number is added to
         ' TSPage. A failure while adding it is ignored, so printing goes on.
         If _PPaperType = "Standard" Then
+            If P_CPages = CPage Then
+                P_CPages += 1
+            End If
             If P_CPages <= P_Pages Then
                 e.HasMorePages = True
                 Try
