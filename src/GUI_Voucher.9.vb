@@ -296,10 +296,12 @@ Partial Public Class GUI_Voucher
                 Else
                     Try
                         ' With no sort configured, SNO follows the first column's expression,
-                        ' taken as the text before its first " AS ". AVRLABREPORT gets a constant
+                        ' taken as the text before its first " AS ", or the first non-formula
+                        ' column when the first column is a formula. AVRLABREPORT gets a constant
                         ' 0 instead.
                         GetGroup = DataTableColsList(0).ToString.Replace(" AS ", "%")
                         SortingCol = GetGroup.Split("%")(0)
+                        If SortingCol.StartsWith("[NUMBER0]") Or SortingCol.StartsWith("[TEXT0]") Then SortingCol = AggregateColumns(0).ToString
                         If _PBillName = "AVRLABREPORT" Then
                             TopStr = " 0 AS SNO"
                         Else
