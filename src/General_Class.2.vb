@@ -43,10 +43,10 @@ Partial Module General_Class
             JSON += "  }," & vbCrLf
             JSON += "  ~SellerDtls~: {"
             JSON += "  ~Gstin~: ~" & Dt.Rows(j)("SGstin") & "~,"
-            JSON += "  ~LglNm~: ~" & Dt.Rows(j)("SLglNm") & "~,"
-            JSON += "  ~Addr1~: ~" & Dt.Rows(j)("SAddr1") & "~,"
-            JSON += "  ~Addr2~: ~" & Dt.Rows(j)("SAddr2") & "~,"
-            JSON += "  ~Loc~: ~" & Dt.Rows(j)("SLoc") & "~,"
+            JSON += "  ~LglNm~: ~" & JEsc(Dt.Rows(j)("SLglNm")) & "~,"
+            JSON += "  ~Addr1~: ~" & JEsc(Dt.Rows(j)("SAddr1")) & "~,"
+            JSON += "  ~Addr2~: ~" & JEsc(Dt.Rows(j)("SAddr2")) & "~,"
+            JSON += "  ~Loc~: ~" & JEsc(Dt.Rows(j)("SLoc")) & "~,"
             JSON += "  ~Pin~: " & Val(Dt.Rows(j)("SPin")) & ","
             JSON += "  ~Stcd~: ~" & Dt.Rows(j)("SStcd") & "~,"
             JSON += "  ~Ph~: ~" & Dt.Rows(j)("SPh") & "~,"
@@ -63,11 +63,11 @@ Partial Module General_Class
 
             JSON += "  ~BuyerDtls~: {"
             JSON += "  ~Gstin~: ~" & Dt.Rows(j)("BGstin") & "~,"
-            JSON += "  ~LglNm~: ~" & Dt.Rows(j)("BLglNm") & "~,"
+            JSON += "  ~LglNm~: ~" & JEsc(Dt.Rows(j)("BLglNm")) & "~,"
             JSON += "  ~Pos~: ~" & Dt.Rows(j)("BStcd") & "~,"
-            JSON += "  ~Addr1~: " & NChq(Dt.Rows(j)("BAddr1")) & ","
-            JSON += "  ~Addr2~: " & NChq(Dt.Rows(j)("BAddr2")) & ","
-            JSON += "  ~Loc~: ~" & Dt.Rows(j)("BLoc") & "~,"
+            JSON += "  ~Addr1~: " & NChq(JEsc(Dt.Rows(j)("BAddr1"))) & ","
+            JSON += "  ~Addr2~: " & NChq(JEsc(Dt.Rows(j)("BAddr2"))) & ","
+            JSON += "  ~Loc~: ~" & JEsc(Dt.Rows(j)("BLoc")) & "~,"
             JSON += " ~Pin~:" & Val(Dt.Rows(j)("BPin")) & ","
             JSON += "  ~Stcd~: ~" & Dt.Rows(j)("BStcd") & "~,"
 
@@ -78,11 +78,11 @@ Partial Module General_Class
             If Dt.Rows(j)("ShName") <> "" And Dt.Rows(j)("Typ") = "INV" Then
 
                 JSON += "  ~ShipDtls~: {"
-                JSON += "  ~LglNm~: ~" & Dt.Rows(j)("ShName").Replace(vbCrLf, "") & "~,"
-                JSON += "  ~Nm~: ~" & Dt.Rows(j)("ShName").Replace(vbCrLf, "") & "~,"
-                JSON += "  ~Addr1~: " & NChq(Dt.Rows(j)("ShAddress1")).Replace(vbCrLf, "") & ","
-                JSON += "  ~Addr2~: " & NChq(Dt.Rows(j)("ShAddress2")).Replace(vbCrLf, "") & ","
-                JSON += "  ~Loc~: " & NChq(Dt.Rows(j)("ShCity")).Replace(vbCrLf, "") & ","
+                JSON += "  ~LglNm~: ~" & JEsc(Dt.Rows(j)("ShName")).Replace(vbCrLf, "") & "~,"
+                JSON += "  ~Nm~: ~" & JEsc(Dt.Rows(j)("ShName")).Replace(vbCrLf, "") & "~,"
+                JSON += "  ~Addr1~: " & NChq(JEsc(Dt.Rows(j)("ShAddress1"))).Replace(vbCrLf, "") & ","
+                JSON += "  ~Addr2~: " & NChq(JEsc(Dt.Rows(j)("ShAddress2"))).Replace(vbCrLf, "") & ","
+                JSON += "  ~Loc~: " & NChq(JEsc(Dt.Rows(j)("ShCity"))).Replace(vbCrLf, "") & ","
                 JSON += "  ~Pin~: " & Val(Dt.Rows(j)("ShPin")) & ","
                 JSON += "  ~Stcd~: " & Val(Dt.Rows(j)("BStcd")) & ""
                 JSON += " }," & vbCrLf
@@ -96,11 +96,11 @@ Partial Module General_Class
                 JSON += "  {"
                 JSON += "    ~SlNo~: ~" & i & "~,"
                 JSON += "   ~IsServc~: ~" & Dt.Rows(k)("IsServc") & "~,"
-                JSON += "  ~PrdDesc~: ~" & Dt.Rows(k)("PrdDesc") & "~,"
+                JSON += "  ~PrdDesc~: ~" & JEsc(Dt.Rows(k)("PrdDesc")) & "~,"
                 JSON += "   ~HsnCd~: ~" & Dt.Rows(k)("HsnCd") & "~,"
                 JSON += "  ~Qty~: " & Val(Dt.Rows(k)("PQty")) & ","
                 JSON += "  ~FreeQty~: " & Val(Dt.Rows(k)("PFreeQty")) & ","
-                JSON += "   ~Unit~: ~" & Dt.Rows(k)("PUnit") & "~,"
+                JSON += "   ~Unit~: ~" & JEsc(Dt.Rows(k)("PUnit")) & "~,"
                 JSON += "  ~UnitPrice~: " & Val(Dt.Rows(k)("PUnitPrice")) & ","
                 JSON += "  ~TotAmt~: " & Val(Dt.Rows(k)("PTotAmt")) & ","
                 JSON += "  ~Discount~: " & Val(Dt.Rows(k)("PDiscount")) & ","
@@ -188,6 +188,11 @@ Partial Module General_Class
 
         Return Chr(34) & Obj & Chr(34)
 
+    End Function
+
+    Public Function JEsc(ByVal Obj As Object) As Object
+        If IsDBNull(Obj) Then Return Obj
+        Return CStr(Obj).Replace("\", "\\").Replace(Chr(34), "\""").Replace("~", "\u007e")
     End Function
 
     Public Function SendRequest(ByVal uri As Uri, ByVal jsonDataBytes As Byte(), ByVal contentType As String, ByVal method As String, Optional Token As String = "") As String
