@@ -246,6 +246,7 @@ Partial Module General_Class
         Dim Copies As Integer = 1
         Dim PrintType As String = "print"
         dd = Get_Datatable_Params("SELECT ID FROM EVSANO_Page_Settings  where SetDefault =1 And BillFor=@BillFor", Text_Param("@BillFor", BillName))
+        If dd Is Nothing Then dd = New DataTable
         For i As Integer = 0 To dd.Rows.Count - 1
             Try
                 Copies = Single_Integer_Params("select isnull(copy,0) from EVSANO_Page_Settings Where ID=@ID", Text_Param("@ID", dd.Rows(i)(0).ToString()))
@@ -390,18 +391,18 @@ Partial Module General_Class
 
     Sub Grid_Template_Update(PGrid As DataGridView, ByVal GridName As String)
         Dim i As Integer
-        Dim Check As Boolean = False
+        Dim Check As Boolean = True
         For i = 0 To PGrid.ColumnCount - 1
             If Single_Integer_Params("Select Count(*) From GridAdjustment Where Field=@Field And GridName=@GridName", Text_Param("@Field", PGrid.Columns(i).Name), Text_Param("@GridName", GridName)) = 0 Then
-                Check = Cmd_Execute_Params("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values(@GridName,@Field,@Width,@LabelName,@Visiblity,@Display_at)", Text_Param("@GridName", GridName), Text_Param("@Field", PGrid.Columns(i).Name), Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).HeaderText), Text_Param("@Visiblity", PGrid.Columns(i).Visible.ToString()), Text_Param("@Display_at", PGrid.Columns(i).DisplayIndex.ToString()))
+                Check = Cmd_Execute_Params("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values(@GridName,@Field,@Width,@LabelName,@Visiblity,@Display_at)", Text_Param("@GridName", GridName), Text_Param("@Field", PGrid.Columns(i).Name), Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).HeaderText), Text_Param("@Visiblity", PGrid.Columns(i).Visible.ToString()), Text_Param("@Display_at", PGrid.Columns(i).DisplayIndex.ToString())) And Check
             Else
 
-                Check = Cmd_Execute_Params("Update GridAdjustment Set Width=@Width,LabelName=@LabelName Where Field=@Field And GridName=@GridName", Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).HeaderText), Text_Param("@Field", PGrid.Columns(i).Name), Text_Param("@GridName", GridName))
+                Check = Cmd_Execute_Params("Update GridAdjustment Set Width=@Width,LabelName=@LabelName Where Field=@Field And GridName=@GridName", Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).HeaderText), Text_Param("@Field", PGrid.Columns(i).Name), Text_Param("@GridName", GridName)) And Check
             End If
         Next
         i = 0
 
-        If Check = True Then
+        If PGrid.ColumnCount > 0 Then
             If Check = True Then
                 MsgBox("Template Saved")
             Else
@@ -413,18 +414,18 @@ Partial Module General_Class
     End Sub
     Sub Grid_Template_Update_Dev(PGrid As DevExpress.XtraGrid.Views.Grid.GridView, ByVal GridName As String)
         Dim i As Integer
-        Dim Check As Boolean = False
+        Dim Check As Boolean = True
         Cmd_Execute_Params("Delete From GridAdjustment Where  GridName=@GridName", Text_Param("@GridName", GridName))
         For i = 0 To PGrid.Columns.Count - 1
             If Single_Integer_Params("Select Count(*) From GridAdjustment Where Field=@Field And GridName=@GridName", Text_Param("@Field", PGrid.Columns(i).FieldName), Text_Param("@GridName", GridName)) = 0 Then
-                Check = Cmd_Execute_Params("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values(@GridName,@Field,@Width,@LabelName,@Visiblity,@Display_at)", Text_Param("@GridName", GridName), Text_Param("@Field", PGrid.Columns(i).FieldName), Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).Caption), Text_Param("@Visiblity", PGrid.Columns(i).Visible.ToString()), Text_Param("@Display_at", PGrid.Columns(i).VisibleIndex.ToString()))
+                Check = Cmd_Execute_Params("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values(@GridName,@Field,@Width,@LabelName,@Visiblity,@Display_at)", Text_Param("@GridName", GridName), Text_Param("@Field", PGrid.Columns(i).FieldName), Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).Caption), Text_Param("@Visiblity", PGrid.Columns(i).Visible.ToString()), Text_Param("@Display_at", PGrid.Columns(i).VisibleIndex.ToString())) And Check
             Else
-                Check = Cmd_Execute_Params("Update GridAdjustment Set Width=@Width,LabelName=@LabelName,Display_at=@Display_at Where Field=@Field And GridName=@GridName", Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).Caption), Text_Param("@Display_at", PGrid.Columns(i).VisibleIndex.ToString()), Text_Param("@Field", PGrid.Columns(i).FieldName), Text_Param("@GridName", GridName))
+                Check = Cmd_Execute_Params("Update GridAdjustment Set Width=@Width,LabelName=@LabelName,Display_at=@Display_at Where Field=@Field And GridName=@GridName", Text_Param("@Width", PGrid.Columns(i).Width.ToString()), Text_Param("@LabelName", PGrid.Columns(i).Caption), Text_Param("@Display_at", PGrid.Columns(i).VisibleIndex.ToString()), Text_Param("@Field", PGrid.Columns(i).FieldName), Text_Param("@GridName", GridName)) And Check
             End If
         Next
         i = 0
 
-        If Check = True Then
+        If PGrid.Columns.Count > 0 Then
             If Check = True Then
                 MsgBox("Template Saved")
             Else
@@ -468,7 +469,7 @@ Partial Module General_Class
 
     End Function
     Function Cmd_SearchDB_Execute(ByVal Qry As String, ByVal ConStr As String) As Boolean
-        Dim _Con As SqlConnection
+        Dim _Con As SqlConnection = Nothing
         Try
             _Con = New SqlConnection()
             _Con.ConnectionString = ConStr
@@ -482,7 +483,7 @@ Partial Module General_Class
             Error_Update(ex.Message & Qry)
             Return False
         Finally
-
+            If _Con IsNot Nothing Then _Con.Close()
         End Try
     End Function
 #End Region
