@@ -187,7 +187,7 @@ Partial Module General_Class
     Public Function Get_SearchDB_Datatable(ByVal Qry As String, ByVal ConStr As String) As DataTable
         Dim isTimeOutExp As Boolean = False
         Try
-            Dim nCon As New SqlConnection()
+            Using nCon As New SqlConnection()
             nCon.ConnectionString = ConStr
             nCon.Open()
 
@@ -200,6 +200,7 @@ Partial Module General_Class
             End Using
 
             Return Dt
+            End Using
 
         Catch ex As Exception
 
