@@ -44,7 +44,7 @@ Partial Module General_Class
             End If
         End If
 
-        s = SingleInteger("SELECT Value1  From View_Updates where Name='SubsidaryBook'", False) <= 3
+        s = SingleInteger("SELECT Value1  From View_Updates where Name='SubsidaryBook'", False) <= 4
         If s Then
             Dim M As String
             Cmd_Execute("Drop View SubsidaryBook")
@@ -57,7 +57,7 @@ Partial Module General_Class
             ' third and fourth branches.
             M += "Select ch.VNo,ch.date,Ch.AccountType,Ch.Account as Account,(Select Parent From Master_Account  Where ID=ch.Account ) AS Parent,(Select Name From Master_Account  Where ID=ch.Account ) AS Name ,case when CH.Credit  <>0 then 'TO ' else 'BY ' end +(Select Name From Master_Account  Where ID=CH.CONTRA ) AS Particular ,Ch.Debit   as Receipt,  CH.Credit as Payment,Company  from Cash_Header CH  where  (Select AccountType from Master_Account  Where ID=Ch.Account ) in (1,5)  and Not (ISNULL((Select AccountType from Master_Account  Where ID=ch.account ),0)  in (1,5) and  ISNULL((Select AccountType from Master_Account Where ID=ch.Contra ),0)  in (1,5) )" & vbCrLf
             M += "Union All" & vbCrLf
-            M += "Select cB.VNo,cB.date,Cb.AccountType,Cb.Account as Account,(Select Parent From Master_Account  Where ID=cb.Account ) AS Parent,(Select Name From Master_Account  Where ID=cb.Account ) AS Name ,case when Cb.Credit <>0 then 'TO ' else 'BY ' end +(Select Name From Master_Account  Where ID=CB.contra )  AS Particular ,  Cb.Credit as Receipt,Cb.Debit  as Payment,Company  from Cash_Body CB  where  (Select AccountType from Master_Account  Where ID=Cb.Account ) in (1,5)  and Not ((Select AccountType from Master_Account  Where ID=cb.account )  in (1,5) and  (Select AccountType from Master_Account Where ID=cb.Contra )  in (1,5) )" & vbCrLf
+            M += "Select cB.VNo,cB.date,Cb.AccountType,Cb.Account as Account,(Select Parent From Master_Account  Where ID=cb.Account ) AS Parent,(Select Name From Master_Account  Where ID=cb.Account ) AS Name ,case when Cb.Credit <>0 then 'TO ' else 'BY ' end +(Select Name From Master_Account  Where ID=CB.contra )  AS Particular ,  Cb.Credit as Receipt,Cb.Debit  as Payment,Company  from Cash_Body CB  where  (Select AccountType from Master_Account  Where ID=Cb.Account ) in (1,5)  and Not (ISNULL((Select AccountType from Master_Account  Where ID=cb.account ),0)  in (1,5) and  ISNULL((Select AccountType from Master_Account Where ID=cb.Contra ),0)  in (1,5) )" & vbCrLf
             M += "Union All" & vbCrLf
             M += "Select ch.VNo,ch.date,Ch.AccountType,Ch.Account as Account,(Select Parent From Master_Account  Where ID=ch.Account ) AS Parent,(Select Name From Master_Account  Where ID=ch.Account ) AS Name ,case when CH.Credit  <>0 then 'TO ' else 'BY ' end +(Select Name From Master_Account  Where ID=CH.CONTRA ) AS Particular , Ch.Debit  as Receipt,CH.Credit   as Payment ,Company from Cash_Header CH  where    ((Select AccountType from Master_Account  Where ID=ch.account )  in (1,5) and  ISNULL((Select AccountType from Master_Account Where ID=ch.Contra ) ,0) in (1,5) )" & vbCrLf
             M += "Union All" & vbCrLf
@@ -94,7 +94,7 @@ Partial Module General_Class
             s = Cmd_Execute(M)
             If s Then
                 Cmd_Execute("Delete From View_Updates Where Name='SubsidaryBook'")
-                Cmd_Execute("Insert Into View_Updates Values('SubsidaryBook',4)")
+                Cmd_Execute("Insert Into View_Updates Values('SubsidaryBook',5)")
             End If
         End If
 
@@ -126,7 +126,7 @@ Partial Module General_Class
             End If
         End If
 
-        s = SingleInteger("SELECT Value1  From View_Updates where Name='Sales_Mode_Payment'", False) <= 1
+        s = SingleInteger("SELECT Value1  From View_Updates where Name='Sales_Mode_Payment'", False) <= 2
         If s Then
             Dim M As String
             Cmd_Execute("Drop View Sales_Mode_Payment")
@@ -148,16 +148,16 @@ Partial Module General_Class
             M += " Union All" & vbCrLf
             M += " Select 5 as ID,VNo,'Voucher Received' as Particular,Convert(decimal(15,2),IsNull(Voucher,0)) as Amount from Sales_Header where (IsNull(Voucher,0))<>0" & vbCrLf
             M += " Union All" & vbCrLf
-            ' If either CashReceipt or CashRefund is NULL, the difference is NULL and becomes 0,
-            ' so the row is dropped.
-            M += " Select 6 as ID,VNo,'Cash Received' as Particular,Convert(decimal(15,2),(IsNull(CashReceipt -CashRefund ,0))) as Amount from Sales_Header where (IsNull(CashReceipt -CashRefund ,0))<>0" & vbCrLf
+            ' A NULL CashReceipt or CashRefund counts as 0, so the row is dropped only when the
+            ' net cash is 0.
+            M += " Select 6 as ID,VNo,'Cash Received' as Particular,Convert(decimal(15,2),(IsNull(CashReceipt,0) -IsNull(CashRefund ,0))) as Amount from Sales_Header where (IsNull(CashReceipt,0) -IsNull(CashRefund ,0))<>0" & vbCrLf
             M += " Union All" & vbCrLf
             M += " Select 7 as ID,VNo,'Credit Balance' as Particular,Convert(decimal(15,2),IsNull(Credit,0)) as Amount from Sales_Header where (IsNull(Credit ,0))<>0" & vbCrLf
 
             s = Cmd_Execute(M)
             If s Then
                 Cmd_Execute("Delete From View_Updates Where Name='Sales_Mode_Payment'")
-                Cmd_Execute("Insert Into View_Updates Values('Sales_Mode_Payment',2)")
+                Cmd_Execute("Insert Into View_Updates Values('Sales_Mode_Payment',3)")
             End If
         End If
 
@@ -185,7 +185,7 @@ Partial Module General_Class
             End If
         End If
 
-        s = SingleInteger("SELECT Value1  From View_Updates where Name='P_Daybook'", False) <= 3
+        s = SingleInteger("SELECT Value1  From View_Updates where Name='P_Daybook'", False) <= 4
         If s Then
             Dim M As String
             Cmd_Execute("Drop View P_Daybook")
@@ -237,7 +237,7 @@ Partial Module General_Class
             M += " UNION ALL" & vbCrLf
             ' Chit and pawn vouchers are grouped by VNo prefix into one line per kind and day.
             ' Other cash entries stay per account and comment.
-            M += " Select Id,Null as VNo,Date,account1, Account,sum(Debit),Sum(credit),Company from ( SELECT '013' AS ID,VNO,DATE,case when vno like 'crv%' then ' Chit receipt' when vno like 'cp%' then ' Chit payment' when vno like 'pr%' then ' Pawn receipt' when  vno like 'lp%' then ' Pawn payment' else  (SELECT NAME  FROM Master_Account WHERE ID=SH.Account  ) end  as account1,case when vno like 'crv%' then ' Chit receipt' when vno like 'cp%' then ' Chit payment' when vno like 'pr%' then ' Pawn receipt' when  vno like 'lp%' then ' Pawn payment' else ' ('+(SELECT NAME  FROM Master_Account WHERE ID=SH.Account  ) +') '+sh.Comment1  end  as account ,case when Debit=0 then null else Debit end as Debit ,case when Credit=0 then null else Credit  end as Credit ,Company   FROM Cash_Body SH  Where (TYPE='CASH' OR TYPE='PAWN PAYMENT' OR TYPE='Pawnreceipt') and (isnull(credit,0) <>0 or isnull(debit,0)<>0) )t Group by Id,Date,Account,account1,Company" & vbCrLf
+            M += " Select Id,Null as VNo,Date,account1, Account,sum(Debit),Sum(credit),Company from ( SELECT '013' AS ID,VNO,DATE,case when vno like 'crv%' then ' Chit receipt' when vno like 'cp%' then ' Chit payment' when vno like 'pr%' then ' Pawn receipt' when  vno like 'lp%' then ' Pawn payment' else  (SELECT NAME  FROM Master_Account WHERE ID=SH.Account  ) end  as account1,case when vno like 'crv%' then ' Chit receipt' when vno like 'cp%' then ' Chit payment' when vno like 'pr%' then ' Pawn receipt' when  vno like 'lp%' then ' Pawn payment' else ' ('+(SELECT NAME  FROM Master_Account WHERE ID=SH.Account  ) +') '+isnull(sh.Comment1,'')  end  as account ,case when Debit=0 then null else Debit end as Debit ,case when Credit=0 then null else Credit  end as Credit ,Company   FROM Cash_Body SH  Where (TYPE='CASH' OR TYPE='PAWN PAYMENT' OR TYPE='Pawnreceipt') and (isnull(credit,0) <>0 or isnull(debit,0)<>0) )t Group by Id,Date,Account,account1,Company" & vbCrLf
             M += " UNION ALL" & vbCrLf
             M += " SELECT '014' AS ID,VNO, DATE,(SELECT NAME  FROM Master_Account WHERE ID=SH.ACCOUNT),(SELECT NAME  FROM Master_Account WHERE ID=SH.ACCOUNT)+' ('+(SELECT NAME  FROM Master_Account WHERE ID=SH.Contra ) +') '+' '+isnull(Comment1,'')+' '+Type  ,case when dEBIT=0 then null else dEBIT  end  ,case when CREDIT=0 then null else CREDIT end  ,Company   FROM Cash_Body SH  Where TYPE='BANK' and (SELECT AccountType   FROM Master_Account WHERE ID=SH.account )<>1" & vbCrLf
             M += " UNION ALL" & vbCrLf
@@ -247,7 +247,7 @@ Partial Module General_Class
             s = Cmd_Execute(M)
             If s Then
                 Cmd_Execute("Delete From View_Updates Where Name='P_Daybook'")
-                Cmd_Execute("Insert Into View_Updates Values('P_Daybook',4)")
+                Cmd_Execute("Insert Into View_Updates Values('P_Daybook',5)")
             End If
         End If
 
