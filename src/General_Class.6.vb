@@ -153,7 +153,7 @@ Partial Module General_Class
         result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Master_Batchlist' AND COLUMN_NAME = 'PureRate'", False) = 0
         If result = True Then Cmd_Execute("Alter Table Master_Batchlist Add PureRate decimal(18, 2) Null")
 
-        result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Master_Product' AND COLUMN_NAME = 'Pname'", False) = 0
+        result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Master_Batchlist' AND COLUMN_NAME = 'Pname'", False) = 0
         If result = True Then Cmd_Execute("Alter Table Master_Batchlist Add pname nvarchar(100) Null")
 
         result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Master_Lotentry' AND COLUMN_NAME = 'WeightRate'", False) = 0
@@ -199,7 +199,7 @@ Partial Module General_Class
         result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Chitmembers' AND COLUMN_NAME = 'GiftValue'", False) = 0
         If result = True Then Cmd_Execute("Alter table Chitmembers add GiftValue	Decimal(15,2)	null")
 
-        result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Chitmembers' AND COLUMN_NAME = 'Months'", False) = 0
+        result = SingleInteger("SELECT COUNT(*) FROM [INFORMATION_SCHEMA].[COLUMNS] WHERE TABLE_NAME ='Chitreceipt' AND COLUMN_NAME = 'Months'", False) = 0
         If result = True Then
             Cmd_Execute("Alter table Chitreceipt add Months	Decimal(15,2)	null")
             Cmd_Execute("Alter table Chitreceipt add OpeningPaidMonths	Decimal(15,2)	null")
@@ -312,9 +312,9 @@ Partial Module General_Class
                 End If
                 message = get_sms_message(message, vno)
                 Dim url As String = dt.Rows(i)("url").Replace("আ", "'")
-                ' #message# is filled in before #sender# and #receiver#, so any of those two
-                ' markers inside the message text are replaced as well.
-                url = url.Replace("#message#", message)
+                ' #message# is filled in before #sender# and #receiver#, with the message text
+                ' escaped for use in the URL.
+                url = url.Replace("#message#", Uri.EscapeDataString(message))
                 ' Sender and receiver are each stored as a query and resolved per voucher through
                 ' SingleString.
                 Dim sender As String = SingleString(dt.Rows(i)("sender").ToString.Replace("আ", "'").Replace("#field#", vno.Replace("'", "''")))

@@ -89,7 +89,7 @@ Public Class TaxBackupPrintTests
         Assert.Equal(1, SelnoNix.General_Class.Send_sms("SALES_1", "INSERT", "S-7"))
         Assert.Equal(queued, CInt(SqlStandIn.Scalar(db, "Select Count(*) From Settings_Smsdetails")))
         If queued = 1 Then
-            Assert.Equal("http://gw/?to=98400&from=SHOP&text=Bill S-7 saved", CStr(SqlStandIn.Scalar(db, "Select Message From Settings_Smsdetails")))
+            Assert.Equal("http://gw/?to=98400&from=SHOP&text=Bill%20S-7%20saved", CStr(SqlStandIn.Scalar(db, "Select Message From Settings_Smsdetails")))
             Assert.Equal(1, CInt(SqlStandIn.Scalar(db, "Select Count(*) From Edited_History Where VNo='S-7'")))
         End If
     End Sub
