@@ -19,7 +19,7 @@ Partial Module General_Class
 
                 Remainder = 0
 
-                If lNum.Length = 14 Then Return ""
+                If lNum.Length >= 14 Then Return ""
 
                 Do Until lNum.Length = 0
 
@@ -88,7 +88,7 @@ Partial Module General_Class
 
                 Remainder1 = "0"
 
-                If tlNum.Length = 14 Then Return ""
+                If tlNum.Length >= 14 Then Return ""
 
                 Do Until tlNum.Length = 0
 
@@ -374,7 +374,7 @@ Partial Module General_Class
         If Type = "PURCHASE" Then
         End If
         If Type = "SALES" Then
-            FinalBalance = SingleInteger("Select Sum(NetAmount)-Sum(PaidAmount) From Sales_Header  Where Customer='" & Replace(Person, "'", "''") & "'", False)
+            FinalBalance = Val(SingleString("Select Sum(NetAmount)-Sum(PaidAmount) From Sales_Header  Where Customer='" & Replace(Person, "'", "''") & "'"))
         End If
 
         Return FinalBalance
@@ -422,11 +422,11 @@ Partial Module General_Class
                 String_Query = String_Query & Reader.GetString(0) & ","
                 String_Values = String_Values & "'"" & T" & Reader.GetString(0) & ".Text & ""',"
                 String_UPDATE = String_UPDATE & "" & Reader.GetString(0) & "='""& T" & Reader.GetString(0) & ".Text & ""',"
-                spl1 = Reader.GetString(0) & " = DT.ROWS(I).ITEM(""" & Reader.GetString(0) & """)" & vbCrLf
-                spl2 = Reader.GetString(0) & ".Enabled = True" & vbCrLf
-                spl2 = Reader.GetString(0) & ".Enabled = False" & vbCrLf
+                spl1 = spl1 & Reader.GetString(0) & " = DT.ROWS(I).ITEM(""" & Reader.GetString(0) & """)" & vbCrLf
+                spl2 = spl2 & Reader.GetString(0) & ".Enabled = True" & vbCrLf
+                spl3 = spl3 & Reader.GetString(0) & ".Enabled = False" & vbCrLf
             Loop
-            Return String_Query.Substring(0, String_Query.Length - 2) & ") #" & String_Values.Substring(0, String_Values.Length - 2) & ")" & vbCrLf & " #" & String_UPDATE & " Where #" & vbCrLf & spl1 & "#" & vbCrLf & spl2 & "#" & vbCrLf & spl3 & "#" & vbCrLf
+            Return String_Query.Substring(0, String_Query.Length - 1) & ") #" & String_Values.Substring(0, String_Values.Length - 2) & ")" & vbCrLf & " #" & String_UPDATE & " Where #" & vbCrLf & spl1 & "#" & vbCrLf & spl2 & "#" & vbCrLf & spl3 & "#" & vbCrLf
         Catch ex As Exception
             ' On failure the connection is closed and Nothing is returned, so callers must check
             ' for Nothing.
@@ -460,7 +460,7 @@ Partial Module General_Class
 
         ElseIf ImageFormats = ".jpg" Or ImageFormats = ".png" Or ImageFormats = ".bmp" Or ImageFormats = ".gif" Or
         ImageFormats = ".emf" Or ImageFormats = ".exif" Or ImageFormats = ".icon" Or ImageFormats = ".jpeg" Or
-        ImageFormats = ".memorybmp" Or ImageFormats = ".tiff" Or ImageFormats = ".guid" Or ImageFormats = ".wmf" Then
+        ImageFormats = ".memorybmp" Or ImageFormats = ".tiff" Or ImageFormats = ".guid" Or ImageFormats = ".wmf" Or ImageFormats = ".ico" Or ImageFormats = ".tif" Then
 
         Else
             MsgBox("File Format Is Not Supported", MsgBoxStyle.Critical)
