@@ -60,10 +60,12 @@ Partial Module General_Class
         Try
             Dim fi As New System.IO.FileInfo(ImgPath)
             Dim numBytes As Long = fi.Length
-            Dim fs As New System.IO.FileStream(fi.FullName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim br As New System.IO.BinaryReader(fs)
-            Dim data() As Byte = br.ReadBytes(CType(numBytes, Integer))
-            Return data
+            Using fs As New System.IO.FileStream(fi.FullName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Using br As New System.IO.BinaryReader(fs)
+                    Dim data() As Byte = br.ReadBytes(CType(numBytes, Integer))
+                    Return data
+                End Using
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try
