@@ -225,7 +225,7 @@ Partial Module General_Class
             'Token Start 
             If TransId.Replace(" ", "") <> "" Then TransId = JsonConvert.ToString(TransId) Else TransId = "null"
             If TransName.Replace(" ", "") <> "" Then TransName = JsonConvert.ToString(TransName) Else TransName = "null"
-            InputJSON = "{""Irn"": " + JsonConvert.ToString(Irn) + ",  ""Distance"":" + JsonScalar(Distance) + ",  ""TransMode"": " + JsonScalar(TransMode) + ",  ""TransId"": " + TransId + ",  ""TransName"": " + TransName + ",  ""TransDocDt"": " + JsonConvert.ToString(TransDocDt) + ",  ""TransDocNo"": " + JsonConvert.ToString(V_No) + ", ""VehNo"": " + JsonConvert.ToString(VehNo) + ",  ""VehType"": " + JsonConvert.ToString(VehType) + "}"
+            InputJSON = "{""Irn"": " + JsonConvert.ToString(Irn) + ",  ""Distance"":" + JsonScalar(Distance) + ",  ""TransMode"": " + JsonScalar(TransMode) + ",  ""TransId"": " + TransId + ",  ""TransName"": " + TransName + ",  ""TransDocDt"": " + JsonConvert.ToString(TransDocDt) + ",  ""TransDocNo"": " + JsonConvert.ToString(TransDocNo) + ", ""VehNo"": " + JsonConvert.ToString(VehNo) + ",  ""VehType"": " + JsonConvert.ToString(VehType) + "}"
             TokenJSON = " {""userId"":""YOUR_USER_ID"",    ""password"":""YOUR_PASSWORD"",""gst"":""SellerGST""}"
             GstNO = SingleString("Select Register from Master_Company Where ID=(Select Max(Company)  from GSTR1B where vno='" + V_No.Replace("'", "''") + "')")
             TokenJSON = TokenJSON.Replace("SellerGST", GstNO)
