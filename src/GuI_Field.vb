@@ -185,7 +185,7 @@ Public Class GuI_Field_Propery
 #Region "05.Border Info"
 
 
-    <Category("05.Border Info"), DefaultValue(5)> _
+    <Category("05.Border Info"), DefaultValue(GetType(Color), "White")> _
   Public Property F14_Bordercolor() As Color
         Get
             Return GUI_Voucher._FBorderColor
@@ -196,7 +196,7 @@ Public Class GuI_Field_Propery
     End Property
 
 
-    <TypeConverter(GetType(ClsBorderStyle)), Category("05.Border Info"), DefaultValue(5)> _
+    <TypeConverter(GetType(ClsBorderStyle)), Category("05.Border Info"), DefaultValue("0.Solid")> _
     Public Property F15_Borderstyle() As String
         Get
             Return GUI_Voucher._FBorderStyle
