@@ -13,10 +13,10 @@ Public Class Ledger
     Public Sub LoadData()
         Label1.Text = RefName
         ConStr = " SELECT 0 AS SNO, BreakID,VNo AS VNO, CONVERT(NVARCHAR(256),Date,3) AS DATE,Description,VehicleNo,Product,Qty,Rate,Convert(Decimal (15,2), IsNull(Debit,0))  AS DEBIT, Convert(Decimal (15,2), IsNull(Credit,0)) AS CREDIT, VPA.BALANCE AS Balance from ("
-        ' The opening row (BreakID '0') sums debit minus credit before Fromdate and shows its
-        ' absolute value as Balance, with Debit and Credit of 0, so it seeds the running balance
+        ' The opening row (BreakID '0') sums debit minus credit before Fromdate and shows that
+        ' signed amount as Balance, with Debit and Credit of 0, so it seeds the running balance
         ' without entering the totals. ORDER BY BreakID keeps it first.
-        ConStr += " Select '0' As BreakID,VNo,Date,Particular,Account,'' as VehicleNo,'OPENING BALANCE : RS.' as Description,'' as Product,Null as Qty,Null as Rate, Contra,0 as Debit,0 AS Credit ,(Case When Amount>0 Then Amount Else -Amount end) As Balance From ( Select '0' as VNo,Null As Date,27 As Particular,Null As Account,Null As Contra,IsNull((Select SUM(Debit)-SUM(Credit) From P_Accountproductledger Where Date <'#Fromdate#' And (Account=(select id from master_account where name='#Customer#')  or name='#Customer#')),0) As Amount) T"
+        ConStr += " Select '0' As BreakID,VNo,Date,Particular,Account,'' as VehicleNo,'OPENING BALANCE : RS.' as Description,'' as Product,Null as Qty,Null as Rate, Contra,0 as Debit,0 AS Credit ,Amount As Balance From ( Select '0' as VNo,Null As Date,27 As Particular,Null As Account,Null As Contra,IsNull((Select SUM(Debit)-SUM(Credit) From P_Accountproductledger Where Date <'#Fromdate#' And (Account=(select id from master_account where name='#Customer#')  or name='#Customer#')),0) As Amount) T"
         ConStr += " union all"
         ConStr += " Select '1', VNo,Date,'' as Particular,Account,(select Name from Master_account Where Al.Vehicle=id) as VehicleNo,Mode as Description ,(Select Name from Master_Product Where ID=Al.Product) as Product,Convert(Decimal(15,3),Quantity) as Qty,Convert(Decimal(15,2),Rate) as Salesrate,Null as Contra, (case when Debit<>0.00 then Convert(Decimal(15,2),debit) end),(case when Credit<>0.00 then Convert(Decimal(15,2),Credit) end),Debit-Credit As Balance from P_Accountproductledger al Where Date Between '#Fromdate#' And '#Todate#' and (Account=(select id from master_account where name='#Customer#') or name='#Customer#')  And (Credit<>0 or Debit<>0) ) VPA ORDER BY BreakID,Date,DBO.RemoveChar(VNo)"
         ' Apostrophes in RefName are doubled so the name stays inside its SQL string literal. The
@@ -109,8 +109,8 @@ Public Class Ledger
             ' order. Button1 later switches to yyyy-MM-dd.
             Fromdate = Now.Month & "/01/" & Now.Year
             Todate = Now.Month & "/" & Now.Day & "/" & Now.Year
-            tfromdate.Value = Now.Month & "/01/" & Now.Year
-            ttodate.Value = Now.Month & "/" & Now.Day & "/" & Now.Year
+            tfromdate.Value = New Date(Now.Year, Now.Month, 1)
+            ttodate.Value = Now.Date
             LoadData()
         ElseIf Types = "Daily" Then
             Daily()
@@ -124,7 +124,7 @@ Public Class Ledger
             Todate = Format(ttodate.Value, "yyyy-MM-dd")
             LoadData()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -154,7 +154,9 @@ Public Class Ledger
                 ' PPanel.
                 For i = 0 To PPanel.Controls.Count - 1
                     If PPanel.Controls(i).Name = "Print" Then
+                        Dim oldTab As Control = PPanel.Controls(i)
                         PPanel.Controls.RemoveAt(i)
+                        oldTab.Dispose()
                         Exit For
                     End If
                 Next
