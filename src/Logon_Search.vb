@@ -149,7 +149,7 @@ Public Class Logon_Search
                 Try
                 Using tbl As DataTable = SqlDataSourceEnumerator.Instance.GetDataSources
                     For j As Integer = 0 To tbl.Rows.Count - 1
-                        Al.Add(tbl.Rows(j).Item(0) & "\" & tbl.Rows(j).Item(1))
+                        Al.Add(tbl.Rows(j).Item(0) & If(tbl.Rows(j).Item(1).ToString() = "", "", "\" & tbl.Rows(j).Item(1).ToString()))
                     Next
                 End Using
                 Catch ex As NotImplementedException
@@ -222,7 +222,7 @@ Public Class Logon_Search
                 End Using
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -236,6 +236,7 @@ Public Class Logon_Search
     ''' </summary>
     Private Sub BW1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW1.RunWorkerCompleted
         Timer1.Enabled = False
+        If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message)
 
         For a As Integer = 0 To Al.Count - 1
 
