@@ -118,9 +118,11 @@ Partial Public Class MAINFORM
                 ' are skipped.
                 If GenDets(I).Contains(",") Then
                     Dim ftr() As String = GenDets(I).Split(","c)
-                    ' Text after a second comma is dropped. A key that is already present throws,
-                    ' and the catch then skips that entry and all later ones.
-                    GENERAL_OPTIONS_1.Add(ftr(0), ftr(1))
+                    ' Text after a second comma is dropped. A key that is already present keeps
+                    ' its existing value, and later entries are still read.
+                    If Not GENERAL_OPTIONS_1.ContainsKey(ftr(0)) Then
+                        GENERAL_OPTIONS_1.Add(ftr(0), ftr(1))
+                    End If
                 End If
             Next
         Catch ex As Exception
