@@ -45,6 +45,7 @@ Partial Public Class MAINFORM
             Dim sr As New StreamReader(PRINTER_PATH)
 
             Dim saline As String = sr.ReadToEnd()
+            sr.Close()
 
             ' Expects at least five comma-separated names; "A,B,C" sets PRINTER1 to PRINTER3, then
             ' indexing fails and the rest keep their old values.
@@ -55,7 +56,6 @@ Partial Public Class MAINFORM
             My.Settings.PRINTER3 = value(2)
             My.Settings.PRINTER4 = value(3)
             My.Settings.PRINTER5 = value(4)
-            sr.Close()
         Catch ex As Exception
 
         End Try
