@@ -547,6 +547,7 @@ Partial Public Class MAINFORM
         TAMIL.Add("sh", "ஷ்")
         TAMIL.Add("sha", "ஷ")
         TAMIL.Add("shaa", "ஷா")
+        TAMIL.Add("shA", "ஷா")
         TAMIL.Add("shi", "ஷி")
         TAMIL.Add("shii", "ஷீ")
         TAMIL.Add("shu", "ஷு")
@@ -559,9 +560,10 @@ Partial Public Class MAINFORM
         TAMIL.Add("shau", "ஷௌ")
 
 
-        TAMIL.Add("Sh", " க்ஷ்")
+        TAMIL.Add("Sh", "க்ஷ்")
         TAMIL.Add("Sha", "க்ஷ")
         TAMIL.Add("Shaa", "க்ஷா")
+        TAMIL.Add("ShA", "க்ஷா")
         TAMIL.Add("Shi", "க்ஷி")
         TAMIL.Add("Shii", "க்ஷீ")
         TAMIL.Add("Shu", "க்ஷு")
@@ -574,9 +576,10 @@ Partial Public Class MAINFORM
         TAMIL.Add("Shau", "க்ஷௌ")
 
         ' x is a second key for the same conjunct as "Sh".
-        TAMIL.Add("x", " க்ஷ்")
+        TAMIL.Add("x", "க்ஷ்")
         TAMIL.Add("xa", "க்ஷ")
         TAMIL.Add("xaa", "க்ஷா")
+        TAMIL.Add("xA", "க்ஷா")
         TAMIL.Add("xi", "க்ஷி")
         TAMIL.Add("xii", "க்ஷீ")
         TAMIL.Add("xu", "க்ஷு")
