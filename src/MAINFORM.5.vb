@@ -221,6 +221,7 @@ Partial Public Class MAINFORM
             LoadAdmin()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -239,11 +240,15 @@ Partial Public Class MAINFORM
                                             " mp WHERE  VISIBLITY='True'  AND REPORTID IN(SELECT REPORT_ID FROM User_Rights WHERE   " &
                                             "Company='" & Val(CompanyName.Tag) & "' And USERTYPE=(Select Id From Master_UserRights Where Name=(select UserType   from Master_User Where ID='" & userId & "') )) " &
                                             "and REPORTNAME ='HEAD'and click=1 ORDER BY REPORTID")
-        ' Unlike the group and item loops, this loop has no Try. An exception here ends
-        ' LoadRights, and when called from LOGINDETAILS it also skips LoadAdmin.
+        ' Like the group and item loops, a row that matches no page is skipped, so the
+        ' remaining rights still load.
         For J As Integer = 0 To dt.Rows.Count - 1
-            Dim gm As String = dt.Rows(J)(2)
-            ribbonControl.Pages.GetPageByName(gm).Visible = True
+            Try
+                Dim gm As String = dt.Rows(J)(2)
+                ribbonControl.Pages.GetPageByName(gm).Visible = True
+            Catch ex As Exception
+
+            End Try
         Next
         ' Groups are picked by the RPG_ prefix of HEADERTEXT, not by REPORTID length as in
         ' HideRights.
