@@ -13,6 +13,9 @@ Partial Public Class MAINFORM
 
             RibbonMinMize()
             ' A form must have TopLevel set to False before it can be added to a panel's controls.
+            For i As Integer = MainPanel.Controls.Count - 1 To 0 Step -1
+                If TypeOf MainPanel.Controls(i) Is frmHome Then MainPanel.Controls(i).Dispose()
+            Next
             Dim connObj As New frmHome() With {.TopLevel = False}
             MainPanel.Controls.Add(connObj)
             connObj.Show()
@@ -37,12 +40,13 @@ Partial Public Class MAINFORM
 
     Private Sub Menu_Connection_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Menu_Connection.ItemClick
         RibbonMinMize()
-        Dim f As New Connection
+        Using f As New Connection
 
 
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-        End If
+            End If
+        End Using
 
 
     End Sub
