@@ -204,7 +204,7 @@ Public Class MASTER_ACCOUNT_TYPES
         Try
             If dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "" Then Exit Sub
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
         ' Callers read the result from CAccountType.Text, its AccessibleDescription (the print
@@ -244,12 +244,12 @@ Public Class MASTER_ACCOUNT_TYPES
             ' Width stores the id and Display_at stores the sorted position. Existing rows only
             ' get their Width updated.
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & SqlText(AList(ALSortedList(i))) & "' And GridName='" & SqlText(TITLELabel.Text) & "'", False) = 0 Then
-                Mode = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SqlText(TITLELabel.Text) & "','" & SqlText(AList(ALSortedList(i))) & "','" & ALSortedList(i) & "','" & SqlText(AList(ALSortedList(i))) & "','1','" & i & "')")
+                Mode = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SqlText(TITLELabel.Text) & "','" & SqlText(AList(ALSortedList(i))) & "','" & ALSortedList(i) & "','" & SqlText(AList(ALSortedList(i))) & "','1','" & i & "')") AndAlso (i = 0 OrElse Mode)
             Else
-                Mode = Cmd_Execute("Update GridAdjustment Set Width='" & ALSortedList(i) & "' Where Field='" & SqlText(AList(ALSortedList(i))) & "' And GridName='" & SqlText(TITLELabel.Text) & "'")
+                Mode = Cmd_Execute("Update GridAdjustment Set Width='" & ALSortedList(i) & "' Where Field='" & SqlText(AList(ALSortedList(i))) & "' And GridName='" & SqlText(TITLELabel.Text) & "'") AndAlso (i = 0 OrElse Mode)
             End If
         Next
-        ' Mode only reflects the last statement that ran, so an empty list shows no message.
+        ' Mode is true only when every statement succeeded, so an empty list shows no message.
         If Mode = True Then
             MsgBox("Stored Successfully")
         End If
