@@ -195,8 +195,10 @@ Partial Public Class MASTER_Accountentry
                 TAccount.Tag = _SearchDialog.SEARCHTXT.Tag
                 TAccount.Text = SingleString("Select Name From Master_Account Where  ID= '" & TAccount.Tag & "' ")
                 Bankaccount = " and account='" & TAccount.Tag & "'"
+                _SearchDialog.Dispose()
             Else
                 ' Cancelling keeps the current account and filter and skips the one-day load.
+                _SearchDialog.Dispose()
                 Exit Sub
             End If
             Onedaycashload()
