@@ -132,9 +132,10 @@ Partial Public Class MASTER_BATCH
                             Exit Do
                         End If
                     Catch ex As Exception
-                        ' Any failure ends the search and keeps whatever RepetitiveNo already
-                        ' held.
-                        Exit Do
+                        ' Any failure ends the search, reports the error and leaves the batch
+                        ' number unset.
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                        Exit Sub
                     End Try
                 Loop
             Else
