@@ -45,7 +45,7 @@ Partial Public Class MASTER_BATCH
             End If
             ' Ctrl+Delete deletes only in EDIT mode.
             If BTN_info = "EDIT" Then
-                If e.KeyCode = Keys.Delete Then
+                If e.KeyCode = Keys.Delete AndAlso DGV.CurrentRow IsNot Nothing Then
                     If MsgBox("Confirm to delete it?" & DGV.CurrentRow.Cells("BatchNo").Value, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         DeleteInfo(DGV.CurrentRow.Tag)
                     End If
