@@ -4,10 +4,12 @@ Partial Public Class MASTER_BATCH
     Private Sub RemoveAllFreeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoveAllFreeToolStripMenuItem.Click
         Try
             If MsgBox("Confirm To Clear It's Free?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                Cmd_Execute("Update master_batchlist Set FreeProduct=Null ,FreeProductQty=0 ,FreeManualQty=0,Freedescriptions='' Where ID='" & Val(DGV.CurrentRow.Tag) & "'")
-                DGV.CurrentRow.HeaderCell.Value = ""
+                If Cmd_Execute("Update master_batchlist Set FreeProduct=Null ,FreeProductQty=0 ,FreeManualQty=0,Freedescriptions='' Where ID='" & Val(DGV.CurrentRow.Tag) & "'") Then
+                    DGV.CurrentRow.HeaderCell.Value = ""
+                End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -28,6 +30,7 @@ Partial Public Class MASTER_BATCH
                 End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -44,6 +47,7 @@ Partial Public Class MASTER_BATCH
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -56,14 +60,13 @@ Partial Public Class MASTER_BATCH
                         If NewBarcode = "" Then Exit Sub
                         If MsgBox("Confirm To Change This ALTERNATEBARCODE,Old: " & DGV.CurrentRow.Cells(BatchNo.Name).Value & " New:" & NewBarcode, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             Dim IDX As Integer = Val(DGV.CurrentRow.Tag)
-                            If Cmd_Execute("Update Master_BatchList Set ALTERNATEBARCODE='" & NewBarcode.Replace("'", "''") & "' Where ID=" & IDX) Then
-                                DGV.CurrentRow.Cells(BatchNo.Name).Value = NewBarcode
-                            End If
+                            Cmd_Execute("Update Master_BatchList Set ALTERNATEBARCODE='" & NewBarcode.Replace("'", "''") & "' Where ID=" & IDX)
                         End If
                     End If
                 End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -76,8 +79,8 @@ Partial Public Class MASTER_BATCH
     End Sub
 
     Private Sub LabelControl2_Click(sender As Object, e As EventArgs) Handles LabelControl2.Click
-        Dim Open As New OpenFileDialog
-        Open.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+        Using Open As New OpenFileDialog
+        Open.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png;"
         If Open.ShowDialog = Windows.Forms.DialogResult.OK Then
             TImage.ImageLocation = Open.FileName
             TImage.Tag = Open.FileName
@@ -87,11 +90,12 @@ Partial Public Class MASTER_BATCH
                 End If
             End If
         End If
+        End Using
     End Sub
 
     Private Sub DGV_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellEnter
         If V <> e.RowIndex Then
-            If IsDBNull(DGV.Rows(e.RowIndex).Cells(Wastages.Name).Tag) = False Then TImage.Image = Get_Image(DGV.Rows(e.RowIndex).Cells(Wastages.Name).Tag)
+            If IsDBNull(DGV.Rows(e.RowIndex).Cells(Wastages.Name).Tag) = False Then TImage.Image = Get_Image(DGV.Rows(e.RowIndex).Cells(Wastages.Name).Tag) Else TImage.Image = Nothing
         End If
         V = e.RowIndex
     End Sub
