@@ -86,6 +86,7 @@ Public Class MASTER_BATCH_new
                 DGV.Rows(i).Cells("BSize").Tag = DT.Rows(i).Item("Size")
                 DGV.Rows(i).Cells("BStyle").Tag = DT.Rows(i).Item("Style")
                 DGV.Rows(i).Cells("BPattern").Tag = DT.Rows(i).Item("Pattern")
+                DGV.Rows(i).Cells("BManufacturer").Tag = DT.Rows(i).Item("Manufacturer")
                 DGV.Rows(i).Cells("BManufacturer").Value = DT.Rows(i).Item("ManufacturerName")
                 DGV.Rows(i).Cells("BSize").Value = DT.Rows(i).Item("SizeName")
                 DGV.Rows(i).Cells("BStyle").Value = DT.Rows(i).Item("StyleName")
@@ -225,7 +226,7 @@ Public Class MASTER_BATCH_new
                 BATCHNUMBER = MAINFORM.GENERAL_OPTIONS_2("Barcode_Number_System")
                 CDIGIT = CInt(Val(MAINFORM.GENERAL_OPTIONS_3("Barcode_Number_System")))
                 BLIMIT = CInt(Val(MAINFORM.GENERAL_OPTIONS_4("Barcode_Number_System")))
-                If BLIMIT = 0 Then CDIGIT = 99999
+                If BLIMIT = 0 Then BLIMIT = 99999
             Else
                 BATCHNUMBER = General_Class.SingleString("SELECT Prefix FROM Master_Product WHERE ID=" & Val(Me.LID.Text))
             End If
@@ -314,18 +315,17 @@ Public Class MASTER_BATCH_new
             If Not Me.DGV.Rows(i).HeaderCell.Style.BackColor = Color.Orange Then
                 NOTMODIFIED = 1
             Else
-                NOTMODIFIED = 0
+                NOTMODIFIED = 0 : FLAG = True
                 AssignInfo(i)
                 If Val(Me.DGV.Rows(i).Tag) = 0 Then
                 Else
                     STR = "UPDATE Master_BatchList SET Purity='" & SqlText(Me.DGV.Rows(i).Cells("Purity").Value) & "',BDescription='" & SqlText(Me.DGV.Rows(i).Cells("BDescription").Value) & "',BWeight='" & SqlText(Me.DGV.Rows(i).Cells("BWeight").Value) & "',HUID='" & SqlText(Me.DGV.Rows(i).Cells(HUID.Name).Value) & "',Wastages='" & SqlText(Me.DGV.Rows(i).Cells("Wastages").Value) & "',MakingCharge='" & SqlText(Me.DGV.Rows(i).Cells(MakingCharges.Name).Value) & "',StoneWeight='" & Val(Me.DGV.Rows(i).Cells("StoneWeight").Value) & "',SALESRATE='" & SqlText(Me.DGV.Rows(i).Cells("BSALESRATE").Value) & "',PURCHASERATE='" & SqlText(Me.DGV.Rows(i).Cells("BPURCHASERATE").Value) & "',MRP='" & SqlText(Me.DGV.Rows(i).Cells("BMRP").Value) & "',PTAX=" & Me.DGV.Rows(i).Cells("BPTAX").Tag & ",DISCOUNT='" & Val(Me.DGV.Rows(i).Cells("BDISCOUNT").Value) & "',MANUFACTURER=" & Me.DGV.Rows(i).Cells("BManufacturer").Tag & ",SIZE=" & Me.DGV.Rows(i).Cells("BSize").Tag & ",PATTERN=" & Me.DGV.Rows(i).Cells("BPattern").Tag & ",STYLE=" & Me.DGV.Rows(i).Cells("BStyle").Tag & " ,Supplier=" & Me.DGV.Rows(i).Cells(BSupplier.Name).Tag & " ,Location=" & Me.DGV.Rows(i).Cells(Location.Name).Tag & "   WHERE ID='" & Val(Me.DGV.Rows(i).Tag) & "'"
-                    Update_Bool = General_Class.Cmd_Execute(STR)
+                    Update_Bool = General_Class.Cmd_Execute(STR) Or Update_Bool
                 End If
             End If
         Next
         If Update_Bool = True Then MsgBox("Update Successfully") : Me.DialogResult = Windows.Forms.DialogResult.OK
-        If NOTMODIFIED = 1 Then MsgBox("No Chages Made..") : Me.DialogResult = Windows.Forms.DialogResult.Cancel
-        If Update_Bool = True Then MsgBox("Stored Successfully") : Me.DialogResult = Windows.Forms.DialogResult.OK
+        If NOTMODIFIED = 1 AndAlso FLAG = False Then MsgBox("No Chages Made..") : Me.DialogResult = Windows.Forms.DialogResult.Cancel
 
     End Sub
     Sub ASSINGNULLVALUE(ByVal I As Integer, ByVal COLNAME As String)
@@ -729,9 +729,7 @@ Public Class MASTER_BATCH_new
                         If MsgBox("Confirm To Change This ALTERNATEBARCODE,Old: " & Me.DGV.CurrentRow.Cells(BatchNo.Name).Value & " New:" & inputValue, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             Dim ID As Integer
                             ID = Val(Me.DGV.CurrentRow.Tag)
-                            If General_Class.Cmd_Execute("Update Master_BatchList Set ALTERNATEBARCODE='" & SqlText(inputValue) & "' Where ID=" & ID) = True Then
-                                Me.DGV.CurrentRow.Cells(BatchNo.Name).Value = inputValue
-                            End If
+                            General_Class.Cmd_Execute("Update Master_BatchList Set ALTERNATEBARCODE='" & SqlText(inputValue) & "' Where ID=" & ID)
                         End If
                     End If
                 End If
@@ -754,7 +752,7 @@ Public Class MASTER_BATCH_new
 
     Private Sub LabelControl2_Click(sender As System.Object, e As System.EventArgs) Handles LabelControl2.Click
         Dim file As New OpenFileDialog()
-        file.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+        file.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png"
 
         If file.ShowDialog = Windows.Forms.DialogResult.OK Then
             TImage.ImageLocation = file.FileName : TImage.Tag = file.FileName
