@@ -14,6 +14,7 @@ Partial Public Class Master_Ledgeraccount
     End Sub
 
     Private Sub DGV_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If DGV.Columns(e.ColumnIndex).Name = Edit.Name Then
             ' Rows with an empty Edit cell cannot be opened.
             If DGV.Rows(e.RowIndex).Cells(Edit.Name).Value <> "" Then
@@ -64,6 +65,7 @@ Partial Public Class Master_Ledgeraccount
                 Accountinfor()
             End Using
         Catch ex As Exception
+            Cus_Msg_Box("Error", ex.Message, False, "", "OK")
 
         End Try
     End Sub
@@ -71,6 +73,7 @@ Partial Public Class Master_Ledgeraccount
         Set_PrintInfo("Ledgeraccount", Format(CDate(LDate.Tag), "ddMMyyyy") + "/" & LAccount.Tag, False, "")
     End Sub
     Private Sub BTN_ChangeDate_Click(sender As System.Object, e As System.EventArgs) Handles ChangeDateToolStripMenuItem.Click
+        If DGV.CurrentRow Is Nothing Then Exit Sub
         If Cus_Msg_Box("Change Date", "Want You Update Date Details of " & DGV.Rows(DGV.CurrentRow.Index).Cells(VNo.Name).Value & "?", False, "", "YESNO") = "YES" Then
             Dim date1 As String = ""
 
