@@ -86,9 +86,9 @@ Public Class MASTER_LOCATION
         Try
             Dim I As Integer = 0
             Dim Type As String = ""
-            ' The row is found by name alone across all sections, and the first match is shown.
+            ' The row is found by name within the section shown in the combo, and the first match is shown.
             ' Selecting the root finds no row, so Rows(0) throws and the catch clears the form.
-            DT = Get_Datatable("Select ID,Name,(Select Name from Master_Section Where ID=M.Section) as Type,Isnull(Shortname,'') as Shortname From Master_Location  M Where Name='" & TreeView.SelectedNode.Text.Replace("'", "''") & "' ")
+            DT = Get_Datatable("Select ID,Name,(Select Name from Master_Section Where ID=M.Section) as Type,Isnull(Shortname,'') as Shortname From Master_Location  M Where Name='" & TreeView.SelectedNode.Text.Replace("'", "''") & "' And Section in (Select id from Master_Section Where Name='" & Sectiontxt.Text.Replace("'", "''") & "') ")
             IdStatus = False
             IDTxt.Text = DT.Rows(0).Item("ID").ToString()
             IdStatus = True
