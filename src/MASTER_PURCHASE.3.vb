@@ -40,8 +40,9 @@ Partial Public Class MASTER_PURCHASE
             If General_Class.SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & Replace(PASSWORDFORM.TextBox1.Text, "'", "''") & "'", Nothing) <> 0 Then
                 If MsgBox("Confirm To Delete This " & TInvoice.Text & " Voucher?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     X = Cmd_Execute("Delete From Netcharges_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
-                    X = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
-                    X = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
+                    If X Then X = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
+                    If X Then X = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
+                    If X = False Then MsgBox("Try Again! Failed") : Exit Sub
                     MsgBox("Deleted Successfully")
                     Action = "delete"
 
@@ -65,7 +66,7 @@ Partial Public Class MASTER_PURCHASE
             Search.Tag = "INVOICE"
             Search.AccessibleDescription = " AND DATE='" & TDate.Tag & "'"
             If Search.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Set_PrintInfo(SalesType_Text, TInvoice.Text, True, "")
+                Set_PrintInfo(SalesType_Text, Search.SEARCHTXT.Text, True, "")
             End If
         End Using
     End Sub
@@ -200,7 +201,7 @@ Partial Public Class MASTER_PURCHASE
 
     Private Sub LMessage_Click(sender As System.Object, e As System.EventArgs)
         Try
-            TMessage.Text = InputBox("Enter Message", TMessage.Text)
+            TMessage.Text = InputBox("Enter Message", "", TMessage.Text)
         Catch ex As Exception
         End Try
     End Sub
@@ -211,9 +212,9 @@ Partial Public Class MASTER_PURCHASE
             Cmd_Execute("Delete From GridAdjustment Where GridName='" & SalesType_Text & "'")
             For i = 0 To PGrid.ColumnCount - 1
                 If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(i).Name & "' And GridName='" & SalesType_Text & "'", Nothing) = 0 Then
-                    Result = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text & "','" & PGrid.Columns(i).Name & "','" & PGrid.Columns(i).Width & "','" & PGrid.Columns(i).HeaderText & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')")
+                    Result = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text & "','" & PGrid.Columns(i).Name & "','" & PGrid.Columns(i).Width & "','" & Replace(PGrid.Columns(i).HeaderText, "'", "''") & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')") And Result
                 Else
-                    Result = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name & "' And GridName='" & SalesType_Text & "'")
+                    Result = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name & "' And GridName='" & SalesType_Text & "'") And Result
                 End If
             Next
             If Result = True Then
@@ -223,7 +224,7 @@ Partial Public Class MASTER_PURCHASE
             End If
 
         Catch ex As Exception
-
+            MsgBox("Try Again! Failed" & vbCrLf & ex.Message)
         End Try
     End Sub
 
