@@ -13,5 +13,6 @@ Partial Public Class MASTER_PURCHASE
         If REPGRD.ShowDialog = Windows.Forms.DialogResult.OK Then
 
         End If
+        REPGRD.Dispose()
     End Sub
 End Class
