@@ -63,11 +63,12 @@ Partial Public Class Master_Purchase_SUPERMART
             ' Gross is quantity times purchase rate, e.g. 4 x 25 = 100. With a tax percent of 12
             ' in the TAXAmount Tag, tax is 12, net is 112 and the inclusive rate is 112 / 4 = 28.
             VarGrossInnl = (VarQuantityInnl * VarSubTotal) - VarDiscountInnl
-            ' DiscountAmount is stored for display and totals, but gross and net on this path do
-            ' not deduct it.
+            ' DiscountAmount is stored for display and totals, and gross and net on this path
+            ' deduct it.
             VarDiscountInnl = Val(PGrid.Rows(RN).Cells("DiscountRate").Value)
             VarDiscountInnl = (VarDiscountInnl / 100) * VarGrossInnl
             PGrid.Rows(RN).Cells("DiscountAmount").Value = VarDiscountInnl
+            VarGrossInnl = VarGrossInnl - VarDiscountInnl
             PGrid.Rows(RN).Cells("TAXAmount").Value = CDbl(Val(PGrid.Rows(RN).Cells("TAXAmount").Tag)) / 100 * CDbl(VarGrossInnl)
             VarTotalAmount = PGrid.Rows(RN).Cells("TAXAmount").Value
             Dim NT As Decimal
@@ -76,9 +77,11 @@ Partial Public Class Master_Purchase_SUPERMART
             PGrid.Rows(RN).Cells("NetAmount").Value = NT
             Extraamount(NT)
             Dim Price As Decimal
-            ' A zero quantity makes this Decimal division throw; the catch then leaves Inclrate
-            ' and splInclrate at their old values, but the line is still rounded below.
-            Price = NT / VarQuantityInnl
+            ' A zero quantity leaves Price at 0, so Inclrate and splInclrate are set to 0 rather
+            ' than keeping their old values.
+            If VarQuantityInnl <> 0 Then
+                Price = NT / VarQuantityInnl
+            End If
             PGrid.Rows(RN).Cells("Inclrate").Value = Price
             PGrid.Rows(RN).Cells("splInclrate").Value = Price
         Catch ex As Exception
@@ -213,7 +216,7 @@ Partial Public Class Master_Purchase_SUPERMART
         Else
             PGrid.Rows(RowIndex).Cells("Product").ErrorText = ""
         End If
-        If PGrid.Rows(RowIndex).Cells("BatchNO").Value.ToString = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
+        If Convert.ToString(PGrid.Rows(RowIndex).Cells("BatchNO").Value) = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
             PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = "Invalid BatchNO"
             pStr += "BatchNO;"
             Err = True
