@@ -213,7 +213,7 @@ Public Class MASTER_REPORT
     ''' </summary>
     Function GetString(ByVal str As Object) As String
         GetString = ""
-        For i As Integer = 0 To str.ToString.Length
+        For i As Integer = 0 To str.ToString.Length - 1
             If IsNumeric(str(i)) = False Then
                 GetString = GetString & str(i)
             Else
@@ -230,7 +230,8 @@ Public Class MASTER_REPORT
             Vno = GetString(Str)
             ' "INV10to20" gives prefix "INV" and bounds 10 and 20. Text without "to" leaves one
             ' element, so index 1 throws and the result is "".
-            Str = Str.Replace(Vno, "").ToString.ToLower.Replace("to", "~")
+            If Vno <> "" Then Str = Str.Replace(Vno, "")
+            Str = Str.ToString.ToLower.Replace("to", "~")
             STRBilltoBill = Str.ToString.ToLower.Split("~")
             BilltoBill = " ( VNo Like '" & Vno.Replace("'", "''") & "%' And  Dbo.removechar(VNo) Between " & Val(STRBilltoBill(0)) & " And " & Val(STRBilltoBill(1)) & " ) "
         Catch ex As Exception
@@ -291,7 +292,7 @@ Public Class MASTER_REPORT
     Sub OptionDialog(ByVal str As String, Obj As String)
         Try
             If Obj = "Refresh" Then Exit Sub
-            Dim Dlg As New Rep_Dialog
+            Using Dlg As New Rep_Dialog
             Dlg.Dia_String = str
             If Obj = "Option" Then
                 Dlg.Tfromdate.Value = fromDate
@@ -324,6 +325,7 @@ Public Class MASTER_REPORT
                 textname9 = Dlg.Ttextname9.Text
                 Exit Sub
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -403,28 +405,33 @@ Public Class MASTER_REPORT
         Report_Click(sender, e)
     End Sub
     Private Sub BTNExport_Click(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BTN_ExpExcel.ItemClick, BTN_ExpPDF.ItemClick, BTN_ExpToText.ItemClick, Btn_ExpExcelX.ItemClick
-        ' The clicked item is identified by its Name, and the extension is appended to whatever
-        ' file name was chosen.
+        ' The clicked item is identified by its Name, and the dialog adds the matching extension
+        ' to the chosen file name.
         Dim SL As New SaveFileDialog, ID As String = e.Item.Name
+        If ID = BTN_ExpPDF.Name Then
+            SL.Filter = "PDF Document | *.pdf"
+            SL.DefaultExt = "pdf"
+        ElseIf ID = BTN_ExpExcel.Name Then
+            SL.Filter = "Excel Work Book | *.xls"
+            SL.DefaultExt = "xls"
+        ElseIf ID = Btn_ExpExcelX.Name Then
+            SL.Filter = "Excel Work Book | *.xlsx"
+            SL.DefaultExt = "xlsx"
+        ElseIf ID = BTN_ExpToText.Name Then
+            SL.Filter = "Text File| *.txt"
+            SL.DefaultExt = "txt"
+        End If
         If SL.ShowDialog = Windows.Forms.DialogResult.OK Then
             If ID = BTN_ExpPDF.Name Then
-                SL.Filter = "PDF Document | *.pdf"
-                SL.DefaultExt = "pdf"
 
-                DGV.ExportToPdf(SL.FileName & ".pdf")
+                DGV.ExportToPdf(SL.FileName)
             ElseIf ID = BTN_ExpExcel.Name Then
-                SL.Filter = "Excel Work Book | *.xls"
-                SL.DefaultExt = "xls"
-                DGV.ExportToXls(SL.FileName & ".xls")
+                DGV.ExportToXls(SL.FileName)
 
             ElseIf ID = Btn_ExpExcelX.Name Then
-                SL.Filter = "Excel Work Book | *.xlsx"
-                SL.DefaultExt = "xlsx"
-                DGV.ExportToXlsx(SL.FileName & ".xlsx")
+                DGV.ExportToXlsx(SL.FileName)
             ElseIf ID = BTN_ExpToText.Name Then
-                SL.Filter = "Text File| *.txt"
-                SL.DefaultExt = "txt"
-                DGV.ExportToText(SL.FileName & ".txt")
+                DGV.ExportToText(SL.FileName)
             End If
 
         End If
