@@ -19,7 +19,8 @@ Partial Public Class MASTER_REPORT2
 
         ' Each call builds its own printing system, so every preview starts from fresh page
         ' settings.
-        Dim GridExportLink1 As New PrintableComponentLink(New PrintingSystem())
+        Dim PrintSystem1 As New PrintingSystem()
+        Dim GridExportLink1 As New PrintableComponentLink(PrintSystem1)
         GridExportLink1.PaperKind = System.Drawing.Printing.PaperKind.A4
         GridExportLink1.Component = GridView1.GridControl
         Dim pageSize As New System.Drawing.SizeF(827, 1100)
@@ -49,6 +50,12 @@ Partial Public Class MASTER_REPORT2
 
         End Try
 
+        ' The link and its printing system are released once their preview window closes.
+        AddHandler PrintSystem1.PreviewFormEx.FormClosed,
+            Sub(s As Object, a As System.Windows.Forms.FormClosedEventArgs)
+                PrintSystem1.Dispose()
+                GridExportLink1.Dispose()
+            End Sub
         GridExportLink1.ShowPreview()
     End Sub
 

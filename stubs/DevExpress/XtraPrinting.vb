@@ -67,6 +67,16 @@ Namespace DevExpress.XtraPrinting
 
     Public Class PrintingSystem
         Inherits PrintingSystemBase
+
+        Private _preview As PreviewForm
+
+        ''' <summary>The window a link's ShowPreview shows this system's pages in (made again once closed).</summary>
+        Public ReadOnly Property PreviewFormEx As PreviewForm
+            Get
+                If _preview Is Nothing OrElse _preview.IsDisposed Then _preview = New PreviewForm()
+                Return _preview
+            End Get
+        End Property
     End Class
 
     ''' <summary>Prints a grid or pivot through a PrintingSystem: Component, PaperKind, Landscape, PageHeaderFooter.</summary>
@@ -284,13 +294,17 @@ Namespace DevExpress.XtraPrinting
     End Class
 
     ''' <summary>Preview window: the rendered pages one under the other, with Print and Close.</summary>
-    Friend Class PreviewForm
+    Public Class PreviewForm
         Inherits Form
 
-        Private ReadOnly _document As ComponentPrintDocument
+        Private _document As ComponentPrintDocument
 
-        Public Sub New(document As ComponentPrintDocument)
-            _document = document
+        Friend Sub New(document As ComponentPrintDocument)
+            Me.New()
+            ShowPages(document)
+        End Sub
+
+        Public Sub New()
             Text = "Print Preview"
             Width = 900
             Height = 700
@@ -302,19 +316,25 @@ Namespace DevExpress.XtraPrinting
             pagesPanel.FlowDirection = FlowDirection.TopDown
             pagesPanel.WrapContents = False
             pagesPanel.BackColor = Color.DarkGray
-            For Each page As Bitmap In document.RenderPages()
-                Dim pb As New PictureBox()
-                pb.Image = page
-                pb.SizeMode = PictureBoxSizeMode.AutoSize
-                pb.Margin = New Padding(10)
-                pagesPanel.Controls.Add(pb)
-            Next
             Dim bar As New ToolStrip()
             bar.Name = "PreviewBar"
             bar.Items.Add("Print", Nothing, AddressOf PrintClick).Name = "Print"
             bar.Items.Add("Close", Nothing, Sub(s, e) Close()).Name = "Close"
             Controls.Add(pagesPanel)
             Controls.Add(bar)
+        End Sub
+
+        ''' <summary>Shows the document's rendered pages one under the other.</summary>
+        Friend Sub ShowPages(document As ComponentPrintDocument)
+            _document = document
+            Controls("Pages").Controls.Clear()
+            For Each page As Bitmap In document.RenderPages()
+                Dim pb As New PictureBox()
+                pb.Image = page
+                pb.SizeMode = PictureBoxSizeMode.AutoSize
+                pb.Margin = New Padding(10)
+                Controls("Pages").Controls.Add(pb)
+            Next
         End Sub
 
         ''' <summary>Number of pages shown.</summary>
@@ -418,7 +438,9 @@ Namespace DevExpress.XtraPrintingLinks
         ''' <summary>Shows the document in a preview window (not modal).</summary>
         Public Sub ShowPreview()
             CreateDocument()
-            Dim frm As New DevExpress.XtraPrinting.PreviewForm(_document)
+            Dim ps = TryCast(PrintingSystem, DevExpress.XtraPrinting.PrintingSystem)
+            Dim frm = If(ps IsNot Nothing, ps.PreviewFormEx, New DevExpress.XtraPrinting.PreviewForm())
+            frm.ShowPages(_document)
             frm.Show()
         End Sub
 
