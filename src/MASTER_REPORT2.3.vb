@@ -12,7 +12,7 @@ Partial Public Class MASTER_REPORT2
 
     ''' <summary>
     ''' Num and NumTOT are comma-separated column positions. The whole body is wrapped in a Try that
-    ''' discards errors, so a failure part-way leaves the grid partly adjusted.
+    ''' passes errors to Error_Update, so a failure part-way leaves the grid partly adjusted.
     ''' </summary>
     Public Sub GridAdjust(ByVal Num As String, ByVal NumTOT As String, ByVal G_Sort As String, ByVal G_Filter As String)
         Try
@@ -164,7 +164,7 @@ Partial Public Class MASTER_REPORT2
                 GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(6), Gwt)
                 Tmp = Math.Abs(Math.Round(Amt, 2))
                 If Amt < 0 Then GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7), Tmp + ".Cr") Else GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7), Tmp + ".Dr")
-                ConFormat = ConFormat & ",Gold Balance = " & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(10))
+                ConFormat = "Gold Balance = " & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7))
             ElseIf Reportbutton.Name = "AC_ACCOUNTLEDGER_CASH" Then
                 Dim Wt As Decimal = 0, Gwt As Decimal = 0, Amt As Decimal = 0, Tmp As String = ""
                 ' The cash ledger shifts weight, gross weight and amount to columns 3 to 5.
@@ -180,7 +180,7 @@ Partial Public Class MASTER_REPORT2
                 GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(4), Gwt)
                 Tmp = Math.Abs(Math.Round(Amt, 2))
                 If Amt < 0 Then GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5), Tmp + ".Cr") Else GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5), Tmp + ".Dr")
-                ConFormat = "Amount Balance=" & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7))
+                ConFormat = "Amount Balance=" & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5))
             ElseIf Reportbutton.Name = "AC_ACCOUNTLEDGER_SILVER" Then
                 Dim Wt As Decimal = 0, Gwt As Decimal = 0, Amt As Decimal = 0, Tmp As String = ""
                 For i As Integer = 0 To GridView1.RowCount - 2
@@ -195,7 +195,7 @@ Partial Public Class MASTER_REPORT2
                 GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(6), Gwt)
                 Tmp = Math.Abs(Math.Round(Amt, 2))
                 If Amt < 0 Then GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7), Tmp + ".Cr") Else GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7), Tmp + ".Dr")
-                ConFormat = ConFormat & ",Silver Balance = " & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(13))
+                ConFormat = "Silver Balance = " & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7))
 
             ElseIf Reportbutton.Name = "PL_EMPLOYEELEDGER" Then
                 Dim Wt As Decimal = 0, Gwt As Decimal = 0, Amt As Decimal = 0, Tmp As String = ""
@@ -212,7 +212,7 @@ Partial Public Class MASTER_REPORT2
                 GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(4), Gwt)
                 Tmp = Math.Abs(Math.Round(Amt, 2))
                 If Amt < 0 Then GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5), Tmp + ".Cr") Else GridView1.SetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5), Tmp + ".Dr")
-                ConFormat = "Amount Balance=" & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(7))
+                ConFormat = "Amount Balance=" & GridView1.GetRowCellValue(GridView1.RowCount - 1, GridView1.Columns(5))
             End If
 
             If Reportbutton.Name = "AC_BANK_BOOK" Or Reportbutton.Name = "AC_CASH_BOOK" Or Reportbutton.Name = "AC_JOURNAL_BOOK" Then
@@ -322,6 +322,7 @@ Partial Public Class MASTER_REPORT2
             If GroupLedger = False Then GridView1.MoveLast()
 
         Catch ex As Exception
+            Error_Update(ex.Message)
         End Try
 
     End Sub
