@@ -11,7 +11,7 @@ Partial Public Class MASTER_REPORT2
         Dim i, Max As Integer
         Max = str.ToString.Length
 
-        For i = 0 To Max
+        For i = 0 To Max - 1
 
             If Not IsNumeric(str(i)) Then
                 temp &= str(i)
@@ -31,7 +31,7 @@ Partial Public Class MASTER_REPORT2
             Dim tmp() As String
             ' Replace removes every occurrence of the prefix, not only the leading one. Val then
             ' keeps just the leading number of each side.
-            Str = Str.Replace(BNo, "").ToString.ToLower.Replace("to", "~")
+            Str = If(BNo = "", Str.ToString, Str.Replace(BNo, "").ToString).ToLower.Replace("to", "~")
             tmp = Str.ToString.ToLower.Split("~")
             BilltoBill = " ( VNo Like '" & BNo.Replace("'", "''") & "%' And  Dbo.removechar(VNo) Between " & Val(tmp(0)) & " And " & Val(tmp(1)) & " ) "
         Catch ex As Exception
@@ -162,6 +162,8 @@ Partial Public Class MASTER_REPORT2
                     Dim Location As Integer = SingleInteger("Select Id from Master_Location where Name='" & textname6.Replace("'", "''") & "'", False)
                     If Location <> 0 Then
                         Query = Query.Replace("#Location#", " and BatchNo in (Select id from Master_batchlist where Location=" & Location & ")")
+                    Else
+                        Query = Query.Replace("#Location#", " and 1=0")
                     End If
                 Else
                     Query = Query.Replace("#Location#", "")
@@ -238,25 +240,30 @@ Partial Public Class MASTER_REPORT2
         Dim FDG As New SaveFileDialog
         Dim EXP_PAth As String
         EXP_PAth = e.Item.Name
+        If EXP_PAth = BTN_ExpPDF.Name Then
+            FDG.Filter = "PDF Document | *.pdf"
+            FDG.DefaultExt = "pdf"
+        ElseIf EXP_PAth = BTN_ExpExcel.Name Then
+            FDG.Filter = "Excel Work Book | *.xls"
+            FDG.DefaultExt = "xls"
+        ElseIf EXP_PAth = Btn_ExpExcelX.Name Then
+            FDG.Filter = "Excel Work Book | *.xlsx"
+            FDG.DefaultExt = "xlsx"
+        ElseIf EXP_PAth = BTN_ExpToText.Name Then
+            FDG.Filter = "Text File| *.txt"
+            FDG.DefaultExt = "txt"
+        End If
         If FDG.ShowDialog = Windows.Forms.DialogResult.OK Then
             If EXP_PAth = BTN_ExpPDF.Name Then
-                FDG.Filter = "PDF Document | *.pdf"
-                FDG.DefaultExt = "pdf"
-                ' The extension is always appended to the chosen name, so "sales" is saved as
-                ' "sales.pdf".
-                DGV.ExportToPdf(FDG.FileName & ".pdf")
+                ' The extension is appended unless the chosen name already ends with it, so
+                ' "sales" is saved as "sales.pdf".
+                DGV.ExportToPdf(If(FDG.FileName.ToLower.EndsWith(".pdf"), FDG.FileName, FDG.FileName & ".pdf"))
             ElseIf EXP_PAth = BTN_ExpExcel.Name Then
-                FDG.Filter = "Excel Work Book | *.xls"
-                FDG.DefaultExt = "xls"
-                DGV.ExportToXls(FDG.FileName & ".xls")
+                DGV.ExportToXls(If(FDG.FileName.ToLower.EndsWith(".xls"), FDG.FileName, FDG.FileName & ".xls"))
             ElseIf EXP_PAth = Btn_ExpExcelX.Name Then
-                FDG.Filter = "Excel Work Book | *.xlsx"
-                FDG.DefaultExt = "xlsx"
-                DGV.ExportToXlsx(FDG.FileName & ".xlsx")
+                DGV.ExportToXlsx(If(FDG.FileName.ToLower.EndsWith(".xlsx"), FDG.FileName, FDG.FileName & ".xlsx"))
             ElseIf EXP_PAth = BTN_ExpToText.Name Then
-                FDG.Filter = "Text File| *.txt"
-                FDG.DefaultExt = "txt"
-                DGV.ExportToText(FDG.FileName & ".txt")
+                DGV.ExportToText(If(FDG.FileName.ToLower.EndsWith(".txt"), FDG.FileName, FDG.FileName & ".txt"))
             End If
         End If
     End Sub
@@ -370,7 +377,7 @@ Partial Public Class MASTER_REPORT2
                 BreakNo = Set_removechar(Load_Value(0))
 
                 If Val(Load_Value(3)) = 0 Then
-                    List("P" & BreakNo).visible = False
+                    If List.Contains("P" & BreakNo) Then List("P" & BreakNo).visible = False
                 Else
                     ' Keys are case-sensitive Hashtable keys, so the layout name must match an
                     ' Addtable key exactly. "quick" finds Pquick, while "Quick" is skipped.
