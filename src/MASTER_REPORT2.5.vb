@@ -96,6 +96,7 @@ Partial Public Class MASTER_REPORT2
             ' Sender is the clicked button, so the chosen name goes into that button's own Text.
             sender.text = Logon.SEARCHTXT.Text
         End If
+        Logon.Dispose()
     End Sub
     Private Sub BTN_Username_Click(sender As Object, e As EventArgs) Handles BTN_Username.Click
         Dim Logon As New Logon_Search
@@ -104,6 +105,7 @@ Partial Public Class MASTER_REPORT2
         If Logon.ShowDialog() = Windows.Forms.DialogResult.OK Then
             sender.text = Logon.SEARCHTXT.Text
         End If
+        Logon.Dispose()
     End Sub
     Private Sub SetSubGroupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetSubGroupToolStripMenuItem.Click
         Try
