@@ -5,27 +5,26 @@ Partial Public Class MASTER_SALES
 
     Private Sub UpdateTemplateToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Try
-            Dim TRAN As Boolean = False
+            Dim TRAN As Boolean = True
             Dim GridNameSql As String = SqlText(SalesType_Text)
             ' Clears this grid's saved layout first, so each column is written fresh below.
             Cmd_Execute("Delete From GridAdjustment Where GridName='" & GridNameSql & "'")
             For i As Integer = 0 To PGrid.ColumnCount - 1
                 Dim FieldSql As String = SqlText(PGrid.Columns(i).Name)
                 If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & FieldSql & "' And GridName='" & GridNameSql & "'", False) = 0 Then
-                    TRAN = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridNameSql & "','" & FieldSql & "','" & PGrid.Columns(i).Width & "','" & SqlText(PGrid.Columns(i).HeaderText) & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')")
+                    TRAN = TRAN And Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridNameSql & "','" & FieldSql & "','" & PGrid.Columns(i).Width & "','" & SqlText(PGrid.Columns(i).HeaderText) & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')")
                 Else
-                    TRAN = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & FieldSql & "' And GridName='" & GridNameSql & "'")
+                    TRAN = TRAN And Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & FieldSql & "' And GridName='" & GridNameSql & "'")
                 End If
             Next
 
             If TRAN = True Then
-                If TRAN = True Then
-                    MsgBox("Template Saved")
-                Else
-                    MsgBox("Try Again! Failed")
-                End If
+                MsgBox("Template Saved")
+            Else
+                MsgBox("Try Again! Failed")
             End If
         Catch ex As Exception
+            MsgBox("Try Again! Failed" & vbCrLf & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -97,11 +96,12 @@ Partial Public Class MASTER_SALES
     End Function
 
     Private Sub GridAdjustToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim R = New Rep_Gridadjust
-        R.Tag = "grid"
-        R.GridName.Text = SalesType_Text
-        If R.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Template()
-        End If
+        Using R As New Rep_Gridadjust
+            R.Tag = "grid"
+            R.GridName.Text = SalesType_Text
+            If R.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Template()
+            End If
+        End Using
     End Sub
 End Class
