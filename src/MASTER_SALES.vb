@@ -109,14 +109,18 @@ Partial Public Class MASTER_SALES
                     Dim VNoText As String = Convert.ToString(TInvoice.Text).Replace("'", "''")
                     ' Net charges and body rows go before the header row for the same VNo.
                     BOOL = Cmd_Execute("Delete From Netcharges_Body Where VNo='" & VNoText & "'")
-                    BOOL = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & VNoText & "'")
-                    BOOL = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & VNoText & "'")
+                    If BOOL Then BOOL = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & VNoText & "'")
+                    If BOOL Then BOOL = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & VNoText & "'")
 
-                    MsgBox("Deleted Successfully", MsgBoxStyle.OkOnly)
-                    Action = "delete"
-                    Send_sms(SalesType_Text, Action, TInvoice.Text)
-                    ' After a delete the screen is reset to a new sales entry.
-                    NewSales_Click(sender, e, True)
+                    If BOOL Then
+                        MsgBox("Deleted Successfully", MsgBoxStyle.OkOnly)
+                        Action = "delete"
+                        Send_sms(SalesType_Text, Action, TInvoice.Text)
+                        ' After a delete the screen is reset to a new sales entry.
+                        NewSales_Click(sender, e, True)
+                    Else
+                        MsgBox("Delete Failed", MsgBoxStyle.OkOnly)
+                    End If
                 End If
 
             Else
@@ -147,7 +151,7 @@ Partial Public Class MASTER_SALES
             DIALOGFROM.AccessibleDescription = " AND DATE='" & TDate.Tag & "'"
             If DIALOGFROM.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                Set_PrintInfo(SalesType_Text, TInvoice.Text, True, "")
+                Set_PrintInfo(SalesType_Text, DIALOGFROM.SEARCHTXT.Text, True, "")
             End If
         End Using
     End Sub
@@ -165,12 +169,12 @@ Partial Public Class MASTER_SALES
     End Sub
 
     Private Sub PGrid_CellENTER(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
-        'this code will change the cuurent cell Back color To DARK YELLOW
-        PGrid.CurrentCell.Style.SelectionBackColor = Color.Goldenrod
-
         ' This restores the previously highlighted cell. The row count check covers rows removed
         ' since then.
         If PGrid.Rows.Count > OLDCellRIndex Then PGrid.Rows(OLDCellRIndex).Cells(OLDCellCIndex).Style.SelectionBackColor = PGrid.CurrentRow.DefaultCellStyle.SelectionBackColor
+
+        'this code will change the cuurent cell Back color To DARK YELLOW
+        PGrid.CurrentCell.Style.SelectionBackColor = Color.Goldenrod
 
 
 
@@ -355,7 +359,7 @@ Partial Public Class MASTER_SALES
     Private Sub LMessage_Click(sender As Object, e As EventArgs)
         Try
             ' InputBox returns an empty string on Cancel, so cancelling clears the message.
-            TMessage.Text = InputBox("Enter Message", TMessage.Text)
+            TMessage.Text = InputBox("Enter Message", DefaultResponse:=TMessage.Text)
 
         Catch ex As Exception
 
