@@ -50,14 +50,11 @@ DCNAHAKKINDA:
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Public Sub Clear()
-        ' The invoice number is built from the date and account still held from the previous sale,
-        ' because DateValue and the account are reset only further down.
-        TInvoice.Text = InvoiceID(Salestype.Text, TABLE + "_Header", val(MAINFORM.Username.Tag), TInvoice.Tag, val(TAccount.Tag), Format(DateValue, "dd/MM/yy"), "")
         LOldGold.AccessibleDescription = ""
         ' Array.Clear empties the entries but keeps each array's length.
         Array.Clear(AL_OldGold, 0, AL_OldGold.Length)
@@ -77,6 +74,8 @@ DCNAHAKKINDA:
         TBatchNo.Clear()
         LDiscount_II.Text = "0.00"
         Accountinfor()
+        ' The invoice number is built from the date and account that were just reset above.
+        TInvoice.Text = InvoiceID(Salestype.Text, TABLE + "_Header", val(MAINFORM.Username.Tag), TInvoice.Tag, val(TAccount.Tag), Format(DateValue, "dd/MM/yy"), "")
         LRefund.Text = "0.00"
         LBalance.Text = "0.00"
         LInvoiceamount.Text = "0.00"
