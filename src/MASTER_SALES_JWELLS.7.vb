@@ -34,13 +34,13 @@ Partial Public Class MASTER_SALES_JWELLS
             Dim QField As String = SqlText(PGrid.Columns(I).Name)
 
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & QField & "' And GridName='" & QGridName & "'", False) = 0 Then
-                Save = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & QGridName & "','" & QField & "','" & PGrid.Columns(I).Width & "','" & SqlText(PGrid.Columns(I).HeaderText) & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')")
+                Save = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & QGridName & "','" & QField & "','" & PGrid.Columns(I).Width & "','" & SqlText(PGrid.Columns(I).HeaderText) & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')") AndAlso (I = 0 OrElse Save)
             Else
-                Save = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & QField & "' And GridName='" & QGridName & "'")
+                Save = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & QField & "' And GridName='" & QGridName & "'") AndAlso (I = 0 OrElse Save)
             End If
         Next
 
-        ' Save holds only the last column's result, and stays False when the grid has no columns.
+        ' Save is True only when every column was stored, and stays False when the grid has no columns.
         If Save = True Then
             MsgBox("Template Saved")
         Else
@@ -144,8 +144,8 @@ Partial Public Class MASTER_SALES_JWELLS
                 LAcccountinformation.Text = SingleString("Select FullName from Master_Account Where ID='" & TAccount.Tag & "'") & vbCrLf
                 LAcccountinformation.Text &= SingleString("Select Address1 from Master_Account Where ID='" & TAccount.Tag & "'") & vbCrLf
                 LAcccountinformation.Text &= SingleString("Select City from Master_Account Where ID='" & TAccount.Tag & "'")
-                TAccount.AccessibleName &= SingleString("Select PRICELIST from Master_Account Where ID='" & TAccount.Tag & "'")
-                TAccount.AccessibleDescription &= SingleString("Select DISCOUNT from Master_Account Where ID='" & TAccount.Tag & "'")
+                TAccount.AccessibleName = SingleString("Select PRICELIST from Master_Account Where ID='" & TAccount.Tag & "'")
+                TAccount.AccessibleDescription = SingleString("Select DISCOUNT from Master_Account Where ID='" & TAccount.Tag & "'")
 
                 PRICELIST_DISCOUNT()
 
