@@ -139,6 +139,9 @@ Partial Public Class MASTER_SALES_JWELLS
 
             Next
         Catch ex As Exception
+            PGrid.Rows.Clear()
+            MsgBox(ex.Message)
+            Exit Sub
         Finally
 
         End Try
@@ -188,9 +191,13 @@ Partial Public Class MASTER_SALES_JWELLS
                 If 0 <> SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & Replace(PASWD.TextBox1.Text, "'", "''") & "'", False) Then
                     If MsgBox("Confirm To Delete This " & TInvoice.Text & " Voucher?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                        DR = Cmd_Execute("Delete From Netcharges_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
-                        DR = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
-                        DR = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'")
+                        DR = Cmd_Execute("SET XACT_ABORT ON; BEGIN TRAN; Delete From Netcharges_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'; " & _
+                            "Delete From " & TABLE & "_Body Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'; " & _
+                            "Delete From " & TABLE & "_Header Where VNo='" & Replace(TInvoice.Text, "'", "''") & "'; COMMIT TRAN; SET XACT_ABORT OFF;")
+                        If DR = False Then
+                            MsgBox("Delete Failed! Voucher Not Deleted")
+                            Exit Sub
+                        End If
                         MsgBox("Deleted Successfully")
                         Action = "delete"
                         General_Class.Send_sms(Salestype.Text, Action, TInvoice.Text)
