@@ -50,8 +50,8 @@ Public Class MASTER_SECTION
         PNode.Text = "Tank"
         PNode.ImageIndex = 0
         TreeView.Nodes.Add(PNode)
-        ' Lists sections of every Type, but only those matching the combo load when picked.
-        SaleTable = General_Class.Get_Datatable("Select Name From Master_Section")
+        ' Lists only sections of the Type in the combo, so each picked node loads.
+        SaleTable = General_Class.Get_Datatable("Select Name From Master_Section Where Type='" & Typetxt.Text.Replace("'", "''") & "'")
         For I As Integer = 0 To SaleTable.Rows.Count - 1
             Dim CNode As TreeNode = New TreeNode
             CNode.Name = SaleTable.Rows(I).Item(0)
@@ -67,7 +67,7 @@ Public Class MASTER_SECTION
             Dim I As Integer = 0, Debit As String = ""
             ' Matches on both Name and the current Type. With no match, the root node or no
             ' selection, Rows(0) throws and the Catch leaves the fields cleared.
-            DT = General_Class.Get_Datatable("Select ID,Name,Type From Master_Section Where Name='" & TreeView.SelectedNode.Text.Replace("'", "''") & "' And Type='" & Typetxt.Text.Replace("'", "''") & "'")
+            DT = General_Class.Get_Datatable("Select ID,Name,Type From Master_Section Where Name=N'" & TreeView.SelectedNode.Text.Replace("'", "''") & "' And Type='" & Typetxt.Text.Replace("'", "''") & "'")
             IdStatus = False
             IDTxt.Text = DT.Rows(0).Item("ID").ToString
             IdStatus = True
