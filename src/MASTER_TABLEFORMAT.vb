@@ -18,7 +18,7 @@ Public Class MASTER_TABLEFORMAT
     End Sub
 
     Private Sub GC_CustomButtonClick(sender As System.Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GC.CustomButtonClick
-        Dim I As Integer = 0
+        Dim I As Decimal = 0
         ' The last row's Upto seeds the new slab. For example, a last Upto of 5 gives a new slab
         ' from 5.001 to 6.
         If GV.RowCount <> 0 Then I = GV.Rows(GV.Rows.Count - 1).Cells(WeightTo.Name).Value
