@@ -44,9 +44,13 @@ Public Class MASTER_TAX
         If Val(IDTxt.Text) = 0 Then
             ' AccountType 50 is the value the tree and the detail lookup filter on; a tax saved
             ' with another type would no longer appear here.
-            Status = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,PartyType,TaxRate,Description ) VALUES(N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',N'TAX',N'TAX',N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',N'0',N'50',N'TAX','" & Val(RateTxt.Text) & "','" & MySqlHelper.EscapeString(DescriptionTxt.Text) & "')")
+            Status = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,PartyType,TaxRate,Description ) VALUES(N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',N'TAX',N'TAX',N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',N'0',N'50',N'TAX','" & Val(RateTxt.Text) & "',N'" & MySqlHelper.EscapeString(DescriptionTxt.Text) & "')")
+            If Status = True Then
+                Dim NewID As DataTable = General_Class.Get_Datatable("Select MAX(ID) From Master_Account Where Name=N'" & MySqlHelper.EscapeString(NameTxt.Text) & "' And AccountType=50")
+                If NewID.Rows.Count > 0 Then IDTxt.Text = NewID.Rows(0)(0).ToString
+            End If
         Else
-            Status = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',Root=N'TAX',Parent=N'TAX',Child=N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',IsGroup=N'0',AccountType=N'50',PartyType=N'TAX',TaxRate='" & Val(RateTxt.Text) & "',Description='" & MySqlHelper.EscapeString(DescriptionTxt.Text) & "' wHERE ID='" & Val(IDTxt.Text) & "'")
+            Status = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',Root=N'TAX',Parent=N'TAX',Child=N'" & MySqlHelper.EscapeString(NameTxt.Text) & "',IsGroup=N'0',AccountType=N'50',PartyType=N'TAX',TaxRate='" & Val(RateTxt.Text) & "',Description=N'" & MySqlHelper.EscapeString(DescriptionTxt.Text) & "' wHERE ID='" & Val(IDTxt.Text) & "'")
         End If
         If Status = True Then
             MsgBox("Stored Successfully")
@@ -87,7 +91,7 @@ Public Class MASTER_TAX
             ' Taxes are looked up by name, so with duplicate names only the first row returned is
             ' shown. Selecting the root node finds no row, and the Catch leaves the fields
             ' cleared.
-            DT = General_Class.Get_Datatable("Select ID,Name,TaxRate,Description From Master_Account Where Name='" & MySqlHelper.EscapeString(TreeView.SelectedNode.Text) & "' And AccountType=50")
+            DT = General_Class.Get_Datatable("Select ID,Name,TaxRate,Description From Master_Account Where Name=N'" & MySqlHelper.EscapeString(TreeView.SelectedNode.Text) & "' And AccountType=50")
             IdStatus = False
             IDTxt.Text = DT.Rows(0)("ID").ToString
             IdStatus = True
