@@ -41,9 +41,9 @@ Public Class MASTER_Tank
         ' A zero ID (after Clear or New) inserts a new row; any other ID updates that row. Single
         ' quotes are doubled so a value such as O'Neil stays inside its SQL literal.
         If Val(IDTxt.Text) = 0 Then
-            Value = Cmd_Execute("INSERT INTO Tank_Master(Name,Capacity,OilTYPE,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "','" & Replace(RateTxt.Text, "'", "''") & "','" & Replace(OILType.Text, "'", "''") & "','" & Replace(DescriptionTxt.Text, "'", "''") & "')")
+            Value = Cmd_Execute("INSERT INTO Tank_Master(Name,Capacity,OilTYPE,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "','" & Replace(RateTxt.Text, "'", "''") & "','" & Replace(OILType.Text, "'", "''") & "',N'" & Replace(DescriptionTxt.Text, "'", "''") & "')")
         Else
-            Value = Cmd_Execute("UPDATE  Tank_Master SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Capacity='" & Replace(RateTxt.Text, "'", "''") & "',OilTYPE='" & Replace(OILType.Text, "'", "''") & "',Description='" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
+            Value = Cmd_Execute("UPDATE  Tank_Master SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Capacity='" & Replace(RateTxt.Text, "'", "''") & "',OilTYPE='" & Replace(OILType.Text, "'", "''") & "',Description=N'" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
         End If
         If Value = True Then
             MsgBox("Stored Successfully")
@@ -84,7 +84,7 @@ Public Class MASTER_Tank
             ' Tanks are looked up by name, so if two tanks share a name only the first row
             ' returned is shown. Selecting the root "Tank" node finds no row, Rows(0) throws and
             ' the catch leaves the fields cleared.
-            DT = Get_Datatable("Select ID,Name,Capacity,Description,OILType From Tank_Master Where Name='" & Replace(TreeView.SelectedNode.Text, "'", "''") & "' ")
+            DT = Get_Datatable("Select ID,Name,Capacity,Description,OILType From Tank_Master Where Name=N'" & Replace(TreeView.SelectedNode.Text, "'", "''") & "' ")
             IdStatus = False
             IDTxt.Text = DT.Rows(0).Item("ID").ToString
             IdStatus = True
