@@ -35,9 +35,14 @@ Public Class MASTER_Unit
         If Val(IDTxt.Text) = 0 Then
             ' Single quotes are doubled so names with apostrophes stay inside the SQL literal. Qty
             ' goes through Val, so "12abc" is stored as 12 and "abc" as 0.
-            RowAfected = Cmd_Execute("INSERT INTO Master_Unit(Name,Qty,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "','" & Val(RateTxt.Text) & "','" & Replace(DescriptionTxt.Text, "'", "''") & "')")
+            RowAfected = Cmd_Execute("INSERT INTO Master_Unit(Name,Qty,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "','" & Val(RateTxt.Text) & "',N'" & Replace(DescriptionTxt.Text, "'", "''") & "')")
+            If RowAfected = True Then
+                IdStatus = False
+                IDTxt.Text = Get_Datatable("Select Max(ID) From Master_Unit Where Name=N'" & Replace(NameTxt.Text, "'", "''") & "'").Rows(0).Item(0).ToString
+                IdStatus = True
+            End If
         Else
-            RowAfected = Cmd_Execute("UPDATE  Master_Unit SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Qty='" & Val(RateTxt.Text) & "',Description='" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
+            RowAfected = Cmd_Execute("UPDATE  Master_Unit SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Qty='" & Val(RateTxt.Text) & "',Description=N'" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
         End If
         If RowAfected = True Then
             MsgBox("Stored Successfully")
@@ -78,7 +83,7 @@ Public Class MASTER_Unit
             ' Units are looked up by name, so with duplicate names only the first returned row is
             ' shown. Selecting the root node, or a name with no row, makes Rows(0) throw, and the
             ' catch clears the form.
-            DT = Get_Datatable("Select ID,Name,Qty,Description From Master_Unit Where Name='" & Replace(TreeView.SelectedNode.Text, "'", "''") & "'")
+            DT = Get_Datatable("Select ID,Name,Qty,Description From Master_Unit Where Name=N'" & Replace(TreeView.SelectedNode.Text, "'", "''") & "'")
             IdStatus = False
             IDTxt.Text = DT.Rows(0).Item("ID").ToString
             IdStatus = True
