@@ -23,6 +23,10 @@ Partial Public Class Master_General_Accounts
         End If
 
         If TMode.Text = "Card" Then PCard.Visible = True
+        If TMode.Text = "UPI" Then
+            PBank.Visible = True
+            PUPI.Visible = True
+        End If
 
         If TMode.Text.Contains("Gold") Or TMode.Text.Contains("Silver") Then
             PWeight.Visible = True
@@ -33,9 +37,9 @@ Partial Public Class Master_General_Accounts
             TReceipt.Visible = False
 
             If TMode.Text.Contains("Receipt") Then
-                TPayment.Visible = False
+                TReceipt.Visible = True
             Else
-                TReceipt.Visible = False
+                TPayment.Visible = True
             End If
         End If
     End Sub
@@ -125,7 +129,7 @@ Partial Public Class Master_General_Accounts
 
         If SingleInteger("Select Count(*) From Cash_Header Where VNO='" + TVNo.Text.Replace("'", "''") + "'", False) <> 0 Then
             If MsgBox("Want You Update Details?", vbYesNo) = vbYes Then
-                RET = Cmd_Execute("UPDATE Cash_Header  SET Date='" & TDate.Tag & "',Type='" & TMode.Text.Replace("'", "''") & "',Debit='" & Val(TReceipt.Text) & "',Credit='" & Val(TPayment.Text) & "',ChequeDate=" & bank & ",ChequeNo='" & TChequeno.Text.Replace("'", "''") & "',CardType='" & TCardType.Text.Replace("'", "''") & "',UPI='" & TUPI.Text.Replace("'", "''") & "',AccountType='" & ModeID & "',VNo='" & TVNo.Text.Replace("'", "''") & "',Account='" & Val(AccountID) & "',Contra='" & Val(TAccount.Tag) & "', Username='" & Val(MAINFORM.Username.Tag) & "',Companyname='" & Val(MAINFORM.CompanyName.Tag) & "' WHERE VNO='" & TVNo.Text.Replace("'", "''") & "'")
+                RET = Cmd_Execute("UPDATE Cash_Header  SET Date='" & TDate.Tag & "',Type='" & TMode.Text.Replace("'", "''") & "',Debit='" & Val(TReceipt.Text) & "',Credit='" & Val(TPayment.Text) & "',ChequeDate=" & bank & ",ChequeNo='" & TChequeno.Text.Replace("'", "''") & "',CardType='" & TCardType.Text.Replace("'", "''") & "',UPI='" & TUPI.Text.Replace("'", "''") & "',AccountType='" & ModeID & "',VNo='" & TVNo.Text.Replace("'", "''") & "',Account='" & Val(AccountID) & "',Contra='" & Val(TAccount.Tag) & "', Username='" & Val(MAINFORM.Username.Tag) & "',Company='" & Val(MAINFORM.CompanyName.Tag) & "',Remarks='" & TRemarks.Text.Replace("'", "''") & "' WHERE VNO='" & TVNo.Text.Replace("'", "''") & "'")
                 If RET = True Then RET = Cmd_Execute("Update Cash_Body SET Contra='" & Val(AccountID) & "',Type='" & TMode.Text.Replace("'", "''") & "',Account='" & Val(TAccount.Tag) & "',AccountType='" & Val(Aty) & "',Debit='" & Val(TReceipt.Text) & "',Credit='" & Val(TPayment.Text) & "',ChequeDate=" & bank & ",ChequeNo='" & TChequeno.Text.Replace("'", "''") & "',CardType='" & TCardType.Text.Replace("'", "''") & "',UPI='" & TUPI.Text.Replace("'", "''") & "',Weight='" & Val(TWeight.Text) & "',Purity='" & Val(TPurity.Text) & "',Rate='" & Val(TRate.Text) & "',Comment1='" & TRemarks.Text.Replace("'", "''") & "',Username='" & Val(MAINFORM.Username.Tag) & "',Company='" & Val(MAINFORM.CompanyName.Tag) & "' Where VNo='" & TVNo.Text.Replace("'", "''") & "'")
                 WID = "update"
             Else
@@ -139,7 +143,7 @@ Partial Public Class Master_General_Accounts
             End If
         End If
         If RET = True Then
-            If RET = True Then General_Class.Set_PrintInfo(TSalestype.Text, TVNo.Text, False, "")
+            If Print = True Then General_Class.Set_PrintInfo(TSalestype.Text, TVNo.Text, False, "")
             Clear()
         End If
     End Sub
@@ -153,9 +157,11 @@ Partial Public Class Master_General_Accounts
             If SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & frm.TextBox1.Text.ToUpper.Replace("'", "''") & "'", False) <> 0 Then
                 If MsgBox("Confirm To Delete This " & TVNo.Text & " Voucher?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     RET = General_Class.Cmd_Execute("Delete From Cash_Body Where VNo='" & TVNo.Text.Replace("'", "''") & "'")
-                    RET = General_Class.Cmd_Execute("Delete From Cash_Header Where VNo='" & TVNo.Text.Replace("'", "''") & "'")
-                    MsgBox("Deleted Successfully", MsgBoxStyle.OkOnly)
-                    BTNNew_Click(sender, e)
+                    If RET = True Then RET = General_Class.Cmd_Execute("Delete From Cash_Header Where VNo='" & TVNo.Text.Replace("'", "''") & "'")
+                    If RET = True Then
+                        MsgBox("Deleted Successfully", MsgBoxStyle.OkOnly)
+                        BTNNew_Click(sender, e)
+                    End If
                 End If
             Else
                 MsgBox("Wrong Password! Can't Delete It", MsgBoxStyle.OkOnly)
