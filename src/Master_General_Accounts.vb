@@ -120,6 +120,7 @@ Partial Public Class Master_General_Accounts
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -132,6 +133,7 @@ Partial Public Class Master_General_Accounts
                 TBankName.Properties.Items.Add(dt.Rows(i)(0))
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -160,6 +162,7 @@ Partial Public Class Master_General_Accounts
                 End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
