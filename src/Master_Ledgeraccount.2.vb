@@ -66,7 +66,7 @@ Partial Public Class Master_Ledgeraccount
         Try
             ' Amount is rounded to 2 decimals. Melt totals are plain sums with no Dr/Cr pair, so
             ' their sign comes only from the stored values. Only the first grouped row is read.
-            dt = Get_Datatable("SELECT Convert(Decimal(15,2),IsNull(SUM(Debit ),0)-IsNull(SUM(Credit),0)) as Amount,IsNull(SUM(DrGold),0)-IsNull(SUM(CrGold),0) as Gold,IsNull(SUM(DrSilver ),0)-IsNull(SUM(CrSilver ),0) as Silver,IsNull(SUM(MeltGold  ),0) as MeltGold,IsNull(SUM(MeltSilver),0) as MeltSilver FROM [S_B_AccountLedger] Where AccountId='" & Val(LAccount.Tag) & "'  Group By Name ")
+            dt = Get_Datatable("SELECT Convert(Decimal(15,2),IsNull(SUM(Debit ),0)-IsNull(SUM(Credit),0)) as Amount,IsNull(SUM(DrGold),0)-IsNull(SUM(CrGold),0) as Gold,IsNull(SUM(DrSilver ),0)-IsNull(SUM(CrSilver ),0) as Silver,IsNull(SUM(MeltGold  ),0) as MeltGold,IsNull(SUM(MeltSilver),0) as MeltSilver FROM [S_B_AccountLedger] Where AccountId='" & Val(LAccount.Tag) & "' " & condi & " Group By Name ")
             If dt.Rows.Count <> 0 Then
                 Dim k As Decimal
                 k = 0.0
@@ -114,14 +114,14 @@ Partial Public Class Master_Ledgeraccount
     ''' settings. If loading fails, the earlier values stay.
     ''' </summary>
     Private Sub Master_Stockadjustment_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F5 Then SearchAccounts()
-
         Try
             Companywise = Val(MAINFORM.GENERAL_OPTIONS_1("Companywise"))
             cprefix = SingleString("Select prefix from master_company where id='" & MAINFORM.CompanyName.Tag & "'")
         Catch ex As Exception
 
         End Try
+
+        If e.KeyCode = Keys.F5 Then SearchAccounts()
     End Sub
 
     Private Sub frmStockadjustment_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
