@@ -46,16 +46,17 @@ Public Class MASTER_NOSIL
         Dim R As Boolean = False
         ' The tank is stored by its ID, so the name shown in the combo is looked up again on every
         ' save.
-        Tank.Tag = General_Class.SingleInteger("Select ID from Tank_Master Where Name='" & Replace(Tank.Text, "'", "''") & "'", False)
+        Tank.Tag = General_Class.SingleInteger("Select ID from Tank_Master Where Name=N'" & Replace(Tank.Text, "'", "''") & "'", False)
         ' An ID of 0 means a new record. Clear sets it to 0, so New followed by Save inserts a
         ' row.
         If Val(IDTxt.Text) = 0 Then
             ' Root, IsGroup and AccountType are fixed here because the tree and the detail lookup
             ' only find rows with AccountType 6 and IsGroup 0. Changing these values hides saved
             ' rows from this screen. The name goes into both Name and Child.
-            R = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,Tank,TaxRate,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "',N'NOSIL',N'" & Replace(NosilTypetxt.Text, "'", "''") & "',N'" & Replace(NameTxt.Text, "'", "''") & "',N'0',N'6','" & Val(Tank.Tag) & "',N'TAX','" & Replace(DescriptionTxt.Text, "'", "''") & "')")
+            R = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,Tank,TaxRate,Description ) VALUES(N'" & Replace(NameTxt.Text, "'", "''") & "',N'NOSIL',N'" & Replace(NosilTypetxt.Text, "'", "''") & "',N'" & Replace(NameTxt.Text, "'", "''") & "',N'0',N'6','" & Val(Tank.Tag) & "',N'TAX',N'" & Replace(DescriptionTxt.Text, "'", "''") & "')")
+            If R = True Then IDTxt.Text = General_Class.SingleInteger("Select Max(ID) From Master_Account Where Name=N'" & Replace(NameTxt.Text, "'", "''") & "' And AccountType=6", False)
         Else
-            R = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Root=N'NOSIL',Parent=N'" & Replace(NosilTypetxt.Text, "'", "''") & "',Child=N'" & Replace(NameTxt.Text, "'", "''") & "',IsGroup=N'0',AccountType=N'6',Tank=N'" & Val(Tank.Tag) & "',Description='" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
+            R = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" & Replace(NameTxt.Text, "'", "''") & "',Root=N'NOSIL',Parent=N'" & Replace(NosilTypetxt.Text, "'", "''") & "',Child=N'" & Replace(NameTxt.Text, "'", "''") & "',IsGroup=N'0',AccountType=N'6',Tank=N'" & Val(Tank.Tag) & "',Description=N'" & Replace(DescriptionTxt.Text, "'", "''") & "' wHERE ID='" & Val(IDTxt.Text) & "'")
         End If
         If R = True Then
             MsgBox("Stored Successfully")
@@ -95,7 +96,7 @@ Public Class MASTER_NOSIL
             ' Records are found by the node text, not by ID. With duplicate names only the first
             ' row is shown. Selecting the root "Tax" node returns no rows, so Rows(0) throws and
             ' the catch clears the fields.
-            DT = General_Class.Get_Datatable(("Select ID,Name,Parent,Description,IsNull((Select Name from Tank_Master Where M.Tank=ID),'') as Tank From Master_Account M Where Name='" & Replace(TreeView.SelectedNode.Text, "'", "''") & "' And AccountType=6"))
+            DT = General_Class.Get_Datatable(("Select ID,Name,Parent,Description,IsNull((Select Name from Tank_Master Where M.Tank=ID),'') as Tank From Master_Account M Where Name=N'" & Replace(TreeView.SelectedNode.Text, "'", "''") & "' And AccountType=6"))
             IdStatus = False
             IDTxt.Text = DT.Rows(0)("ID").ToString
             IdStatus = True
