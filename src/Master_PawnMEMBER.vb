@@ -43,13 +43,15 @@ Public Class Master_PawnMEMBER
                     DGV.Rows(I).Cells(Me.A_Address.Name).Value = LoadTable.Rows(I).Item("Address1") & "," & LoadTable.Rows(I).Item("City")
                     DGV.Rows(I).Cells(Me.A_Phone.Name).Value = LoadTable.Rows(I).Item("Phone")
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             Next
         Catch ex As Exception
+            If Qry <> "" Then MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub DGV_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellClick
-        If Me.DGV.Columns(e.ColumnIndex).Name = Me.View.Name Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Me.DGV.Columns(e.ColumnIndex).Name = Me.View.Name Then
             Dim ob As New frmPawnPaymentform
             ob.LAddItems.Enabled = False
             ob.LessWeight.Enabled = False
@@ -67,6 +69,7 @@ Public Class Master_PawnMEMBER
                 DGV.Rows(e.RowIndex).Cells(Me.A_Address.Name).Value = ob.LAddress.Text
                 DGV.Rows(e.RowIndex).Cells(Me.A_Phone.Name).Value = ob.LPhone.Text
             End If
+            ob.Dispose()
 
         End If
     End Sub
@@ -91,7 +94,7 @@ Public Class Master_PawnMEMBER
         Me.DGV.Columns(Me.MatureDate.Name).HeaderText = "Return Date"
         ' Active loans whose ReturnDate is on or before 30 days from now, past dates included, are
         ' listed soonest first.
-        LoadData("Select ID,LoanNo as SNo,Convert(Nvarchar(20),Date,3) as Date,Convert(Nvarchar(20),ClosedDate ,3) as MaturityDate,ISNULL(STATUS,'ACTIVE') As Status,Isnull(Amount ,0) as Cashback,(Select ID  from Master_Account Where M.Account =ID) as AccountID,(Select Phone1  from Master_Account Where M.Account =ID) as Phone,(Select Name from Master_Account Where M.Account=ID) as Name,(Select IsNull(Address1,'')+','+IsNull(Address2,'')  from Master_Account Where M.Account=ID) as Address1,(Select City   from Master_Account Where M.Account=ID) as City , (DATEDIFF (day,Date,Closeddate)) as Days, Interest ,0 as NetAmount ,0 as Paid,IsNull(Discount,0) as Discount  from Pawnbroker  M Where Status='ACTIVE' And ReturnDate<=dateadd(day,30,Getdate()) Order By Returndate")
+        LoadData("Select ID,LoanNo as SNo,Convert(Nvarchar(20),Date,3) as Date,Convert(Nvarchar(20),ReturnDate ,3) as MaturityDate,ISNULL(STATUS,'ACTIVE') As Status,Isnull(Amount ,0) as Cashback,(Select ID  from Master_Account Where M.Account =ID) as AccountID,(Select Phone1  from Master_Account Where M.Account =ID) as Phone,(Select Name from Master_Account Where M.Account=ID) as Name,(Select IsNull(Address1,'')+','+IsNull(Address2,'')  from Master_Account Where M.Account=ID) as Address1,(Select City   from Master_Account Where M.Account=ID) as City , (DATEDIFF (day,Date,GETDATE ())) as Days, Interest ,0 as NetAmount ,0 as Paid,IsNull(Discount,0) as Discount  from Pawnbroker  M Where Status='ACTIVE' And ReturnDate<=dateadd(day,30,Getdate()) Order By Returndate")
 
     End Sub
 
@@ -111,7 +114,7 @@ Public Class Master_PawnMEMBER
     Private Sub Activeloan_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.BackstageViewItemEventArgs) Handles Activeloan.ItemClick
         LStatus.Text = "Active Loan"
         Me.DGV.Columns(Me.MatureDate.Name).HeaderText = "Return Date"
-        LoadData("Select ID,LoanNo as SNo,Convert(Nvarchar(20),Date,3) as Date,Convert(Nvarchar(20),ClosedDate ,3) as MaturityDate,ISNULL(STATUS,'ACTIVE') As Status,Isnull(Amount ,0) as Cashback,(Select ID  from Master_Account Where M.Account =ID) as AccountID,(Select Phone1  from Master_Account Where M.Account =ID) as Phone,(Select Name from Master_Account Where M.Account=ID) as Name,(Select IsNull(Address1,'')+','+IsNull(Address2,'')  from Master_Account Where M.Account=ID) as Address1,(Select City   from Master_Account Where M.Account=ID) as City , (DATEDIFF (day,Date,Closeddate)) as Days, Interest ,0 as NetAmount ,0 as Paid,IsNull(Discount,0) as Discount  from Pawnbroker  M  Where Status='ACTIVE' Order By DBO.REMOVECHAR(LoanNo) Desc")
+        LoadData("Select ID,LoanNo as SNo,Convert(Nvarchar(20),Date,3) as Date,Convert(Nvarchar(20),ReturnDate ,3) as MaturityDate,ISNULL(STATUS,'ACTIVE') As Status,Isnull(Amount ,0) as Cashback,(Select ID  from Master_Account Where M.Account =ID) as AccountID,(Select Phone1  from Master_Account Where M.Account =ID) as Phone,(Select Name from Master_Account Where M.Account=ID) as Name,(Select IsNull(Address1,'')+','+IsNull(Address2,'')  from Master_Account Where M.Account=ID) as Address1,(Select City   from Master_Account Where M.Account=ID) as City , (DATEDIFF (day,Date,GETDATE ())) as Days, Interest ,0 as NetAmount ,0 as Paid,IsNull(Discount,0) as Discount  from Pawnbroker  M  Where Status='ACTIVE' Order By DBO.REMOVECHAR(LoanNo) Desc")
 
 
     End Sub
