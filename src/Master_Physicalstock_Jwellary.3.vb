@@ -8,7 +8,7 @@ Partial Public Class Master_Physicalstock_Jwellary
 
     Public Function PRODUCTSEARCH(ByVal BARCODE As String, ByVal INDEXFROM As String) As Boolean
 
-        Dim frm As New frmSEARCHDIALOG
+        Using frm As New frmSEARCHDIALOG
         frm.Tag = "PRODUCT"
         frm.AccessibleDescription = "STOPENTER"
         ' The product search dialog is given a Type clause built from LPRODUCTTYPE's text.
@@ -26,7 +26,7 @@ Partial Public Class Master_Physicalstock_Jwellary
                 vcName = EDIT_PRODUCT(0, frm.SEARCHTXT.Text)
                 If vcName = "" Then Exit Function
                 frm.SEARCHTXT.Text = vcName
-                frm.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name='" & frm.SEARCHTXT.Text.Replace("'", "''") & "'", False)
+                frm.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name=N'" & frm.SEARCHTXT.Text.Replace("'", "''") & "'", False)
                 If Val(frm.SEARCHTXT.Tag) <> 0 Then
                     GoTo JUMP
                 Else
@@ -44,7 +44,7 @@ JUMP:
                     Return True
                 Else
                     CIndex = frm.SEARCHTXT.Tag
-                    Dim frmBatch As New MASTER_BATCH
+                    Using frmBatch As New MASTER_BATCH
                     frmBatch.CompanyID = Val(MAINFORM.CompanyName.Tag)
                     frmBatch.UserID = Val(MAINFORM.Username.Tag)
                     frmBatch.VNo = TInvoice.Text
@@ -66,6 +66,7 @@ JUMP:
                         ' Cancelling the batch dialog adds nothing and returns False.
                         Return False
                     End If
+                    End Using
 JUMP1:
                 End If
 
@@ -75,11 +76,12 @@ JUMP1:
         Else
             Return False
         End If
+        End Using
         Return True
     End Function
     Public Function ALTERNATEBARCODE_PRODUCTSEARCH(ByVal SearchPID As String, ByVal Barcode As String, ByVal INDEXFROM As String) As Boolean
         Dim SearchPName As String = SingleString("Select Name from master_product where id='" & SearchPID.Replace("'", "''") & "'")
-        Dim frmBatch As New MASTER_BATCH
+        Using frmBatch As New MASTER_BATCH
         frmBatch.CompanyID = Val(MAINFORM.CompanyName.Tag)
         frmBatch.UserID = Val(MAINFORM.Username.Tag)
         frmBatch.VNo = TInvoice.Text
@@ -104,6 +106,7 @@ JUMP1:
                 Return False
             End If
         End If
+        End Using
 
 
         Return True
