@@ -79,7 +79,7 @@ Partial Public Class Master_Physicalstock_Jwellary
                 PGrid.Rows(RI).Cells("Company").Value = SingleString("Select Parent From Master_Product Where ID='" & DT.Rows(RI)("Product") & "'")
                 PGrid.Rows(RI).Cells("Location").Value = SingleString("SELECT NAME FROM Master_Location WHERE ID IN ( SELECT Location FROM Master_Product WHERE ID='" & DT.Rows(RI)("Product") & "')")
                 PGrid.Rows(RI).Cells("Product").Value = SingleString("Select Name From Master_Product  Where ID='" & DT.Rows(RI)("Product") & "'")
-                PGrid.Rows(RI).Cells("BalanceQty").Value = SingleString("Select Quantity  From Master_BatchList Where Product='" & DT.Rows(RI)("Product") & "' And BatchNo='" & DT.Rows(RI)("BatchNO") & "'")
+                PGrid.Rows(RI).Cells("BalanceQty").Value = SingleString("Select Quantity  From Master_BatchList Where Product='" & DT.Rows(RI)("Product") & "' And BatchNo='" & Replace(DT.Rows(RI)("BatchNO").ToString, "'", "''") & "'")
                 PGrid.Rows(RI).Cells("Barcode").Value = DT.Rows(RI)("BatchNO")
                 PGrid.Rows(RI).Cells(ProductType.Name).Value = DT.Rows(RI)(ProductType.Name)
                 PGrid.Rows(RI).Cells("Package").Value = DT.Rows(RI)("Package")
@@ -132,6 +132,8 @@ Partial Public Class Master_Physicalstock_Jwellary
 
             Next
         Catch ex As Exception
+            PGrid.Rows.Clear()
+            MsgBox(ex.Message)
         Finally
         End Try
     End Sub
@@ -223,9 +225,10 @@ Partial Public Class Master_Physicalstock_Jwellary
 
             DiscountRate = Val(PGrid.Rows(RN).Cells("DiscountRate").Value)
             DiscountRate = Val(PGrid.Rows(RN).Cells("DiscountRate").Value)
-            ' The discount is worked out from Amount and shown in its own cell. Amount, Taxable
-            ' and NetAmount do not include it.
+            ' The discount is worked out from Amount, shown in its own cell and taken off Amount,
+            ' so Taxable, tax and NetAmount are after discount.
             DiscountAmount = (DiscountRate / 100) * Amount
+            Amount = Amount - DiscountAmount
 
 
             PGrid.Rows(RN).Cells("DiscountAmount").Value = DiscountAmount
