@@ -46,7 +46,7 @@ Partial Public Class Master_Physicalstock_Jwellary
                 PNetAmount += Val(PGrid.Rows(i).Cells("NetAmount").Value)
 
                 ' Only GOLD and SILVER rows add to the net-weight totals; the match ignores case.
-                Select Case PGrid.Rows(i).Cells(ProductType.Name).Value.ToString.ToUpper
+                Select Case Convert.ToString(PGrid.Rows(i).Cells(ProductType.Name).Value).ToUpper
                     Case "GOLD"
                         TOTAL_GD_WT += Val(PGrid.Rows(i).Cells(NetWeight.Name).Value)
                     Case "SILVER"
@@ -100,7 +100,7 @@ Partial Public Class Master_Physicalstock_Jwellary
 
         ' Rows on the BASE batch skip batch validation entirely.
         If PGrid.Rows(RowIndex).Cells("BatchNO").Value <> "BASE" Then
-            If PGrid.Rows(RowIndex).Cells("BatchNO").Value.ToString = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
+            If Convert.ToString(PGrid.Rows(RowIndex).Cells("BatchNO").Value) = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
                 PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = "Invalid BatchNO"
                 Errors += "BatchNO;"
                 Check_Error = True
@@ -215,8 +215,10 @@ Partial Public Class Master_Physicalstock_Jwellary
         Clear_Un_Releted_GridValue(e.RowIndex, e.ColumnIndex, "E")
         Dim Col_NAME As String = PGrid.Columns(e.ColumnIndex).Name
         If Col_NAME = "BENEFIT" Then
-            PGrid.CurrentRow.Cells("BENEFIT").Tag = CGrid.CurrentRow.Cells("ID").Value
-            PGrid.CurrentRow.Cells("BENEFIT").Value = CGrid.CurrentRow.Cells("Name").Value
+            If CGrid.CurrentRow IsNot Nothing Then
+                PGrid.CurrentRow.Cells("BENEFIT").Tag = CGrid.CurrentRow.Cells("ID").Value
+                PGrid.CurrentRow.Cells("BENEFIT").Value = CGrid.CurrentRow.Cells("Name").Value
+            End If
         ElseIf Col_NAME = "Barcode" Then
             ' Under Mono the edit of the new line ends before the line is added, and its cells read empty until
             ' then, so a code typed there is searched once the line is in.
@@ -358,7 +360,7 @@ Partial Public Class Master_Physicalstock_Jwellary
             End If
         End If
     End Sub
-    Private Sub CGrid_RowsAdded(ByVal sender As Object, ByVal e As DataGridViewRowsAddedEventArgs) Handles PGrid.RowsAdded
+    Private Sub CGrid_RowsAdded(ByVal sender As Object, ByVal e As DataGridViewRowsAddedEventArgs) Handles CGrid.RowsAdded
         For I As Integer = 0 To CGrid.Rows.Count - 1
             CGrid.Rows(I).HeaderCell.Value = (I + 1).ToString
         Next
