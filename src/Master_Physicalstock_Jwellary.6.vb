@@ -109,7 +109,7 @@ Partial Public Class Master_Physicalstock_Jwellary
         If PId <= BId Then
             PGrid.CurrentCell = PGrid.Rows(0).Cells("Product")
         Else
-            PGrid.CurrentCell = PGrid.Rows(0).Cells("Batch")
+            PGrid.CurrentCell = PGrid.Rows(0).Cells("BatchNO")
         End If
         PGrid.CurrentCell.Style.SelectionBackColor = Color.Goldenrod
 
