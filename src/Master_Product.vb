@@ -2,6 +2,7 @@ Imports DevExpress.XtraEditors
 
 Public Class Master_Product
     Dim GridSearch As Boolean = False
+    Dim GroupFont As Font
     Dim QUERY As String = ""
     ''' <summary>
     ''' Rebuilds the grid from scratch, so an empty table leaves an empty grid. The table must
@@ -61,7 +62,8 @@ Public Class Master_Product
                 Try
                     ' Takes the family of the Code column's font. If this fails, the row keeps its
                     ' default font.
-                    Me.DGV.Rows(Index).DefaultCellStyle.Font = New Font(Me.DGV.Columns(Barcode.Name).DefaultCellStyle.Font.FontFamily, 9, FontStyle.Bold)
+                    If GroupFont Is Nothing Then GroupFont = New Font(Me.DGV.Columns(Barcode.Name).DefaultCellStyle.Font.FontFamily, 9, FontStyle.Bold)
+                    Me.DGV.Rows(Index).DefaultCellStyle.Font = GroupFont
                 Catch ex As Exception
                 End Try
 
@@ -100,7 +102,7 @@ Public Class Master_Product
     Dim S_txt_count As Integer = 0
     Dim ID As Integer = 0
     Private Sub DGV_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DGV.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Me.DGV.CurrentRow IsNot Nothing Then
             ' Enter never passes a subitem count, unlike the Edit buttons. Rows whose ID is 0 are
             ' ignored, so Enter never starts the new-product path.
             ID = Val(Me.DGV.CurrentRow.Tag)
@@ -235,7 +237,7 @@ Public Class Master_Product
 
     Private Sub BTN_Searchproduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Searchproduct.Click
 
-        Dim dialogSearchEntrys As New frmSEARCHDIALOG
+        Using dialogSearchEntrys As New frmSEARCHDIALOG
         dialogSearchEntrys.Tag = "PRODUCT"
         ' This uses an exact Type match, while the list itself uses LIKE.
         dialogSearchEntrys.AccessibleName = " and Type='" & BTN_TYPE.Text.Replace("'", "''") & "'"
@@ -258,6 +260,7 @@ Public Class Master_Product
 
             Next
         End If
+        End Using
 
     End Sub
 
@@ -299,7 +302,7 @@ Public Class Master_Product
     End Sub
 
     Private Sub BTN_Tank_Measurement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_TYPE.Click
-        Dim dialogsaleentry As New frmSEARCH
+        Using dialogsaleentry As New frmSEARCH
         ' Only these three types can be chosen. The choice becomes the button text and the list
         ' filter.
         dialogsaleentry.Query = "Select 0 as ID,'GOLD' as Type Union All Select 0 as ID,'SILVER' as Type Union All Select 0 as ID,'OTHERS' as Type "
@@ -307,11 +310,12 @@ Public Class Master_Product
             Me.BTN_TYPE.Text = dialogsaleentry.Quota
             MASTER_PRODUCT_II_Load(sender, e)
         End If
+        End Using
     End Sub
 
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
 
-        Dim dialogsaleentry As New frmSEARCHDIALOG
+        Using dialogsaleentry As New frmSEARCHDIALOG
         dialogsaleentry.Tag = "BATCH"
         ' The closing parenthesis has to pair with an opening one in the dialog's BATCH query, so
         ' this form of the filter suits only that Tag.
@@ -320,28 +324,31 @@ Public Class Master_Product
 
 
             Try
-                Dim dialogstagentry As New frmTagEntry
+                Using dialogstagentry As New frmTagEntry
                 ' An empty Tag gives Val 0, so the tag entry opens with ID 0.
                 dialogstagentry.ID = Val(dialogsaleentry.SEARCHTXT.Tag)
                 If dialogstagentry.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
 
                 End If
+                End Using
 
             Catch ex As Exception
 
             End Try
 
         End If
+        End Using
 
     End Sub
 
     Private Sub BTN_Table_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Table.Click
 
-        Dim ff As New MASTER_TABLEFORMAT
+        Using ff As New MASTER_TABLEFORMAT
         If ff.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
         End If
+        End Using
     End Sub
 
     
