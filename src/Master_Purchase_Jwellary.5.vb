@@ -27,7 +27,7 @@ Partial Public Class Master_Purchase_Jwellary
                 TEXT = EDIT_PRODUCT(0, SearchDialog.SEARCHTXT.Text)
                 If TEXT = "" Then Return False
                 SearchDialog.SEARCHTXT.Text = TEXT
-                SearchDialog.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name='" & SearchDialog.SEARCHTXT.Text.Replace("'", "''") & "'", False)
+                SearchDialog.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name=N'" & SearchDialog.SEARCHTXT.Text.Replace("'", "''") & "'", False)
                 ' A newly created product with a readable ID goes on to the wholesale check below.
                 ' If its ID reads as 0, the function returns True and no line is added.
                 If Val(SearchDialog.SEARCHTXT.Tag) <> 0 Then GoTo SEARCHENTER
@@ -135,8 +135,8 @@ SEARCHENTER:
                 If PID = 0 Then
                     If PRODUCTSEARCH(BARCODEVALUE, Indexfrom) = False Then Return False Else Return True
                 Else
-                    ' A product barcode match returns True, but this method adds no line.
-                    Return True
+                    ' A product barcode match adds the product's line through BATCHSEARCH.
+                    Return BATCHSEARCH("SELECT", PID, Indexfrom)
 
                 End If
             Else
