@@ -101,7 +101,7 @@ Partial Public Class Master_Purchase_Jwellary
                 PGrid.Rows(i).Cells("Product").Value = SingleString("Select Name From Master_Product  Where ID='" & DT.Rows(i).Item("Product") & "'")
                 ' This matches Master_BatchList.BatchNo against the batch number text, not against
                 ' the batch ID.
-                PGrid.Rows(i).Cells("BalanceQty").Value = SingleString("Select Quantity  From Master_BatchList Where Product='" & DT.Rows(i).Item("Product") & "' And BatchNo='" & DT.Rows(i).Item("BatchNO") & "'")
+                PGrid.Rows(i).Cells("BalanceQty").Value = SingleString("Select Quantity  From Master_BatchList Where Product='" & DT.Rows(i).Item("Product") & "' And BatchNo='" & Replace(DT.Rows(i).Item("BatchNO").ToString, "'", "''") & "'")
 
                 PGrid.Rows(i).Cells("Barcode").Value = DT.Rows(i).Item("BatchNO")
                 PGrid.Rows(i).Cells(ProductType.Name).Value = DT.Rows(i).Item(ProductType.Name)
@@ -164,7 +164,7 @@ Partial Public Class Master_Purchase_Jwellary
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
         End Try
     End Sub
