@@ -181,7 +181,7 @@ Partial Public Class Master_Purchase_Jwellary
         ' The cursor goes to whichever of the two columns is shown first in row 0.
         If X > RN Then
 
-            PGrid.CurrentCell = PGrid.Rows(0).Cells("Batch")
+            PGrid.CurrentCell = PGrid.Rows(0).Cells("BatchNO")
         Else
 
             PGrid.CurrentCell = PGrid.Rows(0).Cells("Product")
@@ -205,6 +205,7 @@ Partial Public Class Master_Purchase_Jwellary
                 LFullName.Text = General_Class.SingleString("Select Name From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
                 LAddress.Text = General_Class.SingleString("Select Address1 From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
                 LCity.Text = General_Class.SingleString("Select City From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
+                LPhone.Text = ""
 
             Else
 
