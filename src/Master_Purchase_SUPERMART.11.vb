@@ -302,7 +302,7 @@ Partial Public Class Master_Purchase_SUPERMART
                 CashDiscounttxt.Text = Val(d.Nametxt.Text)
                 Summations("")
             End If
-            d.Close()
+            d.Dispose()
         Catch ex As Exception
 
         End Try
@@ -332,6 +332,7 @@ Partial Public Class Master_Purchase_SUPERMART
             EstNetamountLBL.Text = Dig.TAmount.Text
             CommodityCode.Text = Dig.TType.Text
         End If
+        Dig.Dispose()
     End Sub
 
 End Class
