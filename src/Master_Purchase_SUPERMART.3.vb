@@ -15,7 +15,7 @@ Partial Public Class Master_Purchase_SUPERMART
     ''' saved but its ID could not be read back.
     ''' </summary>
     Function PRODUCTSEARCH(ByVal BARCODE As String, ByVal INDEXFROM As String) As Boolean
-        Dim SELR As New frmSEARCHDIALOG
+        Using SELR As New frmSEARCHDIALOG
         SELR.Tag = "PRODUCT"
         SELR.AccessibleDescription = "STOPENTER"
         If SELR.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -33,7 +33,7 @@ Partial Public Class Master_Purchase_SUPERMART
                 SELR.SEARCHTXT.Text = ID
                 ' The product ID is looked up again by the name the editor returned. A zero ID
                 ' leaves the new product saved but adds no grid row.
-                SELR.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name='" & SELR.SEARCHTXT.Text.Replace("'", "''") & "'", False)
+                SELR.SEARCHTXT.Tag = SingleInteger("Select Id from Master_product where name=N'" & SELR.SEARCHTXT.Text.Replace("'", "''") & "'", False)
                 ' This continues at the same batch handling that an existing product reaches.
                 If Val(SELR.SEARCHTXT.Tag) <> 0 Then GoTo BatchEntry
                 Return True
@@ -51,7 +51,7 @@ BatchEntry:
 
             ' The product ID in the Tag is converted implicitly and passed to the batch dialog.
             Dim PROD As Integer = SELR.SEARCHTXT.Tag
-            Dim MB As New MASTER_BATCH
+            Using MB As New MASTER_BATCH
             MB.CompanyID = Val(BTN_Local_CompanyID.Tag)
             MB.UserID = Val(BTN_Local_UserID.Tag)
             MB.VNo = TInvoice.Text
@@ -77,9 +77,11 @@ BatchEntry:
             Else
                 Return False
             End If
+            End Using
         Else
             Return False
         End If
+        End Using
         Return True
     End Function
 
