@@ -37,28 +37,28 @@ Partial Public Class Master_Purchase_SUPERMART
         ElseIf BARCODEVALUE = "." Then
             SEARCHBATCH_INFO("TBatchNo")
         Else
-            Dim EID As Integer = SingleInteger("SELECT ID FROM MASTER_BATCHLIST WHERE  ID In (Select BatchID from Master_Batchlist_Barcode Where Barcode='" & BARCODEVALUE & "') Or ( (ALTERNATEBARCODE='" & BARCODEVALUE & "' Or BATCHNO='" & BARCODEVALUE & "'))", False)
+            Dim EID As Integer = SingleInteger("SELECT ID FROM MASTER_BATCHLIST WHERE  ID In (Select BatchID from Master_Batchlist_Barcode Where Barcode='" & BARCODEVALUE.Replace("'", "''") & "') Or ( (ALTERNATEBARCODE='" & BARCODEVALUE.Replace("'", "''") & "' Or BATCHNO='" & BARCODEVALUE.Replace("'", "''") & "'))", False)
             If Not EID = 0 Then
                 Dim ExistBCount As Integer = SingleInteger("Select Count(*) From Master_BatchList Where ID='" & EID & "'", False)
                 If ExistBCount = 0 Then
                     Return BATCHIDSEARCH("NEW", EID, Indexfrom)
                 Else
                     If MAINFORM.GENERAL_OPTIONS_1.Item("ALTERNATEBARCODE") = 1 Then
-                        Dim EID1 As Integer = SingleInteger("SELECT Product FROM MASTER_BATCHLIST WHERE  ID In (Select BatchID from Master_Batchlist_Barcode Where Barcode='" & BARCODEVALUE & "') Or (ALTERNATEBARCODE='" & BARCODEVALUE & "' Or BATCHNO='" & BARCODEVALUE & "')", False)
+                        Dim EID1 As Integer = SingleInteger("SELECT Product FROM MASTER_BATCHLIST WHERE  ID In (Select BatchID from Master_Batchlist_Barcode Where Barcode='" & BARCODEVALUE.Replace("'", "''") & "') Or (ALTERNATEBARCODE='" & BARCODEVALUE.Replace("'", "''") & "' Or BATCHNO='" & BARCODEVALUE.Replace("'", "''") & "')", False)
                         Return ALTERNATEBARCODE_PRODUCTSEARCH(EID1, BARCODEVALUE, Indexfrom)
                     Else
                         Return BATCHIDSEARCH("SELECT", EID, Indexfrom)
                     End If
                 End If
             ElseIf EID = 0 Then
-                Dim EID1 As Integer = SingleInteger("SELECT ID FROM MASTER_PRODUCT WHERE BARCODE='" & BARCODEVALUE & "' AND BATCH=0", False)
+                Dim EID1 As Integer = SingleInteger("SELECT ID FROM MASTER_PRODUCT WHERE BARCODE='" & BARCODEVALUE.Replace("'", "''") & "' AND BATCH=0", False)
                 If EID1 = 0 Then
                     If PRODUCTSEARCH(BARCODEVALUE, Indexfrom) = False Then
                         Return False
                     End If
                     Return True
                 Else
-                    Return True
+                    Return BATCHSEARCH("SELECT", EID1, Indexfrom)
                 End If
             Else
 
