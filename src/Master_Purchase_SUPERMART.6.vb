@@ -129,7 +129,7 @@ Partial Public Class Master_Purchase_SUPERMART
                     .Rows(i).Cells("Pricelist").Value = DT.Rows(i)("BPricelist")
 
                     If TableName.ToLower.Contains("salesorder") Or TableName.ToLower.Contains("deliverynote") Then
-                        Dim Qty As Decimal = CDec(General_Class.SingleInteger("Select Quantity From Sales_OrderReceipt Where VNo='" & Replace(VNo, "'", "''") & "' And Product='" & DT.Rows(i)("PRODUCT") & "' And BatchNo='" & .Rows(i).Cells("BatchNO").Tag & "' ", False))
+                        Dim Qty As Decimal = CDec(General_Class.SingleDouble("Select Quantity From Sales_OrderReceipt Where VNo='" & Replace(VNo, "'", "''") & "' And Product='" & DT.Rows(i)("PRODUCT") & "' And BatchNo='" & .Rows(i).Cells("BatchNO").Tag & "' "))
                         .Rows(i).Cells("Quantity").Value = Qty
                         .Rows(i).Cells("OrderDeliveryVNo").Value = VNo
                         TInvoice.Text = General_Class.InvoiceID(Salestype.Text, TABLE & "_Header", "", "", 0, "", "")
@@ -156,7 +156,7 @@ Partial Public Class Master_Purchase_SUPERMART
                     .Rows(i).Cells("FreeProductQty").Value = Decimal.Round(DT.Rows(i)("FreeProductQty"), 2)
                     .Rows(i).Cells("NetAmount").Value = Decimal.Round(DT.Rows(i)("NetAmount"), 2)
                     Try
-                        .Rows(i).Cells("BComment3").Value = DT.Rows(i)("BComment3")
+                        .Rows(i).Cells("BComment3").Value = DT.Rows(i)("Comment3")
                     Catch ex As Exception
                     End Try
                     Summations("View")
@@ -191,7 +191,7 @@ Partial Public Class Master_Purchase_SUPERMART
                 Next
             End With
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
