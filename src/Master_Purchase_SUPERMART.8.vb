@@ -17,6 +17,7 @@ Partial Public Class Master_Purchase_SUPERMART
         Select Case PGrid.Columns(e.ColumnIndex).Name
             Case "BENEFIT"
 
+                If CGrid.CurrentRow Is Nothing Then Exit Sub
                 PGrid.CurrentRow.Cells("BENEFIT").Tag = CGrid.CurrentRow.Cells("ID").Value
                 PGrid.CurrentRow.Cells("BENEFIT").Value = CGrid.CurrentRow.Cells("Name").Value
 
@@ -169,7 +170,7 @@ Partial Public Class Master_Purchase_SUPERMART
 
     End Sub
 
-    Private Sub CGrid_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles PGrid.RowsAdded
+    Private Sub CGrid_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles CGrid.RowsAdded
 
         For i = 0 To CGrid.Rows.Count - 1
             CGrid.Rows(i).HeaderCell.Value = (i + 1).ToString
@@ -300,7 +301,7 @@ Partial Public Class Master_Purchase_SUPERMART
         Dim b As Integer = PGrid.Columns("BatchNO").DisplayIndex
 
         If (p > b) Then
-            PGrid.CurrentCell = PGrid.Rows(0).Cells("Batch")
+            PGrid.CurrentCell = PGrid.Rows(0).Cells("BatchNO")
         Else
             PGrid.CurrentCell = PGrid.Rows(0).Cells("Product")
         End If
