@@ -266,7 +266,7 @@ Partial Public Class Master_Purchase_SUPERMART
         End Using
     End Sub
 
-    Private Sub Message_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F6_Message.Click
+    Private Sub Message_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F6_Message.Click, TMessage.Click
         Dim DESC As String = TMessage.Text
         Dim NEWDESC As String = InputBox("Enter Message:", "Message", DESC)
         TMessage.Text = NEWDESC

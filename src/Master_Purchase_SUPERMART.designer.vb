@@ -1671,9 +1671,9 @@ Partial Class Master_Purchase_SUPERMART
         Me.TMessage.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TMessage.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!)
         Me.TMessage.ForeColor = System.Drawing.Color.Black
-        Me.TMessage.Location = New System.Drawing.Point(2, 72)
+        Me.TMessage.Location = New System.Drawing.Point(2, 21)
         Me.TMessage.Name = "TMessage"
-        Me.TMessage.Size = New System.Drawing.Size(272, -11)
+        Me.TMessage.Size = New System.Drawing.Size(272, 40)
         Me.TMessage.TabIndex = 215
         Me.TMessage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -2402,7 +2402,7 @@ Partial Class Master_Purchase_SUPERMART
         Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 40.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupControl1.AppearanceCaption.FontSizeDelta = 1
         Me.GroupControl1.AppearanceCaption.Options.UseFont = True
-        Me.GroupControl1.Controls.Add(Me.TMessage)
+        Me.F6_Message.Controls.Add(Me.TMessage)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupControl1.Location = New System.Drawing.Point(2, 678)
         Me.GroupControl1.Name = "GroupControl1"
