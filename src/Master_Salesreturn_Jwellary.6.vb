@@ -45,7 +45,8 @@ Partial Public Class Master_Salesreturn_Jwellary
             PGrid.Rows(j).Cells("Product").Tag = DT.Rows(0).Item("Product")
             PGrid.CurrentCell = PGrid.Rows(j).Cells("Product")
             Dim BaseQty As Decimal = Val(DT.Rows(0).Item("Quantity"))
-            Dim QtyCheck As String = PGrid.Rows(j).Cells("BALANCEQTY").Value = BaseQty
+            PGrid.Rows(j).Cells("BALANCEQTY").Value = BaseQty
+            Dim QtyCheck As String = PGrid.Rows(j).Cells("BALANCEQTY").Value
             ' The WastagesRate tag holds the product type, not a rate.
             PGrid.Rows(j).Cells(Me.WastagesRate.Name).Tag = DT.Rows(0).Item("Producttype")
             PGrid.Rows(j).Cells("Company").Value = DT.Rows(0).Item("Parent")
