@@ -139,7 +139,9 @@ Partial Public Class Master_Salesreturn_Jwellary
                 End If
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            PGrid.Rows.Clear()
+            Exit Sub
         Finally
 
         End Try
@@ -170,9 +172,9 @@ Partial Public Class Master_Salesreturn_Jwellary
 
                 If Not 0 = SingleInteger("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password='" & MS.TextBox1.Text.Replace("'", "''") & "'", False) Then
                     If MsgBox("Confirm To Delete This " & TInvoice.Text & " Voucher?", vbYesNo) = vbYes Then
-                        SalesBill = Cmd_Execute("Delete From " & "Netcharges_Body" & " Where VNo='" & TInvoice.Text & "'")
-                        SalesBill = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & TInvoice.Text & "'")
-                        SalesBill = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & TInvoice.Text & "'")
+                        SalesBill = Cmd_Execute("Delete From " & "Netcharges_Body" & " Where VNo='" & TInvoice.Text.Replace("'", "''") & "'")
+                        SalesBill = Cmd_Execute("Delete From " & TABLE & "_Body Where VNo='" & TInvoice.Text.Replace("'", "''") & "'")
+                        SalesBill = Cmd_Execute("Delete From " & TABLE & "_Header Where VNo='" & TInvoice.Text.Replace("'", "''") & "'")
 
 
                         MsgBox("Deleted Successfully")
