@@ -41,9 +41,9 @@ Public Class Master_Vehicle
         If Val(idtxt) = 0 Then
             ' IsGroup 0, AccountType 7 and the caption as Shortname must match the TreeViewLoad
             ' filter, or the new vehicle will not appear in the list.
-            st = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,PartyType,Shortname ) VALUES(N'" + NameTxt.Text.Replace("'", "''") + "',N'VEHICLE',N'VEHICLE',N'" + NameTxt.Text.Replace("'", "''") + "',N'0',N'7',N'VEHICLE','" + Ownernametxt.Text.Replace("'", "''") + "')")
+            st = General_Class.Cmd_Execute("INSERT INTO Master_Account(Name,Root,Parent,Child,IsGroup,AccountType,PartyType,Shortname ) VALUES(N'" + NameTxt.Text.Replace("'", "''") + "',N'VEHICLE',N'VEHICLE',N'" + NameTxt.Text.Replace("'", "''") + "',N'0',N'7',N'VEHICLE',N'" + Ownernametxt.Text.Replace("'", "''") + "')")
         Else
-            st = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" + NameTxt.Text.Replace("'", "''") + "',Root=N'VEHICLE',Parent=N'VEHICLE',Child=N'" + NameTxt.Text.Replace("'", "''") + "',IsGroup=N'0',AccountType=N'7',PartyType=N'VEHICLE',Shortname='" + Ownernametxt.Text.Replace("'", "''") + "' wHERE ID='" & Val(idtxt) & "'")
+            st = General_Class.Cmd_Execute("UPDATE  Master_Account SET Name=N'" + NameTxt.Text.Replace("'", "''") + "',Root=N'VEHICLE',Parent=N'VEHICLE',Child=N'" + NameTxt.Text.Replace("'", "''") + "',IsGroup=N'0',AccountType=N'7',PartyType=N'VEHICLE',Shortname=N'" + Ownernametxt.Text.Replace("'", "''") + "' wHERE ID='" & Val(idtxt) & "'")
         End If
         If st = True Then
             ' Clear runs first so idtxt is 0 again and the next Save inserts instead of updating
@@ -60,7 +60,7 @@ Public Class Master_Vehicle
         ' Lists only non-group rows of AccountType 7 whose Shortname equals the group caption.
         ' Save writes the same caption as Shortname, so changing the caption hides vehicles saved
         ' under the old one.
-        ds = General_Class.Get_Datatable("Select Name From Master_Account Where AccountType=7  And Shortname='" & Ownernametxt.Text.Replace("'", "''") & "' aND iSGROUP=0")
+        ds = General_Class.Get_Datatable("Select Name From Master_Account Where AccountType=7  And Shortname=N'" & Ownernametxt.Text.Replace("'", "''") & "' aND iSGROUP=0")
         For i As Integer = 0 To ds.Rows.Count - 1
             Dim node As New TreeNode
             node.ImageIndex = 0
