@@ -5,10 +5,10 @@ Public Class Memotamiltxt
     Dim nc As Boolean = False
     Dim I, L As Integer
     Dim LL, LI As Integer
-    Dim sch As String = "13328"
+    Dim sch As String = "|13|32|8|"
     Private Sub txtbox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Try
-            If sch.Contains(Asc(e.KeyChar)) Then ch = "" : Exit Sub
+            If sch.Contains("|" & Asc(e.KeyChar) & "|") Or Asc(e.KeyChar) < 32 Then ch = "" : Exit Sub
             I = Me.SelectionStart
             c = e.KeyChar : e.KeyChar = ""
             ch += c : chr = MAINFORM.TAMIL(ch)
