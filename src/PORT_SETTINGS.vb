@@ -32,12 +32,13 @@ Public Class PORT_SETTINGS
 
         Catch ex As Exception
             If sw IsNot Nothing Then sw.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
 
     Private Sub PRINTERNAME_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         Dim tmp As String
         Dim ary() As String
         Try
@@ -55,7 +56,7 @@ Public Class PORT_SETTINGS
 
             sr.Close()
         Catch ex As Exception
-
+            If sr IsNot Nothing Then sr.Close()
         End Try
 
         ' This removes designer items such as "4800", so only the port list is refilled.
