@@ -35,6 +35,7 @@ Public Class PRINTERFORM
             If MYSTREAMWRITER IsNot Nothing Then
                 MYSTREAMWRITER.Close()
             End If
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -45,6 +46,7 @@ Public Class PRINTERFORM
             ' The file holds the five names comma-joined in PRINTER1 to PRINTER5 order, so this
             ' order must match the write in the save handler.
             Dim PRINTERNAMES() = READER.ReadToEnd().Split(",")
+            READER.Close()
             ' A missing file or one with fewer than five fields throws and is swallowed: the boxes
             ' filled so far keep their names and the rest stay blank.
             PRINTER1.Text = PRINTERNAMES(0)
@@ -52,7 +54,6 @@ Public Class PRINTERFORM
             PRINTER3.Text = PRINTERNAMES(2)
             PRINTER4.Text = PRINTERNAMES(3)
             PRINTER5.Text = PRINTERNAMES(4)
-            READER.Close()
         Catch ex As Exception
 
         End Try
