@@ -121,18 +121,18 @@ Public Class PRINT_Preview_Control
                     CPNumber = 1
                     PN = 0
                 ElseIf PD.PrinterSettings.PrintRange = Drawing.Printing.PrintRange.CurrentPage Then
-                    PN = Val(BValue.Text) * P_Line
-                    TPN = PN - 1
+                    PN = (Val(BValue.Text) - 1) * P_Line
+                    TPN = Math.Min(PN + P_Line - 1, DGV.RowCount - 1)
                     CPNumber = PN / P_Line + 1
                 ElseIf PD.PrinterSettings.PrintRange = Drawing.Printing.PrintRange.Selection Then
                     PN = (Val(BValue.Text) - 1) * P_Line
-                    TPN = Val(BValue.Text) * P_Line
+                    TPN = Math.Min(Val(BValue.Text) * P_Line - 1, DGV.RowCount - 1)
                     CPNumber = PN / P_Line + 1
                 ElseIf PD.PrinterSettings.PrintRange = Drawing.Printing.PrintRange.SomePages Then
                     ' Pages are 1-based and rows 0-based. With 48 lines, from page 3 starts at row
                     ' 96, and to page 4 ends at row 191 inclusive.
                     PN = (PD.PrinterSettings.FromPage - 1) * P_Line
-                    TPN = PD.PrinterSettings.ToPage * P_Line - 1
+                    TPN = Math.Min(PD.PrinterSettings.ToPage * P_Line - 1, DGV.RowCount - 1)
                     CPNumber = PN / P_Line + 1
                 End If
                 PrintDocument1.DefaultPageSettings.PaperSize = ps
@@ -191,6 +191,7 @@ Public Class PRINT_Preview_Control
             Dim hGridLine As Integer = hLN
             Dim vGridLine As Integer = cWidth1
             Dim StrF As New StringFormat
+            Dim StrF_N As StringFormat = StrF
             StrF.Alignment = StringAlignment.Near
             Dim StrFH As New StringFormat
             StrFH.Alignment = StringAlignment.Center
@@ -313,6 +314,15 @@ Public Class PRINT_Preview_Control
                     Exit For
                 End If
             Next
+            Font5.Dispose()
+            Font8.Dispose()
+            Font10.Dispose()
+            Font9.Dispose()
+            Font7.Dispose()
+            StrF_N.Dispose()
+            StrFH.Dispose()
+            StrFT.Dispose()
+            StrF_D.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
