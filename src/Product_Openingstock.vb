@@ -57,7 +57,7 @@ Public Class Product_Openingstock
 
 
     Private Sub DGV_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellEndEdit
-        ' Any exception is swallowed, including a failed update, so the user sees no message.
+        ' Any exception, including a failed update, is shown to the user in a message.
         Try
             Dim iqty, iweight, arate, iavgcost As Decimal
             Dim _id As Integer
@@ -83,9 +83,10 @@ Public Class Product_Openingstock
 
             ' Only weight, pieces and average cost are written here, while rate and net value
             ' change only on screen.
-            General_Class.Cmd_Execute("Update Master_Product Set OpeningWeight= " & iweight & ",Openingstock= " & iqty & ",AVGcost= " & iavgcost & " Where ID='" & _id & "'")
+            If Not General_Class.Cmd_Execute("Update Master_Product Set OpeningWeight= " & iweight & ",Openingstock= " & iqty & ",AVGcost= " & iavgcost & " Where ID='" & _id & "'") Then XtraMessageBox.Show("Opening Stock Not Saved")
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub MASTER_PRODUCT_II_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
