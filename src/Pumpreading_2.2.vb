@@ -80,6 +80,9 @@ Partial Public Class Pumpreading_2
         f.TopLevel = False
         f.Loadform(Me.Datevalue)
         Me.REP_Panel.Dock = DockStyle.Fill
+        Do While Me.REP_Panel.Controls.Count > 0
+            Me.REP_Panel.Controls(0).Dispose()
+        Loop
         Me.REP_Panel.Controls.Clear()
         Me.REP_Panel.Controls.Add(f)
         f.Show()
@@ -104,10 +107,10 @@ Partial Public Class Pumpreading_2
     ''' </summary>
     Sub StockValue(ByVal i As Integer)
         TDgv.Rows(i).Cells(TotalStock.Name).Value = Val(TDgv.Rows(i).Cells(Openingstock.Name).Value) + Val(TDgv.Rows(i).Cells(Receipt.Name).Value)
-        ' Reads the Tag of both cells, not their displayed values, so it does not depend on the
-        ' net sales worked out on the next line.
-        TDgv.Rows(i).Cells(CumulativeSales.Name).Value = Val(TDgv.Rows(i).Cells(NETSales.Name).Tag) + Val(TDgv.Rows(i).Cells(CumulativeSales.Name).Tag)
         TDgv.Rows(i).Cells(NETSales.Name).Value = Val(TDgv.Rows(i).Cells(SalesByMETER.Name).Value) - Val(TDgv.Rows(i).Cells(PUMPTest.Name).Value)
+        ' Adds the net sales worked out on the line above to the cumulative sales stored in the
+        ' Tag of the cumulative cell.
+        TDgv.Rows(i).Cells(CumulativeSales.Name).Value = Val(TDgv.Rows(i).Cells(NETSales.Name).Value) + Val(TDgv.Rows(i).Cells(CumulativeSales.Name).Tag)
         ' Example: opening 1000 + receipt 500 = 1500 total; meter 300 - test 5 = 295 net; closing
         ' stock 1500 - 295 = 1205. A measured 1200 gives a variation of -5.
         TDgv.Rows(i).Cells(ClosingStock.Name).Value = Val(TDgv.Rows(i).Cells(TotalStock.Name).Value) - Val(TDgv.Rows(i).Cells(NETSales.Name).Value)
