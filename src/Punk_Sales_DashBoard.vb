@@ -124,7 +124,7 @@ Public Class Punk_Sales_DashBoard
 
     Private Sub TTodate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TTodate.Click
         Try
-            Dim frm As New frmMonthCalender
+            Using frm As New frmMonthCalender
             ' The string is converted to a date. If DateValue is still empty, this throws and the
             ' handler swallows it.
             frm.MCalender.SetDate(DateValue)
@@ -134,6 +134,7 @@ Public Class Punk_Sales_DashBoard
                 TTodate.Text = Format(frm.MCalender.SelectionStart.Date, "dd/MM/yyyy")
                 Dash_Sales()
             End If
+            End Using
         Catch ex As Exception
 
         End Try
@@ -153,13 +154,14 @@ Public Class Punk_Sales_DashBoard
             ' A header-row click gives RowIndex -1. Indexing with it throws, and the Try absorbs
             ' that.
             If SDGV.Columns(e.ColumnIndex).Name = DView.Name Then
-                Dim Vd As New Ledger()
+                Using Vd As New Ledger()
                 Vd.Types = "Daily"
                 ' Passes the yyyy-MM-dd Tag, not the displayed dd/MM/yyyy text.
                 Vd.RefName = SDGV.Rows(e.RowIndex).Cells(SDate.Name).Tag
                 If Vd.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                 End If
+                End Using
             End If
         Catch ex As Exception
 
