@@ -1114,6 +1114,7 @@ Partial Class Punkdashboard
         Me.DataGridView1.RowTemplate.Height = 30
         Me.DataGridView1.Size = New System.Drawing.Size(984, 182)
         Me.DataGridView1.TabIndex = 13
+        Me.DataGridView1.Visible = False
         '
         'DataGridViewTextBoxColumn21
         '
@@ -1282,6 +1283,7 @@ Partial Class Punkdashboard
         Me.DataGridView2.RowTemplate.Height = 30
         Me.DataGridView2.Size = New System.Drawing.Size(984, 182)
         Me.DataGridView2.TabIndex = 14
+        Me.DataGridView2.Visible = False
         '
         'DataGridViewTextBoxColumn34
         '
