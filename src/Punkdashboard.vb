@@ -50,7 +50,7 @@ Public Class Punkdashboard
                 End Try
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Dash_CreditRec()
@@ -59,13 +59,15 @@ Public Class Punkdashboard
             Dim DtDashB As New DataTable
             ' Balance is all-time debit minus credit. PreMonth is the balance before the first of
             ' the current month; on the 17th, -17+1 = -16 days back from today gives the 1st.
-            DtDashB = General_Class.Get_Datatable("Select Parent,CName,Contact,Balance,Credit,CreditRec,PreMonth from (Select Parent, Name as CName,Phone1 as Contact,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account),0) as Balance,IsNull((Select SUM(Invoicevalue) from Sales_Header Where m.ID=Account and  Month(date)=Month(Getdate()) ),0) as Credit,IsNull((Select SUM(Credit) from   Accountsummary  Where M.ID =Account And Month(date)=MONTH(Getdate()) ),0) as CreditRec,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account And date < Dateadd(DD ,-day(getdate())+1,  Convert(Date,GETDATE())) ),0) as PreMonth  from Master_Account M where AccountType In (3) And IsGroup=0)T Order By Parent,Balance Desc")
+            DtDashB = General_Class.Get_Datatable("Select Parent,CName,Contact,Balance,Credit,CreditRec,PreMonth from (Select Parent, Name as CName,Phone1 as Contact,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account),0) as Balance,IsNull((Select SUM(Invoicevalue) from Sales_Header Where m.ID=Account and  Month(date)=Month(Getdate()) And Year(date)=Year(Getdate()) ),0) as Credit,IsNull((Select SUM(Credit) from   Accountsummary  Where M.ID =Account And Month(date)=MONTH(Getdate()) And Year(date)=Year(Getdate()) ),0) as CreditRec,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account And date < Dateadd(DD ,-day(getdate())+1,  Convert(Date,GETDATE())) ),0) as PreMonth  from Master_Account M where AccountType In (3) And IsGroup=0)T Order By Parent,Balance Desc")
             Dim PParent As String = ""
             Dim TempC As Int16 = 0
             Dim RAG As String
             ' TempC is the real grid row index. It drifts from i because zero-balance rows are
             ' skipped and header rows are added.
             For i As Integer = 0 To DtDashB.Rows.Count - 1
+                Dim StartC As Int16 = TempC
+                Dim StartRows As Integer = DGV.Rows.Count
                 Try
 
                     ' Accounts with a zero balance get no row.
@@ -98,7 +100,7 @@ Public Class Punkdashboard
                     DGV.Rows(TempC).Cells(View.Name).Value = "Ok"
                     TempC += 1
                 Catch ex As Exception
-
+                    TempC = CShort(StartC + (DGV.Rows.Count - StartRows))
                 End Try
             Next
         Catch ex As Exception
