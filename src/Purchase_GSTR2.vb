@@ -1,8 +1,8 @@
 Public Class Purchase_GSTR2
 
     ''' <summary>
-    ''' fromDate and Todate stay empty until a month is picked in Month_BTN_Click; Load only sets
-    ''' the button text.
+    ''' fromDate and Todate start at the current month in Load and change when a month is picked
+    ''' in Month_BTN_Click.
     ''' </summary>
     Dim OnlineCompanyID As Integer = 0
     Dim U_Entry As Decimal = 0
@@ -18,6 +18,8 @@ Public Class Purchase_GSTR2
     Public GST_Condition As String = ""
     Private Sub UploadCustomers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Month_BTN.Text = Format(Date.Today, "MMMM-yyyy")
+        fromDate = Date.Today.Month & "/01/" & Date.Today.Year
+        Todate = Date.Today.Month & "/" & Date.DaysInMonth(Date.Today.Year, Date.Today.Month) & "/" & Date.Today.Year
         LType.Text = "Purchase (VNO)"
         ProcessType = "Purchase"
     End Sub
@@ -74,7 +76,7 @@ Public Class Purchase_GSTR2
                 ' The indexes below depend on the column order in the SELECT. For the VNO and
                 ' Excempted reports, 5 is Invoicevalue, 11 is Tax Rate and 12 is TaxValue, so
                 ' reordering that SELECT moves the alignment and totals.
-                If LType.Text.Contains("VNO") Or LType.Text.Contains("Excempted") Then
+                If LType.Text.Contains("VNO") Or LType.Text.Contains("(Excempted)") Then
                     If k = 5 Or k = 11 Or k = 12 Then
                         DGV.Columns(k).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
                         DGV.Columns(k).Tag = ("number")
@@ -152,7 +154,7 @@ Public Class Purchase_GSTR2
             ' swallows it, and the status text stays as it was.
             L_Entry = Dt.Rows.Count
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Return Nothing
     End Function
@@ -209,6 +211,7 @@ Public Class Purchase_GSTR2
     ''' </summary>
     Private Sub BTN_GSTR2B_Click(sender As Object, e As EventArgs) Handles BTN_GSTR2B.Click, B2BToolStripMenuItem1.Click, B2CToolStripMenuItem.Click, SummaryToolStripMenuItem.Click
         Try
+            If BW1.IsBusy Then Exit Sub
             Button1.Text = sender.Text
             ' Leaving Summary needs a concrete report type, so the type picker opens first.
             If LType.Text = "Summary" And Button1.Text <> "Summary" Then
@@ -222,8 +225,8 @@ Public Class Purchase_GSTR2
             Timer1.Enabled = True
             BW1.WorkerSupportsCancellation = True
             BW1.WorkerReportsProgress = True
-            ' If the worker is still busy, RunWorkerAsync throws InvalidOperationException and the
-            ' catch drops this run.
+            ' A click while the worker is still busy is ignored above, so the grid is not rebuilt
+            ' under a running fill.
             BW1.CancelAsync()
             BW1.RunWorkerAsync(Text)
         Catch ex As Exception
@@ -246,7 +249,7 @@ Public Class Purchase_GSTR2
 
     Private Sub BW1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BW1.DoWork
         Try
-            GSTR_1_B_UPDATION()
+            Me.Invoke(New MethodInvoker(AddressOf GSTR_1_B_UPDATION))
         Catch ex As Exception
 
         End Try
