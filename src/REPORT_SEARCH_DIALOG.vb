@@ -86,6 +86,7 @@ Public Class REPORT_SEARCH_DIALOG
 
                 Else
 
+                    KEYDN = False
                     Exit Sub
                 End If
             End If
@@ -169,16 +170,16 @@ Public Class REPORT_SEARCH_DIALOG
                 indx = DGV.Columns.Count - 1
                 colname = DGV.Columns(indx).Name.ToLower
                 If colname = "select" Then
-                    If DGV.CurrentRow.Cells(indx).Value = False Then
-                        ' spc stops the KeyUp pass from clearing a mark that the KeyDown pass of
-                        ' the same press just set.
+                    If spc = 1 Then
+                        ' spc stops the KeyUp pass from undoing the change that the KeyDown pass
+                        ' of the same press just made.
+                        spc = 0
+                    ElseIf DGV.CurrentRow.Cells(indx).Value = False Then
                         spc = 1
                         DGV.CurrentRow.Cells(indx).Value = True
                     ElseIf DGV.CurrentRow.Cells(indx).Value = True Then
-                        If spc = 0 Then
-                            DGV.CurrentRow.Cells(indx).Value = False
-                        End If
-                        spc = 0
+                        spc = 1
+                        DGV.CurrentRow.Cells(indx).Value = False
                     End If
 
                 End If
