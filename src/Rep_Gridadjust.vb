@@ -104,7 +104,11 @@ Public Class Rep_Gridadjust
             For i = 0 To Table.Rows.Count - 1
                 Dim values As String = ""
                 For q = 0 To Table.Columns.Count - 1
-                    values = values & ",N'" & SqlText(Table.Rows(i)(q)) & "'"
+                    If IsDBNull(Table.Rows(i)(q)) Then
+                        values = values & ",NULL"
+                    Else
+                        values = values & ",N'" & SqlText(Table.Rows(i)(q)) & "'"
+                    End If
                 Next
                 values = values.Substring(1)
                 ' Chr(21) marks the start and end of each statement in the script.
@@ -142,7 +146,7 @@ Public Class Rep_Gridadjust
                 Grid_Update_Field = " Width='" & SqlText(DGV.Rows(i).Cells("Width").Value) & "',Visiblity='" & SqlText(DGV.Rows(i).Cells("Visiblity").Value) & "',LabelName='" & SqlText(DGV.Rows(i).Cells("LabelName").Value) & "',LabelWidth='" & SqlText(DGV.Rows(i).Cells("LabelWidth").Value) & "' "
             End If
             ' Each row is matched on its Field plus the current grid or header name.
-            IsSaved = General_Class.Cmd_Execute("UPDATE " & GridTable & " Set " & Grid_Update_Field & " Where Field='" & SqlText(DGV.Rows(i).Cells("Field").Value) & "' And " & Grid_Load_Field & "='" & SqlText(GridName.Text) & "'")
+            If Not General_Class.Cmd_Execute("UPDATE " & GridTable & " Set " & Grid_Update_Field & " Where Field='" & SqlText(DGV.Rows(i).Cells("Field").Value) & "' And " & Grid_Load_Field & "='" & SqlText(GridName.Text) & "'") Then IsSaved = False
         Next
 
 
