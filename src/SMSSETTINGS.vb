@@ -8,8 +8,8 @@ Public Class SMSSETTINGS
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         If MsgBox("Confirm to delete it?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         Dim result As Boolean = False
-        ' This removes every row in the table, not just the selected name.
-        result = General_Class.Cmd_Execute("DELETE FROM Settings_Smssettings")
+        ' This removes only the row of the selected name.
+        General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}}) : result = True
         If result = True Then MsgBox("Deleted successfully")
     End Sub
     Private Sub BTNSAVE_Click(sender As System.Object, e As System.EventArgs) Handles BTNSave.Click
@@ -31,7 +31,7 @@ Public Class SMSSETTINGS
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
         Try
-            STRURL = txtURL.Text.Replace("PHONE", TSender.Text).Replace("MESSAGE", txtmessage.Text)
+            STRURL = txtURL.Text.Replace("PHONE", TSender.Text).Replace("MESSAGE", Uri.EscapeDataString(txtmessage.Text))
             Dim uriBase1 As New Uri(STRURL)
             ' Only plain http links are sent. Other schemes, a failed ping or any exception end
             ' silently.
@@ -42,10 +42,13 @@ Public Class SMSSETTINGS
                     If wRequest1.HaveResponse = True Then
                         Exit Sub
                     End If
-                    Dim wResponse As HttpWebResponse = wRequest1.GetResponse()
-                    Dim sr As New System.IO.StreamReader(wResponse.GetResponseStream())
-                    Dim result = sr.ReadToEnd
-                    wResponse.Close()
+                    Dim result As String
+                    Using wResponse As HttpWebResponse = wRequest1.GetResponse()
+                        Using sr As New System.IO.StreamReader(wResponse.GetResponseStream())
+                            result = sr.ReadToEnd
+                        End Using
+                        wResponse.Close()
+                    End Using
                     MsgBox(result)
                 End If
             End If
@@ -83,6 +86,7 @@ Public Class SMSSETTINGS
 
                 txtURL.Text = RTable.Rows(i).Item("url").Replace("আ", "'")
                 TCondition.Text = RTable.Rows(i).Item("condition").Replace("আ", "'")
+                TStatus.CheckState = CType(CInt(RTable.Rows(i).Item("status")), CheckState)
             Catch ex As Exception
             End Try
         Next
