@@ -50,7 +50,7 @@ Public Class Sales_GSTR1
             U_Entry = 0
             Dim ReportQuery As String = ""
 
-            ' Only the VNO and Excempted query uses TaxString. The Summary query labels Tax=34
+            ' The VNO, Excempted and HSN queries use TaxString. The Summary query labels Tax=34
             ' rows as EXCEMPTED, and this filter keeps or drops those rows.
             If LType.Text.Contains("VNO") = True Or LType.Text.Contains("(HSN)") = True Or LType.Text.Contains("(GeneralTax)") = True Then
                 TaxString = " Tax<>34 "
@@ -80,7 +80,7 @@ Public Class Sales_GSTR1
             Else
 
                 If LType.Text.Contains("HSN") Then
-                    ReportQuery = " Select 0 AS snO, HSN,Max(Description) as Description,Max(Unitname) as UQC,Convert(Decimal(15,2),Sum(Quantity)) as [Total Quantity],Convert(Decimal(15,2),Sum(Taxamount+Taxable )) as [Total Value],Convert(Decimal(15,2),SUM(Taxable)) as [Taxable Value],Convert(Decimal(15,2),sum(IGST)) as [Integrated Tax Amount],Convert(Decimal(15,2),sum(SGST)) as [Central Tax Amount],Convert(Decimal(15,2),sum(SGST)) as [State/UT Tax Amount],0 as Cess from gstr1b sb Where  Date between '" & fromDate & "' and  '" & Todate & "'  And TransType='" & ProcessType & "' " & Condition & GST_Condition & " Group By HSN"
+                    ReportQuery = " Select 0 AS snO, HSN,Max(Description) as Description,Max(Unitname) as UQC,Convert(Decimal(15,2),Sum(Quantity)) as [Total Quantity],Convert(Decimal(15,2),Sum(Taxamount+Taxable )) as [Total Value],Convert(Decimal(15,2),SUM(Taxable)) as [Taxable Value],Convert(Decimal(15,2),sum(IGST)) as [Integrated Tax Amount],Convert(Decimal(15,2),sum(SGST)) as [Central Tax Amount],Convert(Decimal(15,2),sum(SGST)) as [State/UT Tax Amount],0 as Cess from gstr1b sb Where " & TaxString & " and Date between '" & fromDate & "' and  '" & Todate & "'  And TransType='" & ProcessType & "' " & Condition & GST_Condition & " Group By HSN"
                     Me.DGV.Name = "Landscape"
                 Else
                     If LType.Text = "Summary" Then
@@ -121,7 +121,7 @@ Public Class Sales_GSTR1
                 ' The column indexes follow the SELECT list of the VNO query: 5 is Invoicevalue,
                 ' 11 is Tax Rate, 12 is TaxValue and 13 is Cess. Reordering the query shifts which
                 ' columns are right-aligned and totaled.
-                If LType.Text.Contains("VNO") = True Or LType.Text.Contains("Excempted") = True Then
+                If LType.Text.Contains("VNO") = True Or LType.Text.Contains("(Excempted)") = True Then
                     If JJ = 5 Or JJ = 11 Or JJ = 12 Or JJ = 13 Then
                         DGV.Columns(JJ).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
                         DGV.Columns(JJ).Tag = "number"
@@ -240,13 +240,14 @@ Public Class Sales_GSTR1
     End Function
 
     ''' <summary>
-    ''' Runs on BW1's worker thread and fills the rows that GSTR_1_B_ already created, so GSTR_1_B_
+    ''' Runs on BW1's worker thread and fills, through the UI thread, the rows that GSTR_1_B_ already created, so GSTR_1_B_
     ''' must finish before the worker starts. Column 0 is skipped because it holds the serial
     ''' number. A null value shows as an empty cell.
     ''' </summary>
     Sub GSTR_1_B_UPDATION()
         Try
             For RI As Integer = 0 To Dt.Rows.Count - 1
+                DGV.Invoke(New MethodInvoker(Sub()
                 For CI As Integer = 1 To Dt.Columns.Count - 1
                     Try
                         If IsDBNull(Dt.Rows(RI).Item(CI)) = True Or Dt.Rows(RI).Item(CI) Is Nothing Then
@@ -272,12 +273,14 @@ Public Class Sales_GSTR1
                     End Try
 
                 Next
+                                             End Sub))
                 ' Counts copied rows for Timer1's progress display. It is reset to 0 in GSTR_1_B_.
                 U_Entry = U_Entry + 1
             Next
 
             ' This loop runs once, over the extra last row that GSTR_1_B_ adds. The totals of
             ' numTOT columns are written there.
+            DGV.Invoke(New MethodInvoker(Sub()
             For I As Integer = DGV.Rows.Count - 1 To DGV.Rows.Count - 1
                 For II As Integer = 0 To DGV.Columns.Count - 1
                     If DGV.Columns(II).Tag = "numTOT" Then
@@ -286,6 +289,7 @@ Public Class Sales_GSTR1
 
                 Next
             Next
+                                         End Sub))
 
         Catch ex As Exception
 
@@ -300,6 +304,7 @@ Public Class Sales_GSTR1
     ''' </summary>
     Private Sub BTN_GSTR1B_Click(sender As Object, e As EventArgs) Handles BTN_GSTR1B.Click, B2CToolStripMenuItem.Click, B2BToolStripMenuItem1.Click, TaxMonth_Summary.Click, SummaryToolStripMenuItem.Click, ExcemptedToolStripMenuItem.Click
         Try
+            If BW1.IsBusy Then Exit Sub
             Button1.Text = sender.Text
             If LType.Text = "Summary" And Button1.Text <> "Summary" Then
                 LType_Click(sender, e)
@@ -320,8 +325,8 @@ Public Class Sales_GSTR1
             BW1.WorkerReportsProgress = True
             BW1.CancelAsync()
             ' RunWorkerAsync throws while the worker is still busy. CancelAsync only sets
-            ' CancellationPending, which DoWork does not read, so a second click during a run ends
-            ' in the Catch.
+            ' CancellationPending, which DoWork does not read, so a second click during a run returns
+            ' at the IsBusy check.
             BW1.RunWorkerAsync(Me.Text)
 
         Catch ex As Exception
