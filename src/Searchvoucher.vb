@@ -18,10 +18,14 @@ Public Class Searchvoucher
 
     Private Sub Billfor_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles BillFor.SelectedIndexChanged
         Dim dt As New DataTable
+        For i = PNL_Button.Controls.Count - 1 To 0 Step -1
+            PNL_Button.Controls(i).Dispose()
+        Next
         PNL_Button.Controls.Clear()
         ' AccessibleDescription supplies the table-name prefix, so the caller must set it before a
         ' bill type is picked. Quotes in the bill name are doubled to keep it inside the literal.
         dt = General_Class.Get_Datatable("select BillName from " & AccessibleDescription & "_page_settings Where Billfor='" & BillFor.Text.Replace("'", "''") & "'")
+        If dt Is Nothing Then Exit Sub
         For tr = 0 To dt.Rows.Count - 1
             Button = New Button
             ' These buttons get no Tag, so picking one returns Nothing as the tag. Only Loaddata
