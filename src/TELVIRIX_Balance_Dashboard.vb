@@ -35,6 +35,12 @@ Public Class TELVIRIX_Balance_Dashboard
 
             For i = 0 To dt.Rows.Count - 1
 
+                Dim rowsBefore As Integer = DGV.Rows.Count
+
+                Dim snoBefore As Short = sno
+
+                Dim pareBefore As String = pareCode
+
                 Try
 
                     ' Skips a zero balance before any row is added, so it leaves no blank row.
@@ -82,6 +88,16 @@ Public Class TELVIRIX_Balance_Dashboard
 
                 Catch ex As Exception
 
+                    Do While DGV.Rows.Count > rowsBefore
+                        DGV.Rows.RemoveAt(snoBefore)
+                    Loop
+
+                    sno = snoBefore
+
+                    pareCode = pareBefore
+
+                    MsgBox(ex.Message)
+
                 End Try
 
 
@@ -89,6 +105,8 @@ Public Class TELVIRIX_Balance_Dashboard
 
 
         Catch ex As Exception
+
+            MsgBox(ex.Message)
 
         End Try
     End Sub
