@@ -15,12 +15,16 @@ Public Class Tank_Measurement
     Private Sub DGV_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellEndEdit
         ' The edited Volume cell finds its record through the id stored in the Tag of the DIP cell
         ' to its left.
-        Call General_Class.Cmd_Execute("Update Tank_Measurement SET Volume='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex - 1).Tag) & "'")
+        If e.ColumnIndex Mod 2 = 1 Then
+            Call General_Class.Cmd_Execute("Update Tank_Measurement SET Volume='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex - 1).Tag) & "'")
+        Else
+            Call General_Class.Cmd_Execute("Update Tank_Measurement SET Dip='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag) & "'")
+        End If
     End Sub
     Sub LoadData()
         DGV.Rows.Clear()
         Dim DT As New DataTable
-        DT = General_Class.Get_Datatable("Select id,Dip,Volume from Tank_Measurement Where Tankname='" & Replace(TankSize.Text, "'", "''") & "'")
+        DT = General_Class.Get_Datatable("Select id,Dip,Volume from Tank_Measurement Where Tankname='" & Replace(TankSize.Text, "'", "''") & "' Order By id")
 
         Dim J As Integer
         Dim ColIndex, RowIndex, I As Integer
@@ -30,7 +34,7 @@ Public Class Tank_Measurement
         ' The first 100 readings fill rows in columns 0 and 1; later readings reuse those rows in
         ' columns 2 and 3, so reading 150 lands in row 50.
         For I = 0 To DT.Rows.Count - 1
-            If I <= 99 Then
+            If I <= 99 OrElse I >= 200 Then
                 DGV.Rows.Add()
             End If
             DGV.Rows(RowIndex).Cells(ColIndex).Tag = Val(DT.Rows(I).Item(0))
