@@ -18,7 +18,7 @@ Public Class TaxGenerate
                     Cmd_Execute("insert into General_Settings Values('GST_BENEFIT_PRO','','','','')")
                 End If
                 If id = 1 Then
-                    Dim Frm As New PASSWORDFORM
+                    Using Frm As New PASSWORDFORM
                     ' A cancelled dialog or a wrong password leaves the stored setting unchanged,
                     ' but it is still read back below.
                     If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -30,6 +30,7 @@ Public Class TaxGenerate
                             End If
                         End If
                     End If
+                    End Using
                 End If
                 ' The button shows the stored Value1, so 'GST' on the button means the filter is
                 ' active.
@@ -45,6 +46,7 @@ Public Class TaxGenerate
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub TaxGenerate_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -111,8 +113,8 @@ Public Class TaxGenerate
         Try
             Dim NewW As New GST_Return
             NewW.Name = "GST_Return"
-            ' These values are copied only into a new instance. A GST_Return already in the panel
-            ' keeps the filter it was created with.
+            ' These values are copied into a new instance, and also into a GST_Return already in
+            ' the panel.
             NewW.Invoicevalue = Invoicevalue
             NewW.GST_Condition = GST_Condition
             NewW.TopLevel = False
@@ -122,6 +124,8 @@ Public Class TaxGenerate
                 CPanel.Controls(i).Hide()
                 If CPanel.Controls(i).Name = "GST_Return" Then
                     newform = CPanel.Controls(i)
+                    DirectCast(CPanel.Controls(i), GST_Return).Invoicevalue = Invoicevalue
+                    DirectCast(CPanel.Controls(i), GST_Return).GST_Condition = GST_Condition
                     ' setting form to visible
                     CPanel.Controls(i).Show()
                     ' set flag to indicate that the form was found
@@ -150,6 +154,8 @@ Public Class TaxGenerate
         For Each C As Control In CPanel.Controls
             C.Hide()
             If C.Name = "Sales_GSTR1" Then
+                DirectCast(C, Sales_GSTR1).Invoicevalue = Invoicevalue
+                DirectCast(C, Sales_GSTR1).GST_Condition = GST_Condition
                 C.Show()
                 Found = True
             End If
