@@ -17,7 +17,7 @@ Public Class USERRIGHTS
                 TXTUSERTYPE.Items.Add(DTGRID.Rows(cnt)(0))
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub LOADTREE()
@@ -69,10 +69,13 @@ Public Class USERRIGHTS
                 ' A node whose parent id was not added earlier goes in at the root instead of
                 ' being nested.
                 If ATS.Contains(namess) Then
+                    Dim PARENTS() As TreeNode = TreeView1.Nodes.Find(namess, True)
 
                     ' Two segments mean the parent is a root node. Each extra segment adds one
                     ' level, reached by the node Name keys built from successive prefixes.
-                    If name.Length - 2 = 0 Then
+                    If PARENTS.Length > 0 Then
+                        PARENTS(0).Nodes.Add(TN)
+                    ElseIf name.Length - 2 = 0 Then
                         TreeView1.Nodes(name(0)).Nodes.Add(TN)
                     ElseIf name.Length - 2 = 1 Then
                         TreeView1.Nodes(name(0)).Nodes(name(0) & "_" & name(1)).Nodes.Add(TN)
@@ -121,6 +124,10 @@ Public Class USERRIGHTS
         Next
     End Sub
     Private Sub BTN_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_OK.Click
+        If ALTree Is Nothing Then
+            MsgBox("Select User Type")
+            Exit Sub
+        End If
         Dim EXEC As Boolean = False
         TXTUSERTYPE.Tag = SingleInteger("Select id from Master_UserRights Where Name= '" & TXTUSERTYPE.Text.Replace("'", "''") & "'", False)
         ' All rights for this user type and company are removed, and then one row is inserted for
@@ -128,11 +135,10 @@ Public Class USERRIGHTS
         EXEC = Cmd_Execute("DELETE FROM User_Rights WHERE USERTYPE='" & TXTUSERTYPE.Tag & "' And Company='" & Val(MAINFORM.CompanyName.Tag) & "'")
         For i2 As Integer = 0 To ALTree.Count - 1
             If ALTree.Item(i2).CHECKED = True Then
-                EXEC = Cmd_Execute("INSERT INTO User_Rights(USERTYPE,REPORTID,REPORT_ID,Company)VALUES('" & TXTUSERTYPE.Tag & "','" & ALTree.Item(i2).TAG & "','" & ALTree.Item(i2).NAME & "','" & Val(MAINFORM.CompanyName.Tag) & "')")
+                EXEC = EXEC And Cmd_Execute("INSERT INTO User_Rights(USERTYPE,REPORTID,REPORT_ID,Company)VALUES('" & TXTUSERTYPE.Tag & "','" & ALTree.Item(i2).TAG & "','" & ALTree.Item(i2).NAME & "','" & Val(MAINFORM.CompanyName.Tag) & "')")
             End If
         Next
-        ' EXEC holds only the result of the last command run, which is the delete when nothing is
-        ' checked.
+        ' EXEC is true only when the delete and every insert that was run succeeded.
         If EXEC Then
             MsgBox("Stored successfully")
         End If
@@ -163,7 +169,7 @@ Public Class USERRIGHTS
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -174,6 +180,12 @@ Public Class USERRIGHTS
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        If e.Button = MouseButtons.Right Then
+            TreeView1.SelectedNode = e.Node
+        End If
     End Sub
 
     Private Sub DuplicateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DuplicateToolStripMenuItem.Click
