@@ -5,7 +5,7 @@ Public Class VOUCHERPREFIX
     Private Sub DELETE_Button_Click(sender As Object, e As EventArgs) Handles BTN_DELETE.Click
         Dim EXIT_STATUS As Boolean = False
         If MsgBox("Confirm To Delete It?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
-        EXIT_STATUS = Cmd_Execute("Update Settings_VoucherPrefix Set Defaultprefix='" & Replace(DEFAULTPREFIX.Text, "'", "''") & "',Suffix='" & Replace(SUFFIX.Text, "'", "''") & "',Datesuffix='" & Replace(DATESUFFIX.Text, "'", "''") & "' Where FormName='" & Replace(FormName.Text, "'", "''") & "' And SubForm='" & Replace(SUBFORM.Text, "'", "''") & "'")
+        EXIT_STATUS = Cmd_Execute("Delete From Settings_VoucherPrefix Where FormName='" & Replace(FormName.Text, "'", "''") & "' And SubForm='" & Replace(SUBFORM.Text, "'", "''") & "'")
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -49,6 +49,7 @@ Public Class VOUCHERPREFIX
     Private Sub SUBFORM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SUBFORM.SelectedIndexChanged
         Dim dt_temp As New DataTable
         dt_temp = Get_Datatable("select Defaultprefix,Suffix,DateSuffix,IsNull(UserPrefix,'') from Settings_VoucherPrefix where subform='" & Replace(SUBFORM.Text, "'", "''") & "'")
+        DEFAULTPREFIX.Text = ""
         SUFFIX.Clear()
         DATESUFFIX.Clear()
         Userprefix.CheckState = CheckState.Unchecked
