@@ -27,11 +27,12 @@ Public Class frmAccount
             ' A name not in the list gives index -1, which leaves nothing selected.
             If Parenttxt.AccessibleName <> "" Then
                 Parenttxt.SelectedIndex = Parenttxt.Items.IndexOf(Parenttxt.AccessibleName)
-            Else
-                ' On an empty list this throws, and the catch swallows it.
+            ElseIf Parenttxt.SelectedIndex < 0 AndAlso Parenttxt.Items.Count > 0 Then
+                ' Keep a group already chosen above; otherwise take the first.
                 Parenttxt.SelectedIndex = 0
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub frmAddRoom_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
