@@ -49,7 +49,9 @@ Partial Public Class frmAddCustomer
         ' On a failed save the dialog stays open, and no image is written.
         If Retval = True Then
             ' The image is written only when Tag holds a path, after the row has been saved.
-            If TImage.Tag <> "" Then WriteImage(TImage.Tag, "Image", "ID=" & ID, "Master_Account", False, 512000L)
+            Dim imageID As Integer = ID
+            If ID = 0 And TImage.Tag <> "" Then imageID = SingleInteger("Select Max(ID) from Master_Account", False)
+            If TImage.Tag <> "" Then WriteImage(TImage.Tag, "Image", "ID=" & imageID, "Master_Account", False, 512000L)
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
 
