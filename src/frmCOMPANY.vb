@@ -16,9 +16,17 @@ Public Class frmCOMPANY
             Status = General_Class.Cmd_Execute("Update Master_Company SET Name='" & SqlText(NameTxt.Text) & "',Shortname='" & SqlText(ShortNameTxt.Text) & "',Address1='" & SqlText(Address1Txt.Text) & "',Address2='" & SqlText(Address2Txt.Text) & "',City='" & SqlText(CityTxt.Text) & "',Tin='" & SqlText(TinTxt.Text) & "',Register='" & SqlText(RegisterTxt.Text) & "',Mobile1='" & SqlText(Mobile1Txt.Text) & "',Mobile2='" & SqlText(Mobile2Txt.Text) & "',Pin='" & SqlText(PinTxt.Text) & "',Email='" & SqlText(EMailTxt.Text) & "',Website='" & SqlText(WebsiteTxt.Text) & "',Startdate='" & Format(Startdate.Value, "yyyy-MM-dd") & "',Enddate='" & Format(Enddate.Value, "yyyy-MM-dd") & "',Prefix='" & SqlText(Prefixtxt.Text) & "',Message=N'" & SqlText(Messagetxt.Text) & "' Where ID='" & SqlText(IDTxt.Text) & "'")
         End If
         If Status = True Then
-            ' Tag holds the path of a picked file. An empty or never-set Tag clears the stored
-            ' image.
-            If TImage.Tag <> "" Then General_Class.WriteImage(TImage.Tag, "Image", "ID=" & IDTxt.Text, "Master_Company", False, 1048576) Else General_Class.Cmd_Execute("Update Master_Company Set Image=Null Where ID=" & IDTxt.Text)
+            If Val(IDTxt.Text) = 0 Then
+                Dim DtNew As DataTable = General_Class.Get_Datatable("Select Max(ID) as ID From Master_Company")
+                If DtNew IsNot Nothing AndAlso DtNew.Rows.Count > 0 AndAlso Not IsDBNull(DtNew.Rows(0).Item("ID")) Then IDTxt.Text = DtNew.Rows(0).Item("ID")
+            End If
+            ' Tag holds the path of a picked file. An empty or never-set Tag with no picture shown
+            ' clears the stored image.
+            If TImage.Tag <> "" Then
+                General_Class.WriteImage(TImage.Tag, "Image", "ID=" & IDTxt.Text, "Master_Company", False, 1048576)
+            ElseIf TImage.Image Is Nothing Then
+                General_Class.Cmd_Execute("Update Master_Company Set Image=Null Where ID=" & IDTxt.Text)
+            End If
             MsgBox("PROCESS COMPLETED") : DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub
@@ -86,6 +94,7 @@ Public Class frmCOMPANY
 
     Private Sub BTN_RemoveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_RemoveImage.Click
         TImage.Image = Nothing
+        TImage.Tag = ""
     End Sub
 
     Private Sub BTNDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNDelete.Click
@@ -140,7 +149,7 @@ Public Class frmCOMPANY
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function GET_Servername() As String
