@@ -72,7 +72,7 @@ Public Class EVSANO_Line_Propery
 
 #End Region
 #Region "Appearance"
-    <Category("02.Appearance"), DefaultValue(5)> _
+    <Category("02.Appearance"), DefaultValue(True)> _
     Public Property L07_Visible() As Boolean
         Get
             Return EVSANO_Voucher._LVisible
@@ -143,7 +143,7 @@ Public Class EVSANO_Line_Propery
     ''' The total field width is stored as text and is not compared with the page width the way
     ''' L15_Size is.
     ''' </summary>
-    <Category("08.Total Field Width"), TypeConverter(GetType(ClsPrintOnPage))> _
+    <Category("08.Total Field Width")> _
     Public Property L16_LineWidth() As String
         Get
             Return EVSANO_Voucher._LTFWidth
