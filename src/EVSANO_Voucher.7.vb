@@ -152,7 +152,7 @@ Partial Public Class EVSANO_Voucher
             Exit Sub
         End If
         Dim ind As Integer = 0
-        _LTFWidth = General_Class.SingleInteger("Select Sum(Width) From EVSANO_Field_Settings Where Line_ID='" + _LLineID + "' ", False)
+        _LTFWidth = General_Class.SingleInteger("Select Sum(Width) From EVSANO_Field_Settings Where Line_ID='" + dt.Rows(ind)("Line_ID").ToString + "' ", False)
         _FFieldID = dt.Rows(ind)("ID")
         _PBillID = dt.Rows(ind)("Bill_ID")
         _LLineID = dt.Rows(ind)("Line_ID")
