@@ -609,6 +609,22 @@ Public Class AccountsTests
         Assert.Equal("Invalid Debit", g.Rows(0).Cells(1).ErrorText)
     End Sub
 
+    <Fact>
+    Public Sub Daily_entry_row_without_an_account_is_not_saved()
+        App.Click(main.AC_DAYBOOK_ENTRY)
+        Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
+        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, 7)
+        App.Pump()
+        Press(Ctl(Of Control)(f, "BTNEdit"))
+        Dim g As DataGridView = f.Pgrid
+        ' The narration starts the row; the amount is typed and no account is picked.
+        TypeCell(g, g.NewRowIndex, 3, "NO ACCOUNT")
+        TypeCell(g, 0, 1, "500")
+        Press(Ctl(Of Control)(f, "BTNSave"))
+        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Daybook_Entry Where Date='2026-01-07'")))
+        Assert.Equal("Invalid DEBITACCOUNT", g.Rows(0).Cells(0).ErrorText)
+    End Sub
+
     <Theory>
     <InlineData("91.6", "6000", "60000", 10.0, 10.917)>
     <InlineData("", "5000", "45000", 9.0, 9.0)>
