@@ -346,7 +346,7 @@ Public Class TaxBackupPrintTests
         Dim db = "J10EJSON"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
-        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO TRADERS',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO ""GOLD"" TRADERS',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
         For Each v In {"SI-1", "SI-2", "SI-3"}
             SeedBill(db, "Sales", v, New Date(2026, 8, 10), m, 500)
         Next
@@ -373,6 +373,8 @@ Public Class TaxBackupPrintTests
             Assert.Contains("""No"": ""SI-2""", text)
             Assert.DoesNotContain("SI-3", text)
             Assert.Contains("""SellerDtls"": {""Gstin"": ""33AAAAA0000A1Z5""", text)
+            ' A quote in the shop's name stays text inside the JSON string.
+            Assert.Contains("""LglNm"": ""SELNO \""GOLD\"" TRADERS""", text)
             Assert.Contains("""BuyerDtls"": {""Gstin"": ""33CCCCC2222C1Z7""", text)
             Assert.Contains("""Qty"": 2,", text)
         Finally
