@@ -110,6 +110,7 @@ Partial Public Class MASTER_BATCH
                 DGV.Rows(I).Cells("BSize").Tag = DT.Rows(I)("Size")
                 DGV.Rows(I).Cells("BStyle").Tag = DT.Rows(I)("Style")
                 DGV.Rows(I).Cells("BPattern").Tag = DT.Rows(I)("Pattern")
+                DGV.Rows(I).Cells("BManufacturer").Tag = DT.Rows(I)("Manufacturer")
                 DGV.Rows(I).Cells("BManufacturer").Value = DT.Rows(I)("ManufacturerName")
                 DGV.Rows(I).Cells("BSize").Value = DT.Rows(I)("SizeName")
                 DGV.Rows(I).Cells("BStyle").Value = DT.Rows(I)("StyleName")
