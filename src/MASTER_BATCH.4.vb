@@ -42,16 +42,15 @@ Partial Public Class MASTER_BATCH
         Catch ex As Exception
 
         End Try
-        Dim HIGHLIGHT As Integer = 0
+        Dim HIGHLIGHT As Integer = 1
         ' AccessibleDescription works as the mode flag: "EDIT" updates existing rows and "NEW"
         ' inserts them.
         If Me.AccessibleDescription = "EDIT" Then
             Dim Result As Boolean = False
             For IV As Integer = 0 To DGV.Rows.Count - 1
-                ' Only rows whose header cell is orange are updated. HIGHLIGHT ends up holding the
-                ' state of the last row only.
+                ' Only rows whose header cell is orange are updated. HIGHLIGHT stays 1 only when
+                ' no row is.
                 If DGV.Rows(IV).HeaderCell.Style.BackColor <> Color.Orange Then
-                    HIGHLIGHT = 1
                     Continue For
                 Else
                     HIGHLIGHT = 0
@@ -63,8 +62,8 @@ Partial Public Class MASTER_BATCH
                 If Val(DGV.Rows(IV).Tag) = 0 Then Continue For
                 STR = "UPDATE Master_BatchList SET Purity='" & SqlText(DGV.Rows(IV).Cells("Purity").Value) & "',BDescription='" & SqlText(DGV.Rows(IV).Cells("BDescription").Value) & "',BWeight='" & SqlText(DGV.Rows(IV).Cells("BWeight").Value) & "',HUID='" & SqlText(DGV.Rows(IV).Cells(HUID.Name).Value) & "',Wastages='" & SqlText(DGV.Rows(IV).Cells("Wastages").Value) & "',MakingCharge='" & SqlText(DGV.Rows(IV).Cells(MakingCharges.Name).Value) & "',StoneWeight='" & Val(DGV.Rows(IV).Cells("StoneWeight").Value) & "',SALESRATE='" & SqlText(DGV.Rows(IV).Cells("BSALESRATE").Value) & "',PURCHASERATE='" & SqlText(DGV.Rows(IV).Cells("BPURCHASERATE").Value) & "',MRP='" & SqlText(DGV.Rows(IV).Cells("BMRP").Value) & "',PTAX=" & SqlNumber(DGV.Rows(IV).Cells("BPTAX").Tag) & ",DISCOUNT='" & Val(DGV.Rows(IV).Cells("BDISCOUNT").Value) & "',MANUFACTURER=" & SqlNumber(DGV.Rows(IV).Cells("BManufacturer").Tag) & ",SIZE=" & SqlNumber(DGV.Rows(IV).Cells("BSize").Tag) & ",PATTERN=" & SqlNumber(DGV.Rows(IV).Cells("BPattern").Tag) & ",STYLE=" & SqlNumber(DGV.Rows(IV).Cells("BStyle").Tag) & " ,Supplier=" & SqlNumber(DGV.Rows(IV).Cells(BSupplier.Name).Tag) & " ,Location=" & SqlNumber(DGV.Rows(IV).Cells(Location.Name).Tag) & "   WHERE ID='" & Val(DGV.Rows(IV).Tag) & "'"
 
-                ' Result keeps only the outcome of the last executed row.
-                Result = Cmd_Execute(STR)
+                ' Result is True once any executed row succeeds.
+                Result = Cmd_Execute(STR) Or Result
             Next
             If Result = True Then
                 MsgBox("Update Successfully")
