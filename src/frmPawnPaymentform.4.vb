@@ -134,7 +134,7 @@ Partial Public Class frmPawnPaymentform
 
     Private Sub LabelControl3_Click(sender As Object, e As EventArgs) Handles LabelControl3.Click, PictureBox1.Click
         Dim f1 As New OpenFileDialog()
-        f1.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+        f1.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png"
         If f1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PictureBox1.ImageLocation = f1.FileName
             PictureBox1.Tag = f1.FileName
