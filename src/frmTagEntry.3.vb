@@ -67,7 +67,7 @@ Partial Public Class frmTagEntry
     Private Sub GroupControl5_CustomButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl5.CustomButtonClick
         If e.Button.Properties.Caption = "Add" Then
             Dim opd As New OpenFileDialog()
-            opd.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+            opd.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png"
             If opd.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 TImage.ImageLocation = (opd.FileName)
