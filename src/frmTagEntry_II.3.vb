@@ -86,7 +86,7 @@ Partial Public Class frmTagEntry_II
     Private Sub GroupControl5_CustomButtonClick(sender As System.Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) Handles GroupControl5.CustomButtonClick
         If e.Button.Properties.Caption = "Add" Then
             Dim op As New OpenFileDialog
-            op.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+            op.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png"
             If op.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' ImageLocation shows the picture, and Tag keeps the chosen path.
                 TImage.ImageLocation = op.FileName
