@@ -95,9 +95,9 @@ Partial Public Class MASTER_PURCHASE
         Dim k As Boolean = False
         For i = 0 To PGrid.ColumnCount - 1
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & SalesType_Text.Replace("'", "''") & "'", False) = 0 Then
-                k = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text.Replace("'", "''") & "','" & PGrid.Columns(i).Name.Replace("'", "''") & "','" & PGrid.Columns(i).Width & "','" & PGrid.Columns(i).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')")
+                k = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & SalesType_Text.Replace("'", "''") & "','" & PGrid.Columns(i).Name.Replace("'", "''") & "','" & PGrid.Columns(i).Width & "','" & PGrid.Columns(i).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')") AndAlso (i = 0 OrElse k)
             Else
-                k = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & SalesType_Text.Replace("'", "''") & "'")
+                k = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & SalesType_Text.Replace("'", "''") & "'") AndAlso (i = 0 OrElse k)
             End If
         Next
         If k = True Then MsgBox("Template Saved") Else MsgBox("Try Again! Failed")
