@@ -146,9 +146,9 @@ Partial Public Class Master_Purchase_SUPERMART
         Dim GridName As String = SqlText("SM_" & Salestype.Text)
         For i = 0 To PGrid.ColumnCount - 1
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & GridName & "'", False) = 0 Then
-                k = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridName & "','" & PGrid.Columns(i).Name.Replace("'", "''") & "','" & PGrid.Columns(i).Width & "','" & PGrid.Columns(i).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')")
+                k = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridName & "','" & PGrid.Columns(i).Name.Replace("'", "''") & "','" & PGrid.Columns(i).Width & "','" & PGrid.Columns(i).HeaderText.Replace("'", "''") & "','" & PGrid.Columns(i).Visible & "','" & PGrid.Columns(i).DisplayIndex & "')") AndAlso (i = 0 OrElse k)
             Else
-                k = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & GridName & "'")
+                k = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(i).Width & "' Where Field='" & PGrid.Columns(i).Name.Replace("'", "''") & "' And GridName='" & GridName & "'") AndAlso (i = 0 OrElse k)
             End If
         Next
         If k = True Then MsgBox("Template Saved") Else MsgBox("Try Again! Failed")
