@@ -216,7 +216,7 @@ Partial Public Class Master_Salesreturn_Jwellary
         Dim QGridName As String = Replace("JL_" & Salestype.Text, "'", "''")
         Cmd_Execute("Delete from GridAdjustment Where GridName='" & QGridName & "'")
         For I As Integer = 0 To PGrid.ColumnCount - 1
-            Save = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & QGridName & "','" & Replace(PGrid.Columns(I).Name, "'", "''") & "','" & PGrid.Columns(I).Width & "','" & Replace(PGrid.Columns(I).HeaderText, "'", "''") & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')")
+            Save = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & QGridName & "','" & Replace(PGrid.Columns(I).Name, "'", "''") & "','" & PGrid.Columns(I).Width & "','" & Replace(PGrid.Columns(I).HeaderText, "'", "''") & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')") AndAlso (I = 0 OrElse Save)
         Next
         If Save = True Then
             MsgBox("Template Saved")
