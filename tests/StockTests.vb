@@ -78,6 +78,27 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Unit_saved_again_with_a_new_quantity_stays_one_unit()
+        Dim main = Login()
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dialogs.OnDialog(Of MASTER_Unit)(
+            Sub(f)
+                f.NameTxt.Text = "BOX"
+                f.RateTxt.Text = "1"
+                Press(f.BTNSave)
+                ' The unit just saved is still on the form; its quantity is corrected and saved again.
+                f.RateTxt.Text = "12"
+                Press(f.BTNSave)
+                f.Close()
+            End Sub)
+        Press(pm.SimpleButton1)
+        CloseChildren(main)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(company.Value, "Select Count(*) From Master_Unit Where Name='BOX'")))
+        Assert.Equal(12D, CDec(SqlStandIn.Scalar(company.Value, "Select Qty From Master_Unit Where Name='BOX'")))
+    End Sub
+
+    <Fact>
     Public Sub Stock_analysis_refreshes_and_previews_the_pivot()
         Dim main = Login()
         App.Click(main.PR_STOCK_ANALYSIS)
