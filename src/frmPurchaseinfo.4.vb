@@ -48,6 +48,7 @@ Partial Public Class frmPurchaseinfo
                 LFullName.Text = (SingleString("Select Name From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'"))
                 LAddress.Text = (SingleString("Select Address1 From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'"))
                 LCity.Text = (SingleString("Select City From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'"))
+                LPhone.Text = ""
             Else
                 TAccount.Text = (SingleString("Select Name From Master_Account Where ID='" & TAccount.Tag & "'"))
                 LFullName.Text = (SingleString("Select FullName From Master_Account Where ID='" & TAccount.Tag & "'"))
