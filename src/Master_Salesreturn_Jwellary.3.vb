@@ -25,8 +25,7 @@ Partial Public Class Master_Salesreturn_Jwellary
 
     Public Sub Accountinfor()
         Try
-            ' A tag of 0 or 37 both fall back to the cash account. In this branch LPhone is not
-            ' set, so it keeps whatever text it already had.
+            ' A tag of 0 or 37 both fall back to the cash account.
             If Val(TAccount.Tag) = 0 Or Val(TAccount.Tag) = 37 Then
                 ' The cash account is the lowest ID among non-group accounts with AccountType 1.
                 ' The shown text is the company's name and address, not the account's.
@@ -35,6 +34,7 @@ Partial Public Class Master_Salesreturn_Jwellary
                 LFullName.Text = SingleString("Select Name From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
                 LAddress.Text = SingleString("Select Address1 From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
                 LCity.Text = SingleString("Select City From Master_Company Where ID='" & MAINFORM.CompanyName.Tag & "'")
+                LPhone.Text = ""
             Else
                 TAccount.Text = SingleString("Select ShortName From Master_Account Where ID='" & TAccount.Tag & "'")
                 LFullName.Text = SingleString("Select FullName From Master_Account Where ID='" & TAccount.Tag & "'")
