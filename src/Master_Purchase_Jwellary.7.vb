@@ -34,8 +34,8 @@ Partial Public Class Master_Purchase_Jwellary
                     ' In PURCHASE_6 only, a blank rate on a weight-wise line is filled from the
                     ' current gold or silver label. If both names match, silver wins because it is
                     ' assigned last.
-                    If PGrid.Rows(RN).Cells(Me.ProductType.Name).Value.ToString.Contains("Gold") Then PGrid.Rows(RN).Cells(Me.PurchaseRate.Name).Value = LGold.Text
-                    If PGrid.Rows(RN).Cells(Me.ProductType.Name).Value.ToString.Contains("Silver") Then PGrid.Rows(RN).Cells(Me.PurchaseRate.Name).Value = LSilver.Text
+                    If Convert.ToString(PGrid.Rows(RN).Cells(Me.ProductType.Name).Value).Contains("Gold") Then PGrid.Rows(RN).Cells(Me.PurchaseRate.Name).Value = LGold.Text
+                    If Convert.ToString(PGrid.Rows(RN).Cells(Me.ProductType.Name).Value).Contains("Silver") Then PGrid.Rows(RN).Cells(Me.PurchaseRate.Name).Value = LSilver.Text
                 End If
             End If
             UnitRate = Val(PGrid.Rows(RN).Cells("PurchaseRate").Value)
@@ -47,6 +47,7 @@ Partial Public Class Master_Purchase_Jwellary
             DISCOUNTRATE = Val(PGrid.Rows(RN).Cells("DiscountRate").Value)
             ' For example, 2 percent of 50000 gives 1000, which is stored in DiscountAmount.
             Discount = (DISCOUNTRATE / 100) * PieceAmount
+            PieceAmount = PieceAmount - Discount
             PGrid.Rows(RN).Cells("DiscountAmount").Value = Discount
             ' The tax percent comes from the Tag of the TAXAmount cell. For example, a Tag of 3 on
             ' 50000 gives 1500.
@@ -93,7 +94,7 @@ Partial Public Class Master_Purchase_Jwellary
                 ' This needs an exact, case-insensitive match on GOLD or SILVER. The Contains test
                 ' in RowSummations also matches longer type names, so those lines get a rate there
                 ' but are not added to either metal total here.
-                If PGrid.Rows(I).Cells(Me.ProductType.Name).Value.ToString.ToUpper = "GOLD" Then GOLDWEIGHT += Val(PGrid.Rows(I).Cells(Me.NetWeight.Name).Value) Else If PGrid.Rows(I).Cells(Me.ProductType.Name).Value.ToString.ToUpper = "SILVER" Then SILVERWEIGHT += Val(PGrid.Rows(I).Cells(Me.NetWeight.Name).Value)
+                If Convert.ToString(PGrid.Rows(I).Cells(Me.ProductType.Name).Value).ToUpper = "GOLD" Then GOLDWEIGHT += Val(PGrid.Rows(I).Cells(Me.NetWeight.Name).Value) Else If Convert.ToString(PGrid.Rows(I).Cells(Me.ProductType.Name).Value).ToUpper = "SILVER" Then SILVERWEIGHT += Val(PGrid.Rows(I).Cells(Me.NetWeight.Name).Value)
             Next
             LSilverWeight.Text = Math.Round(SILVERWEIGHT, 3)
             LGoldWeight.Text = Math.Round(GOLDWEIGHT, 3)
@@ -127,7 +128,7 @@ Partial Public Class Master_Purchase_Jwellary
         If Val(PGrid.Rows(RowIndex).Cells("Product").Tag) = 0 Or PGrid.Rows(RowIndex).Cells("Product").Value = "" Then PGrid.Rows(RowIndex).Cells("Product").ErrorText = "Invalid Product" : ErrorList &= "Product;" : Error_Count = True Else PGrid.Rows(RowIndex).Cells("Product").ErrorText = ""
         ' BASE rows skip the batch check.
         If PGrid.Rows(RowIndex).Cells("BatchNO").Value <> "BASE" Then
-            If PGrid.Rows(RowIndex).Cells("BatchNO").Value.ToString = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = "Invalid BatchNO" : ErrorList &= "BatchNO;" : Error_Count = True Else PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = ""
+            If Convert.ToString(PGrid.Rows(RowIndex).Cells("BatchNO").Value) = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = "Invalid BatchNO" : ErrorList &= "BatchNO;" : Error_Count = True Else PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = ""
         End If
         ' Weight must be positive only for products flagged with a weight scale.
         If Val(PGrid.Rows(RowIndex).Cells("Weightscale").Tag) = 1 Then
