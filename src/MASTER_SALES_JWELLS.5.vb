@@ -178,7 +178,7 @@ Partial Public Class MASTER_SALES_JWELLS
         If IsDBNull(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) Then
         ElseIf PGrid.Rows(RowIndex).Cells("BatchNO").Tag = Nothing Then
         Else
-            If PGrid.Rows(RowIndex).Cells("BatchNO").Value.ToString = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
+            If Convert.ToString(PGrid.Rows(RowIndex).Cells("BatchNO").Value) = "" Or Val(PGrid.Rows(RowIndex).Cells("BatchNO").Tag) = 0 Then
                 PGrid.Rows(RowIndex).Cells("BatchNO").ErrorText = "Invalid BatchNO"
                 ErrMessage = ErrMessage & "BatchNO;"
                 Bool_Change = True
