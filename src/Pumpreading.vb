@@ -455,6 +455,9 @@ Public Class Pumpreading
             ' panel.
             DR_Gen.TopLevel = False
             REP_Panel.Dock = DockStyle.Fill
+            Do While REP_Panel.Controls.Count > 0
+                REP_Panel.Controls(0).Dispose()
+            Loop
             REP_Panel.Controls.Clear()
             REP_Panel.Controls.Add(DR_Gen)
             DR_Gen.Show()
