@@ -440,6 +440,13 @@ Public Class PrintTests
         Printer.AnswerPrintDialog()
         ClickOn(pr.LPrint)
         Assert.Matches("CASH BILLS +12360\.00", Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single())
+        ' Print range Selection (the page shown): that one page, with its rows and no extra page after it.
+        t0 = Date.Now
+        Printer.AnswerPrintDialog(range:="&Selection")
+        ClickOn(pr.LPrint)
+        Dim shown = Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single()
+        Assert.Matches("CASH BILLS +12360\.00", shown)
+        Assert.Equal(1, shown.Count(Function(c) c = ChrW(12)))
     End Sub
 
     ''' <summary>Reports > Sales Bill Summary for the financial year, with the saved bills SI-7 and SI-8.</summary>

@@ -39,8 +39,8 @@ Public Module Printer
         End Using
     End Function
 
-    ''' <summary>Answers the next print dialog: the printer is picked from its list and OK pressed. The list it showed is returned, filled once answered.</summary>
-    Public Function AnswerPrintDialog(Optional name As String = "PDF") As List(Of String)
+    ''' <summary>Answers the next print dialog: the printer is picked from its list, the print range (a radio button's text, e.g. "&amp;Selection") where one is given, and OK pressed. The list it showed is returned, filled once answered.</summary>
+    Public Function AnswerPrintDialog(Optional name As String = "PDF", Optional range As String = Nothing) As List(Of String)
         Dim listed As New List(Of String)
         Dialogs.OnDialog(Of Form)(
             Sub(f)
@@ -48,6 +48,7 @@ Public Module Printer
                 Dim box = all.OfType(Of ComboBox)().First()
                 listed.AddRange(box.Items.Cast(Of Object)().Select(Function(x) CStr(x)))
                 box.SelectedItem = name
+                If range IsNot Nothing Then all.OfType(Of RadioButton)().First(Function(r) r.Text = range).Checked = True
                 all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
             End Sub,
             Function(f) f.Text = "Print" AndAlso f.GetType().Namespace = "System.Windows.Forms")
