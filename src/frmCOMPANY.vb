@@ -82,7 +82,7 @@ Public Class frmCOMPANY
         RegisterTxt.Text = "" : Mobile1Txt.Text = "" : Mobile2Txt.Text = "" : PinTxt.Text = "" : EMailTxt.Text = "" : WebsiteTxt.Text = "" : TImage.Image = Nothing : Startdate.Value = Today : Enddate.Value = Today
     End Sub
 
-    Private Sub TImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TImage.Click
         Dim o As New OpenFileDialog
         o.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png;"
         If o.ShowDialog = Windows.Forms.DialogResult.OK Then
