@@ -149,6 +149,19 @@ Public Class CompanyHomeTests
         Dim db = SqlStandIn.NewCompany("CH_EDIT")
         Dim main = LoginTo(db)
         Dialogs.Clear()
+        ' The company's logo is picked in its window and saved; the edit below of its other details keeps it.
+        Dim logo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-" & Guid.NewGuid().ToString("N") & ".png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(logo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        OnForm(Of SelnoNix.frmCOMPANY)(
+            Sub(f)
+                TaxBackupPrintTests.AnswerFileDialog(logo)
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.TImage, {EventArgs.Empty})
+                f.BTN_COMPANY.PerformClick()
+                If f.Visible Then f.Close()
+            End Sub)
+        App.Click(main.Menu_Company)
         Dim loadedName = ""
         OnForm(Of SelnoNix.frmCOMPANY)(
             Sub(f)
@@ -165,6 +178,8 @@ Public Class CompanyHomeTests
         Assert.Equal("12 East Masi Street", SqlStandIn.Scalar(db, "Select Address1 From Master_Company Where ID=1"))
         Assert.Equal("O'Madurai", SqlStandIn.Scalar(db, "Select City From Master_Company Where ID=1"))
         Assert.Equal("EM", SqlStandIn.Scalar(db, "Select Prefix From Master_Company Where ID=1"))
+        Assert.Equal(IO.File.ReadAllBytes(logo), TryCast(SqlStandIn.Scalar(db, "Select Image From Master_Company Where ID=1"), Byte()))
+        IO.File.Delete(logo)
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("PROCESS COMPLETED"))
     End Sub
 
