@@ -119,6 +119,10 @@ Public Class AccountsTests
 
     <Fact>
     Public Sub Customer_is_saved_and_found_again_in_the_list()
+        Dim photo = IO.Path.Combine(IO.Path.GetTempPath(), "ravi-" & Guid.NewGuid().ToString("N") & ".png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
         App.Click(main.AC_CUSTOMER)
         Dim list = Child(Of SelnoNix.frmMastercustomer)()
         Dialogs.OnDialog(Of SelnoNix.frmAddCustomer)(
@@ -126,11 +130,16 @@ Public Class AccountsTests
                 f.Fullnametxt.Text = "RAVI KUMAR"
                 f.CityTxt.Text = "MADURAI"
                 f.Phone1txt.Text = "9876543210"
+                ' A photo, as the picker leaves it: shown from the file, whose path is in Tag.
+                f.TImage.ImageLocation = photo
+                f.TImage.Tag = photo
                 f.OK_Button.PerformClick()
                 If f.Visible Then f.Close()
             End Sub)
         Press(list.BTN_Newaccount)
         Assert.Equal("MADURAI", CStr(Q("Select City From Master_Account Where Fullname='RAVI KUMAR' And AccountType=3")))
+        Assert.Equal(IO.File.ReadAllBytes(photo), TryCast(Q("Select Image From Master_Account Where Fullname='RAVI KUMAR'"), Byte()))
+        IO.File.Delete(photo)
         Assert.Equal("SUNDRY DEBTORS", CStr(Q("Select Parent From Master_Account Where Fullname='RAVI KUMAR'")))
         Assert.Contains(Ctl(Of DataGridView)(list, "DGV").Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value).StartsWith("RAVI KUMAR"))
     End Sub
