@@ -603,35 +603,22 @@ Public Class AccountsTests
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored Successfully"))
     End Sub
 
-    <Fact>
-    Public Sub Daily_entry_row_without_an_amount_is_not_saved()
+    ''' <summary>A daily entry row with no amount, or with no account picked, is refused: nothing is saved and the cell is marked.</summary>
+    <Theory>
+    <InlineData(5, 0, "CAS", 3, "NO AMOUNT", 1, "Invalid Debit")>
+    <InlineData(7, 3, "NO ACCOUNT", 1, "500", 0, "Invalid DEBITACCOUNT")>
+    Public Sub Daily_entry_row_without_an_amount_or_an_account_is_not_saved(day As Integer, firstColumn As Integer, firstText As String, secondColumn As Integer, secondText As String, markedColumn As Integer, mark As String)
         App.Click(main.AC_DAYBOOK_ENTRY)
         Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
-        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, 5)
+        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, day)
         App.Pump()
         Press(Ctl(Of Control)(f, "BTNEdit"))
         Dim g As DataGridView = f.Pgrid
-        TypeCell(g, g.NewRowIndex, 0, "CAS")
-        TypeCell(g, 0, 3, "NO AMOUNT")
+        TypeCell(g, g.NewRowIndex, firstColumn, firstText)
+        TypeCell(g, 0, secondColumn, secondText)
         Press(Ctl(Of Control)(f, "BTNSave"))
-        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Daybook_Entry Where Date='2026-01-05'")))
-        Assert.Equal("Invalid Debit", g.Rows(0).Cells(1).ErrorText)
-    End Sub
-
-    <Fact>
-    Public Sub Daily_entry_row_without_an_account_is_not_saved()
-        App.Click(main.AC_DAYBOOK_ENTRY)
-        Dim f = Child(Of SelnoNix.DAYBOOKENTRY)()
-        Ctl(Of DateTimePicker)(f, "TDate").Value = New Date(2026, 1, 7)
-        App.Pump()
-        Press(Ctl(Of Control)(f, "BTNEdit"))
-        Dim g As DataGridView = f.Pgrid
-        ' The narration starts the row; the amount is typed and no account is picked.
-        TypeCell(g, g.NewRowIndex, 3, "NO ACCOUNT")
-        TypeCell(g, 0, 1, "500")
-        Press(Ctl(Of Control)(f, "BTNSave"))
-        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Daybook_Entry Where Date='2026-01-07'")))
-        Assert.Equal("Invalid DEBITACCOUNT", g.Rows(0).Cells(0).ErrorText)
+        Assert.Equal(0L, Convert.ToInt64(Q("Select Count(*) From Daybook_Entry Where Date='" & Format(New Date(2026, 1, day), "yyyy-MM-dd") & "'")))
+        Assert.Equal(mark, g.Rows(0).Cells(markedColumn).ErrorText)
     End Sub
 
     <Theory>
