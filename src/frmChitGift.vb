@@ -104,7 +104,12 @@ Partial Public Class frmChitGift
                 ElseIf GQty >= 3 Then
                     ' From the third gift on, only the first three term parts are summed before
                     ' the issued amount is subtracted.
-                    Dim FinalValue As Decimal = Val(LTerm.Text.ToString.Split("+")(0)) + Val(LTerm.Text.ToString.Split("+")(1)) + Val(LTerm.Text.ToString.Split("+")(2)) - Val(IssuedValue.Text)
+                    Dim Parts() As String = LTerm.Text.ToString.Split("+")
+                    Dim FinalValue As Decimal = 0
+                    For p As Integer = 0 To Math.Min(3, Parts.Length) - 1
+                        FinalValue = FinalValue + Val(Parts(p))
+                    Next
+                    FinalValue = FinalValue - Val(IssuedValue.Text)
                     CGiftValue.Text = Val(FinalValue)
                 End If
             Else
@@ -168,6 +173,9 @@ Partial Public Class frmChitGift
         GiftAmount = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, LTerm.Text, "OK")
         Dim Value As Decimal = 0
         Dim Count As Decimal = 0
+        Dim OldTerm As String = LTerm.Text
+        Dim OldGiftValue As String = LGiftValue.Text
+        Dim OldGiftno As String = LGiftno.Text
         If GiftAmount.ToString.Contains("+") = True Then
             Value = 0
             ' Value is the sum of the "+" parts and Count is how many parts there are. For
@@ -192,12 +200,20 @@ Partial Public Class frmChitGift
             If General_Class.Cmd_Execute("Update  ChitGroup SEt Giftvalue='" & Val(LGiftValue.Text) & "',GiftCount='" & Val(Count) & "',GiftTerm='" & GiftAmount.Replace("'", "''") & "' Where ID='" & Val(LChitGroup.Tag) & "'") = True Then
 
                 If LTerm.Text.ToString.Contains("+") = True Then
-                    CGiftValue.Text = LTerm.Text.ToString.Split("+")(Val(LGift.Text) - 1)
+                    If Val(LGift.Text) - 1 < LTerm.Text.ToString.Split("+").Count Then
+                        CGiftValue.Text = LTerm.Text.ToString.Split("+")(Val(LGift.Text) - 1)
+                    Else
+                        CGiftValue.Text = 0
+                    End If
                 Else
                     CGiftValue.Text = Val(LTerm.Text)
                 End If
             End If
 
+        Else
+            LTerm.Text = OldTerm
+            LGiftValue.Text = OldGiftValue
+            LGiftno.Text = OldGiftno
         End If
     End Sub
 
