@@ -87,9 +87,10 @@ Partial Public Class frmChitMembers
                                     Dim value As Integer = General_Class.SingleInteger("Select amount from Chitgroup Where id='" & Val(ChitGroup) & "'", False)
                                     Dim GName As String = General_Class.SingleString("Select Name from Chitgroup Where id='" & Val(ChitGroup) & "'")
                                     Dim SNO As Integer = CMe + 1
+                                    Dim ChitSerial As Integer = General_Class.SingleInteger("Select IsNull(Max(ChitSNo),0) from ChitReceipt Where ChitMemberID='" & CHI & "'", False)
 
                                     For i = SNO To CG
-                                        General_Class.Cmd_Execute("Insert Into ChitReceipt( SNo,Name,ChitSNo,ChitmemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) select " & i & " as SNo,'" & GName.Replace("'", "''") & "/" & Sno & "/" & i & "' as Name," & Sno & " as  ChitSNo," & CHI & " as ChitmemberID,ID as Chitgroup,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Amount END as ChitValue,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Due END Due,0 as NetPay,(Select DATEADD(MONTH ," & i - 1 & ",Date) FROM Chitmembers Where ID=" & CHI & ") as Paymentdate,'" & AccountID & "' from chitgroup c Where ID='" & Val(ChitGroup) & "'")
+                                        General_Class.Cmd_Execute("Insert Into ChitReceipt( SNo,Name,ChitSNo,ChitmemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) select " & i & " as SNo,'" & GName.Replace("'", "''") & "/" & ChitSerial & "/" & i & "' as Name," & ChitSerial & " as  ChitSNo," & CHI & " as ChitmemberID,ID as Chitgroup,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Amount END as ChitValue,Case When '" & LChitCategory.Text.Replace("'", "''") & "'='FLEXI CASH' THEN '" & Val(LDueAmount.Text) & "' ELSE  Due END Due,0 as NetPay,(Select DATEADD(MONTH ," & i - 1 & ",Date) FROM Chitmembers Where ID=" & CHI & ") as Paymentdate,'" & AccountID & "' from chitgroup c Where ID='" & Val(ChitGroup) & "'")
                                     Next
                                 End If
                                 General_Class.Cmd_Execute("Update ChitReceipt Set  Name=(Select Name from Chitgroup Where ChitReceipt.ChitGroup =ID) +'/'+Convert(nvarchar(10),ChitSNo) +'/'+Convert(nvarchar(10),SNo)  ,ChitValue=(Select Amount  from Chitgroup Where ChitReceipt.ChitGroup =ID) ,Due=(Select Due   from Chitgroup Where ChitReceipt.ChitGroup =ID) Where ChitmemberID='" & ChitMemberID & "'")
@@ -122,7 +123,7 @@ Partial Public Class frmChitMembers
                 LGift.Text = Val(LGift.Text) + Val(A.Rows(i).Item("Qty"))
             Next
         Catch ex As Exception
-
+            General_Class.Cus_Msg_Box("Error", ex.Message, False, "", "OK")
         End Try
 
     End Sub
@@ -155,7 +156,7 @@ Partial Public Class frmChitMembers
 
     Private Sub LGiftValue_Click(sender As Object, e As EventArgs) Handles LGiftValue.Click
         Dim GiftValue As Decimal = 0
-        GiftValue = General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, "", "OK")
+        GiftValue = Val(General_Class.Cus_Msg_Box("Enter Gift Value:", "Enter Gift", True, "", "OK"))
 
         If ChitMemberID = 0 Then
             LGiftValue.Text = GiftValue
@@ -171,7 +172,7 @@ Partial Public Class frmChitMembers
 
     Private Sub LGiftno_Click(sender As Object, e As EventArgs) Handles LGiftno.Click
         Dim giftno As Decimal = 0
-        giftno = General_Class.Cus_Msg_Box("Enter Gift Qty:", "Enter Gift", True, "", "OK")
+        giftno = Val(General_Class.Cus_Msg_Box("Enter Gift Qty:", "Enter Gift", True, "", "OK"))
 
         If ChitMemberID = 0 Then
             LGiftno.Text = giftno
@@ -198,6 +199,10 @@ Partial Public Class frmChitMembers
                 If 0 = General_Class.SingleInteger("select Count(*) from Chit_AccountLedger Where chitno='" & LChitNo.Text.Replace("'", "''") & "' and (vno<>'' And vno<>'ob')", False) Then
                     If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & TOpeningBalance.Text & " To " & receipt, False, "", "YESNO") = "YES" Then
                         Dim ampSplit() As String = receipt.ToString.Split(",")
+                        If ampSplit.Any(Function(s) Not s.Contains("+")) Then
+                            General_Class.Cus_Msg_Box("Invalid Entry", "Each receipt must be entered as Amount+Date", False, "", "OK")
+                            Exit Sub
+                        End If
                         For k = 0 To ampSplit.Count - 1
                             Dim Receiptno As Decimal = Val(ampSplit(k).Split("+")(0))
                             Dim Receiptdate As String = ampSplit(k).Split("+")(1)
@@ -225,12 +230,13 @@ Partial Public Class frmChitMembers
             LMonths.Text = Val(General_Class.Cus_Msg_Box("Enter Months:", "Enter Months", True, Val(LMonths.Text), "OK"))
             Dim Schemevalue As Decimal = 0
             Schemevalue = Val(General_Class.Cus_Msg_Box("Enter ChitValue:", "Enter ChitValue", True, Val(LDueAmount.Text), "OK"))
+            Dim OldDue As Decimal = Val(LDueAmount.Text)
 
             LDueAmount.Text = Schemevalue
             LSchemeValue.Text = Schemevalue
             If ChitMemberID <> 0 Then
-                If Not Val(LDueAmount.Text) = 0 Then
-                    If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & Val(LDueAmount.Text) & " To " & Schemevalue, False, "", "YESNO") = "YES" Then
+                If Not Schemevalue = 0 Then
+                    If General_Class.Cus_Msg_Box("Confirm to Update", "Update " & OldDue & " To " & Schemevalue, False, "", "YESNO") = "YES" Then
                         LDueAmount.Text = Schemevalue
                         If General_Class.Cmd_Execute("Update Chitreceipt Set ChitValue='" & Val(LSchemeValue.Text) & "',Months='" & Val(LMonths.Text) & "',Due='" & Val(LDueAmount.Text) & "' Where ChitMemberID ='" & ChitMemberID & "' ") Then
                             Me.DialogResult = Windows.Forms.DialogResult.OK
