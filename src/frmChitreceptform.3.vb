@@ -86,6 +86,7 @@ Partial Public Class frmChitreceptform
             PPaid.Text = TotalCTPaid
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
