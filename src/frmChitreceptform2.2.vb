@@ -160,7 +160,7 @@ Partial Public Class frmChitreceptform2
 
             ' Settled instalments are left out by Balance<>0. For FLEXI CASH the due is the first
             ' instalment's Due spread over Months, for example 12000 / 12 = 1000.
-            DT = Get_Datatable("Select Top(" & TopL & ") Name,SNo,ID as ChitReceiptID,ChitGroup,DATENAME (Month,Paymentdate)+'-'+DATENAME (YEAR,Paymentdate) as Duefor,(Select Scheme from ChitGroup where ID=M.Chitgroup) as Scheme ,ChitMemberID,AccountID,Chitvalue as Chitamount, (Select Case When Scheme='FLEXI CASH' Then (Select Max(Due)/Max(Months)  from Chitreceipt Where Sno=1 And ChitmemberID=M.ID) Else Due End from Chitgroup Where M.ChitGroup=ID) as Due,IsNull(Openingreceipt,0)+IsNull(Paid,0) as Paid,IsNull(Due,0) as NetPay,Balance  from Chitreceipt M Where Balance<>0   " & C & "  And ChitMemberID='" & Val(LChitNo.Tag) & "' ")
+            DT = Get_Datatable("Select Top(" & TopL & ") Name,SNo,ID as ChitReceiptID,ChitGroup,DATENAME (Month,Paymentdate)+'-'+DATENAME (YEAR,Paymentdate) as Duefor,(Select Scheme from ChitGroup where ID=M.Chitgroup) as Scheme ,ChitMemberID,AccountID,Chitvalue as Chitamount, (Select Case When Scheme='FLEXI CASH' Then (Select Max(Due)/Max(Months)  from Chitreceipt Where Sno=1 And ChitmemberID=M.ChitMemberID) Else Due End from Chitgroup Where M.ChitGroup=ID) as Due,IsNull(Openingreceipt,0)+IsNull(Paid,0) as Paid,IsNull(Due,0) as NetPay,Balance  from Chitreceipt M Where Balance<>0   " & C & "  And ChitMemberID='" & Val(LChitNo.Tag) & "' ")
 
 
             For i = 0 To DT.Rows.Count - 1
