@@ -80,7 +80,7 @@ Partial Public Class frmChitreceptform2
             Next
             PPaid.Text = Tamount
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
