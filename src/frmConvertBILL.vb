@@ -50,6 +50,7 @@ Public Class frmConvertBILL
     End Sub
 
     Private Sub BTN_Move_Next_Click(sender As Object, e As EventArgs) Handles BTN_MoveTo_Original.Click
+        If EDGV.CurrentRow Is Nothing Then Exit Sub
         Try
             ' The new number is taken before asking, so the prompt shows exactly the number that
             ' gets written.
@@ -65,6 +66,9 @@ Public Class frmConvertBILL
             LoadEData()
             LoadOData()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            LoadEData()
+            LoadOData()
         End Try
     End Sub
 
