@@ -96,10 +96,13 @@ Public Class frmDATESEARCH
             Try
                 ' Any failure here, such as no company row, leaves both dates unchanged.
                 Using dt As DataTable = General_Class.Get_Datatable("Select Startdate,Enddate From Master_Company")
-                    Tfromdate.Value = CDate(dt.Rows(0)(0))
-                    Ttodate.Value = CDate(dt.Rows(0)(1))
+                    Dim fromDate As Date = CDate(dt.Rows(0)(0))
+                    Dim toDate As Date = CDate(dt.Rows(0)(1))
+                    Tfromdate.Value = fromDate
+                    Ttodate.Value = toDate
                 End Using
             Catch ex As Exception
+                MessageBox.Show("Financial year dates could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
         End If
     End Sub
