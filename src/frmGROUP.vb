@@ -35,7 +35,7 @@ Public Class frmGROUP
 
     Function CheckTime(ByVal TimeText As String) As Boolean
         Dim T() As String = TimeText.Split(":")
-        If Val(T(1)) > 12 Or Val(T(2)) > 60 Then
+        If Val(T(1)) > 12 Or Val(T(2)) > 59 Then
             Return False
         End If
         Return True
@@ -71,20 +71,21 @@ Public Class frmGROUP
                     MsgBox("Group Already Exist,Try Again")
                     Exit Sub
                 End If
-                SqlRes = Cmd_Execute("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,prefix)Values('" & TName.Text.Replace("'", "''") & "','" & Val(TMonth.Text) & "','" & Val(TAmount.Text) & "','" & Val(C) & "','" & Format(TDate.Value, "yyyy-MM-dd") & "','" & TTime.Text & "','" & "(11+1) Gold" & "','" & Val(TAmount.Text) / Val(TMonth.Text) & "','" & Schemecmb.Text & "','" & PREFIX.Text.Replace("'", "''") & "')")
+                SqlRes = Cmd_Execute("Insert Into ChitGroup(Name,Months,Amount,Status,Date,Time,Type,Due,Scheme,prefix)Values('" & TName.Text.Replace("'", "''") & "','" & Val(TMonth.Text) & "','" & Val(TAmount.Text) & "','" & Val(C) & "','" & Format(TDate.Value, "yyyy-MM-dd") & "','" & TTime.Text.Replace("'", "''") & "','" & "(11+1) Gold" & "','" & Val(TAmount.Text) / Val(TMonth.Text) & "','" & Schemecmb.Text.Replace("'", "''") & "','" & PREFIX.Text.Replace("'", "''") & "')")
                 If SqlRes Then
                     ID = SingleInteger("Select ID from ChitGroup Where Name='" & TName.Text.Replace("'", "''") & "'", False)
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                 End If
             Else
-                SqlRes = Cmd_Execute("Update ChitGroup Set Months='" & Val(TMonth.Text) & "',Scheme='" & Schemecmb.Text & "',Name='" & TName.Text.Replace("'", "''") & "',Amount=N'" & Val(TAmount.Text) & "',Status='" & Val(C) & "',Date='" & Format(TDate.Value, "yyyy-MM-dd") & "',Time='" & TTime.Text & "',Due='" & Val(TAmount.Text) / Val(TMonth.Text) & "',prefix='" & PREFIX.Text.Replace("'", "''") & "' Where ID='" & Val(ID) & "'")
+                SqlRes = Cmd_Execute("Update ChitGroup Set Months='" & Val(TMonth.Text) & "',Scheme='" & Schemecmb.Text.Replace("'", "''") & "',Name='" & TName.Text.Replace("'", "''") & "',Amount=N'" & Val(TAmount.Text) & "',Status='" & Val(C) & "',Date='" & Format(TDate.Value, "yyyy-MM-dd") & "',Time='" & TTime.Text.Replace("'", "''") & "',Due='" & Val(TAmount.Text) / Val(TMonth.Text) & "',prefix='" & PREFIX.Text.Replace("'", "''") & "' Where ID='" & Val(ID) & "'")
                 If SqlRes Then Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub DropGenerate()
+        Cmd_ExecuteParameter("Delete from ChitReceipt Where ChitGroup=@ID", New Hashtable From {{"@ID", ID}})
         Cmd_Execute("Delete from ChitPayment Where ChitGroup='" & ID & "'")
         Cmd_Execute("Delete from Chitmembers Where ChitGroup='" & ID & "'")
         Cmd_Execute("Delete from ChitGroup Where ID='" & ID & "'")
