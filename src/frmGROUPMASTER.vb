@@ -31,7 +31,7 @@ Public Class frmGROUPMASTER
                 DGV.Rows(i).Cells(Edit.Name).Value = "Edit"
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Group List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
