@@ -37,7 +37,7 @@ Public Class frmGROUPMEMBER
                 End Try
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub DGV_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellClick
@@ -64,7 +64,6 @@ Public Class frmGROUPMEMBER
             End Using
         ElseIf DGV.Columns(e.ColumnIndex).Name = Status.Name Then
         ElseIf DGV.Columns(e.ColumnIndex).Name = CashBack.Name Then
-            Cmd_Execute("Update  Chitmembers SEt CashBack='" & Val(DGV.Rows(e.RowIndex).Cells(CashBack.Name).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Tag) & "'")
         End If
     End Sub
 
@@ -87,7 +86,10 @@ Public Class frmGROUPMEMBER
                     Dim Months As Integer = SingleInteger("Select Months from Chitgroup Where id='" & Val(BTN_Groupname.Tag) & "'", False)
                     Dim ChitAmount As Integer = SingleInteger("Select amount from Chitgroup Where id='" & Val(BTN_Groupname.Tag) & "'", False)
                     For i2 As Integer = 1 To Months
-                        If Not Cmd_Execute("Insert Into ChitReceipt( SNo,Name,ChitSNo,ChitmemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) select " & i2 & " as SNo,'" & BTN_Groupname.Text.Replace("'", "''") & "/" & SNo & "/" & i2 & "' as Name," & (SNo) & " ChitSNo," & RcId & " as ChitmemberID,ID as Chitgroup,Amount as ChitValue,Due,0 as NetPay,(Select DATEADD(MONTH ," & i2 - 1 & ",Date) FROM Chitmembers Where ID=" & RcId & ") as Paymentdate,'" & Val(frm.QuotaID) & "' from chitgroup c Where ID='" & ID & "'") Then DropGenerate(RcId)
+                        If Not Cmd_Execute("Insert Into ChitReceipt( SNo,Name,ChitSNo,ChitmemberID,ChitGroup,ChitValue,Due,NetPay,Paymentdate,AccountID) select " & i2 & " as SNo,'" & BTN_Groupname.Text.Replace("'", "''") & "/" & SNo & "/" & i2 & "' as Name," & (SNo) & " ChitSNo," & RcId & " as ChitmemberID,ID as Chitgroup,Amount as ChitValue,Due,0 as NetPay,(Select DATEADD(MONTH ," & i2 - 1 & ",Date) FROM Chitmembers Where ID=" & RcId & ") as Paymentdate,'" & Val(frm.QuotaID) & "' from chitgroup c Where ID='" & ID & "'") Then
+                            DropGenerate(RcId)
+                            Exit For
+                        End If
                     Next i2
                     GetData(ID)
                 End If
@@ -107,6 +109,8 @@ Public Class frmGROUPMEMBER
                 DGV.Rows(e.RowIndex).Cells(Status.Name).Value = "ACTIVE"
             End If
             Cmd_Execute("Update  Chitmembers SEt STATUS='" & DGV.Rows(e.RowIndex).Cells(Status.Name).Value & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Tag) & "'")
+        ElseIf DGV.Columns(e.ColumnIndex).Name = CashBack.Name Then
+            Cmd_Execute("Update  Chitmembers SEt CashBack='" & Val(DGV.Rows(e.RowIndex).Cells(CashBack.Name).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Tag) & "'")
         End If
     End Sub
 End Class
