@@ -57,10 +57,10 @@ Partial Public Class frmGeneralaccounts
                 If Val(TPurity.Tag) = 0 Then
                     Dim FIXED_PURITY_VALUE As Decimal = 0
                     FIXED_PURITY_VALUE = MAINFORM.GENERAL_OPTIONS_3("FIXED_PURITY_SALES")
-                    Dim P_Name As String = General_Class.SingleString("Select Type from Master_PRODUCT Where Name='" & TProduct.Text & "'")
+                    Dim P_Name As String = General_Class.SingleString("Select Type from Master_PRODUCT Where Name='" & Replace(TProduct.Text, "'", "''") & "'")
                     If P_Name = "" Then P_Name = TProduct.Text
                     TPurity.Tag = General_Class.SingleInteger("Select ID from Master_group Where Value='" & FIXED_PURITY_VALUE & "' and Type='" & P_Name & "' ", False)
-                    TPurity.Text = General_Class.SingleString("Select Name from Master_group Where Value='" & FIXED_PURITY_VALUE & "'")
+                    TPurity.Text = General_Class.SingleString("Select Name from Master_group Where ID='" & TPurity.Tag & "'")
                     GTouch.Tag = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & TPurity.Tag & "'")
                     If Val(GTouch.Text) = 0 Then GTouch.Text = Val(GTouch.Tag)
                 End If
@@ -99,7 +99,7 @@ Partial Public Class frmGeneralaccounts
             If TMode.Text = "Pure Rec" Then
                 STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name,BWeight as Weight,1  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' "
             ElseIf TMode.Text = "Pure Pay" Then
-                STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name,(select (IsNull(SUM(RWt),0)-IsNull(SUM(IWt),0)) from Torlarel_Stock Where BatchNo =M.ID) as  Weight,(select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty ),0)) from Torlarel_Stock Where BatchNo =M.ID)  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' and (select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty ),0)) from Torlarel_Stock Where BatchNo =M.ID)<>0 and (select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty ),0)) from Torlarel_Stock Where BatchNo =M.ID)<>0"
+                STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name,(select (IsNull(SUM(RWt),0)-IsNull(SUM(IWt),0)) from Torlarel_Stock Where BatchNo =M.ID) as  Weight,(select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty ),0)) from Torlarel_Stock Where BatchNo =M.ID)  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' and ((select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty ),0)) from Torlarel_Stock Where BatchNo =M.ID)<>0 or (select (IsNull(SUM(RWt),0)-IsNull(SUM(IWt),0)) from Torlarel_Stock Where BatchNo =M.ID)<>0)"
 
             End If
             dt = General_Class.Get_Datatable(STR)
@@ -193,7 +193,7 @@ Partial Public Class frmGeneralaccounts
         Stopload = True
         TTax.Tag = General_Class.SingleInteger("Select Id from Master_Account Where Name='" & TTax.Text & "'", False)
         Stopload = False
-        TTaxamount.Tag = General_Class.SingleInteger("Select TaxRate from Master_Account Where Name='" & TTax.Text & "'", False)
+        TTaxamount.Tag = General_Class.SingleDecimal("Select TaxRate from Master_Account Where Name='" & TTax.Text & "'")
         Cal()
     End Sub
 
