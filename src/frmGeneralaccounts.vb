@@ -127,7 +127,7 @@ Partial Public Class frmGeneralaccounts
             Dim i As Integer
             ' GOLD and SILVER are always the first two items, even if they have no Master_Product
             ' row, so index 0 is GOLD.
-            dt = General_Class.Get_Datatable("select 'GOLD' AS Name Union All select 'SILVER' uNION aLL select Name  from Master_Product ")
+            dt = General_Class.Get_Datatable("select 'GOLD' AS Name Union All select 'SILVER' uNION aLL select Name  from Master_Product " & WholesaleCondition)
             TProduct.Properties.Items.Clear()
             For i = 0 To dt.Rows.Count - 1
 
@@ -298,7 +298,7 @@ Partial Public Class frmGeneralaccounts
                 ' Net weight comes from amount over rate, e.g. amount 50000 at rate 5000 gives
                 ' 10.000.
                 If TMode.Text = "Amt To Pure Rec" Or TMode.Text = "Amt To Pure Pay" Then
-                    TNetweight.Text = Math.Round(Val(TAmount.Text) / Val(TRate.Text), 3)
+                    If Val(TRate.Text) <> 0 Then TNetweight.Text = Math.Round(Val(TAmount.Text) / Val(TRate.Text), 3)
                 ElseIf TMode.Text = "Pure Rec" Or TMode.Text = "Pure Pay" Then
                     TTaxamount.Text = (Val(TRate.Text) * Val(TTaxamount.Tag)) * 0.01
                     TAmount.Text = Math.Round(Val(TTaxamount.Text) + Val(TRate.Text) - Val(TRoundoff.Text), 2)
@@ -339,7 +339,7 @@ Partial Public Class frmGeneralaccounts
 
                 If TMode.Name = Nextcontrol Then
 
-                    If TMode.Text = "UPI" Or TMode.Text = "Cheque" Or TMode.Text = "Card" Or TMode.Text = "Multipay" Then
+                    If TMode.Text = "UPI" Or TMode.Text = "Cheque" Or TMode.Text = "Card" Or TMode.Text = "Multipay" Or TMode.Text = "Bank" Then
                         TBankName.Focus()
                     ElseIf TMode.Text = "Cash" Then
                         TAmount.Focus()
