@@ -16,8 +16,9 @@ Public Class frmHoliday
             Else
                 Status = General_Class.Cmd_Execute("Update Staffholidays_Master SET Name='" & LSalaryID.Text & "',MonthDays='" & Val(LMonDays.Text) & "',Duties='" & Val(LDuties.Text) & "',Holidays='" & Val(LHolidays.Text) & "',Date='" & Get_Date & "',LastDate='" & LAstDate & "'  Where Name='" & LSalaryID.Text & "'")
             End If
-            If Status = True Then MsgBox("Stored Successfully")
+            If Status = True Then MsgBox("Stored Successfully") Else MsgBox("Stored failed")
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -33,6 +34,7 @@ Public Class frmHoliday
 
     Private Sub LHolidays_Click(sender As Object, e As EventArgs) Handles LHolidays.Click
         Dim msg1 As String = InputBox("Enter Holdays", "Holidays", Val(LHolidays.Text))
+        If msg1 = "" Then Exit Sub
         ' Val turns non-numeric input into 0.
         LHolidays.Text = Val(msg1)
         LDuties.Text = Val(LMonDays.Text) - Val(LHolidays.Text)
@@ -57,6 +59,7 @@ Public Class frmHoliday
                 DGV.Rows(i).Cells(Status.Name).Value = DT.Rows(i)("Status")
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
