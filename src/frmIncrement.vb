@@ -47,7 +47,7 @@ Public Class frmIncrement
                 ' WHERE clause. Header rows get no Tag.
                 PGrid.Rows(IRRow).Tag = Val(DTB1.Rows(i)("ID"))
                 PGrid.Rows(IRRow).Cells(Particulars.Name).Value = DTB1.Rows(i)("Particulars")
-                PGrid.Rows(IRRow).Cells(Particulars.Name).ToolTipText = DTB1.Rows(i)("Parent")
+                PGrid.Rows(IRRow).Cells(Particulars.Name).ToolTipText = DTB1.Rows(i)("Parent").ToString()
                 PGrid.Rows(IRRow).Cells(Particulars.Name).Tag = DTB1.Rows(i)("Account")
                 ' The raw date stays in the Tag so the editor's DateTimePicker can take it. The
                 ' cell shows only the dd/MM/yyyy text.
