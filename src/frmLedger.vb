@@ -50,7 +50,7 @@ Public Class frmLedger
 
             ConStr = ConStr.Replace("#Fromdate#", Fromdate).Replace("#Todate#", Todate).Replace("#Customer#", Replace(RefName, "'", "''"))
 
-            Dim Num As String = "5,6,7,8,9", NumTOT As String = "5,7,8", G_Sort As String = "Sort1", G_Filter As String = "Filter1"
+            Dim Num As String = "3,4,5", NumTOT As String = "3,4", G_Sort As String = "Sort1", G_Filter As String = "Filter1"
             GRID.AccessibleDescription = "Portrait"
             Dim Ledgerdt As New DataTable
             Ledgerdt = General_Class.Get_Datatable(ConStr)
@@ -59,7 +59,8 @@ Public Class frmLedger
             GridAdjust(Num, NumTOT, G_Sort, G_Filter)
 
         Catch ex As Exception
-
+            GRID.DataSource = Nothing
+            MessageBox.Show("Ledger could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -123,11 +124,11 @@ Public Class frmLedger
             Dim Debit As Decimal = 0, Credit As Decimal = 0, Col8 As Decimal = 0
 
             For i = 0 To DGV.RowCount - 1
-                Debit = Debit + Val(DGV.GetRowCellValue(i, DGV.Columns(7)))
-                Credit = Credit + Val(DGV.GetRowCellValue(i, DGV.Columns(8)))
-                Col8 = Col8 + Val(DGV.GetRowCellValue(i, DGV.Columns(9)))
+                Debit = Debit + Val(DGV.GetRowCellValue(i, DGV.Columns("Debit")))
+                Credit = Credit + Val(DGV.GetRowCellValue(i, DGV.Columns("Credit")))
+                Col8 = Col8 + Val(DGV.GetRowCellValue(i, DGV.Columns("Balance")))
 
-                DGV.SetRowCellValue(i, DGV.Columns(9), Col8)
+                DGV.SetRowCellValue(i, DGV.Columns("Balance"), Col8)
             Next
 
             If DGV.RowCount > 1 Then
@@ -135,13 +136,14 @@ Public Class frmLedger
             End If
 
             If DGV.RowCount = 1 Then
-                ConFormat = "BALANCE:" & Val(DGV.GetRowCellValue(0, DGV.Columns(9)))
+                ConFormat = "BALANCE:" & Val(DGV.GetRowCellValue(0, DGV.Columns("Balance")))
             End If
 
             DGV.MoveLast()
 
         Catch ex As Exception
-
+            ConFormat = ""
+            MessageBox.Show("Ledger balances could not be computed: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
