@@ -134,7 +134,7 @@ Partial Public Class frmLedgeraccount
             If LEDGER_ACCOUNT_SHOW_ALL_PRODUCT = 1 Then vstock = ""
             Dim Product As New DataTable
             ' GOLD and SILVER come before the product names. A new entry selects index 0 on load.
-            Product = General_Class.Get_Datatable("select 'GOLD' AS Name Union All select 'SILVER' uNION aLL select Name  from Master_Product ")
+            Product = General_Class.Get_Datatable("select 'GOLD' AS Name Union All select 'SILVER' uNION aLL select Name  from Master_Product " & vstock)
             TProduct.Properties.Items.Clear()
             For i As Integer = 0 To Product.Rows.Count - 1
                 TProduct.Properties.Items.Add(Product.Rows(i)(0))
@@ -224,10 +224,11 @@ Partial Public Class frmLedgeraccount
             TRemarks.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
             Dim Dtstaffholiday As New DataTable
             Dtstaffholiday = General_Class.Get_Datatable("Select Name from Staffholidays_Master Order by date  desc")
+            TRemarks.Properties.Items.Clear()
             For i = 0 To Dtstaffholiday.Rows.Count - 1
                 TRemarks.Properties.Items.Add(Dtstaffholiday.Rows(i)(0))
             Next
-            TRemarks.SelectedIndex = 0
+            If TRemarks.Properties.Items.Count <> 0 Then TRemarks.SelectedIndex = 0
         Else
             TRemarks.Properties.DropDownItemHeight = 0
         End If
