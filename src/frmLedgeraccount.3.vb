@@ -25,6 +25,7 @@ Partial Public Class frmLedgeraccount
                     End If
                 End Using
             Catch ex As Exception
+                Cus_Msg_Box(ex.Message, "ACCOUNT", False, "", "OK")
             End Try
         End If
         ' Pure and voucher ledger entries are limited to account types 9 and 10.
@@ -55,7 +56,7 @@ Partial Public Class frmLedgeraccount
         ' literal.
         Me.TTax.Tag = SingleInteger("Select Id from Master_Account Where Name='" & Replace(TTax.Text, "'", "''") & "'", False)
         Me.Stopload = False
-        Me.TTaxamount.Tag = SingleInteger("Select TaxRate from Master_Account Where Name='" & Replace(TTax.Text, "'", "''") & "'", False)
+        Me.TTaxamount.Tag = SingleDecimal("Select TaxRate from Master_Account Where Name='" & Replace(TTax.Text, "'", "''") & "'")
         Cal()
     End Sub
 
@@ -145,6 +146,7 @@ Partial Public Class frmLedgeraccount
                                 Tag_Load(Val(data(0)), "APPROVAL")
                             End If
                         Catch ex As Exception
+                            Cus_Msg_Box(ex.Message, "APPROVAL", False, "", "OK")
                         End Try
                         ' Cleared after any OK result, even when nothing was loaded.
                         Me.AccessibleName = ""
