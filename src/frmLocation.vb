@@ -10,9 +10,9 @@ Public Class frmLocation
         SLocation.Tag = General_Class.SingleInteger("Select ID from Master_Location Where Name='" & SqlText(SLocation.Text) & "'", False)
         Dim dt As New DataTable
         dt = General_Class.Get_Datatable("Select Name,IsNull(TagName,'') as TagName,IsNull(Style,'') as Style,Huid,Type,Pcs,Stock as Weight from Torlarel_Stocksummary Where Location='" & SqlText(SLocation.Text) & "' ")
-        ' An empty location leaves the grid cleared but skips Cal, so the header totals keep their
-        ' previous values.
-        If dt.Rows.Count = 0 Then Exit Sub
+        ' An empty location leaves the grid cleared and still runs Cal, so the header totals are
+        ' reset.
+        If dt.Rows.Count = 0 Then Cal() : Exit Sub
         For i = 0 To dt.Rows.Count - 1
             Manual.Rows.Add()
             With Manual.Rows(i)
@@ -79,6 +79,10 @@ Public Class frmLocation
         If dt1.Rows.Count = 0 Then
             Exit Sub
         End If
+        If General_Class.SingleInteger("Select ID from Master_Location Where Name='" & SqlText(SLocation.Text) & "'", False) = 0 Then Exit Sub
+        For i = 0 To Manual.Rows.Count - 1
+            If Convert.ToString(Manual.Rows(i).Cells(MTagno.Name).Value) = Convert.ToString(dt1.Rows(0)("TagName")) Then Exit Sub
+        Next
         ' AllowUserToAddRows is False, so the row count before Add is the index of the new row.
         RowIndex = Manual.Rows.Count
         Manual.Rows.Add()
@@ -90,6 +94,7 @@ Public Class frmLocation
             .Cells(Design.Name).Value = dt1.Rows(0)("Style")
             .Cells(MWeight.Name).Value = dt1.Rows(0)("Weight")
         End With
+        Cal()
 
         ' The location ID is looked up again so the move uses the location picked now, not the one
         ' from the last load.
