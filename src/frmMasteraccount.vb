@@ -60,6 +60,7 @@ Public Class frmMasteraccount
                 A_Type = 19
             End If
         End If
+        frmACG.Dispose()
             If Ac_Type = "" Then
                 Ac_Type = "EXPENSES"
                 A_Type = 10
@@ -81,6 +82,7 @@ Public Class frmMasteraccount
             GridSettings(Get_Datatable(Qry))
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -146,7 +148,7 @@ Public Class frmMasteraccount
     End Sub
 
     Private Sub BTN_Searchproduct_Click(sender As Object, e As EventArgs) Handles BTN_Searchproduct.Click
-        Dim frmSear As New frmSEARCHDIALOG
+        Using frmSear As New frmSEARCHDIALOG
         frmSear.Tag = "ACCOUNT"
         frmSear.AccessibleDescription = " and Accounttype='" & A_Type & "'"
         If frmSear.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -162,6 +164,7 @@ Public Class frmMasteraccount
                 End Try
             Next
         End If
+        End Using
     End Sub
 
     Private Sub BTN_Refresh_Click(sender As Object, e As EventArgs) Handles BTN_Refresh.Click
@@ -184,7 +187,8 @@ Public Class frmMasteraccount
 
     Private Sub ChangeAccounttypeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeAccounttypeToolStripMenuItem.Click
         Dim A_ID As Integer = DGV.CurrentRow.Tag
-        Dim frmACG As New frmAccount
+        If A_ID = 0 Then Exit Sub
+        Using frmACG As New frmAccount
         frmACG.P1.Visible = False
         frmACG.P2.Visible = False
         frmACG.Tag = ""
@@ -196,6 +200,7 @@ Public Class frmMasteraccount
         If frmACG.ShowDialog = Windows.Forms.DialogResult.OK Then
             MPName.Text = frmACG.Parenttxt.Text
             Dim NewAc_Type = MPName.Text
+            MPName.Text = Ac_Type
             Dim A_T As String = ""
             If NewAc_Type = "EXPENSES" Then
                 A_T = 10
@@ -219,5 +224,6 @@ Public Class frmMasteraccount
             End If
             LoadDATA() ''LOAD DATA
         End If
+        End Using
     End Sub
 End Class
