@@ -67,8 +67,9 @@ Public Class frmMastercustomer
         End If
     End Sub
     Sub EDITPRODUCT(ID As Integer, I As Integer)
-        ' DGV.CurrentRow must not be Nothing here.
-        Dim M As String = DGV.CurrentRow.Cells(Me.AName.Name).Tag
+        ' With no current row, the group starts empty.
+        Dim M As String = ""
+        If DGV.CurrentRow IsNot Nothing Then M = DGV.CurrentRow.Cells(Me.AName.Name).Tag
         ' ID 0 means no account was picked, so a group dialog is shown first.
         If ID = 0 Then
             Using AC As New ACCOUNTGROUP
@@ -81,6 +82,7 @@ Public Class frmMastercustomer
             Ms.AccountType = Accounttype
             Ms.Root = Root
             Ms.ID = ID
+            If ID = 0 Then Ms.Groupinfo = M
             If Root = "EMPLOYEE" Then
                 Ms.Salary.PageVisible = True
                 Ms.TabPane1.SelectedPage = Ms.Account
@@ -135,7 +137,7 @@ Public Class frmMastercustomer
         End Using
     End Sub
     Private Sub BTN_Searchproduct_Click(sender As Object, e As EventArgs) Handles BTN_Searchproduct.Click
-        Dim M As New frmSEARCHDIALOG
+        Using M As New frmSEARCHDIALOG
         M.Tag = "ACCOUNT"
         ' This filter text is passed to the search dialog to limit it to non-group accounts of
         ' this type.
@@ -143,6 +145,7 @@ Public Class frmMastercustomer
         If M.ShowDialog = Windows.Forms.DialogResult.OK Then
             EDITPRODUCT(Val(M.SEARCHTXT.Tag), 0)
         End If
+        End Using
     End Sub
     Private Sub MPGroup_Click(sender As Object, e As EventArgs) Handles MPGroup.Click
         Using F As New frmGeneralGroup
@@ -159,12 +162,13 @@ Public Class frmMastercustomer
         MASTER_PRODUCT_II_Load(sender, e)
     End Sub
     Private Sub BTN_Searchhistory_Click(sender As Object, e As EventArgs) Handles BTN_Searchhistory.Click
-        Dim M As New frmSEARCHDIALOG
+        Using M As New frmSEARCHDIALOG
         M.Tag = "ACCOUNT"
         M.AccessibleDescription = " and Accounttype='" + CStr(Val(Accounttype)) + "' And Isgroup=0"
         If M.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The history view is opened by the search text, not by the ID in its Tag.
             General_Class.Goto_Info("EditHistory", M.SEARCHTXT.Text, 0, 0)
         End If
+        End Using
     End Sub
 End Class
