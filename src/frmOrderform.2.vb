@@ -26,8 +26,8 @@ Partial Public Class frmOrderform
                     .LVNo.Text = Dt.Rows(0)("VNo")
                     .LAccount.Text = Dt.Rows(0)("Name")
                     .LAccount.Tag = Dt.Rows(0)("Account")
-                    .LAddress.Text = Dt.Rows(0)("Address")
-                    .LPhone.Text = Dt.Rows(0)("Phone")
+                    .LAddress.Text = Dt.Rows(0)("Address").ToString
+                    .LPhone.Text = Dt.Rows(0)("Phone").ToString
                     .LAmount.Text = Dt.Rows(0)("Amount")
                     .LWeight.Text = Dt.Rows(0)("Weight")
                     .LDate.Text = Format(Dt.Rows(0)("Date"), "dd/MM/yyyy")
@@ -107,7 +107,7 @@ Partial Public Class frmOrderform
         ' totals stay 0.
         For i = 0 To PGrid.Rows.Count - 2
             PGrid.Rows(i).ErrorText = ""
-            If PGrid.Rows(i).Cells(Productname.Name).Value.ToString.Replace(" ", "") = "" Then
+            If Convert.ToString(PGrid.Rows(i).Cells(Productname.Name).Value).Replace(" ", "") = "" Then
                 PGrid.Rows(i).ErrorText = "(" & (i + 1) & ") Invalid Productname"
                 PGrid.Rows(i).Cells(Productname.Name).ErrorText = "Invalid Productname"
             Else
