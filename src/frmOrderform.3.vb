@@ -37,13 +37,14 @@ Partial Public Class frmOrderform
             Dim dat As Date = Now
             Dim Time As String = dat.ToString
             Res = Cmd_Execute("Insert Into Sales_Order_Header (VNo,Date,Account,Items,Weight,Amount,Time,Term,BankAccount,ChequeNo,ChequeDate,Cheque,UPI,UPIService,CardType,Card,Credit,CashAccount,CashReceipt,Voucher,Balance,OldItems,Netamount,Type,sampledetails,xerox,otherdetails,Username,Salesman)Values('" & SqlText(LVNo.Text) & "','" & SqlText(LDate.Tag) & "','" & SqlText(LAccount.Tag) & "','" & Val(PGrid.Rows.Count - 1) & "','" & Val(LWeight.Text) & "','" & Val(LAmount.Text) & "','" & SqlText(Time) & "','" & SqlText(Term) & "'," & Bankid & ",'" & SqlText(ChequeNo) & "'," & ChqDate & ",'" & Val(Cheque) & "','" & Val(UPI) & "','" & SqlText(UPIService) & "','" & SqlText(CardTYpe) & "','" & Card & "','" & Credit & "','" & Cash & "','" & CashReceipt & "','" & Voucher & "','" & Val(LBalance.Text) & "','" & Val(LOldPurchase.Text) & "','" & Val(LNetamount.Text) & "','" & SqlText(Text) & "','" & SqlText(sampledetails) & "','" & SqlText(xerox) & "','" & SqlText(otherdetails) & "','" & Val(MAINFORM.Username.Tag) & "','" & Val(SalesmanID) & "')")
-
+            If Not Res Then Return False
             ID = SingleString("Select Id from Sales_Order_Header Where VNo='" & SqlText(LVNo.Text) & "' And Account='" & Val(LAccount.Tag) & "' And Time='" & SqlText(Time) & "'")
 
         Else
             Res = Cmd_Execute("Update Sales_Order_Header SET VNo='" & SqlText(LVNo.Text) & "',Date='" & SqlText(LDate.Tag) & "',Account='" & SqlText(LAccount.Tag) & "',Items='" & Val(PGrid.Rows.Count - 1) & "',Weight='" & Val(LWeight.Text) & "',Amount='" & Val(LAmount.Text) & "',OldItems='" & Val(LOldPurchase.Text) & "',NetAmount='" & Val(LNetamount.Text) & "',Term='" & SqlText(Term) & "',BankAccount=" & Bankid & ",Balance='" & Val(LBalance.Text) & "',ChequeNo='" & SqlText(ChequeNo) & "',ChequeDate=" & ChqDate & ",Cheque='" & Cheque & "',UPI='" & UPI & "',UPIService='" & SqlText(UPIService) & "',CardType='" & SqlText(CardTYpe) & "',Card='" & Card & "',Credit='" & Credit & "',CashAccount='" & Cash & "',CashReceipt='" & CashReceipt & "',Voucher='" & Voucher & "',Type='" & SqlText(Text) & "',sampledetails='" & SqlText(sampledetails) & "',xerox='" & SqlText(xerox) & "',otherdetails='" & SqlText(otherdetails) & "',Username='" & Val(MAINFORM.Username.Tag) & "',Salesman='" & Val(SalesmanID) & "' Where ID='" & ID & "'")
 
         End If
+        If Not Res Then Return False
         If ID <> 0 Then
             'DETAILS
             For R As Integer = 0 To PGrid.Rows.Count - 2
@@ -54,6 +55,7 @@ Partial Public Class frmOrderform
                     Res = Cmd_Execute("Update Sales_Order_Body SET Product='" & Val(PGrid.Rows(R).Cells(Productname.Name).Tag) & "' ,Batch='" & SqlText(PGrid.Rows(R).Cells(Batch.Name).Value) & "',Quantity=1,Rate='" & Val(PGrid.Rows(R).Cells(Rate.Name).Value) & "' ,Weight='" & Val(PGrid.Rows(R).Cells(Weight.Name).Value) & "' ,WastageRate='" & Val(PGrid.Rows(R).Cells(WastageRate.Name).Value) & "',MakingCharge='" & Val(PGrid.Rows(R).Cells(MakingCharges.Name).Value) & "',Tax='" & Val(PGrid.Rows(R).Cells(Tax.Name).Value) & "' ,Taxable='" & Val(PGrid.Rows(R).Cells(Taxable.Name).Value) & "',Taxamount='" & Val(PGrid.Rows(R).Cells(TaxAmount.Name).Value) & "' ,Netamount='" & Val(PGrid.Rows(R).Cells(Amount.Name).Value) & "',Description='" & SqlText(PGrid.Rows(R).Cells(Description.Name).Value) & "' Where a_id='" & Val(PGrid.Rows(R).Tag) & "'")
 
                 End If
+                If Not Res Then Return False
                 Save_Oldgold()
             Next
         End If
@@ -115,11 +117,13 @@ Partial Public Class frmOrderform
         Next
         If SaveData() Then
             DialogResult = Windows.Forms.DialogResult.OK
+        Else
+            Exit Sub
         End If
         Try
             Set_PrintInfo("CUSTOMER_ORDER", ID, False, "")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -127,7 +131,7 @@ Partial Public Class frmOrderform
         Try
             Set_PrintInfo("CUSTOMER_ORDER", ID, False, "")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
