@@ -23,11 +23,11 @@ Public Class frmPawnMember
         D1 = General_Class.Get_Datatable("Select Name,Address1+' '+City as Address,Phone1 as Phone from Master_Account Where ID=" & ID & " ")
         ' With no matching customer the labels keep their designer text.
         If D1.Rows.Count <> 0 Then
-            LAccount.Text = D1.Rows.Item(0)("Name")
+            LAccount.Text = D1.Rows.Item(0)("Name").ToString()
             LAccount.Tag = ID
 
-            LAddress.Text = D1.Rows.Item(0)("Address")
-            LPhone.Text = D1.Rows.Item(0)("Phone")
+            LAddress.Text = D1.Rows.Item(0)("Address").ToString()
+            LPhone.Text = D1.Rows.Item(0)("Phone").ToString()
 
         End If
     End Sub
