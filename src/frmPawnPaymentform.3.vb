@@ -67,6 +67,7 @@ Partial Public Class frmPawnPaymentform
         If SingleString("Select Status from PawnBroker B Where  ID='" & ID & "'") = "OPEN" Then
             Dim result As String = Cus_Msg_Box("Loan not Completed", "This Loan is not prepared completely?" & vbCrLf & "Can I Delete It " & LoanNo.Text, False, "", "YESNO")
             If result = "YES" Then
+                Cmd_ExecuteParameter("Delete from PawnBroker_Body where PBId=@ID", New Hashtable From {{"@ID", ID}})
                 Cmd_Execute("Delete from Pawnbroker where id='" & ID & "'")
             Else
                 e.Cancel = True
@@ -130,11 +131,14 @@ Partial Public Class frmPawnPaymentform
                 If Cmd_Execute("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Credit,Remarks,Username,Company,CardType,UPI,ChequeNo,ChequeDate,PBID)VALUES ('" & LDate.Tag & "','PAWN PAYMENT','" & CASHVno & "','" & Val(LAccount.Tag) & "','" & contra & "','','" & Val(TotalAmount.Text) & "','','" & Val(MAINFORM.Username.Tag) & "','1','','','',NULL,'" & ID & "')") Then
                     Flag = Cmd_Execute("Insert Into Cash_Body ( VNo,Type,DATE,billingTime,Contra,Debit,Account,Username,CardType,UPI,ChequeNo,ChequeDate,PBID,Interestpaid,Charges)Select '" & CASHVno & "' as VNo,'PAWN PAYMENT' as Type,'" & LDate.Tag & "' as DATE,'" & LDate.AccessibleDescription & "' as Time,'" & contra & "' as Contra,'" & Val(TotalAmount.Text) & "' as Amount," & Val(LAccount.Tag) & " as Account,'" & Val(MAINFORM.Username.Tag) & "','','','',NULL," & ID & "," & Val(AInterest.Text) & "," & Val(ChitCharges.Text))
                     If Flag = False Then
-                        Cmd_Execute("delete from Cash_header where vno='" & Replace(LoanNo.Text, "'", "''") & "'")
+                        Cmd_Execute("delete from Cash_header where vno='" & CASHVno & "'")
                     End If
                 Else
-                    Cmd_Execute("delete from Cash_header where vno='" & Replace(LoanNo.Text, "'", "''") & "'")
+                    Cmd_Execute("delete from Cash_header where vno='" & CASHVno & "'")
                 End If
+            End If
+            If Flag = False AndAlso PayMode = 1 Then
+                Cmd_ExecuteParameter("Update PawnBroker Set Status='OPEN' Where ID=@ID", New Hashtable From {{"@ID", ID}})
             End If
         End If
         ' The form closes with OK only once both the voucher header and body were written. The
