@@ -40,7 +40,7 @@ Partial Public Class frmPawnPaymentform
                 Dim lr As Decimal = 0
                 If Str = "LAmount" Then
                     Dim llen As Decimal = 1
-                    If Val(LWeight.Text) <> 0 Then llen = Val(LWeight.Text)
+                    If Val(LNetweight.Text) <> 0 Then llen = Val(LNetweight.Text)
 
 
                     lr = Val(LAmount.Text) / Val(llen)
@@ -69,8 +69,8 @@ Partial Public Class frmPawnPaymentform
     End Sub
 
     Private Sub BTNDelete_Click(sender As Object, e As EventArgs) Handles BTNDelete.Click
+        Dim frm As New PASSWORDFORM
         Try
-            Dim frm As New PASSWORDFORM
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim PW As String = General_Class.SingleString("Select Password  from Master_User Where UserType ='ADMIN' and Password ='" & frm.TextBox1.Text.Replace("'", "''") & "'").ToLower
                 If frm.TextBox1.Text.ToLower = PW Then
@@ -91,6 +91,8 @@ Partial Public Class frmPawnPaymentform
             End If
         Catch ex As Exception
 
+        Finally
+            frm.Dispose()
         End Try
 
     End Sub
@@ -150,7 +152,7 @@ Partial Public Class frmPawnPaymentform
         If Me.stoptrate = False Then
 
 
-            LRate.Text = Val(LAmount.Text) / Val(LNetweight.Text)
+            If Val(LNetweight.Text) <> 0 Then LRate.Text = Val(LAmount.Text) / Val(LNetweight.Text)
             Calculation()
         End If
 
