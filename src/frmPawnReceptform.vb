@@ -62,7 +62,7 @@ Public Class frmPawnReceptform
                     DGV.Rows(i).Cells(LoanNo.Name).Value = DT.Rows(i)("LoanNo")
                     DGV.Rows(i).Cells(MaxValue.Name).Value = DT.Rows(i)("MaxValue")
                     DGV.Rows(i).Cells(Weight.Name).Value = DT.Rows(i)("Weight")
-                    DGV.Rows(i).Cells(Lessweight.Name).Tag = DT.Rows(i)("LessWeight")
+                    DGV.Rows(i).Cells(Lessweight.Name).Value = DT.Rows(i)("LessWeight")
                     DGV.Rows(i).Cells(NetWeight.Name).Value = DT.Rows(i)("NetWeight")
                     DGV.Rows(i).Cells(Rate.Name).Value = Val(DT.Rows(i)("Rate"))
                     DGV.Rows(i).Cells(Amount.Name).Value = DT.Rows(i)("Amount")
@@ -72,10 +72,12 @@ Public Class frmPawnReceptform
                     DGV.Rows(i).Cells(NetAmount.Name).Value = DT.Rows(i)("NetAmount")
                     If i = 0 Then DGV.CurrentCell = DGV.Rows(i).Cells(Receipt.Name)
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             Next
             Summary()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -120,7 +122,7 @@ Public Class frmPawnReceptform
             Bankname = mfrmTENDER.BankName
             CardType = mfrmTENDER.TCardType.Text
             UPIService = mfrmTENDER.TUPIService.Text
-            Chequeno = Val(mfrmTENDER.TChequeno.Text)
+            Chequeno = Replace(mfrmTENDER.TChequeno.Text, "'", "''")
             If mfrmTENDER.TChequedate.EditValue IsNot Nothing Then
                 Chequedate = Format(mfrmTENDER.TChequedate.EditValue, "yyyy-MM-dd")
             End If
@@ -150,11 +152,16 @@ Public Class frmPawnReceptform
                 SAVE = General_Class.Cmd_Execute("Insert Into Cash_Body ( VNo,Type,DATE,Accounttype,billingTime,Contra,PBID,Credit,Debit,Account,Username,CardType,UPI,ChequeNo,ChequeDate)" & _
                                                                 "Select '" & LVNo.Text & "' as VNo,'" & Replace(Term, "'", "''") & "' as Type,'" & LDate.Tag & "' as DATE,(Select AccountType from Master_Account Where ID='" & Val(LAccount.Tag) & "')," & _
                                                                 "'" & LDate.AccessibleDescription & "' as Time,'" & Val(Accounttype) & "' as AccountID,'" & Val(DGV.Rows(i).Tag) & "' as PBID,'" & Val(DGV.Rows(i).Cells(Receipt.Name).Value) & "' as Amount,0 as Debit,'" & Val(LAccount.Tag) & "','" & Val(MAINFORM.Username.Tag) & "','" & Replace(CardType, "'", "''") & "','" & Replace(UPIService, "'", "''") & "','" & Chequeno & "'," & strChequedate & "")
+                If Not SAVE Then Exit For
                 Dim PID As Integer = General_Class.SingleInteger("Select ID from Cash_Body Where VNo='" & LVNo.Text & "'", False)
                 If PRINT Then
                     General_Class.Set_PrintInfo("CHITRECEIPT", PID, False, "")
                 End If
             Next
+            If Not SAVE Then
+                General_Class.Cmd_ExecuteParameter("delete from Cash_Body where vno=@VNo", New Hashtable From {{"@VNo", LVNo.Text}})
+                General_Class.Cmd_ExecuteParameter("delete from Cash_header where vno=@VNo", New Hashtable From {{"@VNo", LVNo.Text}})
+            End If
         Else
             General_Class.Cmd_Execute("delete from Cash_header where vno='" & LVNo.Text & "'")
         End If
