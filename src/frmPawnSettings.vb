@@ -14,15 +14,20 @@ Public Class frmPawnSettings
         End If
 
         If General_Class.SingleInteger("Select Count(*) From General_Settings WHERE DESCRIPTION='PAWN_RETURN_MONTH'", False) = 0 Then
-            Updated = General_Class.Cmd_Execute("Insert Into General_Settings (Value1,Value2,Value3,Value4,DESCRIPTION)Values('" & Val(PAWN_RETURN_MONTH.Text) & "','0','0','0','PAWN_RETURN_MONTH')")
+            Updated = General_Class.Cmd_Execute("Insert Into General_Settings (Value1,Value2,Value3,Value4,DESCRIPTION)Values('" & Val(PAWN_RETURN_MONTH.Text) & "','0','0','0','PAWN_RETURN_MONTH')") And Updated
         Else
-            Updated = General_Class.Cmd_Execute("UPDATE General_Settings SET Value1='" & Val(PAWN_RETURN_MONTH.Text) & "',Value2='0',Value3='0',Value4='0' WHERE DESCRIPTION='PAWN_RETURN_MONTH'")
+            Updated = General_Class.Cmd_Execute("UPDATE General_Settings SET Value1='" & Val(PAWN_RETURN_MONTH.Text) & "',Value2='0',Value3='0',Value4='0' WHERE DESCRIPTION='PAWN_RETURN_MONTH'") And Updated
         End If
 
         If General_Class.SingleInteger("Select Count(*) From General_Settings WHERE DESCRIPTION='PAWN_RATE'", False) = 0 Then
-            Updated = General_Class.Cmd_Execute("Insert Into General_Settings (Value1,Value2,Value3,Value4,DESCRIPTION)Values('" & Val(PAWN_RATE.Text) & "','0','0','0','PAWN_RATE')")
+            Updated = General_Class.Cmd_Execute("Insert Into General_Settings (Value1,Value2,Value3,Value4,DESCRIPTION)Values('" & Val(PAWN_RATE.Text) & "','0','0','0','PAWN_RATE')") And Updated
         Else
-            Updated = General_Class.Cmd_Execute("UPDATE General_Settings SET Value1='" & Val(PAWN_RATE.Text) & "',Value2='0',Value3='0',Value4='0' WHERE DESCRIPTION='PAWN_RATE'")
+            Updated = General_Class.Cmd_Execute("UPDATE General_Settings SET Value1='" & Val(PAWN_RATE.Text) & "',Value2='0',Value3='0',Value4='0' WHERE DESCRIPTION='PAWN_RATE'") And Updated
+        End If
+
+        If Not Updated Then
+            MessageBox.Show("The settings could not be saved.")
+            Exit Sub
         End If
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
