@@ -140,7 +140,7 @@ Partial Public Class frmPawn_Receptform
             LoadData(LoanID)
             Summary()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Public Sub LoadData(Id As Integer)
