@@ -99,6 +99,10 @@ Partial Public Class frmPawn_Receptform
             ' XNew becomes true only when the body insert succeeds. Only then does the form return
             ' OK.
             XNew = General_Class.Cmd_Execute("Insert Into Cash_Body ( VNo,Type,DATE,Accounttype,billingTime,Contra,PBID,Credit,Debit,Account,Username,CardType,UPI,ChequeNo,ChequeDate,InterestPaid,PrincipalPaid,Discount,Charges)Select '" & LVNo.Text & "' as VNo,'" & SqlText(Term) & "' as Type,'" & LDate.Tag & "' as DATE,(Select AccountType from Master_Account Where ID='" & Val(LAccount.Tag) & "'),'" & LDate.AccessibleDescription & "' as Time,'" & Val(LAccountID) & "' as AccountID,'" & Val(LoanID) & "' as PBID,'" & Val(LInvoicevalue.Text) & "' as Amount,0 as Debit,'" & Val(LAccount.Tag) & "','" & Val(MAINFORM.Username.Tag) & "','" & SqlText(UPIService) & "','" & SqlText(CardType) & "','" & SqlText(Chequeno) & "'," & LChequedate & ",'" & Val(InterestReceipt.Text) & "','" & Val(LoanReceipt.Text) & "','" & Val(Discount.Text) & "','" & Val(Charges.Text) & "'")
+            If XNew = False Then
+                General_Class.Cmd_ExecuteParameter("delete from Cash_header where vno=@VNo", New Hashtable From {{"@VNo", LVNo.Text}})
+                Exit Sub
+            End If
             Dim LID As Integer = General_Class.SingleInteger("Select ID from Cash_Body Where VNo='" & LVNo.Text & "'", False)
             ' InterestPaid sums only receipts dated on or after the current principal date.
             ' Interestamount sums all receipts for the loan.
