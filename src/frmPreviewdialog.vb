@@ -72,7 +72,7 @@ Public Class frmPreviewdialog
         ' unchanged.
         If (Not Val(copyText) = 0) Then
             If General_Class.Cmd_Execute("Update  GUI_Page_Settings SET Copy=" & CInt(Val(copyText)) & "  Where ID='" & BillID & "'") Then
-                Copy = copyText
+                Copy = CInt(Val(copyText))
                 BTN_Copy.Text = "Print Copy:" & Copy
             End If
         End If
