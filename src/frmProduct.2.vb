@@ -35,7 +35,6 @@ Partial Public Class frmProduct
         For Iag = 0 To DT.Rows.Count - 1
             Stocklocationtxt.Properties.Items.Add(DT.Rows(Iag).Item(0))
         Next
-        CategoryTxt.SelectedIndex = 0
         DT = Get_Datatable("Select Name From Master_Unit ")
         UnitTxt.Properties.Items.Clear()
         Dim H As Integer
@@ -48,6 +47,7 @@ Partial Public Class frmProduct
         For J = 0 To DT.Rows.Count - 1
             CategoryTxt.Properties.Items.Add(DT.Rows(J).Item(0))
         Next
+        If CategoryTxt.Properties.Items.Count > 0 Then CategoryTxt.SelectedIndex = 0
         DT = Get_Datatable("Select Name From Master_Group Where Type ='" & SqlText(TypeTxt.Text) & "' aND Category ='Purity'")
         PurityTxt.Properties.Items.Clear()
         Dim TC As Integer
@@ -91,7 +91,11 @@ Partial Public Class frmProduct
                 Str = " WHERE Wholesale=0 And Parent='" & SqlText(GroupNameTxt.Text) & "'"
                 SUB1 = SingleInteger("Select Barcode from Master_Product Where Name='" & SqlText(GroupNameTxt.Text) & "' ", False) & "."
             End If
-            BarcodeTxt.Text = SUB1 & SingleInteger("Select Count(*) from Master_Product " & Str, False) + 1
+            Dim N As Integer = SingleInteger("Select Count(*) from Master_Product " & Str, False) + 1
+            While Get_TableID("Master_Product", "BarCode", SUB1 & N) <> 0
+                N += 1
+            End While
+            BarcodeTxt.Text = SUB1 & N
         End If
 
         If INT = 0 Then
