@@ -162,14 +162,11 @@ Partial Public Class frmProduct
         Dim ERROR_DESCRIPTION As String = ""
         Dim ERROR_STATUS As Boolean = True
         If NameTxt.Text = "" Then ERROR_DESCRIPTION = "NAME REQUIRED," : ERROR_STATUS = False
-        If NameTxt.Text = "" Then ERROR_DESCRIPTION = "NAME REQUIRED," : ERROR_STATUS = True
-        If PurityTxt.Text = "" Then
-            ERROR_DESCRIPTION = "PURITY REQUIRED," : ERROR_STATUS = True
-        Else
+        If PurityTxt.Text <> "" Then
             ' The purity name is resolved to its Master_Group ID and kept in PurityTxt.Tag for
             ' later use. The next line treats 0 as not found.
             PurityTxt.Tag = SingleInteger("Select ID from Master_Group Where Name='" & Replace(PurityTxt.Text, "'", "''") & "'", False)
-            If Val(PurityTxt.Tag) = 0 Then ERROR_DESCRIPTION = "PURITY REQUIRED," : ERROR_STATUS = True
+            If Val(PurityTxt.Tag) = 0 Then ERROR_DESCRIPTION = "PURITY REQUIRED," : ERROR_STATUS = False
         End If
 
         If ERROR_STATUS = False Then
