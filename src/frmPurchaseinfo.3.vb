@@ -29,23 +29,26 @@ Partial Public Class frmPurchaseinfo
                 TDate.Text = Format(dt.Rows(I)("Date"), "dd/MMM/yyyy")
                 TDate.Tag = Format(dt.Rows(I)("Date"), "yyyy-MM-dd")
                 datevalue = dt.Rows(I)("Date")
-                RefVNO.Text = dt.Rows(I)("RefVNo")
+                RefVNO.Text = dt.Rows(I)("RefVNo").ToString
                 Me.Text = dt.Rows(I)("Type")
                 LabelControl2.Text = dt.Rows(I)("Type")
                 EstLInvoiceamount.Text = dt.Rows(I)("Estimatevalue")
-                BillWeight.Text = Val(dt.Rows(I)("BillWeight"))
-                BillPcs.Text = Val(dt.Rows(I)("BillPcs"))
+                BillWeight.Text = Val(dt.Rows(I)("BillWeight").ToString)
+                BillPcs.Text = Val(dt.Rows(I)("BillPcs").ToString)
                 Purchasetype.Text = dt.Rows(I)("CommodityCode")
-                RefDate.Text = Format(dt.Rows(I)("RefdATE"), "dd/MM/yyyy")
-                RefDate.Tag = Format(dt.Rows(I)("RefdATE"), "yyyy-MM-dd")
-                HSalesman = dt.Rows(I)("Salesmanname")
+                If Not IsDBNull(dt.Rows(I)("RefdATE")) Then
+                    RefDate.Text = Format(dt.Rows(I)("RefdATE"), "dd/MM/yyyy")
+                    RefDate.Tag = Format(dt.Rows(I)("RefdATE"), "yyyy-MM-dd")
+                End If
+                HSalesman = dt.Rows(I)("Salesmanname").ToString
                 HSalesmanTag = dt.Rows(I)("Salesman")
-                HVerified = dt.Rows(I)("VerifiedName")
+                HVerified = dt.Rows(I)("VerifiedName").ToString
                 HVerifiedTag = dt.Rows(I)("Verified")
 
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -79,7 +82,7 @@ Partial Public Class frmPurchaseinfo
                 PGrid.Rows(i).Cells(Taxable.Name).Value = Val(dt.Rows(i)("Taxable"))
                 PGrid.Rows(i).Cells(Tax.Name).Value = dt.Rows(i)("TaxName")
                 PGrid.Rows(i).Cells(Tax.Name).Tag = Val(dt.Rows(i)("Tax"))
-                PGrid.Rows(i).Cells(Tax.Name).ToolTipText = Val(dt.Rows(i)("TaxRate"))
+                PGrid.Rows(i).Cells(Tax.Name).ToolTipText = Val(dt.Rows(i)("TaxRate").ToString)
                 PGrid.Rows(i).Cells(Taxamount.Name).Value = Val(dt.Rows(i)("Taxamount"))
                 PGrid.Rows(i).Cells(HMRate.Name).Value = Val(dt.Rows(i)("HMRate"))
                 PGrid.Rows(i).Cells(HMGross.Name).Value = Val(dt.Rows(i)("HMGross"))
@@ -99,7 +102,8 @@ Partial Public Class frmPurchaseinfo
 
             Next
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         Accountinfor()
         Calculation()
@@ -156,6 +160,7 @@ Partial Public Class frmPurchaseinfo
 
 
         End If
+        Frm.Dispose()
         LTaxable.Text = 0
         LTax.Text = 0
         Calculation()
