@@ -1,6 +1,6 @@
 Public Class frmSET_EVSANO_BILL
     Private Sub frmSETBILL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Any error is swallowed and leaves the list partly filled or empty.
+        ' Any error is shown to the user and may leave the list partly filled or empty.
         Try
             UnSET_All_Bill.Text = ""
             UnSET_All_Bill.Tag = ""
@@ -38,6 +38,7 @@ Public Class frmSET_EVSANO_BILL
                 AC.Elements(CMAIN).Elements.Add(ESub)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Bill List")
         End Try
     End Sub
 
@@ -54,7 +55,7 @@ Public Class frmSET_EVSANO_BILL
             QUERYSTRING = SingleString("select Defaultqueryvno from EVSANO_Page_Settings Where ID=" & Val(e.Element.Tag))
             Printername.Text = SingleString("Select PrinterName from EVSANO_Page_Settings Where ID='" & Val(e.Element.Tag) & "'")
 
-            ' Any other printer name leaves Printertext showing the previous bill's printer.
+            ' Any other printer name is taken as the printer itself, as EVSANO_Voucher prints to it.
             If Printername.Text = "Printer1" Then
                 Printertext.Text = My.Settings.PRINTER1
             ElseIf Printername.Text = "Printer2" Then
@@ -65,6 +66,8 @@ Public Class frmSET_EVSANO_BILL
                 Printertext.Text = My.Settings.PRINTER4
             ElseIf Printername.Text = "Printer5" Then
                 Printertext.Text = My.Settings.PRINTER5
+            Else
+                Printertext.Text = Printername.Text
             End If
 
 
