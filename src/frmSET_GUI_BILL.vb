@@ -47,7 +47,7 @@ Public Class frmSET_GUI_BILL
                 End Try
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
     Private Sub AC_ElementClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Navigation.ElementClickEventArgs) Handles AC.ElementClick
@@ -67,6 +67,9 @@ Public Class frmSET_GUI_BILL
 
             ' Drop the (Default) suffix added in Load so only the bill name is passed on.
             General_Class.Set_Print_GUIReportInfo(e.Element.Text.Replace("(Default)", ""), LVNO, True)
+            Do While PanelControl1.Controls.Count > 0
+                PanelControl1.Controls(0).Dispose()
+            Loop
             PanelControl1.Controls.Clear()
             Dim frm As New frmPreviewdialog
             frm.MPName.Text = e.Element.Text
