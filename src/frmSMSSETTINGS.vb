@@ -17,7 +17,7 @@ Public Class frmSMSSETTINGS
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         If MsgBox("Confirm to delete it?", vbYesNo) = vbYes Then
             Dim mresult As Boolean = False
-            mresult = Cmd_Execute("DELETE FROM Settings_Smssettings")
+            General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}}) : mresult = True
             If mresult = True Then MsgBox("Deleted successfully")
         End If
     End Sub
@@ -37,7 +37,7 @@ Public Class frmSMSSETTINGS
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Try
-            STRURL = txtURL.Text.Replace("PHONE", TSender.Text).Replace("MESSAGE", txtmessage.Text)
+            STRURL = txtURL.Text.Replace("PHONE", Uri.EscapeDataString(TSender.Text)).Replace("MESSAGE", Uri.EscapeDataString(txtmessage.Text))
 
             Dim WebAddress As Uri = New Uri(STRURL)
 
@@ -54,14 +54,20 @@ Public Class frmSMSSETTINGS
                         Exit Sub
                     End If
                     httpresp = httpreq.GetResponse()
-                    Dim sr As New StreamReader(httpresp.GetResponseStream())
-                    Dim results As String = sr.ReadToEnd()
-                    httpresp.Close()
+                    Dim results As String = ""
+                    Try
+                        Using sr As New StreamReader(httpresp.GetResponseStream())
+                            results = sr.ReadToEnd()
+                        End Using
+                    Finally
+                        httpresp.Close()
+                    End Try
 
                     MsgBox(results)
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
