@@ -153,12 +153,12 @@ Public status As String = ""
             If dt.Rows.Count <> 0 Then
                 TName.Text = dt.Rows(0).Item("FullName")
                 TAddress1.Text = dt.Rows(0).Item("Address1")
-                TAddress2.Text = dt.Rows(0).Item("Address2")
-                TCity.Text = dt.Rows(0).Item("City")
+                TAddress2.Text = dt.Rows(0).Item("Address2").ToString()
+                TCity.Text = dt.Rows(0).Item("City").ToString()
                 TPin.Text = dt.Rows(0).Item("Pin")
-                TPhone.Text = dt.Rows(0).Item("Phone1")
-                TState.Text = dt.Rows(0).Item("State")
-                TGST.Text = dt.Rows(0).Item("Registerno")
+                TPhone.Text = dt.Rows(0).Item("Phone1").ToString()
+                TState.Text = dt.Rows(0).Item("State").ToString()
+                TGST.Text = dt.Rows(0).Item("Registerno").ToString()
                 Try
                     ' The state code is the first two characters of the register number, for
                     ' example "27" from a number beginning "27". A shorter value leaves the state
@@ -176,10 +176,10 @@ Public status As String = ""
                 ' discarding any shipping edits.
                 SName.Text = TName.Text
                 SAddress1.Text = dt.Rows(0).Item("Address1")
-                SAddress2.Text = dt.Rows(0).Item("Address2")
-                SCity.Text = dt.Rows(0).Item("City")
+                SAddress2.Text = dt.Rows(0).Item("Address2").ToString()
+                SCity.Text = dt.Rows(0).Item("City").ToString()
                 SPin.Text = dt.Rows(0).Item("Pin")
-                SPhone.Text = dt.Rows(0).Item("Phone1")
+                SPhone.Text = dt.Rows(0).Item("Phone1").ToString()
             End If
         End If
     End Sub
