@@ -26,9 +26,9 @@ Public Class frmStaff_attendance
                 "IsNull((Select Evening From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),0) as Evening," & _
                 "IsNull((Select Permission From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),0) as Permission," & _
                 "IsNull((Select (Case When IsNull(MINTIME,0)=0 Then Ms.JobTime1 Else Mintime End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime1,1)) as MiNTIME," & _
-                "IsNull((Select (Case When IsNull(EINTIME,0)=0 Then Ms.JobTime1 Else EINTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime3,1)) as EiNTIME," & _
-                "IsNull((Select (Case When IsNull(MOutTIME,0)=0 Then Ms.JobTime1 Else MOutTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime2,1)) as MOutTime," & _
-                "IsNull((Select (Case When IsNull(EOutTIME,0)=0 Then Ms.JobTime1 Else EOutTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime4,1)) as EOutTime," & _
+                "IsNull((Select (Case When IsNull(EINTIME,0)=0 Then Ms.JobTime3 Else EINTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime3,1)) as EiNTIME," & _
+                "IsNull((Select (Case When IsNull(MOutTIME,0)=0 Then Ms.JobTime2 Else MOutTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime2,1)) as MOutTime," & _
+                "IsNull((Select (Case When IsNull(EOutTIME,0)=0 Then Ms.JobTime4 Else EOutTIME End) From Staffattendance_Body where ms.ID=Account And Date='" & DateValue & "'),IsNull(Jobtime4,1)) as EOutTime," & _
                 "ID as Account ,Phone1,Name,Address1,isNull((Select narrations From Staffattendance_Body where ms.ID=Account And DATE='" & DateValue & "'),'') as Narrations," & _
                 "IsNull(Dateofreleave,'') as Dateofreleave,IsNull(Bata,0) as Bata from master_Account ms where Accounttype='6' and dateofjoin is not null and (Dateofreleave is null or dateofreleave>'" & DateValue & "') And IsGroup=0 and jobtime1 is not null and jobtime2 is not null and jobtime3 is not null and jobtime4 is not null Order by Name")
         For i As Integer = 0 To _datatable.Rows.Count - 1
@@ -109,6 +109,7 @@ Public Class frmStaff_attendance
             If PGRID.Rows(i).Cells(Evening.Name).Value = True Or Val(PGRID.Rows(i).Cells(Evening.Name).Value) = 1 Then _E = 1 Else _E = 0
             If Val(PGRID.Rows(i).Tag) = 0 Then
                 _Result = General_Class.Cmd_Execute("INSERT INTO Staffattendance_Body ( Account,Date,Narrations,Morning,MInTime,MOutTime,Evening,EInTime,EOutTime)VALUES('" & Val(PGRID.Rows(i).Cells("Account").Tag) & "','" & DateValue & "','" & Replace("" & PGRID.Rows(i).Cells("Narrations").Value, "'", "''") & "','" & Val(_M) & "','" & DateValue & PGRID.Rows(i).Cells(MInTime.Name).Value & "','" & DateValue & PGRID.Rows(i).Cells(MoutTime.Name).Value & "','" & Val(_E) & "','" & DateValue & PGRID.Rows(i).Cells(EInTime.Name).Value & "','" & DateValue & PGRID.Rows(i).Cells(EOutTime.Name).Value & "')")
+                If _Result = True Then PGRID.Rows(i).Tag = General_Class.SingleInteger("Select Max(ID) From Staffattendance_Body", False)
             Else
                 _Result = General_Class.Cmd_Execute("UPDATE Staffattendance_Body SET NaRRATIONS='" & Replace("" & PGRID.Rows(i).Cells("Narrations").Value, "'", "''") & "' ,Account='" & PGRID.Rows(i).Cells("Account").Tag & "' ,Date='" & DateValue & "', Morning='" & Val(_M) & "',MInTime='" & DateValue & PGRID.Rows(i).Cells(MInTime.Name).Value & "',MOutTime='" & DateValue & PGRID.Rows(i).Cells(MoutTime.Name).Value & "', Evening='" & Val(_E) & "',eInTime='" & DateValue & PGRID.Rows(i).Cells(EInTime.Name).Value & "',eOutTime='" & DateValue & PGRID.Rows(i).Cells(EOutTime.Name).Value & "' Where ID='" & Val(PGRID.Rows(i).Tag) & "'")
             End If
@@ -221,9 +222,10 @@ Public Class frmStaff_attendance
 
     Private Sub LSection_Click(sender As Object, e As EventArgs) Handles LSetpresent.Click
         Try
-            For i As Integer = 0 To PGRID.Rows.Count - 1
+            For i As Integer = 0 To PGRID.Rows.Count - 2
                 PGRID.Rows(i).Cells(Morning.Name).Value = 1 : PGRID.Rows(i).Cells(Evening.Name).Value = 1
             Next
+            Call Summations()
         Catch ex As Exception
 
         End Try
