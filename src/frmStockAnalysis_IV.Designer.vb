@@ -186,7 +186,7 @@ Partial Class frmStockAnalysis_IV
         '
         Me.fieldWeight1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldWeight1.AreaIndex = 1
-        Me.fieldWeight1.CellFormat.FormatString = "{N2}"
+        Me.fieldWeight1.CellFormat.FormatString = "{0:N2}"
         Me.fieldWeight1.FieldName = "Weight"
         Me.fieldWeight1.Name = "fieldWeight1"
         '
@@ -194,7 +194,7 @@ Partial Class frmStockAnalysis_IV
         '
         Me.fieldPcs1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldPcs1.AreaIndex = 0
-        Me.fieldPcs1.CellFormat.FormatString = "{N2}"
+        Me.fieldPcs1.CellFormat.FormatString = "{0:N2}"
         Me.fieldPcs1.FieldName = "Pcs"
         Me.fieldPcs1.Name = "fieldPcs1"
         '
@@ -214,7 +214,7 @@ Partial Class frmStockAnalysis_IV
         '
         Me.fieldDiamondWt1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldDiamondWt1.AreaIndex = 3
-        Me.fieldDiamondWt1.CellFormat.FormatString = "{N2}"
+        Me.fieldDiamondWt1.CellFormat.FormatString = "{0:N2}"
         Me.fieldDiamondWt1.FieldName = "DiamondWt"
         Me.fieldDiamondWt1.Name = "fieldDiamondWt1"
         '
@@ -222,7 +222,7 @@ Partial Class frmStockAnalysis_IV
         '
         Me.fieldStoneWt1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldStoneWt1.AreaIndex = 2
-        Me.fieldStoneWt1.CellFormat.FormatString = "{N2}"
+        Me.fieldStoneWt1.CellFormat.FormatString = "{0:N2}"
         Me.fieldStoneWt1.FieldName = "StoneWt"
         Me.fieldStoneWt1.Name = "fieldStoneWt1"
         '
@@ -230,7 +230,7 @@ Partial Class frmStockAnalysis_IV
         '
         Me.fieldNetweight1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldNetweight1.AreaIndex = 4
-        Me.fieldNetweight1.CellFormat.FormatString = "{N2}"
+        Me.fieldNetweight1.CellFormat.FormatString = "{0:N2}"
         Me.fieldNetweight1.FieldName = "Netweight"
         Me.fieldNetweight1.Name = "fieldNetweight1"
         '
