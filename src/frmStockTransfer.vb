@@ -85,9 +85,12 @@ Public Class frmStockTransfer
             Exit Sub
         End If
         ' Taken before Add so it indexes the new row; user-added rows are off, so there is no
-        ' trailing blank row.
+        ' trailing blank row. A tag already listed reuses its own row instead.
         Dim i As Integer = Manual.Rows.Count
-        Manual.Rows.Add()
+        For r = 0 To Manual.Rows.Count - 1
+            If Convert.ToString(Manual.Rows(r).Cells(MTagno.Name).Value) = Convert.ToString(DtDress.Rows(0)("TagName")) Then i = r
+        Next
+        If i = Manual.Rows.Count Then Manual.Rows.Add()
         Manual.Rows(i).Tag = Val(DtDress.Rows(0)("id"))
         Manual.Rows(i).Cells(MProduct.Name).Value = DtDress.Rows(0)("Name")
         Manual.Rows(i).Cells(MTagno.Name).Value = DtDress.Rows(0)("TagName")
