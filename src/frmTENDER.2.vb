@@ -111,7 +111,7 @@ Partial Public Class frmTENDER
             TMode.Properties.Items.Remove("Return Voucher")
         ElseIf Type = "SALESRETURN" Then
             TMode.Properties.Items.Remove("Voucher")
-            TMode.Properties.Items.Remove("MultiPay")
+            TMode.Properties.Items.Remove("Multipay")
             TMode.Text = "Return Voucher"
         End If
         ' Runs once the mode is final, so the panels and totals match it.
