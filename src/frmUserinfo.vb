@@ -66,7 +66,7 @@ Public Class frmUserinfo
                 AccountTxt.Text = Dt.Rows(0)("Accountname")
             End If
             OldPasswordTxt.Tag = Dt.Rows(0)("Password")
-            OldPasswordTxt.Text = Dt.Rows(0)("Password")
+            OldPasswordTxt.Text = ""
             Userprefixtxt.Text = Dt.Rows(0)("UserPrefix")
         Next
     End Sub
