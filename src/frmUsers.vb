@@ -1,11 +1,12 @@
 Public Class frmUsers
 
     ''' <summary>
-    ''' Only the user list is filled on load; the user type list is filled by LoadUserRIGHTS after a
-    ''' type dialog returns OK.
+    ''' The user list and the user type list are filled on load; the user type list is filled again by
+    ''' LoadUserRIGHTS after a type dialog returns OK.
     ''' </summary>
     Private Sub MASTER_COMPANY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadUser()
+        LoadUserRIGHTS()
     End Sub
     Sub LoadUser()
         U_DGV.Rows.Clear()
