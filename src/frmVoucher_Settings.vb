@@ -10,15 +10,15 @@ Public Class frmVoucher_Settings
             Me.DefWndProc(msg)
         End If
     End Sub
-    Private Sub PRINTER2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BILLFOR.SelectedIndexChanged
+    Private Sub PRINTER2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BILLFOR.SelectedIndexChanged, Billtype.TextChanged
         ' Billtype text becomes part of the table name, so only these two values go on. The grid
-        ' reloads only when BILLFOR changes, not Billtype.
+        ' reloads when either BILLFOR or Billtype changes.
         If Not (Billtype.Text = "EVSANO" Or Billtype.Text = "GUI") Then
             Exit Sub
         End If
         Dim dt As New DataTable
         ' Cleared before the query, so a failed query leaves an empty grid and the error is
-        ' swallowed.
+        ' shown to the user.
         DGrid.Rows.Clear()
         Try
             dt = Get_Datatable("select ID,Billname,setdefault,isnull(copy,1) as copy,isnull(printtype,'Print') as Printtype  from " & Billtype.Text & "_page_settings Where Billfor='" & Replace(BILLFOR.Text, "'", "''") & "'")
@@ -34,7 +34,7 @@ Public Class frmVoucher_Settings
                 DGrid.Rows(i).Cells("BCOPY").Value = dt.Rows(i).Item("COPY")
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -86,6 +86,8 @@ Public Class frmVoucher_Settings
                 VALUE = Cmd_Execute("UPDATE " & Billtype.Text & "_page_settings SET SetDefault='" & Val(DGrid.Rows(i).Cells("BSetDefault").Value) & "',Copy='" & Replace(CStr(DGrid.Rows(i).Cells("BCopy").Value), "'", "''") & "',Printtype ='" & Replace(CStr(DGrid.Rows(i).Cells("BPrinttype").Value), "'", "''") & "' WHERE ID='" & Replace(CStr(DGrid.Rows(i).Cells("BID").Value), "'", "''") & "'")
             Next
         Catch ex As Exception
+            VALUE = False
+            MsgBox(ex.Message)
         End Try
 
         ' VALUE is overwritten per row, so the message reflects the last completed update.
