@@ -44,7 +44,7 @@ Partial Public Class frmWholesale
             Bal = (Val(TGold.Tag) + Val(TPaidPure.Text)) - Val(TRecPure.Text)
             If Bal < 0 Then TGoldBal.Text = Math.Abs(Bal) & ".Cr" Else TGoldBal.Text = Bal & ".Dr"
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
