@@ -128,7 +128,7 @@ Partial Public Class frmChitreceptform
 
             ' For FLEXI CASH the due is the largest Due divided by the largest Months from the
             ' member's SNo 1 row. Every other scheme uses the group's Due.
-            DT = General_Class.Get_Datatable("Select Top(" & TopL & ") Name,SNo,ID as ChitReceiptID,ChitGroup,DATENAME (Month,Paymentdate)+'-'+DATENAME (YEAR,Paymentdate) as Duefor,(Select Scheme from ChitGroup where ID=M.Chitgroup) as Scheme ,ChitMemberID,AccountID,Chitvalue as Chitamount, (Select Case When Scheme='FLEXI CASH' Then (Select Max(Due)/Max(Months)  from Chitreceipt Where Sno=1 And ChitmemberID=M.ID) Else Due End from Chitgroup Where M.ChitGroup=ID) as Due,IsNull(Openingreceipt,0)+IsNull(Paid,0) as Paid,IsNull(Due,0) as NetPay,Balance  from Chitreceipt M Where Balance<>0   " & N & "  And ChitMemberID='" & Val(LChitNo.Tag) & "' ")
+            DT = General_Class.Get_Datatable("Select Top(" & TopL & ") Name,SNo,ID as ChitReceiptID,ChitGroup,DATENAME (Month,Paymentdate)+'-'+DATENAME (YEAR,Paymentdate) as Duefor,(Select Scheme from ChitGroup where ID=M.Chitgroup) as Scheme ,ChitMemberID,AccountID,Chitvalue as Chitamount, (Select Case When Scheme='FLEXI CASH' Then (Select Max(Due)/Max(Months)  from Chitreceipt Where Sno=1 And ChitmemberID=M.ChitMemberID) Else Due End from Chitgroup Where M.ChitGroup=ID) as Due,IsNull(Openingreceipt,0)+IsNull(Paid,0) as Paid,IsNull(Due,0) as NetPay,Balance  from Chitreceipt M Where Balance<>0   " & N & "  And ChitMemberID='" & Val(LChitNo.Tag) & "' ")
             For J = 0 To DT.Rows.Count - 1
                 DGV.Rows.Add()
                 Try
