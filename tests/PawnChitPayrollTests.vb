@@ -108,6 +108,14 @@ Public Class PawnChitPayrollTests
         Assert.NotNull(memberId)
         Assert.Equal(6, CInt(Exec("Select Count(*) from ChitReceipt Where ChitMemberID=" & CInt(memberId))))
         Assert.Equal(1, members.DGV.Rows.Count)
+        ' A cashback typed into the member's row is stored when the cell is left.
+        members.DGV.CurrentCell = members.DGV.Rows(0).Cells(members.CashBack.Name)
+        members.DGV.BeginEdit(True)
+        App.Pump()
+        members.DGV.EditingControl.Text = "250"
+        members.DGV.EndEdit()
+        App.Pump()
+        Assert.Equal(250D, CDec(Exec("Select CashBack from Chitmembers Where ID=" & CInt(memberId))))
         Close(members)
     End Sub
 
@@ -267,6 +275,15 @@ Public Class PawnChitPayrollTests
         App.Click(main.CH_CHITGIFT)
         Dim f = Child(Of frmChitGift)(main)
         Assert.Equal("GIFT11", f.LChitGroup.Text)
+        ' A new term answered No leaves the window on the group's saved term.
+        Dim term = f.LTerm.Text
+        Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                             m.TxtBOX.Text = "900+100"
+                                             m.DialogResult = DialogResult.OK
+                                         End Sub, Function(m) CStr(m.Tag) = "OK")
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.No, Function(m) CStr(m.Tag) = "YESNO")
+        ClickOn(f, "LGiftValue")
+        Assert.Equal(term, f.LTerm.Text)
         Dialogs.OnDialog(Of Message_Box)(Sub(m)
                                              m.TxtBOX.Text = "300+200"
                                              m.DialogResult = DialogResult.OK
