@@ -302,7 +302,7 @@ Partial Public Class frmLedgeraccount
                 ' rate 5000 gives a net weight of 2.000.
                 If TMode.Text = "Amt To Pure Rec" Or TMode.Text = "Amt To Pure Pay" Then
                     'NETWEIGHT = AMT / RATE
-                    TNetweight.Text = Math.Round(Val(TAmount.Text) / Val(TRate.Text), 3)
+                    If Val(TRate.Text) <> 0 Then TNetweight.Text = Math.Round(Val(TAmount.Text) / Val(TRate.Text), 3)
                 ElseIf TMode.Text = "Pure Rec" Or TMode.Text = "Pure Pay" Then
                     'AMT = RATE + TAXAMT
                     'TAXAMT=RATE*TAXPER
