@@ -164,10 +164,10 @@ Partial Public Class frmLedgeraccount
                 If Val(TPurity.Tag) = 0 Then
                     Dim FIXED_PURITY_VALUE As Decimal = 0
                     FIXED_PURITY_VALUE = MAINFORM.GENERAL_OPTIONS_3("FIXED_PURITY_SALES")
-                    Dim P_Name As String = General_Class.SingleString("Select Type from Master_PRODUCT Where Name='" & TProduct.Text & "'")
+                    Dim P_Name As String = General_Class.SingleString("Select Type from Master_PRODUCT Where Name='" & Replace(TProduct.Text, "'", "''") & "'")
                     If P_Name = "" Then P_Name = TProduct.Text
                     TPurity.Tag = General_Class.SingleInteger("Select ID from Master_group Where Value='" & FIXED_PURITY_VALUE & "' and Type='" & P_Name & "' ", False)
-                    TPurity.Text = General_Class.SingleString("Select Name from Master_group Where Value='" & FIXED_PURITY_VALUE & "'")
+                    TPurity.Text = General_Class.SingleString("Select Name from Master_group Where ID='" & TPurity.Tag & "'")
                     GTouch.Tag = 100
                     If Val(GTouch.Text) = 0 Then GTouch.Text = General_Class.SingleDecimal("Select vALUE from Master_group Where ID='" & TPurity.Tag & "'")
                 End If
@@ -272,7 +272,7 @@ Partial Public Class frmLedgeraccount
         If TMode.Text = "Pure Rec" Then
             STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name,BWeight as Weight,1  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' "
         ElseIf TMode.Text = "Pure Pay" Then
-            STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name," & StockWeight & " as  Weight," & StockQty & "  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' and " & StockQty & "<>0"
+            STR = " select ID,BatchNO,Product,Purity ,(Select Name from Master_Group Where ID=M.Purity ) as Purityname,(Select Value  from Master_Group Where ID=M.Purity ) as OTouch,Touch,(Select Name from Master_Product where ID=M.Product) as Name," & StockWeight & " as  Weight," & StockQty & "  as Quantity  from Master_BatchList M Where batchno='" & Replace(ttag.Text, "'", "''") & "' and (" & StockQty & "<>0 or " & StockWeight & "<>0)"
         Else
             Exit Sub
         End If
