@@ -259,11 +259,12 @@ Public Class frmLedger
             Try
                 Dim dt As DataTable = General_Class.Get_Datatable("Select Startdate,Enddate From Master_Company")
                 Using dt
+                    Dim FYEnd As Date = dt.Rows(0).Item(1)
                     tfromdate.Value = dt.Rows(0).Item(0)
-                    ttodate.Value = dt.Rows(0).Item(1)
+                    ttodate.Value = FYEnd
                 End Using
             Catch ex As Exception
-
+                MessageBox.Show("Financial year dates could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Finally
             End Try
         End If
