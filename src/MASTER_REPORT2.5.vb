@@ -69,18 +69,20 @@ Partial Public Class MASTER_REPORT2
             End Try
         ElseIf D_D = 7 Then
             Try
-                ' Only the first company row is used. If there are no rows, the error is swallowed
-                ' and the dates stay unchanged.
+                ' Only the first company row is used. If there are no rows or a date is empty, a
+                ' message says so and the dates stay unchanged.
                 Dim DtCompany As DataTable = General_Class.Get_Datatable("Select Startdate,Enddate From Master_Company")
                 Try
+                    Dim FYEnd As Date = DtCompany.Rows(0)(1)
                     Tfromdate.Value = DtCompany.Rows(0)(0)
-                    Ttodate.Value = DtCompany.Rows(0)(1)
+                    Ttodate.Value = FYEnd
                 Finally
                     If Not DtCompany Is Nothing Then
                         CType(DtCompany, IDisposable).Dispose()
                     End If
                 End Try
             Catch ex As Exception
+                MessageBox.Show("Financial year dates could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Finally
 
             End Try
