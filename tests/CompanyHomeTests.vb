@@ -301,6 +301,8 @@ Public Class CompanyHomeTests
         Assert.StartsWith("OPENING BALANCE", ledger(0))
         Assert.Equal(500.0, Val(ledger(0).Split("|"c)(2)))
         Assert.Equal(300.0, Val(ledger(1).Split("|"c)(1)))
+        ' The balance runs on: 500 brought forward and the 300 sale make 800.
+        Assert.Equal(800.0, Val(ledger(1).Split("|"c)(2)))
         Assert.Equal({"OPENING BALANCE : RS.|500"}, lastMonth.ToArray())
         Assert.Contains(printed, Function(x) x.Contains("OPENING BALANCE") AndAlso x.Contains("500"))
     End Sub
