@@ -31,10 +31,10 @@ Public Class SMSSETTINGS
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
         Try
-            STRURL = txtURL.Text.Replace("PHONE", TSender.Text).Replace("MESSAGE", Uri.EscapeDataString(txtmessage.Text))
+            STRURL = txtURL.Text.Replace("PHONE", Uri.EscapeDataString(TSender.Text)).Replace("MESSAGE", Uri.EscapeDataString(txtmessage.Text))
             Dim uriBase1 As New Uri(STRURL)
-            ' Only plain http links are sent. Other schemes, a failed ping or any exception end
-            ' silently.
+            ' Only plain http links are sent. Other schemes or a failed ping end silently; an
+            ' exception is shown.
             If (uriBase1.Scheme = Uri.UriSchemeHttp) Then
                 If My.Computer.Network.Ping("www.google.com") Then
                     Dim wRequest1 As HttpWebRequest = HttpWebRequest.Create(uriBase1)
@@ -53,6 +53,7 @@ Public Class SMSSETTINGS
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
