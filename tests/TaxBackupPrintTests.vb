@@ -522,6 +522,34 @@ Public Class TaxBackupPrintTests
         Assert.Contains(billFor.ToUpper() & "/J10INVOICE(Default)", listed.Split(";"c))
         Assert.Contains(billFor.ToUpper() & "/SALES INVOICE", listed.Split(";"c))
     End Sub
+    ''' <summary>Voucher Settings: a change of bill type after the voucher type reloads the grid, so Save writes the layouts of that type only.</summary>
+    <Fact>
+    Public Sub Voucher_settings_reload_when_the_bill_type_changes()
+        Dim db = "J10VSET"
+        Dim main = Login(db)
+        Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar(db, "Select ID From Master_Account Where AccountType=101"))
+        SqlStandIn.Scalar(db, "Insert Into EVSANO_Page_Settings(BillFor,BillName,SetDefault,Copy,PrintType) Values('" & billFor & "','TEXT INVOICE',1,3,'PreviewOnDialog')")
+        Dim textId = CLng(SqlStandIn.Scalar(db, "Select ID From EVSANO_Page_Settings Where BillName='TEXT INVOICE'"))
+        Dim listed As New List(Of String)
+        Dialogs.OnDialog(Of SelnoNix.frmVoucher_Settings)(
+            Sub(f)
+                Try
+                    f.Billtype.Text = "EVSANO"
+                    f.BILLFOR.SelectedItem = billFor
+                    f.Billtype.Text = "GUI"
+                    For Each r As DataGridViewRow In f.DGrid.Rows
+                        listed.Add(CStr(r.Cells("BNAME").Value))
+                    Next
+                    ClickOn(f.btnSAVE)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_Voucher_Settings)
+        Assert.Equal({"SALES INVOICE"}, listed.ToArray())
+        ' The graphics layout with the text layout's ID keeps its own copies.
+        Assert.Equal(1, CInt(SqlStandIn.Scalar(db, "Select IsNull(Copy,1) From GUI_Page_Settings Where ID=" & textId)))
+    End Sub
     ''' <summary>E-invoice: the E_Invoice view feeds General_Class.EInvoice, the IRP stand-in gives an IRN, and EinvoiceIRNCancel cancels it.</summary>
     <Fact>
     Public Sub Sale_gets_an_irn_stored_from_the_einvoice_tool_box_and_the_irn_is_cancelled()
