@@ -147,11 +147,14 @@ Partial Public Class frmTagEntry
                 Cus_Msg_Box("Tag", "Tag No Already Exist", False, "", "OK")
                 Exit Sub
             End If
+            Dim OldTag As String = TagNo.Text
             TagNo.Text = Bno
             Try
                 If Bno.Contains("..") Then
                     Dim str As String = Bno.Replace("..", "")
                     Dim ID As Integer = SingleInteger("sELECT ISNULL(MAX(BN),0)+1 FROM (Select CONVERT(DECIMAL(15,0),REPLACE(BatchNo,'" & Replace(str, "'", "''") & "','')) AS BN from Master_BatchList Where BatchNo LIKE '" & Replace(str, "'", "''") & "%')T", False)
+                    ' The count starts at 1, so 0 means the query failed (a tag of this prefix with a non-numeric rest).
+                    If ID = 0 Then TagNo.Text = OldTag : Cus_Msg_Box("Tag", "Tag No could not be numbered", False, "", "OK") : Exit Sub
                     Dim Bn_no As String = ""
                     If ID.ToString.Length = 1 Then
                         Bn_no = "000"
