@@ -235,12 +235,12 @@ Partial Public Class frmTagEntry_II
         ' number and time text.
         If Not Val(ID) = 0 Then
             Dim dt As String = Format(Now, "ddMMyyy hh:mm:ss tt")
-            If Cmd_Execute("Insert Into Master_Stonelist(Batchno,Type,Weight,Size,Amount,Description,Time)Values('" & Val(ID) & "','','0','0',0,0,'" & dt & "')") Then
+            If Cmd_Execute("Insert Into Master_Stonelist(Batchno,Type,Weight,Size,Amount,Description,Time)Values('" & Val(ID) & "','" & SqlText(Type) & "','0','0',0,0,'" & dt & "')") Then
                 GV.Rows.Add()
 
                 GV.Rows(RowNum).Cells(DeleteButton.Name).Value = "Del"
                 GV.Rows(RowNum).Cells(SType.Name).Value = Type
-                GV.Rows(RowNum).Tag = SingleInteger("Select Id from Master_Stonelist Where Batchno='" & Val(ID) & "'  And Time='" & dt & "'", False)
+                GV.Rows(RowNum).Tag = SingleInteger("Select Max(Id) from Master_Stonelist Where Batchno='" & Val(ID) & "'  And Time='" & dt & "'", False)
             End If
 
 
@@ -256,7 +256,7 @@ Partial Public Class frmTagEntry_II
     End Sub
     ''' <summary>
     ''' Inserts only rows whose Tag is 0, then stores the new Id in Tag, so a repeated call does not
-    ''' insert them again. An error stops the loop silently.
+    ''' insert them again. An error stops the loop with a message.
     ''' </summary>
     Sub Save_Stonedetails()
         Try
@@ -267,12 +267,14 @@ Partial Public Class frmTagEntry_II
 
                 If Val(GV.Rows(I).Tag) = 0 Then
                     If Cmd_Execute("Insert Into Master_Stonelist(Batchno,Type,Weight,Size,Amount,Description,Time)Values('" & Val(ID) & "','" & SqlText(GV.Rows(I).Cells(SType.Name).Value) & "','" & SqlText(GV.Rows(I).Cells(SWeight.Name).Value) & "','" & SqlText(GV.Rows(I).Cells(SSize.Name).Value) & "','" & SqlText(GV.Rows(I).Cells(SAmount.Name).Value) & "','" & SqlText(GV.Rows(I).Cells(SDescription.Name).Value) & "','" & dts & "')") Then
-                        GV.Rows(I).Tag = SingleInteger("Select Id from Master_Stonelist Where Batchno='" & Val(ID) & "'  And Time='" & dts & "'", False)
+                        GV.Rows(I).Tag = SingleInteger("Select Max(Id) from Master_Stonelist Where Batchno='" & Val(ID) & "'  And Time='" & dts & "'", False)
+                    Else
+                        Cus_Msg_Box("Stone Details", "Stone row " & (I + 1) & " not saved", False, "", "OK") : Exit Sub
                     End If
                 End If
             Next I
         Catch ex As Exception
-
+            Cus_Msg_Box("Stone Details", ex.Message, False, "", "OK")
         End Try
     End Sub
     ''' <summary>
@@ -295,7 +297,7 @@ Partial Public Class frmTagEntry_II
                 GV.Rows(I).Cells(SDescription.Name).Value = dt.Rows(I)("Description")
             Next
         Catch ex As Exception
-
+            Cus_Msg_Box("Stone Details", ex.Message, False, "", "OK")
         End Try
     End Sub
 
@@ -303,11 +305,11 @@ Partial Public Class frmTagEntry_II
     ''' Normalises the typed type to Stone or Diamond. Only rows that already have an Id are updated
     ''' here; new rows wait for Save_Stonedetails.
     ''' </summary>
-    Private Sub DGV_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellEndEdit
+    Private Sub DGV_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles GV.CellEndEdit
 
         Try
 
-            If Me.DGV.Rows(e.RowIndex).Cells(SType.Name).Value.ToString.ToLower.Contains("s") Then
+            If Convert.ToString(GV.Rows(e.RowIndex).Cells(SType.Name).Value).ToLower.Contains("s") Then
                 GV.Rows(e.RowIndex).Cells(SType.Name).Value = "Stone"
             Else
                 GV.Rows(e.RowIndex).Cells(SType.Name).Value = "Diamond"
@@ -317,7 +319,7 @@ Partial Public Class frmTagEntry_II
                 Cmd_Execute("Update Master_Stonelist Set TYPE='" & SqlText(GV.Rows(e.RowIndex).Cells(SType.Name).Value) & "',Weight='" & SqlText(GV.Rows(e.RowIndex).Cells(SWeight.Name).Value) & "',Size='" & SqlText(GV.Rows(e.RowIndex).Cells(SSize.Name).Value) & "',Amount='" & SqlText(GV.Rows(e.RowIndex).Cells(SAmount.Name).Value) & "',Description='" & SqlText(GV.Rows(e.RowIndex).Cells(SDescription.Name).Value) & "' Where ID='" & Val(GV.Rows(e.RowIndex).Tag) & "'")
             End If
         Catch ex As Exception
-
+            Cus_Msg_Box("Stone Details", ex.Message, False, "", "OK")
         End Try
 
     End Sub
