@@ -277,8 +277,19 @@ Public Class StockTests
         App.Pump()
         loc.TCode.Text = "TR951"
         Press(loc.BTN_Add)
+        ' Scanned again: the tag is already listed in this counter, so it adds no row and no transfer.
+        loc.TCode.Text = "TR951"
+        Press(loc.BTN_Add)
         Dim tags = loc.Manual.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(loc.MTagno.Name).Value & "")).ToList()
+        ' The header totals count every listed row, the scanned tag included.
+        Dim rows = loc.Manual.Rows.Cast(Of DataGridViewRow)()
+        Dim pcs = rows.Sum(Function(r) Val(r.Cells(loc.MPcs.Name).Value)), weight = rows.Sum(Function(r) Val(r.Cells(loc.MWeight.Name).Value))
+        Dim shownPcs = Val(loc.A_Qty.Text), shownWeight = Val(loc.A_Weight.Text)
         CloseChildren(main)
+        Assert.Equal(1, tags.Where(Function(t) t = "TR951").Count())
+        Assert.Equal(pcs, shownPcs, 3)
+        Assert.Equal(weight, shownWeight, 3)
+        Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Location_Transfer Where Batchno=(Select ID From Master_BatchList Where BatchNo='TR951')")))
         Assert.Contains("TR951", tags)
         Assert.Equal(CInt(SqlStandIn.Scalar(db, "Select Count(*) From Torlarel_Stocksummary Where Location='COUNTER 2'")), tags.Count)
         Assert.Equal("COUNTER 2", CStr(SqlStandIn.Scalar(db, "Select L.Name From Master_BatchList B Join Master_Location L On L.ID=B.Location Where B.BatchNo='TR951'")))
