@@ -223,7 +223,7 @@ Partial Public Class frmPawn_Receptform
             Bankname = X.BankName
             CardType = X.TCardType.Text
             UPIService = X.TUPIService.Text
-            Chequeno = Val(X.TChequeno.Text)
+            Chequeno = X.TChequeno.Text
             If X.TChequedate.EditValue IsNot Nothing Then Chequedate = Format(X.TChequedate.EditValue, "yyyy-MM-dd")
             LTender.Text = Val(X.LTOTAL.Text)
 
