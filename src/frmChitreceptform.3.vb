@@ -35,7 +35,7 @@ Partial Public Class frmChitreceptform
             Bankname = FCH.BankName
             CardType = FCH.TCardType.Text
             UPIService = FCH.TUPIService.Text
-            Chequeno = Val(FCH.TChequeno.Text)
+            Chequeno = FCH.TChequeno.Text
             VRemarks = FCH.TRemarks1.Text
             ' With no cheque date chosen, Chequedate keeps its previous value.
             If Not FCH.TChequedate.EditValue Is Nothing Then
