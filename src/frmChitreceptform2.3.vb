@@ -47,9 +47,7 @@ Partial Public Class frmChitreceptform2
             Bankname = GodPrint.BankName
             CardType = GodPrint.TCardType.Text
             UPIService = GodPrint.TUPIService.Text
-            ' Val keeps only the leading numeric part, so leading zeros are lost (for example
-            ' "001234" becomes "1234").
-            Chequeno = Val(GodPrint.TChequeno.Text)
+            Chequeno = GodPrint.TChequeno.Text
             VRemarks = GodPrint.TRemarks1.Text
             ' With no date chosen, Chequedate keeps its previous value.
             If GodPrint.TChequedate.EditValue IsNot Nothing Then
