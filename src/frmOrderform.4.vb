@@ -40,7 +40,7 @@ Partial Public Class frmOrderform
             CardTYpe = Frm.TCardType.Text
             UPIService = Frm.TUPIService.Text
             UPI = Val(Frm.TUPI.Text)
-            ChequeNo = Val(Frm.TChequeno.Text)
+            ChequeNo = Frm.TChequeno.Text
             If Not Frm.TChequedate.EditValue Is Nothing Then
                 ChequeDate = Format(Frm.TChequedate.EditValue, "yyyy-MM-dd")
             End If
