@@ -200,6 +200,11 @@ Public Class PawnChitPayrollTests
         f.LRate.Text = "4000"
         Assert.Equal(40000D, CDec(f.LAmount.Text))
         Assert.Equal(39200D, CDec(f.TotalAmount.Text))
+        ' Less weight lowers the net weight and so the amount; the typed rate stays.
+        f.LessWeight.Text = "1"
+        Assert.Equal(4000D, CDec(f.LRate.Text))
+        Assert.Equal(36000D, CDec(f.LAmount.Text))
+        f.LessWeight.Text = "0"
         ClickOn(f, "BTNSave")
         Assert.Equal("ACTIVE", CStr(Exec("Select Status from Pawnbroker Where ID=" & id)))
         Assert.Equal(39200D, CDec(Exec("Select Credit from Cash_Header Where PBID=" & id & " And Type='PAWN PAYMENT'")))
@@ -207,6 +212,30 @@ Public Class PawnChitPayrollTests
         ' The loan is paid out of the cash account.
         Assert.Equal("CASH", CStr(Exec("Select Name from Master_Account Where ID=(Select Account from Cash_Header Where PBID=" & id & ")")))
         Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub Unfinished_pawn_loan_deleted_on_close_takes_its_items()
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN UNFINISHED", 3)
+        Dim id = NewLoan("PB-U" & Threading.Interlocked.Increment(serial), acc, "OPEN", Now.Date, 0, 2, "FULL MONTH")
+        Dim f As New frmPawnPaymentform With {.ID = id}
+        main.OpenChild(f)
+        App.Pump()
+        Dialogs.OnDialog(Of frmPawnParticular)(Sub(p)
+                                                   p.TParticular.Text = "RING"
+                                                   p.TWeight.Text = "4"
+                                                   p.TQty.Text = "1"
+                                                   ClickOn(p, "BTNSave")
+                                               End Sub)
+        f.LAddItems.Visible = True
+        ClickOn(f, "LAddItems")
+        Assert.Equal(1, CInt(Exec("Select Count(*) from PawnBroker_Body Where PBID=" & id)))
+        ' Closed unsaved, the loan is deleted when the user agrees, and its items with it.
+        Dialogs.OnDialog(Of Message_Box)(Sub(m) m.DialogResult = DialogResult.Yes, Function(m) CStr(m.Tag) = "YESNO")
+        Close(f)
+        Assert.Equal(0, CInt(Exec("Select Count(*) from Pawnbroker Where ID=" & id)))
+        Assert.Equal(0, CInt(Exec("Select Count(*) from PawnBroker_Body Where PBID=" & id)))
     End Sub
 
     <Fact>
