@@ -79,7 +79,10 @@ Public Class frmLocation
         If dt1.Rows.Count = 0 Then
             Exit Sub
         End If
-        If General_Class.SingleInteger("Select ID from Master_Location Where Name='" & SqlText(SLocation.Text) & "'", False) = 0 Then Exit Sub
+        ' The location ID is looked up again so the move uses the location picked now, not the one
+        ' from the last load.
+        SLocation.Tag = General_Class.SingleInteger("Select ID from Master_Location Where Name='" & SqlText(SLocation.Text) & "'", False)
+        If Val(SLocation.Tag) = 0 Then Exit Sub
         For i = 0 To Manual.Rows.Count - 1
             If Convert.ToString(Manual.Rows(i).Cells(MTagno.Name).Value) = Convert.ToString(dt1.Rows(0)("TagName")) Then Exit Sub
         Next
@@ -96,9 +99,6 @@ Public Class frmLocation
         End With
         Cal()
 
-        ' The location ID is looked up again so the move uses the location picked now, not the one
-        ' from the last load.
-        SLocation.Tag = General_Class.SingleInteger("Select ID from Master_Location Where Name='" & SqlText(SLocation.Text) & "'", False)
         ' The old location must be read before the update below overwrites it, or the log's
         ' LocationFrom would equal LocationTo.
         Dim LID As Integer = General_Class.SingleInteger("Select Location from Master_batchlist Where Batchno='" & SqlText(dt1.Rows(0)("TagName")) & "'", False)
