@@ -198,9 +198,7 @@ Public Class frmMasteraccount
             frmACG.Parenttxt.SelectedIndex = frmACG.Parenttxt.Items.IndexOf(Ac_Type)
         End If
         If frmACG.ShowDialog = Windows.Forms.DialogResult.OK Then
-            MPName.Text = frmACG.Parenttxt.Text
-            Dim NewAc_Type = MPName.Text
-            MPName.Text = Ac_Type
+            Dim NewAc_Type = frmACG.Parenttxt.Text
             Dim A_T As String = ""
             If NewAc_Type = "EXPENSES" Then
                 A_T = 10

@@ -16,9 +16,8 @@ Public Class frmSMSSETTINGS
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         If MsgBox("Confirm to delete it?", vbYesNo) = vbYes Then
-            Dim mresult As Boolean = False
-            General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}}) : mresult = True
-            If mresult = True Then MsgBox("Deleted successfully")
+            General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}})
+            MsgBox("Deleted successfully")
         End If
     End Sub
 
