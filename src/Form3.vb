@@ -61,7 +61,7 @@ Public Class Form3
     Private Sub GridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles GridView1.KeyDown
 
         ' 46 is Keys.Delete. Every selected row is removed, not only the focused one.
-        If e.KeyCode = 46 Then
+        If e.KeyCode = Keys.Delete Then
             GridView1.DeleteSelectedRows()
         End If
 

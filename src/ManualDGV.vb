@@ -17,7 +17,7 @@ Public Class ManualDGV
         Return MyBase.PreProcessMessage(msg)
     End Function
     Private Sub ManualDGV_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = 40 Then
+        If e.KeyCode = Keys.Down Then
             Dim S As Integer = 0
         End If
     End Sub

@@ -58,7 +58,7 @@ Partial Public Class Master_General_Accounts
         Dim Ctrl As String
         Try
             Ctrl = sender.Name
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 If TMode.Name = Ctrl Then
                     If TMode.Text = "Bank" Then
                         TBankName.Focus()

@@ -38,7 +38,7 @@ Public Class Memotamiltxt
     End Sub
 #End Region
     Private Sub Tamiltxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-        If e.KeyCode = 17 Then
+        If e.KeyCode = Keys.ControlKey Then
             If Me.BackColor = Color.White Then
                 Me.BackColor = Color.Cyan
             Else

@@ -2,7 +2,7 @@ Public Class frmStaff_attendance
 
 
     Private Sub frmOpeningreceipt_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = 116 Then
+        If e.KeyCode = Keys.F5 Then
             Call BTNSearch_Click(Nothing, Nothing)
         End If
     End Sub
