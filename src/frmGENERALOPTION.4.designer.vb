@@ -1,4 +1,0 @@
-Partial Class frmGENERALOPTION
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
