@@ -154,7 +154,7 @@ Public Class Rep_Dialog
                     Ttodate.Value = FYEnd
                 Finally
                     If Not DtCompany Is Nothing Then
-                        CType(DtCompany, IDisposable).Dispose()
+                        DtCompany.Dispose()
                     End If
                 End Try
             Catch ex As Exception
