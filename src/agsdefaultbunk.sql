@@ -1,6 +1,6 @@
 -- agsdefaultbunk: the template database of SelnoNix, as a T-SQL script.
 -- frmCOMPANY makes a new company with RESTORE DATABASE <name> FROM DISK = '<exe folder>\agsdefaultbunk';
--- the SQL Server stand-in (stubs/SqlServer) restores from this script by running it, batch by batch,
+-- the SQL Server in stubs/SqlServer restores from this script by running it, batch by batch,
 -- split on lines that hold only GO.
 --
 -- Sign in as user ADMIN with password admin (user type ADMIN, all menu rights in company 1).
