@@ -46,7 +46,6 @@ Partial Public Class Master_Salesreturn_Jwellary
             PGrid.CurrentCell = PGrid.Rows(j).Cells("Product")
             Dim BaseQty As Decimal = Val(DT.Rows(0).Item("Quantity"))
             PGrid.Rows(j).Cells("BALANCEQTY").Value = BaseQty
-            Dim QtyCheck As String = PGrid.Rows(j).Cells("BALANCEQTY").Value
             ' The WastagesRate tag holds the product type, not a rate.
             PGrid.Rows(j).Cells(Me.WastagesRate.Name).Tag = DT.Rows(0).Item("Producttype")
             PGrid.Rows(j).Cells("Company").Value = DT.Rows(0).Item("Parent")
