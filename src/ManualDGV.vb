@@ -9,8 +9,6 @@ Public Class ManualDGV
         key = msg.WParam.ToInt32 And &HFFFF
         If (msg.Msg = WM_KEYDOWN AndAlso _
             key = Windows.Forms.Keys.Enter) Then
-            Dim r As Integer = If(Me.CurrentCell Is Nothing, -1, Me.CurrentCell.RowIndex)
-            Dim c As Integer = If(Me.CurrentCell Is Nothing, -1, Me.CurrentCell.ColumnIndex)
             Me.FindForm.SelectNextControl(Me, True, True, False, True)
             Return True
         End If
