@@ -118,7 +118,6 @@ Public Class Rep_Dialog
             Tfromdate.Value = Date.Today.AddDays(-1)
             Ttodate.Value = Date.Today.AddDays(-1)
         ElseIf D_D = 5 Then
-            Dim Y As Integer = 7
             ' This gives the previous Sunday to Saturday. On a Wednesday, x=4 and w=11, so the
             ' range is today-10 to today-4.
             Dim x = Date.Today.DayOfWeek + 1
