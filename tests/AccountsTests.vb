@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars
 Imports System.Reflection
 
-''' <summary>Account masters, vouchers and settings (issue 5), run from the main window as a user runs them.</summary>
+''' <summary>Account masters, vouchers and settings, run from the main window as a user runs them.</summary>
 Public Class AccountsTests
     Implements IDisposable
 

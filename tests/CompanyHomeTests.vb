@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports DevExpress.XtraBars
 
 ''' <summary>
-''' Issue 4: new company and company details, user types with fewer rights, the home screen with its tiles and what
+''' New company and company details, user types with fewer rights, the home screen with its tiles and what
 ''' they open (balance dashboard, short reports, ledger, sales chart, rate update).
 ''' </summary>
 Public Class CompanyHomeTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports SelnoNix
 
-''' <summary>Pawn loans, chit schemes and payroll (issue 8), run from the ribbon as a user runs them.</summary>
+''' <summary>Pawn loans, chit schemes and payroll, run from the ribbon as a user runs them.</summary>
 Public Class PawnChitPayrollTests
 
     Private Shared db As String

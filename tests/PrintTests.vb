@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports DevExpress.XtraBars
 
-''' <summary>Bill layouts, the printing of saved vouchers to the PDF queue and their previews, the text print preview (issues 10, 7, 5, 22).</summary>
+''' <summary>Bill layouts, the printing of saved vouchers to the PDF queue and their previews, the text print preview.</summary>
 Public Class PrintTests
     Implements IDisposable
 

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Purchase invoices and purchase estimates / orders (issue 7, purchase part), run from the ribbon; and issue 7's whole flow: purchase, lot, tags, sale with old gold and cash, reprint, return.</summary>
+''' <summary>Purchase invoices and purchase estimates / orders, run from the ribbon; and the whole flow: purchase, lot, tags, sale with old gold and cash, reprint, return.</summary>
 Public Class PurchaseTests
 
     ''' <summary>A user's click or key on a control, raised through the control's own On... method.</summary>
@@ -186,7 +186,7 @@ Public Class PurchaseTests
         CloseChildren(main)
     End Sub
 
-    ' ---- Issue 7's flow: purchase, lot, tags, sale with old gold and cash, reprint, return ----
+    ' ---- The whole flow: purchase, lot, tags, sale with old gold and cash, reprint, return ----
 
     ''' <summary>A form's control by its field name (the designers keep some Private).</summary>
     Private Shared Function Ctl(f As Object, name As String) As Control

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Sales jobs (J-74..J-84): sales invoice with old gold and cash receipt, estimate, approval, return, bills inspect, orders, daily reports.</summary>
+''' <summary>Sales invoice with old gold and cash receipt, estimate, approval, return, bills inspect, orders, daily reports.</summary>
 Public Class SalesTests
 
     Private Shared db As String
@@ -683,7 +683,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' ---- Issue 23: a wastage line returned, a tag out on approval, a new customer order ----
+    ' ---- A wastage line returned, a tag out on approval, a new customer order ----
 
     Private Shared i23Made As Boolean
 

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars
 Imports SelnoNix
 
-''' <summary>Product, stock and tag jobs (issue 6) run from the ribbon as a user runs them.</summary>
+''' <summary>Product, stock and tag jobs run from the ribbon as a user runs them.</summary>
 Public Class StockTests
 
     Private Shared ReadOnly company As New Lazy(Of String)(Function() SqlStandIn.NewCompany("STOCK6"))
@@ -566,7 +566,7 @@ Public Class StockTests
         Assert.Equal(2L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From PHYSICALSTOCK_Header H Join PHYSICALSTOCK_Body B On B.VNo=H.VNo Join Master_BatchList T On T.ID=B.BatchNo Where H.VNo='" & vno & "' And H.TotalItems=2 And B.Quantity=1 And ((T.BatchNo='PS1' And B.Weight=4.25) Or (T.BatchNo='PS2' And B.Weight=5.75))")))
     End Sub
 
-    ''' <summary>The whole issue-6 flow from the menus: a sized product with its unit, a lot of 10 g tagged as two tags (a tag over the lot's balance refused),
+    ''' <summary>The whole flow from the menus: a sized product with its unit, a lot of 10 g tagged as two tags (a tag over the lot's balance refused),
     ''' the tags in stock analysis at their counter, one moved to another counter, one adjusted, and the first counter tallied.</summary>
     <Fact>
     Public Sub Flow_product_lot_tags_analysis_location_adjust_tally()

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 
-''' <summary>Issue 10: SMS settings, backup, bill layouts and voucher print settings, GST returns.</summary>
+''' <summary>SMS settings, backup, bill layouts and voucher print settings, GST returns.</summary>
 Public Class TaxBackupPrintTests
 
     ''' <summary>Raises a control's Click as a mouse click does (labels used as buttons have no PerformClick).</summary>
@@ -608,7 +608,7 @@ Public Class TaxBackupPrintTests
         Return box.ShowDialog()
     End Function
 
-    ''' <summary>Issue 28: a cash sale (the template's CASH account) is exported in the GST return's B2C sheet.</summary>
+    ''' <summary>A cash sale (the template's CASH account) is exported in the GST return's B2C sheet.</summary>
     <Fact>
     Public Sub Cash_sale_is_exported_in_the_b2c_sheet()
         Dim db = "J28B2C"
@@ -628,7 +628,7 @@ Public Class TaxBackupPrintTests
         End Try
     End Sub
 
-    ''' <summary>Issue 28: the e-invoice JSON's TotInvVal is the rounded invoice value, its round-off included.</summary>
+    ''' <summary>The e-invoice JSON's TotInvVal is the rounded invoice value, its round-off included.</summary>
     <Fact>
     Public Sub Einvoice_total_includes_the_round_off()
         Dim db = "J28EROUND"
