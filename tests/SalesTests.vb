@@ -685,7 +685,7 @@ Public Class SalesTests
 
     ' ---- A wastage line returned, a tag out on approval, a new customer order ----
 
-    Private Shared i23Made As Boolean
+    Private Shared ringCompanyMade As Boolean
 
     Private Shared Sub Press(c As Object)
         Raise(c, "OnClick", EventArgs.Empty)
@@ -702,13 +702,13 @@ Public Class SalesTests
 
     ''' <summary>Company SALES_I23 as a user sets it up: a counter (Location Update), the GMS unit and the gold product I23 RING
     ''' sold by weight in its group (Product Master), the customer KAVYA (Customers) and the day's gold rate 6000 (the sales bill's rate).</summary>
-    Private Shared Sub I23Company()
+    Private Shared Sub RingCompany()
         Dialogs.Clear()
         db = "SALES_I23"
-        If Not i23Made Then NewCompany(db)
+        If Not ringCompanyMade Then NewCompany(db)
         main = Session.Login(db, "ADMIN", "admin")
-        If i23Made Then Return
-        i23Made = True
+        If ringCompanyMade Then Return
+        ringCompanyMade = True
         App.Click(main.PR_LOCATION_UPDATE)
         Dim loc = Child(Of SelnoNix.frmLocation)()
         Dialogs.OnDialog(Of SelnoNix.MASTER_SECTION)(Sub(f)
@@ -759,7 +759,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>A one-piece I23 RING tag through Tag Entry: 22K, 6.2 g, 0.62 g wastage, 250 making, GST 3%.</summary>
-    Private Shared Sub I23Tag(tag As String)
+    Private Shared Sub RingTag(tag As String)
         App.Click(main.PR_TAG_ENTRY)
         Dim t = Child(Of SelnoNix.frmTagEntry_II)()
         t.Productname.Text = "I23 RING" : t.Purity.Text = "22K" : t.TagNo.Text = tag : t.Pieces.Text = "1" : t.GrsWeight.Text = "6.2"
@@ -780,8 +780,8 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Sold_tag_returned_refunds_what_its_line_was_billed()
-        I23Company()
-        I23Tag("I23R1")
+        RingCompany()
+        RingTag("I23R1")
         Try
             Dim vno = Sell(main.SI_SALES_INVOICE, "I23R1")
             ' (6.2 g + 0.62 g wastage) x 6000 + 250 making = 41170, GST 3%: 42405.
@@ -807,8 +807,8 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Tag_given_on_approval_is_listed_pending_for_its_customer()
-        I23Company()
-        I23Tag("I23A1")
+        RingCompany()
+        RingTag("I23A1")
         Try
             App.Click(main.SI_SALES_APPROVALS)
             Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
@@ -834,7 +834,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub New_customer_order_is_saved_for_the_picked_customer_today_and_reprinted()
-        I23Company()
+        RingCompany()
         Try
             Pick("KAVYA")
             App.Click(main.SI_CUSTOMER_ORDER)
