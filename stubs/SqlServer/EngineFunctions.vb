@@ -206,7 +206,7 @@ Public Module TSqlFunctions
         Reg(conn, "t_power", True, Function(a)
                                        Dim x = ToNumber(Arg(a, 0)), y = ToNumber(Arg(a, 1))
                                        If x Is Nothing OrElse y Is Nothing Then Return Nothing
-                                       Dim r = Math.Pow(CDbl(Convert.ToDouble(x)), Convert.ToDouble(y))
+                                       Dim r = Math.Pow(Convert.ToDouble(x), Convert.ToDouble(y))
                                        If TypeOf x Is Long Then Return CLng(Math.Truncate(r))
                                        Return r
                                    End Function)
