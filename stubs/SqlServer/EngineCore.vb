@@ -206,11 +206,10 @@ Public Class SessionContext
     Public Function EnsureUdf(fn As UserRoutine) As String
         Dim sqlName = "udf_" & fn.Name.ToLowerInvariant()
         If Not registeredUdfs.Contains(sqlName) Then
-            Dim me1 = Me
             Dim fname = fn.Name
             Conn.CreateFunction(Of Object)(sqlName, Function(args As Object())
                                                         Try
-                                                            Dim v = Engine.InvokeFunction(me1, fname, args)
+                                                            Dim v = Engine.InvokeFunction(Me, fname, args)
                                                             Return If(v Is Nothing, DBNull.Value, v)
                                                         Catch ex As TSqlException
                                                             TSqlFunctions.LastFunctionError = ex

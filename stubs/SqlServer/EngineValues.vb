@@ -278,8 +278,7 @@ Public Module TSqlValues
     End Function
 
     Private Function NumText(v As Object) As String
-        Dim s = Convert.ToString(v, Inv).Trim()
-        Return s
+        Return Convert.ToString(v, Inv).Trim()
     End Function
 
     Public Function TryNumber(v As Object, ByRef d As Double) As Boolean
