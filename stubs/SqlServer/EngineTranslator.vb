@@ -905,7 +905,6 @@ Friend Class SqlTranslator
         End If
         If TypeOf e Is NullIfExpression Then
             Dim ne = CType(e, NullIfExpression)
-            Dim tt As TType = Nothing
             Dim a = ExprSql(ne.FirstExpression, t)
             Return "(CASE WHEN " & CompareSql(ne.FirstExpression, ne.SecondExpression, "=") & " THEN NULL ELSE " & a & " END)"
         End If
