@@ -799,11 +799,11 @@ Public Class TSqlEngine
         Dim cols As List(Of ColInfo) = Nothing
         Dim assigns As New List(Of SelectSetVariable)
         If st.Into IsNot Nothing Then
-            Dim sql0 = tr.SelectStatementSql(st, cols)
+            Dim selectSql = tr.SelectStatementSql(st, cols)
             Dim name = st.Into.BaseIdentifier.Value
             If cols Is Nothing Then Throw New TSqlException("SELECT INTO needs known columns.", 1038)
             TSqlDdl.CreateTableFromColumns(ctx, name, cols)
-            Dim n = ExecNonQuery(ctx, tr, "INSERT INTO " & SqlTranslator.Q(name) & " (" & String.Join(", ", cols.Select(Function(c) SqlTranslator.Q(c.Name))) & ") " & sql0)
+            Dim n = ExecNonQuery(ctx, tr, "INSERT INTO " & SqlTranslator.Q(name) & " (" & String.Join(", ", cols.Select(Function(c) SqlTranslator.Q(c.Name))) & ") " & selectSql)
             fr.RowCount = n
             If Not ctx.NoCount Then outcome.Results.Add(New StatementResult With {.RowsAffected = n})
             Return

@@ -636,15 +636,15 @@ Friend Class SqlTranslator
             Dim e = ExprSql(sp.Expression, t)
             Dim cols As List(Of ColInfo) = Nothing
             PushScope()
-            Dim sub1 As String
+            Dim subquerySql As String
             Try
-                sub1 = QuerySql(sp.Subquery.QueryExpression, cols)
+                subquerySql = QuerySql(sp.Subquery.QueryExpression, cols)
             Finally
                 PopScope()
             End Try
             Dim isAll = sp.SubqueryComparisonPredicateType = SubqueryComparisonPredicateType.All
-            If sp.ComparisonType = BooleanComparisonType.Equals AndAlso Not isAll Then Return "(" & e & " COLLATE NOCASE IN (" & sub1 & "))"
-            If (sp.ComparisonType = BooleanComparisonType.NotEqualToBrackets OrElse sp.ComparisonType = BooleanComparisonType.NotEqualToExclamation) AndAlso isAll Then Return "(" & e & " COLLATE NOCASE NOT IN (" & sub1 & "))"
+            If sp.ComparisonType = BooleanComparisonType.Equals AndAlso Not isAll Then Return "(" & e & " COLLATE NOCASE IN (" & subquerySql & "))"
+            If (sp.ComparisonType = BooleanComparisonType.NotEqualToBrackets OrElse sp.ComparisonType = BooleanComparisonType.NotEqualToExclamation) AndAlso isAll Then Return "(" & e & " COLLATE NOCASE NOT IN (" & subquerySql & "))"
             Dim agg = ""
             Select Case sp.ComparisonType
                 Case BooleanComparisonType.GreaterThan, BooleanComparisonType.GreaterThanOrEqualTo : agg = If(isAll, "max", "min")
@@ -652,7 +652,7 @@ Friend Class SqlTranslator
                 Case Else : Throw New TSqlException("Unsupported ANY/ALL comparison.", 102)
             End Select
             Dim op = If(sp.ComparisonType = BooleanComparisonType.GreaterThan, ">", If(sp.ComparisonType = BooleanComparisonType.GreaterThanOrEqualTo, ">=", If(sp.ComparisonType = BooleanComparisonType.LessThan, "<", "<=")))
-            Return "(" & e & " " & op & " (SELECT " & agg & "(x) FROM (" & sub1 & ") AS __s(x)))"
+            Return "(" & e & " " & op & " (SELECT " & agg & "(x) FROM (" & subquerySql & ") AS __s(x)))"
         End If
         Throw New TSqlException("Unsupported condition " & b.GetType().Name, 102)
     End Function
