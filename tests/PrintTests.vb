@@ -446,7 +446,7 @@ Public Class PrintTests
         ClickOn(pr.LPrint)
         Dim shown = Printer.Printed(t0, "DAILY REPORT : 15/06/2026").Single()
         Assert.Matches("CASH BILLS +12360\.00", shown)
-        Assert.Equal(1, shown.Count(Function(c) c = ChrW(12)))
+        Assert.Equal(1, shown.Count(Function(c) c = ControlChars.FormFeed))
     End Sub
 
     ''' <summary>Reports > Sales Bill Summary for the financial year, with the saved bills SI-7 and SI-8.</summary>

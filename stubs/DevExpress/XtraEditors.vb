@@ -915,13 +915,13 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
             _properties.RaiseKeyPress(Me, e)
-            If e.Handled OrElse Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> ChrW(8) Then Return
+            If e.Handled OrElse Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then Return
             If _properties.ReadOnly Then
                 e.Handled = True
             ElseIf TypingBlocked Then
                 ' Without a text editor a key selects the next item starting with it.
                 e.Handled = True
-                If e.KeyChar = ChrW(8) Then Return
+                If e.KeyChar = ControlChars.Back Then Return
                 Dim start = SelectedIndex + 1
                 For n = 0 To Items.Count - 1
                     Dim i = (start + n) Mod Items.Count

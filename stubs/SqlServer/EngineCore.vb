@@ -1224,8 +1224,8 @@ Public Class TSqlEngine
                 If r Is Nothing Then r = ctx.GetRoutine(ToText(args(0).Item2), "FN")
                 If r Is Nothing Then Throw New TSqlException("The object '" & ToText(args(0).Item2) & "' does not exist in database '" & ctx.Database & "' or is invalid for this operation.", 15009)
                 Dim res As New StatementResult With {.Columns = New List(Of ResultColumn) From {New ResultColumn With {.Name = "Text", .SqlType = "nvarchar"}}}
-                For Each line In r.Definition.Split(ChrW(10))
-                    res.Rows.Add(New Object() {line.TrimEnd(ChrW(13)) & vbCrLf})
+                For Each line In r.Definition.Split(ControlChars.Lf)
+                    res.Rows.Add(New Object() {line.TrimEnd(ControlChars.Cr) & vbCrLf})
                 Next
                 outcome.Results.Add(res)
                 Return
@@ -1301,12 +1301,12 @@ Public Class TSqlEngine
         Try
             Dim batches As New List(Of String)
             Dim sb As New StringBuilder()
-            For Each line In text.Replace(vbCrLf, vbLf).Split(ChrW(10))
+            For Each line In text.Replace(vbCrLf, vbLf).Split(ControlChars.Lf)
                 If Regex.IsMatch(line, "^\s*GO\s*(--.*)?$", RegexOptions.IgnoreCase) Then
                     batches.Add(sb.ToString())
                     sb.Clear()
                 Else
-                    sb.Append(line).Append(ChrW(10))
+                    sb.Append(line).Append(ControlChars.Lf)
                 End If
             Next
             batches.Add(sb.ToString())
@@ -1318,7 +1318,7 @@ Public Class TSqlEngine
                 If o.Error IsNot Nothing Then
                     Dim first = b.Trim()
                     If first.Length > 120 Then first = first.Substring(0, 120)
-                    errors.Add("batch " & no & ": " & o.Error.Message & " [" & first.Replace(ChrW(10), " ") & "]")
+                    errors.Add("batch " & no & ": " & o.Error.Message & " [" & first.Replace(ControlChars.Lf, " ") & "]")
                 End If
             Next
         Finally

@@ -604,7 +604,7 @@ Friend Module TSqlDdl
         For Each p In parts
             Dim s = p.Trim()
             If s = "" Then Continue For
-            Dim sp = s.IndexOfAny(New Char() {" "c, ChrW(9)})
+            Dim sp = s.IndexOfAny(New Char() {" "c, ControlChars.Tab})
             If sp < 0 Then Continue For
             Dim name = s.Substring(0, sp)
             Dim typ = Regex.Replace(s.Substring(sp).Trim(), "\s+(OUTPUT|OUT|READONLY)\s*$", "", RegexOptions.IgnoreCase)

@@ -83,7 +83,7 @@ Public Module TSqlFunctions
         Reg(conn, "t_like", True, Function(a)
                                       Dim s = Arg(a, 0), p = Arg(a, 1)
                                       If s Is Nothing OrElse p Is Nothing Then Return Nothing
-                                      Dim esc = If(Arg(a, 2) Is Nothing, ChrW(0), Str(Arg(a, 2))(0))
+                                      Dim esc = If(Arg(a, 2) Is Nothing, ControlChars.NullChar, Str(Arg(a, 2))(0))
                                       Return If(Regex.IsMatch(Str(s), "^" & LikeToRegex(Str(p), esc) & "$", RegexOptions.IgnoreCase Or RegexOptions.Singleline), 1L, 0L)
                                   End Function)
         Reg(conn, "t_substring", True, Function(a)

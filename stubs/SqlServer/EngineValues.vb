@@ -156,7 +156,7 @@ Public Class TType
             args = s.Substring(p + 1, q - p - 1)
             s = s.Substring(0, p).Trim()
         End If
-        Dim words = s.Split(New Char() {" "c, ChrW(9)}, StringSplitOptions.RemoveEmptyEntries)
+        Dim words = s.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
         If words.Length = 0 Then Return Nothing
         Dim name = words(0)
         If words.Length > 1 AndAlso name = "double" Then name = "float"
@@ -576,12 +576,12 @@ Public Module TSqlValues
     End Function
 
     ''' <summary>Turns a T-SQL LIKE pattern into a .NET regular expression.</summary>
-    Public Function LikeToRegex(pattern As String, Optional escape As Char = ChrW(0)) As String
+    Public Function LikeToRegex(pattern As String, Optional escape As Char = ControlChars.NullChar) As String
         Dim sb As New StringBuilder()
         Dim i = 0
         While i < pattern.Length
             Dim c = pattern(i)
-            If escape <> ChrW(0) AndAlso c = escape AndAlso i + 1 < pattern.Length Then
+            If escape <> ControlChars.NullChar AndAlso c = escape AndAlso i + 1 < pattern.Length Then
                 sb.Append(Text.RegularExpressions.Regex.Escape(pattern(i + 1).ToString()))
                 i += 2
                 Continue While
