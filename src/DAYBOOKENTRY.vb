@@ -7,7 +7,7 @@ Imports System.Data.SqlClient
 Public Class DAYBOOKENTRY
     Dim al As New ArrayList
     Dim h As Integer = 0
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim Mode As String = ""
     Private Sub MASTER_DAYBOOK_ENTRY_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' These shortcuts reach the form before the focused control only because KeyPreview is
@@ -130,11 +130,11 @@ Public Class DAYBOOKENTRY
 
 
     ''' <summary>
-    ''' C_E_i_t = 1 tells the next Enter in Pgrid to send a Left key.
+    ''' CellEditEnded = 1 tells the next Enter in Pgrid to send a Left key.
     ''' </summary>
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Pgrid.CellEndEdit
         Try
-            C_E_i_t = 1
+            CellEditEnded = 1
             If Pgrid.Columns(e.ColumnIndex).ToolTipText <> "" Then
 
 
@@ -221,11 +221,11 @@ Public Class DAYBOOKENTRY
     End Sub
 
     ''' <summary>
-    ''' C_E_i_t is reset so the Enter that returns to Pgrid does not also send a Left key.
+    ''' CellEditEnded is reset so the Enter that returns to Pgrid does not also send a Left key.
     ''' </summary>
     Private Sub DGVsearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvsearch.KeyDown
         If e.KeyCode = Keys.Enter Then
-            C_E_i_t = 0
+            CellEditEnded = 0
             Try
                 dgvsearch.Visible = False
                 Pgrid.CurrentRow.Cells(DEBITACCOUNT.Name).Value = dgvsearch.CurrentRow.Cells(1).Value
@@ -353,7 +353,7 @@ Public Class DAYBOOKENTRY
                 If Not Pgrid.CurrentCell.ColumnIndex = 3 Then
                     If Pgrid.CurrentCell.Value = "" Then
                         SendKeys.Send("{Left}")
-                        C_E_i_t = 0
+                        CellEditEnded = 0
                         Exit Sub
                     End If
                 End If
@@ -363,9 +363,9 @@ Public Class DAYBOOKENTRY
 
         End Try
         If e.KeyCode = Keys.Enter Then
-            If C_E_i_t = 1 Then
+            If CellEditEnded = 1 Then
                 SendKeys.Send("{Left}")
-                C_E_i_t = 0
+                CellEditEnded = 0
             End If
         End If
 

@@ -74,7 +74,7 @@ Partial Public Class MASTER_Accountentry
     ''' </summary>
     Dim LDiscount, LAmount, LNetAmount As Decimal
     Dim BeforeDelete As Integer
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim FRMCLOSED As Boolean
     Dim Mode As String = ""
     Dim EditVNO As Boolean = False

@@ -131,7 +131,7 @@ Partial Public Class MASTER_Accountentry_NEW
     Private LAmount As Decimal = 0
     Private LNetAmount As Decimal = 0
     Private BeforeDelete As Integer
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Private FRMCLOSED As Boolean
     Dim Mode As String = ""
     Dim EditVNO As Boolean = False

@@ -198,7 +198,7 @@ Partial Public Class MASTER_PURCHASE
     ''' With no initializer this starts at 0. FRMCLOSED likewise starts as False.
     ''' </summary>
     Dim BeforeDelete As Integer
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim FRMCLOSED As Boolean
     ''' <summary>
     ''' The form starts in "NEW" mode. Any other value has to be set explicitly before the form

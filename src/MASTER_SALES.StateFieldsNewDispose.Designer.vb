@@ -176,7 +176,7 @@ Partial Public Class MASTER_SALES
     Dim Ac_balance As Decimal = 0D
     Dim Ac_creditlimit As Decimal = 0D
     Dim BeforeDelete As Integer
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim FRMCLOSED As Boolean
     Dim Mode As String = "NEW"
     Dim AccountCreditLimit As Decimal = 0D

@@ -206,7 +206,7 @@ Partial Public Class Master_Physicalstock_Jwellary
     Private Sub PGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PGrid.CellEndEdit
         ' This marks that an edit just ended. PGrid_KeyDown reads it on Enter, sends one {Left}
         ' and resets it to 0.
-        C_E_i_t = 1
+        CellEditEnded = 1
         Dim Check_Error = False
         HeaderIn = False
         Grid_Search_By = "Body"
@@ -315,9 +315,9 @@ Partial Public Class Master_Physicalstock_Jwellary
 
         End If
         If e.KeyCode = Keys.Enter Then
-            If C_E_i_t = 1 Then
+            If CellEditEnded = 1 Then
                 SendKeys.Send("{Left}")
-                C_E_i_t = 0
+                CellEditEnded = 0
             End If
         End If
         If e.KeyCode = Keys.Enter Then

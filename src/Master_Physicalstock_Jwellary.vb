@@ -152,7 +152,7 @@ Partial Public Class Master_Physicalstock_Jwellary
     ''' BeforeDelete has no initializer and, being an Integer, starts at 0.
     ''' </summary>
     Dim BeforeDelete As Integer
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim FRMCLOSED As Boolean
     Dim TransactionType As String = ""
     ''' <summary>

@@ -46,7 +46,7 @@ Partial Public Class Master_Purchase_Jwellary
     Dim DataView As Boolean = False
 
 
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
     Dim TransactionType As String = ""
 
     ''' <summary>

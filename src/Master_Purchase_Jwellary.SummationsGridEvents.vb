@@ -199,7 +199,7 @@ Partial Public Class Master_Purchase_Jwellary
     End Sub
 
     Private Sub PGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PGrid.CellEndEdit
-        C_E_i_t = 1
+        CellEditEnded = 1
         Dim BATCH_REPLACE As Boolean = False
         HeaderIn = False
         Grid_Search_By = "Body"
@@ -249,9 +249,9 @@ Partial Public Class Master_Purchase_Jwellary
             Catch ex As Exception
             End Try
         End If
-        ' C_E_i_t is set by CellEndEdit, so only the first Enter after an edit sends the extra
+        ' CellEditEnded is set by CellEndEdit, so only the first Enter after an edit sends the extra
         ' Left.
-        If e.KeyCode = Keys.Enter Then If C_E_i_t = 1 Then SendKeys.[Send]("{Left}") : C_E_i_t = 0
+        If e.KeyCode = Keys.Enter Then If CellEditEnded = 1 Then SendKeys.[Send]("{Left}") : CellEditEnded = 0
         If e.KeyCode = Keys.Enter Then
             Try
                 If PGrid.Columns(PGrid.CurrentCell.ColumnIndex).Name.ToLower = "barcode" Or PGrid.Columns(PGrid.CurrentCell.ColumnIndex).Name.ToLower = "product" Then If PGrid.CurrentCell.Value = "" Then SendKeys.Send("{Left}")

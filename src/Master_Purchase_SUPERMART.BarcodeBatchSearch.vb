@@ -238,7 +238,7 @@ Partial Public Class Master_Purchase_SUPERMART
 
     Private Sub CGrid_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
-            C_E_i_t = 0
+            CellEditEnded = 0
             If Grid_Search_By = "Body" Then
                 TAB_Enter_By = True
                 If Not CGrid Is Nothing Then

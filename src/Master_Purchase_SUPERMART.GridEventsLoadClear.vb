@@ -8,7 +8,7 @@ Partial Public Class Master_Purchase_SUPERMART
 
     Private Sub PGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PGrid.CellEndEdit
 
-        C_E_i_t = 1
+        CellEditEnded = 1
 
         Dim Batchapply As Boolean = False
         HeaderIn = False
@@ -125,9 +125,9 @@ Partial Public Class Master_Purchase_SUPERMART
             End Try
         End If
         If e.KeyCode = Keys.Enter Then
-            If C_E_i_t = 1 Then
+            If CellEditEnded = 1 Then
                 SendKeys.Send("{Left}")
-                C_E_i_t = 0
+                CellEditEnded = 0
             End If
         End If
 

@@ -36,7 +36,7 @@ Partial Public Class Master_Purchase_SUPERMART
     Dim PricelistS As String = "STANDARD"
     Dim HeaderIn As Boolean = False
     Dim DataView As Boolean = False
-    Dim C_E_i_t As Integer = 0
+    Dim CellEditEnded As Integer = 0
 
     Dim TransactionType As String = ""
     ''' <summary>
