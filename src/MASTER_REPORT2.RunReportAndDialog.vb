@@ -353,7 +353,7 @@ Partial Public Class MASTER_REPORT2
             Dim TStr As String
             Dim Load_Value() As String
             Dim BreakNo As String
-            Dim JDead As Boolean
+            Dim PanelShown As Boolean
             PQuick.Visible = False
             ' Every panel is hidden first, so panels from a previous report do not stay visible.
             Pfromdate.Visible = False
@@ -370,7 +370,7 @@ Partial Public Class MASTER_REPORT2
             If temp.Length - 1 = 0 Then
                 DialogResult = Windows.Forms.DialogResult.OK : Close() : Exit Sub
             End If
-            JDead = False
+            PanelShown = False
             For i = 0 To temp.Length - 1
                 TStr = temp(i).ToString
                 Load_Value = TStr.Split("$")
@@ -387,12 +387,12 @@ Partial Public Class MASTER_REPORT2
                         ' The "আ" character is turned back into an apostrophe before the
                         ' description is stored on the input control.
                         List("T" & BreakNo).AccessibleDescription = Load_Value(1).ToString.Replace("আ", "'")
-                        JDead = True
+                        PanelShown = True
                     End If
                 End If
             Next
             ' If no panel was made visible, the dialog result is set to OK.
-            If JDead = False Then DialogResult = Windows.Forms.DialogResult.OK
+            If PanelShown = False Then DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
 
         Finally
