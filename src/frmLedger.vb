@@ -198,18 +198,18 @@ Public Class frmLedger
     End Sub
 
     Private Sub LandscapeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LandscapeToolStripMenuItem.Click, PortraitToolStripMenuItem.Click
-        Dim Llian As String = "Portrait", SaveCHK As Boolean = False, txtsingle As String = ""
-        If sender.Text.ToString.Contains("Landscape") = True Then Llian = "Landscape"
+        Dim Orientation As String = "Portrait", SaveCHK As Boolean = False, txtsingle As String = ""
+        If sender.Text.ToString.Contains("Landscape") = True Then Orientation = "Landscape"
         txtsingle = General_Class.SingleString("Select Field From GridAdjustment Where  GridName='" & Me.Text & "_Orientation'")
 
         If txtsingle = "" Then
-            SaveCHK = General_Class.Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width)Values('" & Me.Text & "_Orientation','" & Llian & "',0)")
+            SaveCHK = General_Class.Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width)Values('" & Me.Text & "_Orientation','" & Orientation & "',0)")
         Else
-            SaveCHK = General_Class.Cmd_Execute("Update GridAdjustment Set Field='" & Llian & "' Where  GridName='" & Me.Text & "_Orientation'")
+            SaveCHK = General_Class.Cmd_Execute("Update GridAdjustment Set Field='" & Orientation & "' Where  GridName='" & Me.Text & "_Orientation'")
         End If
 
         If SaveCHK = True Then
-            OrientationToolStripMenuItem.Text = "Orientation:" & Llian
+            OrientationToolStripMenuItem.Text = "Orientation:" & Orientation
         End If
     End Sub
 
