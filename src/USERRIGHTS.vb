@@ -50,11 +50,11 @@ Public Class USERRIGHTS
                     namess = Full
                 Else
                     ' The parent id is the full id minus its last "_" segment. For "A_B_C", the
-                    ' last segment is 1 long, SSASS = 5 - 1 = 4, and the parent is Substring(0, 3)
-                    ' = "A_B".
+                    ' last segment is 1 long, PrefixLength = 5 - 1 = 4, and the parent is
+                    ' Substring(0, 3) = "A_B".
                     Dim SS As Integer = name(name.Length - 1).Length
-                    Dim SSASS As Integer = Full.Length - SS
-                    namess = Full.Substring(0, SSASS - 1)
+                    Dim PrefixLength As Integer = Full.Length - SS
+                    namess = Full.Substring(0, PrefixLength - 1)
                 End If
                 Dim TN As New TreeNode
                 TN.Name = Full
