@@ -113,10 +113,10 @@ Partial Public Class GUI_Voucher
             Cmd_Execute("delete from GUI_Field_Settings Where Bill_ID='" & _PBillID & "'")
             LoadTree() : PropertyGrid1.SelectedObject = Nothing : MsgBox("Refresh Successfully")
         ElseIf Field = "Refresh" Then
-            Dim TewstArray As New ArrayList : TewstArray.Add("HEADER") : TewstArray.Add("BODY") : TewstArray.Add("FOOTER")
+            Dim LineHeads As New ArrayList : LineHeads.Add("HEADER") : LineHeads.Add("BODY") : LineHeads.Add("FOOTER")
 
-            For i = 0 To TewstArray.Count - 1
-                Dim UpdateLine As New DataTable : UpdateLine = Get_Datatable("Select ID From GUI_Line_Settings Where LineHead='" & TewstArray(i) & "' And Bill_ID='" & _PBillID & "' Order By dbo.removechar(linename)")
+            For i = 0 To LineHeads.Count - 1
+                Dim UpdateLine As New DataTable : UpdateLine = Get_Datatable("Select ID From GUI_Line_Settings Where LineHead='" & LineHeads(i) & "' And Bill_ID='" & _PBillID & "' Order By dbo.removechar(linename)")
                 For k = 0 To UpdateLine.Rows.Count - 1
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & "Line" & k + 1 & "' Where ID='" & UpdateLine.Rows(k).Item(0) & "'")
                     Dim UpdateField As New DataTable : UpdateField = Get_Datatable("Select ID From GUI_Field_Settings Where Bill_ID='" & _PBillID & "' And Line_ID='" & UpdateLine.Rows(k).Item(0) & "'  Order By dbo.removechar(FieldName)")
