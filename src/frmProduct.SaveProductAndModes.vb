@@ -31,9 +31,9 @@ Partial Public Class frmProduct
         Next
         DT = Get_Datatable("Select Name From Master_Location ")
         Stocklocationtxt.Properties.Items.Clear()
-        Dim Iag As Integer
-        For Iag = 0 To DT.Rows.Count - 1
-            Stocklocationtxt.Properties.Items.Add(DT.Rows(Iag).Item(0))
+        Dim K As Integer
+        For K = 0 To DT.Rows.Count - 1
+            Stocklocationtxt.Properties.Items.Add(DT.Rows(K).Item(0))
         Next
         DT = Get_Datatable("Select Name From Master_Unit ")
         UnitTxt.Properties.Items.Clear()
