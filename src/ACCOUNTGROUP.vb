@@ -111,8 +111,8 @@ Public Class ACCOUNTGROUP
                 If MsgBox(GrpName & " Can I Delete IT?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     ' The group's own row matches on NAME, so 1 means empty; a group with 3
                     ' accounts counts 4 and the message shows 3.
-                    Dim Sings As Integer = General_Class.SingleInteger("SELECT COUNT(*) FROM Master_Account WHERE PARENT=N'" & SqlText(GrpName) & "' OR  NAME=N'" & SqlText(GrpName) & "'", False)
-                    If Sings > 1 Then MsgBox(GrpName & " GROUP CONTAINS " & Sings - 1 & " DIRECT ACCOUNT", MsgBoxStyle.Exclamation) : Exit Sub
+                    Dim AccountCount As Integer = General_Class.SingleInteger("SELECT COUNT(*) FROM Master_Account WHERE PARENT=N'" & SqlText(GrpName) & "' OR  NAME=N'" & SqlText(GrpName) & "'", False)
+                    If AccountCount > 1 Then MsgBox(GrpName & " GROUP CONTAINS " & AccountCount - 1 & " DIRECT ACCOUNT", MsgBoxStyle.Exclamation) : Exit Sub
                     CHKSAVE = General_Class.Cmd_Execute("DELETE FROM Master_Account WHERE ID='" & SqlText(id) & "'")
                     If Not CHKSAVE Then
                         MsgBox(GrpName & " Could Not Deleted!")
