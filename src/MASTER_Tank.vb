@@ -60,19 +60,19 @@ Public Class MASTER_Tank
         Dim DT1 As New DataTable
         Dim DT2 As New DataTable
         TreeView.Nodes.Clear()
-        Dim Pnodel As New TreeNode
-        Pnodel.Name = "Tank"
-        Pnodel.Text = "Tank"
-        Pnodel.ImageIndex = 0
-        TreeView.Nodes.Add(Pnodel)
+        Dim RootNode As New TreeNode
+        RootNode.Name = "Tank"
+        RootNode.Text = "Tank"
+        RootNode.ImageIndex = 0
+        TreeView.Nodes.Add(RootNode)
 
         DT2 = Get_Datatable("Select Name From Tank_Master")
         For J = 0 To DT2.Rows.Count - 1
-            Dim Anodel As New TreeNode
-            Anodel.Name = DT2.Rows(J)(0)
-            Anodel.Text = DT2.Rows(J)(0)
-            Anodel.ImageIndex = 1
-            TreeView.Nodes(0).Nodes.Add(Anodel)
+            Dim TankNode As New TreeNode
+            TankNode.Name = DT2.Rows(J)(0)
+            TankNode.Text = DT2.Rows(J)(0)
+            TankNode.ImageIndex = 1
+            TreeView.Nodes(0).Nodes.Add(TankNode)
         Next
         TreeView.ExpandAll()
     End Sub
