@@ -121,10 +121,10 @@ Public Class Rep_Gridadjust
 
         Next
 
-        Dim Forr As New SaveFileDialog()
+        Dim SaveDialog As New SaveFileDialog()
         FilseExist = False
-        If Forr.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim sw As StreamWriter = New StreamWriter(Forr.FileName)
+        If SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim sw As StreamWriter = New StreamWriter(SaveDialog.FileName)
             sw.WriteLine(Textdata)
             sw.Close()
             FilseExist = True
