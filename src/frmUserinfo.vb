@@ -6,11 +6,11 @@ Public Class frmUserinfo
         Return Replace(value, "'", "''")
     End Function
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        Dim Qur As Boolean = False
+        Dim Saved As Boolean = False
         If Val(IDTxt.Text) = 0 Then
             If NewPasswordTxt.Text = ConfirmPasswordTxt.Text And SingleString("Select Password From Master_User Where Name='" & Val(IDTxt.Text) & "'") = OldPasswordTxt.Text Then
                 If NewPasswordTxt.Text.Length >= 4 And NewPasswordTxt.Text.Length <= 10 Then
-                    Qur = Cmd_Execute("Insert Into Master_User(Name,UserType,Account,Password,Menuoption,Userprefix)Values('" & SqlText(NameTxt.Text) & "','" & SqlText(UserTypeTxt.Text) & "','" & Val(AccountTxt.Tag) & "','" & SqlText(ConfirmPasswordTxt.Text) & "','" & CHK_Menu.CheckState & "','" & SqlText(Userprefixtxt.Text) & "')")
+                    Saved = Cmd_Execute("Insert Into Master_User(Name,UserType,Account,Password,Menuoption,Userprefix)Values('" & SqlText(NameTxt.Text) & "','" & SqlText(UserTypeTxt.Text) & "','" & Val(AccountTxt.Tag) & "','" & SqlText(ConfirmPasswordTxt.Text) & "','" & CHK_Menu.CheckState & "','" & SqlText(Userprefixtxt.Text) & "')")
                 Else
                     MsgBox("Password Length 4 to 10")
                 End If
@@ -41,9 +41,9 @@ Public Class frmUserinfo
                     End If
                 End If
             End If
-            Qur = Cmd_Execute("Update Master_User SET Name='" & SqlText(NameTxt.Text) & "',Menuoption='" & CHK_Menu.CheckState & "',UserType='" & SqlText(UserTypeTxt.Text) & "',Userprefix='" & SqlText(Userprefixtxt.Text) & "',Account='" & Val(AccountTxt.Tag) & "' " & ExtraVal & " Where ID='" & Val(IDTxt.Text) & "'")
+            Saved = Cmd_Execute("Update Master_User SET Name='" & SqlText(NameTxt.Text) & "',Menuoption='" & CHK_Menu.CheckState & "',UserType='" & SqlText(UserTypeTxt.Text) & "',Userprefix='" & SqlText(Userprefixtxt.Text) & "',Account='" & Val(AccountTxt.Tag) & "' " & ExtraVal & " Where ID='" & Val(IDTxt.Text) & "'")
         End If
-        If Qur = True Then
+        If Saved = True Then
             LoadData()
             MsgBox("User Updated")
             Me.DialogResult = DialogResult.OK
