@@ -62,7 +62,7 @@ Public Class Punkdashboard
             DtDashB = General_Class.Get_Datatable("Select Parent,CName,Contact,Balance,Credit,CreditRec,PreMonth from (Select Parent, Name as CName,Phone1 as Contact,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account),0) as Balance,IsNull((Select SUM(Invoicevalue) from Sales_Header Where m.ID=Account and  Month(date)=Month(Getdate()) And Year(date)=Year(Getdate()) ),0) as Credit,IsNull((Select SUM(Credit) from   Accountsummary  Where M.ID =Account And Month(date)=MONTH(Getdate()) And Year(date)=Year(Getdate()) ),0) as CreditRec,IsNull((Select SUM(Debit)-SUM(Credit) from   Accountsummary  Where M.ID =Account And date < Dateadd(DD ,-day(getdate())+1,  Convert(Date,GETDATE())) ),0) as PreMonth  from Master_Account M where AccountType In (3) And IsGroup=0)T Order By Parent,Balance Desc")
             Dim PParent As String = ""
             Dim TempC As Int16 = 0
-            Dim RAG As String
+            Dim ParentColumn As String
             ' TempC is the real grid row index. It drifts from i because zero-balance rows are
             ' skipped and header rows are added.
             For i As Integer = 0 To DtDashB.Rows.Count - 1
@@ -77,20 +77,20 @@ Public Class Punkdashboard
                     ' header fills row TempC and the customer moves to the next row.
                     DGV.Rows.Add()
 
-                    RAG = "Parent"
+                    ParentColumn = "Parent"
                     ' A header row carrying the parent name goes in before the first customer of
                     ' each parent. Customers of one parent only stay together because the query
                     ' sorts by Parent first.
-                    If PParent <> (DtDashB.Rows(i).Item(RAG)) Or i = 0 Then
+                    If PParent <> (DtDashB.Rows(i).Item(ParentColumn)) Or i = 0 Then
                         DGV.Rows.Add()
 
                         DGV.Rows(TempC).DefaultCellStyle().BackColor = Color.Green
                         DGV.Rows(TempC).DefaultCellStyle.ForeColor = Color.Orange
-                        DGV.Rows(TempC).Cells(CustomerName.Name).Value = DtDashB.Rows(i).Item(RAG)
+                        DGV.Rows(TempC).Cells(CustomerName.Name).Value = DtDashB.Rows(i).Item(ParentColumn)
                         DGV.Rows(TempC).Cells(CustomerName.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                         TempC += 1
                     End If
-                    PParent = DtDashB.Rows(i).Item(RAG)
+                    PParent = DtDashB.Rows(i).Item(ParentColumn)
                     DGV.Rows(TempC).Cells(CustomerName.Name).Value = DtDashB.Rows(i).Item("CName")
                     DGV.Rows(TempC).Cells(Contact.Name).Value = DtDashB.Rows(i).Item("Contact")
                     DGV.Rows(TempC).Cells(Balance.Name).Value = DtDashB.Rows(i).Item("Balance")
