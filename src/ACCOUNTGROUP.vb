@@ -66,7 +66,6 @@ Public Class ACCOUNTGROUP
         ' header click ends here.
         If e.ColumnIndex < 0 Then Exit Sub
         If DGV.Columns(e.ColumnIndex).Name = "Changeitem" Then
-            Dim SCA As String = ""
             Dim ff As New Message_Box
             ff.TxtBOX.Visible = True
             ff.Label1.Text = "Enter Groupname"

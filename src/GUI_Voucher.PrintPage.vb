@@ -203,7 +203,6 @@ Partial Public Class GUI_Voucher
         Dim Prefix As String = ""
         Dim Suffix As String = ""
         Dim decimalplace As Integer = 0
-        Dim Rato As String = ""
         Dim Gold_Status As Boolean = False
         Dim Gold_CarMaking As String = ""
 

@@ -191,7 +191,6 @@ Partial Module General_Class
         Return Word
     End Function
     Private Function TConvertTWOs(ByVal Num As String, ByVal Tens As Integer, Optional CV As String = "") As String
-        Dim WWW As String
         Dim Word As String = ""
         Dim Power As Long
         ' Keys are strings and Val drops leading zeros, so "05" is looked up as "5".
@@ -201,7 +200,6 @@ Partial Module General_Class
         Dim Di As Integer = Dval.ToString.Length
         If lNum = "0" Then Return ""
 
-        WWW = ""
         Power = 10 ^ (Tens)
         If Tens = 0 Then Power = 0
 

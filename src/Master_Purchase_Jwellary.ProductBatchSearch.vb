@@ -182,7 +182,6 @@ SEARCHENTER:
     Public Function BATCHEXIST(ByVal BatchNo As Integer, ByVal QTY As Double, ByVal TYPE As String) As Double
         Dim RESULT As Boolean = False
         Dim EXRESULT As Double
-        Dim EXIQUAD As Integer
         Dim EXISTQUT As Double
         Dim I As Integer
         If TYPE = "Qty" Then
@@ -223,7 +222,6 @@ SEARCHENTER:
     Public Function PRODUCTEXIST(ByVal ProductID As Integer, ByVal QTY As Double, ByVal TYPE As String) As Double
         Dim RESULT As Boolean = False
         Dim EXRESULT As Double
-        Dim EXIQUAD As Integer
         Dim EXISTQUT As Double
         Dim I As Integer
         If TYPE = "Qty" Then

@@ -193,7 +193,6 @@ Partial Public Class frmTagEntry_II
     End Sub
 
     Private Sub LabelControl32_Click(sender As System.Object, e As System.EventArgs)
-        Dim Atuh As Boolean = False
         Using f As New PASSWORDFORM
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Unlocks product choice only for a password matching an ADMIN or MANAGER user.
