@@ -9,7 +9,7 @@ Public Class SalesTests
     Private Shared ReadOnly made As New HashSet(Of String)
 
     ''' <summary>Logs in to the named company, restored and given the fixture rows on first use (bill numbers and returns of one test stay out of another's company).</summary>
-    Private Shared Function Company(Optional name As String = "SALES_J7B") As SelnoNix.MAINFORM
+    Private Shared Function Company(Optional name As String = "SALES_MAIN") As SelnoNix.MAINFORM
         If made.Add(name) Then
             db = NewCompany(name)
             main = Session.Login(db, "ADMIN", "admin")
@@ -221,7 +221,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Bills_inspect_moves_a_sale_to_the_estimate_series()
-        Company("SALES_J7C")
+        Company("SALES_INSPECT")
         Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
         Try
             Dim vno = Sell(main.SI_SALES_INVOICE, "TAG3")
@@ -435,7 +435,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Daily_report_and_tally_show_the_days_cash_credit_old_gold_and_estimates()
-        Company("SALES_J21D")
+        Company("SALES_DAYREPORT")
         Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
         Try
             ' A cash bill: 52530 less 9000 old gold = 43530, 44000 paid and 470 given back.
@@ -489,9 +489,9 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Einvoice_json_of_two_bills_carries_each_bills_taxable_value()
-        Company("SALES_J21E")
+        Company("SALES_EINV")
         Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
-        Dim json = IO.Path.Combine(IO.Path.GetTempPath(), "i21-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim json = IO.Path.Combine(IO.Path.GetTempPath(), "sales-einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
             ' The shop's GSTIN in its company details (application menu, Company).
             Dialogs.OnDialog(Of SelnoNix.frmCOMPANY)(Sub(c)
@@ -529,7 +529,7 @@ Public Class SalesTests
         Dim stock = Function() CDec(Q("Select Sum(RQty)-Sum(IQty) From Torlarel_Stock Where TagNo='TAG5'"))
         Try
             IO.File.WriteAllText(options, "NEGATIVESTOCK,NOT ALLOW~")
-            Company("SALES_J7C")
+            Company("SALES_INSPECT")
             Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
             Assert.Equal(1D, stock())
             Dim vno = Sell(main.SI_SALES_INVOICE, "TAG5")
@@ -584,7 +584,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Credit_sale_raises_the_customers_balance_and_the_return_lowers_it()
-        Company("SALES_J7D")
+        Company("SALES_CREDIT")
         Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
         Customer("KUMAR")
         Try
@@ -646,7 +646,7 @@ Public Class SalesTests
     <InlineData(61800, 0, 0, 20000, 1800, 40000)>
     <InlineData(61800, 61800, 0, 0, 0, 0)>
     Public Sub Sale_leaves_the_unpaid_part_on_the_customers_ledger(invoice As Decimal, cash As Decimal, refund As Decimal, card As Decimal, voucher As Decimal, due As Decimal)
-        Company("SALES_J7E")
+        Company("SALES_LEDGER")
         Customer("LEDGER CUST")
         Try
             Exec("INSERT INTO Sales_Header (VNo, Account, Contra, Date, NetAmount, InvoiceValue, CashReceipt, CashRefund, BankReceipt, Voucher, Company) VALUES (N'LT-1', (Select ID From Master_Account Where Name='LEDGER CUST'), (Select ID From Master_Account Where AccountType=101), '2026-04-02', " & invoice & ", " & invoice & ", " & cash & ", " & refund & ", " & card & ", " & voucher & ", 1)")
@@ -658,7 +658,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub Goto_sales_from_the_sales_summary_opens_the_bill()
-        Company("SALES_J7D")
+        Company("SALES_CREDIT")
         Exec("UPDATE General_Settings SET Value1='6000' WHERE Description='Gold'")
         Try
             Dim vno = Sell(main.SI_SALES_INVOICE, "TAG4")
@@ -700,11 +700,11 @@ Public Class SalesTests
                                                        End Sub)
     End Sub
 
-    ''' <summary>Company SALES_I23 as a user sets it up: a counter (Location Update), the GMS unit and the gold product I23 RING
+    ''' <summary>Company SALES_RING as a user sets it up: a counter (Location Update), the GMS unit and the gold product GOLD RING
     ''' sold by weight in its group (Product Master), the customer KAVYA (Customers) and the day's gold rate 6000 (the sales bill's rate).</summary>
     Private Shared Sub RingCompany()
         Dialogs.Clear()
-        db = "SALES_I23"
+        db = "SALES_RING"
         If Not ringCompanyMade Then NewCompany(db)
         main = Session.Login(db, "ADMIN", "admin")
         If ringCompanyMade Then Return
@@ -729,16 +729,16 @@ Public Class SalesTests
                                                        Press(f.BTNSave) : f.Close()
                                                    End Sub)
         Press(pm.SimpleButton1)
-        ' The group I23 RINGS, then the product in it.
-        For Each name In {"I23 RINGS", "I23 RING"}
+        ' The group GOLD RINGS, then the product in it.
+        For Each name In {"GOLD RINGS", "GOLD RING"}
             Dim n = name
             Dialogs.OnDialog(Of SelnoNix.frmProduct)(Sub(f)
                                                           f.TypeTxt.Text = "Gold" : f.NameTxt.Text = n : f.UnitTxt.Text = "GMS" : f.TaxTxt.Text = "GST 3%"
                                                           f.Stocklocationtxt.Text = "COUNTER 1" : f.Pricetypetxt.Text = "Weight Wise Rate"
                                                           Press(f.BTNSave)
                                                       End Sub)
-            If n = "I23 RING" Then Pick("I23 RINGS")
-            Press(If(n = "I23 RING", pm.BTN_Newproduct, pm.MPGroup))
+            If n = "GOLD RING" Then Pick("GOLD RINGS")
+            Press(If(n = "GOLD RING", pm.BTN_Newproduct, pm.MPGroup))
         Next
         CloseAll()
         App.Click(main.AC_CUSTOMER)
@@ -758,11 +758,11 @@ Public Class SalesTests
         CloseAll()
     End Sub
 
-    ''' <summary>A one-piece I23 RING tag through Tag Entry: 22K, 6.2 g, 0.62 g wastage, 250 making, GST 3%.</summary>
+    ''' <summary>A one-piece GOLD RING tag through Tag Entry: 22K, 6.2 g, 0.62 g wastage, 250 making, GST 3%.</summary>
     Private Shared Sub RingTag(tag As String)
         App.Click(main.PR_TAG_ENTRY)
         Dim t = Child(Of SelnoNix.frmTagEntry_II)()
-        t.Productname.Text = "I23 RING" : t.Purity.Text = "22K" : t.TagNo.Text = tag : t.Pieces.Text = "1" : t.GrsWeight.Text = "6.2"
+        t.Productname.Text = "GOLD RING" : t.Purity.Text = "22K" : t.TagNo.Text = tag : t.Pieces.Text = "1" : t.GrsWeight.Text = "6.2"
         t.MaxWastagesRate.Text = "0.62" : t.MaxMc.Text = "250" : t.Tax.Text = "GST 3%"
         Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m) m.OK.PerformClick())
         Press(t.BTNSave)
@@ -781,9 +781,9 @@ Public Class SalesTests
     <Fact>
     Public Sub Sold_tag_returned_refunds_what_its_line_was_billed()
         RingCompany()
-        RingTag("I23R1")
+        RingTag("RING1")
         Try
-            Dim vno = Sell(main.SI_SALES_INVOICE, "I23R1")
+            Dim vno = Sell(main.SI_SALES_INVOICE, "RING1")
             ' (6.2 g + 0.62 g wastage) x 6000 + 250 making = 41170, GST 3%: 42405.
             Assert.Equal(42405D, CDec(Q("Select InvoiceValue From Sales_Header Where VNo='" & vno & "'")))
             CloseAll()
@@ -793,7 +793,7 @@ Public Class SalesTests
             Assert.True(C(ret, "TBatchNo").Width > C(ret, "TQuantity").Width)
             Pick(vno)
             Press(C(ret, "GATYPE"))
-            Scan(ret, "I23R1")
+            Scan(ret, "RING1")
             Dialogs.Answer("failed", "OK")
             Press(C(ret, "BTNSave"))
             Assert.Equal(42405D, CDec(Q("Select InvoiceValue From SALESRETURN_Header Where TowardsVNo=(Select ID From Sales_Header Where VNo='" & vno & "')")))
@@ -808,14 +808,14 @@ Public Class SalesTests
     <Fact>
     Public Sub Tag_given_on_approval_is_listed_pending_for_its_customer()
         RingCompany()
-        RingTag("I23A1")
+        RingTag("RINGA1")
         Try
             App.Click(main.SI_SALES_APPROVALS)
             Dim frm = Child(Of SelnoNix.MASTER_SALES_JWELLS)()
             Dim vno = C(frm, "TInvoice").Text
             Pick("KAVYA")
             Press(C(frm, "TAccount"))
-            Scan(frm, "I23A1")
+            Scan(frm, "RINGA1")
             ' Nothing paid: the cash box is passed on the way to Save.
             Raise(C(frm, "TCashreceipt"), "OnGotFocus", EventArgs.Empty)
             Dialogs.Answer("failed", "OK")
@@ -824,7 +824,7 @@ Public Class SalesTests
             CloseAll()
             ' Approval Pending lists the tag against the customer; Approval Summary lists the bill.
             Assert.Contains(Report(main.SI_APPROVAL_PENDING).Rows.Cast(Of DataRow),
-                            Function(r) CStr(r("Customer")).StartsWith("KAVYA") AndAlso CStr(r("TagNo")) = "I23A1" AndAlso CDec(r("Weight")) = 6.2D)
+                            Function(r) CStr(r("Customer")).StartsWith("KAVYA") AndAlso CStr(r("TagNo")) = "RINGA1" AndAlso CDec(r("Weight")) = 6.2D)
             CloseAll()
             Assert.Contains(Report(main.SI_APPROVAL_SUMMARY).Rows.Cast(Of DataRow), Function(r) CStr(r("VNo")) = vno)
         Finally
@@ -842,8 +842,8 @@ Public Class SalesTests
             Dim vno = C(frm, "LVNo").Text
             Dim g = CType(C(frm, "PGrid"), DataGridView)
             Dim r = g.Rows.Add()
-            Pick("I23 RING")
-            g.Rows(r).Cells("Productname").Value = "I23 RING"
+            Pick("GOLD RING")
+            g.Rows(r).Cells("Productname").Value = "GOLD RING"
             Raise(g, "OnCellEndEdit", New DataGridViewCellEventArgs(g.Columns("Productname").Index, r))
             g.Rows(r).Cells("Weight").Value = "10"
             g.Rows(r).Cells("Rate").Value = "5000"
@@ -854,7 +854,7 @@ Public Class SalesTests
             ' Reprinted with the template's order layout to the PDF queue, with the order's customer and line.
             Dim t0 = Date.Now
             Press(C(frm, "BTNReprint"))
-            Assert.Matches("KAVYA(.|\n)*I23 RING", Printer.Printed(t0, "I23 RING").Single())
+            Assert.Matches("KAVYA(.|\n)*GOLD RING", Printer.Printed(t0, "GOLD RING").Single())
         Finally
             CloseAll()
         End Try

@@ -20,7 +20,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Skin_picked_in_the_gallery_is_read_at_the_next_start()
-        Dim main = Session.Login(SqlStandIn.NewCompany("J15SKIN"), "ADMIN", "admin")
+        Dim main = Session.Login(SqlStandIn.NewCompany("SKINSHOP"), "ADMIN", "admin")
         Dim path = IO.Path.Combine(Application.StartupPath, "skin.telvirix")
         Try
             ' The Skins tab shows its gallery, where Springtime is clicked.

@@ -52,8 +52,8 @@ Public Class TaxBackupPrintTests
 
     <Fact>
     Public Sub Sms_template_is_stored_from_the_settings_menu()
-        Dim main = Login("J10SMS")
-        Dim salesType = "SALES_" & CStr(SqlStandIn.Scalar("J10SMS", "Select ID From Master_Account Where Root='SALES'"))
+        Dim main = Login("SMSSHOP")
+        Dim salesType = "SALES_" & CStr(SqlStandIn.Scalar("SMSSHOP", "Select ID From Master_Account Where Root='SALES'"))
         Dialogs.OnDialog(Of SelnoNix.SMSSETTINGS)(
             Sub(f)
               Try
@@ -71,9 +71,9 @@ Public Class TaxBackupPrintTests
               End Try
             End Sub)
         App.Click(main.Menu_SMS_Settings)
-        Assert.Equal("Thanks for buying at Rajআs", CStr(SqlStandIn.Scalar("J10SMS", "Select Message From Settings_Smssettings Where Name='SALESMSG'")))
+        Assert.Equal("Thanks for buying at Rajআs", CStr(SqlStandIn.Scalar("SMSSHOP", "Select Message From Settings_Smssettings Where Name='SALESMSG'")))
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored successfully"))
-        Assert.Equal(salesType, CStr(SqlStandIn.Scalar("J10SMS", "Select Subform From Settings_Smssettings Where Name='SALESMSG'")))
+        Assert.Equal(salesType, CStr(SqlStandIn.Scalar("SMSSHOP", "Select Subform From Settings_Smssettings Where Name='SALESMSG'")))
     End Sub
 
     ''' <summary>Send_sms queues one message per matching template, unless the template's condition gives 0.</summary>
@@ -81,7 +81,7 @@ Public Class TaxBackupPrintTests
     <InlineData("", 1)>
     <InlineData("Select Count(*) From Settings_Smssettings Where Name='#field#'", 0)>
     Public Sub Saved_voucher_queues_its_sms_unless_the_condition_is_zero(condition As String, queued As Integer)
-        Dim db = "J10SMSQ" & queued
+        Dim db = "SMSQSHOP" & queued
         Dim main = Login(db)
         SelnoNix.General_Class.Cmd_Execute("Update General_Settings Set Value1='1' Where Description='SMS'")
         main.LOADSETTINGS()
@@ -96,7 +96,7 @@ Public Class TaxBackupPrintTests
 
     <Fact>
     Public Sub Tax_report_opens_the_gst_return_screens_in_its_panel()
-        Dim main = Login("J10TAX")
+        Dim main = Login("TAXSHOP")
         App.Click(main.SI_TAX_REPORT)
         Try
             Dim tax = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
@@ -194,7 +194,7 @@ Public Class TaxBackupPrintTests
 
     ''' <summary>Tax Report → GST Return for the picked month → Export: the chosen file is written with every section.</summary>
     Private Shared Function ExportGstReturn(main As SelnoNix.MAINFORM, month As Date) As String
-        Dim xls = Path.Combine(Path.GetTempPath(), "j10-gstr-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim xls = Path.Combine(Path.GetTempPath(), "gstr-" & Guid.NewGuid().ToString("N") & ".xls")
         Dim taxForm = main.MdiChildren.OfType(Of SelnoNix.TaxGenerate)().Single()
         taxForm.BTNReturn.PerformClick()
         Dim gst = taxForm.CPanel.Controls.OfType(Of SelnoNix.GST_Return)().Single()
@@ -211,7 +211,7 @@ Public Class TaxBackupPrintTests
 
     <Fact>
     Public Sub Gstr1_lists_the_sales_of_the_chosen_month_and_exports_its_file()
-        Dim db = "J10GSTR1"
+        Dim db = "GSTR1SHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         Dim june = New Date(2026, 6, 1)
@@ -264,7 +264,7 @@ Public Class TaxBackupPrintTests
     <InlineData(False)>
     <InlineData(True)>
     Public Sub Gst_return_counts_returns_as_notes_leaves_estimates_out_and_splits_the_tax(interState As Boolean)
-        Dim db = "J10GSTRR" & If(interState, "I", "S")
+        Dim db = "GSTRRSHOP" & If(interState, "I", "S")
         Dim main = Login(db)
         Dim m = SeedMasters(db, interState)
         Dim july = New Date(2026, 7, 1)
@@ -302,7 +302,7 @@ Public Class TaxBackupPrintTests
     ''' <summary>Tax Report: the purchase GSTR-2 lists the month's purchase bills and the GSTR-3B sets the month's sales tax against the purchases'.</summary>
     <Fact>
     Public Sub Gstr2_lists_the_months_purchases_and_gstr3b_sums_sales_and_purchase_tax()
-        Dim db = "J10GSTR23"
+        Dim db = "GSTR23SHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         Dim aug = New Date(2026, 8, 1)
@@ -343,7 +343,7 @@ Public Class TaxBackupPrintTests
     ''' <summary>Tax E-Invoice menu: a bill range is listed from the E_Invoice view and exported as the IRP's JSON file.</summary>
     <Fact>
     Public Sub Einvoice_json_of_a_bill_range_is_exported_from_the_tax_menu()
-        Dim db = "J10EJSON"
+        Dim db = "EJSONSHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO ""GOLD"" TRADERS',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
@@ -351,7 +351,7 @@ Public Class TaxBackupPrintTests
             SeedBill(db, "Sales", v, New Date(2026, 8, 10), m, 500)
         Next
         App.Click(main.SI_TAX_E_INVOICE)
-        Dim json = Path.Combine(Path.GetTempPath(), "j10-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim json = Path.Combine(Path.GetTempPath(), "einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
             Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
             ' The voucher range is asked for in an input box.
@@ -389,13 +389,13 @@ Public Class TaxBackupPrintTests
     ''' </summary>
     <Fact>
     Public Sub Eway_bill_json_of_a_bill_range_carries_the_customers_distance()
-        Dim db = "J10EWAY"
+        Dim db = "EWAYSHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
         SqlStandIn.Scalar(db, "Update Master_Account Set Distance=120 Where ID=" & m(1))
         SeedBill(db, "Sales", "SI-7", New Date(2026, 9, 3), m, 500)
-        Dim json = Path.Combine(Path.GetTempPath(), "j10-eway-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim json = Path.Combine(Path.GetTempPath(), "eway-" & Guid.NewGuid().ToString("N") & ".json")
         Dim f As New SelnoNix.GST_Return_JSON_EWay With {.MdiParent = main}
         Try
             f.Show()
@@ -419,9 +419,9 @@ Public Class TaxBackupPrintTests
 
     <Fact>
     Public Sub Backup_is_saved_through_the_backup_procedure_and_restored_into_a_company()
-        Dim main = Login("J10BACK")
-        SqlStandIn.Scalar("J10BACK", "Insert Into Master_Account(Name,AccountType,Parent) Values('J10 MARKER',3,'Customers')")
-        Dim folder = Path.Combine(Path.GetTempPath(), "j10-backup-" & Guid.NewGuid().ToString("N"))
+        Dim main = Login("BACKSHOP")
+        SqlStandIn.Scalar("BACKSHOP", "Insert Into Master_Account(Name,AccountType,Parent) Values('BACKUP MARKER',3,'Customers')")
+        Dim folder = Path.Combine(Path.GetTempPath(), "backup-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         ' The first opening: no folder was chosen before, so the user picks one in the form's folder dialog.
         File.Delete(Path.Combine(Application.StartupPath, "Backup.bak"))
@@ -442,7 +442,7 @@ Public Class TaxBackupPrintTests
             App.Click(main.BACK_BACKUP)
             Dim files = Directory.GetFiles(folder, "*", SearchOption.AllDirectories)
             Assert.Single(files)
-            Assert.Contains("J10BACK-", files(0))
+            Assert.Contains("BACKSHOP-", files(0))
             Assert.EndsWith(".TELVIRIX", files(0))
             ' The saved file restores into a new company through the same screen in RESTORE mode: the user picks the
             ' backup file and the new database's file.
@@ -457,12 +457,12 @@ Public Class TaxBackupPrintTests
                     guard.Start()
                     AnswerFileDialog(files(0))
                     ClickOn(f.FILELOCATION1)
-                    AnswerFileDialog(Path.Combine(folder, "J10BACK2"))
+                    AnswerFileDialog(Path.Combine(folder, "BACKSHOP2"))
                     ClickOn(f.FILELOCATION2)
                     ClickOn(f.BTN_SAVE)
                 End Sub)
             Assert.Equal(DialogResult.OK, restore.ShowDialog())
-            Assert.Equal("J10 MARKER", CStr(SqlStandIn.Scalar("J10BACK2", "Select Name From Master_Account Where Name='J10 MARKER'")))
+            Assert.Equal("BACKUP MARKER", CStr(SqlStandIn.Scalar("BACKSHOP2", "Select Name From Master_Account Where Name='BACKUP MARKER'")))
         Finally
             File.Delete(Path.Combine(Application.StartupPath, "Backup.bak"))
             Directory.Delete(folder, True)
@@ -471,40 +471,40 @@ Public Class TaxBackupPrintTests
 
     <Fact>
     Public Sub Graphics_bill_is_designed_set_default_and_given_print_settings()
-        Dim main = Login("J10BILL")
+        Dim main = Login("BILLSHOP")
         App.Click(main.MENU_Design_Graphics_BILL)
         Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
         Try
             Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
                 Sub(f)
-                    f.NewBillName.Text = "J10INVOICE"
-                    f.BillFor.Text = "SALES_" & CStr(SqlStandIn.Scalar("J10BILL", "Select ID From Master_Account Where AccountType=101"))
+                    f.NewBillName.Text = "MYINVOICE"
+                    f.BillFor.Text = "SALES_" & CStr(SqlStandIn.Scalar("BILLSHOP", "Select ID From Master_Account Where AccountType=101"))
                     f.OK_Button.PerformClick()
                 End Sub)
             designer.CMINewbill.PerformClick()
             App.Pump()
-            Assert.Equal(1, CInt(SqlStandIn.Scalar("J10BILL", "Select Count(*) From GUI_Page_Settings Where BillName='J10INVOICE'")))
+            Assert.Equal(1, CInt(SqlStandIn.Scalar("BILLSHOP", "Select Count(*) From GUI_Page_Settings Where BillName='MYINVOICE'")))
             designer.CMIUnSetExceptthis.PerformClick()
-            Assert.Equal(1, CInt(SqlStandIn.Scalar("J10BILL", "Select Convert(int,SetDefault) From GUI_Page_Settings Where BillName='J10INVOICE'")))
+            Assert.Equal(1, CInt(SqlStandIn.Scalar("BILLSHOP", "Select Convert(int,SetDefault) From GUI_Page_Settings Where BillName='MYINVOICE'")))
         Finally
             CloseChildren(main)
         End Try
 
         ' Voucher Settings: the layout of the sales bill gets two copies.
-        Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar("J10BILL", "Select ID From Master_Account Where AccountType=101"))
+        Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar("BILLSHOP", "Select ID From Master_Account Where AccountType=101"))
         Dialogs.OnDialog(Of SelnoNix.frmVoucher_Settings)(
             Sub(f)
                 Try
                     f.Billtype.Text = "GUI"
                     f.BILLFOR.SelectedItem = billFor
-                    f.DGrid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("BNAME").Value) = "J10INVOICE").Cells("BCOPY").Value = "2"
+                    f.DGrid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("BNAME").Value) = "MYINVOICE").Cells("BCOPY").Value = "2"
                     ClickOn(f.btnSAVE)
                 Finally
                     f.Close()
                 End Try
             End Sub)
         App.Click(main.Menu_Voucher_Settings)
-        Assert.Equal(2, CInt(SqlStandIn.Scalar("J10BILL", "Select Copy From GUI_Page_Settings Where BillName='J10INVOICE'")))
+        Assert.Equal(2, CInt(SqlStandIn.Scalar("BILLSHOP", "Select Copy From GUI_Page_Settings Where BillName='MYINVOICE'")))
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Update Succeed"))
 
         ' Graphics_Bill lists the layout under its voucher type as the default.
@@ -519,13 +519,13 @@ Public Class TaxBackupPrintTests
             End Sub)
         App.Click(main.Menu_Graphics_Bill)
         ' The template's own sales layout stays listed beside it, no longer the default.
-        Assert.Contains(billFor.ToUpper() & "/J10INVOICE(Default)", listed.Split(";"c))
+        Assert.Contains(billFor.ToUpper() & "/MYINVOICE(Default)", listed.Split(";"c))
         Assert.Contains(billFor.ToUpper() & "/SALES INVOICE", listed.Split(";"c))
     End Sub
     ''' <summary>Voucher Settings: a change of bill type after the voucher type reloads the grid, so Save writes the layouts of that type only.</summary>
     <Fact>
     Public Sub Voucher_settings_reload_when_the_bill_type_changes()
-        Dim db = "J10VSET"
+        Dim db = "VSETSHOP"
         Dim main = Login(db)
         Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar(db, "Select ID From Master_Account Where AccountType=101"))
         SqlStandIn.Scalar(db, "Insert Into EVSANO_Page_Settings(BillFor,BillName,SetDefault,Copy,PrintType) Values('" & billFor & "','TEXT INVOICE',1,3,'PreviewOnDialog')")
@@ -553,7 +553,7 @@ Public Class TaxBackupPrintTests
     ''' <summary>E-invoice: the E_Invoice view feeds General_Class.EInvoice, the IRP stand-in gives an IRN, and EinvoiceIRNCancel cancels it.</summary>
     <Fact>
     Public Sub Sale_gets_an_irn_stored_from_the_einvoice_tool_box_and_the_irn_is_cancelled()
-        Dim db = "J10EINV"
+        Dim db = "EINVSHOP"
         Login(db)
         Dim company = CLng(SqlStandIn.Scalar(db, "Select Min(ID) From Master_Company"))
         SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO TRADERS',Address1='1 Main Road',City='Chennai',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & company)
@@ -611,7 +611,7 @@ Public Class TaxBackupPrintTests
     ''' <summary>A cash sale (the template's CASH account) is exported in the GST return's B2C sheet.</summary>
     <Fact>
     Public Sub Cash_sale_is_exported_in_the_b2c_sheet()
-        Dim db = "J28B2C"
+        Dim db = "B2CSHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         m(1) = CLng(SqlStandIn.Scalar(db, "Select ID From Master_Account Where Name='CASH'"))
@@ -631,7 +631,7 @@ Public Class TaxBackupPrintTests
     ''' <summary>The e-invoice JSON's TotInvVal is the rounded invoice value, its round-off included.</summary>
     <Fact>
     Public Sub Einvoice_total_includes_the_round_off()
-        Dim db = "J28EROUND"
+        Dim db = "EROUNDSHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
         SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
@@ -640,7 +640,7 @@ Public Class TaxBackupPrintTests
         ' The line as the jewel sales form saves it: 1000 gross + 59 making charge - 50 discount = 1009 taxable.
         SqlStandIn.Scalar(db, "Update Sales_Body Set Gross=1000,MakingCharge=59,DiscountAmount=50 Where VNo='SI-1'")
         App.Click(main.SI_TAX_E_INVOICE)
-        Dim json = Path.Combine(Path.GetTempPath(), "j28-einv-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim json = Path.Combine(Path.GetTempPath(), "round-einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
             Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
             Dialogs.OnDialog(Of Form)(
