@@ -343,7 +343,7 @@ Public Class TSqlEngine
         Dim frag = parser.Parse(New StringReader(sql), errors)
         If errors IsNot Nothing AndAlso errors.Count > 0 Then
             Dim e = errors(0)
-            Throw New TSqlException(e.Message, If(e.Message.StartsWith("Incorrect syntax"), 102, 102), 15)
+            Throw New TSqlException(e.Message, 102, 15)
         End If
         Return CType(frag, TSqlScript)
     End Function
