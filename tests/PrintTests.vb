@@ -149,10 +149,6 @@ Public Class PrintTests
             End Sub)
     End Sub
 
-    Private Function SalesFor() As String
-        Return "SALES_" & CStr(Q("Select ID From Master_Account Where AccountType=101"))
-    End Function
-
     ''' <summary>The sales return's layouts, which the designer test changes (the sales invoice keeps the template's).</summary>
     Private Function ReturnFor() As String
         Return "SALESRETURN_" & CStr(Q("Select ID From Master_Account Where AccountType=102"))
