@@ -19,7 +19,7 @@ Public Class MASTER_LOCATION
     Dim Original As String = ""
     Dim KeyChar As String = ""
     Dim LastTChar As String = ""
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_LOCATION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetImageList()
         Dim DT As New DataTable
         ' The designer's GOLD and SILVER items are replaced by the names in Master_Section, but
@@ -158,7 +158,7 @@ Public Class MASTER_LOCATION
         End If
     End Sub
     Private WEditMode As Boolean = False
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub MASTER_LOCATION_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown = True Then
             If e.KeyCode = Keys.S Then Save_Click(sender, e)

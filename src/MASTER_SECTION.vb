@@ -16,7 +16,7 @@ Public Class MASTER_SECTION
         ImageList.Images.Add(My.Resources.TIcon)
         Me.TreeView.ImageList = ImageList
     End Sub
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_SECTION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetImageList()
     End Sub
     Dim Original As String = "", KeyChar As String = "", LastTChar As String = ""
@@ -131,7 +131,7 @@ Public Class MASTER_SECTION
             TreeViewLoad()
         End If
     End Sub
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub MASTER_SECTION_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown = True Then
             If e.KeyCode = Keys.S Then Save_Click(sender, e)

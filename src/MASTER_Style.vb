@@ -32,7 +32,7 @@ Public Class MASTER_Style
         TreeView.ImageList = ImageList
     End Sub
 
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_Style_Load(sender As Object, e As EventArgs) Handles MyBase.Load
        
         SetImageList()
     End Sub
@@ -168,7 +168,7 @@ Public Class MASTER_Style
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_Style_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown Then
             If e.KeyCode = Keys.S Then

@@ -29,7 +29,7 @@ Public Class MASTER_TAX
     End Sub
 
 
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub MASTER_TAX_Load(sender As Object, e As EventArgs) Handles Me.Load
         SetImageList()
     End Sub
 
@@ -165,7 +165,7 @@ Public Class MASTER_TAX
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_TAX_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any key press here turns edit mode off, so tree selections load the chosen tax into the
         ' fields again.
         WEditMode = False

@@ -32,7 +32,7 @@ Public Class MASTER_Tank
         ImageList.Images.Add(My.Resources.TIcon)
         TreeView.ImageList = ImageList
     End Sub
-    Private Sub Master_Purchase_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub MASTER_Tank_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Call SetImageList()
     End Sub
     Private Sub Save_Click(sender As Object, e As EventArgs) Handles BTNSave.Click
@@ -159,7 +159,7 @@ Public Class MASTER_Tank
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_Tank_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         WEditMode = False
         ' Ctrl+S saves, Ctrl+N starts a new tank, Ctrl+D deletes and Ctrl+T moves focus to the
         ' tree.

@@ -24,7 +24,7 @@ Public Class MASTER_Unit
         TreeView.ImageList = ImageList
     End Sub
 
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub MASTER_Unit_Load(sender As Object, e As EventArgs) Handles Me.Load
         SetImageList()
     End Sub
 
@@ -166,7 +166,7 @@ Public Class MASTER_Unit
     ''' <summary>
     ''' Ctrl+S saves, Ctrl+N starts a new unit, Ctrl+D deletes and Ctrl+T focuses the tree.
     ''' </summary>
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub MASTER_Unit_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown = True Then
             If e.KeyCode = Keys.S Then

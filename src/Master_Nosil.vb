@@ -37,7 +37,7 @@ Public Class MASTER_NOSIL
         Next
     End Sub
 
-    Private Sub Master_Purchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MASTER_NOSIL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Load_Tank()
         SetImageList()
     End Sub
@@ -173,7 +173,7 @@ Public Class MASTER_NOSIL
     ''' <summary>
     ''' Ctrl+S saves, Ctrl+N starts a new record, Ctrl+D deletes and Ctrl+T focuses the tree.
     ''' </summary>
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub MASTER_NOSIL_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown Then
             If e.KeyCode = Keys.S Then

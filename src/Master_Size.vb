@@ -24,7 +24,7 @@ Public Class MASTER_Size
         TreeView.ImageList = ImageList
     End Sub
 
-    Private Sub Master_Purchase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_Size_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetImageList()
     End Sub
     Private Sub Save_Click(sender As Object, e As EventArgs) Handles BTNSave.Click
@@ -147,7 +147,7 @@ Public Class MASTER_Size
         TreeViewLoad()
     End Sub
 
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub MASTER_Size_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown = True Then
             If e.KeyCode = Keys.S Then Save_Click(sender, e)

@@ -29,7 +29,7 @@ Public Class Master_Vehicle
 
     End Sub
 
-    Private Sub Master_Purchase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_Vehicle_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetImageList()
     End Sub
 
@@ -150,7 +150,7 @@ Public Class Master_Vehicle
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_Vehicle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         WEditMode = False
         If My.Computer.Keyboard.CtrlKeyDown Then
             If e.KeyCode = Keys.S Then Save_Click(sender, e)
