@@ -40,7 +40,7 @@ Public Class Approval_Pending_List
         End If
 
     End Sub
-    Private Sub Master_Order_Jwellary_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Approval_Pending_List_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         LDate.Text = Format(Today.Date, "dd/MM/yyyy")
         LDate.Tag = Format(Today.Date, "yyyy-MM-dd")
@@ -197,7 +197,7 @@ Public Class Approval_Pending_List
         End If
     End Sub
     Private Sub BTNEstimate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
-        Master_Order_Jwellary_Load(Nothing, Nothing)
+        Approval_Pending_List_Load(Nothing, Nothing)
     End Sub
 
     Private Sub Est2OldPurchaseS_Click(sender As System.Object, e As System.EventArgs)

@@ -6,7 +6,7 @@ Partial Public Class MASTER_PURCHASE
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Load"
-    Private Sub Master_Sales_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub MASTER_PURCHASE_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         PGrid.AllowUserToAddRows = True
         FRMCLOSED = False
         Template()
@@ -14,7 +14,7 @@ Partial Public Class MASTER_PURCHASE
         Goto_Edit(sender, e)
     End Sub
 
-    Private Sub Master_Sales_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MASTER_PURCHASE_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' A bill with unsaved lines cannot be closed.
         If Mode <> "VIEW" AndAlso LineCount() <> 0 Then
             e.Cancel = True

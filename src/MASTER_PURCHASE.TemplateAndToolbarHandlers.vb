@@ -112,7 +112,7 @@ Partial Public Class MASTER_PURCHASE
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_PURCHASE_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         WEditMode = Nothing
         If e.KeyCode = Keys.Enter Then
             If TAB_Enter_By = Nothing Then
@@ -151,7 +151,7 @@ Partial Public Class MASTER_PURCHASE
     End Sub
 
     Private Sub BTN_Refresh_Click(sender As System.Object, e As System.EventArgs)
-        Master_Sales_Load(sender, e)
+        MASTER_PURCHASE_Load(sender, e)
     End Sub
 
     Private Sub BTNSearch_Click(sender As System.Object, e As System.EventArgs)
@@ -194,7 +194,7 @@ Partial Public Class MASTER_PURCHASE
         If MsgBox("Confirm To Delete This Row?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then e.Cancel = True
     End Sub
 
-    Private Sub Master_Sales_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub MASTER_PURCHASE_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         dontchangeDATE = Nothing
         TVNo.Focus()
     End Sub

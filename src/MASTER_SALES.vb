@@ -227,7 +227,7 @@ Partial Public Class MASTER_SALES
     End Sub
 
 
-    Private Sub Master_Product_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_SALES_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         WEditMode = False
         If e.KeyCode = Keys.Enter Then
             ' Enter moves on like Tab, except when TAB_Enter_By is set or focus is in the header.

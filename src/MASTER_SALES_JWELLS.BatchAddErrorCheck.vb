@@ -289,7 +289,7 @@ Partial Public Class MASTER_SALES_JWELLS
         End Select
     End Sub
 
-    Private Sub MASTER_SALES_SUPERMART_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MASTER_SALES_JWELLS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The bill cannot be closed while any line remains, and the status label shows how many
         ' lines block it.
         If PGrid.RowCount <> 0 Then

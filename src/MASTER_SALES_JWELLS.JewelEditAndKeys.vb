@@ -67,7 +67,7 @@ Partial Public Class MASTER_SALES_JWELLS
 
         End Try
     End Sub
-    Private Sub ME_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_SALES_JWELLS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Return Then If stop_batchfocus = False Then TBatchNo.Focus()
         '========================================================================ENDING KEYS
@@ -376,7 +376,7 @@ Partial Public Class MASTER_SALES_JWELLS
 
     End Sub
 
-    Private Sub MASTER_SALES_SUPERMART_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MASTER_SALES_JWELLS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         O_DGV.AllowUserToAddRows = True
         Template()
         DateValue = Now
@@ -392,7 +392,7 @@ Partial Public Class MASTER_SALES_JWELLS
     Private Sub MASTER_SALES_JWELLS_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
     End Sub
 
-    Private Sub MASTER_SALES_SUPERMART_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub MASTER_SALES_JWELLS_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' This runs in Shown because Focus has no effect until the form is visible.
         TBatchNo.Focus()
     End Sub

@@ -225,7 +225,7 @@ Partial Public Class MASTER_SALES_JWELLS
 
     End Sub
     Private Sub BTN_Refresh_Click(sender As Object, e As EventArgs) Handles BTN_Refresh.Click
-        MASTER_SALES_SUPERMART_Load(sender, e)
+        MASTER_SALES_JWELLS_Load(sender, e)
     End Sub
 
     Private Sub BTNCancel_Click(sender As Object, e As EventArgs) Handles BTNCancel.Click

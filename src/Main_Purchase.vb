@@ -30,7 +30,7 @@ Public Class Main_Purchase
         End If
     End Sub
 
-    Private Sub Master_Order_Jwellary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Purchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LDate.Text = Format(Today.Date, "dd/MM/yyyy") : LDate.Tag = Format(Today.Date, "yyyy-MM-dd")
         DateValue = Today.Date
         LoadData()
@@ -168,7 +168,7 @@ Public Class Main_Purchase
     End Sub
 
     Private Sub BTNEstimate_Click(sender As System.Object, e As System.EventArgs) Handles BTNRefresh.Click
-        Master_Order_Jwellary_Load(Nothing, Nothing)
+        Main_Purchase_Load(Nothing, Nothing)
     End Sub
 
     Private Sub Est2OldPurchaseS_Click(sender As System.Object, e As System.EventArgs) Handles Est2OldPurchaseS.Click

@@ -33,7 +33,7 @@ Public Class Main_Purchaseorder
             If Purhaseinfo.ShowDialog = DialogResult.OK Then LoadData()
         End If
     End Sub
-    Private Sub Master_Order_Jwellary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Main_Purchaseorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LDate.Text = Format(Today.Date, "dd/MM/yyyy")
         LDate.Tag = Format(Today.Date, "yyyy-MM-dd")
         LoadData()

@@ -1,6 +1,6 @@
 Partial Public Class Master_Physicalstock_Jwellary
 
-    Private Sub Master_Physicalstock_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Master_Physicalstock_Jwellary_Load(sender As Object, e As EventArgs) Handles Me.Load
         Master_Sales_Load(sender, e)
     End Sub
 

@@ -365,7 +365,7 @@ Partial Public Class Master_Physicalstock_Jwellary
             CGrid.Rows(I).HeaderCell.Value = (I + 1).ToString
         Next
     End Sub
-    Private Sub Master_Sales_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Master_Physicalstock_Jwellary_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A count of 1 means only the empty placeholder row is left, so closing is allowed;
         ' otherwise the close is cancelled until the grid is cleared.
         If PGrid.RowCount = 1 Then

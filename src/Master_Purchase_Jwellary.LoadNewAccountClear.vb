@@ -24,7 +24,7 @@ Partial Public Class Master_Purchase_Jwellary
         End If
 
     End Sub
-    Private Sub Master_Sales_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Master_Purchase_Jwellary_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The grid always keeps one empty new-entry row because AllowUserToAddRows is on, so a
         ' count of 1 means no entered items. Any other count cancels the close and returns focus
         ' to the grid.

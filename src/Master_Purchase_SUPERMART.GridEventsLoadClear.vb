@@ -178,7 +178,7 @@ Partial Public Class Master_Purchase_SUPERMART
 
     End Sub
 
-    Private Sub Master_Sales_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Master_Purchase_SUPERMART_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If PGrid.RowCount = 1 Then
             FRMCLOSED = True
             Exit Sub
@@ -189,7 +189,7 @@ Partial Public Class Master_Purchase_SUPERMART
         Exit Sub
     End Sub
 
-    Private Sub Master_Sales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional Refresh As Boolean = False) Handles Me.Load
+    Private Sub Master_Purchase_SUPERMART_Load(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional Refresh As Boolean = False) Handles Me.Load
 
         'SECURITY CHECK
         Try

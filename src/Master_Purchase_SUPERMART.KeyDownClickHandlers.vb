@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Columns
 Partial Public Class Master_Purchase_SUPERMART
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_Purchase_SUPERMART_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             If TAB_Enter_By = False Then
                 If HeaderIn = False Then SendKeys.Send("{TAB }")
@@ -204,7 +204,7 @@ Partial Public Class Master_Purchase_SUPERMART
     End Sub
 
 
-    Private Sub Master_Purchase_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub Master_Purchase_SUPERMART_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         PGrid.Focus()
     End Sub
 

@@ -2,7 +2,7 @@ Partial Public Class Master_Salesreturn_Jwellary
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Load and Template"
-    Private Sub MASTER_SALES_SUPERMART_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_Salesreturn_Jwellary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Template()
         DateValue = Now
         TDate.Text = Format(DateValue, "dddd,  dd , MMMM,  yyyy")
@@ -324,7 +324,7 @@ Partial Public Class Master_Salesreturn_Jwellary
         End Try
     End Sub
 
-    Private Sub ME_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_Salesreturn_Jwellary_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.End Then BTNSave_Click(sender, e, "PRINT")
         If e.KeyCode = Keys.Home Then BTNSave_Click(sender, e, "")
         If e.KeyCode = Keys.F9 Then BTN_Tender_F9_Click(sender, e)

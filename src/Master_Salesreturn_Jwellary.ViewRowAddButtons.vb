@@ -206,7 +206,7 @@ Partial Public Class Master_Salesreturn_Jwellary
 
     End Sub
     Private Sub BTN_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Refresh.Click
-        Call MASTER_SALES_SUPERMART_Load(sender, e)
+        Call Master_Salesreturn_Jwellary_Load(sender, e)
     End Sub
 
     Private Sub TDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDate.Click

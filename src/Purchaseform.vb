@@ -34,7 +34,7 @@ Public Class Purchaseform
         End Try
     End Sub
 
-    Private Sub Purchases_Invoicedetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub Purchaseform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             ' Only an empty date gets today, so a date set before showing is kept.
             If TDate.Text = "" Then
