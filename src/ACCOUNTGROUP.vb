@@ -21,7 +21,7 @@ Public Class ACCOUNTGROUP
     Private Sub ACCOUNTGROUP_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
-    Private Sub POINTSCUSTOMER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ACCOUNTGROUP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' With Tag "false" the row buttons are hidden and their widths go to the name column, less
         ' 15.
         If Me.Tag = "false" Then

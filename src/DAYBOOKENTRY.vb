@@ -9,7 +9,7 @@ Public Class DAYBOOKENTRY
     Dim h As Integer = 0
     Dim CellEditEnded As Integer = 0
     Dim Mode As String = ""
-    Private Sub MASTER_DAYBOOK_ENTRY_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub DAYBOOKENTRY_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' These shortcuts reach the form before the focused control only because KeyPreview is
         ' True in the designer.
         If My.Computer.Keyboard.CtrlKeyDown = True Then
@@ -39,7 +39,7 @@ Public Class DAYBOOKENTRY
         ' is there before the first edit.
         Dim bc As BindingContext = Me.BindingContext
     End Sub
-    Private Sub MASTER_DAYBOOK_ENTRY_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub DAYBOOKENTRY_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         ' Splits the width after the row headers into 1/3, 1/5, 1/5 and the rest. For example,
         ' 1046 - 45 - 10 = 991 gives 330, 198, 198 and 265, so the four columns sum to 991 despite

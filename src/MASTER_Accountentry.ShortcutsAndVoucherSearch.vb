@@ -2,7 +2,7 @@ Partial Public Class MASTER_Accountentry
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_Accountentry_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Edit mode is cleared on every key press and set only by Ctrl+E.
         WEditMode = False
         If e.KeyCode = Keys.F3 Then TDate_Click(sender, e)
@@ -126,7 +126,7 @@ Partial Public Class MASTER_Accountentry
         End Using
     End Sub
 
-    Private Sub MASTER_CASH_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub MASTER_Accountentry_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         ' A focus failure is caught and ignored.
         Try

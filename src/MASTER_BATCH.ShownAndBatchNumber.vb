@@ -47,7 +47,7 @@ Partial Public Class MASTER_BATCH
         End Try
     End Sub
 
-    Private Sub SEARCHDIALOG_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub MASTER_BATCH_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The purchase-grid width and the NEW-to-SELECT switch happen only on the first Shown.
         If FirstOpenCheck = 0 Then
             If GridName = "MASTERBATCH_PURCHASE" Then

@@ -80,13 +80,13 @@ Partial Public Class MASTER_BATCH
     End Sub
     Private Sub BTN_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_New.Click
         Me.AccessibleDescription = "NEW"
-        SEARCHDIALOG_Shown(sender, e)
+        MASTER_BATCH_Shown(sender, e)
         ' The purchase rate is shown only if the mode is still NEW after the shown handler runs.
         If GridName = "MASTERBATCH_SALES" And Me.AccessibleDescription = "NEW" Then BPurchaserate.Visible = True
     End Sub
     Private Sub BTN_Select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Select.Click
         Me.AccessibleDescription = "SELECT"
-        SEARCHDIALOG_Shown(sender, e)
+        MASTER_BATCH_Shown(sender, e)
     End Sub
     Private Sub SEARCHTXT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BATCHTXT.TextChanged
         ' While GridSearch is set, typing does not reload the data.

@@ -182,14 +182,14 @@ Public Class MASTER_BATCH_new
         End If
     End Sub
 
-    Private Sub MASTER_BATCH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub MASTER_BATCH_new_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             LOADDATA()
         Catch ex As Exception
 
         End Try
     End Sub
-    Private Sub SEARCHDIALOG_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub MASTER_BATCH_new_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
         If FirstOpenCheck = 0 Then
@@ -471,7 +471,7 @@ Public Class MASTER_BATCH_new
 
     Private Sub BTN_Select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Select.Click
         Me.AccessibleDescription = "SELECT"
-        SEARCHDIALOG_Shown(sender, e)
+        MASTER_BATCH_new_Shown(sender, e)
 
     End Sub
 
@@ -480,7 +480,7 @@ Public Class MASTER_BATCH_new
         LOADDATA()
     End Sub
 
-    Private Sub MASTER_BATCH_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_BATCH_new_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
             Me.DGV.Focus()
         End If

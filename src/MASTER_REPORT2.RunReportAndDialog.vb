@@ -224,7 +224,7 @@ Partial Public Class MASTER_REPORT2
         Goto_Info(GoMenu, MasterID, 0, 0)
 
     End Sub
-    Private Sub MASTER_REPORT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MASTER_REPORT2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Caps both pickers at MAINFORM.ValidDate. If that fails, the pickers keep their
             ' default limit.
@@ -323,11 +323,11 @@ Partial Public Class MASTER_REPORT2
         List.Add("Ptextname8", Ptextname8)
         List.Add("Ptextname9", Ptextname9)
     End Sub
-    Private Sub Report_Dialog1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MASTER_REPORT2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         List.Clear()
     End Sub
 
-    Private Sub REPORT_DIALOG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MASTER_REPORT2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'O For Ok
         If My.Computer.Keyboard.CtrlKeyDown Then
             ' Ctrl+O sets the result to OK, which closes the form when it is shown modally.

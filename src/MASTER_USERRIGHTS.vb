@@ -30,7 +30,7 @@ Public Class MASTER_USERRIGHTS
             CHK_EnableUser.Checked = dt.Rows(0).Item("Status")
         Next
     End Sub
-    Private Sub MASTER_USER_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub MASTER_USERRIGHTS_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         LoadData()
     End Sub
     Private Sub BTN_DELETE_Click(sender As System.Object, e As System.EventArgs) Handles BTN_DELETE.Click

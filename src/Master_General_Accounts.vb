@@ -3,7 +3,7 @@ Imports SelnoNix.General_Class
 Partial Public Class Master_General_Accounts
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub Master_Accounts_Entry_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_General_Accounts_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Windows.Forms.Keys.F5 Then SearchAccounts()
         If My.Computer.Keyboard.CtrlKeyDown Then
             If e.KeyCode = Windows.Forms.Keys.N Then BTNNew_Click(sender, e)
@@ -18,7 +18,7 @@ Partial Public Class Master_General_Accounts
     ''' The bank list is filled before Clear runs, because Clear sets TBankName.SelectedIndex to 0,
     ''' which needs items to select.
     ''' </summary>
-    Private Sub Master_Accounts_Entry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_General_Accounts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadBank()
         TMode.SelectedIndex = 0
         ModeofPay()

@@ -113,7 +113,7 @@ Partial Public Class Master_Ledgeraccount
     ''' Every key press reloads Companywise and cprefix, so the next LoadData uses the current
     ''' settings. If loading fails, the earlier values stay.
     ''' </summary>
-    Private Sub Master_Stockadjustment_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_Ledgeraccount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             Companywise = Val(MAINFORM.GENERAL_OPTIONS_1("Companywise"))
             cprefix = SingleString("Select prefix from master_company where id='" & MAINFORM.CompanyName.Tag & "'")
@@ -124,7 +124,7 @@ Partial Public Class Master_Ledgeraccount
         If e.KeyCode = Keys.F5 Then SearchAccounts()
     End Sub
 
-    Private Sub frmStockadjustment_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_Ledgeraccount_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BUSINESSTYPE = MAINFORM.GENERAL_OPTIONS_1("'BUSINESSTYPE'")
         Clear()
     End Sub

@@ -74,7 +74,7 @@ Public Class Master_PawnMEMBER
         End If
     End Sub
 
-    Private Sub frmGROUPMASTER_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_PawnMEMBER_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' It is called with no query here, so the grid fills only after a view button is clicked,
         ' depending on what Get_Datatable returns for an empty string.

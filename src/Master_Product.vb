@@ -112,10 +112,10 @@ Public Class Master_Product
         End If
     End Sub
 
-    Private Sub MASTER_PRODUCT_II_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Master_Product_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.DGV.DataSource = Nothing
     End Sub
-    Private Sub MASTER_PRODUCT_II_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_Product_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Lists every product whose Type contains the chosen metal text, with single quotes
         ' doubled. Group rows report their own Name as Parent, so each group sorts next to its
@@ -267,7 +267,7 @@ Public Class Master_Product
 
 
     Private Sub BTN_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Refresh.Click
-        MASTER_PRODUCT_II_Load(sender, e)
+        Master_Product_Load(sender, e)
     End Sub
     Sub LoadManualStock()
         SimpleButton1.Tag = SingleDecimal("Select Creditlimit from Master_Account Where iD=21")
@@ -308,7 +308,7 @@ Public Class Master_Product
         dialogsaleentry.Query = "Select 0 as ID,'GOLD' as Type Union All Select 0 as ID,'SILVER' as Type Union All Select 0 as ID,'OTHERS' as Type "
         If dialogsaleentry.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.BTN_TYPE.Text = dialogsaleentry.Quota
-            MASTER_PRODUCT_II_Load(sender, e)
+            Master_Product_Load(sender, e)
         End If
         End Using
     End Sub

@@ -89,13 +89,13 @@ Public Class Product_Openingstock
             XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub MASTER_PRODUCT_II_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Product_Openingstock_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         DGV.DataSource = Nothing
     End Sub
     Dim ID As Integer = 0
     Dim QUERY As String = ""
 
-    Private Sub MASTER_PRODUCT_II_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Product_Openingstock_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The Order By Parent is required because GridSettings starts a new category header each
         ' time Parent changes, so unsorted rows would repeat headers.
         QUERY = "Select  ID,Dbo.removechar(Barcode) as Order_ID,Name,ShortName,Category as Parent,BarCode,(Select Name from master_account where m.tax=id) as Tax,Convert(Decimal(15,2),0) as Salesrate,Convert(Decimal(15,2), IsNull(OpeningCost,0) ) as Purchaserate,Convert(Decimal(15,2),IsNull(OpeningWeight,0)) as OpeningWeight,IsNull(OpeningStock,0) as Qty,Convert(Decimal(15,2),IsNull(AVGCost,0)) as AVGCost from Master_Product m Where Wholesale=1 Order By Parent ,Order_ID,Name"

@@ -52,13 +52,13 @@ Partial Public Class Pumpreading_2
         End Using
     End Sub
 
-    Private Sub Pumpreading_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Pumpreading_2_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If My.Computer.Keyboard.CtrlKeyDown And e.KeyCode = Keys.S Then
             Save(0)
         End If
     End Sub
 
-    Private Sub Pumpreading_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Pumpreading_2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.PR_Panel.Visible = True
         Me.REP_Panel.Visible = False
         Me.PR_Panel.Dock = DockStyle.Fill

@@ -143,7 +143,7 @@ Partial Public Class Pumpreading_2
         If opt = 0 Then
             If process Then
                 MsgBox("Stored Successfully")
-                Pumpreading_Load(Nothing, Nothing)
+                Pumpreading_2_Load(Nothing, Nothing)
             Else
                 MsgBox("Stored Failed")
             End If
