@@ -3,7 +3,7 @@ Partial Public Class frmChitreceptform
 
     Public WithEvents DGV As System.Windows.Forms.DataGridView
 
-    Private Sub frmOrderform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmChitreceptform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F9 Then BTN_Tender_F9_Click(sender, e)
         If e.KeyCode = Keys.S And My.Computer.Keyboard.CtrlKeyDown = True Then BTNSave_Click(sender, e, False)
         ' This calls the same save as Ctrl+S, with the third argument True.
@@ -153,7 +153,7 @@ Partial Public Class frmChitreceptform
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmChitreceptform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Options are read before Loadvno and LoadData, so GetData sees the month filter and TopL.
         If Val(MAINFORM.GENERAL_OPTIONS_1("JWELLCHIT_RECEIPT_SHOW_ALL_MONTH")) = 1 Then JWELLCHIT_RECEIPT_SHOW_ALL_MONTH = 1
         If Val(MAINFORM.GENERAL_OPTIONS_1("Chit_Receipt_Single_For_A_Month")) = 1 Then Chit_Receipt_Single_For_A_Month = 1 : TopL = 1
@@ -162,7 +162,7 @@ Partial Public Class frmChitreceptform
         LoadPaid()
     End Sub
 
-    Private Sub frmOrderform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmChitreceptform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         DGV.Focus()
     End Sub
 

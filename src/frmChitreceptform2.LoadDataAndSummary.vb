@@ -13,7 +13,7 @@ Partial Public Class frmChitreceptform2
     Private WithEvents LInvoicevalue As DevExpress.XtraEditors.LabelControl
     Private WithEvents Label11 As DevExpress.XtraEditors.LabelControl
 
-    Private Sub frmOrderform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmChitreceptform2_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F9 Then BTN_Tender_F9_Click(sender, e)
         ' Ctrl+S and Ctrl+P both call the same save routine and differ only in the flag passed.
         If e.KeyCode = Keys.S And My.Computer.Keyboard.CtrlKeyDown = True Then BTNSave_Click(sender, e, False)
@@ -196,7 +196,7 @@ Partial Public Class frmChitreceptform2
         End Try
     End Sub
 
-    Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmChitreceptform2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both options are read once when the form loads, so a change to them takes effect only
         ' when the form is opened again.
         If Val(MAINFORM.GENERAL_OPTIONS_1("JWELLCHIT_RECEIPT_SHOW_ALL_MONTH")) = 1 Then
@@ -225,7 +225,7 @@ Partial Public Class frmChitreceptform2
         LoadPaid()
     End Sub
 
-    Private Sub frmOrderform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmChitreceptform2_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         DGV.Focus()
     End Sub
     Private Sub DGV_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellEndEdit

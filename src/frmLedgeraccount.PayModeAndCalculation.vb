@@ -145,7 +145,7 @@ Partial Public Class frmLedgeraccount
 
     End Sub
 
-    Private Sub frmTENDER_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLedgeraccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The saved amount is captured before any recalculation and put back at the end for
         ' existing entries.
         OldAmount = Val(TAmount.Text)
@@ -233,7 +233,7 @@ Partial Public Class frmLedgeraccount
             TRemarks.Properties.DropDownItemHeight = 0
         End If
     End Sub
-    Private Sub frmTENDER_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmLedgeraccount_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         TMode.Focus()
     End Sub
 

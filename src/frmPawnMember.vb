@@ -31,7 +31,7 @@ Public Class frmPawnMember
 
         End If
     End Sub
-    Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmPawnMember_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call Loadvno()
 
     End Sub

@@ -75,7 +75,7 @@ Partial Public Class frmPawnPaymentform
         End If
     End Sub
 
-    Private Sub frmOrderform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPawnPaymentform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Opened from the menu with no loan given: the user picks the customer, then the loan number,
         ' date, mode and interest type (frmPawnMember); the loan is stored OPEN until it is paid out.
         If ID = 0 Then

@@ -1,5 +1,5 @@
 Public Class frmPawnReceptform
-    Private Sub frmOrderform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmPawnReceptform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F9 Then BTN_Tender_F9_Click(sender, e)
         If e.KeyCode = Keys.S And My.Computer.Keyboard.CtrlKeyDown = True Then BTNSave_Click(sender, e)
         If e.KeyCode = Keys.P And My.Computer.Keyboard.CtrlKeyDown = True Then BTNSave_Click(sender, e, True)
@@ -80,11 +80,11 @@ Public Class frmPawnReceptform
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmPawnReceptform_Load(sender As Object, e As EventArgs) Handles Me.Load
         Loadvno()
         LoadData()
     End Sub
-    Private Sub frmOrderform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmPawnReceptform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         DGV.Focus()
     End Sub
     Private Sub DGV_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellEndEdit

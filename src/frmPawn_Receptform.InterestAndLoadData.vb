@@ -165,7 +165,7 @@ Partial Public Class frmPawn_Receptform
 
     End Sub
 
-    Private Sub frmOrderform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPawn_Receptform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Opened from the menu with no loan given: the user picks an active loan by loan number,
         ' name or phone, and it is received on today's date.
         If PawnNo = 0 Then
@@ -182,7 +182,7 @@ Partial Public Class frmPawn_Receptform
         LoadData()
     End Sub
 
-    Private Sub frmOrderform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmPawn_Receptform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Totalreceipt.Focus()
     End Sub
 

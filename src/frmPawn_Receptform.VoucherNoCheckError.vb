@@ -15,7 +15,7 @@ Partial Public Class frmPawn_Receptform
     Public WithEvents LabelControl33 As DevExpress.XtraEditors.LabelControl
     Public WithEvents DGV As System.Windows.Forms.DataGridView
 
-    Private Sub frmOrderform_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmPawn_Receptform_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
 
         If e.KeyCode = Keys.F9 Then

@@ -130,10 +130,10 @@ Public status As String = ""
         Me.Close()
     End Sub
   
-    Private Sub frmCardsales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmShipping_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadBank()
     End Sub
-    Private Sub frmCardsales_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmShipping_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Index 0 is "E-INVOICE", so an unset choice starts with full e-invoice validation.
         If CMB_Shipping.SelectedIndex = -1 Then CMB_Shipping.SelectedIndex = 0
         CMB_Shipping.Focus()

@@ -1,7 +1,7 @@
 Public Class frmStaff_attendance
 
 
-    Private Sub frmOpeningreceipt_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmStaff_attendance_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             Call BTNSearch_Click(Nothing, Nothing)
         End If
@@ -160,11 +160,11 @@ Public Class frmStaff_attendance
 
 #End Region
 
-    Private Sub frmAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmStaff_attendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TDate.Text = Format(Now, "dddd dd,MMMM,yyyy") : DateValue = Format(Now, "yyyy-MM-dd")
     End Sub
 
-    Private Sub frmOpeningreceipt_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmStaff_attendance_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         PGRID.Focus()
     End Sub
 

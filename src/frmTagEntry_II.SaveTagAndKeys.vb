@@ -131,7 +131,7 @@ Partial Public Class frmTagEntry_II
         End If
     End Sub
 
-    Private Sub frmTagEntry_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmTagEntry_II_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Ctrl+T, Ctrl+S and Ctrl+D call the same handlers as the tag, save and delete buttons.
         If My.Computer.Keyboard.CtrlKeyDown = True Then
             If e.KeyCode = Keys.T Then LTag_Click(sender, e)
@@ -139,7 +139,7 @@ Partial Public Class frmTagEntry_II
             If e.KeyCode = Keys.D Then BTNDelete_Click(sender, e)
         End If
     End Sub
-    Private Sub frmTagEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTagEntry_II_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If the option cannot be read, the error is ignored and SUB_ITEM_BASIS_TAG_PREFIX keeps
         ' its current value.
         Try : SUB_ITEM_BASIS_TAG_PREFIX = Val(MAINFORM.GENERAL_OPTIONS_1!SUB_ITEM_BASIS_TAG_PREFIX) : Catch ex As Exception : End Try

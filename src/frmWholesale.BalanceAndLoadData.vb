@@ -118,7 +118,7 @@ Partial Public Class frmWholesale
     Private Sub frmOrderform_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Loadvno()
     End Sub
-    Private Sub frmOrderform_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub frmWholesale_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
         DGV.Focus()
         
     End Sub

@@ -71,7 +71,7 @@ Public Class frmWholesale_Lot_Batch
 
     End Sub
 
-    Private Sub frmWholesale_Lot_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWholesale_Lot_Batch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Mode = "EDIT" Then
             Purity.Text = Purity.ToolTip
             Pcs.Focus()
