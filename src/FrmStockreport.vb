@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DevExpress.XtraPivotGrid
 Public Class frmStockreport
     Dim ConFormat As String = ""
-    Private Sub frmStockAnalysis_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockreport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Torlarel_StocksummaryTableAdapter.Connection = General_Class.SETConOpen()
         Try
             Torlarel_stockinfoTableAdapter.Fill(Me.Torlarel_Stock_DataSet.Torlarel_stockinfo)
@@ -59,7 +59,7 @@ Public Class frmStockreport
     Private Sub BTNRefresh_Click(sender As System.Object, e As System.EventArgs) Handles BTNRefresh.Click
         ' Reruns the load handler; the adapter clears the table before filling, so rows are
         ' replaced, not appended.
-        Call frmStockAnalysis_Load(sender, e)
+        Call frmStockreport_Load(sender, e)
     End Sub
 
     Private Sub FillToolStripButton_Click(sender As System.Object, e As System.EventArgs)

@@ -70,7 +70,7 @@ Partial Public Class frmAddCustomer
             End If
         End If
     End Sub
-    Private Sub frmAddRoom_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddCustomer_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         AccountType = AccountType
         ' Load_VNO runs after Loaddata, so the stored record's values replace anything set earlier
         ' in the same controls.

@@ -67,7 +67,7 @@ Public Class frmGROUPMEMBER
         End If
     End Sub
 
-    Private Sub frmGROUPMASTER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmGROUPMEMBER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BTN_Groupname_Click(sender, e)
     End Sub
 

@@ -6,7 +6,7 @@ Public Class frmLedger
     Dim ConFormat As String = ""
 
 
-    Private Sub Ledger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmLedger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Fromdate = Now.Year & "-" & Now.Month & "-" & "01"
         Todate = Now.Year & "-" & Now.Month & "-" & Now.Day
         tfromdate.Value = Now.Year & "-" & Now.Month & "-" & "01"

@@ -29,7 +29,7 @@ Public Class frmLocation
         Cal()
     End Sub
 
-    Private Sub frmSTOCKTally_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmLocation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadDisplay()
     End Sub
     Sub Cal()

@@ -23,7 +23,7 @@ Public Class frmMasteraccount
         Next
     End Sub
 
-    Private Sub MASTER_PRODUCT_II_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmMasteraccount_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         DGV.DataSource = Nothing
     End Sub
 
@@ -31,7 +31,7 @@ Public Class frmMasteraccount
     Dim QUERY As String = "", Qry As String = ""
     Dim S_txt_count As Integer = 0, ID As Integer = 0
     Dim Ac_Type As String = "", A_Type As String = ""
-    Private Sub ME_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMasteraccount_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim frmACG As New frmAccount
         frmACG.P1.Visible = False
         frmACG.P2.Visible = False
@@ -144,7 +144,7 @@ Public Class frmMasteraccount
     End Sub
 
     Private Sub MPName_Click(sender As Object, e As EventArgs)
-        ME_Load(sender, e)
+        frmMasteraccount_Load(sender, e)
     End Sub
 
     Private Sub BTN_Searchproduct_Click(sender As Object, e As EventArgs) Handles BTN_Searchproduct.Click
@@ -182,7 +182,7 @@ Public Class frmMasteraccount
     End Sub
 
     Private Sub BTN_Account_Click(sender As Object, e As EventArgs) Handles BTN_Account.Click
-        ME_Load(sender, e)
+        frmMasteraccount_Load(sender, e)
     End Sub
 
     Private Sub ChangeAccounttypeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeAccounttypeToolStripMenuItem.Click

@@ -48,10 +48,10 @@ Public Class frmMastercustomer
             End Try
         Next
     End Sub
-    Private Sub MASTER_PRODUCT_II_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMastercustomer_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         DGV.DataSource = Nothing
     End Sub
-    Private Sub MASTER_PRODUCT_II_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMastercustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadGroup()
     End Sub
     Sub LoadGroup()
@@ -159,7 +159,7 @@ Public Class frmMastercustomer
     End Sub
     Private Sub BTN_Refresh_Click(sender As Object, e As EventArgs) Handles BTN_Refresh.Click
         ' Refresh reruns the load, so the chosen group in MPName is kept.
-        MASTER_PRODUCT_II_Load(sender, e)
+        frmMastercustomer_Load(sender, e)
     End Sub
     Private Sub BTN_Searchhistory_Click(sender As Object, e As EventArgs) Handles BTN_Searchhistory.Click
         Using M As New frmSEARCHDIALOG

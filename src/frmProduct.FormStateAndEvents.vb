@@ -201,7 +201,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub Master_Product_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmProduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         WEditMode = False
         ' The first key that reaches this handler while FormKeyDown is False only arms the
         ' shortcuts. Text_KeyDown also arms them, so after any key in a field the next Ctrl
@@ -320,7 +320,7 @@ Partial Public Class frmProduct
 
         End If
     End Sub
-    Private Sub PRODUCT_INFO_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmProduct_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If WHOLESALEITEM = 1 And Val(IDTxt.Text) = 0 Then
             TypeTxt.Focus()
         Else

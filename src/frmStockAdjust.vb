@@ -26,7 +26,7 @@ Public Class frmStockAdjust
         Next
         Call Cal()
     End Sub
-    Private Sub frmSTOCKTally_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockAdjust_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TDate.Text = "F2" & vbNewLine & Format(Now.Date, "dd/MM/yyyy")
         ' Tag holds the yyyy-MM-dd form used in SQL, while Text is only for display; set both
         ' together.

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Columns
 Public Class frmStockAnalysis_II
   Dim ConFormat As String = ""
 
-  Private Sub frmStockAnalysis_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmStockAnalysis_II_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
     ' Fill queries through this connection, so it must be assigned first.
     Me.Torlarel_StocksummaryTableAdapter.Connection = General_Class.SETConOpen
     Me.Torlarel_StocksummaryTableAdapter.Fill(Me.Torlarel_Stock_DataSet.Torlarel_Stocksummary)
@@ -52,7 +52,7 @@ Public Class frmStockAnalysis_II
   Private Sub BTNRefresh_Click(sender As System.Object, e As System.EventArgs) Handles BTNRefresh.Click
     ' Reruns the load handler. ClearBeforeFill makes the refill replace the rows instead of
     ' appending to them.
-    frmStockAnalysis_Load(sender, e)
+    frmStockAnalysis_II_Load(sender, e)
   End Sub
 
   Private Sub FillToolStripButton_Click(sender As System.Object, e As System.EventArgs)

@@ -3,7 +3,7 @@ Imports DevExpress.XtraPrinting
 
 Public Class frmStockAnalysis_III
     Dim ConFormat As String = ""
-    Private Sub frmStockAnalysis_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmStockAnalysis_III_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' Refresh calls this handler too, so the connection is reassigned before every fill.
         Me.Torlarel_Stocksummary1TableAdapter.Connection = General_Class.SETConOpen()
         ' The adapter has ClearBeforeFill set, so each fill replaces the rows instead of appending
@@ -56,7 +56,7 @@ Public Class frmStockAnalysis_III
     End Sub
 
     Private Sub BTNRefresh_Click(sender As System.Object, e As System.EventArgs) Handles BTNRefresh.Click
-        frmStockAnalysis_Load(sender, e)
+        frmStockAnalysis_III_Load(sender, e)
     End Sub
 
     Private Sub FillToolStripButton_Click(sender As System.Object, e As System.EventArgs)

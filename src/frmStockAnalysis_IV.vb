@@ -6,7 +6,7 @@ Imports DevExpress.XtraPrintingLinks
 Public Class frmStockAnalysis_IV
     
     Dim ConFormat As String = ""
-    Private Sub frmStockAnalysis_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockAnalysis_IV_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The connection must be assigned before Fill runs.
         Me.Torlarel_Stocksummary1TableAdapter.Connection = General_Class.SETConOpen()
         ' ClearBeforeFill is set in the designer, so each fill replaces the rows instead of
@@ -66,7 +66,7 @@ Public Class frmStockAnalysis_IV
 
     Private Sub BTNRefresh_Click(sender As System.Object, e As System.EventArgs) Handles BTNRefresh.Click
         ' Refresh reruns the load handler, which reassigns the connection and refills the grid.
-        frmStockAnalysis_Load(sender, e)
+        frmStockAnalysis_IV_Load(sender, e)
     End Sub
 
     Private Sub FillToolStripButton_Click(sender As System.Object, e As System.EventArgs)

@@ -10,7 +10,7 @@ Public Class frmStockAnalysis_V
 
     End Sub
 
-    Private Sub frmStockAnalysis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockAnalysis_V_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Torlarel_StocksummaryTableAdapter1.Connection = General_Class.SETConOpen()
         ' ClearBeforeFill is on, so each fill replaces the table's rows rather than appending to
         ' those loaded by the constructor.
@@ -64,7 +64,7 @@ Public Class frmStockAnalysis_V
     ''' again before refilling.
     ''' </summary>
     Private Sub BTNRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
-        Me.frmStockAnalysis_Load(sender, e)
+        Me.frmStockAnalysis_V_Load(sender, e)
     End Sub
 
     Private Sub FillToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -29,7 +29,7 @@ Public Class frmStockTransfer
         Cal()
 
     End Sub
-    Private Sub frmSTOCKTally_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Tag holds the yyyy-MM-dd form that the LDate queries compare against; Text is display
         ' only, so both must change together.
         TDate.Text = "F2" & vbCrLf & Format(Now.Date, "dd/MM/yyyy")
