@@ -30,7 +30,7 @@ Public Class frmCOMPANY
             MsgBox("PROCESS COMPLETED") : DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub
-    Private Sub MASTER_COMPANY_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCOMPANY_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The button caption selects the mode. Anything other than "NEW COMPANY" edits record 1.
         If BTN_COMPANY.Text <> "NEW COMPANY" Then
             Clear()

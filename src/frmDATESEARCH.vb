@@ -13,11 +13,11 @@ Public Class frmDATESEARCH
         Me.Close()
     End Sub
 
-    Private Sub Passwordform_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDATESEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub PASSWORDFORM_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmDATESEARCH_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class frmGENERALOPTION
     ''' <summary>
     ''' Fills the controls on load, so they show the stored values before the user sees them.
     ''' </summary>
-    Private Sub GENERALOPTION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmGENERALOPTION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LOADDATA()
     End Sub
     ''' <summary>

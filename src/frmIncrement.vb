@@ -84,7 +84,7 @@ Public Class frmIncrement
             If Not FRM Is Nothing Then FRM.Dispose()
         End Try
     End Sub
-    Private Sub MASTER_INCREMENT_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmIncrement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Loaddata()
     End Sub
     Private Sub PGrid_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PGrid.MouseDoubleClick

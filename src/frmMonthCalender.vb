@@ -22,7 +22,7 @@ Public Class frmMonthCalender
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
-    Private Sub DATESEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMonthCalender_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Dates later than MAINFORM.ValidDate cannot be picked.
         If MAINFORM.ValidDate <> "" Then MCalender.MaxDate = MAINFORM.ValidDate
         MCalender.Font = New System.Drawing.Font("Times New Roman", 11!, System.Drawing.FontStyle.Regular)
@@ -35,7 +35,7 @@ Public Class frmMonthCalender
         Return
     End Sub
 
-    Private Sub DATESEARCH_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmMonthCalender_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Focus is set in Shown because the form is not yet visible during Load; the calendar
         ' needs focus for Enter to reach its KeyDown handler.
         MCalender.Focus()

@@ -14,7 +14,7 @@ Public Class frmMonthCalender_Latest
     ''' Shown fires once the dialog is visible, so the calendar takes keyboard focus; focusing
     ''' earlier would not stick.
     ''' </summary>
-    Private Sub DATESEARCH_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmMonthCalender_Latest_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         MCalender.Focus()
     End Sub
 

@@ -44,7 +44,7 @@ Public Class frmPawnSettings
         PAWN_RATE.Text = General_Class.SingleDecimal("Select Value1 From General_Settings WHERE DESCRIPTION='PAWN_RATE'")
     End Sub
 
-    Private Sub Purchases_Invoicedetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmPawnSettings_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Focus is set in Shown, not Load, because a control cannot take focus before the form is
         ' visible.
         PAWN_INTEREST.Focus()

@@ -498,7 +498,7 @@ Public Class frmSEARCHDIALOG
     End Sub
     Public NameDATA As String = ""
     Public SearchValue As String = ""
-    Private Sub SEARCHDIALOG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSEARCHDIALOG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If NameDATA <> "" Then Me.Text = NameDATA
         Me.AccessibleDefaultActionDescription = "STOPENTER"
         SEARCHTXT.Text = SearchValue
@@ -534,7 +534,7 @@ Public Class frmSEARCHDIALOG
         Me.Close()
     End Sub
 
-    Private Sub SEARCHDIALOG_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmSEARCHDIALOG_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         SEARCHTXT.Focus()
     End Sub
 End Class

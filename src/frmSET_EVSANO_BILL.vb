@@ -1,5 +1,5 @@
 Public Class frmSET_EVSANO_BILL
-    Private Sub frmSETBILL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSET_EVSANO_BILL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any error is shown to the user and may leave the list partly filled or empty.
         Try
             UnSET_All_Bill.Text = ""
@@ -90,14 +90,14 @@ Public Class frmSET_EVSANO_BILL
             ' Quotes are doubled for the SQL literal. The list reloads only when the update
             ' succeeds.
             If Cmd_Execute("Update EVSANO_Page_Settings SET SETDefault=0  Where Billfor='" & Replace(CStr(UnSET_All_Bill.Tag), "'", "''") & "'") Then
-                frmSETBILL_Load(sender, e)
+                frmSET_EVSANO_BILL_Load(sender, e)
             End If
         End If
 
     End Sub
 
     Private Sub BTN_DEFAULT_BILL_Click(sender As Object, e As EventArgs) Handles BTN_DEFAULT_BILL.Click
-        frmSETBILL_Load(sender, e)
+        frmSET_EVSANO_BILL_Load(sender, e)
     End Sub
 
     Private Sub LabelControl1_Click(sender As Object, e As EventArgs) Handles LabelControl1.Click

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraBars
 
 Public Class frmSET_GUI_BILL
-    Private Sub frmSETBILL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSET_GUI_BILL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             UnSET_All_Bill.Text = ""
             UnSET_All_Bill.Tag = ""
@@ -94,13 +94,13 @@ Public Class frmSET_GUI_BILL
             ' Single quotes are doubled to keep the group name a valid SQL literal; the list
             ' reloads only when the update succeeds.
             If General_Class.Cmd_Execute("Update GUI_Page_Settings SET SETDefault=0  Where Billfor='" & Replace(CStr(UnSET_All_Bill.Tag), "'", "''") & "'") = True Then
-                frmSETBILL_Load(sender, e)
+                frmSET_GUI_BILL_Load(sender, e)
             End If
         End If
 
     End Sub
 
     Private Sub BTN_DEFAULT_BILL_Click(sender As Object, e As EventArgs) Handles BTN_DEFAULT_BILL.Click
-        frmSETBILL_Load(sender, e)
+        frmSET_GUI_BILL_Load(sender, e)
     End Sub
 End Class

@@ -111,7 +111,7 @@ Public Class frmSMSSETTINGS
         Next
 
     End Sub
-    Private Sub SMSSETTINGS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSMSSETTINGS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Loadinfo()
     End Sub
 

@@ -70,7 +70,7 @@ Public Class frmUserinfo
             Userprefixtxt.Text = Dt.Rows(0)("UserPrefix")
         Next
     End Sub
-    Private Sub MASTER_USER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUserinfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadData()
         LoadChangePassword()
     End Sub

@@ -4,7 +4,7 @@ Public Class frmUsers
     ''' The user list and the user type list are filled on load; the user type list is filled again by
     ''' LoadUserRIGHTS after a type dialog returns OK.
     ''' </summary>
-    Private Sub MASTER_COMPANY_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadUser()
         LoadUserRIGHTS()
     End Sub

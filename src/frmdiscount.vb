@@ -17,7 +17,7 @@ Public Class frmdiscount
         End If
     End Sub
 
-    Private Sub frmTamilproduct_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub frmdiscount_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Me.TopMost = True
         Nametxt.Focus()
     End Sub
