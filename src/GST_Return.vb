@@ -15,7 +15,7 @@ Public Class GST_Return
     Dim Path As String = ""
 
 
-    Private Sub UploadCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GST_Return_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Month_BTN.Text = Format(Date.Today, "MMMM-yyyy")
         ProcessType = "Summary"
         ' The range is built as month/day/year text, e.g. March 2024 gives "3/01/2024" to

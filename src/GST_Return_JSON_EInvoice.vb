@@ -14,7 +14,7 @@ Public Class GST_Return_JSON_EInvoice
 
     Dim Path As String = ""
 
-    Private Sub UploadCustomers_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub GST_Return_JSON_EInvoice_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ProcessType = "Summary"
     End Sub
 

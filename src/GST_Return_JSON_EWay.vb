@@ -16,7 +16,7 @@ Public Class GST_Return_JSON_EWay
     Dim St_String As String = ""
     Public Invoicevalue As String = ""
     Public GST_Condition As String = ""
-    Private Sub UploadCustomers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub GST_Return_JSON_EWay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ProcessType = "Summary"
 
     End Sub

@@ -16,7 +16,7 @@ Public Class Purchase_GSTR2
     Public SubTitle As String = ""
     Public Invoicevalue As String = ""
     Public GST_Condition As String = ""
-    Private Sub UploadCustomers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Purchase_GSTR2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Month_BTN.Text = Format(Date.Today, "MMMM-yyyy")
         fromDate = Date.Today.Month & "/01/" & Date.Today.Year
         Todate = Date.Today.Month & "/" & Date.DaysInMonth(Date.Today.Year, Date.Today.Month) & "/" & Date.Today.Year

@@ -20,7 +20,7 @@ Public Class Sales_GSTR1
     Public Invoicevalue As String = ""
     Public GST_Condition As String = ""
 
-    Private Sub UploadCustomers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Sales_GSTR1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV.DefaultCellStyle.ForeColor = Color.Black
         Month_BTN.Text = Format(Date.Today, "MMMM-yyyy")
         fromDate = Format(Date.Today, "MM/01/yyyy")

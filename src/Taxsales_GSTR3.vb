@@ -12,7 +12,7 @@ Public Class Taxsales_GSTR3
     Public Invoicevalue As String = ""
     Public GST_Condition As String = ""
 
-    Private Sub UploadCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Taxsales_GSTR3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the caption shows the current month here; fromDate and Todate stay empty until a
         ' month is picked through Month_BTN.
         Month_BTN.Text = Format(DateTime.Today(), "MMMM-yyyy")
