@@ -111,15 +111,15 @@ Public Class Daily_Tally_Generate
         Loadform(Me.Datevalue)
     End Sub
 
-    Private Sub Daily_Generate_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub Daily_Tally_Generate_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
     End Sub
 
-    Private Sub Daily_Generate_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
+    Private Sub Daily_Tally_Generate_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
         Roundshapemod.RoundShape(OPanel, 48)
     End Sub
 
-    Private Sub Daily_Generate_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub Daily_Tally_Generate_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
         ' Starts the panel empty; nothing loads until a date is picked.
         Me.CPanel.Controls.Clear()
     End Sub

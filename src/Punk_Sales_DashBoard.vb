@@ -140,7 +140,7 @@ Public Class Punk_Sales_DashBoard
         End Try
     End Sub
 
-    Private Sub Punkdashboard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Punk_Sales_DashBoard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Overrides the designer's cell fore colour at runtime.
         SDGV.DefaultCellStyle.ForeColor = Color.Black
         DateValue = Format(Now.Date, "yyyy-MM-dd")
@@ -170,7 +170,7 @@ Public Class Punk_Sales_DashBoard
 
     Private Sub BTN_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Refresh.Click
         ' Refresh reruns Load, so the chosen date goes back to today.
-        Punkdashboard_Load(sender, e)
+        Punk_Sales_DashBoard_Load(sender, e)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click

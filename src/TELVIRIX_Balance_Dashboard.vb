@@ -114,7 +114,7 @@ Public Class TELVIRIX_Balance_Dashboard
     ''' <summary>
     ''' Title must be set before the form loads, because Load runs the query that depends on it.
     ''' </summary>
-    Private Sub Punkdashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TELVIRIX_Balance_Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If Not ((Title.Text = "Receivable") Or (Title.Text = "Payable")) Then
 

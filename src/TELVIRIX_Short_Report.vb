@@ -33,7 +33,7 @@ Public Class TELVIRIX_Short_Report
 
         End Try
     End Sub
-    Private Sub Punkdashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TELVIRIX_Short_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV.DefaultCellStyle.ForeColor = Color.Black
         Dash_CreditRec()
     End Sub
