@@ -237,7 +237,7 @@ Partial Module General_Class
             FRM.GridName.Text = GridName
             FRM.Rep_Type = RepType
             FRM.Tag = "grid"
-            FRM.USER_RIGHTS_Load(sender, e)
+            FRM.Rep_Gridadjust_Load(sender, e)
             FRM.BTN_SHOW_Click(sender, e)
             FRM.ShowDialog()
         End Using

@@ -236,7 +236,7 @@ Partial Public Class MASTER_Accountentry
         _GRID_ADJUST.GridName.Text = TSType.Text
         _GRID_ADJUST.Rep_Type = "Grid"
         _GRID_ADJUST.Tag = "grid"
-        _GRID_ADJUST.USER_RIGHTS_Load(sender, e)
+        _GRID_ADJUST.Rep_Gridadjust_Load(sender, e)
         _GRID_ADJUST.BTN_SHOW_Click(sender, e)
         If _GRID_ADJUST.ShowDialog = Windows.Forms.DialogResult.OK Then
 

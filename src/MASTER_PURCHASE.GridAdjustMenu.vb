@@ -8,7 +8,7 @@ Partial Public Class MASTER_PURCHASE
         REPGRD.Tag = "grid"
         ' Runs the dialog's rights-load and show handlers before ShowDialog, passing on the menu
         ' item's sender and arguments.
-        REPGRD.USER_RIGHTS_Load(sender, e)
+        REPGRD.Rep_Gridadjust_Load(sender, e)
         REPGRD.BTN_SHOW_Click(sender, e)
         If REPGRD.ShowDialog = Windows.Forms.DialogResult.OK Then
 

@@ -380,7 +380,7 @@ Public Class MASTER_REPORT
         Dlg.GridName.Text = DGV.AccessibleName
         Dlg.Rep_Type = "Rep_Grid"
         Dlg.Tag = "grid"
-        Dlg.USER_RIGHTS_Load(sender, e)
+        Dlg.Rep_Gridadjust_Load(sender, e)
         Dlg.BTN_SHOW_Click(sender, e)
         If Dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
         End If

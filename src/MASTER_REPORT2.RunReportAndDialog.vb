@@ -187,7 +187,7 @@ Partial Public Class MASTER_REPORT2
         AdjustForm.GridName.Text = DGV.AccessibleName
         AdjustForm.Rep_Type = "Rep_Grid"
         AdjustForm.Tag = "grid"
-        AdjustForm.USER_RIGHTS_Load(sender, e)
+        AdjustForm.Rep_Gridadjust_Load(sender, e)
         AdjustForm.BTN_SHOW_Click(sender, e)
         If AdjustForm.ShowDialog = Windows.Forms.DialogResult.OK Then
         End If

@@ -23,7 +23,7 @@ Public Class Rep_Gridadjust
         ' UPDATE for an empty Field.
         DGV.AllowUserToAddRows = False
     End Sub
-    Public Sub USER_RIGHTS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Public Sub Rep_Gridadjust_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         DisplayIndex = ""
         ' Tag must be set to "grid" or "header" (any case) before the form loads. Any other value
         ' leaves GridTable empty.

@@ -6,7 +6,7 @@ Public Class USERRIGHTS
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
-    Private Sub USER_RIGHTS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub USERRIGHTS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' The designer's fixed list is replaced by the names held in master_userrights.

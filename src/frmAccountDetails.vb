@@ -136,7 +136,7 @@ Public Class frmAccountDetails
         FRM.GridName.Text = Me.Text
         FRM.Rep_Type = "Rep_Grid"
         FRM.Tag = "grid"
-        FRM.USER_RIGHTS_Load(sender, e)
+        FRM.Rep_Gridadjust_Load(sender, e)
         FRM.BTN_SHOW_Click(sender, e)
         If FRM.ShowDialog = Windows.Forms.DialogResult.OK Then
 

@@ -186,7 +186,7 @@ Public Class frmLedger
         frmGridadjust.GridName.Text = Text
         frmGridadjust.Rep_Type = "Rep_Grid"
         frmGridadjust.Tag = "grid"
-        frmGridadjust.USER_RIGHTS_Load(sender, e)
+        frmGridadjust.Rep_Gridadjust_Load(sender, e)
         frmGridadjust.BTN_SHOW_Click(sender, e)
         If frmGridadjust.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
