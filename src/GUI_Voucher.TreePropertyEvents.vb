@@ -9,7 +9,7 @@ Partial Public Class GUI_Voucher
 
     ' Line settings
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GUI_Voucher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadTree1()
         Mode = ""
         ImageList.Images.Add(My.Resources.CIcon)

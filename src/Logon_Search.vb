@@ -62,7 +62,7 @@ Public Class Logon_Search
         dgv.Columns(3).SortMode = DataGridViewColumnSortMode.NotSortable
 
     End Sub
-    Private Sub Logon_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Logon_Search_Load(sender As Object, e As EventArgs) Handles Me.Load
         CommanLoad()
         ' A Nothing Tag compares equal to "" in VB, so it also selects the saved-list mode.
         If Me.Tag <> "" Then

@@ -37,7 +37,7 @@ Public Class PORT_SETTINGS
 
     End Sub
 
-    Private Sub PRINTERNAME_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PORT_SETTINGS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sr As StreamReader = Nothing
         Dim tmp As String
         Dim ary() As String

@@ -40,7 +40,7 @@ Public Class PRINTERFORM
 
     End Sub
 
-    Private Sub PRINTERNAME_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PRINTERFORM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim READER As StreamReader = New StreamReader(PRINTER_PATH)
             ' The file holds the five names comma-joined in PRINTER1 to PRINTER5 order, so this

@@ -15,7 +15,7 @@ Public Class VOUCHERPREFIX
         Me.Close()
     End Sub
 
-    Private Sub Searchvoucher_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub VOUCHERPREFIX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt_temp As New DataTable
         dt_temp = Get_Datatable("select PartyType from Master_Account Where Convert(BigInt,AccountType) Between 101 And 600")
         FormName.Items.Clear()
