@@ -6,7 +6,7 @@ Public Class Memotamiltxt
     Dim I, L As Integer
     Dim LL, LI As Integer
     Dim sch As String = "|13|32|8|"
-    Private Sub txtbox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Memotamiltxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Try
             If sch.Contains("|" & Asc(e.KeyChar) & "|") Or Asc(e.KeyChar) < 32 Then ch = "" : Exit Sub
             I = Me.SelectionStart
@@ -37,7 +37,7 @@ Public Class Memotamiltxt
         nc = False
     End Sub
 #End Region
-    Private Sub Tamiltxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub Memotamiltxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         If e.KeyCode = Keys.ControlKey Then
             If Me.BackColor = Color.White Then
                 Me.BackColor = Color.Cyan
