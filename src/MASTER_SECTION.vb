@@ -82,7 +82,7 @@ Public Class MASTER_SECTION
         IDTxt.Text = 0
         NameTxt.Text = ""
     End Sub
-    Private Sub Master_Supplier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_SECTION_LoadTree(sender As Object, e As EventArgs) Handles MyBase.Load
         TreeViewLoad()
     End Sub
     Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView.AfterSelect

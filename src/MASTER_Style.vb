@@ -115,7 +115,7 @@ Public Class MASTER_Style
         DescriptionTxt.Text = ""
 
     End Sub
-    Private Sub Master_Supplier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_Style_LoadTree(sender As Object, e As EventArgs) Handles MyBase.Load
         TreeViewLoad()
     End Sub
 

@@ -113,7 +113,7 @@ Public Class MASTER_TAX
         DescriptionTxt.Text = ""
     End Sub
 
-    Private Sub Master_Supplier_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub MASTER_TAX_LoadTree(sender As Object, e As EventArgs) Handles Me.Load
         TreeViewLoad()
     End Sub
     Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView.AfterSelect

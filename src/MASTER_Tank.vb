@@ -108,7 +108,7 @@ Public Class MASTER_Tank
     End Sub
 
 
-    Private Sub Master_Supplier_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub MASTER_Tank_LoadTree(sender As System.Object, e As System.EventArgs) Handles Me.Load
         TreeViewLoad()
     End Sub
 

@@ -105,7 +105,7 @@ Public Class MASTER_Unit
         DescriptionTxt.Text = ""
     End Sub
 
-    Private Sub Master_Supplier_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub MASTER_Unit_LoadTree(sender As Object, e As EventArgs) Handles Me.Load
         TreeViewLoad()
     End Sub
 

@@ -114,7 +114,7 @@ Public Class MASTER_NOSIL
         DescriptionTxt.Text = ""
     End Sub
 
-    Private Sub Master_Supplier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MASTER_NOSIL_LoadTree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TreeViewLoad()
     End Sub
 

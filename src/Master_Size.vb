@@ -95,7 +95,7 @@ Public Class MASTER_Size
     End Sub
 
     Dim WEditMode As Boolean = False
-    Private Sub Master_Supplier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MASTER_Size_LoadTree(sender As Object, e As EventArgs) Handles MyBase.Load
         TreeViewLoad()
     End Sub
     Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView.AfterSelect

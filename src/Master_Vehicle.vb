@@ -95,7 +95,7 @@ Public Class Master_Vehicle
         NameTxt.Text = ""
     End Sub
 
-    Private Sub Master_Supplier_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Master_Vehicle_LoadTree(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TreeViewLoad()
     End Sub
 
