@@ -219,7 +219,7 @@ Public Class REPORT_SEARCH_DIALOG
         End Try
         Return "''"
     End Function
-    Private Sub Report_Dialog_Load(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub REPORT_SEARCH_DIALOG_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         LOAD_QUERY()
         TXTNAME.Focus()
         KEYDN = False

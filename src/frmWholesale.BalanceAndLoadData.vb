@@ -115,7 +115,7 @@ Partial Public Class frmWholesale
         End Try
         
     End Sub
-    Private Sub frmOrderform_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWholesale_LoadVNo(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Loadvno()
     End Sub
     Private Sub frmWholesale_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
