@@ -78,7 +78,7 @@ Partial Public Class MASTER_REPORT2
                     Ttodate.Value = FYEnd
                 Finally
                     If Not DtCompany Is Nothing Then
-                        CType(DtCompany, IDisposable).Dispose()
+                        DtCompany.Dispose()
                     End If
                 End Try
             Catch ex As Exception
