@@ -153,12 +153,12 @@ Partial Module General_Class
         End Select
         Return _printername
     End Function
-    Private Function Text_Param(ByVal Name As String, ByVal Value As String) As SqlParameter
+    Public Function Text_Param(ByVal Name As String, ByVal Value As String) As SqlParameter
         Dim p As SqlParameter = New SqlParameter(Name, SqlDbType.NVarChar)
         p.Value = If(Value, "")
         Return p
     End Function
-    Private Function Get_Datatable_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As DataTable
+    Public Function Get_Datatable_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As DataTable
         Try
             ConOpen()
             Using cmd As SqlCommand = New SqlCommand(Qry, Con)
@@ -175,7 +175,7 @@ Partial Module General_Class
             Return Nothing
         End Try
     End Function
-    Private Function Cmd_Execute_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As Boolean
+    Public Function Cmd_Execute_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As Boolean
         Try
             ConOpen()
             Using cmd As SqlCommand = New SqlCommand(Qry, Con)
@@ -196,12 +196,12 @@ Partial Module General_Class
             Return cmd.ExecuteScalar()
         End Using
     End Function
-    Private Function Single_Integer_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As Integer
+    Public Function Single_Integer_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As Integer
         Dim v As Object = Single_Value_Params(Qry, Params)
         If v Is Nothing OrElse IsDBNull(v) Then Return 0
         Return CInt(v)
     End Function
-    Private Function Single_String_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As String
+    Public Function Single_String_Params(ByVal Qry As String, ByVal ParamArray Params() As SqlParameter) As String
         Dim v As Object = Single_Value_Params(Qry, Params)
         If v Is Nothing OrElse IsDBNull(v) Then Return ""
         Return v.ToString()
