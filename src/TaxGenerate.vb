@@ -22,7 +22,7 @@ Public Class TaxGenerate
                     ' A cancelled dialog or a wrong password leaves the stored setting unchanged,
                     ' but it is still read back below.
                     If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        If Frm.TextBox1.Text = "ADMIN_PASSWORD_PLACEHOLDER" Then
+                        If 0 <> Single_Integer_Params("select Count(*) from Master_User Where UserType IN ('ADMIN','MANAGER') And Password=@Password", Text_Param("@Password", Frm.TextBox1.Text)) Then
                             If MsgBox("Do You Need List of GST Benefited Only?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                                 Cmd_Execute("Update General_Settings  set Value1='GST' Where Description='GST_BENEFIT_PRO'")
                             Else
