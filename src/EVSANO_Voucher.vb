@@ -111,11 +111,11 @@ Partial Public Class EVSANO_Voucher
                             DataCheckfields.Add("Line_ID^" & "'" & ResulLine & "'")
                             If General_Class.Get_Duplicate_Table_Row("evsano_field_settings", DataFields, DataCheckfields, " Where Line_ID='" & dt3.Rows(j).Item(0) & "'", "", "") Then
                             Else
-                                General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & _PBillID & "'")
-                                General_Class.Cmd_Execute("Delete From evsano_Line_Settings Where ID='" & dt3.Rows(j).Item(0) & "'")
+                                General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & Resullid & "'")
+                                General_Class.Cmd_Execute("Delete From evsano_Line_Settings Where ID='" & ResulLine & "'")
                             End If
                         Else
-                            General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & _PBillID & "'")
+                            General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & Resullid & "'")
                         End If
                     Next
                     MsgBox("Duplicate Successfull", MsgBoxStyle.OkOnly)
