@@ -200,7 +200,7 @@ Partial Public Class EVSANO_Voucher
                     DataFields.Add("Line_ID" & "^" & "'" & ResulLine & "'")
                     If General_Class.Get_Duplicate_Table_Row("EVSANO_Field_settings", Resulls, DataFields, " Where ID='" & dt3.Rows(j).Item(0) & "'", "", "") Then
                     Else
-                        General_Class.Cmd_Execute("Delete From EVSANO_Line_Settings Where ID='" & dt3.Rows(j).Item(0) & "'")
+                        General_Class.Cmd_Execute("Delete From EVSANO_Line_Settings Where ID='" & ResulLine & "'")
                     End If
                 Next
             End If
