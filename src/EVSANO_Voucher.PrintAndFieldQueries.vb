@@ -22,7 +22,8 @@ Partial Public Class EVSANO_Voucher
     ''' <summary>
     ''' Loads the bill's page settings, checks its print condition, splits the body rows into
     ''' First/Middle/Last pages and hands off to PRINTDOCUMENT. PRINTTYPE is passed on unchanged.
-    ''' DefaultPrinter "DEFAULT" means the printer stored in the page settings is used.
+    ''' DefaultPrinter "DEFAULT" means the printer stored in the page settings is used; any other
+    ''' name (or key Printer1 to Printer5) is printed to in its place.
     ''' </summary>
     Sub PRINT(VNo As String, BillID As Integer, Optional PRINTTYPE As String = "PRINT", Optional DefaultPrinter As String = "DEFAULT")
         Multipage = "None"
@@ -101,7 +102,7 @@ Partial Public Class EVSANO_Voucher
         Pbtm.Width = _PPaperSize.Width
         Pbtm.Height = _PPaperSize.Height
         Dim ReprintSelectedPage As Integer = 0
-        PRINTDOCUMENT(PRINTTYPE)
+        PRINTDOCUMENT(PRINTTYPE, PrinterName)
     End Sub
     Private Function SqlText(Value As String) As String
         ' Nothing becomes an empty string, so the callers always get a string to concatenate.

@@ -41,7 +41,7 @@ Partial Public Class EVSANO_Voucher
     ''' Builds one page of text per pass. The GoTo back to NEXTPAGE resets every local below, so
     ''' only the class fields carry state between pages.
     ''' </summary>
-    Private Sub PRINTDOCUMENT(ByVal PRINTTYPE As String)
+    Private Sub PRINTDOCUMENT(ByVal PRINTTYPE As String, ByVal ChosenPrinter As String)
 NEXTPAGE:
         Dim dtPage As New DataTable
         Dim dtLines As New DataTable
@@ -95,7 +95,7 @@ NEXTPAGE:
             MLeft = CInt(dtPage.Rows(I)("MLeft"))
             MTop = CInt(dtPage.Rows(I)("MTop"))
             MBottom = CInt(dtPage.Rows(I)("MBottom"))
-            PrinterKey = CStr(dtPage.Rows(I)("PrinterName"))
+            PrinterKey = If(ChosenPrinter <> "", ChosenPrinter, CStr(dtPage.Rows(I)("PrinterName")))
         Next
 
         ' Only the keys Printer1 to Printer5 map to saved settings. Any other value is taken as
