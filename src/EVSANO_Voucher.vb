@@ -294,7 +294,7 @@ Partial Public Class EVSANO_Voucher
             If _LLineHead = "BODY" Then
                 _FBaseTable = _PBaseTable
             End If
-            Process = General_Class.Cmd_Execute("Insert Into EVSANO_Field_Settings (FieldName,Bill_ID,Line_ID,Visible,Border,BorderStyle,Height,Width,Horizantal,FieldType,DataType,DecimalPlace,Numbertoword,DateFormat,Prefix,Suffix,Find1,Replace1,Find2,Replace2,RemoveChar,Formula,FormulaType,FormulaExpression,Sort,Functions,PageTotal,OnPage,BaseTable,BaseField,Table1,Field1,Show1,Table2,Field2,Show2,Table3,Field3,Show3,Table4,Field4,Show4,Condition) Values('" & _FFieldName & "','" & _PBillID & "','" & _LLineID & "','" & _FVisible & "','" & _FBorder & "','" & _FBorderStyle & "','" & _FSize.Height & "','" & _FSize.Width & "','" & _FHorizantal & "','" & _FFieldType & "','" & _FDataType & "','" & _FDecimalPlace & "','" & _FNumberToWord & "','" & _FDateFormat & "','" & _FPrefix & "','" & _FSuffix & "','" & _FFindI & "','" & _FReplaceI & "','" & _FFindII & "','" & _FReplaceII & "','" & _FRemoveChar & "','" & _FFormula & "','" & _FFormulaType & "','" & _FFormulaExpression & "','" & _FSort & "','" & _FFunctions & "','" & _FPageTotal & "','" & _FOnPage & "','" & _FBaseTable & "','" & _FBaseField & "','" & _FTable1 & "','" & _FField1 & "','" & _FShow1 & "','" & _FTable2 & "','" & _FField2 & "','" & _FShow2 & "','" & _FTable3 & "','" & _FField3 & "','" & _FShow3 & "','" & _FTable4 & "','" & _FField4 & "','" & _FShow4 & "','" & _FCondition & "')")
+            Process = General_Class.Cmd_Execute_Params("Insert Into EVSANO_Field_Settings (FieldName,Bill_ID,Line_ID,Visible,Border,BorderStyle,Height,Width,Horizantal,FieldType,DataType,DecimalPlace,Numbertoword,DateFormat,Prefix,Suffix,Find1,Replace1,Find2,Replace2,RemoveChar,Formula,FormulaType,FormulaExpression,Sort,Functions,PageTotal,OnPage,BaseTable,BaseField,Table1,Field1,Show1,Table2,Field2,Show2,Table3,Field3,Show3,Table4,Field4,Show4,Condition) Values('" & _FFieldName & "','" & _PBillID & "','" & _LLineID & "','" & _FVisible & "','" & _FBorder & "','" & _FBorderStyle & "','" & _FSize.Height & "','" & _FSize.Width & "','" & _FHorizantal & "','" & _FFieldType & "','" & _FDataType & "','" & _FDecimalPlace & "','" & _FNumberToWord & "','" & _FDateFormat & "','" & _FPrefix & "','" & _FSuffix & "','" & _FFindI & "','" & _FReplaceI & "','" & _FFindII & "','" & _FReplaceII & "','" & _FRemoveChar & "','" & _FFormula & "','" & _FFormulaType & "','" & _FFormulaExpression & "','" & _FSort & "','" & _FFunctions & "','" & _FPageTotal & "','" & _FOnPage & "',@BaseTable,'" & _FBaseField & "','" & _FTable1 & "','" & _FField1 & "','" & _FShow1 & "','" & _FTable2 & "','" & _FField2 & "','" & _FShow2 & "','" & _FTable3 & "','" & _FField3 & "','" & _FShow3 & "','" & _FTable4 & "','" & _FField4 & "','" & _FShow4 & "','" & _FCondition & "')", General_Class.Text_Param("@BaseTable", _FBaseTable))
             If Process Then
                 _FFieldID = General_Class.SingleInteger("Select Max(ID) From EVSANO_Field_Settings Where Line_ID='" & _LLineID & "'", False)
                 Dim FieldNode As New TreeNode
@@ -398,8 +398,8 @@ Partial Public Class EVSANO_Voucher
             Bid = TreeView.SelectedNode.PrevVisibleNode.Tag
             Tid = TreeView.SelectedNode.Tag
             If Bname.ToLower.Contains("field") = True And Tname.ToLower.Contains("field") = True Then
-                Call General_Class.Cmd_Execute("Update EVSANO_Field_Settings Set FieldName='" & Tname & "' Where ID='" & Bid & "'")
-                Call General_Class.Cmd_Execute("Update EVSANO_Field_Settings Set FieldName='" & Bname & "' Where ID='" & Tid & "'")
+                Call General_Class.Cmd_Execute_Params("Update EVSANO_Field_Settings Set FieldName=@FieldName Where ID='" & Bid & "'", General_Class.Text_Param("@FieldName", Tname))
+                Call General_Class.Cmd_Execute_Params("Update EVSANO_Field_Settings Set FieldName=@FieldName Where ID='" & Tid & "'", General_Class.Text_Param("@FieldName", Bname))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") = True Then
                     Dim LineTag As Integer
                     Dim Name As String
@@ -421,8 +421,8 @@ Partial Public Class EVSANO_Voucher
             Bid = TreeView.SelectedNode.NextVisibleNode.Tag
             Tid = TreeView.SelectedNode.Tag
             If Bname.ToLower.Contains("field") = True And Tname.ToLower.Contains("field") = True Then
-                Call General_Class.Cmd_Execute("Update EVSANO_Field_Settings Set FieldName='" & Tname & "' Where ID='" & Bid & "'")
-                Call General_Class.Cmd_Execute("Update EVSANO_Field_Settings Set FieldName='" & Bname & "' Where ID='" & Tid & "'")
+                Call General_Class.Cmd_Execute_Params("Update EVSANO_Field_Settings Set FieldName=@FieldName Where ID='" & Bid & "'", General_Class.Text_Param("@FieldName", Tname))
+                Call General_Class.Cmd_Execute_Params("Update EVSANO_Field_Settings Set FieldName=@FieldName Where ID='" & Tid & "'", General_Class.Text_Param("@FieldName", Bname))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") = True Then
                     Dim LineTag As Integer
                     Dim Name As String
