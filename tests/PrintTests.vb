@@ -408,6 +408,22 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Text_bill_named_with_an_apostrophe_keeps_the_printer_picked_for_it()
+        App.Click(main.MENU_Design_Text_BILL)
+        Dim designer = SelnoNix.My.MyProject.Forms.EVSANO_Voucher
+        Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
+            Sub(f)
+                f.NewBillName.Text = "O'NEIL TEXT"
+                f.BillFor.Text = "PRTQUOTE_1"
+                f.OK_Button.PerformClick()
+            End Sub)
+        designer.CMINewbill.PerformClick()
+        App.Pump()
+        EditProperty(designer.PropertyGrid1, "P18_Printername", "Printer1")
+        Assert.Equal("Printer1", CStr(Q("Select PrinterName From EVSANO_Page_Settings Where BillName='O''NEIL TEXT'")))
+    End Sub
+
+    <Fact>
     Public Sub Daily_report_preview_shows_the_days_rows_and_prints_them()
         SavedSale("SI-7", 5150)
         SavedSale("SI-8", 7210)
