@@ -76,23 +76,28 @@ Partial Public Class frmPawn_Receptform
             Dim I As Integer = 0
             Dim filter As String = ""
             Dim HalfMonth As Decimal = 0.5
+            ' Whole months from the principal date to the receipt date (one less when the receipt's
+            ' day of month is below the principal date's), and the days left over after them: 28
+            ' January to 3 March is 1 month and 3 days.
+            Dim Whole As String = "(DATEDIFF (MONTH ,principalDate,'" + LDate.Tag + "')-CASE WHEN DAY('" + LDate.Tag + "')<DAY(principalDate) THEN 1 ELSE 0 END)"
+            Dim Over As String = "DATEDIFF (DAY ,DATEADD(MONTH ," + Whole + ",principalDate),'" + LDate.Tag + "')"
             ' LDate.Tag is placed straight into the SQL text, so it must hold a date string SQL
             ' Server can parse. Months depends on the interest type. DAILY counts days/30 plus the
             ' leftover days as a fraction. MONTH+AFTER DAILY charges at least 1 month when under
             ' 30 days have passed and the loan date equals the principal date. FULL MONTH rounds
-            ' up. A null type is treated as HALF MONTH: a day gap over 15 adds 1, over 1 adds 0.5.
-            ' Interest is the monthly amount (rate/100 × principal) times Months, rounded to 0
-            ' decimals.
+            ' up. A null type is treated as HALF MONTH: the whole months, plus 1 if the days left
+            ' over are more than 15, or 0.5 if more than 1. Interest is the monthly amount
+            ' (rate/100 × principal) times Months, rounded to 0 decimals.
             D = General_Class.Get_Datatable("Select ID,LoanNo ,isnull(InterestType,'') as InterestType,MaxValue,Status,LoanDAte, Amountpaid ,PrincipalDate,PrincipalAmount,Interestpaid as Interestpaid ,AdvanceInterest ,ReturnDate,Weight,LessWeight,NetWeight,Rate,Amount ,Interestrate , Paid,dAYS,Months , ExactDate, Convert(Decimal(15,0),ISNULL(Interest*Months,0)) as Interest,ISNULL(Convert(Decimal(15,0),ISNULL(Interest*Months,0))+PrincipalAmount,0) as Netamount  " + _
                     " from ( Select ID,LoanNo ,MaxValue,Status,Date as LoanDAte,IsNull(Amountpaid,0) as Amountpaid ,PrincipalDate,PrincipalAmount,IsNull(InterestPaid,0) as Interestpaid,ReturnDate,Weight,LessWeight,NetWeight,Rate,Amount ,Interest as Interestrate ,IsNull((SELECT SUM(Credit) FROM Cash_body Where M.ID=PBID),0) as Paid , " + _
                     " (Case when InterestType LIKE '%DAILY%' Then  (CASE WHEN InterestType LIKE '%MONTH+AFTER DAILY%' AND DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')/30=0 AND Date =PrincipalDate  THEN 1 ELSE DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')/30 +(DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')%30)/30.00 END)" + _
                     " when InterestType='FULL MONTH' Then  CEILING((DATEDIFF (MONTH     ,principalDate,'" + LDate.Tag + "')*1.0) + (DAY('" & LDate.Tag & "') - DAY(principalDate)) * 1.0 / DAY(EOMONTH(principalDate)))" + _
                     "   When IsNull(Interesttype,'HALF MONTH(UPTO 15)')='HALF MONTH(UPTO 15)' Then  " + _
-                    " (DATEDIFF (MONTH ,principalDate,'" + LDate.Tag + "')*1.0)+(Case When (DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE))>15 Then 1 WHEN (DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE))>1 THEN   0.5 ELSE 0 end)  " + _
-                    " End) as Months , CASE WHEN  InterestType LIKE '%DAILY%' THEN (CONVERT(NVARCHAR(20),DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')/30 )+' MONTH,'+CONVERT(NVARCHAR(20),DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')%30 )+' DAYS') ELSE case when (DATEDIFF (MONTH ,principalDate,'" + LDate.Tag + "')*1.0)<0 then ' 0 ' Else convert(nvarchar(20),(DATEDIFF (MONTH ,principalDate,'" + LDate.Tag + "')*1.0)) end+' Months,' + " + _
-                    " CASE WHEN (DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE))>0 THEN cONVERT(NVARCHAR(20),(DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE))) else '0' end  + ' Days' END as ExactDate," + _
+                    " (" + Whole + "*1.0)+(Case When " + Over + ">15 Then 1 WHEN " + Over + ">1 THEN   0.5 ELSE 0 end)  " + _
+                    " End) as Months , CASE WHEN  InterestType LIKE '%DAILY%' THEN (CONVERT(NVARCHAR(20),DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')/30 )+' MONTH,'+CONVERT(NVARCHAR(20),DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "')%30 )+' DAYS') ELSE case when (" + Whole + "*1.0)<0 then ' 0 ' Else convert(nvarchar(20),(" + Whole + "*1.0)) end+' Months,' + " + _
+                    " CASE WHEN " + Over + ">0 THEN cONVERT(NVARCHAR(20)," + Over + ") else '0' end  + ' Days' END as ExactDate," + _
                     "CASE when InterestType='MONTH+AFTER DAILY' Then   DATEDIFF (day ,PrincipalDate ,'" + LDate.Tag + "') % 30 " + _
-                    " WHEN (DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE))>0 THEN (DATEPART(DAY,'" + LDate.Tag + "')-DATEPART(DAY,PRINCIPALDATE)) else 0 end as Days,Convert(Decimal(15,2),(Interest/100)*PrincipalAmount) as Interest,InterestType ,AdvanceInterest   from Pawnbroker M )T Where ID='" & Val(PawnNo) & "'")
+                    " WHEN " + Over + ">0 THEN " + Over + " else 0 end as Days,Convert(Decimal(15,2),(Interest/100)*PrincipalAmount) as Interest,InterestType ,AdvanceInterest   from Pawnbroker M )T Where ID='" & Val(PawnNo) & "'")
 
             For I = 0 To D.Rows.Count - 1
                 Try

@@ -401,6 +401,41 @@ Public Class PawnChitPayrollTests
         Close(f)
     End Sub
 
+    <Fact>
+    Public Sub Pawn_interest_counts_whole_months_when_received_early_in_a_later_month()
+        Dim main = Start()
+        Dim acc = NewAccount("PAWN MONTH END", 3)
+        ' Lent on 28 December, so the principal date is 28 January.
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s) Pick(s, "PAWN MONTH END"))
+        Dialogs.OnDialog(Of DATESEARCH)(Sub(d)
+                                            d.MCalender.SetDate(#2025-12-28#)
+                                            d.btnOk.PerformClick()
+                                        End Sub)
+        Dialogs.OnDialog(Of frmPawnMember)(Sub(m)
+                                               ClickOn(m, "LDate")
+                                               ClickOn(m, "BTNSave")
+                                           End Sub)
+        App.Click(main.PB_PAWNPAYMENT)
+        Dim f = Child(Of frmPawnPaymentform)(main)
+        Dialogs.OnDialog(Of frmPawnParticular)(Sub(p)
+                                                   p.TParticular.Text = "CHAIN"
+                                                   p.TWeight.Text = "10"
+                                                   p.TQty.Text = "1"
+                                                   ClickOn(p, "BTNSave")
+                                               End Sub)
+        f.LAddItems.Visible = True
+        ClickOn(f, "LAddItems")
+        f.LInterest.Text = "2"
+        f.LRate.Text = "4000"
+        ClickOn(f, "BTNSave")
+        Close(f)
+        ' Received 3 March: one whole month to 28 February and 3 days more, so half a month more at 800 a month.
+        Dim r = OpenReceipt(main, CStr(Exec("Select LoanNo from Pawnbroker Where Account=" & acc)), acc, #2026-03-03#)
+        Assert.Equal(1.5D, CDec(Val(r.Months.Text)))
+        Assert.Equal(1200D, CDec(Val(r.InterestAmount.Text)))
+        Close(r)
+    End Sub
+
     ''' <summary>Clicks a report item, takes the default options (today) with OK and returns the rows it lists.</summary>
     Private Shared Function Report(main As MAINFORM, item As DevExpress.XtraBars.BarItem, Optional todate As Date = Nothing) As DataTable
         App.Click(item)
