@@ -8,9 +8,9 @@ Partial Public Class frmAddCustomer
         Call LoadShortname()
         Try
             Dim dt As DataTable
-            ' IsNull gives text columns '' and Bata/BasicSalary 0, so those values can be put
-            ' straight into the editors' Text.
-            dt = Get_Datatable("Select ID,Name,ShortName as Code,Isnull(Description,'') as Description,Parent,AccountType,City,Creditlimit,Fullname,Address1 ,City ,IsNull(Phone1,'') as Phone1 ,IsNull(BankAccountNo,'') as Bank,IsNull(EmailID1,'') as EmailID , IsNull(RegisterNo,'') as RegisterNo ,IsNull(Phone2,'') as Phone2,Birthdate,Marriagedate,isnull(panno,'') as panno,isnull(aadharno,'') as aadharno ,DateofJoin,Dateofreleave,Jobtime1,Jobtime2,Jobtime3,Jobtime4,IsNull(Bata,0) as Bata,IsNull(Basicsalary,0) as BasicSalary,IsNull(Street,'') as Street,IsNull(District,'') as District,IsNull(Fathername,'') as Fathername,IsNull(Pin,'') as Pin,Image,IsNull(State,'') as State  from Master_Account m Where ID='" & Val(ID) & "'")
+            ' IsNull gives text columns '' and Creditlimit/Bata/BasicSalary 0, so those values can
+            ' be put straight into the editors' Text.
+            dt = Get_Datatable("Select ID,IsNull(Name,'') as Name,IsNull(ShortName,'') as Code,Isnull(Description,'') as Description,IsNull(Parent,'') as Parent,AccountType,IsNull(City,'') as City,IsNull(Creditlimit,0) as Creditlimit,IsNull(Fullname,'') as Fullname,IsNull(Address1,'') as Address1 ,IsNull(City,'') as City ,IsNull(Phone1,'') as Phone1 ,IsNull(BankAccountNo,'') as Bank,IsNull(EmailID1,'') as EmailID , IsNull(RegisterNo,'') as RegisterNo ,IsNull(Phone2,'') as Phone2,Birthdate,Marriagedate,isnull(panno,'') as panno,isnull(aadharno,'') as aadharno ,DateofJoin,Dateofreleave,Jobtime1,Jobtime2,Jobtime3,Jobtime4,IsNull(Bata,0) as Bata,IsNull(Basicsalary,0) as BasicSalary,IsNull(Street,'') as Street,IsNull(District,'') as District,IsNull(Fathername,'') as Fathername,IsNull(Pin,'') as Pin,Image,IsNull(State,'') as State  from Master_Account m Where ID='" & Val(ID) & "'")
             ' When no row matches ID, every control keeps what it had and the title is left
             ' unchanged.
             If dt.Rows.Count <> 0 Then
