@@ -27,10 +27,11 @@ Partial Public Class GUI_Voucher
             ClearBill() : Newvoucher.AccessibleDescription = "GUI"
             If Newvoucher.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 LoadTree() : _PBillName = Newvoucher.NewBillName.Text : _PBillFor = Newvoucher.BillFor.Text
-                If SingleInteger("Select Count(*) From GUI_Page_Settings Where BillName='" & _PBillName & "'", False) <> 0 Then
+                If Single_Integer_Params("Select Count(*) From GUI_Page_Settings Where BillName=@BillName", Text_Param("@BillName", _PBillName)) <> 0 Then
                     MsgBox("Already Exist", MsgBoxStyle.Information) : Exit Sub
                 End If
-                Process = Cmd_Execute("Insert Into GUI_Page_Settings (BillFor,BillName,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,Zoom,BorderColor,BorderStyle,BorderWidth,MAll,MLeft,MRight,MBottom,MTop,SetDefault,PaperType,PaperRows,Height,Width,PrinterName,Tables,BaseTable,BaseField,Condition) Values('" & _PBillFor & "','" & _PBillName & "','" & _PShape & "','" & _PShapeAxis.Left & "','" & _PShapeAxis.Top & "','" & _PShapeAxis.Right & "','" & _PShapeAxis.Bottom & "','" & _PBackType & "','" & _PBackColor.ToArgb & "','" & _PBorder & "','" & _PZoom & "','" & _PBorderColor.ToArgb & "','" & _PBorderStyle & "','" & _PBorderWidth & "','" & _PMargin.All & "','" & _PMargin.Left & "','" & _PMargin.Right & "','" & _PMargin.Bottom & "','" & _PMargin.Top & "','" & _PSetDefault & "','" & _PPaperType & "','" & _PPaperRows & "','" & _PPaperSize.Height & "','" & _PPaperSize.Width & "','" & _PPrinterName & "','" & _PTableList & "','" & _PBaseTable & "','" & _PBaseField & "',N'" & _PCondition & "')")
+                Process = Cmd_Execute_Params("Insert Into GUI_Page_Settings (BillFor,BillName,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,Zoom,BorderColor,BorderStyle,BorderWidth,MAll,MLeft,MRight,MBottom,MTop,SetDefault,PaperType,PaperRows,Height,Width,PrinterName,Tables,BaseTable,BaseField,Condition) Values(@BillFor,@BillName,'" & _PShape & "','" & _PShapeAxis.Left & "','" & _PShapeAxis.Top & "','" & _PShapeAxis.Right & "','" & _PShapeAxis.Bottom & "','" & _PBackType & "','" & _PBackColor.ToArgb & "','" & _PBorder & "','" & _PZoom & "','" & _PBorderColor.ToArgb & "','" & _PBorderStyle & "','" & _PBorderWidth & "','" & _PMargin.All & "','" & _PMargin.Left & "','" & _PMargin.Right & "','" & _PMargin.Bottom & "','" & _PMargin.Top & "','" & _PSetDefault & "','" & _PPaperType & "','" & _PPaperRows & "','" & _PPaperSize.Height & "','" & _PPaperSize.Width & "',@PrinterName,@Tables,@BaseTable,@BaseField,@Condition)",
+                    Text_Param("@BillFor", _PBillFor), Text_Param("@BillName", _PBillName), Text_Param("@PrinterName", _PPrinterName), Text_Param("@Tables", _PTableList), Text_Param("@BaseTable", _PBaseTable), Text_Param("@BaseField", _PBaseField), Text_Param("@Condition", _PCondition))
 
                 If Process Then
                     LoadTree() : _PBillID = SingleInteger("Select Max(ID) From GUI_Page_Settings", False)
@@ -42,7 +43,7 @@ Partial Public Class GUI_Voucher
             Using SearchForm As New Searchvoucher
                 SearchForm.Tag = "Open" : SearchForm.AccessibleDescription = "GUI"
                 If SearchForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    LoadTree() : _PBillName = SearchForm.NewBillName.Text : _PBillFor = SearchForm.BillFor.Text : _PBillID = SingleInteger("SELECT ID FROM GUI_Page_Settings WHERE BillName='" & _PBillName & "' And BillFor='" & _PBillFor & "'", False)
+                    LoadTree() : _PBillName = SearchForm.NewBillName.Text : _PBillFor = SearchForm.BillFor.Text : _PBillID = Single_Integer_Params("SELECT ID FROM GUI_Page_Settings WHERE BillName=@BillName And BillFor=@BillFor", Text_Param("@BillName", _PBillName), Text_Param("@BillFor", _PBillFor))
                     If _PBillID = 0 Then Exit Sub
                     LoadTree() : LoadPage(_PBillID)
                     SearchedBill = _PTableList.Split(New Char() {"+"})
@@ -79,7 +80,7 @@ Partial Public Class GUI_Voucher
             If Newvoucher.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 NewBillName = Newvoucher.NewBillName.Text : NewBillFor = Newvoucher.BillFor.Text
                 Dim Numfield As New ArrayList : Dim Strfield As New ArrayList
-                Numfield.Add("ID") : Strfield.Add("BillName^'" & NewBillName & "'")
+                Numfield.Add("ID") : Strfield.Add("BillName^'" & NewBillName.Replace("'", "''") & "'")
                 Dim Find As String = "" : Dim Replace As String = ""
                 Find = InputBox("Find What", "Find", "") : Replace = ""
                 If Find.Replace(" ", "") <> "" Then
@@ -199,7 +200,7 @@ Partial Public Class GUI_Voucher
             Dim Bfont As String = _FFontName.Name & "," & _FFontName.Size & "," & _FFontName.Style
             _FFieldName = Get_NextVNumber("gui_field_settings", "Fieldname", "Field", " And (Bill_ID='" & _PBillID & "' And Line_ID='" & _LLineID & "') ")
             If _LLineHead = "BODY" Then _FBaseTable = _PBaseTable
-            Process = Cmd_Execute("Insert Into GUI_Field_Settings (FieldName,Bill_ID,Line_ID,Visible,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,BorderColor,BorderStyle,BorderWidth,Height,Width,Direction,Horizantal,Vertical,FieldType,DataType,DecimalPlace,Numbertoword,DateFormat,Prefix,Suffix,Find1,Replace1,Find2,Replace2,RemoveChar,WordWrap,FontColor,FontName,Formula,FormulaType,FormulaExpression,Sort,Functions,PageTotal,OnPage,BaseTable,BaseField,Table1,Field1,Show1,Table2,Field2,Show2,Table3,Field3,Show3,Table4,Field4,Show4,Condition) Values('" & _FFieldName & "','" & _PBillID & "','" & _LLineID & "','" & _FVisible & "','" & _FShape & "','" & _fShapeAxis.Left & "','" & _fShapeAxis.Top & "','" & _fShapeAxis.Right & "','" & _fShapeAxis.Bottom & "','" & _FBackType & "','" & _FBackColor.ToArgb & "','" & _FBorder & "','" & _FBorderColor.ToArgb & "','" & _FBorderStyle & "','" & _FBorderWidth & "','" & _FSize.Height & "','" & _FSize.Width & "','" & _FDirection & "','" & _FHorizantal & "','" & _FVertical & "','" & _FFieldType & "','" & _FDataType & "','" & _FDecimalPlace & "','" & _FNumberToWord & "','" & _FDateFormat & "','" & _FPrefix & "','" & _FSuffix & "','" & _FFindI & "','" & _FReplaceI & "','" & _FFindII & "','" & _FReplaceII & "','" & _FRemoveChar & "','" & _FWordWrap & "','" & _FFontColor.ToArgb & "','" & Bfont & "','" & _FFormula & "','" & _FFormulaType & "','" & _FFormulaExpression & "','" & _FSort & "','" & _FFunctions & "','" & _FPageTotal & "','" & _FOnPage & "','" & _FBaseTable & "','" & _FBaseField & "','" & _FTable1 & "','" & _FField1 & "','" & _FShow1 & "','" & _FTable2 & "','" & _FField2 & "','" & _FShow2 & "','" & _FTable3 & "','" & _FField3 & "','" & _FShow3 & "','" & _FTable4 & "','" & _FField4 & "','" & _FShow4 & "','" & _FCondition & "')")
+            Process = Cmd_Execute_Params("Insert Into GUI_Field_Settings (FieldName,Bill_ID,Line_ID,Visible,Shape,ShapeX,ShapeY,ShapeX1,ShapeY1,BackType,BackColor,Border,BorderColor,BorderStyle,BorderWidth,Height,Width,Direction,Horizantal,Vertical,FieldType,DataType,DecimalPlace,Numbertoword,DateFormat,Prefix,Suffix,Find1,Replace1,Find2,Replace2,RemoveChar,WordWrap,FontColor,FontName,Formula,FormulaType,FormulaExpression,Sort,Functions,PageTotal,OnPage,BaseTable,BaseField,Table1,Field1,Show1,Table2,Field2,Show2,Table3,Field3,Show3,Table4,Field4,Show4,Condition) Values('" & _FFieldName & "','" & _PBillID & "','" & _LLineID & "','" & _FVisible & "','" & _FShape & "','" & _fShapeAxis.Left & "','" & _fShapeAxis.Top & "','" & _fShapeAxis.Right & "','" & _fShapeAxis.Bottom & "','" & _FBackType & "','" & _FBackColor.ToArgb & "','" & _FBorder & "','" & _FBorderColor.ToArgb & "','" & _FBorderStyle & "','" & _FBorderWidth & "','" & _FSize.Height & "','" & _FSize.Width & "','" & _FDirection & "','" & _FHorizantal & "','" & _FVertical & "','" & _FFieldType & "','" & _FDataType & "','" & _FDecimalPlace & "','" & _FNumberToWord & "','" & _FDateFormat & "','" & _FPrefix & "','" & _FSuffix & "','" & _FFindI & "','" & _FReplaceI & "','" & _FFindII & "','" & _FReplaceII & "','" & _FRemoveChar & "','" & _FWordWrap & "','" & _FFontColor.ToArgb & "','" & Bfont & "','" & _FFormula & "','" & _FFormulaType & "','" & _FFormulaExpression & "','" & _FSort & "','" & _FFunctions & "','" & _FPageTotal & "','" & _FOnPage & "',@BaseTable,'" & _FBaseField & "','" & _FTable1 & "','" & _FField1 & "','" & _FShow1 & "','" & _FTable2 & "','" & _FField2 & "','" & _FShow2 & "','" & _FTable3 & "','" & _FField3 & "','" & _FShow3 & "','" & _FTable4 & "','" & _FField4 & "','" & _FShow4 & "','" & _FCondition & "')", Text_Param("@BaseTable", _FBaseTable))
             If Process Then
                 _FFieldID = SingleInteger("Select Max(ID) From GUI_Field_Settings Where Line_ID='" & _LLineID & "'", False)
                 Dim TN As New TreeNode : TN.Name = _FFieldName : TN.Text = _FFieldName : TN.Tag = _FFieldID : TN.ImageIndex = 3 : TN.ContextMenuStrip = CMSField
@@ -259,8 +260,8 @@ Partial Public Class GUI_Voucher
             Dim PNode, CNode As String : Dim PID, CID As String
             PNode = TreeView.SelectedNode.PrevVisibleNode.Name : CNode = TreeView.SelectedNode.Name : PID = TreeView.SelectedNode.PrevVisibleNode.Tag : CID = TreeView.SelectedNode.Tag
             If PNode.ToLower.Contains("field") And CNode.ToLower.Contains("field") Then
-                Cmd_Execute("Update GUI_Field_Settings Set FieldName='" & CNode & "' Where ID='" & PID & "'")
-                Cmd_Execute("Update GUI_Field_Settings Set FieldName='" & PNode & "' Where ID='" & CID & "'")
+                Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & PID & "'", Text_Param("@FieldName", CNode))
+                Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & CID & "'", Text_Param("@FieldName", PNode))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") Then
                     Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode.Parent.Nodes.Clear()
                     LoadFieldTree(P1ID, _PBillID, F1Band, F1Line)
@@ -272,8 +273,8 @@ Partial Public Class GUI_Voucher
             Dim PNode, CNode As String : Dim PID, CID As String
             PNode = TreeView.SelectedNode.NextVisibleNode.Name : CNode = TreeView.SelectedNode.Name : PID = TreeView.SelectedNode.NextVisibleNode.Tag : CID = TreeView.SelectedNode.Tag
             If PNode.ToLower.Contains("field") And CNode.ToLower.Contains("field") Then
-                Cmd_Execute("Update GUI_Field_Settings Set FieldName='" & CNode & "' Where ID='" & PID & "'")
-                Cmd_Execute("Update GUI_Field_Settings Set FieldName='" & PNode & "' Where ID='" & CID & "'")
+                Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & PID & "'", Text_Param("@FieldName", CNode))
+                Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & CID & "'", Text_Param("@FieldName", PNode))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") Then
                     Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode.Parent.Nodes.Clear()
                     LoadFieldTree(P1ID, _PBillID, F1Band, F1Line)
@@ -303,7 +304,7 @@ Partial Public Class GUI_Voucher
                     Dim ImportBillName, ImportBillFor As String
                     ImportBillName = Newvoucher.NewBillName.Text
                     ImportBillFor = Newvoucher.BillFor.Text
-                    If SingleInteger("Select Count(*) From GUI_Page_Settings Where BillName='" & ImportBillName & "'", False) <> 0 Then
+                    If Single_Integer_Params("Select Count(*) From GUI_Page_Settings Where BillName=@BillName", Text_Param("@BillName", ImportBillName)) <> 0 Then
                         MsgBox("Already Exist", MsgBoxStyle.Information) : Exit Sub
                     End If
                     Dim fd As OpenFileDialog = New OpenFileDialog()
@@ -314,12 +315,12 @@ Partial Public Class GUI_Voucher
                         If ini <> "" Then
                             Dim Imported As Boolean = False
                             Dim Arr() As String
-                            Arr = ini.Replace("'#NBName#'", "'" & ImportBillName & "'").Replace("'#Billfor#'", "'" & ImportBillFor & "'").Replace("#NBName#", "'" & ImportBillName & "'").Replace("#Billfor#", "'" & ImportBillFor & "'").ToString.Split(vbCrLf)
+                            Arr = ini.Replace("'#NBName#'", "@NBName").Replace("'#Billfor#'", "@Billfor").Replace("#NBName#", "@NBName").Replace("#Billfor#", "@Billfor").ToString.Split(vbCrLf)
                             For t = 0 To Arr.Length - 1
                                 If Arr(t) = "" Then
                                 Else
                                     Fstr = Arr(t)
-                                    Imported = Cmd_Execute(Fstr)
+                                    Imported = Cmd_Execute_Params(Fstr, Text_Param("@NBName", ImportBillName), Text_Param("@Billfor", ImportBillFor))
                                 End If
                             Next
                             If Imported Then MsgBox("Imported successfully")
