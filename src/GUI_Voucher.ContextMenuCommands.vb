@@ -99,10 +99,10 @@ Partial Public Class GUI_Voucher
                             Dim NewLineID As Integer = SingleInteger("Select Max(ID) From Gui_Line_Settings ", False) : Numfield.Clear() : Strfield.Clear() : Numfield.Add("ID") : Strfield.Add("Bill_ID^'" & NewBillID & "'") : Strfield.Add("Line_ID^'" & NewLineID & "'")
                             If Get_Duplicate_Table_Row("gui_field_settings", Numfield, Strfield, " Where Line_ID='" & DTLine.Rows(i).Item(0) & "'", Find, Replace) Then
                             Else
-                                Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & _PBillID & "'") : Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & DTLine.Rows(i).Item(0) & "'")
+                                Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & NewBillID & "'") : Cmd_Execute("Delete From Gui_Line_Settings Where Bill_ID='" & NewBillID & "'") : Cmd_Execute("Delete From Gui_Field_Settings Where Bill_ID='" & NewBillID & "'") : MsgBox("Duplication Failed") : Exit Sub
                             End If
                         Else
-                            Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & _PBillID & "'")
+                            Cmd_Execute("Delete From Gui_Page_Settings Where ID='" & NewBillID & "'") : Cmd_Execute("Delete From Gui_Line_Settings Where Bill_ID='" & NewBillID & "'") : Cmd_Execute("Delete From Gui_Field_Settings Where Bill_ID='" & NewBillID & "'") : MsgBox("Duplication Failed") : Exit Sub
                         End If
                     Next
                     MsgBox("Duplicate Successfull") : LoadTree() : PropertyGrid1.SelectedObject = Nothing
@@ -152,7 +152,7 @@ Partial Public Class GUI_Voucher
                     LnumericFields.Clear() : LstrFields.Clear() : LnumericFields.Add("ID") : LstrFields.Add("Line_ID^'" & NewLine & "'")
                     If Get_Duplicate_Table_Row("Gui_Field_settings", LnumericFields, LstrFields, " Where ID='" & FNo.Rows(K).Item(0) & "'", "", "") Then
                     Else
-                        Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & FNo.Rows(K).Item(0) & "'")
+                        Cmd_Execute("Delete From Gui_Line_Settings Where ID='" & NewLine & "'") : Cmd_Execute("Delete From Gui_Field_Settings Where Line_ID='" & NewLine & "'") : MsgBox("Paste Failed") : Exit Sub
                     End If
                 Next
             End If
