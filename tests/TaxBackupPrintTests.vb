@@ -522,6 +522,64 @@ Public Class TaxBackupPrintTests
         Assert.Contains(billFor.ToUpper() & "/MYINVOICE(Default)", listed.Split(";"c))
         Assert.Contains(billFor.ToUpper() & "/SALES INVOICE", listed.Split(";"c))
     End Sub
+    ''' <summary>A graphics bill named with an apostrophe is made, renamed in the property grid and opened again.</summary>
+    <Fact>
+    Public Sub Graphics_bill_named_with_an_apostrophe_is_made_renamed_and_opened()
+        Dim main = Login("QUOTESHOP")
+        App.Click(main.MENU_Design_Graphics_BILL)
+        Dim designer = SelnoNix.My.MyProject.Forms.GUI_Voucher
+        Dim billFor = "SALES_" & CStr(SqlStandIn.Scalar("QUOTESHOP", "Select ID From Master_Account Where AccountType=101"))
+        Try
+            Dialogs.OnDialog(Of SelnoNix.Newvoucher)(
+                Sub(f)
+                    f.NewBillName.Text = "Owner's Bill"
+                    f.BillFor.Text = billFor
+                    f.OK_Button.PerformClick()
+                End Sub)
+            designer.CMINewbill.PerformClick()
+            App.Pump()
+            Dim id = CInt(SqlStandIn.Scalar("QUOTESHOP", "Select IsNull(Max(ID),0) From GUI_Page_Settings Where BillName='Owner''s Bill'"))
+            Assert.NotEqual(0, id)
+            EditProperty(designer.PropertyGrid1, "P03_BillName", "Owner's Sales Bill")
+            Assert.Equal("Owner's Sales Bill", CStr(SqlStandIn.Scalar("QUOTESHOP", "Select BillName From GUI_Page_Settings Where ID=" & id)))
+            ' Open Bill finds it by its new name.
+            Dialogs.OnDialog(Of SelnoNix.Searchvoucher)(
+                Sub(f)
+                    f.BillFor.SelectedItem = billFor
+                    f.PNL_Button.Controls.OfType(Of Button)().First(Function(b) b.Text = "Owner's Sales Bill").PerformClick()
+                End Sub)
+            designer.CMIOpenbill.PerformClick()
+            App.Pump()
+            Assert.Equal(CStr(id), designer._PBillID)
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
+    ''' <summary>Edits one row of a property grid as the user does: the row is selected, its value set, the change raised.</summary>
+    Private Shared Sub EditProperty(grid As PropertyGrid, label As String, value As Object)
+        App.Pump()
+        Dim root = grid.SelectedGridItem
+        While root.Parent IsNot Nothing
+            root = root.Parent
+        End While
+        Dim item = FindGridItem(root, label)
+        Assert.True(item IsNot Nothing, "no property " & label)
+        Dim old = item.Value
+        item.PropertyDescriptor.SetValue(grid.SelectedObject, value)
+        grid.SelectedGridItem = item
+        GetType(PropertyGrid).GetMethod("OnPropertyValueChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New PropertyValueChangedEventArgs(item, old)})
+        App.Pump()
+    End Sub
+
+    Private Shared Function FindGridItem(item As GridItem, label As String) As GridItem
+        If item.Label = label Then Return item
+        For Each c As GridItem In item.GridItems
+            Dim r = FindGridItem(c, label)
+            If r IsNot Nothing Then Return r
+        Next
+        Return Nothing
+    End Function
     ''' <summary>Voucher Settings: a change of bill type after the voucher type reloads the grid, so Save writes the layouts of that type only.</summary>
     <Fact>
     Public Sub Voucher_settings_reload_when_the_bill_type_changes()
