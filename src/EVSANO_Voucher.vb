@@ -112,10 +112,17 @@ Partial Public Class EVSANO_Voucher
                             If General_Class.Get_Duplicate_Table_Row("evsano_field_settings", DataFields, DataCheckfields, " Where Line_ID='" & dt3.Rows(j).Item(0) & "'", "", "") Then
                             Else
                                 General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & Resullid & "'")
-                                General_Class.Cmd_Execute("Delete From evsano_Line_Settings Where ID='" & ResulLine & "'")
+                                General_Class.Cmd_Execute("Delete From evsano_Line_Settings Where Bill_ID='" & Resullid & "'")
+                                General_Class.Cmd_Execute("Delete From evsano_Field_Settings Where Bill_ID='" & Resullid & "'")
+                                MsgBox("Duplication Failed")
+                                Exit Sub
                             End If
                         Else
                             General_Class.Cmd_Execute("Delete From evsano_Page_Settings Where ID='" & Resullid & "'")
+                            General_Class.Cmd_Execute("Delete From evsano_Line_Settings Where Bill_ID='" & Resullid & "'")
+                            General_Class.Cmd_Execute("Delete From evsano_Field_Settings Where Bill_ID='" & Resullid & "'")
+                            MsgBox("Duplication Failed")
+                            Exit Sub
                         End If
                     Next
                     MsgBox("Duplicate Successfull", MsgBoxStyle.OkOnly)
@@ -201,6 +208,9 @@ Partial Public Class EVSANO_Voucher
                     If General_Class.Get_Duplicate_Table_Row("EVSANO_Field_settings", Resulls, DataFields, " Where ID='" & dt3.Rows(j).Item(0) & "'", "", "") Then
                     Else
                         General_Class.Cmd_Execute("Delete From EVSANO_Line_Settings Where ID='" & ResulLine & "'")
+                        General_Class.Cmd_Execute("Delete From EVSANO_Field_Settings Where Line_ID='" & ResulLine & "'")
+                        MsgBox("Paste Failed")
+                        Exit Sub
                     End If
                 Next
             End If
