@@ -54,7 +54,7 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>Edits one row of a property grid as the user does: the row is selected, its value set, the change raised.</summary>
-    Private Shared Sub EditProperty(grid As PropertyGrid, label As String, value As Object)
+    Friend Shared Sub EditProperty(grid As PropertyGrid, label As String, value As Object)
         App.Pump()
         Dim root = grid.SelectedGridItem
         While root.Parent IsNot Nothing

@@ -540,7 +540,7 @@ Public Class TaxBackupPrintTests
             App.Pump()
             Dim id = CInt(SqlStandIn.Scalar("QUOTESHOP", "Select IsNull(Max(ID),0) From GUI_Page_Settings Where BillName='Owner''s Bill'"))
             Assert.NotEqual(0, id)
-            EditProperty(designer.PropertyGrid1, "P03_BillName", "Owner's Sales Bill")
+            PrintTests.EditProperty(designer.PropertyGrid1, "P03_BillName", "Owner's Sales Bill")
             Assert.Equal("Owner's Sales Bill", CStr(SqlStandIn.Scalar("QUOTESHOP", "Select BillName From GUI_Page_Settings Where ID=" & id)))
             ' Open Bill finds it by its new name.
             Dialogs.OnDialog(Of SelnoNix.Searchvoucher)(
@@ -556,30 +556,6 @@ Public Class TaxBackupPrintTests
         End Try
     End Sub
 
-    ''' <summary>Edits one row of a property grid as the user does: the row is selected, its value set, the change raised.</summary>
-    Private Shared Sub EditProperty(grid As PropertyGrid, label As String, value As Object)
-        App.Pump()
-        Dim root = grid.SelectedGridItem
-        While root.Parent IsNot Nothing
-            root = root.Parent
-        End While
-        Dim item = FindGridItem(root, label)
-        Assert.True(item IsNot Nothing, "no property " & label)
-        Dim old = item.Value
-        item.PropertyDescriptor.SetValue(grid.SelectedObject, value)
-        grid.SelectedGridItem = item
-        GetType(PropertyGrid).GetMethod("OnPropertyValueChanged", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New PropertyValueChangedEventArgs(item, old)})
-        App.Pump()
-    End Sub
-
-    Private Shared Function FindGridItem(item As GridItem, label As String) As GridItem
-        If item.Label = label Then Return item
-        For Each c As GridItem In item.GridItems
-            Dim r = FindGridItem(c, label)
-            If r IsNot Nothing Then Return r
-        Next
-        Return Nothing
-    End Function
     ''' <summary>Voucher Settings: a change of bill type after the voucher type reloads the grid, so Save writes the layouts of that type only.</summary>
     <Fact>
     Public Sub Voucher_settings_reload_when_the_bill_type_changes()
