@@ -169,6 +169,8 @@ Partial Public Class GUI_Voucher
             PP_Dialog.BTN_VNO.Text = VNo
             PP_Dialog.Text = ReportName
             PP_Dialog.PREVIEWPANEL.Controls.Add(P_PPControl)
+            PP_Dialog.ShowDialog()
+            PP_Dialog.Dispose()
 
         ElseIf PRINTTYPE.ToLower = "print" Then
             ' Printed through the program's printer controller (Mono: the preview control leaves its own on the document).
