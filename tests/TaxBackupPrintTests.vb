@@ -282,6 +282,7 @@ Public Class TaxBackupPrintTests
             Assert.Equal("GR1", Assert.Single(cdnr)(2))
             Assert.Equal("03/07/2026", cdnr(0)(3))
             Assert.Equal("SR1", cdnr(0)(4))
+            Assert.Equal("210.00", cdnr(0)(8))
             ' HSN: the return's two units and 200 taxable are taken off the sale's.
             Dim hsn = Sheet(xls, "HSN")
             Assert.Equal(0D, CDec(hsn(1)(3)))
