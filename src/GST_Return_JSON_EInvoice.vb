@@ -191,7 +191,7 @@ Public Class GST_Return_JSON_EInvoice
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -275,7 +275,7 @@ Public Class GST_Return_JSON_EWay
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 

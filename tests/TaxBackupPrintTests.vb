@@ -384,6 +384,34 @@ Public Class TaxBackupPrintTests
         End Try
     End Sub
 
+    ''' <summary>An e-invoice file that cannot be written (its folder is gone) is reported to the user.</summary>
+    <Fact>
+    Public Sub Einvoice_json_that_cannot_be_written_is_reported()
+        Dim db = "EFAILSHOP"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        SeedBill(db, "Sales", "SI-1", New Date(2026, 8, 10), m, 500)
+        App.Click(main.SI_TAX_E_INVOICE)
+        Dim json = Path.Combine(Path.GetTempPath(), "gone-" & Guid.NewGuid().ToString("N"), "einv.json")
+        Try
+            Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
+            Dialogs.OnDialog(Of Form)(
+                Sub(box)
+                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-1"
+                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            AnswerFileDialog(json)
+            f.BTNExport.PerformClick()
+            App.Pump()
+            Assert.False(File.Exists(json))
+            Assert.Contains(Dialogs.Messages, Function(t) t.Contains("einv.json"))
+        Finally
+            CloseChildren(main)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' E-way bill JSON (GST_Return_JSON_EWay; no menu hosts it in this version): a bill range from the E_Invoice view
     ''' is written with the customer's distance.
