@@ -222,11 +222,11 @@ Public Class GST_Return_JSON_EWay
                             DGV.Rows(Rowindex).Cells("BGstin").Value = "URP"
                         End If
 
-                        ' Each voucher opens its own object with version and billLists, and these
-                        ' objects are written one after another with no enclosing array. The tilde
+                        ' The first voucher opens the one object with version and billLists, and each
+                        ' voucher is one bill in that list. The tilde
                         ' stands in for a double quote until the later Replace; names, addresses and
                         ' items go through JEsc first, so their quotes and tildes stay text.
-                        QryReferance &= " {~version~:~1.0.0421~, ~billLists~:[" _
+                        QryReferance &= If(Rowindex = 0, " {~version~:~1.0.0421~, ~billLists~:[", "") _
                                         & "{~userGstin~:~" & DGV.Rows(Rowindex).Cells("SGstin").Value & "~,~supplyType~:~O~,~subSupplyType~:1,~subSupplyDesc~:~~,~docType~:~" & DGV.Rows(Rowindex).Cells("Typ").Value & "~,~docNo~:~" & DGV.Rows(Rowindex).Cells("No").Value & "~,~docDate~:~" & DGV.Rows(Rowindex).Cells("Dt").Value & "~,~transType~:1,~fromGstin~:~" & DGV.Rows(Rowindex).Cells("SGstin").Value & "~,~fromTrdName~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("SLglNm").Value) & "~,~fromAddr1~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("SAddr1").Value) & "~,~fromAddr2~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("SLoc").Value) & "~,~fromPlace~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("SLoc").Value) & "~,~fromPincode~:" & DGV.Rows(Rowindex).Cells("SPin").Value & ",~fromStateCode~:" & DGV.Rows(Rowindex).Cells("SStcd").Value & " ,~actualFromStateCode~:" & DGV.Rows(Rowindex).Cells("SStcd").Value & ",~toGstin~:~" & DGV.Rows(Rowindex).Cells("BGstin").Value & "~,~toTrdName~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("BLglNm").Value) & "~,~toAddr1~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("BAddr1").Value) & "~,~toAddr2~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("BAddr2").Value) & "~,~toPlace~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("BLoc").Value) & "~,~toPincode~:" & DGV.Rows(Rowindex).Cells("BPin").Value & ",~toStateCode~:" & DGV.Rows(Rowindex).Cells("BStcd").Value & ",~actualToStateCode~:" & DGV.Rows(Rowindex).Cells("BStcd").Value & ",~totalValue~:" & Val(DGV.Rows(Rowindex).Cells("AssVal").Value) & ",~cgstValue~:" & Val(DGV.Rows(Rowindex).Cells("CgstVal").Value) & ",~sgstValue~:" & Val(DGV.Rows(Rowindex).Cells("SgstVal").Value) & ",~igstValue~:" & Val(DGV.Rows(Rowindex).Cells("IgstVal").Value) & ",~cessValue~:" & Val(DGV.Rows(Rowindex).Cells("CesVal").Value) & ",~TotNonAdvolVal~:0,~OthValue~:" & Val(DGV.Rows(Rowindex).Cells("OthChrg").Value) & ",~totInvValue~:" & Val(DGV.Rows(Rowindex).Cells("TotInvVal").Value) & ",~transMode~:" & Val(DGV.Rows(Rowindex).Cells("TransMode").Value) & ",~transDistance~:" & Val(DGV.Rows(Rowindex).Cells("Distance").Value) & ",~transporterName~:~" & General_Class.JEsc(DGV.Rows(Rowindex).Cells("Transporter").Value) & "~,~transporterId~:~" & DGV.Rows(Rowindex).Cells("Transin").Value & "~,~transDocNo~:~~,~transDocDate~:~" & DGV.Rows(Rowindex).Cells("Dt").Value & "~,~vehicleNo~:~" & DGV.Rows(Rowindex).Cells("VehNo").Value & "~,~vehicleType~:~" & DGV.Rows(Rowindex).Cells("VehType").Value & "~,~mainHsnCode~:~" & DGV.Rows(Rowindex).Cells("HsnCd").Value & "~ ,"
                         QryReferance &= " ~itemList~:["
                     End If
@@ -242,9 +242,9 @@ Public Class GST_Return_JSON_EWay
                         Dim NextVNo As String = DGV.Rows(Rowindex + 1).Cells("No").Value
 
                         If VNo <> NextVNo Then
-                            ' This closes itemList, the bill, billLists and the outer object.
+                            ' This closes itemList and the bill; the next voucher's bill follows in billLists.
                             ' Resetting OrderList makes itemNo restart at 1 for the next voucher.
-                            QryReferance &= "  ]}]} "
+                            QryReferance &= "  ]}, "
                             OrderList = 0
                         Else
                             QryReferance &= ","

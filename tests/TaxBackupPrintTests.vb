@@ -446,6 +446,40 @@ Public Class TaxBackupPrintTests
         End Try
     End Sub
 
+    ''' <summary>Two bills go into one e-way bill bulk file: one version and both bills in its billLists, a quoted shop name kept as text.</summary>
+    <Fact>
+    Public Sub Eway_bill_json_of_two_bills_is_one_bulk_file()
+        Dim db = "EWAY2SHOP"
+        Dim main = Login(db)
+        Dim m = SeedMasters(db)
+        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO ""GOLD"" TRADERS',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        SqlStandIn.Scalar(db, "Update Master_Account Set Pin='600002' Where ID=" & m(1))
+        SeedBill(db, "Sales", "SI-7", New Date(2026, 9, 3), m, 500)
+        SeedBill(db, "Sales", "SI-8", New Date(2026, 9, 4), m, 300)
+        Dim json = Path.Combine(Path.GetTempPath(), "eway2-" & Guid.NewGuid().ToString("N") & ".json")
+        Dim f As New SelnoNix.GST_Return_JSON_EWay With {.MdiParent = main}
+        Try
+            f.Show()
+            Dialogs.OnDialog(Of Form)(
+                Sub(box)
+                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-7 TO SI-8"
+                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            f.Month_BTN.PerformClick()
+            Assert.Equal(2, f.DGV.RowCount)
+            AnswerFileDialog(json)
+            f.BTNExport.PerformClick()
+            Dim doc As New Xml.XmlDocument()
+            doc.Load(Runtime.Serialization.Json.JsonReaderWriterFactory.CreateJsonReader(File.ReadAllBytes(json), Xml.XmlDictionaryReaderQuotas.Max))
+            Assert.Equal("1.0.0421", Assert.Single(doc.SelectNodes("//version").Cast(Of Xml.XmlNode)()).InnerText)
+            Assert.Equal({"SI-7", "SI-8"}, doc.SelectNodes("/root/billLists/item/docNo").Cast(Of Xml.XmlNode)().Select(Function(n) n.InnerText))
+            Assert.Equal("SELNO ""GOLD"" TRADERS", doc.SelectSingleNode("/root/billLists/item/fromTrdName").InnerText)
+        Finally
+            CloseChildren(main)
+            If File.Exists(json) Then File.Delete(json)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Backup_is_saved_through_the_backup_procedure_and_restored_into_a_company()
         Dim main = Login("BACKSHOP")
