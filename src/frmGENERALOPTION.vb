@@ -98,7 +98,7 @@ Partial Public Class frmGENERALOPTION
                 Case "Companywise"
                     CHK_Companywise.CheckState = Val(Value1)
                 Case "Hallmark_Charges"
-                    CHK_Companywise.CheckState = Val(Value1)
+                    CHK_Hallmark_Charges.CheckState = Val(Value1)
                 Case "EMPLOYEEIDSALES"
                     CHK_EMPLOYEEIDSALES.CheckState = Val(Value1)
                     TXT_EMPLOYEEIDSALES.Text = Value2

@@ -603,6 +603,29 @@ Public Class AccountsTests
         Assert.Contains(Dialogs.Messages, Function(m) m.Contains("Stored Successfully"))
     End Sub
 
+    <Fact>
+    Public Sub Hallmark_charges_option_shows_as_stored_beside_companywise()
+        Dialogs.Answer("Stored Successfully", "OK")
+        Dialogs.OnDialog(Of SelnoNix.frmGENERALOPTION)(
+            Sub(f)
+                Try
+                    Ctl(Of CheckBox)(f, "CHK_Hallmark_Charges").Checked = True
+                    Raise(Ctl(Of Control)(f, "BTN_Hallmark_Charges"), "OnClick", EventArgs.Empty)
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_GeneralOption)
+        Dim shown = ""
+        Dialogs.OnDialog(Of SelnoNix.frmGENERALOPTION)(
+            Sub(f)
+                shown = Ctl(Of CheckBox)(f, "CHK_Hallmark_Charges").Checked & "|" & Ctl(Of CheckBox)(f, "CHK_Companywise").Checked
+                f.Close()
+            End Sub)
+        App.Click(main.Menu_GeneralOption)
+        Assert.Equal("True|False", shown)
+    End Sub
+
     ''' <summary>A daily entry row with no amount, or with no account picked, is refused: nothing is saved and the cell is marked.</summary>
     <Theory>
     <InlineData(5, 0, "CAS", 3, "NO AMOUNT", 1, "Invalid Debit")>
