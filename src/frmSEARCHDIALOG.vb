@@ -88,9 +88,9 @@ Public Class frmSEARCHDIALOG
             Where_Condtion = "(Name Like '%#VALUES#%') " + Me.AccessibleDescription + "  AND ISGROUP=0 ORDER BY Name"
         End If
         If Me.Tag = "USERRIGHTS" Then
-            SELECT_CON = " 0 AS ID,DISTINCT([USERTYPE])"
-            TableName = " USER_RIGHTS "
-            Where_Condtion = "(USERTYPE Like '%#VALUES#%') " + Me.AccessibleDescription + " ORDER BY USERTYPE"
+            SELECT_CON = " ID,Name"
+            TableName = " Master_UserRights "
+            Where_Condtion = "(Name Like '%#VALUES#%') " + Me.AccessibleDescription + " ORDER BY Name"
         End If
         If Me.Tag = "POINTSCUSTOMER" Then
             SELECT_CON = " Top(50) ID,Name As PointID ,FullName as Name,Phone1 as Mobile,Address1 as Address,City ,Description"

@@ -626,6 +626,39 @@ Public Class AccountsTests
         Assert.Equal("True|False", shown)
     End Sub
 
+    <Fact>
+    Public Sub New_user_takes_a_user_type_from_the_search()
+        Dim picked = ""
+        Dialogs.OnDialog(Of SelnoNix.frmUsers)(
+            Sub(users)
+                Try
+                    Dialogs.OnDialog(Of SelnoNix.frmUserinfo)(
+                        Sub(u)
+                            Try
+                                Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "ADM"))
+                                ' Ctrl+T in the user type box, with Ctrl down in Mono's keyboard state as a key press leaves it.
+                                Dim kb = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+                                Dim down = CType(kb.GetType().GetField("key_state_table", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(kb), Byte())
+                                down(Keys.ControlKey) = &H80
+                                Try
+                                    Key(u.UserTypeTxt, Keys.Control Or Keys.T)
+                                Finally
+                                    down(Keys.ControlKey) = 0
+                                End Try
+                                picked = u.UserTypeTxt.Text
+                            Finally
+                                u.Close()
+                            End Try
+                        End Sub)
+                    users.BTN_NEWUSER.PerformClick()
+                Finally
+                    users.Close()
+                End Try
+            End Sub)
+        App.Click(main.Menu_Users)
+        Assert.Equal("ADMIN", picked)
+    End Sub
+
     ''' <summary>A daily entry row with no amount, or with no account picked, is refused: nothing is saved and the cell is marked.</summary>
     <Theory>
     <InlineData(5, 0, "CAS", 3, "NO AMOUNT", 1, "Invalid Debit")>
