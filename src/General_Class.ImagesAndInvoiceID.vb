@@ -138,16 +138,18 @@ OK:
 #End Region
 
 #Region "CONECTION CLOSED"
-    Public Sub Cmd_ExecuteParameter(ByVal Qry As String, ByVal HT As Hashtable)
+    Public Function Cmd_ExecuteParameter(ByVal Qry As String, ByVal HT As Hashtable) As Boolean
         Try
             ConOpen() : Cmd = New SqlCommand(Qry, Con)
             For Each str As String In HT.Keys
                 Cmd.Parameters.Add(New SqlParameter(str, HT.Item(str)))
             Next
             Cmd.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
-            ConClosed() : MsgBox("Image Only Error")
+            ConClosed() : Error_Update(ex.Message & Qry) : MsgBox("Image Only Error")
+            Return False
         End Try
-    End Sub
+    End Function
 #End Region
 End Module

@@ -9,7 +9,7 @@ Public Class SMSSETTINGS
         If MsgBox("Confirm to delete it?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         Dim result As Boolean = False
         ' This removes only the row of the selected name.
-        General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}}) : result = True
+        result = General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}})
         If result = True Then MsgBox("Deleted successfully")
     End Sub
     Private Sub BTNSAVE_Click(sender As System.Object, e As System.EventArgs) Handles BTNSave.Click

@@ -16,8 +16,7 @@ Public Class frmSMSSETTINGS
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         If MsgBox("Confirm to delete it?", vbYesNo) = vbYes Then
-            General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}})
-            MsgBox("Deleted successfully")
+            If General_Class.Cmd_ExecuteParameter("DELETE FROM Settings_Smssettings where name=@Name", New Hashtable From {{"@Name", TName.Text}}) Then MsgBox("Deleted successfully")
         End If
     End Sub
 
