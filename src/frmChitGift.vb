@@ -160,8 +160,12 @@ Partial Public Class frmChitGift
             {"@Qty", CDec(Val(LQty.Text))}, {"@Weight", CDec(Math.Round(Val(LWeight.Text) * Val(LQty.Text) / Math.Max(Val(LStock.Text), 1), 3))},
             {"@Rate", CDec(Val(LValue.Text) / Val(LQty.Text))}, {"@Amount", CDec(Val(LValue.Text))}, {"@Excess", CDec(Val(LExcess.Text))},
             {"@Particular", LParticular.Text}, {"@User", CLng(Val(MAINFORM.Username.Tag))}}
-        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Debit,Remarks,Username,Company) VALUES (@Date,'Chitgift',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Excess,'',@User,1)", P)
-        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Body(VNo,Type,Date,AccountType,Contra,ChitGroupID,ChitMemberID,Account,Product,BatchNo,Quantity,Weight,Rate,Amount,Credit,Debit,Comment1,Username,Company) VALUES (@VNo,@Mode,@Date,(Select AccountType from Master_Account Where ID=@Member),@Cash,@Group,@ChitMember,@Member,@Product,@Batch,@Qty,@Weight,@Rate,@Amount,@Excess,0,@Particular,@User,1)", P)
+        If Not General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Debit,Remarks,Username,Company) VALUES (@Date,'Chitgift',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Excess,'',@User,1)", P) Then Exit Sub
+        If Not General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Body(VNo,Type,Date,AccountType,Contra,ChitGroupID,ChitMemberID,Account,Product,BatchNo,Quantity,Weight,Rate,Amount,Credit,Debit,Comment1,Username,Company) VALUES (@VNo,@Mode,@Date,(Select AccountType from Master_Account Where ID=@Member),@Cash,@Group,@ChitMember,@Member,@Product,@Batch,@Qty,@Weight,@Rate,@Amount,@Excess,0,@Particular,@User,1)", P) Then
+            ' The line was not written: the header goes too, as the chit payment does.
+            General_Class.Cmd_ExecuteParameter("delete from Cash_header where vno=@VNo", P)
+            Exit Sub
+        End If
         TBarcode.Text = ""
         TBarcode.Tag = 0
         GV.Rows.Clear()

@@ -205,7 +205,7 @@ Partial Public Class frmChitPaymentform
         Dim P As New Hashtable From {{"@Date", LDate.Tag}, {"@VNo", LVNo.Text}, {"@Mode", LVoucher.Text}, {"@Member", CLng(Val(LAccount.Tag))}, {"@Cash", 37},
             {"@Group", CLng(Val(LChitGroup.Tag))}, {"@ChitMember", CLng(Val(LChitID.Tag))}, {"@Amount", CDec(Val(LCreditedAmount.Text))},
             {"@Charges", CDec(Val(LCharges.Text))}, {"@Gold", Val(LCreditGold.Text).ToString}, {"@User", CLng(Val(MAINFORM.Username.Tag))}}
-        General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Credit,Remarks,Username,Company) VALUES (@Date,'Chitpayment',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Amount,'',@User,1)", P)
+        If Not General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Header(Date,Type,VNo,Contra,Account,AccountType,Credit,Remarks,Username,Company) VALUES (@Date,'Chitpayment',@VNo,@Member,@Cash,(Select AccountType from Master_Account Where ID=@Cash),@Amount,'',@User,1)", P) Then Exit Sub
         General_Class.Cmd_ExecuteParameter("INSERT INTO Cash_Body(VNo,Type,Date,AccountType,Contra,ChitGroupID,ChitMemberID,Debit,Credit,Charges,Account,Username,GoldGain,Company) VALUES (@VNo,@Mode,@Date,(Select AccountType from Master_Account Where ID=@Member),@Cash,@Group,@ChitMember,@Amount,0,@Charges,@Member,@User,@Gold,1)", P)
         Dim BodyID As Integer = General_Class.SingleInteger("Select ID from Cash_Body Where VNo='" & LVNo.Text & "'", False)
         If BodyID = 0 Then
