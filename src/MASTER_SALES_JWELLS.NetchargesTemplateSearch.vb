@@ -3,10 +3,10 @@ Partial Public Class MASTER_SALES_JWELLS
 
     ''' <summary>
     ''' Replaces every stored row for this invoice and process type with the lines in memory. Any
-    ''' process type other than "Oldgold" is saved as a chit charge. Errors are swallowed, so a
-    ''' failed insert leaves the rows saved before it in place.
+    ''' process type other than "Oldgold" is saved as a chit charge. Returns False when a line fails
+    ''' to store; the rows saved before it stay in place and the lines stay in memory to save again.
     ''' </summary>
-    Sub Save_Netcharges(Process_Type As String)
+    Function Save_Netcharges(Process_Type As String) As Boolean
         Try
             If Process_Type = "Oldgold" Then
                 ' An empty first slot means there are no lines, so the else branch only deletes
@@ -20,7 +20,7 @@ Partial Public Class MASTER_SALES_JWELLS
                     ' Rows are inserted until the first Nothing slot. Later slots are never saved.
                     For Rcnt = 0 To AL_OldGold.Length - 1
                         If AL_OldGold(Rcnt) Is Nothing Then
-                            Exit Sub
+                            Return True
                         End If
                         QTstring = " Values ('" & Replace(TInvoice.Text & "", "'", "''") & "','" & Replace(Salestype.Tag & "", "'", "''") & "','" & Replace(Process_Type & "", "'", "''") & "','" & Val(TAccount.Tag) & "'"
                         ' Four fixed values plus these items plus Debit and Credit must make the
@@ -38,6 +38,7 @@ Partial Public Class MASTER_SALES_JWELLS
                             QTstring = QTstring & ",'" & Math.Abs(AL_OldGold(Rcnt)(2)) & "','0'"
                         End If
                         Valueaddedstatus = General_Class.Cmd_Execute(Query & QTstring & ")")
+                        If Not Valueaddedstatus Then Return False
                     Next
                 Else
                     General_Class.Cmd_Execute("Delete from Netcharges_Body Where VNo='" & Replace(TInvoice.Text & "", "'", "''") & "'  And ProcessType='" & Replace(Process_Type & "", "'", "''") & "'")
@@ -51,7 +52,7 @@ Partial Public Class MASTER_SALES_JWELLS
                     Dim Chitstatus As Boolean
                     For Rcnt = 0 To AL_Chit.Length - 1
                         If AL_Chit(Rcnt) Is Nothing Then
-                            Exit Sub
+                            Return True
                         End If
                         QTstring = " Values ('" & Replace(TInvoice.Text & "", "'", "''") & "','" & Replace(Salestype.Tag & "", "'", "''") & "','" & Replace(Process_Type & "", "'", "''") & "','" & Val(TAccount.Tag) & "'"
                         For I = 0 To AL_Chit(Rcnt).Count - 1
@@ -63,15 +64,17 @@ Partial Public Class MASTER_SALES_JWELLS
                             QTstring = QTstring & ",'" & Math.Abs(AL_Chit(Rcnt)(2)) & "','0'"
                         End If
                         Chitstatus = General_Class.Cmd_Execute(Query & QTstring & ")")
+                        If Not Chitstatus Then Return False
                     Next
                 Else
                     General_Class.Cmd_Execute("Delete from Netcharges_Body Where VNo='" & Replace(TInvoice.Text & "", "'", "''") & "'  And ProcessType='" & Replace(Process_Type & "", "'", "''") & "'")
                 End If
             End If
+            Return True
         Catch ex As Exception
         Finally
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' Always returns an empty string. The loaded lines go into AL_OldGold or AL_Chit.
     ''' </summary>

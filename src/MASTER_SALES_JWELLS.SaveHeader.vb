@@ -110,8 +110,9 @@ Partial Public Class MASTER_SALES_JWELLS
 
                 End Try
                 Save_Oldgold()
-                Save_Netcharges("Chit")
-                Return True
+                If Save_Netcharges("Chit") Then Return True
+                MsgBox(TInvoice.Text & " failed, please check the error")
+                Return False
             Else
                 MsgBox(TInvoice.Text & " failed, please check the error")
                 Return False
