@@ -842,7 +842,7 @@ CREATE TABLE [dbo].[Netcharges_Body] (
     [Contra] bigint NULL,
     [Credit] decimal(18,3) NULL,
     [Debit] decimal(18,3) NULL,
-    [ProcessType] decimal(18,3) NULL,
+    [ProcessType] nvarchar(50) NULL,
     [Product] bigint NULL,
     [Remarks1] nvarchar(100) NULL,
     [Remarks2] nvarchar(100) NULL,
