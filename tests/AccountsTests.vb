@@ -433,6 +433,35 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Public Sub Whole_sales_lines_saved_together_keep_their_own_amounts_when_saved_again()
+        Dim acc = Account("KUBERAN BULLION", 3)
+        App.Click(main.AC_WHOLE_SALES)
+        Dim f = Child(Of SelnoNix.frmWholesale)()
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "KUBERAN BULLION"))
+        Key(f, Keys.F5)
+        ' The voucher takes a number typed on its number label.
+        Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m)
+                                                      m.TxtBOX.Text = "KB-1"
+                                                      m.DialogResult = DialogResult.OK
+                                                  End Sub)
+        Raise(Ctl(Of Control)(f, "LVNo"), "OnClick", EventArgs.Empty)
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        For Each r In {0, 1}
+            TypeCell(g, g.NewRowIndex, g.Columns("Weight").Index, "1")
+            TypeCell(g, r, g.Columns("Rate").Index, "5000")
+            TypeCell(g, r, g.Columns("Amount").Index, CStr(10000 * (r + 1)))
+        Next
+        Dim save = Ctl(Of Control)(f, "BTNSave")
+        Raise(save, "OnClick", EventArgs.Empty)
+        ' The second line's amount is changed and the voucher saved again: each line updates its own row.
+        TypeCell(g, 1, g.Columns("Amount").Index, "30000")
+        Raise(save, "OnClick", EventArgs.Empty)
+        Assert.Equal("KB-1", CStr(Q("Select VNo From Cash_Header Where Type='WHOLE SALES' And Contra='" & acc & "'")))
+        Dim amount = Function(m As String) Convert.ToDouble(Q("Select Amount From Cash_Body Where ID=(Select " & m & "(ID) From Cash_Body Where VNo='KB-1')"))
+        Assert.Equal("10000|30000", amount("Min") & "|" & amount("Max"))
+    End Sub
+
+    <Fact>
     Public Sub Whole_sales_without_a_party_is_not_saved()
         App.Click(main.AC_WHOLE_SALES)
         Dim f = Child(Of SelnoNix.frmWholesale)()
