@@ -295,10 +295,12 @@ Public Class DAYBOOKENTRY
                              "Values('" & I + 1 & "','" & Format(TDate.Value, "yyyy-MM-dd") & "','" & Val(Pgrid.Rows(I).Cells("debitaccount").Tag) _
                              & "','" & Val(Pgrid.Rows(I).Cells(Debit.Name).Value) & "','" & Val(Pgrid.Rows(I).Cells(Credit.Name).Value) & "','" & Replace(Convert.ToString(Pgrid.Rows(I).Cells("Narrations").Value), "'", "''") _
                              & "','" & Val(Me.Tag) & "')")
+                ' A failed row stops the save and says so; the grid keeps every row for another save.
+                If bln = False Then MsgBox("Failed Saving") : Return False
             Next
 
-            ' bln holds only the last insert's result. With no rows it stays False, so Save
-            ' reports False and the grid is not reloaded.
+            ' Every insert has succeeded here. With no rows bln stays False, so Save reports False
+            ' and the grid is not reloaded.
             If bln = True Then
                 Return True
             Else
