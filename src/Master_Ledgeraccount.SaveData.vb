@@ -60,9 +60,11 @@ Partial Public Class Master_Ledgeraccount
                     End Try
 
                     ' The Tag keeps the ISO form used in SQL, and the Text shows the day-first
-                    ' form.
-                    FORM.TChequedate.Tag = Format(dt_grid.Rows(0).Item("ChequeDate"), "yyyy-MM-dd")
-                    FORM.TChequedate.Text = Format(dt_grid.Rows(0).Item("ChequeDate"), "dd/MM/yyyy")
+                    ' form. A row without a cheque date (a cash entry) leaves both empty.
+                    If Not IsDBNull(dt_grid.Rows(0).Item("ChequeDate")) Then
+                        FORM.TChequedate.Tag = Format(dt_grid.Rows(0).Item("ChequeDate"), "yyyy-MM-dd")
+                        FORM.TChequedate.Text = Format(dt_grid.Rows(0).Item("ChequeDate"), "dd/MM/yyyy")
+                    End If
                     FORM.TChequeno.Text = dt_grid.Rows(0).Item("ChequeNo")
                     FORM.TQty.Text = dt_grid.Rows(0).Item("Quantity")
                     FORM.TUPIService.Text = dt_grid.Rows(0).Item("UPI")
@@ -251,6 +253,8 @@ Partial Public Class Master_Ledgeraccount
                 If RES = True Then
                     If RES = True Then LoadData()
 
+                Else
+                    Cus_Msg_Box("Could not Save", "Ledger Entry Not Saved", False, "", "OK")
                 End If
             Else
                 ' The ledger is reloaded even when the dialog is cancelled.
@@ -258,7 +262,7 @@ Partial Public Class Master_Ledgeraccount
             End If
 
         Catch ex As Exception
-
+            Cus_Msg_Box("Error", ex.Message, False, "", "OK")
         End Try
     End Sub
 End Class

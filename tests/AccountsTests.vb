@@ -364,6 +364,45 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Public Sub Ledger_account_cash_receipt_is_opened_again_and_its_amount_updated()
+        Dim acc = Account("VINAYAGA TRADERS", 3)
+        App.Click(main.AC_Ornament_Stock_Accounts)
+        Dim f = Child(Of SelnoNix.Master_Ledgeraccount)()
+        Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "VINAYAGA TRADERS"))
+        Key(f, Keys.F5)
+        Dim vno = ""
+        Dialogs.OnDialog(Of SelnoNix.frmLedgeraccount)(
+            Sub(d)
+                d.TMode.Text = "Cash"
+                d.TAmount.Text = "2500"
+                vno = Ctl(Of Control)(d, "LVNo").Text
+                d.Ok_btn.PerformClick()
+                If d.Visible Then d.Close()
+            End Sub)
+        Raise(Ctl(Of Control)(f, "Receipt"), "OnClick", EventArgs.Empty)
+        ' Edit on the receipt's row opens it with its amount; a new amount is saved over it.
+        Dim shown = ""
+        Dialogs.OnDialog(Of SelnoNix.frmLedgeraccount)(
+            Sub(d)
+                shown = d.TAmount.Text
+                d.TAmount.Text = "3000"
+                d.Ok_btn.PerformClick()
+                If d.Visible Then d.Close()
+            End Sub)
+        Dialogs.Answer("Want You Update Details?", "Yes")
+        Dim said = ""
+        Dialogs.OnDialog(Of SelnoNix.Message_Box)(Sub(m)
+                                                      said = m.Label1.Text
+                                                      m.OK.PerformClick()
+                                                  End Sub)
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        Dim r = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells("VNo").Value) = vno).Index
+        Raise(g, "OnCellClick", New DataGridViewCellEventArgs(g.Columns("Edit").Index, r))
+        Assert.Equal("2500|", Val(shown) & "|" & said)
+        Assert.Equal(3000.0, Convert.ToDouble(Q("Select Credit From Cash_Body Where VNo='" & vno & "' And Account='" & acc & "'")))
+    End Sub
+
+    <Fact>
     Public Sub Ledger_account_metal_receipt_stores_the_pure_weight_of_its_touch()
         Dim acc = Account("GANESH GOLDSMITH", 3)
         App.Click(main.AC_Ornament_Stock_Accounts)
