@@ -16,9 +16,9 @@ Public Class Ledger
         ' The opening row (BreakID '0') sums debit minus credit before Fromdate and shows that
         ' signed amount as Balance, with Debit and Credit of 0, so it seeds the running balance
         ' without entering the totals. ORDER BY BreakID keeps it first.
-        ConStr += " Select '0' As BreakID,VNo,Date,Particular,Account,'' as VehicleNo,'OPENING BALANCE : RS.' as Description,'' as Product,Null as Qty,Null as Rate, Contra,0 as Debit,0 AS Credit ,Amount As Balance From ( Select '0' as VNo,Null As Date,27 As Particular,Null As Account,Null As Contra,IsNull((Select SUM(Debit)-SUM(Credit) From P_Accountproductledger Where Date <'#Fromdate#' And (Account=(select id from master_account where name='#Customer#')  or name='#Customer#')),0) As Amount) T"
+        ConStr += " Select '0' As BreakID,VNo,Date,Particular,Account,'' as VehicleNo,'OPENING BALANCE : RS.' as Description,'' as Product,Null as Qty,Null as Rate, Contra,0 as Debit,0 AS Credit ,Amount As Balance From ( Select '0' as VNo,Null As Date,27 As Particular,Null As Account,Null As Contra,IsNull((Select IsNull(SUM(Debit),0)-IsNull(SUM(Credit),0) From P_Accountproductledger Where Date <'#Fromdate#' And (Account=(select id from master_account where name='#Customer#')  or name='#Customer#')),0) As Amount) T"
         ConStr += " union all"
-        ConStr += " Select '1', VNo,Date,'' as Particular,Account,(select Name from Master_account Where Al.Vehicle=id) as VehicleNo,Mode as Description ,(Select Name from Master_Product Where ID=Al.Product) as Product,Convert(Decimal(15,3),Quantity) as Qty,Convert(Decimal(15,2),Rate) as Salesrate,Null as Contra, (case when Debit<>0.00 then Convert(Decimal(15,2),debit) end),(case when Credit<>0.00 then Convert(Decimal(15,2),Credit) end),Debit-Credit As Balance from P_Accountproductledger al Where Date Between '#Fromdate#' And '#Todate#' and (Account=(select id from master_account where name='#Customer#') or name='#Customer#')  And (Credit<>0 or Debit<>0) ) VPA ORDER BY BreakID,Date,DBO.RemoveChar(VNo)"
+        ConStr += " Select '1', VNo,Date,'' as Particular,Account,(select Name from Master_account Where Al.Vehicle=id) as VehicleNo,Mode as Description ,(Select Name from Master_Product Where ID=Al.Product) as Product,Convert(Decimal(15,3),Quantity) as Qty,Convert(Decimal(15,2),Rate) as Salesrate,Null as Contra, (case when Debit<>0.00 then Convert(Decimal(15,2),debit) end),(case when Credit<>0.00 then Convert(Decimal(15,2),Credit) end),IsNull(Debit,0)-IsNull(Credit,0) As Balance from P_Accountproductledger al Where Date Between '#Fromdate#' And '#Todate#' and (Account=(select id from master_account where name='#Customer#') or name='#Customer#')  And (Credit<>0 or Debit<>0) ) VPA ORDER BY BreakID,Date,DBO.RemoveChar(VNo)"
         ' Apostrophes in RefName are doubled so the name stays inside its SQL string literal. The
         ' dates are inserted as they stand, so Fromdate and Todate must already be in a form SQL
         ' Server reads.
@@ -49,7 +49,7 @@ Public Class Ledger
                 ' For example, opening 100, then debit 50, gives 150, and a later credit 30 gives
                 ' 120.
                 Linebalance = Linebalance + Math.Round(Val(dt.Rows(i)("balance")), 2)
-                TotalQty = TotalQty + Val(dt.Rows(i)("Qty"))
+                TotalQty = TotalQty + Val(dt.Rows(i)("Qty") & "")
                 TotalDebit = TotalDebit + Val(dt.Rows(i)("Debit"))
                 TotalCredit = TotalCredit + Val(dt.Rows(i)("Credit"))
 
