@@ -7,14 +7,15 @@ Partial Public Class frmOrderform
         If OAmount.Name = OGrid.Columns(e.ColumnIndex).Name Then
             Dim rate As Decimal = Val(OGrid.Rows(e.RowIndex).Cells(ORate.Name).Value)
             Dim amt As Decimal = Val(OGrid.Rows(e.RowIndex).Cells(OAmount.Name).Value)
-            Dim netwt As Decimal = Val(OGrid.Rows(e.RowIndex).Cells(ONetWeight.Name).Value)
+            Dim purewt As Decimal = Val(OGrid.Rows(e.RowIndex).Cells(OPureWt.Name).Value)
 
-            ' A zero or blank net weight would make the Decimal division throw, so the rate is
+            ' A zero or blank pure weight would make the Decimal division throw, so the rate is
             ' then left unchanged.
-            If netwt <> 0 Then
-                ' Rate is amount per unit of net weight, e.g. 1000 / 3 = 333.33. Math.Round rounds
-                ' to even by default, so 2.345 becomes 2.34.
-                OGrid.Rows(e.RowIndex).Cells(ORate.Name).Value = Val(Math.Round((amt / netwt), 2))
+            If purewt <> 0 Then
+                ' Rate is amount plus round-off per unit of pure weight, as Sub_total takes it back,
+                ' e.g. (1000 + 0) / 3 = 333.33. Math.Round rounds to even by default, so 2.345
+                ' becomes 2.34.
+                OGrid.Rows(e.RowIndex).Cells(ORate.Name).Value = Val(Math.Round(((amt + Val(OGrid.Rows(e.RowIndex).Cells(ORound.Name).Value)) / purewt), 2))
             End If
 
             Call Sub_total()

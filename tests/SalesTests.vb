@@ -345,6 +345,42 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>Old gold on a customer order: an amount typed for a line whose touch is below its purity's and
+    ''' that has a round-off stays as typed, the rate taken on its pure weight.</summary>
+    <Fact>
+    Public Sub Order_old_gold_keeps_the_typed_amount()
+        Company()
+        Try
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d) d.Close())
+            App.Click(main.SI_CUSTOMER_ORDER)
+            Dim frm = Child(Of SelnoNix.frmOrderform)()
+            Dim o = CType(C(frm, "OGrid"), DataGridView)
+            Dim old = Q("Select ID From Master_Product Where Name='OLD GOLD'")
+            Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(d)
+                                                               d.SEARCHTXT.Text = "OLD GOLD"
+                                                               d.SEARCHTXT.Tag = old
+                                                               d.DialogResult = DialogResult.OK
+                                                           End Sub)
+            Dim box = CType(C(frm, "GroupControl2"), DevExpress.XtraEditors.GroupControl)
+            ' The group's Add Items button.
+            box.GetType().GetMethod("RaiseCustomButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {box.CustomHeaderButtons(0)})
+            App.Pump()
+            ' 10 g at a touch of 80% of its purity's value: 8 g pure; 40000 typed with 100 off.
+            o.Rows(0).Cells("OWeight").Value = "10"
+            o.Rows(0).Cells("OTouch").Value = CDec(o.Rows(0).Cells("OTouch").Tag) * 0.8D
+            o.Rows(0).Cells("ORound").Value = "100"
+            Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OWeight").Index, 0))
+            o.Rows(0).Cells("OAmount").Value = "40000"
+            Raise(o, "OnCellEndEdit", New DataGridViewCellEventArgs(o.Columns("OAmount").Index, 0))
+            Assert.Equal(8D, CDec(o.Rows(0).Cells("OPureWt").Value))
+            Assert.Equal(5012.5D, CDec(o.Rows(0).Cells("ORate").Value))
+            Assert.Equal(40000D, CDec(o.Rows(0).Cells("OAmount").Value))
+            Assert.Equal("40000", C(frm, "LOldPurchase").Text)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
     ''' <summary>A pump's meter reading and a cash and a credit bill of today, in a company of their own.</summary>
     Private Shared Function DailyCompany() As String
         Static daily As String
