@@ -106,7 +106,7 @@ Partial Public Class frmTagEntry
                         End If
                     End If
                 End If
-                If Pricetype.Text.ToUpper = "PIECE" And Pricetype.Text.ToUpper = "FIXED" Then
+                If (Pricetype.Text.ToUpper = "PIECE WISE RATE" Or Pricetype.Text.ToUpper = "FIXED") And Val(SalesRate.Text) = 0 Then
                     Gen.Cus_Msg_Box("Rate", "Rate Missing", False, "", "OK")
                     Salesvalue.Focus()
                 Else

@@ -97,7 +97,7 @@ Partial Public Class frmTagEntry_II
 
             End If
         End If
-        If Pricetype.Text.ToUpper() = "PIECE" And Pricetype.Text.ToUpper() = "FIXED" Then
+        If (Pricetype.Text.ToUpper() = "PIECE WISE RATE" Or Pricetype.Text.ToUpper() = "FIXED") And Val(SalesRate.Text) = 0 Then
             Cus_Msg_Box("Rate", "Rate Missing") : Salesvalue.Focus()
         Else
             Dim Storeimageaddress As String = "", SQLSTRING As String = ""

@@ -141,6 +141,68 @@ Public Class StockTests
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='22K' And B.BWeight=4.5 And B.OpeningStock=1")))
     End Sub
 
+
+    ''' <summary>A tag of a piece-priced product (its price type taken on picking it, with General Options' sub item
+    ''' tag prefix on) saved with no rate is refused and not stored.</summary>
+    <Fact>
+    Public Sub Tag_entry_refuses_a_piece_priced_tag_without_a_rate()
+        Dim main = Login()
+        Dim db = company.Value
+        MakeMasters(main)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        Dim fill = Sub(f As frmProduct, name As String)
+                       f.NameTxt.Text = name
+                       f.UnitTxt.Text = "GMS"
+                       f.TaxTxt.Text = "GST 3%"
+                       f.Stocklocationtxt.Text = "COUNTER 1"
+                       f.Pricetypetxt.Text = "Piece Wise Rate"
+                       Press(f.BTNSave)
+                   End Sub
+        Dialogs.OnDialog(Of frmProduct)(Sub(f)
+                                            f.TypeTxt.Text = "Gold"
+                                            fill(f, "X5 COINS")
+                                        End Sub)
+        Press(pm.MPGroup)
+        Dialogs.OnDialog(Of frmSEARCHDIALOG)(
+            Sub(s)
+                s.SEARCHTXT.Text = "X5 COINS"
+                App.Pump()
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
+            End Sub)
+        Dialogs.OnDialog(Of frmProduct)(Sub(f) fill(f, "X5 COIN"))
+        Press(pm.BTN_Newproduct)
+        CloseChildren(main)
+        Dim prefix = Sub(state As CheckState)
+                         Dialogs.Answer("Stored Successfully", "OK")
+                         Dialogs.OnDialog(Of frmGENERALOPTION)(Sub(f)
+                                                                   f.CHK_SUB_ITEM_BASIS_TAG_PREFIX.CheckState = state
+                                                                   Press(f.BTN_SUB_ITEM_BASIS_TAG_PREFIX)
+                                                                   f.Close()
+                                                               End Sub)
+                         App.Click(main.Menu_GeneralOption)
+                     End Sub
+        prefix(CheckState.Checked)
+        Dim shown As String = Nothing
+        Try
+            App.Click(main.PR_TAG_ENTRY)
+            Dim tag = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
+            tag.Productname.Text = "X5 COIN"
+            tag.Purity.Text = "22K"
+            tag.TagNo.Text = "TR881"
+            tag.Pieces.Text = "1"
+            Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                                 shown = m.Label1.Text
+                                                 m.OK.PerformClick()
+                                             End Sub)
+            Press(tag.BTNSave)
+            CloseChildren(main)
+        Finally
+            prefix(CheckState.Unchecked)
+        End Try
+        Assert.Equal("Rate Missing", shown)
+        Assert.Equal(0L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='TR881'")))
+    End Sub
     ''' <summary>The lot form takes stones and diamonds, given in carats (5 to the gram), off the gross weight.</summary>
     <Theory>
     <InlineData("10", "0.5", "5", "8.9")>
