@@ -331,8 +331,8 @@ Partial Public Class frmLedgeraccount
             TQty.Visible = False
             LabelControl1.Visible = False
             LStock.Text = "ACCOUNT"
-            LWeight.Text = General_Class.SingleDecimal("select (IsNull(SUM(RWt),0)-IsNull(SUM(IWt),0)) from Torlarel_Stock Where Product ='" & Val(TProduct.Tag) & "' and TagType='Un Tag'")
-            LPcs.Text = General_Class.SingleDecimal("select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty),0)) from Torlarel_Stock Where Product ='" & Val(TProduct.Tag) & "' and TagType='Un Tag'")
+            LWeight.Text = CDec(General_Class.Single_String_Params("select (IsNull(SUM(RWt),0)-IsNull(SUM(IWt),0)) from Torlarel_Stock Where (Product ='" & Val(TProduct.Tag) & "' Or Product In (Select ID from Master_Product Where Type=NullIf(@Type,''))) and TagType='Un Tag'", General_Class.Text_Param("@Type", LType.Text)))
+            LPcs.Text = CDec(General_Class.Single_String_Params("select (IsNull(SUM(RQty),0)-IsNull(SUM(IQty),0)) from Torlarel_Stock Where (Product ='" & Val(TProduct.Tag) & "' Or Product In (Select ID from Master_Product Where Type=NullIf(@Type,''))) and TagType='Un Tag'", General_Class.Text_Param("@Type", LType.Text)))
         Else
             LStock.Text = "STOCK"
             TQty.Visible = True
