@@ -33,14 +33,14 @@ Partial Public Class MASTER_BATCH
                         Dim Physicalstock, Openingstock, Sales, Salesreturn As Decimal
                         Dim Purchase, Purchasereturn, Physicalvariance, ProductionIssued, ProductionReceipt As Decimal
                         Dim Shortages, Excess, Damaged, ConsumptionProduct As Decimal
-                        Physicalstock = General_Class.SingleInteger("select Physicalstock  from Master_Product Where ID='" & Current_ProductID & "'", False)
-                        ProductionReceipt = General_Class.SingleInteger("select ProductionReceipt  from Master_Product Where ID='" & Current_ProductID & "'", False)
-                        ProductionIssued = General_Class.SingleInteger("select ProductionIssued  from Master_Product Where ID='" & Current_ProductID & "'", False)
+                        Physicalstock = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Physicalstock_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
+                        ProductionReceipt = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Production_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
+                        ProductionIssued = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Rawmaterial_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
 
-                        ConsumptionProduct = General_Class.SingleInteger("select InternalConsumption  from Master_Product Where ID='" & Current_ProductID & "'", False)
-                        Shortages = General_Class.SingleInteger("select Shortages  from Master_Product Where ID='" & Current_ProductID & "'", False)
-                        Excess = General_Class.SingleInteger("select Excess  from Master_Product Where ID='" & Current_ProductID & "'", False)
-                        Damaged = General_Class.SingleInteger("select Damaged  from Master_Product Where ID='" & Current_ProductID & "'", False)
+                        ConsumptionProduct = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from InternalConsumption_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
+                        Shortages = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Shortages_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
+                        Excess = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Excess_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
+                        Damaged = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Damaged_Body Where Product='" & Current_ProductID & "' And BatchNo='" & Val(DGV.CurrentRow.Tag) & "'", False)
 
 
                         ' Unit is the target product's price-list ID. When no price-list row is

@@ -545,13 +545,13 @@ Public Class MASTER_BATCH_new
                             Excess = 0 : ProductionReceipt = 0 : Consumption = 0 : InternalConsumption = 0 : Damaged = 0
 
 
-                            OpeningStock = General_Class.SingleInteger("select Physicalstock  from Master_Product Where ID='" & Old_ID & "'", False)
-                            ProductionReceipt = General_Class.SingleInteger("select ProductionReceipt  from Master_Product Where ID='" & Old_ID & "'", False)
-                            Consumption = General_Class.SingleInteger("select ProductionIssued  from Master_Product Where ID='" & Old_ID & "'", False)
-                            InternalConsumption = General_Class.SingleInteger("select InternalConsumption  from Master_Product Where ID='" & Old_ID & "'", False)
-                            Shortages = General_Class.SingleInteger("select Shortages  from Master_Product Where ID='" & Old_ID & "'", False)
-                            Excess = General_Class.SingleInteger("select Excess  from Master_Product Where ID='" & Old_ID & "'", False)
-                            Damaged = General_Class.SingleInteger("select Damaged  from Master_Product Where ID='" & Old_ID & "'", False)
+                            OpeningStock = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Physicalstock_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            ProductionReceipt = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Production_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            Consumption = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Rawmaterial_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            InternalConsumption = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from InternalConsumption_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            Shortages = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Shortages_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            Excess = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Excess_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
+                            Damaged = General_Class.SingleInteger("select IsNull(Sum(Quantity),0) from Damaged_Body Where Product='" & Old_ID & "' And BatchNo='" & Val(Me.DGV.CurrentRow.Tag) & "'", False)
                             Dim Unit As String = General_Class.SingleInteger("select ID from Master_Pricelist  Where Productname='" & New_ID & "'", False)
 
 
