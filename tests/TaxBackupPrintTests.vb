@@ -162,6 +162,15 @@ Public Class TaxBackupPrintTests
             End Sub, isFileDialog)
     End Sub
 
+    ''' <summary>Answers the input box that asks an export for its voucher range ("SI-1 TO SI-2").</summary>
+    Private Shared Sub AnswerVoucherRange(range As String)
+        Dialogs.OnDialog(Of Form)(
+            Sub(box)
+                box.Controls.OfType(Of TextBox)().Single().Text = range
+                box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+            End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+    End Sub
+
     ''' <summary>Answers the next folder dialog (Mono's own form): opens My Computer and each folder down to the given one, then OK.</summary>
     Private Shared Sub AnswerFolderDialog(folder As String)
         Dialogs.OnDialog(Of Form)(
@@ -356,11 +365,7 @@ Public Class TaxBackupPrintTests
         Try
             Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
             ' The voucher range is asked for in an input box.
-            Dialogs.OnDialog(Of Form)(
-                Sub(box)
-                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-2"
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            AnswerVoucherRange("SI-1 TO SI-2")
             f.Month_BTN.PerformClick()
             Assert.Equal("SI-1 TO SI-2", f.Month_BTN.Text)
             Assert.Equal(2, f.DGV.RowCount)
@@ -396,11 +401,7 @@ Public Class TaxBackupPrintTests
         Dim json = Path.Combine(Path.GetTempPath(), "gone-" & Guid.NewGuid().ToString("N"), "einv.json")
         Try
             Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
-            Dialogs.OnDialog(Of Form)(
-                Sub(box)
-                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-1"
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            AnswerVoucherRange("SI-1 TO SI-1")
             f.Month_BTN.PerformClick()
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
@@ -413,62 +414,31 @@ Public Class TaxBackupPrintTests
     End Sub
 
     ''' <summary>
-    ''' E-way bill JSON (GST_Return_JSON_EWay; no menu hosts it in this version): a bill range from the E_Invoice view
-    ''' is written with the customer's distance.
+    ''' E-way bill JSON (GST_Return_JSON_EWay; no menu hosts it in this version): a range of two bills from the E_Invoice
+    ''' view is one bulk file, one version and both bills in its billLists, with the customer's distance and a quoted
+    ''' shop name kept as text.
     ''' </summary>
     <Fact>
-    Public Sub Eway_bill_json_of_a_bill_range_carries_the_customers_distance()
+    Public Sub Eway_bill_json_of_a_bill_range_is_one_bulk_file_with_the_customers_distance()
         Dim db = "EWAYSHOP"
         Dim main = Login(db)
         Dim m = SeedMasters(db)
-        SqlStandIn.Scalar(db, "Update Master_Company Set Register='33AAAAA0000A1Z5' Where ID=" & m(0))
-        SqlStandIn.Scalar(db, "Update Master_Account Set Distance=120 Where ID=" & m(1))
+        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO ""GOLD"" TRADERS',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
+        SqlStandIn.Scalar(db, "Update Master_Account Set Distance=120,Pin='600002' Where ID=" & m(1))
         SeedBill(db, "Sales", "SI-7", New Date(2026, 9, 3), m, 500)
+        SeedBill(db, "Sales", "SI-8", New Date(2026, 9, 4), m, 300)
         Dim json = Path.Combine(Path.GetTempPath(), "eway-" & Guid.NewGuid().ToString("N") & ".json")
         Dim f As New SelnoNix.GST_Return_JSON_EWay With {.MdiParent = main}
         Try
             f.Show()
-            Dialogs.OnDialog(Of Form)(
-                Sub(box)
-                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-7 TO SI-7"
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            AnswerVoucherRange("SI-7 TO SI-8")
             f.Month_BTN.PerformClick()
-            Assert.Equal(1, f.DGV.RowCount)
+            Assert.Equal(2, f.DGV.RowCount)
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
             Dim text = File.ReadAllText(json)
             Assert.Contains("""docNo"":""SI-7""", text.Replace(" ", ""))
             Assert.Contains("""transDistance"":120", text.Replace(" ", ""))
-        Finally
-            CloseChildren(main)
-            If File.Exists(json) Then File.Delete(json)
-        End Try
-    End Sub
-
-    ''' <summary>Two bills go into one e-way bill bulk file: one version and both bills in its billLists, a quoted shop name kept as text.</summary>
-    <Fact>
-    Public Sub Eway_bill_json_of_two_bills_is_one_bulk_file()
-        Dim db = "EWAY2SHOP"
-        Dim main = Login(db)
-        Dim m = SeedMasters(db)
-        SqlStandIn.Scalar(db, "Update Master_Company Set Name='SELNO ""GOLD"" TRADERS',Pin='600001',Register='33AAAAA0000A1Z5' Where ID=" & m(0))
-        SqlStandIn.Scalar(db, "Update Master_Account Set Pin='600002' Where ID=" & m(1))
-        SeedBill(db, "Sales", "SI-7", New Date(2026, 9, 3), m, 500)
-        SeedBill(db, "Sales", "SI-8", New Date(2026, 9, 4), m, 300)
-        Dim json = Path.Combine(Path.GetTempPath(), "eway2-" & Guid.NewGuid().ToString("N") & ".json")
-        Dim f As New SelnoNix.GST_Return_JSON_EWay With {.MdiParent = main}
-        Try
-            f.Show()
-            Dialogs.OnDialog(Of Form)(
-                Sub(box)
-                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-7 TO SI-8"
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
-            f.Month_BTN.PerformClick()
-            Assert.Equal(2, f.DGV.RowCount)
-            AnswerFileDialog(json)
-            f.BTNExport.PerformClick()
             Dim doc As New Xml.XmlDocument()
             doc.Load(Runtime.Serialization.Json.JsonReaderWriterFactory.CreateJsonReader(File.ReadAllBytes(json), Xml.XmlDictionaryReaderQuotas.Max))
             Assert.Equal("1.0.0421", Assert.Single(doc.SelectNodes("//version").Cast(Of Xml.XmlNode)()).InnerText)
@@ -740,11 +710,7 @@ Public Class TaxBackupPrintTests
         Dim json = Path.Combine(Path.GetTempPath(), "round-einv-" & Guid.NewGuid().ToString("N") & ".json")
         Try
             Dim f = main.MdiChildren.OfType(Of SelnoNix.GST_Return_JSON_EInvoice)().Single()
-            Dialogs.OnDialog(Of Form)(
-                Sub(box)
-                    box.Controls.OfType(Of TextBox)().Single().Text = "SI-1 TO SI-1"
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                End Sub, Function(box) box.GetType() Is GetType(Form) AndAlso box.Text = "Voucher")
+            AnswerVoucherRange("SI-1 TO SI-1")
             f.Month_BTN.PerformClick()
             AnswerFileDialog(json)
             f.BTNExport.PerformClick()
