@@ -142,7 +142,7 @@ Public Class frmSEARCHDIALOG
         If Me.Tag = "DAYCASH" Then
             SELECT_CON = " Top(50) ID,VNO,DATE ,BALANCE,TODAYCASH"
             TableName = " Daycash_clear "
-            Where_Condtion = "(VNO Like '%#VALUES#%') AND (Convert(Varchar(20),Date,103) Like '%#VALUES#%')"
+            Where_Condtion = "(VNO Like '%#VALUES#%') Or (Convert(Varchar(20),Date,103) Like '%#VALUES#%')"
         End If
         If Me.Tag = "INVOICE" Then
             Dim additionalcond As String = ""
