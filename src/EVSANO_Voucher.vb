@@ -386,6 +386,7 @@ Partial Public Class EVSANO_Voucher
             Dim Tname As String
             Dim Bid As String
             Dim Bname As String
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Return
             Bname = TreeView.SelectedNode.NextVisibleNode.Name
             Tname = TreeView.SelectedNode.Name
             Bid = TreeView.SelectedNode.NextVisibleNode.Tag
@@ -426,6 +427,7 @@ Partial Public Class EVSANO_Voucher
             Dim Tname As String
             Dim Bid As String
             Dim Bname As String
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Return
             Bname = TreeView.SelectedNode.NextVisibleNode.Name
             Tname = TreeView.SelectedNode.Name
             Bid = TreeView.SelectedNode.NextVisibleNode.Tag

@@ -271,6 +271,7 @@ Partial Public Class GUI_Voucher
 
         ElseIf Field = "FMovedown" Then
             Dim PNode, CNode As String : Dim PID, CID As String
+            If TreeView.SelectedNode.NextVisibleNode Is Nothing Then Exit Sub
             PNode = TreeView.SelectedNode.NextVisibleNode.Name : CNode = TreeView.SelectedNode.Name : PID = TreeView.SelectedNode.NextVisibleNode.Tag : CID = TreeView.SelectedNode.Tag
             If PNode.ToLower.Contains("field") And CNode.ToLower.Contains("field") Then
                 Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & PID & "'", Text_Param("@FieldName", CNode))

@@ -387,6 +387,23 @@ Public Class PrintTests
         Dim t0 = Date.Now
         ClickOn(designer.PRINTING)
         Assert.Single(Printer.Printed(t0, "Bill No: SI-7"))
+        ' Move Down on the tree's last node, a footer line and then its field, leaves each where it is.
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER")
+        App.Pump()
+        designer.CMINewline.PerformClick()
+        App.Pump()
+        Dim footerLine = designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes(0)
+        designer.TreeView.SelectedNode = footerLine
+        App.Pump()
+        designer.CMILMovedown.PerformClick()
+        designer.CMINewfield.PerformClick()
+        App.Pump()
+        footerLine.Expand()
+        designer.TreeView.SelectedNode = footerLine.Nodes(0)
+        App.Pump()
+        designer.CMIFMovedown.PerformClick()
+        App.Pump()
+        Assert.Equal("Line1|Field1", CStr(Q("Select l.LineName+'|'+f.FieldName From EVSANO_Line_Settings l Join EVSANO_Field_Settings f On f.Line_ID=l.ID Join EVSANO_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='PRTTEXT' And l.LineHead='FOOTER'")))
 
         ' Text_Bill: the layout's text for the bill.
         Dim billText As String = Nothing

@@ -519,6 +519,22 @@ Public Class TaxBackupPrintTests
             Assert.Equal(1, CInt(SqlStandIn.Scalar("BILLSHOP", "Select Count(*) From GUI_Page_Settings Where BillName='MYINVOICE'")))
             designer.CMIUnSetExceptthis.PerformClick()
             Assert.Equal(1, CInt(SqlStandIn.Scalar("BILLSHOP", "Select Convert(int,SetDefault) From GUI_Page_Settings Where BillName='MYINVOICE'")))
+            ' Move Down on the tree's last node, the field of a footer line, leaves it where it is.
+            designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER")
+            App.Pump()
+            designer.CMINewline.PerformClick()
+            App.Pump()
+            Dim footerLine = designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes(0)
+            designer.TreeView.SelectedNode = footerLine
+            App.Pump()
+            designer.CMINewfield.PerformClick()
+            App.Pump()
+            footerLine.Expand()
+            designer.TreeView.SelectedNode = footerLine.Nodes(0)
+            App.Pump()
+            designer.CMIFMovedown.PerformClick()
+            App.Pump()
+            Assert.Equal("Line1|Field1", CStr(SqlStandIn.Scalar("BILLSHOP", "Select l.LineName+'|'+f.FieldName From GUI_Line_Settings l Join GUI_Field_Settings f On f.Line_ID=l.ID Join GUI_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='MYINVOICE' And l.LineHead='FOOTER'")))
         Finally
             CloseChildren(main)
         End Try
