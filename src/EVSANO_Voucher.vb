@@ -487,10 +487,13 @@ Partial Public Class EVSANO_Voucher
                                 Else
                                     Sqlcmd = Sql(i)
                                     Res = General_Class.Cmd_Execute(Sqlcmd)
+                                    If Not Res Then Exit For
                                 End If
                             Next
                             If Res Then
                                 MsgBox("Imported successfully", MsgBoxStyle.OkOnly)
+                            Else
+                                MsgBox("Import Failed", MsgBoxStyle.OkOnly)
                             End If
                         End If
                     End If

@@ -322,9 +322,10 @@ Partial Public Class GUI_Voucher
                                 Else
                                     Fstr = Arr(t)
                                     Imported = Cmd_Execute_Params(Fstr, Text_Param("@NBName", ImportBillName), Text_Param("@Billfor", ImportBillFor))
+                                    If Not Imported Then Exit For
                                 End If
                             Next
-                            If Imported Then MsgBox("Imported successfully")
+                            If Imported Then MsgBox("Imported successfully") Else MsgBox("Import Failed")
                         End If
                     End If
                 End If
