@@ -499,7 +499,7 @@ Partial Public Class EVSANO_Voucher
                     End If
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         ElseIf Field = "Replace" Then
             Dim Findword, Replace As String

@@ -330,7 +330,7 @@ Partial Public Class GUI_Voucher
                     End If
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         ElseIf Field = "Replace" Then
