@@ -377,7 +377,8 @@ Partial Public Class EVSANO_Voucher
                 Call General_Class.Cmd_Execute("Update EVSANO_Line_Settings Set LineName='" & Tname & "' Where ID='" & Bid & "'")
                 Call General_Class.Cmd_Execute("Update EVSANO_Line_Settings Set LineName='" & Bname & "' Where ID='" & Tid & "'")
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") = True Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") = True Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") = True Then
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    TreeView.SelectedNode = TreeView.SelectedNode.Parent
+                    TreeView.SelectedNode.Nodes.Clear()
                     Call LoadLineTree(TreeView.SelectedNode.Text)
                 End If
             End If
@@ -395,7 +396,8 @@ Partial Public Class EVSANO_Voucher
                 Call General_Class.Cmd_Execute("Update EVSANO_Line_Settings Set LineName='" & Tname & "' Where ID='" & Bid & "'")
                 Call General_Class.Cmd_Execute("Update EVSANO_Line_Settings Set LineName='" & Bname & "' Where ID='" & Tid & "'")
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") = True Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") = True Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") = True Then
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    TreeView.SelectedNode = TreeView.SelectedNode.Parent
+                    TreeView.SelectedNode.Nodes.Clear()
                     Call LoadLineTree(TreeView.SelectedNode.Text)
                 End If
             End If
@@ -418,7 +420,8 @@ Partial Public Class EVSANO_Voucher
                     LineTag = TreeView.SelectedNode.Parent.Tag
                     LineHead = TreeView.SelectedNode.Parent.Name
                     Name = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    TreeView.SelectedNode = TreeView.SelectedNode.Parent
+                    TreeView.SelectedNode.Nodes.Clear()
                     Call LoadFieldTree(LineTag, _PBillID, Name, LineHead)
                 End If
             End If
@@ -442,7 +445,8 @@ Partial Public Class EVSANO_Voucher
                     LineTag = TreeView.SelectedNode.Parent.Tag
                     LineHead = TreeView.SelectedNode.Parent.Name
                     Name = TreeView.SelectedNode.Parent.Parent.Name
-                    TreeView.SelectedNode.Parent.Nodes.Clear()
+                    TreeView.SelectedNode = TreeView.SelectedNode.Parent
+                    TreeView.SelectedNode.Nodes.Clear()
                     Call LoadFieldTree(LineTag, _PBillID, Name, LineHead)
                 End If
             End If

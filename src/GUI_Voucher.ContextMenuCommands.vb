@@ -238,7 +238,7 @@ Partial Public Class GUI_Voucher
                 Cmd_Execute("Update GUI_Line_Settings Set LineName='" & CNode & "' Where ID='" & PID & "'")
                 Cmd_Execute("Update GUI_Line_Settings Set LineName='" & PNode & "' Where ID='" & CID & "'")
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
-                    TreeView.SelectedNode.Parent.Nodes.Clear() : LoadLineTree(TreeView.SelectedNode.Text)
+                    TreeView.SelectedNode = TreeView.SelectedNode.Parent : TreeView.SelectedNode.Nodes.Clear() : LoadLineTree(TreeView.SelectedNode.Text)
                 End If
             End If
         ElseIf Field = "LMovedown" Then
@@ -249,7 +249,7 @@ Partial Public Class GUI_Voucher
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & CNode & "' Where ID='" & PID & "'")
                     Cmd_Execute("Update GUI_Line_Settings Set LineName='" & PNode & "' Where ID='" & CID & "'")
                     If TreeView.SelectedNode.Parent.Text.ToLower.Contains("header") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("footer") Or TreeView.SelectedNode.Parent.Text.ToLower.Contains("body") Then
-                        TreeView.SelectedNode.Parent.Nodes.Clear() : LoadLineTree(TreeView.SelectedNode.Text)
+                        TreeView.SelectedNode = TreeView.SelectedNode.Parent : TreeView.SelectedNode.Nodes.Clear() : LoadLineTree(TreeView.SelectedNode.Text)
                     End If
                 End If
             Catch ex As Exception
@@ -263,7 +263,7 @@ Partial Public Class GUI_Voucher
                 Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & PID & "'", Text_Param("@FieldName", CNode))
                 Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & CID & "'", Text_Param("@FieldName", PNode))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") Then
-                    Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode.Parent.Nodes.Clear()
+                    Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode = TreeView.SelectedNode.Parent : TreeView.SelectedNode.Nodes.Clear()
                     LoadFieldTree(P1ID, _PBillID, F1Band, F1Line)
 
                 End If
@@ -277,7 +277,7 @@ Partial Public Class GUI_Voucher
                 Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & PID & "'", Text_Param("@FieldName", CNode))
                 Cmd_Execute_Params("Update GUI_Field_Settings Set FieldName=@FieldName Where ID='" & CID & "'", Text_Param("@FieldName", PNode))
                 If TreeView.SelectedNode.Parent.Text.ToLower.Contains("line") Then
-                    Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode.Parent.Nodes.Clear()
+                    Dim P1ID As Integer = TreeView.SelectedNode.Parent.Tag : Dim F1Line As String = TreeView.SelectedNode.Parent.Name : Dim F1Band As String = TreeView.SelectedNode.Parent.Parent.Name : TreeView.SelectedNode = TreeView.SelectedNode.Parent : TreeView.SelectedNode.Nodes.Clear()
                     LoadFieldTree(P1ID, _PBillID, F1Band, F1Line)
 
                 End If

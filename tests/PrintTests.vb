@@ -404,6 +404,16 @@ Public Class PrintTests
         designer.CMIFMovedown.PerformClick()
         App.Pump()
         Assert.Equal("Line1|Field1", CStr(Q("Select l.LineName+'|'+f.FieldName From EVSANO_Line_Settings l Join EVSANO_Field_Settings f On f.Line_ID=l.ID Join EVSANO_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='PRTTEXT' And l.LineHead='FOOTER'")))
+        ' Move Up on a second footer line swaps the two lines' names, and the footer lists both again.
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER")
+        App.Pump()
+        designer.CMINewline.PerformClick()
+        designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes("Line2")
+        App.Pump()
+        designer.CMILMoveup.PerformClick()
+        App.Pump()
+        Assert.Equal("Line2|Field1", CStr(Q("Select l.LineName+'|'+f.FieldName From EVSANO_Line_Settings l Join EVSANO_Field_Settings f On f.Line_ID=l.ID Join EVSANO_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='PRTTEXT' And l.LineHead='FOOTER'")))
+        Assert.Equal({"Line1", "Line2"}, designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
 
         ' Text_Bill: the layout's text for the bill.
         Dim billText As String = Nothing

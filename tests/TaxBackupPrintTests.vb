@@ -535,6 +535,16 @@ Public Class TaxBackupPrintTests
             designer.CMIFMovedown.PerformClick()
             App.Pump()
             Assert.Equal("Line1|Field1", CStr(SqlStandIn.Scalar("BILLSHOP", "Select l.LineName+'|'+f.FieldName From GUI_Line_Settings l Join GUI_Field_Settings f On f.Line_ID=l.ID Join GUI_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='MYINVOICE' And l.LineHead='FOOTER'")))
+            ' Move Up on a second footer line swaps the two lines' names, and the footer lists both again.
+            designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER")
+            App.Pump()
+            designer.CMINewline.PerformClick()
+            designer.TreeView.SelectedNode = designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes("Line2")
+            App.Pump()
+            designer.CMILMoveup.PerformClick()
+            App.Pump()
+            Assert.Equal("Line2|Field1", CStr(SqlStandIn.Scalar("BILLSHOP", "Select l.LineName+'|'+f.FieldName From GUI_Line_Settings l Join GUI_Field_Settings f On f.Line_ID=l.ID Join GUI_Page_Settings p On p.ID=l.Bill_ID Where p.BillName='MYINVOICE' And l.LineHead='FOOTER'")))
+            Assert.Equal({"Line1", "Line2"}, designer.TreeView.Nodes(0).Nodes("FOOTER").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
         Finally
             CloseChildren(main)
         End Try
