@@ -134,6 +134,8 @@ Public Class frmGROUP
 
     Private Sub BTN_Delete_Click(sender As System.Object, e As System.EventArgs) Handles BTN_Delete.Click
         If MsgBox("Confirm to Delete this Chit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Dim Members As Integer = Single_Integer_Params("Select Count(*) from Chitmembers Where ChitGroup=@ID", Text_Param("@ID", Val(TName.Tag)))
+            If Members <> 0 Then MsgBox("Can't Delete, " & Members & " Members Already Added!") : Exit Sub
             Cmd_Execute("delete from chitgroup where id='" & Val(TName.Tag) & "'")
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()

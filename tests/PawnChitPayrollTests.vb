@@ -117,6 +117,22 @@ Public Class PawnChitPayrollTests
         App.Pump()
         Assert.Equal(250D, CDec(Exec("Select CashBack from Chitmembers Where ID=" & CInt(memberId))))
         Close(members)
+        ' Delete on the scheme (Edit from the scheme list) is refused while it has a member: the scheme, the member and
+        ' its receipt rows stay.
+        App.Click(main.CH_CHITSCHEME)
+        Dim list = Child(Of frmGROUPMASTER)(main)
+        Dim row = list.DGV.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(list.Groupname.Name).Value) = "SILVER6").Index
+        Dialogs.Answer("Confirm to Delete this Chit?", "Yes")
+        Dialogs.OnDialog(Of frmGROUP)(Sub(g)
+                                          ClickOn(g, "BTN_Delete")
+                                          g.Close()
+                                      End Sub)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list.DGV, {New DataGridViewCellEventArgs(list.Edit.Index, row)})
+        App.Pump()
+        Close(list)
+        Assert.Contains(Dialogs.Messages, Function(m) m.Contains("1 Members Already Added"))
+        Assert.Equal(1, CInt(Exec("Select Count(*) from ChitGroup Where Name='SILVER6'")))
+        Assert.Equal(6, CInt(Exec("Select Count(*) from ChitReceipt Where ChitMemberID=" & CInt(memberId) & " And ChitGroup=(Select ID from ChitGroup Where Name='SILVER6')")))
     End Sub
 
     <Fact>
