@@ -59,7 +59,7 @@ Partial Public Class frmTagEntry
         If Size.Text <> "" Then SizeId = Gen.SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "'", False)
         ' This Tag variable holds the tax account Id written to PTAX, not a tag number.
         If Tax.Text <> "" Then Tag = Gen.SingleInteger("Select Id from Master_Account Where Name='" & Tax.Text.Replace("'", "''") & "'", False)
-        If Style.Text <> "" Then StyleId = Gen.SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "'", False)
+        If Style.Text <> "" Then StyleId = Gen.SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "' and Product='" & Val(Productname.Tag) & "'", False)
         If DdUnit.Text <> "" Then DdUnitId = Gen.SingleInteger("Select Id from Master_Unit Where Name='" & DdUnit.Text.Replace("'", "''") & "'", False)
         If Location.Text <> "" Then
             LocationId = Gen.SingleInteger("Select Id from Master_Location Where Name='" & Location.Text.Replace("'", "''") & "'", False)

@@ -62,7 +62,7 @@ Partial Public Class frmTagEntry_II
         Dim OVNoValue As String = "NULL" : If OVNo.Tag & "" <> "" Then OVNoValue = OVNo.Tag
         Dim SizeId As String = "NULL" : If Size.Text <> "" Then SizeId = SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "'")
         Dim PTAX As String = "NULL" : If Tax.Text <> "" Then PTAX = SingleInteger("Select Id from Master_Account Where Name='" & Tax.Text.Replace("'", "''") & "'")
-        Dim StyleId As String = "NULL" : If Style.Text <> "" Then StyleId = SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "'")
+        Dim StyleId As String = "NULL" : If Style.Text <> "" Then StyleId = SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "' and Product='" & Val(Productname.Tag) & "'")
         Dim DdUnitId As String = "NULL" : If DdUnit.Text <> "" Then DdUnitId = SingleInteger("Select Id from Master_Unit Where Name='" & DdUnit.Text.Replace("'", "''") & "'")
         ' An unknown location resolves to 0 and is turned back into NULL, so no zero id is stored.
         Dim LOC As String = "NULL" : If Location.Text <> "" Then LOC = SingleInteger("Select Id from Master_Location Where Name='" & Location.Text.Replace("'", "''") & "'") : If Val(LOC) = 0 Then LOC = "NULL"

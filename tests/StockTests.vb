@@ -139,6 +139,77 @@ Public Class StockTests
         CloseChildren(main)
         Assert.Equal("Stored Successfully", shown)
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='22K' And B.BWeight=4.5 And B.OpeningStock=1")))
+        ' A silver and a gold sized product, each tagged in size 7 and style PLAIN (sub item tag prefix on): each tag
+        ' keeps its own product's style, and so does the gold tag when the product master's tag search opens it in the
+        ' older tag form and saves it again.
+        MakeMasters(main)
+        App.Click(main.PR_PRODUCT_MASTER)
+        Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+        For Each p In {"Silver|TS ANKLET", "Gold|TS BAND"}
+            Dialogs.OnDialog(Of frmProduct)(Sub(f)
+                                                f.TypeTxt.Text = p.Split("|"c)(0)
+                                                f.NameTxt.Text = p.Split("|"c)(1)
+                                                f.UnitTxt.Text = "GMS"
+                                                f.Stocklocationtxt.Text = "COUNTER 1"
+                                                f.Sizestockchk.Text = "YES"
+                                                Press(f.BTNSave)
+                                            End Sub)
+            Press(pm.MPGroup)
+        Next
+        CloseChildren(main)
+        Dim kept = Function(tagNo As String) CStr(SqlStandIn.Scalar(db, "Select P.Name+'/'+(Select Name From Master_Product Where ID=Y.Product) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Style Y On Y.ID=B.Style Where B.BatchNo='" & tagNo & "'"))
+        Dim updated As String = Nothing
+        SubItemTagPrefix(main, CheckState.Checked)
+        Try
+            For Each p In {"TS ANKLET|TSA1", "TS BAND|TSB1"}
+                App.Click(main.PR_TAG_ENTRY)
+                Dim t = main.MdiChildren.OfType(Of frmTagEntry_II)().Single()
+                t.Productname.Text = p.Split("|"c)(0)
+                t.Purity.Text = "22K"
+                t.TagNo.Text = p.Split("|"c)(1)
+                t.Pieces.Text = "1"
+                t.GrsWeight.Text = "3"
+                t.Size.Text = "7"
+                t.Style.Text = "PLAIN"
+                Dialogs.OnDialog(Of Message_Box)(Sub(m) m.OK.PerformClick())
+                Press(t.BTNSave)
+                CloseChildren(main)
+            Next
+            Assert.Equal("TS ANKLET/TS ANKLET", kept("TSA1"))
+            Assert.Equal("TS BAND/TS BAND", kept("TSB1"))
+            App.Click(main.PR_PRODUCT_MASTER)
+            pm = main.MdiChildren.OfType(Of Master_Product)().Single()
+            Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s)
+                                                     s.SEARCHTXT.Text = "TSB1"
+                                                     App.Pump()
+                                                     GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s.SEARCHTXT, {New KeyEventArgs(Keys.Enter)})
+                                                 End Sub)
+            Dialogs.OnDialog(Of frmTagEntry)(Sub(t)
+                                                 Dialogs.OnDialog(Of Message_Box)(Sub(m)
+                                                                                      updated = m.Label1.Text
+                                                                                      m.OK.PerformClick()
+                                                                                  End Sub)
+                                                 Press(t.BTNSave)
+                                                 If t.Visible Then t.Close()
+                                             End Sub)
+            Press(pm.SimpleButton2)
+            CloseChildren(main)
+        Finally
+            SubItemTagPrefix(main, CheckState.Unchecked)
+        End Try
+        Assert.Equal("TS BAND/TS BAND", kept("TSB1"))
+        Assert.Equal("Update Successfully", updated)
+    End Sub
+
+    ''' <summary>Sets General Options' sub item tag prefix, as the user does from its window.</summary>
+    Private Shared Sub SubItemTagPrefix(main As MAINFORM, state As CheckState)
+        Dialogs.Answer("Stored Successfully", "OK")
+        Dialogs.OnDialog(Of frmGENERALOPTION)(Sub(f)
+                                                  f.CHK_SUB_ITEM_BASIS_TAG_PREFIX.CheckState = state
+                                                  Press(f.BTN_SUB_ITEM_BASIS_TAG_PREFIX)
+                                                  f.Close()
+                                              End Sub)
+        App.Click(main.Menu_GeneralOption)
     End Sub
 
 
@@ -173,16 +244,7 @@ Public Class StockTests
         Dialogs.OnDialog(Of frmProduct)(Sub(f) fill(f, "X5 COIN"))
         Press(pm.BTN_Newproduct)
         CloseChildren(main)
-        Dim prefix = Sub(state As CheckState)
-                         Dialogs.Answer("Stored Successfully", "OK")
-                         Dialogs.OnDialog(Of frmGENERALOPTION)(Sub(f)
-                                                                   f.CHK_SUB_ITEM_BASIS_TAG_PREFIX.CheckState = state
-                                                                   Press(f.BTN_SUB_ITEM_BASIS_TAG_PREFIX)
-                                                                   f.Close()
-                                                               End Sub)
-                         App.Click(main.Menu_GeneralOption)
-                     End Sub
-        prefix(CheckState.Checked)
+        SubItemTagPrefix(main, CheckState.Checked)
         Dim shown As String = Nothing
         Try
             App.Click(main.PR_TAG_ENTRY)
@@ -198,7 +260,7 @@ Public Class StockTests
             Press(tag.BTNSave)
             CloseChildren(main)
         Finally
-            prefix(CheckState.Unchecked)
+            SubItemTagPrefix(main, CheckState.Unchecked)
         End Try
         Assert.Equal("Rate Missing", shown)
         Assert.Equal(0L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList Where BatchNo='TR881'")))
