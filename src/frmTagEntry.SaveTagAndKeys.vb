@@ -56,7 +56,7 @@ Partial Public Class frmTagEntry
         If StUnit.Text <> "" Then LotUnit = Gen.SingleInteger("Select Id from Master_Unit Where Name='" & StUnit.Text.Replace("'", "''") & "'", False)
         If PVNo.Tag & "" <> "" Then pid = PVNo.Tag
         If OVNo.Tag & "" <> "" Then OvId = OVNo.Tag
-        If Size.Text <> "" Then SizeId = Gen.SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "'", False)
+        If Size.Text <> "" Then SizeId = Gen.SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "' and Type='" & LType.Text.Replace("'", "''") & "'", False)
         ' This Tag variable holds the tax account Id written to PTAX, not a tag number.
         If Tax.Text <> "" Then Tag = Gen.SingleInteger("Select Id from Master_Account Where Name='" & Tax.Text.Replace("'", "''") & "'", False)
         If Style.Text <> "" Then StyleId = Gen.SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "' and Product='" & Val(Productname.Tag) & "'", False)

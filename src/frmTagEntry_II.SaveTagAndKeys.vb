@@ -60,7 +60,7 @@ Partial Public Class frmTagEntry_II
         Dim StUnitId As String = "NULL" : If StUnit.Text <> "" Then StUnitId = SingleInteger("Select Id from Master_Unit Where Name='" & StUnit.Text.Replace("'", "''") & "'")
         Dim PVNoValue As String = "NULL" : If PVNo.Tag & "" <> "" Then PVNoValue = PVNo.Tag
         Dim OVNoValue As String = "NULL" : If OVNo.Tag & "" <> "" Then OVNoValue = OVNo.Tag
-        Dim SizeId As String = "NULL" : If Size.Text <> "" Then SizeId = SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "'")
+        Dim SizeId As String = "NULL" : If Size.Text <> "" Then SizeId = SingleInteger("Select Id from Master_Size Where Name='" & Size.Text.Replace("'", "''") & "' and Type='" & LType.Text.Replace("'", "''") & "'")
         Dim PTAX As String = "NULL" : If Tax.Text <> "" Then PTAX = SingleInteger("Select Id from Master_Account Where Name='" & Tax.Text.Replace("'", "''") & "'")
         Dim StyleId As String = "NULL" : If Style.Text <> "" Then StyleId = SingleInteger("Select Id from Master_Style Where Name='" & Style.Text.Replace("'", "''") & "' and Product='" & Val(Productname.Tag) & "'")
         Dim DdUnitId As String = "NULL" : If DdUnit.Text <> "" Then DdUnitId = SingleInteger("Select Id from Master_Unit Where Name='" & DdUnit.Text.Replace("'", "''") & "'")

@@ -139,9 +139,9 @@ Public Class StockTests
         CloseChildren(main)
         Assert.Equal("Stored Successfully", shown)
         Assert.Equal(1L, CLng(SqlStandIn.Scalar(db, "Select Count(*) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Group G On G.ID=B.Purity Where B.BatchNo='TR901' And P.Name='TAGRING' And G.Name='22K' And B.BWeight=4.5 And B.OpeningStock=1")))
-        ' A silver and a gold sized product, each tagged in size 7 and style PLAIN (sub item tag prefix on): each tag
-        ' keeps its own product's style, and so does the gold tag when the product master's tag search opens it in the
-        ' older tag form and saves it again.
+        ' A silver and a gold sized product, each tagged in size 7 and style PLAIN (sub item tag prefix on, so the tag
+        ' form takes the product's type): each tag keeps its own product's style and its own type's size, and so does the
+        ' gold tag when the product master's tag search opens it in the older tag form and saves it again.
         MakeMasters(main)
         App.Click(main.PR_PRODUCT_MASTER)
         Dim pm = main.MdiChildren.OfType(Of Master_Product)().Single()
@@ -157,7 +157,7 @@ Public Class StockTests
             Press(pm.MPGroup)
         Next
         CloseChildren(main)
-        Dim kept = Function(tagNo As String) CStr(SqlStandIn.Scalar(db, "Select P.Name+'/'+(Select Name From Master_Product Where ID=Y.Product) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Style Y On Y.ID=B.Style Where B.BatchNo='" & tagNo & "'"))
+        Dim kept = Function(tagNo As String) CStr(SqlStandIn.Scalar(db, "Select P.Name+'/'+S.Type+'/'+(Select Name From Master_Product Where ID=Y.Product) From Master_BatchList B Join Master_Product P On P.ID=B.Product Join Master_Size S On S.ID=B.Size Join Master_Style Y On Y.ID=B.Style Where B.BatchNo='" & tagNo & "'"))
         Dim updated As String = Nothing
         SubItemTagPrefix(main, CheckState.Checked)
         Try
@@ -175,8 +175,8 @@ Public Class StockTests
                 Press(t.BTNSave)
                 CloseChildren(main)
             Next
-            Assert.Equal("TS ANKLET/TS ANKLET", kept("TSA1"))
-            Assert.Equal("TS BAND/TS BAND", kept("TSB1"))
+            Assert.Equal("TS ANKLET/Silver/TS ANKLET", kept("TSA1"))
+            Assert.Equal("TS BAND/Gold/TS BAND", kept("TSB1"))
             App.Click(main.PR_PRODUCT_MASTER)
             pm = main.MdiChildren.OfType(Of Master_Product)().Single()
             Dialogs.OnDialog(Of frmSEARCHDIALOG)(Sub(s)
@@ -197,7 +197,7 @@ Public Class StockTests
         Finally
             SubItemTagPrefix(main, CheckState.Unchecked)
         End Try
-        Assert.Equal("TS BAND/TS BAND", kept("TSB1"))
+        Assert.Equal("TS BAND/Gold/TS BAND", kept("TSB1"))
         Assert.Equal("Update Successfully", updated)
     End Sub
 
