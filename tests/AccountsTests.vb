@@ -405,6 +405,22 @@ Public Class AccountsTests
     <Fact>
     Public Sub Ledger_account_metal_receipt_stores_the_pure_weight_of_its_touch()
         Dim acc = Account("GANESH GOLDSMITH", 3)
+        ' A tax made in the Tax window (Product Master's Tax button), which the receipt takes with its rate.
+        Dim taxWindow = Sub(act As Action(Of SelnoNix.MASTER_TAX))
+                            App.Click(main.PR_PRODUCT_MASTER)
+                            Dim pm = Child(Of SelnoNix.Master_Product)()
+                            Dialogs.OnDialog(Of SelnoNix.MASTER_TAX)(Sub(t)
+                                                                          act(t)
+                                                                          t.Close()
+                                                                      End Sub)
+                            Press(pm.BTN_Tax)
+                            pm.Close()
+                        End Sub
+        taxWindow(Sub(t)
+                      t.NameTxt.Text = "GST 1%"
+                      t.RateTxt.Text = "1"
+                      Press(t.BTNSave)
+                  End Sub)
         App.Click(main.AC_Ornament_Stock_Accounts)
         Dim f = Child(Of SelnoNix.Master_Ledgeraccount)()
         Dialogs.OnDialog(Of SelnoNix.frmSEARCHDIALOG)(Sub(s) Pick(s, "GANESH GOLDSMITH"))
@@ -416,6 +432,8 @@ Public Class AccountsTests
                 d.TGrossweight.Text = "10"
                 d.TMeltloss.Text = "0.2"
                 d.TCopper.Text = "0.3"
+                d.TTax.SelectedItem = "GST 1%"
+                d.TRate.Text = "5000"
                 vno = Ctl(Of Control)(d, "LVNo").Text
                 d.Ok_btn.PerformClick()
                 If d.Visible Then d.Close()
@@ -427,6 +445,20 @@ Public Class AccountsTests
         Assert.Equal("8.702.Cr", Ctl(Of Control)(f, "LGold").Text)
         Dim r = Report(main.AC_ACCOUNTLEDGER_GOLD, "GANESH GOLDSMITH").Select("VNo='" & vno & "'").Single()
         Assert.Equal("8.702|8.70.Cr", CDec(r("NetWeight")).ToString("0.###") & "|" & r("Balance").ToString())
+        ' With its tax deleted in the Tax window, the receipt opened again and saved keeps its rate, melt loss,
+        ' copper and pure weight.
+        Dialogs.Answer("Can I Delete IT?", "Yes")
+        taxWindow(Sub(t)
+                      Dim tree = Ctl(Of TreeView)(t, "TreeView")
+                      tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "GST 1%")
+                      App.Pump()
+                      Press(t.BTNDELETE)
+                  End Sub)
+        Dialogs.OnDialog(Of SelnoNix.frmLedgeraccount)(Sub(d) d.Ok_btn.PerformClick())
+        Dialogs.Answer("Want You Update Details?", "Yes")
+        Dim g = Ctl(Of DataGridView)(f, "DGV")
+        Raise(g, "OnCellClick", New DataGridViewCellEventArgs(g.Columns("Edit").Index, g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells("VNo").Value) = vno).Index))
+        Assert.Equal("5000|0.2|0.3|8.702", String.Join("|", {"Rate", "MeltLoss", "Copper", "NetWeight"}.Select(Function(c) Convert.ToDouble(Q("Select " & c & " From Cash_Body Where VNo='" & vno & "'")))))
     End Sub
 
     <Fact>
