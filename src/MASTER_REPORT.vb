@@ -276,6 +276,8 @@ Public Class MASTER_REPORT
             ' A supplied table bypasses the query entirely.
             If dtt Is Nothing Then
                 Dt = Get_Datatable(Str)
+                ' A failed query gives Nothing (the reason goes to the error file) and empties the grid.
+                If Dt Is Nothing Then MessageBox.Show("The report could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 Dt = dtt
             End If
@@ -284,7 +286,7 @@ Public Class MASTER_REPORT
             DGV.DataSource = Dt
             GridAdjust(Num:=Num, NumTOT:=NumTOT, G_Sort:=G_Sort, G_Filter:=G_Filter)
         Catch ex As Exception
-
+            MessageBox.Show("The report could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
         ' Always returns Nothing; results reach the user only through Dt and DGV.
         Return Nothing

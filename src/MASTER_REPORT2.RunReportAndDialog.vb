@@ -82,6 +82,8 @@ Partial Public Class MASTER_REPORT2
             ' A supplied table is bound as it is, and the query is skipped.
             If dtt Is Nothing Then
                 Dt = Get_Datatable(Str)
+                ' A failed query gives Nothing (the reason goes to the error file) and empties the grid.
+                If Dt Is Nothing Then MessageBox.Show("The report could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 Dt = dtt
             End If
@@ -90,10 +92,9 @@ Partial Public Class MASTER_REPORT2
             GridAdjust(Num, NumTOT, G_Sort, G_Filter)
 
         Catch ex As Exception
-
+            MessageBox.Show("The report could not be loaded: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
-        ' Errors are swallowed and the result is always Nothing. Callers only get the grid binding
-        ' as a side effect.
+        ' The result is always Nothing. Callers only get the grid binding as a side effect.
         Return Nothing
     End Function
     Public Sub OptionDialog(ByVal str As String, ByVal Obj As String)
